@@ -1,0 +1,4 @@
+Partial Class Frm_AlarmSet
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,402 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Bus_F
+    Inherits System.Windows.Forms.Form
+
+    'Form 重写 Dispose，以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    '注意: 以下过程是 Windows 窗体设计器所必需的
+    '可以使用 Windows 窗体设计器修改它。
+    '不要使用代码编辑器修改它。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox
+        Me.EditConfig_0 = New UserControl.EditConfig_
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.EditConfig_2 = New UserControl.EditConfig_
+        Me.EditConfig_1 = New UserControl.EditConfig_
+        Me.EditConfig_3 = New UserControl.EditConfig_
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox
+        Me.Panel3 = New System.Windows.Forms.Panel
+        Me.EditConfig_5 = New UserControl.EditConfig_
+        Me.EditConfig_4 = New UserControl.EditConfig_
+        Me.EditConfig_6 = New UserControl.EditConfig_
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.ComboBox2 = New System.Windows.Forms.ComboBox
+        Me.Panel1.SuspendLayout()
+        Me.GroupBox3.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel1
+        '
+        Me.Panel1.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.Panel1.Controls.Add(Me.GroupBox3)
+        Me.Panel1.Location = New System.Drawing.Point(10, 8)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(740, 386)
+        Me.Panel1.TabIndex = 21
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Controls.Add(Me.EditConfig_0)
+        Me.GroupBox3.Controls.Add(Me.GroupBox1)
+        Me.GroupBox3.Controls.Add(Me.GroupBox2)
+        Me.GroupBox3.Font = New System.Drawing.Font("宋体", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.GroupBox3.ForeColor = System.Drawing.Color.Blue
+        Me.GroupBox3.Location = New System.Drawing.Point(4, 2)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(733, 381)
+        Me.GroupBox3.TabIndex = 27
+        Me.GroupBox3.TabStop = False
+        Me.GroupBox3.Text = "母排频率"
+        '
+        'EditConfig_0
+        '
+        Me.EditConfig_0.CName = "母排额定频率"
+        Me.EditConfig_0.CNTScale = CType(10, Long)
+        Me.EditConfig_0.CNumIncrement = 0.1
+        Me.EditConfig_0.CNumMax = 75
+        Me.EditConfig_0.CNumMin = 10
+        Me.EditConfig_0.CNumPoint = 1
+        Me.EditConfig_0.CNumRightMove = CType(10, Long)
+        Me.EditConfig_0.CRange = "(10.0-75.0)Hz"
+        Me.EditConfig_0.CRangeRightMove = CType(0, Long)
+        Me.EditConfig_0.CTrackMax = 750
+        Me.EditConfig_0.CTrackMin = 100
+        Me.EditConfig_0.CUnit = "Hz"
+        Me.EditConfig_0.CValue = CType(100, Long)
+        Me.EditConfig_0.CView = "CView"
+        Me.EditConfig_0.CViewStyle = UserControl.EditConfig_.CVType.CView
+        Me.EditConfig_0.Font = New System.Drawing.Font("宋体", 9.0!)
+        Me.EditConfig_0.Location = New System.Drawing.Point(18, 30)
+        Me.EditConfig_0.Margin = New System.Windows.Forms.Padding(0)
+        Me.EditConfig_0.Name = "EditConfig_0"
+        Me.EditConfig_0.Size = New System.Drawing.Size(686, 29)
+        Me.EditConfig_0.TabIndex = 27
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Panel2)
+        Me.GroupBox1.Controls.Add(Me.CheckBox1)
+        Me.GroupBox1.Location = New System.Drawing.Point(8, 62)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(718, 148)
+        Me.GroupBox1.TabIndex = 19
+        Me.GroupBox1.TabStop = False
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.Label3)
+        Me.Panel2.Controls.Add(Me.ComboBox1)
+        Me.Panel2.Controls.Add(Me.EditConfig_2)
+        Me.Panel2.Controls.Add(Me.EditConfig_1)
+        Me.Panel2.Controls.Add(Me.EditConfig_3)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel2.Location = New System.Drawing.Point(3, 22)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(712, 123)
+        Me.Panel2.TabIndex = 19
+        '
+        'EditConfig_2
+        '
+        Me.EditConfig_2.CName = "返回值"
+        Me.EditConfig_2.CNTScale = CType(10, Long)
+        Me.EditConfig_2.CNumIncrement = 0.1
+        Me.EditConfig_2.CNumMax = 200
+        Me.EditConfig_2.CNumMin = 0
+        Me.EditConfig_2.CNumPoint = 1
+        Me.EditConfig_2.CNumRightMove = CType(10, Long)
+        Me.EditConfig_2.CRange = "(0-200.0)%"
+        Me.EditConfig_2.CRangeRightMove = CType(25, Long)
+        Me.EditConfig_2.CTrackMax = 2000
+        Me.EditConfig_2.CTrackMin = 0
+        Me.EditConfig_2.CUnit = "%"
+        Me.EditConfig_2.CValue = CType(1080, Long)
+        Me.EditConfig_2.CView = "CView"
+        Me.EditConfig_2.CViewStyle = UserControl.EditConfig_.CVType.CView
+        Me.EditConfig_2.Font = New System.Drawing.Font("宋体", 9.0!)
+        Me.EditConfig_2.Location = New System.Drawing.Point(5, 59)
+        Me.EditConfig_2.Margin = New System.Windows.Forms.Padding(0)
+        Me.EditConfig_2.Name = "EditConfig_2"
+        Me.EditConfig_2.Size = New System.Drawing.Size(695, 26)
+        Me.EditConfig_2.TabIndex = 27
+        '
+        'EditConfig_1
+        '
+        Me.EditConfig_1.CName = "设置值"
+        Me.EditConfig_1.CNTScale = CType(10, Long)
+        Me.EditConfig_1.CNumIncrement = 0.1
+        Me.EditConfig_1.CNumMax = 200
+        Me.EditConfig_1.CNumMin = 0
+        Me.EditConfig_1.CNumPoint = 1
+        Me.EditConfig_1.CNumRightMove = CType(10, Long)
+        Me.EditConfig_1.CRange = "(0-200.0)%"
+        Me.EditConfig_1.CRangeRightMove = CType(25, Long)
+        Me.EditConfig_1.CTrackMax = 2000
+        Me.EditConfig_1.CTrackMin = 0
+        Me.EditConfig_1.CUnit = "%"
+        Me.EditConfig_1.CValue = CType(1100, Long)
+        Me.EditConfig_1.CView = "CView"
+        Me.EditConfig_1.CViewStyle = UserControl.EditConfig_.CVType.CView
+        Me.EditConfig_1.Font = New System.Drawing.Font("宋体", 9.0!)
+        Me.EditConfig_1.Location = New System.Drawing.Point(5, 30)
+        Me.EditConfig_1.Margin = New System.Windows.Forms.Padding(0)
+        Me.EditConfig_1.Name = "EditConfig_1"
+        Me.EditConfig_1.Size = New System.Drawing.Size(695, 26)
+        Me.EditConfig_1.TabIndex = 26
+        '
+        'EditConfig_3
+        '
+        Me.EditConfig_3.CName = "延时值"
+        Me.EditConfig_3.CNTScale = CType(1, Long)
+        Me.EditConfig_3.CNumIncrement = 1
+        Me.EditConfig_3.CNumMax = 3600
+        Me.EditConfig_3.CNumMin = 0
+        Me.EditConfig_3.CNumPoint = 0
+        Me.EditConfig_3.CNumRightMove = CType(10, Long)
+        Me.EditConfig_3.CRange = "(0-3600)s"
+        Me.EditConfig_3.CRangeRightMove = CType(25, Long)
+        Me.EditConfig_3.CTrackMax = 3600
+        Me.EditConfig_3.CTrackMin = 0
+        Me.EditConfig_3.CUnit = "s"
+        Me.EditConfig_3.CValue = CType(5, Long)
+        Me.EditConfig_3.CView = "CView"
+        Me.EditConfig_3.CViewStyle = UserControl.EditConfig_.CVType.TimeView
+        Me.EditConfig_3.Font = New System.Drawing.Font("宋体", 9.0!)
+        Me.EditConfig_3.Location = New System.Drawing.Point(5, 88)
+        Me.EditConfig_3.Margin = New System.Windows.Forms.Padding(0)
+        Me.EditConfig_3.Name = "EditConfig_3"
+        Me.EditConfig_3.Size = New System.Drawing.Size(675, 26)
+        Me.EditConfig_3.TabIndex = 20
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Checked = True
+        Me.CheckBox1.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox1.Font = New System.Drawing.Font("宋体", 12.0!)
+        Me.CheckBox1.ForeColor = System.Drawing.Color.Blue
+        Me.CheckBox1.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.CheckBox1.Location = New System.Drawing.Point(10, 0)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(91, 20)
+        Me.CheckBox1.TabIndex = 18
+        Me.CheckBox1.Text = "母排过频"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.Panel3)
+        Me.GroupBox2.Controls.Add(Me.CheckBox2)
+        Me.GroupBox2.Location = New System.Drawing.Point(8, 219)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(718, 148)
+        Me.GroupBox2.TabIndex = 26
+        Me.GroupBox2.TabStop = False
+        '
+        'Panel3
+        '
+        Me.Panel3.Controls.Add(Me.Label1)
+        Me.Panel3.Controls.Add(Me.ComboBox2)
+        Me.Panel3.Controls.Add(Me.EditConfig_5)
+        Me.Panel3.Controls.Add(Me.EditConfig_4)
+        Me.Panel3.Controls.Add(Me.EditConfig_6)
+        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel3.Location = New System.Drawing.Point(3, 22)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(712, 123)
+        Me.Panel3.TabIndex = 19
+        '
+        'EditConfig_5
+        '
+        Me.EditConfig_5.CName = "返回值"
+        Me.EditConfig_5.CNTScale = CType(10, Long)
+        Me.EditConfig_5.CNumIncrement = 0.1
+        Me.EditConfig_5.CNumMax = 200
+        Me.EditConfig_5.CNumMin = 0
+        Me.EditConfig_5.CNumPoint = 1
+        Me.EditConfig_5.CNumRightMove = CType(10, Long)
+        Me.EditConfig_5.CRange = "(0-200.0)%"
+        Me.EditConfig_5.CRangeRightMove = CType(25, Long)
+        Me.EditConfig_5.CTrackMax = 2000
+        Me.EditConfig_5.CTrackMin = 0
+        Me.EditConfig_5.CUnit = "%"
+        Me.EditConfig_5.CValue = CType(940, Long)
+        Me.EditConfig_5.CView = "CView"
+        Me.EditConfig_5.CViewStyle = UserControl.EditConfig_.CVType.CView
+        Me.EditConfig_5.Font = New System.Drawing.Font("宋体", 9.0!)
+        Me.EditConfig_5.Location = New System.Drawing.Point(7, 59)
+        Me.EditConfig_5.Margin = New System.Windows.Forms.Padding(0)
+        Me.EditConfig_5.Name = "EditConfig_5"
+        Me.EditConfig_5.Size = New System.Drawing.Size(695, 29)
+        Me.EditConfig_5.TabIndex = 27
+        '
+        'EditConfig_4
+        '
+        Me.EditConfig_4.CName = "设置值"
+        Me.EditConfig_4.CNTScale = CType(10, Long)
+        Me.EditConfig_4.CNumIncrement = 0.1
+        Me.EditConfig_4.CNumMax = 200
+        Me.EditConfig_4.CNumMin = 0
+        Me.EditConfig_4.CNumPoint = 1
+        Me.EditConfig_4.CNumRightMove = CType(10, Long)
+        Me.EditConfig_4.CRange = "(0-200.0)%"
+        Me.EditConfig_4.CRangeRightMove = CType(25, Long)
+        Me.EditConfig_4.CTrackMax = 2000
+        Me.EditConfig_4.CTrackMin = 0
+        Me.EditConfig_4.CUnit = "%"
+        Me.EditConfig_4.CValue = CType(900, Long)
+        Me.EditConfig_4.CView = "CView"
+        Me.EditConfig_4.CViewStyle = UserControl.EditConfig_.CVType.CView
+        Me.EditConfig_4.Font = New System.Drawing.Font("宋体", 9.0!)
+        Me.EditConfig_4.Location = New System.Drawing.Point(7, 30)
+        Me.EditConfig_4.Margin = New System.Windows.Forms.Padding(0)
+        Me.EditConfig_4.Name = "EditConfig_4"
+        Me.EditConfig_4.Size = New System.Drawing.Size(695, 29)
+        Me.EditConfig_4.TabIndex = 26
+        '
+        'EditConfig_6
+        '
+        Me.EditConfig_6.CName = "延时值"
+        Me.EditConfig_6.CNTScale = CType(1, Long)
+        Me.EditConfig_6.CNumIncrement = 1
+        Me.EditConfig_6.CNumMax = 3600
+        Me.EditConfig_6.CNumMin = 0
+        Me.EditConfig_6.CNumPoint = 0
+        Me.EditConfig_6.CNumRightMove = CType(10, Long)
+        Me.EditConfig_6.CRange = "(0-3600)s"
+        Me.EditConfig_6.CRangeRightMove = CType(25, Long)
+        Me.EditConfig_6.CTrackMax = 3600
+        Me.EditConfig_6.CTrackMin = 0
+        Me.EditConfig_6.CUnit = "s"
+        Me.EditConfig_6.CValue = CType(5, Long)
+        Me.EditConfig_6.CView = "CView"
+        Me.EditConfig_6.CViewStyle = UserControl.EditConfig_.CVType.TimeView
+        Me.EditConfig_6.Font = New System.Drawing.Font("宋体", 9.0!)
+        Me.EditConfig_6.Location = New System.Drawing.Point(7, 88)
+        Me.EditConfig_6.Margin = New System.Windows.Forms.Padding(0)
+        Me.EditConfig_6.Name = "EditConfig_6"
+        Me.EditConfig_6.Size = New System.Drawing.Size(675, 29)
+        Me.EditConfig_6.TabIndex = 20
+        '
+        'CheckBox2
+        '
+        Me.CheckBox2.AutoSize = True
+        Me.CheckBox2.Checked = True
+        Me.CheckBox2.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox2.Font = New System.Drawing.Font("宋体", 12.0!)
+        Me.CheckBox2.ForeColor = System.Drawing.Color.Blue
+        Me.CheckBox2.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.CheckBox2.Location = New System.Drawing.Point(10, 0)
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Size = New System.Drawing.Size(91, 20)
+        Me.CheckBox2.TabIndex = 18
+        Me.CheckBox2.Text = "母排欠频"
+        Me.CheckBox2.UseVisualStyleBackColor = True
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("宋体", 10.5!)
+        Me.Label3.ForeColor = System.Drawing.Color.Black
+        Me.Label3.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label3.Location = New System.Drawing.Point(8, 8)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(35, 14)
+        Me.Label3.TabIndex = 44
+        Me.Label3.Text = "动作"
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.Font = New System.Drawing.Font("宋体", 10.5!)
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Location = New System.Drawing.Point(141, 3)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(185, 22)
+        Me.ComboBox1.TabIndex = 45
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("宋体", 10.5!)
+        Me.Label1.ForeColor = System.Drawing.Color.Black
+        Me.Label1.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label1.Location = New System.Drawing.Point(10, 9)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(35, 14)
+        Me.Label1.TabIndex = 44
+        Me.Label1.Text = "动作"
+        '
+        'ComboBox2
+        '
+        Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox2.Font = New System.Drawing.Font("宋体", 10.5!)
+        Me.ComboBox2.FormattingEnabled = True
+        Me.ComboBox2.Location = New System.Drawing.Point(143, 5)
+        Me.ComboBox2.Name = "ComboBox2"
+        Me.ComboBox2.Size = New System.Drawing.Size(185, 22)
+        Me.ComboBox2.TabIndex = 45
+        '
+        'Frm_Bus_F
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.ClientSize = New System.Drawing.Size(761, 418)
+        Me.Controls.Add(Me.Panel1)
+        Me.Name = "Frm_Bus_F"
+        Me.Text = "母排频率"
+        Me.Panel1.ResumeLayout(False)
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents EditConfig_0 As UserControl.EditConfig_
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents EditConfig_2 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_1 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_3 As UserControl.EditConfig_
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents EditConfig_5 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_4 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_6 As UserControl.EditConfig_
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,13 @@
+Partial Module ParaSet_7200N
+
+
+
+
+
+
+
+
+
+
+
+End Module

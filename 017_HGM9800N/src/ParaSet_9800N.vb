@@ -1,0 +1,3 @@
+Partial Module ParaSet_9800N
+
+End Module
