@@ -4,7 +4,7 @@ Imports System.Math
 ''' Shared receive-timeout state for ReadWriteDataShow. Only one request can be outstanding, because
 ''' every call reuses this one timer and flag.
 ''' </summary>
-Module Mod_ReadWriteData
+Public Module Mod_ReadWriteData
     Public Tmr_Rxd_Flag As Boolean
     ''' <summary>
     ''' Elapsed runs on a thread-pool thread. The handler only raises Tmr_Rxd_Flag, which the wait

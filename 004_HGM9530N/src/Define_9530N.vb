@@ -19,7 +19,17 @@ Module Define_9530N
     Public RealTimeDateExp(12) As UShort
     Public ByteNum As String = ""
     Public JZSJData(52) As UShort
-    Public JZDataBuf() As Long
+    ''' <summary>
+    ''' One buffer with 016's pages (Frm_4LoadLevels), which fill HGM9700.Define_9700's.
+    ''' </summary>
+    Public Property JZDataBuf() As Long()
+        Get
+            Return HGM9700.Define_9700.JZDataBuf
+        End Get
+        Set(ByVal value As Long())
+            HGM9700.Define_9700.JZDataBuf = value
+        End Set
+    End Property
     Public OtherStrWord As String
     Public OtherStrAsc As String
     Public LabelStrWord As String
@@ -34,7 +44,17 @@ Module Define_9530N
     Public WriteOther As Boolean
     Public ReturnFlag As Boolean
     Public NowWriteZK As Boolean = False
-    Public ReadValueFlag As Boolean = False
+    ''' <summary>
+    ''' One flag with 016's pages, which read HGM9700.Define_9700's.
+    ''' </summary>
+    Public Property ReadValueFlag As Boolean
+        Get
+            Return HGM9700.Define_9700.ReadValueFlag
+        End Get
+        Set(ByVal value As Boolean)
+            HGM9700.Define_9700.ReadValueFlag = value
+        End Set
+    End Property
     Public BigConfig_Mains As BigConfig
     Public BigConfig_Timer As BigConfig
     Public BigConfig_Engine As BigConfig
@@ -77,7 +97,17 @@ Module Define_9530N
     Public TempContrPassword As String = ""
     Public IFWriteContrPassword As Boolean
 
-    Public ModPassword As UShort
+    ''' <summary>
+    ''' One value with the password dialog InPW (016), which checks HGM9700.Define_9700's.
+    ''' </summary>
+    Public Property ModPassword As UShort
+        Get
+            Return HGM9700.Define_9700.ModPassword
+        End Get
+        Set(ByVal value As UShort)
+            HGM9700.Define_9700.ModPassword = value
+        End Set
+    End Property
 
     Structure Cmd_Loc
 

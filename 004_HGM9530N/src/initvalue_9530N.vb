@@ -1555,5 +1555,26 @@ Module Initvalue_9530N
         Define_9530N.BigConfig_EXPAIN24_2 = New BigConfig(InitValue_Config_EXPAIN24_2, 7498UI, 518, "Config_EXPAIN24_2")
         ' 394 words starting at 8100 end at 8493.
         Define_9530N.BigConfig_EXPAIN8 = New BigConfig(InitValue_Config_EXPAIN8, 8100UI, 394, "Config_EXPAIN8")
+        ' 016's pages (HGM9700) edit the same blocks through HGM9700.Define_9700.
+        HGM9700.Define_9700.BigConfig_Mains = BigConfig_Mains
+        HGM9700.Define_9700.BigConfig_Timer = BigConfig_Timer
+        HGM9700.Define_9700.BigConfig_Engine = BigConfig_Engine
+        HGM9700.Define_9700.BigConfig_Gen = BigConfig_Gen
+        HGM9700.Define_9700.BigConfig_Load = BigConfig_Load
+        HGM9700.Define_9700.BigConfig_Switch = BigConfig_Switch
+        HGM9700.Define_9700.BigConfig_Module = BigConfig_Module
+        HGM9700.Define_9700.BigConfig_Start = BigConfig_Start
+        HGM9700.Define_9700.BigConfig_Sensor = BigConfig_Sensor
+        HGM9700.Define_9700.BigConfig_Input = BigConfig_Input
+        HGM9700.Define_9700.BigConfig_Output = BigConfig_Output
+        HGM9700.Define_9700.BigConfig_Content1 = BigConfig_Content1
+        HGM9700.Define_9700.BigConfig_Content2 = BigConfig_Content2
+        HGM9700.Define_9700.BigConfig_Content3 = BigConfig_Content3
+        HGM9700.Define_9700.BigConfig_Sync = BigConfig_Sync
+        HGM9700.Define_9700.BigConfig_EXPInput = BigConfig_EXPInput
+        HGM9700.Define_9700.BigConfig_EXPOutput = BigConfig_EXPOutput
+        HGM9700.Define_9700.BigConfig_EXPAIN8 = BigConfig_EXPAIN8
+        HGM9700.Define_9700.BigConfig_EXPAIN24_1 = BigConfig_EXPAIN24_1
+        HGM9700.Define_9700.BigConfig_EXPAIN24_2 = BigConfig_EXPAIN24_2
     End Sub
 End Module

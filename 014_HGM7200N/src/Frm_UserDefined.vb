@@ -1,5 +1,6 @@
 Public Enum Enum_PageType As Byte
     NewPage = 0
+    Nullpage = NewPage ' the empty "add page" page
     NormalPage
     FullPage_Alarm
     FullPage_UserPage

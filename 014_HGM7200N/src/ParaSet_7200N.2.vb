@@ -81,16 +81,16 @@ Partial Module ParaSet_7200N
 
     '通信转发界面显示信息
 
-    ReadOnly GSMBack_C() As String = _
+    Public ReadOnly GSMBack_C() As String = _
          {"工作模式", "市电电压", "发电电压", "负载电流", "市电频率", "发电频率", "有功功率", "视在功率", "功率因数", "电池电压", "D+电压", "水温", "油压", "液位", "转速", "累计运行时间", "油机状态", "电池组电压", "机房温度", "ATS状态", "报警状态"}
     ''' <summary>
     ''' These three carry no access modifier, and in a module that makes them Private. Unlike the
     ''' Public tables, only code inside ParaSet_7200N (any of its partial files) can read them.
     ''' There are 21 readings per language, all in the same order.
     ''' </summary>
-    ReadOnly GSMBack_TW() As String = _
+    Public ReadOnly GSMBack_TW() As String = _
          {"工作模式", "市電電壓", "發電電壓", "負載電流", "市電頻率", "發電頻率", "有功功率", "視在功率", "功率因數", "電池電壓", "D+電壓", "水溫", "油壓", "液位", "轉速", "累計運行時間", "油機狀態", "電池組電壓", "機房溫度", "ATS狀態", "報警狀態"}
-    ReadOnly GSMBack_E() As String = _
+    Public ReadOnly GSMBack_E() As String = _
          {"Works Mode", "Mains Volt", "Gen Volt", "Load Current", "Mains Freq", "Gen Freq", "Load kW", "Load kVA", "Load PF", "Battery Volt", "Charge Volt(D+)", "Water Temperature", "Oil Press(OP)", "Fuel Level", "Speed", "Total Hour", "Engine State", "Pile Volt", "Room Temperature", "ATS State", "Alarm State"}
 
     'ECU报警响应

@@ -686,6 +686,9 @@ PErr:
         通讯失败
         密码正确
         密码错误
+        ' WorkMain_9700's names: a failed read gets a message, a cancelled dialog ends silently.
+        WrongPassword = 通讯失败
+        CancelPassword = 密码错误
     End Enum
 
     Public Function ReadModulePassword() As ReadPWResult

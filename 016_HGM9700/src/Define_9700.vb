@@ -1,6 +1,6 @@
 Imports NorleNix
 
-Module Define_9700
+Public Module Define_9700
 
     '设置操作----->485是否可写
     Public ReadWriteFlag As Boolean

@@ -4,7 +4,7 @@
 ''' Chinese, English) has the same length and order, so one stored index selects the same meaning in
 ''' any language.
 ''' </summary>
-Module ParaSet_9530N
+Public Module ParaSet_9530N
     ''' <summary>
     ''' Members carry no explicit values, so they count from 0 in declaration order: 紧急停机报警 is 0 and
     ''' the final 总数 is 240. Each of AlarmStr_C, AlarmStr_TW and AlarmStr_E holds exactly 240
@@ -444,6 +444,10 @@ Module ParaSet_9530N
     Public ActionType_C() As String = {"警告", "报警停机"}
     Public ActionType_TW() As String = {"警告", "報警停機"}
     Public ActionType_E() As String = {"Warning", "Shutdown"}
+    ' Mains CT phase (Frm_Mains_Current): the CT as wired, or reversed.
+    Public CT_C() As String = {"正相", "反相"}
+    Public CT_TW() As String = {"正相", "反相"}
+    Public CT_E() As String = {"Normal", "Reverse"}
     Public AssociatedSensor_C() As String = {"温度传感器", "可编程传感器1", "可编程传感器2"}  '关联传感器
     Public AssociatedSensor_TW() As String = {"溫度傳感器", "可編程傳感器1", "可編程傳感器2"}
     Public AssociatedSensor_E() As String = {"Temperature Sensor", "Flexible Sensor 1", "Flexible Sensor 2"}

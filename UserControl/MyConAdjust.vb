@@ -48,6 +48,10 @@ Public Class MyConAdjust
     Public Enum CVType As Byte
         正常显示 = 0
         显示时间 = 1
+        ' The pages' own names for the plain number display.
+        CView = 0
+        View_Track = 0
+        CTrack = 0
     End Enum
 
     ''' <summary>

@@ -1,6 +1,6 @@
 Imports NorleNix.Language.Language
 
-Public Class MyControl
+Public Class EditConfig_
     Private _cName As String = "CName"
     Private _cUnit As String = "CUnit"
     Private _cView As String = "CView"
@@ -33,10 +33,115 @@ Public Class MyControl
     Public Enum CVType As Byte
         正常显示 = 0
         显示时间 = 1
+        ' The pages name the two styles in their own words: every other spelling below is one of
+        ' these two, the number with its unit (0) or the seconds shown as a time (1).
+        [Public] = 0
+        CBar = 0
+        CBoth = 0
+        [CDec] = 0
+        CEdit = 0
+        CFloatView = 0
+        CheckNum = 0
+        CmaxValue = 0
+        CminValue = 0
+        CNum = 0
+        CNumeric = 0
+        CNumPad = 0
+        CNumUDAndView = 0
+        CNView = 0
+        ConfigView = 0
+        Conversion = 0
+        CPercentage = 0
+        CTextTrackValue = 0
+        CTrack = 0
+        CTrackNumLeft = 0
+        CTS = 0
+        Custom = 0
+        CV = 0
+        CV2 = 0
+        CV_Both = 0
+        CV_ControlOnly = 0
+        CV_HAVE_EDIT = 0
+        CValue = 0
+        CValueView = 0
+        CVcombox = 0
+        CVEdit = 0
+        CVEditCheck = 0
+        CView = 0
+        CView0 = 0
+        CView1 = 0
+        cView_ = 0
+        CViewDate = 0
+        CVinput = 0
+        CVint = 0
+        CVint32 = 0
+        CVMinute = 0
+        CVNum = 0
+        CVNumAndTrack = 0
+        CVNumber1 = 0
+        CVNumber2 = 0
+        CVNumText = 0
+        CVNumView = 0
+        CVsin = 0
+        CVTData = 0
+        CVTrackView = 0
+        CvType_FloatPercent = 0
+        CVTypeDelay = 0
+        CVTypeNormal = 0
+        CVView = 0
+        DeTongGF = 0
+        Edit = 0
+        Frequency = 0
+        IntCViewCButton = 0
+        [Integer] = 0
+        Integer_1_565 = 0
+        Integer_1_65535 = 0
+        LabelBox = 0
+        LongCViewCButton = 0
+        Normal = 0
+        Num = 0
+        Number_Type = 0
+        Numberic = 0
+        NumBox = 0
+        NumericUpDown = 0
+        NumStyle = 0
+        OnlyView = 0
+        Percent = 0
+        S = 0
+        Second = 0
+        Str = 0
+        Style2 = 0
+        Style2_ = 0
+        TextBox = 0
+        Track = 0
+        TrackBar = 0
+        UDAndView = 0
+        VAL = 0
+        Value = 0
+        View = 0
+        VType1 = 0
+        下拉框 = 0
+        普通 = 0
+        样式0_0_1_kPa_1_100_1_1000 = 0
+        样式0_0_1_s_1_100_1_3600 = 0
+        CTime = 1
+        Time = 1
+        CVTime = 1
+        TimeView = 1
+        Time_sec = 1
+        CMinSec = 1
+        TimerStyle = 1
+        CheckTime = 1
+        TView = 1
+        T = 1
     End Enum
 
     ' 定义自定义事件
     Public Event myTrackBar1_ValueChange As EventHandler
+    ''' <summary>
+    ''' Raised with myTrackBar1_ValueChange: the value changed, by the user or through CValue.
+    ''' </summary>
+    Public Event CValueChange As EventHandler
 
     Public Sub New()
         InitializeComponent()
@@ -236,6 +341,21 @@ Public Class MyControl
         End Set
     End Property
 
+    ''' <summary>
+    ''' The configuration value as stored: the TrackBar1 value, i.e. the number shown times
+    ''' CNTScale. A value outside CTrackMin..CTrackMax is set to the nearer end, because TrackBar1
+    ''' holds no other value.
+    ''' </summary>
+    <ComponentModel.Description("配置值")> _
+    Public Property CValue() As Int64
+        Get
+            Return _trackValue
+        End Get
+        Set(ByVal value As Int64)
+            CTrackValue = Math.Min(Math.Max(value, CLng(TrackBar1.Minimum)), CLng(TrackBar1.Maximum))
+        End Set
+    End Property
+
     <ComponentModel.Description("NumericUpDown1控件向右移动距离")> _
     Public Property CNumRightMove() As Int64
         Get
@@ -268,6 +388,8 @@ Public Class MyControl
     Protected Overridable Sub OnMyTrack_ValueChange(Optional ByRef e As EventArgs = Nothing)
         ' When raised from CTrackValue the argument is Nothing.
         RaiseEvent myTrackBar1_ValueChange(Me, e)
+        ' Not while the designer code sets it up: the pages' handlers read configuration loaded later.
+        If IsLoad Then RaiseEvent CValueChange(Me, If(e, EventArgs.Empty))
     End Sub
 
     ' 加载控件

@@ -1,0 +1,68 @@
+' STAND-IN: the vendor's USB-HID wrapper sits on a Windows DLL that cannot be had here. This class
+' keeps its two calls and hands each report to the controller stand-in (stubs/Controller) over its
+' raw RTU port: WriteReport sends the request frame, ReadReport gives back the reply once as many
+' bytes as the caller's buffer holds have arrived. The port is the setting IGMP6_USB (host:port,
+' default 127.0.0.1:5020).
+Imports System.Collections.Generic
+Imports System.Net.Sockets
+
+Public Class USB_HID_HPM6
+    Private Shared Client As TcpClient
+    Private Shared ReadOnly Pending As New List(Of Byte)
+
+    Private Shared Function Stream() As NetworkStream
+        If Client Is Nothing OrElse Not Client.Connected Then
+            Dim setting As String = Environment.GetEnvironmentVariable("IGMP6_USB")
+            If String.IsNullOrEmpty(setting) Then setting = "127.0.0.1:5020"
+            Dim part() As String = setting.Split(":"c)
+            Client = New TcpClient()
+            Client.Connect(part(0), CInt(part(1)))
+            Pending.Clear()
+        End If
+        Return Client.GetStream()
+    End Function
+
+    ''' <summary>Sends one report; the number of bytes sent, 0 when the device is not there.</summary>
+    Public Shared Function WriteReport(ByVal data() As Byte) As Integer
+        Try
+            Dim s As NetworkStream = Stream()
+            While s.DataAvailable
+                s.ReadByte()
+            End While
+            Pending.Clear()
+            s.Write(data, 0, data.Length)
+            Return data.Length
+        Catch ex As Exception
+            Client = Nothing
+            Return 0
+        End Try
+    End Function
+
+    ''' <summary>True once a whole reply (data.Length bytes) has arrived; it is copied into data.</summary>
+    Public Shared Function ReadReport(ByRef data() As Byte) As Boolean
+        Try
+            Dim s As NetworkStream = Stream()
+            While s.DataAvailable
+                Pending.Add(CByte(s.ReadByte()))
+            End While
+            If Pending.Count < data.Length Then Return False
+            Pending.CopyTo(0, data, 0, data.Length)
+            Pending.RemoveRange(0, data.Length)
+            Return True
+        Catch ex As Exception
+            Client = Nothing
+            Return False
+        End Try
+    End Function
+End Class
+
+' The per-model names of the same wrapper.
+Public Class USB_HID : Inherits USB_HID_HPM6 : End Class
+Public Class USB_HID_400N : Inherits USB_HID_HPM6 : End Class
+Public Class USB_HID_9530N : Inherits USB_HID_HPM6 : End Class
+Public Class USB_HID_FPC2000M_D : Inherits USB_HID_HPM6 : End Class
+Public Class USB_HID_HES7120_PV : Inherits USB_HID_HPM6 : End Class
+Public Class USB_HID_7100N : Inherits USB_HID_HPM6 : End Class
+Public Class USB_HID_7200N : Inherits USB_HID_HPM6 : End Class
+Public Class USB_HID_9700 : Inherits USB_HID_HPM6 : End Class
+Public Class USB_HID_9800N : Inherits USB_HID_HPM6 : End Class
