@@ -418,6 +418,9 @@ Public Class EditConfig_
 
         ' Set last, after all ranges and positions are applied.
         IsLoad = True
+        ' A value set before Load (a page loads its values before a tab page it has not shown yet
+        ' loads) is shown again: the slider above was reset and the label set to CView.
+        CValue = _trackValue
     End Sub
 
 

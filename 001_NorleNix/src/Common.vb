@@ -35,6 +35,9 @@ Public Class Common
     Public Shared ReadContrName As Boolean
     Public Shared CancelFlag As Boolean
     Public Shared MainIP As String = ""
+    Public Shared ShowIP As String = ""
+    ''' <summary>The cloud server's permission link (PDQX).</summary>
+    Public Shared TCPCloudClient As TCPCloud
 
     Public Shared Property Tmr_Rxd_Flag As Boolean
         Get
@@ -150,6 +153,19 @@ Public Class Common
     Public Shared ContrMonitorSofVersionIntShow, ContrMonitorHardVersionIntShow As UInt16
     Public Shared ContrMonitorSofVersionDate As String = ""
     Public Shared ContrMonitorSofVersionDateShow As String = ""
+    Public Shared ContrMonitorHardVersionDate As String = ""
+    Public Shared ContrMonitorHardVersionDateShow As String = ""
+
+    ''' <summary>
+    ''' The model name for the type code a fire-pump controller reports (register 9915 main, 9916
+    ''' display). The numbering is this program's own: 1 FPC1000M, 2 FPC1000T, 3 FPC2000M, 4 FPC1000D,
+    ''' 5 FPC2000D; any other code gives "".
+    ''' </summary>
+    Public Shared Function getContrType(ByVal Code As UInt16) As String
+        Dim names() As String = {"", "FPC1000M", "FPC1000T", "FPC2000M", "FPC1000D", "FPC2000D"}
+        If Code < names.Length Then Return names(Code)
+        Return ""
+    End Function
     Public Shared PicDataFPC1000D() As Byte = New Byte() {}
     Public Shared AlarmType As _AlarmType
     ''' <summary>The alarm state the polling loops show; each family names the states its own way.</summary>

@@ -67,3 +67,30 @@ Public Module Mod_HTTP
         Locked = False
     End Sub
 End Module
+
+''' <summary>
+''' The cloud server's permission link: raw frames over one TCP connection; the last reply is in
+''' ReadData once ReadSuccess is set.
+''' </summary>
+Public Class TCPCloud
+    Private ReadOnly Client As New Net.Sockets.TcpClient
+    Public ReadData() As Byte
+    Public ReadSuccess As Boolean
+
+    Public Sub New(ByVal Host As String, ByVal Port As Integer)
+        Client.Connect(Host, Port)
+    End Sub
+
+    Public Sub WriteAsyncData(ByVal Buffer() As Byte)
+        ReadSuccess = False
+        Dim s As Net.Sockets.NetworkStream = Client.GetStream()
+        s.Write(Buffer, 0, Buffer.Length)
+        Dim reply(255) As Byte
+        s.BeginRead(reply, 0, reply.Length, Sub(ar)
+                                                Dim n As Integer = s.EndRead(ar)
+                                                ReDim Preserve reply(Math.Max(n, 1) - 1)
+                                                ReadData = reply
+                                                ReadSuccess = n > 0
+                                            End Sub, Nothing)
+    End Sub
+End Class

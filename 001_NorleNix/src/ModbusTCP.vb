@@ -264,6 +264,8 @@ Public Class ModbusTCP
 
     Public ReadData() As Byte
     Public ReadSuccess As Boolean = False
+    ''' <summary>Whether the reply that ReadSuccess announced is a normal answer, not an exception.</summary>
+    Public DataSuccess As Boolean = False
     ''' <summary>
     ''' Mobus TCP 异步写
     ''' </summary>
@@ -352,6 +354,8 @@ Public Class ModbusTCP
 
         ReDim ReadData(0 To DataByteLen - 1)
         Array.Copy(tcpSyncClBuffer, StartByte, ReadData, 0, ReadData.Length)
+        ' A function code with its high bit set is the controller's exception reply.
+        DataSuccess = (tcpSyncClBuffer(7) And &H80) = 0
         ReadSuccess = True
 
     End Sub

@@ -25,6 +25,8 @@ Public Class PicDefine
     ''' 8, since \ 8 drops leftover rows.
     ''' </summary>
     Public Shared PicData(0 To picHeight \ 8 - 1, 0 To picWidth - 1) As Byte
+    ''' <summary>The 240 x 128 picture of the larger displays, filled by Frm_DownLoadPic95.</summary>
+    Public Shared PicData95(0 To 15, 0 To 239) As Byte
     Public Shared userPagePic As Bitmap
     Public Shared ListPicDataStr As New List(Of UInteger)()
 

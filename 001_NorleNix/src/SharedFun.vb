@@ -121,12 +121,16 @@ Public Module SharedFun
 
     ''' <summary>Str cut to MaxByte bytes of the system encoding without splitting a character; Fill pads it with spaces to MaxByte.</summary>
     Public Function GetStrByByteNum(ByVal Str As String, ByVal MaxByte As Integer, ByVal Fill As Boolean) As String
-        Dim enc As System.Text.Encoding = System.Text.Encoding.Default
-        Do While enc.GetByteCount(Str) > MaxByte
+        Do While GetStrByteNums(Str) > MaxByte
             Str = Str.Substring(0, Str.Length - 1)
         Loop
-        If Fill Then Str &= Space(MaxByte - enc.GetByteCount(Str))
+        If Fill Then Str &= Space(MaxByte - GetStrByteNums(Str))
         Return Str
+    End Function
+
+    ''' <summary>Bytes that Str takes in the system encoding, as the controller stores it.</summary>
+    Public Function GetStrByteNums(ByVal Str As String) As Integer
+        Return System.Text.Encoding.Default.GetByteCount(If(Str, ""))
     End Function
 
     Public Sub ChkTxtMaxByte(ByVal sender As Object, Optional ByVal MaxByte As Integer = 20)

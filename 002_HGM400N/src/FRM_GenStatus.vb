@@ -6,11 +6,11 @@ Partial Public Class Frm_GenStatus
     ''' Filled on load with four input captions at indices 0 to 3, in the order Label56, Label66,
     ''' Label55, Label54.
     ''' </summary>
-    Dim InputStr() As String
+    Dim InputStr(3) As String
     ''' <summary>
     ''' Filled on load with five output captions at indices 0 to 4.
     ''' </summary>
-    Dim OutputStr() As String
+    Dim OutputStr(4) As String
     Dim LabelShutdown As String, LabelAlarm As String
 
     Friend WithEvents Label46 As System.Windows.Forms.Label
@@ -47,7 +47,7 @@ Partial Public Class Frm_GenStatus
     Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
 
-    Private Sub Frm_GenStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_GenStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Linguister()
         ' Live reading is switched on before the first refresh at the end of this handler.
         ComCmd.ReadMonitorData = True

@@ -3,6 +3,9 @@ Imports NorleNix
 Public Class HGM400N
     Inherits Common
 
+    ' ReadEventlog reads HGM400N.EventAddr; the value is Define_400N's.
+    Public Const EventAddr As UInt32 = Define_400N.EventAddr
+
     Sub New(ByVal _Name As String, Optional ByVal ifSetContrName As Boolean = True)
         '设置机组型号
         If ifSetContrName Then

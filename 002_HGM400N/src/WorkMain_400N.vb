@@ -1,4 +1,5 @@
 Imports NorleNix
+Imports NorleNix.Common ' file-level, so ProgressBar is Common.ProgressBar, not the System.Windows.Forms type
 
 Module WorkMain_400N
 

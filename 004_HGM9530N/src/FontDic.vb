@@ -3,7 +3,7 @@ Partial Module FontDic
     ''' <summary>
     ''' Stays Nothing until assigned elsewhere, so check it before any lookup.
     ''' </summary>
-    Public FontDictionary As Dictionary(Of UInt16, HGM9530N.FontEntity)
+    Public FontDictionary As Dictionary(Of UInt16, FontEntity)
     Private DicFlag As Boolean = False
     Private DicIsRun As Boolean = False
     Private UnicodeUsage() As UInt16
@@ -11,7 +11,7 @@ Partial Module FontDic
     ''' 根据字体ID获取图形索引偏移
     ''' </summary>
     ''' <remarks></remarks>
-    Public FontUsage() As HGM9530N.FontEntity
+    Public FontUsage() As FontEntity
 
 #End Region
 

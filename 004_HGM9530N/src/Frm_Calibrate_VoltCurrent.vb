@@ -402,4 +402,35 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
+    ''' <summary>
+    ''' While the page is open the loop reads the monitor words and the calibration factors
+    ''' (JZSJData) for Timer1_Tick; the entered values stay in the Shared fields between openings.
+    ''' </summary>
+    Private Sub Frm_Calibrate_VoltCurrent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Linguister()
+        ReDim RValue.MainVolt(5)
+        ReDim RValue.GenVolt(5)
+        ReDim RValue.Current(3)
+        ReDim RValue.Sensor(4)
+        ReDim RValue.DCvoltage(1)
+        ReDim RXishu.MainVolt(5)
+        ReDim RXishu.GenVolt(5)
+        ReDim RXishu.Current(3)
+        ReDim RXishu.SensorV(4)
+        ReDim RXishu.SensorR(4)
+        ReDim RXishu.SensorC(4)
+        ReDim RXishu.DCvoltage(1)
+        LoadXSValue()
+        Panel1.Enabled = False
+        Common.ComCmd.ReadMonitorData = True
+        Common.ComCmd.ReadJZData = True
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub Frm_Calibrate_VoltCurrent_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Timer1.Enabled = False
+        Common.ComCmd.ReadMonitorData = False
+        Common.ComCmd.ReadJZData = False
+        SaveXSValue()
+    End Sub
 End Class

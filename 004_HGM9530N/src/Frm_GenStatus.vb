@@ -668,4 +668,88 @@ Partial Public Class Frm_GenStatus
         错误
     End Enum
 
+
+    ''' <summary>
+    ''' Remote keypad codes the panel buttons send (ComCmd.RemoteControl, written by the loop as
+    ''' coil RemoteControl - 1): start and stop as on Frm_Control (1, 2), the other keys after the
+    ''' codes Frm_Control uses (1-7, 13).
+    ''' </summary>
+    Private Enum ButtonCtrl As Byte
+        Remote_Start = 1
+        Remote_Stop = 2
+        ReadParameter = 8
+        WriteParameter = 9
+        Reset_Alarm = 10
+        Confirm = 11
+        ChangeLCD = 12
+        CheckPswd = 14
+        SwitchInCOMM = 15
+        Stopandrest = 16
+    End Enum
+
+    Private ListShutdown As New List(Of String)
+    Private ListWarning As New List(Of String)
+    Private ListTripAndStop As New List(Of String)
+    Private ListTrip As New List(Of String)
+    Private ListSafetyStop As New List(Of String)
+    Private ListSafetyTrip As New List(Of String)
+    Private ListBlock As New List(Of String)
+
+    Private Sub Frm_GenStatus_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Linguister()
+        SetInitEngineStrongInfo()
+        ComCmd.ReadMonitorData = True
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub Frm_GenStatus_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Timer1.Enabled = False
+        ComCmd.ReadMonitorData = False
+    End Sub
+
+    ''' <summary>
+    ''' Refreshes the page from the data the loop reads: battery and charger voltage (tenths of a
+    ''' volt, RealTimeData 93 and 94, as the calibration page reads them) and the seven alarm lists.
+    ''' Each alarm kind is a run of 15 bit registers of RealTimeByteData after the status word 0, in
+    ''' the order of the alarm headers (shutdown, warning, trip and stop, trip, safety stop, safety
+    ''' trip, block).
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Label10.Text = Format(RealTimeData(93) / 10, "0.0") & "V"
+        Label35.Text = Format(RealTimeData(94) / 10, "0.0") & "V"
+
+        ListShutdown.Clear()
+        ListWarning.Clear()
+        ListTripAndStop.Clear()
+        ListTrip.Clear()
+        ListSafetyStop.Clear()
+        ListSafetyTrip.Clear()
+        ListBlock.Clear()
+        GetAlarmStr(ListShutdown, 1, 15)
+        GetAlarmStr(ListWarning, 16, 30)
+        GetAlarmStr(ListTripAndStop, 31, 45)
+        GetAlarmStr(ListTrip, 46, 60)
+        GetAlarmStr(ListSafetyStop, 61, 75)
+        GetAlarmStr(ListSafetyTrip, 76, 90)
+        GetAlarmStr(ListBlock, 91, 105)
+        DisplayAlarm(ListShutdown, Label43, ListBox1, Label43.Text.Split("("c)(0), Color.Red)
+        DisplayAlarm(ListWarning, Label46, ListBox4, Label46.Text.Split("("c)(0), Color.Yellow)
+        DisplayAlarm(ListTripAndStop, Label29, ListBox2, Label29.Text.Split("("c)(0), Color.Purple)
+        DisplayAlarm(ListTrip, Label27, ListBox3, Label27.Text.Split("("c)(0), Color.Olive)
+        DisplayAlarm(ListSafetyStop, Label28, ListBox5, Label28.Text.Split("("c)(0), Color.Purple)
+        DisplayAlarm(ListSafetyTrip, Label17, ListBox6, Label17.Text.Split("("c)(0), Color.Olive)
+        DisplayAlarm(ListBlock, Label18, ListBox7, Label18.Text.Split("("c)(0), Color.Gray)
+    End Sub
+
+    ''' <summary>
+    ''' Alarm name from a user sensor name: the name with the join word for the alarm (0 open,
+    ''' 1 high, 2 low, 3 wrong); an empty name gives "".
+    ''' </summary>
+    Private Function GetUserDefineStr(ByVal index As Byte, ByVal tempStr As String) As String
+        If tempStr = "" Then
+            Return ""
+        Else
+            Return tempStr & GetLanString(index, JoinStr_C, JoinStr_TW, JoinStr_E)
+        End If
+    End Function
 End Class

@@ -107,12 +107,12 @@ Public Class Frm_Module
             IpAddr4.Addr4 = BigConfig_Module.ConfigList(32).IndataValue
             ' Hex gives no leading zero, so 10 becomes "A", which is padded to "0A". Right keeps
             ' only the last two digits, so a stored value above 255 loses its high digits.
-            MAC1.Text = Right("00" & Hex(BigConfig_Module.ConfigList(11).IndataValue), 2)
-            MAC2.Text = Right("00" & Hex(BigConfig_Module.ConfigList(12).IndataValue), 2)
-            MAC3.Text = Right("00" & Hex(BigConfig_Module.ConfigList(13).IndataValue), 2)
-            MAC4.Text = Right("00" & Hex(BigConfig_Module.ConfigList(14).IndataValue), 2)
-            MAC5.Text = Right("00" & Hex(BigConfig_Module.ConfigList(15).IndataValue), 2)
-            MAC6.Text = Right("00" & Hex(BigConfig_Module.ConfigList(16).IndataValue), 2)
+            MAC1.Text = Strings.Right("00" & Hex(BigConfig_Module.ConfigList(11).IndataValue), 2)
+            MAC2.Text = Strings.Right("00" & Hex(BigConfig_Module.ConfigList(12).IndataValue), 2)
+            MAC3.Text = Strings.Right("00" & Hex(BigConfig_Module.ConfigList(13).IndataValue), 2)
+            MAC4.Text = Strings.Right("00" & Hex(BigConfig_Module.ConfigList(14).IndataValue), 2)
+            MAC5.Text = Strings.Right("00" & Hex(BigConfig_Module.ConfigList(15).IndataValue), 2)
+            MAC6.Text = Strings.Right("00" & Hex(BigConfig_Module.ConfigList(16).IndataValue), 2)
             CheckBox7.Checked = IIf(BigConfig_Module.ConfigList(62).IndataValue = 1, True, False)
             ' The month is stored 1-based but the combo index is 0-based, e.g. a stored 3 selects
             ' index 2. WriteValue adds the 1 back. Week number, weekday and hour are stored as the

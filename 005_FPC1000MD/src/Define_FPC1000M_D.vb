@@ -27,6 +27,8 @@ Module Define_FPC1000M_D
         MPa曲线 = 4
         水压曲线 = 5
         流量曲线_出水压力 = 6
+        ' The names Frm_curve uses for the same curves.
+        Temperature = 0 : kPa = 1 : Fuel = 2 : Flow = 3 : MPa = 4 : Pressure = 5 : FLT = 6
     End Enum
     Public Curve_MPa As Boolean  '=true为MPa 单位
     Public Curve_Type As Byte   '  0 for 电阻值  1 FOR ma   2 FOR V
@@ -44,6 +46,9 @@ Module Define_FPC1000M_D
     ''' </summary>
     Public InData() As UInt16
     Public Tmr_Rxd_Flag As Boolean
+    Public AlarmTypeT As NorleNix.Common._AlarmType   ' FPC1000T alarm state, combined into AlarmType by WorkMain
+    Public AdjustD As Boolean                          ' calibration goes through the display link
+    Public sendCount As Integer                        ' registers written in the current write
     Public ReadModdataCount As Integer
     Public JZDataBuf() As Long
 #End Region

@@ -135,4 +135,110 @@ Partial Public Class Frm_AlarmSet
         End Try
     End Sub
 #End Region
+#Region "写入数值"
+    ''' <summary>
+    ''' The mirror of ReadValue: the same entries, back into the configuration. The forced
+    ''' CheckBox8/ComboBox4 pair is not read and not written.
+    ''' </summary>
+    Private Sub WriteValue()
+        Try
+            BigConfig_2900.ConfigList(0).IndataValue = IIf(CheckBox1.Checked, 1, 0)
+            BigConfig_2900.ConfigList(1).IndataValue = ComboBox1.SelectedIndex
+            BigConfig_2900.ConfigList(2).IndataValue = IIf(CheckBox2.Checked, 1, 0)
+            BigConfig_2900.ConfigList(3).IndataValue = IIf(CheckBox3.Checked, 1, 0)
+            BigConfig_2900.ConfigList(4).IndataValue = ComboBox2.SelectedIndex
+            BigConfig_2900.ConfigList(5).IndataValue = IIf(CheckBox4.Checked, 1, 0)
+            BigConfig_2900.ConfigList(6).IndataValue = IIf(CheckBox6.Checked, 1, 0)
+            BigConfig_2900.ConfigList(7).IndataValue = ComboBox3.SelectedIndex
+            BigConfig_2900.ConfigList(8).IndataValue = IIf(CheckBox5.Checked, 1, 0)
+            BigConfig_2900.ConfigList(11).IndataValue = IIf(CheckBox7.Checked, 1, 0)
+            BigConfig_2900.ConfigList(21).IndataValue = IIf(CheckBox10.Checked, 1, 0)
+            BigConfig_2900.ConfigList(22).IndataValue = ComboBox5.SelectedIndex
+            BigConfig_2900.ConfigList(23).IndataValue = IIf(CheckBox9.Checked, 1, 0)
+            BigConfig_2900.ConfigList(15).IndataValue = IIf(CheckBox12.Checked, 1, 0)
+            BigConfig_2900.ConfigList(16).IndataValue = ComboBox6.SelectedIndex
+            BigConfig_2900.ConfigList(17).IndataValue = IIf(CheckBox11.Checked, 1, 0)
+            BigConfig_2900.ConfigList(18).IndataValue = IIf(CheckBox14.Checked, 1, 0)
+            BigConfig_2900.ConfigList(19).IndataValue = ComboBox7.SelectedIndex
+            BigConfig_2900.ConfigList(20).IndataValue = IIf(CheckBox13.Checked, 1, 0)
+            BigConfig_2900.ConfigList(27).IndataValue = IIf(CheckBox22.Checked, 1, 0)
+            BigConfig_2900.ConfigList(28).IndataValue = ComboBox11.SelectedIndex
+            BigConfig_2900.ConfigList(29).IndataValue = IIf(CheckBox21.Checked, 1, 0)
+
+            BigConfig_3400.ConfigList(0).IndataValue = IIf(CheckBox18.Checked, 1, 0)
+            BigConfig_3400.ConfigList(4).IndataValue = ComboBox9.SelectedIndex
+            BigConfig_3400.ConfigList(5).IndataValue = IIf(CheckBox17.Checked, 1, 0)
+            BigConfig_3400.ConfigList(1).IndataValue = Cuint16(EditConfig_6.CValue)
+            BigConfig_3400.ConfigList(2).IndataValue = Cuint16(EditConfig_1.CValue)
+            BigConfig_3400.ConfigList(3).IndataValue = EditConfig_2.CValue
+            BigConfig_3400.ConfigList(6).IndataValue = IIf(CheckBox36.Checked, 1, 0)
+            BigConfig_3400.ConfigList(10).IndataValue = ComboBox18.SelectedIndex
+            BigConfig_3400.ConfigList(11).IndataValue = IIf(CheckBox35.Checked, 1, 0)
+            BigConfig_3400.ConfigList(7).IndataValue = Cuint16(EditConfig_5.CValue)
+            BigConfig_3400.ConfigList(8).IndataValue = Cuint16(EditConfig_4.CValue)
+            BigConfig_3400.ConfigList(9).IndataValue = EditConfig_3.CValue
+        Catch ex As Exception
+            MsgBox(Text & " - WriteValue() Error!", MsgBoxStyle.Information, "提示")
+        End Try
+    End Sub
+#End Region
+
+    ''' <summary>
+    ''' The captions are the designer's; no language needs more here (as in 010's Frm_AlarmSet).
+    ''' </summary>
+    Private Sub Linguister()
+        If NorleNix.Common.Language = NorleNix.Common._Language.Chinese Then
+            Exit Sub
+        End If
+    End Sub
+
+    ' An alarm's enable box greys out its action and buzzer settings.
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        Panel5.Enabled = CheckBox1.Checked
+    End Sub
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
+        Panel6.Enabled = CheckBox3.Checked
+    End Sub
+    Private Sub CheckBox8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox8.CheckedChanged
+        Panel4.Enabled = CheckBox8.Checked
+    End Sub
+    Private Sub CheckBox10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10.CheckedChanged
+        Panel7.Enabled = CheckBox10.Checked
+    End Sub
+    Private Sub CheckBox12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.CheckedChanged
+        Panel8.Enabled = CheckBox12.Checked
+    End Sub
+    Private Sub CheckBox14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox14.CheckedChanged
+        Panel9.Enabled = CheckBox14.Checked
+    End Sub
+    Private Sub CheckBox18_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox18.CheckedChanged
+        Panel11.Enabled = CheckBox18.Checked
+    End Sub
+    Private Sub CheckBox20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox20.CheckedChanged
+        Panel12.Enabled = CheckBox20.Checked
+    End Sub
+    Private Sub CheckBox22_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox22.CheckedChanged
+        Panel13.Enabled = CheckBox22.Checked
+    End Sub
+    Private Sub CheckBox24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox24.CheckedChanged
+        Panel14.Enabled = CheckBox24.Checked
+    End Sub
+    Private Sub CheckBox26_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox26.CheckedChanged
+        Panel15.Enabled = CheckBox26.Checked
+    End Sub
+    Private Sub CheckBox28_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox28.CheckedChanged
+        Panel16.Enabled = CheckBox28.Checked
+    End Sub
+    Private Sub CheckBox30_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox30.CheckedChanged
+        Panel17.Enabled = CheckBox30.Checked
+    End Sub
+    Private Sub CheckBox32_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox32.CheckedChanged
+        Panel18.Enabled = CheckBox32.Checked
+    End Sub
+    Private Sub CheckBox34_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox34.CheckedChanged
+        Panel19.Enabled = CheckBox34.Checked
+    End Sub
+    Private Sub CheckBox36_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox36.CheckedChanged
+        Panel20.Enabled = CheckBox36.Checked
+    End Sub
 End Class

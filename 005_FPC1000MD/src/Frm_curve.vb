@@ -1,5 +1,4 @@
 Imports System.Math
-Imports System.Windows.Forms.Keys
 Imports NorleNix
 
 ''' <summary>

@@ -3,7 +3,7 @@
 ''' Simplified Chinese, _TW for Traditional Chinese and _E for English. An item's position in a list
 ''' is what the screens select it by, so moving an entry changes what every existing index shows.
 ''' </summary>
-Module ParaSet_FPC1000M_D
+Public Module ParaSet_FPC1000M_D
 
     ''' <summary>
     ''' Keys into info_Text_C, info_Text_TW and info_Text_E. Members carry no explicit values, so

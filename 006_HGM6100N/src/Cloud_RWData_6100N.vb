@@ -3,7 +3,6 @@ Imports NorleNix.Common.ComCmd
 Imports NorleNix.wDefine
 Imports NorleNix
 Imports NorleNix.Mod_HTTP
-Imports System.Windows.Forms
 
 
 Module Cloud_RWData_6100N

@@ -123,7 +123,7 @@ Module WorkMain_6100N
                                 WorkNum = 5
                             ElseIf ComCmd.ReadEventLog = True Then
                                 WorkNum = 6
-                            ElseIf ComCmd.RConfig = True Then
+                            ElseIf ComCmd.ClrEventLog = True Then
                                 WorkNum = 7
                             ElseIf ComCmd.WriteJZData = &HFFFFFFFFFFFFFFFFUL Then
                                 WorkNum = 8

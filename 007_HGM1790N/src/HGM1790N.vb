@@ -47,6 +47,7 @@ Public Class HGM1790N
                 TV.Nodes.Add("Adjust", "数据校准")
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "累计数据")
+                    .Add("DataAdjust", "电压电流校准")
                 End With
 
             Case _Language.Chinese_Fantizi '繁体
@@ -76,6 +77,7 @@ Public Class HGM1790N
                 TV.Nodes.Add("Adjust", "數據校準")
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "累計數據")
+                    .Add("DataAdjust", "電壓電流校準")
                 End With
 
             Case Else
@@ -105,6 +107,7 @@ Public Class HGM1790N
                 TV.Nodes.Add("Adjust", "Module Calibrate")
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "Accumulation")
+                    .Add("DataAdjust", "Voltage/Current Calibration")
                 End With
         End Select
 
@@ -122,8 +125,6 @@ Public Class HGM1790N
             ' A parent node opens the screen of its first child.
             Case "Config", "Module"
                 fr = New Frm_Module
-            Case "Mains"
-                fr = New Frm_Mains
             Case "Gens"
                 fr = New Frm_Gens
             Case "Timer"
@@ -132,8 +133,6 @@ Public Class HGM1790N
                 fr = New Frm_Engine
             Case "Load"
                 fr = New Frm_Loads
-            Case "Switch"
-                fr = New Frm_Switch
             Case "Sensor", "TemperatureSensor"
                 fr = New Frm_TemperatureSensor
             Case "PressureSensor"
@@ -144,18 +143,8 @@ Public Class HGM1790N
                 fr = New Frm_Input
             Case "Output"
                 fr = New Frm_Output
-            Case "Scheduled Run"
-                fr = New Frm_Start
-            Case "Scheduled Not Run"
-                fr = New Frm_Stop
-            Case "Maintenance"
-                fr = New Frm_Maintenance
             Case "Monitor", "GenStatus"
                 fr = New Frm_GenStatus
-            Case "Electricity Display"
-                fr = New Frm_Electric
-            Case "EventLog"
-                fr = New Frm_Event
 
             Case "TimeAdjust", "Adjust"
                 fr = New Frm_TimeAdjust

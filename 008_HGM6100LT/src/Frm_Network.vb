@@ -61,12 +61,12 @@ Public Class Frm_Network
             IpAddr4.Addr4 = Define_6100LT.BigConfig_4000.ConfigList(23).IndataValue
             ' Pads to two hex digits and keeps only the last two. For example, 10 gives "A", then
             ' "00A", then "0A".
-            MAC1.Text = Right("00" + Hex(Define_6100LT.BigConfig_4000.ConfigList(6).IndataValue), 2)
-            MAC2.Text = Right("00" + Hex(Define_6100LT.BigConfig_4000.ConfigList(7).IndataValue), 2)
-            MAC3.Text = Right("00" + Hex(Define_6100LT.BigConfig_4000.ConfigList(8).IndataValue), 2)
-            MAC4.Text = Right("00" + Hex(Define_6100LT.BigConfig_4000.ConfigList(9).IndataValue), 2)
-            MAC5.Text = Right("00" + Hex(Define_6100LT.BigConfig_4000.ConfigList(10).IndataValue), 2)
-            MAC6.Text = Right("00" + Hex(Define_6100LT.BigConfig_4000.ConfigList(11).IndataValue), 2)
+            MAC1.Text = Strings.Right("00" + Hex(Define_6100LT.BigConfig_4000.ConfigList(6).IndataValue), 2)
+            MAC2.Text = Strings.Right("00" + Hex(Define_6100LT.BigConfig_4000.ConfigList(7).IndataValue), 2)
+            MAC3.Text = Strings.Right("00" + Hex(Define_6100LT.BigConfig_4000.ConfigList(8).IndataValue), 2)
+            MAC4.Text = Strings.Right("00" + Hex(Define_6100LT.BigConfig_4000.ConfigList(9).IndataValue), 2)
+            MAC5.Text = Strings.Right("00" + Hex(Define_6100LT.BigConfig_4000.ConfigList(10).IndataValue), 2)
+            MAC6.Text = Strings.Right("00" + Hex(Define_6100LT.BigConfig_4000.ConfigList(11).IndataValue), 2)
         Catch ex As Exception
             ' Controls assigned before the failing line keep their new values, and the rest keep
             ' their old ones.

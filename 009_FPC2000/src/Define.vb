@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports System.Threading
 Imports NorleNix
 Imports System.IO.Ports
-Module Define
+Public Module Define
     Public CurrentContr As NorleNix.Common
 
     ''' <summary>
@@ -36,6 +36,7 @@ Module Define
     Public Curve_CommBox As ComboBox
 
     Public ReadWriteFlag As Boolean
+    Public Tmr_Rxd_Flag As Boolean
 
     Public CRCL, CRCH As Byte
     Public InData() As UInt16

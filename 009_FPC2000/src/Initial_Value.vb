@@ -1,4 +1,4 @@
-Partial Module Initial_Value
+Partial Public Module Initial_Value
     ''' <summary>
     ''' Rebuilds GetActionName as an 832-entry name table laid out in groups of 16, so index = 16 ×
     ''' group + position in the group. InitValue(1) picks the language. InitValue(0) and

@@ -6,11 +6,20 @@
 Public Module Mod_ComProtocol
     '监控数据起始地址(266 个寄存器)
     Public JianKongAddr As UInt16 = 100
-    '厂家校准数据起始地址(57 个寄存器, 第一个为控制器类型)
-    Public CompanyJZAddr As UInt16 = 8000
+    '厂家校准数据起始地址(57 个寄存器, 第一个为控制器类型), as Addr_Adjust_9000 of the other families
+    Public CompanyJZAddr As UInt16 = &H2328
+    'AIN24 模块 15-19 路(PT100)校准值
+    Public AIN24_15_19_Addr As UInt16 = 9100
     'E01 校准系数(6 个寄存器)与 E01 监控数据(9 个寄存器)
     Public Addr_JZE01 As UInt16 = 8100
     Public addr_Monitor_E01 As UInt16 = 8110
+    '字库(Flash)地址: 显示字符串, 汉字, 其它字符(同其它系列), HGM95XX 的字库与图片
+    Public mainotherString_Addr As UInt64 = &H8038000UL
+    Public Chinese_Addr As UInt64 = &H803C800UL
+    Public Other_Addr As UInt64 = &H803E800UL
+    Public HGM9500_mainotherString_Addr As UInt64 = &H8040000UL
+    Public HGM9500_Chinese_Addr As UInt64 = &H8044800UL
+    Public WritePic_Addr As UInt64 = &H8060000UL
     '字符 Ucode 表: 4 个计数寄存器, 其后为 Ucode
     Public ChineseUcode_Addr As UInt16 = &H4E20
 

@@ -1,6 +1,6 @@
 Imports System.IO
 
-Module WriteWordAndStr
+Public Module WriteWordAndStr
 
     Private ZiKuStr As String
 

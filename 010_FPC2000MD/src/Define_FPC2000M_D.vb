@@ -229,6 +229,8 @@ Module Define_FPC2000M_D
 
 
     Public Tmr_Rxd_Flag As Boolean
+    Public AdjustD As Boolean      ' calibration goes through the display link (frm_Adjust sets it, WorkMain clears it)
+    Public sendCount As Integer    ' registers written in the current write
     Public ReadModdataCount As Integer
 
     ''' <summary>

@@ -1,6 +1,7 @@
 Imports System.IO.Ports
 Imports System.Text
 Imports NorleNix
+Imports NorleNix.Common
 Module Common_7100N
     Public Event ReadOverEvent()
     Public Event Clear_Event()

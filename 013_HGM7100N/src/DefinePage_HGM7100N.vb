@@ -589,4 +589,9 @@ Public Partial Class DefinePage_HGM7100N
 
 
     End Sub
+
+    ' The move picture (top right) drags the whole page to another place in the page list.
+    Private Sub PictureBox2_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = MouseButtons.Left Then Me.DoDragDrop(Me, DragDropEffects.Move)
+    End Sub
 End Class

@@ -19,6 +19,17 @@ Module Define_7100N
     Public RemoteContorlFlag As Byte = 1
 
     Public ReadValueFlag As Boolean = False
+    Public ChineseLangComErr As Boolean  '通讯故障(中文字库)
+    ' Local command flags of this controller (the shared ones are in NorleNix.Common.ComCmd).
+    Structure Cmd_Loc
+        Dim RestoreCharacterDB As Boolean
+        Dim WritePicture As Boolean
+    End Structure
+    Public ComCmd_Loc As Cmd_Loc
+    Public ConstHZ_Str As String          '控制器固有汉字
+    Public NewHZ_Str As String            '新增汉字
+    Public Flag_WriteNewWord As Boolean   '是否写入新增汉字
+    Public TempContrPassword As String = "" '临时密码
     Public InData() As UInt16
     Public Tmr_Rxd_Flag As Boolean           ' 开始累计CAN机DAD数据通信接收超时
     Public ReadModdataCount As Integer        '读模块次数

@@ -1,6 +1,7 @@
 Imports System.Timers
 Imports System.IO
 Imports NorleNix
+Imports NorleNix.Common
 
 Module Common_7200N
     ''' <summary>

@@ -158,6 +158,13 @@ Public Class BigConfig
             tempConfig.IndataValue = tempConfig.InitValue
         Next
     End Sub
+
+    ' After a cloud write the values on the controller equal the edited ones.
+    Public Sub IndataValue_to_ModValue()
+        For Each tempConfig As Config In ConfigList
+            tempConfig.ModValue = tempConfig.IndataValue
+        Next
+    End Sub
 End Class
 Public Class Config
     Private _Name As String

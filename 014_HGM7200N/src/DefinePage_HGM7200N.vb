@@ -626,4 +626,9 @@ Public Class DefinePage_HGM7200N
         End If
         ModSub.SetPageID(parflow)
     End Sub
+
+    ' The move picture (top right) drags the whole page to another place in the page list.
+    Private Sub PictureBox2_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = MouseButtons.Left Then Me.DoDragDrop(Me, DragDropEffects.Move)
+    End Sub
 End Class

@@ -49,6 +49,10 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         Public Pile() As UShort
 
     End Structure
+    Dim RValue As ReadValue   '读取测量值
+    Dim RXishu As ReadXishu   '读取系数
+    Private MainsACSystem As UShort
+    Private GensACSystem As UShort
 
 
     Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click

@@ -38,6 +38,15 @@ Partial Class Frm_Calibrate_VoltCurrent
     Friend WithEvents Button51 As System.Windows.Forms.Button
     Friend WithEvents Button12 As System.Windows.Forms.Button
 
+    Public Sub New()
+        InitializeComponent()
+        ' Room for the measured values and coefficients that the timer and the write buttons use.
+        ReDim RValue.MainVolt(5) : ReDim RValue.GenVolt(5) : ReDim RValue.Current(3) : ReDim RValue.PFM(2) : ReDim RValue.PFG(2)
+        ReDim RValue.SensorD(5) : ReDim RValue.Pile(5)
+        ReDim RXishu.MainVolt(5) : ReDim RXishu.GenVolt(5) : ReDim RXishu.Current(3) : ReDim RXishu.PFM(2) : ReDim RXishu.PFG(2)
+        ReDim RXishu.SensorR(5) : ReDim RXishu.SensorV(5) : ReDim RXishu.SensorD(5) : ReDim RXishu.Pile(5)
+    End Sub
+
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container

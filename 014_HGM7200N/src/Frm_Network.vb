@@ -63,14 +63,14 @@ Public Class Frm_Network
             IpAddr4.Addr3 = Define_7200N.BigConfig_4600.ConfigList(22).IndataValue
             IpAddr4.Addr4 = Define_7200N.BigConfig_4600.ConfigList(23).IndataValue
             '-----------mac----------
-            MAC1.Text = Right("00" & Hex(Define_7200N.BigConfig_4600.ConfigList(6).IndataValue), 2)
+            MAC1.Text = Strings.Right("00" & Hex(Define_7200N.BigConfig_4600.ConfigList(6).IndataValue), 2)
             ' Each MAC byte is shown as two uppercase hex digits, as for MAC1 above: 10 gives
             ' "0A", 255 gives "FF". Values above 255 keep only their last two hex digits.
-            MAC2.Text = Right("00" & Hex(Define_7200N.BigConfig_4600.ConfigList(7).IndataValue), 2)
-            MAC3.Text = Right("00" & Hex(Define_7200N.BigConfig_4600.ConfigList(8).IndataValue), 2)
-            MAC4.Text = Right("00" & Hex(Define_7200N.BigConfig_4600.ConfigList(9).IndataValue), 2)
-            MAC5.Text = Right("00" & Hex(Define_7200N.BigConfig_4600.ConfigList(10).IndataValue), 2)
-            MAC6.Text = Right("00" & Hex(Define_7200N.BigConfig_4600.ConfigList(11).IndataValue), 2)
+            MAC2.Text = Strings.Right("00" & Hex(Define_7200N.BigConfig_4600.ConfigList(7).IndataValue), 2)
+            MAC3.Text = Strings.Right("00" & Hex(Define_7200N.BigConfig_4600.ConfigList(8).IndataValue), 2)
+            MAC4.Text = Strings.Right("00" & Hex(Define_7200N.BigConfig_4600.ConfigList(9).IndataValue), 2)
+            MAC5.Text = Strings.Right("00" & Hex(Define_7200N.BigConfig_4600.ConfigList(10).IndataValue), 2)
+            MAC6.Text = Strings.Right("00" & Hex(Define_7200N.BigConfig_4600.ConfigList(11).IndataValue), 2)
 
             ' Setting Checked to the value it already holds raises no CheckedChanged, so these
             ' handlers are called directly to match the enabled state of the panels to the loaded

@@ -1,6 +1,6 @@
 Imports NorleNix.Common
 
-Partial Class Frm_Input
+Partial Public Class Frm_Input
     ''' <summary>
     ''' The ten display-text boxes in input order, filled in Load. ReadValue walks this array to
     ''' apply the grey prompt.

@@ -445,6 +445,17 @@ Public Module ParaSet_9530N
     Public ActionType_TW() As String = {"警告", "報警停機"}
     Public ActionType_E() As String = {"Warning", "Shutdown"}
     ' Mains CT phase (Frm_Mains_Current): the CT as wired, or reversed.
+    ' Suffixes joining a user sensor name to its alarm (as AlarmStr words them: 开路, 高, 低, 错误).
+    Public JoinStr_C() As String = {"开路", "高", "低", "错误"}
+    Public JoinStr_TW() As String = {"開路", "高", "低", "錯誤"}
+    Public JoinStr_E() As String = {" Open", " High", " Low", " Wrong"}
+    ' Sensor input type (entry 58 / 160 of the sensor block), in the order of Sensor_Out_Type:
+    ' resistance, current (the calibration page's 电容式 branch writes the current-type factor), voltage.
+    Enum tag_AIN_Type
+        电阻型 = 0
+        电容式 = 1
+        电压输入 = 2
+    End Enum
     Public CT_C() As String = {"正相", "反相"}
     Public CT_TW() As String = {"正相", "反相"}
     Public CT_E() As String = {"Normal", "Reverse"}

@@ -3,7 +3,7 @@ Imports NorleNix.Common
 Partial Class Frm_Calibrate_VoltCurrent
     Inherits System.Windows.Forms.Form
 
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The stored system value is updated before scaling, so the entered references are
         ' converted once per change, not on every tick. Switching to 0 divides by 1.732 (about
         ' √3); any other value multiplies.
@@ -248,7 +248,7 @@ Partial Class Frm_Calibrate_VoltCurrent
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' A pending write still owns JZDataBuf. Returning here keeps a second click from refilling
         ' the buffer before it is sent.
         If ComCmd.WriteJZData > 0 Then Return
@@ -274,7 +274,7 @@ Partial Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         If ComCmd.WriteJZData > 0 Then Return
         Try
             ReDim JZDataBuf(0)
@@ -306,7 +306,7 @@ Partial Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
         If ComCmd.WriteJZData > 0 Then Return
         Try
             ReDim JZDataBuf(0)
@@ -321,7 +321,7 @@ Partial Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button20_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button20.Click
         If ComCmd.WriteJZData > 0 Then Return
         Try
             ' Nine slots written from offset 1 cover offsets 1–9. Slots 0–2 take MainVolt(3–5),
@@ -351,7 +351,7 @@ Partial Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button28_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button28_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button28.Click
         If ComCmd.WriteJZData > 0 Then Return
         ' Same nine-slot layout as Button20, with 1000 in every mains slot. These fixed values are
         ' queued without the range check.
@@ -368,7 +368,7 @@ Partial Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = 1 + Mod_Enum_9800N.Addr_Adjust_9000
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
         If ComCmd.WriteJZData > 0 Then Return
         Try
             ReDim JZDataBuf(0)
@@ -385,7 +385,7 @@ Partial Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
         If ComCmd.WriteJZData > 0 Then Return
         Try
             ReDim JZDataBuf(0)

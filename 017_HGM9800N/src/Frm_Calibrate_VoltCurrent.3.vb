@@ -4,7 +4,7 @@ Imports NorleNix.Common
 Partial Public Class Frm_Calibrate_VoltCurrent
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' A nonzero WriteJZData means an earlier write is still queued. The click is dropped
         ' without a message so the shared JZDataBuf is not resized or overwritten before that
         ' write uses it.
@@ -34,7 +34,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     ' 一次性校准  4 5 6  7 21 22 23
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub
@@ -70,7 +70,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub
@@ -92,7 +92,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     ' 50 51 52 53 54电流校正
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub
@@ -115,7 +115,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
     End Sub
     ' 51
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub
@@ -133,7 +133,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
     ' 52
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub
@@ -154,7 +154,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     ''' <summary>
     ''' This button and Button12 skip the pending-write check that the others make.
     ''' </summary>
-    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
         ReDim JZDataBuf(0)
         Try
             ' Current(3) is written alone at +31 and is not part of the four-value block at
@@ -170,8 +170,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ComCmd.WriteJZData = Mod_Enum_9800N.Addr_Adjust_9000 + 31
     End Sub
     ' 7 A  100 0000
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
 
 
         ReDim JZDataBuf(0)
@@ -189,7 +188,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     '一次性校50 51 52 31 7A  电流
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub
@@ -217,7 +216,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
 
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub
@@ -254,7 +253,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     '63 64   Mod_Enum_9800N.Addr_Adjust_9000+17 64.DCV.02
     '        Mod_Enum_9800N.Addr_Adjust_9000+18 63.DCV.01
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub
@@ -276,7 +275,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
     '64
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub
@@ -297,7 +296,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
     'Mod_Enum_9800N.Addr_Adjust_9000+33
     '35
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub
@@ -317,7 +316,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     '62 63 64
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub
@@ -342,7 +341,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
 
-    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub
@@ -361,7 +360,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
 
     '66 Sensor
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         If ComCmd.WriteJZData > 0 Then
 
             Exit Sub

@@ -7,7 +7,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
 
 #Region "写操作"
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         ' A nonzero WriteJZData means a write is already queued. Leaving here keeps JZDataBuf from
         ' being replaced while it holds that value.
         If ComCmd.WriteJZData > 0 Then Exit Sub
@@ -64,7 +64,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
             ReDim JZDataBuf(0 To 0)
@@ -100,7 +100,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
             ReDim JZDataBuf(0 To 0)
@@ -135,7 +135,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
             ReDim JZDataBuf(0 To 0)
@@ -170,7 +170,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
         If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(0 To 0)
@@ -185,7 +185,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
             ReDim JZDataBuf(0 To 0)
@@ -206,7 +206,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
             ReDim JZDataBuf(0 To 0)
@@ -222,7 +222,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
             ReDim JZDataBuf(0 To 0)
@@ -238,7 +238,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
             ReDim JZDataBuf(0 To 0)
@@ -254,7 +254,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
             ReDim JZDataBuf(0 To 0)
@@ -270,7 +270,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
             ReDim JZDataBuf(0 To 0)

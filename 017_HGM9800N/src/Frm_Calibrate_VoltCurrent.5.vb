@@ -207,7 +207,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     ''' <summary>
     ''' Bus voltage (Uab) calibration: scales the current coefficient by entered value / reading.
     ''' </summary>
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         ' Same pending-write guard as in Button27_Click.
         If (Common.ComCmd.WriteJZData > 0) Then Return
         Try
@@ -234,7 +234,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     ''' <summary>
     ''' Sensor coefficient reset. It uses no reading, so it works before any data has been read.
     ''' </summary>
-    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         If (Common.ComCmd.WriteJZData > 0) Then Return
         ReDim JZDataBuf(17)
         JZDataBuf(0) = 0
@@ -260,7 +260,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         Common.ComCmd.WriteJZData = 35 + Addr_Adjust_9000
     End Sub
 
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         ' A nonzero WriteJZData means a write is still pending. Returning here keeps the ReDim
         ' below from replacing the buffer that write will send.
         If (Common.ComCmd.WriteJZData > 0) Then Return

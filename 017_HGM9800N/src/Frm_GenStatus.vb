@@ -35,9 +35,9 @@ Partial Public Class Frm_GenStatus
     Friend WithEvents Label72 As System.Windows.Forms.Label
     Friend WithEvents Label71 As System.Windows.Forms.Label
 
-    Private Sensor() As String                  '开关量输入标签
-    Private InputStr() As String                '虚拟量输入标签
-    Private OutputStr() As String               '输出量标签
+    Private Sensor(1) As String                 '开关量输入标签
+    Private InputStr(7) As String               '虚拟量输入标签
+    Private OutputStr(9) As String              '输出量标签
     Private LabelShutdown As String             '停机标签
     Private LabelTrip As String                 '跳闸标签
     Private LabelClosemains As String           '主电源切断标签

@@ -462,6 +462,9 @@ Public Class HGM9800N : Inherits NorleNix.Common
         If Not fr Is Nothing Then fr.Close()
 
         NorleNix.Common.TopLable.Text = e.Node.Text
+        ' The shared user-time page (019) edits this model's output block.
+        Frm_Out_Delay_User.OutputConfig = BigConfig_3000
+        Frm_Out_Delay_User.ReadValueFlagOf = Function() ReadValueFlag
         Select Case e.Node.Name
             ' A parent node opens the same page as its first child.
             Case "Config", "Module"

@@ -9,7 +9,7 @@ Module HGM9800NMain_F
     Public Sub ClrFlashZK()
         Dim RI As Integer
         ' WConfig only picks the starting progress value: 10 when set, 35 otherwise.
-        If WConfig = True Then ProgressBar.Value = 10 Else ProgressBar.Value = 35
+        If ComCmd.WConfig = True Then ProgressBar.Value = 10 Else ProgressBar.Value = 35
         If WriteChinese = True Then
             ' Two blocks starting at Chinese_Addr + &H1800, 2048 apart: RI = 0 gives +6144 and RI
             ' = 1 gives +8192. Each block is called with argument 0 and then 1.

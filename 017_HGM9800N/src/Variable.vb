@@ -20,5 +20,9 @@ Public Enum Variable_Type As Byte
     变量
     常量
     测量量
+    ' The ladder editor names them in English.
+    Variable = 变量
+    Custom = 常量
+    Measure = 测量量
 
 End Enum

@@ -171,10 +171,10 @@ Partial Public Class FrmMain
     ''' nothing here.
     ''' </summary>
     Private Sub IpAddr1_IpAddr_ValueChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles IpAddr1.IpAddr_ValueChange
-        If Common.ComStyle = Common.ComType.TcpClient Then
-            If Not (Common.TCPClient Is Nothing) Then
-                Common.TCPClient.DisConnect()
-                Common.TCPClient = Nothing
+        If NorleNix.Common.ComStyle = NorleNix.Common.ComType.TcpClient Then
+            If Not (NorleNix.Common.TCPClient Is Nothing) Then
+                NorleNix.Common.TCPClient.DisConnect()
+                NorleNix.Common.TCPClient = Nothing
                 Common.OpenCom()
             End If
         Else
@@ -199,7 +199,7 @@ Partial Public Class FrmMain
             ' Set before changeLanguage, so later readers of InitValue(1) already see
             ' Traditional Chinese.
             InitValue(1) = 2
-            Common.Language = Common._Language.繁体中文
+            NorleNix.Common.Language = NorleNix.Common._Language.繁体中文
 
             Select Case InitValue(0)
                 Case "HGM9120", "HGM9210", "HGM9220", "HGM9310", "HGM9320", "HGM9310MPU(CAN)", "HGM9320MPU(CAN)", "HGM9410", "HGM9420", "HGM9510", "HGM9520", _

@@ -7,7 +7,7 @@ Partial Class FrmMain
     Friend WithEvents HGM96XXToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HGM9610MenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HGM9620MenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents IpAddr1 As IpAddr
+    Friend WithEvents IpAddr1 As UserControl.IpAddr
     Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents 繁体中文ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 繁体中文ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

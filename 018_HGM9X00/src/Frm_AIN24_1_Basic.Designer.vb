@@ -45,9 +45,9 @@
         Me.Label1 = New System.Windows.Forms.Label
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.Panel2 = New System.Windows.Forms.Panel
-        Me.MyControl3 = New HGM9X00.MyControl
-        Me.MyControl2 = New HGM9X00.MyControl
-        Me.MyControl1 = New HGM9X00.MyControl
+        Me.MyControl3 = New UserControl.EditConfig_
+        Me.MyControl2 = New UserControl.EditConfig_
+        Me.MyControl1 = New UserControl.EditConfig_
         Me.ComboBox2 = New System.Windows.Forms.ComboBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
@@ -319,7 +319,7 @@
         Me.MyControl3.CTrackValue = CType(0, Long)
         Me.MyControl3.CUnit = "s"
         Me.MyControl3.CView = "CView"
-        Me.MyControl3.CViewStyle = HGM9X00.MyControl.CVType.显示时间
+        Me.MyControl3.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         Me.MyControl3.Font = Nothing
         Me.MyControl3.Name = "MyControl3"
         '
@@ -343,7 +343,7 @@
         Me.MyControl2.CTrackValue = CType(0, Long)
         Me.MyControl2.CUnit = "°C"
         Me.MyControl2.CView = "CView"
-        Me.MyControl2.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl2.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         Me.MyControl2.Font = Nothing
         Me.MyControl2.Name = "MyControl2"
         '
@@ -367,7 +367,7 @@
         Me.MyControl1.CTrackValue = CType(0, Long)
         Me.MyControl1.CUnit = "°C"
         Me.MyControl1.CView = "CView"
-        Me.MyControl1.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl1.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         Me.MyControl1.Font = Nothing
         Me.MyControl1.Name = "MyControl1"
         '
@@ -449,8 +449,8 @@
     Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents MyControl3 As HGM9X00.MyControl
-    Friend WithEvents MyControl2 As HGM9X00.MyControl
-    Friend WithEvents MyControl1 As HGM9X00.MyControl
+    Friend WithEvents MyControl3 As UserControl.EditConfig_
+    Friend WithEvents MyControl2 As UserControl.EditConfig_
+    Friend WithEvents MyControl1 As UserControl.EditConfig_
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
 End Class

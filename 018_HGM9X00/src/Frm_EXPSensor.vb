@@ -23,7 +23,7 @@ Public Class Frm_EXPSensor
             ' An empty name shows the placeholder in gray (124, 124, 124). The gray colour and the
             ' text together mark it as a placeholder.
             If Len(Trim(TextBox1.Text)) = 0 Then
-                TextBox1.Text = NorleNix.Common.Info(ParaSet.info_Text.输入传感器名称)
+                TextBox1.Text = Common.Info(ParaSet.info_Text.输入传感器名称)
                 TextBox1.ForeColor = Color.FromArgb(124, 124, 124)
             End If
         Else
@@ -338,11 +338,11 @@ Public Class Frm_EXPSensor
             ' of spaces shows as the placeholder.
             TextBox1.Text = Trim(str)
             If Len(Trim(TextBox1.Text)) = 0 Then
-                TextBox1.Text = NorleNix.Common.Info(ParaSet.info_Text.输入传感器名称)
+                TextBox1.Text = Common.Info(ParaSet.info_Text.输入传感器名称)
                 TextBox1.ForeColor = Color.FromArgb(124, 124, 124)
             End If
         Catch ex As System.Exception
-            MsgBox(Me.Text & "   " & NorleNix.Common.Info(ParaSet.info_Text.读取配置数据错误))
+            MsgBox(Me.Text & "   " & Common.Info(ParaSet.info_Text.读取配置数据错误))
             ' Returning here skips the four panel-enable lines below, so after a read error the
             ' panels keep their previous enabled state.
             Return
@@ -774,7 +774,7 @@ Public Class Frm_EXPSensor
         ' Leaving the box empty brings back the gray placeholder. WriteValue later stores it as an
         ' empty name.
         If Len(Trim(TextBox1.Text)) = 0 Then
-            TextBox1.Text = NorleNix.Common.Info(ParaSet.info_Text.输入传感器名称)
+            TextBox1.Text = Common.Info(ParaSet.info_Text.输入传感器名称)
             TextBox1.ForeColor = Color.FromArgb(124, 124, 124)
 
         End If

@@ -62,17 +62,17 @@ Partial Class Frm_GensCurrent
         Me.Panel3 = New System.Windows.Forms.Panel
         Me.ComboBox2 = New System.Windows.Forms.ComboBox
         Me.Label1 = New System.Windows.Forms.Label
-        Me.MyControl6 = New HGM9X00.MyControl
-        Me.MyControl5 = New HGM9X00.MyControl
-        Me.MyControl4 = New HGM9X00.MyControl
+        Me.MyControl6 = New UserControl.EditConfig_
+        Me.MyControl5 = New UserControl.EditConfig_
+        Me.MyControl4 = New UserControl.EditConfig_
         Me.CheckBox2 = New System.Windows.Forms.CheckBox
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.Label6 = New System.Windows.Forms.Label
         Me.ComboBox1 = New System.Windows.Forms.ComboBox
-        Me.MyControl3 = New HGM9X00.MyControl
-        Me.MyControl1 = New HGM9X00.MyControl
-        Me.MyControl2 = New HGM9X00.MyControl
+        Me.MyControl3 = New UserControl.EditConfig_
+        Me.MyControl1 = New UserControl.EditConfig_
+        Me.MyControl2 = New UserControl.EditConfig_
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
         Me.Panel1.SuspendLayout()
         Me.GroupBox5.SuspendLayout()
@@ -404,7 +404,7 @@ Partial Class Frm_GensCurrent
         Me.MyControl6.CTrackValue = CType(0, Long)
         Me.MyControl6.CUnit = "s"
         Me.MyControl6.CView = "CView"
-        Me.MyControl6.CViewStyle = HGM9X00.MyControl.CVType.显示时间
+        Me.MyControl6.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         resources.ApplyResources(Me.MyControl6, "MyControl6")
         Me.MyControl6.Name = "MyControl6"
         '
@@ -424,7 +424,7 @@ Partial Class Frm_GensCurrent
         Me.MyControl5.CTrackValue = CType(0, Long)
         Me.MyControl5.CUnit = "%"
         Me.MyControl5.CView = "CView"
-        Me.MyControl5.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl5.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl5, "MyControl5")
         Me.MyControl5.Name = "MyControl5"
         '
@@ -444,7 +444,7 @@ Partial Class Frm_GensCurrent
         Me.MyControl4.CTrackValue = CType(0, Long)
         Me.MyControl4.CUnit = "%"
         Me.MyControl4.CView = "CView"
-        Me.MyControl4.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl4.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl4, "MyControl4")
         Me.MyControl4.Name = "MyControl4"
         '
@@ -502,7 +502,7 @@ Partial Class Frm_GensCurrent
         Me.MyControl3.CTrackValue = CType(0, Long)
         Me.MyControl3.CUnit = "s"
         Me.MyControl3.CView = "CView"
-        Me.MyControl3.CViewStyle = HGM9X00.MyControl.CVType.显示时间
+        Me.MyControl3.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         resources.ApplyResources(Me.MyControl3, "MyControl3")
         Me.MyControl3.Name = "MyControl3"
         '
@@ -522,7 +522,7 @@ Partial Class Frm_GensCurrent
         Me.MyControl1.CTrackValue = CType(0, Long)
         Me.MyControl1.CUnit = "%"
         Me.MyControl1.CView = "CView"
-        Me.MyControl1.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl1.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl1, "MyControl1")
         Me.MyControl1.Name = "MyControl1"
         '
@@ -542,7 +542,7 @@ Partial Class Frm_GensCurrent
         Me.MyControl2.CTrackValue = CType(0, Long)
         Me.MyControl2.CUnit = "%"
         Me.MyControl2.CView = "CView"
-        Me.MyControl2.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl2.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl2, "MyControl2")
         Me.MyControl2.Name = "MyControl2"
         '
@@ -591,14 +591,14 @@ Partial Class Frm_GensCurrent
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents MyControl2 As HGM9X00.MyControl
-    Friend WithEvents MyControl1 As HGM9X00.MyControl
-    Friend WithEvents MyControl3 As HGM9X00.MyControl
+    Friend WithEvents MyControl2 As UserControl.EditConfig_
+    Friend WithEvents MyControl1 As UserControl.EditConfig_
+    Friend WithEvents MyControl3 As UserControl.EditConfig_
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents MyControl6 As HGM9X00.MyControl
-    Friend WithEvents MyControl5 As HGM9X00.MyControl
-    Friend WithEvents MyControl4 As HGM9X00.MyControl
+    Friend WithEvents MyControl6 As UserControl.EditConfig_
+    Friend WithEvents MyControl5 As UserControl.EditConfig_
+    Friend WithEvents MyControl4 As UserControl.EditConfig_
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents Label6 As System.Windows.Forms.Label

@@ -29,36 +29,36 @@ Partial Class Frm_GensPower
         Me.Panel6 = New System.Windows.Forms.Panel
         Me.Label2 = New System.Windows.Forms.Label
         Me.ComboBox4 = New System.Windows.Forms.ComboBox
-        Me.MyControl12 = New HGM9X00.MyControl
-        Me.MyControl13 = New HGM9X00.MyControl
-        Me.MyControl14 = New HGM9X00.MyControl
+        Me.MyControl12 = New UserControl.EditConfig_
+        Me.MyControl13 = New UserControl.EditConfig_
+        Me.MyControl14 = New UserControl.EditConfig_
         Me.CheckBox3 = New System.Windows.Forms.CheckBox
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.ComboBox3 = New System.Windows.Forms.ComboBox
         Me.Label16 = New System.Windows.Forms.Label
-        Me.MyControl11 = New HGM9X00.MyControl
-        Me.MyControl10 = New HGM9X00.MyControl
-        Me.MyControl9 = New HGM9X00.MyControl
+        Me.MyControl11 = New UserControl.EditConfig_
+        Me.MyControl10 = New UserControl.EditConfig_
+        Me.MyControl9 = New UserControl.EditConfig_
         Me.CheckBox2 = New System.Windows.Forms.CheckBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.Panel5 = New System.Windows.Forms.Panel
         Me.Label12 = New System.Windows.Forms.Label
         Me.ComboBox2 = New System.Windows.Forms.ComboBox
-        Me.MyControl8 = New HGM9X00.MyControl
-        Me.MyControl7 = New HGM9X00.MyControl
-        Me.MyControl6 = New HGM9X00.MyControl
+        Me.MyControl8 = New UserControl.EditConfig_
+        Me.MyControl7 = New UserControl.EditConfig_
+        Me.MyControl6 = New UserControl.EditConfig_
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.Panel3 = New System.Windows.Forms.Panel
         Me.ComboBox1 = New System.Windows.Forms.ComboBox
-        Me.MyControl4 = New HGM9X00.MyControl
+        Me.MyControl4 = New UserControl.EditConfig_
         Me.Label1 = New System.Windows.Forms.Label
-        Me.MyControl15 = New HGM9X00.MyControl
-        Me.MyControl5 = New HGM9X00.MyControl
-        Me.MyControl3 = New HGM9X00.MyControl
-        Me.MyControl2 = New HGM9X00.MyControl
-        Me.MyControl1 = New HGM9X00.MyControl
+        Me.MyControl15 = New UserControl.EditConfig_
+        Me.MyControl5 = New UserControl.EditConfig_
+        Me.MyControl3 = New UserControl.EditConfig_
+        Me.MyControl2 = New UserControl.EditConfig_
+        Me.MyControl1 = New UserControl.EditConfig_
         Me.Panel4 = New System.Windows.Forms.Panel
         Me.GroupBox1.SuspendLayout()
         Me.Panel1.SuspendLayout()
@@ -142,7 +142,7 @@ Partial Class Frm_GensPower
         Me.MyControl12.CTrackValue = CType(0, Long)
         Me.MyControl12.CUnit = "s"
         Me.MyControl12.CView = "CView"
-        Me.MyControl12.CViewStyle = HGM9X00.MyControl.CVType.显示时间
+        Me.MyControl12.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         resources.ApplyResources(Me.MyControl12, "MyControl12")
         Me.MyControl12.Name = "MyControl12"
         '
@@ -162,7 +162,7 @@ Partial Class Frm_GensPower
         Me.MyControl13.CTrackValue = CType(0, Long)
         Me.MyControl13.CUnit = "%"
         Me.MyControl13.CView = "CView"
-        Me.MyControl13.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl13.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl13, "MyControl13")
         Me.MyControl13.Name = "MyControl13"
         '
@@ -182,7 +182,7 @@ Partial Class Frm_GensPower
         Me.MyControl14.CTrackValue = CType(0, Long)
         Me.MyControl14.CUnit = "%"
         Me.MyControl14.CView = "CView"
-        Me.MyControl14.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl14.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl14, "MyControl14")
         Me.MyControl14.Name = "MyControl14"
         '
@@ -240,7 +240,7 @@ Partial Class Frm_GensPower
         Me.MyControl11.CTrackValue = CType(0, Long)
         Me.MyControl11.CUnit = "s"
         Me.MyControl11.CView = "20000kW(20000kVA)"
-        Me.MyControl11.CViewStyle = HGM9X00.MyControl.CVType.显示时间
+        Me.MyControl11.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         resources.ApplyResources(Me.MyControl11, "MyControl11")
         Me.MyControl11.Name = "MyControl11"
         '
@@ -260,7 +260,7 @@ Partial Class Frm_GensPower
         Me.MyControl10.CTrackValue = CType(0, Long)
         Me.MyControl10.CUnit = "%"
         Me.MyControl10.CView = "20000kW(20000kVA)"
-        Me.MyControl10.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl10.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl10, "MyControl10")
         Me.MyControl10.Name = "MyControl10"
         '
@@ -280,7 +280,7 @@ Partial Class Frm_GensPower
         Me.MyControl9.CTrackValue = CType(0, Long)
         Me.MyControl9.CUnit = "%"
         Me.MyControl9.CView = "20000kW(20000kVA)"
-        Me.MyControl9.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl9.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl9, "MyControl9")
         Me.MyControl9.Name = "MyControl9"
         '
@@ -338,7 +338,7 @@ Partial Class Frm_GensPower
         Me.MyControl8.CTrackValue = CType(0, Long)
         Me.MyControl8.CUnit = "s"
         Me.MyControl8.CView = "20000kW(20000kVA)"
-        Me.MyControl8.CViewStyle = HGM9X00.MyControl.CVType.显示时间
+        Me.MyControl8.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         resources.ApplyResources(Me.MyControl8, "MyControl8")
         Me.MyControl8.Name = "MyControl8"
         '
@@ -358,7 +358,7 @@ Partial Class Frm_GensPower
         Me.MyControl7.CTrackValue = CType(0, Long)
         Me.MyControl7.CUnit = "%"
         Me.MyControl7.CView = "20000kW(20000kVA)"
-        Me.MyControl7.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl7.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl7, "MyControl7")
         Me.MyControl7.Name = "MyControl7"
         '
@@ -378,7 +378,7 @@ Partial Class Frm_GensPower
         Me.MyControl6.CTrackValue = CType(0, Long)
         Me.MyControl6.CUnit = "%"
         Me.MyControl6.CView = "20000kW(20000kVA)"
-        Me.MyControl6.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl6.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl6, "MyControl6")
         Me.MyControl6.Name = "MyControl6"
         '
@@ -428,7 +428,7 @@ Partial Class Frm_GensPower
         Me.MyControl4.CTrackValue = CType(0, Long)
         Me.MyControl4.CUnit = "s"
         Me.MyControl4.CView = "20000kW(20000kVA)"
-        Me.MyControl4.CViewStyle = HGM9X00.MyControl.CVType.显示时间
+        Me.MyControl4.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         resources.ApplyResources(Me.MyControl4, "MyControl4")
         Me.MyControl4.Name = "MyControl4"
         '
@@ -454,7 +454,7 @@ Partial Class Frm_GensPower
         Me.MyControl15.CTrackValue = CType(0, Long)
         Me.MyControl15.CUnit = "s"
         Me.MyControl15.CView = "20000kW(20000kVA)"
-        Me.MyControl15.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl15.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl15, "MyControl15")
         Me.MyControl15.Name = "MyControl15"
         '
@@ -474,7 +474,7 @@ Partial Class Frm_GensPower
         Me.MyControl5.CTrackValue = CType(1, Long)
         Me.MyControl5.CUnit = "%"
         Me.MyControl5.CView = "20000kW(20000kVA)"
-        Me.MyControl5.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl5.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl5, "MyControl5")
         Me.MyControl5.Name = "MyControl5"
         '
@@ -494,7 +494,7 @@ Partial Class Frm_GensPower
         Me.MyControl3.CTrackValue = CType(1, Long)
         Me.MyControl3.CUnit = "%/s"
         Me.MyControl3.CView = "20000kW(20000kVA)"
-        Me.MyControl3.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl3.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl3, "MyControl3")
         Me.MyControl3.Name = "MyControl3"
         '
@@ -514,7 +514,7 @@ Partial Class Frm_GensPower
         Me.MyControl2.CTrackValue = CType(1, Long)
         Me.MyControl2.CUnit = "kvar"
         Me.MyControl2.CView = "20000kW(20000kVA)"
-        Me.MyControl2.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl2.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl2, "MyControl2")
         Me.MyControl2.Name = "MyControl2"
         '
@@ -534,7 +534,7 @@ Partial Class Frm_GensPower
         Me.MyControl1.CTrackValue = CType(1, Long)
         Me.MyControl1.CUnit = "kW"
         Me.MyControl1.CView = "20000kW(20000kVA)"
-        Me.MyControl1.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl1.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl1, "MyControl1")
         Me.MyControl1.Name = "MyControl1"
         '
@@ -569,14 +569,14 @@ Partial Class Frm_GensPower
     End Sub
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents MyControl1 As HGM9X00.MyControl
-    Friend WithEvents MyControl3 As HGM9X00.MyControl
-    Friend WithEvents MyControl2 As HGM9X00.MyControl
+    Friend WithEvents MyControl1 As UserControl.EditConfig_
+    Friend WithEvents MyControl3 As UserControl.EditConfig_
+    Friend WithEvents MyControl2 As UserControl.EditConfig_
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents MyControl4 As HGM9X00.MyControl
+    Friend WithEvents MyControl4 As UserControl.EditConfig_
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
@@ -588,20 +588,20 @@ Partial Class Frm_GensPower
     Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents MyControl8 As HGM9X00.MyControl
-    Friend WithEvents MyControl7 As HGM9X00.MyControl
-    Friend WithEvents MyControl6 As HGM9X00.MyControl
-    Friend WithEvents MyControl11 As HGM9X00.MyControl
-    Friend WithEvents MyControl10 As HGM9X00.MyControl
-    Friend WithEvents MyControl9 As HGM9X00.MyControl
+    Friend WithEvents MyControl8 As UserControl.EditConfig_
+    Friend WithEvents MyControl7 As UserControl.EditConfig_
+    Friend WithEvents MyControl6 As UserControl.EditConfig_
+    Friend WithEvents MyControl11 As UserControl.EditConfig_
+    Friend WithEvents MyControl10 As UserControl.EditConfig_
+    Friend WithEvents MyControl9 As UserControl.EditConfig_
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents MyControl12 As HGM9X00.MyControl
-    Friend WithEvents MyControl13 As HGM9X00.MyControl
-    Friend WithEvents MyControl14 As HGM9X00.MyControl
+    Friend WithEvents MyControl12 As UserControl.EditConfig_
+    Friend WithEvents MyControl13 As UserControl.EditConfig_
+    Friend WithEvents MyControl14 As UserControl.EditConfig_
     Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
-    Friend WithEvents MyControl5 As HGM9X00.MyControl
-    Friend WithEvents MyControl15 As HGM9X00.MyControl
+    Friend WithEvents MyControl5 As UserControl.EditConfig_
+    Friend WithEvents MyControl15 As UserControl.EditConfig_
 End Class

@@ -369,7 +369,7 @@ Public Class Frm_GensPower
         ' This handler is shared by six controls and picks the base by control name. Reverse-power
         ' and overload values scale with the kW rating, and loss-of-excitation values scale with
         ' the kvar rating.
-        Dim v As MyControl = sender
+        Dim v As UserControl.EditConfig_ = sender
 
         Select Case v.Name
             Case MyControl6.Name

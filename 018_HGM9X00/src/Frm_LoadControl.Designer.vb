@@ -29,26 +29,26 @@ Partial Class Frm_LoadControl
         Me.Panel5 = New System.Windows.Forms.Panel
         Me.GroupBox5 = New System.Windows.Forms.GroupBox
         Me.Panel6 = New System.Windows.Forms.Panel
-        Me.MyConAdjust13 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust12 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust10 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust11 = New HGM9X00.MyConAdjust
+        Me.MyConAdjust13 = New UserControl.MyConAdjust
+        Me.MyConAdjust12 = New UserControl.MyConAdjust
+        Me.MyConAdjust10 = New UserControl.MyConAdjust
+        Me.MyConAdjust11 = New UserControl.MyConAdjust
         Me.GroupBox6 = New System.Windows.Forms.GroupBox
         Me.Panel7 = New System.Windows.Forms.Panel
-        Me.MyConAdjust9 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust8 = New HGM9X00.MyConAdjust
+        Me.MyConAdjust9 = New UserControl.MyConAdjust
+        Me.MyConAdjust8 = New UserControl.MyConAdjust
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.Panel4 = New System.Windows.Forms.Panel
-        Me.MyConAdjust7 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust6 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust4 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust5 = New HGM9X00.MyConAdjust
+        Me.MyConAdjust7 = New UserControl.MyConAdjust
+        Me.MyConAdjust6 = New UserControl.MyConAdjust
+        Me.MyConAdjust4 = New UserControl.MyConAdjust
+        Me.MyConAdjust5 = New UserControl.MyConAdjust
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.Panel3 = New System.Windows.Forms.Panel
-        Me.MyConAdjust3 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust2 = New HGM9X00.MyConAdjust
+        Me.MyConAdjust3 = New UserControl.MyConAdjust
+        Me.MyConAdjust2 = New UserControl.MyConAdjust
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Panel1.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
@@ -124,7 +124,7 @@ Partial Class Frm_LoadControl
         Me.MyConAdjust13.CTrackValue = CType(0, Long)
         Me.MyConAdjust13.CUnit = "%"
         Me.MyConAdjust13.CView = "CView"
-        Me.MyConAdjust13.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust13.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         resources.ApplyResources(Me.MyConAdjust13, "MyConAdjust13")
         Me.MyConAdjust13.Name = "MyConAdjust13"
         '
@@ -146,7 +146,7 @@ Partial Class Frm_LoadControl
         Me.MyConAdjust12.CTrackValue = CType(0, Long)
         Me.MyConAdjust12.CUnit = "%"
         Me.MyConAdjust12.CView = "CView"
-        Me.MyConAdjust12.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust12.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         resources.ApplyResources(Me.MyConAdjust12, "MyConAdjust12")
         Me.MyConAdjust12.Name = "MyConAdjust12"
         '
@@ -168,7 +168,7 @@ Partial Class Frm_LoadControl
         Me.MyConAdjust10.CTrackValue = CType(25, Long)
         Me.MyConAdjust10.CUnit = "Hz/s"
         Me.MyConAdjust10.CView = "CView"
-        Me.MyConAdjust10.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust10.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         resources.ApplyResources(Me.MyConAdjust10, "MyConAdjust10")
         Me.MyConAdjust10.Name = "MyConAdjust10"
         '
@@ -190,7 +190,7 @@ Partial Class Frm_LoadControl
         Me.MyConAdjust11.CTrackValue = CType(5, Long)
         Me.MyConAdjust11.CUnit = "s"
         Me.MyConAdjust11.CView = "CView"
-        Me.MyConAdjust11.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust11.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         resources.ApplyResources(Me.MyConAdjust11, "MyConAdjust11")
         Me.MyConAdjust11.Name = "MyConAdjust11"
         '
@@ -228,7 +228,7 @@ Partial Class Frm_LoadControl
         Me.MyConAdjust9.CTrackValue = CType(0, Long)
         Me.MyConAdjust9.CUnit = "%"
         Me.MyConAdjust9.CView = "CView"
-        Me.MyConAdjust9.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust9.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         resources.ApplyResources(Me.MyConAdjust9, "MyConAdjust9")
         Me.MyConAdjust9.Name = "MyConAdjust9"
         '
@@ -250,7 +250,7 @@ Partial Class Frm_LoadControl
         Me.MyConAdjust8.CTrackValue = CType(0, Long)
         Me.MyConAdjust8.CUnit = "%"
         Me.MyConAdjust8.CView = "CView"
-        Me.MyConAdjust8.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust8.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         resources.ApplyResources(Me.MyConAdjust8, "MyConAdjust8")
         Me.MyConAdjust8.Name = "MyConAdjust8"
         '
@@ -306,7 +306,7 @@ Partial Class Frm_LoadControl
         Me.MyConAdjust7.CTrackValue = CType(0, Long)
         Me.MyConAdjust7.CUnit = "%"
         Me.MyConAdjust7.CView = "CView"
-        Me.MyConAdjust7.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust7.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         resources.ApplyResources(Me.MyConAdjust7, "MyConAdjust7")
         Me.MyConAdjust7.Name = "MyConAdjust7"
         '
@@ -328,7 +328,7 @@ Partial Class Frm_LoadControl
         Me.MyConAdjust6.CTrackValue = CType(0, Long)
         Me.MyConAdjust6.CUnit = "%"
         Me.MyConAdjust6.CView = "CView"
-        Me.MyConAdjust6.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust6.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         resources.ApplyResources(Me.MyConAdjust6, "MyConAdjust6")
         Me.MyConAdjust6.Name = "MyConAdjust6"
         '
@@ -350,7 +350,7 @@ Partial Class Frm_LoadControl
         Me.MyConAdjust4.CTrackValue = CType(25, Long)
         Me.MyConAdjust4.CUnit = "Hz/s"
         Me.MyConAdjust4.CView = "CView"
-        Me.MyConAdjust4.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust4.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         resources.ApplyResources(Me.MyConAdjust4, "MyConAdjust4")
         Me.MyConAdjust4.Name = "MyConAdjust4"
         '
@@ -372,7 +372,7 @@ Partial Class Frm_LoadControl
         Me.MyConAdjust5.CTrackValue = CType(5, Long)
         Me.MyConAdjust5.CUnit = "s"
         Me.MyConAdjust5.CView = "CView"
-        Me.MyConAdjust5.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust5.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         resources.ApplyResources(Me.MyConAdjust5, "MyConAdjust5")
         Me.MyConAdjust5.Name = "MyConAdjust5"
         '
@@ -410,7 +410,7 @@ Partial Class Frm_LoadControl
         Me.MyConAdjust3.CTrackValue = CType(0, Long)
         Me.MyConAdjust3.CUnit = "%"
         Me.MyConAdjust3.CView = "CView"
-        Me.MyConAdjust3.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust3.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         resources.ApplyResources(Me.MyConAdjust3, "MyConAdjust3")
         Me.MyConAdjust3.Name = "MyConAdjust3"
         '
@@ -432,7 +432,7 @@ Partial Class Frm_LoadControl
         Me.MyConAdjust2.CTrackValue = CType(0, Long)
         Me.MyConAdjust2.CUnit = "%"
         Me.MyConAdjust2.CView = "CView"
-        Me.MyConAdjust2.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust2.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         resources.ApplyResources(Me.MyConAdjust2, "MyConAdjust2")
         Me.MyConAdjust2.Name = "MyConAdjust2"
         '
@@ -466,25 +466,25 @@ Partial Class Frm_LoadControl
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
-    Friend WithEvents MyConAdjust13 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust12 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust10 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust11 As HGM9X00.MyConAdjust
+    Friend WithEvents MyConAdjust13 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust12 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust10 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust11 As UserControl.MyConAdjust
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel7 As System.Windows.Forms.Panel
-    Friend WithEvents MyConAdjust9 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust8 As HGM9X00.MyConAdjust
+    Friend WithEvents MyConAdjust9 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust8 As UserControl.MyConAdjust
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    Friend WithEvents MyConAdjust7 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust6 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust4 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust5 As HGM9X00.MyConAdjust
+    Friend WithEvents MyConAdjust7 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust6 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust4 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust5 As UserControl.MyConAdjust
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents MyConAdjust3 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust2 As HGM9X00.MyConAdjust
+    Friend WithEvents MyConAdjust3 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust2 As UserControl.MyConAdjust
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

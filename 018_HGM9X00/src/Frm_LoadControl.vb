@@ -108,8 +108,8 @@ ByVal e As System.EventArgs) Handles Me.EnabledChanged
     MyConAdjust12.myButton1_Click, _
     MyConAdjust13.myButton1_Click
 
-        Dim con As MyConAdjust
-        con = CType(sender, MyConAdjust)
+        Dim con As UserControl.MyConAdjust
+        con = CType(sender, UserControl.MyConAdjust)
 
         ' The buffer holds one element, the raw scaled track value (0.25 Hz/s is sent as 25), and
         ' is filled before the command code is set.

@@ -25,9 +25,9 @@ Partial Class Frm_Loads
         Me.Panel5 = New System.Windows.Forms.Panel
         Me.ComboBox5 = New System.Windows.Forms.ComboBox
         Me.Label49 = New System.Windows.Forms.Label
-        Me.MyControl6 = New HGM9X00.MyControl
-        Me.MyControl5 = New HGM9X00.MyControl
-        Me.MyControl4 = New HGM9X00.MyControl
+        Me.MyControl6 = New UserControl.EditConfig_
+        Me.MyControl5 = New UserControl.EditConfig_
+        Me.MyControl4 = New UserControl.EditConfig_
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
         Me.CheckBox3 = New System.Windows.Forms.CheckBox
         Me.Panel3 = New System.Windows.Forms.Panel
@@ -210,7 +210,7 @@ Partial Class Frm_Loads
         Me.MyControl6.CTrackValue = CType(0, Long)
         Me.MyControl6.CUnit = "s"
         Me.MyControl6.CView = "CView"
-        Me.MyControl6.CViewStyle = HGM9X00.MyControl.CVType.显示时间
+        Me.MyControl6.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         resources.ApplyResources(Me.MyControl6, "MyControl6")
         Me.MyControl6.Name = "MyControl6"
         '
@@ -230,7 +230,7 @@ Partial Class Frm_Loads
         Me.MyControl5.CTrackValue = CType(0, Long)
         Me.MyControl5.CUnit = "%"
         Me.MyControl5.CView = "CView"
-        Me.MyControl5.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl5.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl5, "MyControl5")
         Me.MyControl5.Name = "MyControl5"
         '
@@ -250,7 +250,7 @@ Partial Class Frm_Loads
         Me.MyControl4.CTrackValue = CType(0, Long)
         Me.MyControl4.CUnit = "%"
         Me.MyControl4.CView = "CView"
-        Me.MyControl4.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl4.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl4, "MyControl4")
         Me.MyControl4.Name = "MyControl4"
         '
@@ -1008,8 +1008,8 @@ Partial Class Frm_Loads
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
     Friend WithEvents Label49 As System.Windows.Forms.Label
-    Friend WithEvents MyControl6 As HGM9X00.MyControl
-    Friend WithEvents MyControl5 As HGM9X00.MyControl
-    Friend WithEvents MyControl4 As HGM9X00.MyControl
+    Friend WithEvents MyControl6 As UserControl.EditConfig_
+    Friend WithEvents MyControl5 As UserControl.EditConfig_
+    Friend WithEvents MyControl4 As UserControl.EditConfig_
     Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
 End Class

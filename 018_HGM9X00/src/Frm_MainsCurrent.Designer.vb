@@ -28,12 +28,12 @@ Partial Class Frm_MainsCurrent
         Me.Panel3 = New System.Windows.Forms.Panel
         Me.ComboBox1 = New System.Windows.Forms.ComboBox
         Me.Label1 = New System.Windows.Forms.Label
-        Me.MyControl5 = New NorleNix.MyControl
+        Me.MyControl5 = New UserControl.EditConfig_
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Panel2 = New System.Windows.Forms.Panel
-        Me.MyControl1 = New NorleNix.MyControl
-        Me.MyControl3 = New NorleNix.MyControl
-        Me.MyControl2 = New NorleNix.MyControl
+        Me.MyControl1 = New UserControl.EditConfig_
+        Me.MyControl3 = New UserControl.EditConfig_
+        Me.MyControl2 = New UserControl.EditConfig_
         Me.Panel1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.Panel3.SuspendLayout()
@@ -93,7 +93,7 @@ Partial Class Frm_MainsCurrent
         Me.MyControl5.CTrackValue = CType(0, Long)
         Me.MyControl5.CUnit = "%"
         Me.MyControl5.CView = "20000Kw(20000KVA)"
-        Me.MyControl5.CViewStyle = NorleNix.MyControl.CVType.正常显示
+        Me.MyControl5.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl5, "MyControl5")
         Me.MyControl5.Name = "MyControl5"
         '
@@ -129,7 +129,7 @@ Partial Class Frm_MainsCurrent
         Me.MyControl1.CTrackValue = CType(5, Long)
         Me.MyControl1.CUnit = "/5"
         Me.MyControl1.CView = "20000Kw(20000KVA)"
-        Me.MyControl1.CViewStyle = NorleNix.MyControl.CVType.正常显示
+        Me.MyControl1.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl1, "MyControl1")
         Me.MyControl1.Name = "MyControl1"
         '
@@ -149,7 +149,7 @@ Partial Class Frm_MainsCurrent
         Me.MyControl3.CTrackValue = CType(1, Long)
         Me.MyControl3.CUnit = "kvar"
         Me.MyControl3.CView = "20000Kw(20000KVA)"
-        Me.MyControl3.CViewStyle = NorleNix.MyControl.CVType.正常显示
+        Me.MyControl3.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl3, "MyControl3")
         Me.MyControl3.Name = "MyControl3"
         '
@@ -169,7 +169,7 @@ Partial Class Frm_MainsCurrent
         Me.MyControl2.CTrackValue = CType(1, Long)
         Me.MyControl2.CUnit = "kW"
         Me.MyControl2.CView = "20000Kw(20000KVA)"
-        Me.MyControl2.CViewStyle = NorleNix.MyControl.CVType.正常显示
+        Me.MyControl2.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl2, "MyControl2")
         Me.MyControl2.Name = "MyControl2"
         '
@@ -192,10 +192,10 @@ Partial Class Frm_MainsCurrent
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents MyControl5 As NorleNix.MyControl
-    Friend WithEvents MyControl1 As NorleNix.MyControl
-    Friend WithEvents MyControl3 As NorleNix.MyControl
-    Friend WithEvents MyControl2 As NorleNix.MyControl
+    Friend WithEvents MyControl5 As UserControl.EditConfig_
+    Friend WithEvents MyControl1 As UserControl.EditConfig_
+    Friend WithEvents MyControl3 As UserControl.EditConfig_
+    Friend WithEvents MyControl2 As UserControl.EditConfig_
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
 End Class

@@ -58,20 +58,20 @@ Partial Class Frm_MultiSet
         Me.GroupBox9 = New System.Windows.Forms.GroupBox()
         Me.Panel10 = New System.Windows.Forms.Panel()
         Me.CheckBox3 = New System.Windows.Forms.CheckBox()
-        Me.MyControl13 = New MyControl()
-        Me.MyControl14 = New MyControl()
-        Me.MyControl11 = New MyControl()
-        Me.MyControl12 = New MyControl()
-        Me.MyControl6 = New MyControl()
-        Me.MyControl5 = New MyControl()
-        Me.MyControl8 = New MyControl()
-        Me.MyControl9 = New MyControl()
-        Me.MyControl7 = New MyControl()
-        Me.MyControl2 = New MyControl()
-        Me.MyControl10 = New MyControl()
-        Me.MyControl4 = New MyControl()
-        Me.MyControl3 = New MyControl()
-        Me.MyControl1 = New MyControl()
+        Me.MyControl13 = New UserControl.EditConfig_()
+        Me.MyControl14 = New UserControl.EditConfig_()
+        Me.MyControl11 = New UserControl.EditConfig_()
+        Me.MyControl12 = New UserControl.EditConfig_()
+        Me.MyControl6 = New UserControl.EditConfig_()
+        Me.MyControl5 = New UserControl.EditConfig_()
+        Me.MyControl8 = New UserControl.EditConfig_()
+        Me.MyControl9 = New UserControl.EditConfig_()
+        Me.MyControl7 = New UserControl.EditConfig_()
+        Me.MyControl2 = New UserControl.EditConfig_()
+        Me.MyControl10 = New UserControl.EditConfig_()
+        Me.MyControl4 = New UserControl.EditConfig_()
+        Me.MyControl3 = New UserControl.EditConfig_()
+        Me.MyControl1 = New UserControl.EditConfig_()
         Me.Panel1.SuspendLayout()
         Me.GroupBox7.SuspendLayout()
         Me.Panel8.SuspendLayout()
@@ -375,7 +375,7 @@ Partial Class Frm_MultiSet
         Me.MyControl13.CTrackValue = CType(30, Long)
         Me.MyControl13.CUnit = "V"
         Me.MyControl13.CView = "CView"
-        Me.MyControl13.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl13.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl13, "MyControl13")
         Me.MyControl13.Name = "MyControl13"
         '
@@ -395,7 +395,7 @@ Partial Class Frm_MultiSet
         Me.MyControl14.CTrackValue = CType(30, Long)
         Me.MyControl14.CUnit = "V"
         Me.MyControl14.CView = "CView"
-        Me.MyControl14.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl14.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl14, "MyControl14")
         Me.MyControl14.Name = "MyControl14"
         '
@@ -415,7 +415,7 @@ Partial Class Frm_MultiSet
         Me.MyControl11.CTrackValue = CType(30, Long)
         Me.MyControl11.CUnit = "V"
         Me.MyControl11.CView = "CView"
-        Me.MyControl11.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl11.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl11, "MyControl11")
         Me.MyControl11.Name = "MyControl11"
         '
@@ -435,7 +435,7 @@ Partial Class Frm_MultiSet
         Me.MyControl12.CTrackValue = CType(30, Long)
         Me.MyControl12.CUnit = "V"
         Me.MyControl12.CView = "CView"
-        Me.MyControl12.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl12.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl12, "MyControl12")
         Me.MyControl12.Name = "MyControl12"
         '
@@ -455,7 +455,7 @@ Partial Class Frm_MultiSet
         Me.MyControl6.CTrackValue = CType(0, Long)
         Me.MyControl6.CUnit = "s"
         Me.MyControl6.CView = "CView"
-        Me.MyControl6.CViewStyle = MyControl.CVType.显示时间
+        Me.MyControl6.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         resources.ApplyResources(Me.MyControl6, "MyControl6")
         Me.MyControl6.Name = "MyControl6"
         '
@@ -475,7 +475,7 @@ Partial Class Frm_MultiSet
         Me.MyControl5.CTrackValue = CType(1, Long)
         Me.MyControl5.CUnit = ""
         Me.MyControl5.CView = "CView"
-        Me.MyControl5.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl5.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl5, "MyControl5")
         Me.MyControl5.Name = "MyControl5"
         '
@@ -495,7 +495,7 @@ Partial Class Frm_MultiSet
         Me.MyControl8.CTrackValue = CType(0, Long)
         Me.MyControl8.CUnit = "%"
         Me.MyControl8.CView = "CView"
-        Me.MyControl8.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl8.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl8, "MyControl8")
         Me.MyControl8.Name = "MyControl8"
         '
@@ -515,7 +515,7 @@ Partial Class Frm_MultiSet
         Me.MyControl9.CTrackValue = CType(0, Long)
         Me.MyControl9.CUnit = "%"
         Me.MyControl9.CView = "CView"
-        Me.MyControl9.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl9.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl9, "MyControl9")
         Me.MyControl9.Name = "MyControl9"
         '
@@ -535,7 +535,7 @@ Partial Class Frm_MultiSet
         Me.MyControl7.CTrackValue = CType(1, Long)
         Me.MyControl7.CUnit = ""
         Me.MyControl7.CView = "CView"
-        Me.MyControl7.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl7.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl7, "MyControl7")
         Me.MyControl7.Name = "MyControl7"
         '
@@ -555,7 +555,7 @@ Partial Class Frm_MultiSet
         Me.MyControl2.CTrackValue = CType(1, Long)
         Me.MyControl2.CUnit = "h"
         Me.MyControl2.CView = "CView"
-        Me.MyControl2.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl2.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl2, "MyControl2")
         Me.MyControl2.Name = "MyControl2"
         '
@@ -575,7 +575,7 @@ Partial Class Frm_MultiSet
         Me.MyControl10.CTrackValue = CType(0, Long)
         Me.MyControl10.CUnit = "s"
         Me.MyControl10.CView = "CView"
-        Me.MyControl10.CViewStyle = MyControl.CVType.显示时间
+        Me.MyControl10.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         resources.ApplyResources(Me.MyControl10, "MyControl10")
         Me.MyControl10.Name = "MyControl10"
         '
@@ -595,7 +595,7 @@ Partial Class Frm_MultiSet
         Me.MyControl4.CTrackValue = CType(0, Long)
         Me.MyControl4.CUnit = "%"
         Me.MyControl4.CView = "CView"
-        Me.MyControl4.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl4.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl4, "MyControl4")
         Me.MyControl4.Name = "MyControl4"
         '
@@ -615,7 +615,7 @@ Partial Class Frm_MultiSet
         Me.MyControl3.CTrackValue = CType(0, Long)
         Me.MyControl3.CUnit = "%"
         Me.MyControl3.CView = "CView"
-        Me.MyControl3.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl3.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl3, "MyControl3")
         Me.MyControl3.Name = "MyControl3"
         '
@@ -635,7 +635,7 @@ Partial Class Frm_MultiSet
         Me.MyControl1.CTrackValue = CType(1, Long)
         Me.MyControl1.CUnit = ""
         Me.MyControl1.CView = "CView"
-        Me.MyControl1.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl1.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl1, "MyControl1")
         Me.MyControl1.Name = "MyControl1"
         '
@@ -684,32 +684,32 @@ Partial Class Frm_MultiSet
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    Friend WithEvents MyControl1 As MyControl
-    Friend WithEvents MyControl4 As MyControl
-    Friend WithEvents MyControl3 As MyControl
-    Friend WithEvents MyControl2 As MyControl
+    Friend WithEvents MyControl1 As UserControl.EditConfig_
+    Friend WithEvents MyControl4 As UserControl.EditConfig_
+    Friend WithEvents MyControl3 As UserControl.EditConfig_
+    Friend WithEvents MyControl2 As UserControl.EditConfig_
     Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
-    Friend WithEvents MyControl5 As MyControl
+    Friend WithEvents MyControl5 As UserControl.EditConfig_
     Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents MyControl6 As MyControl
-    Friend WithEvents MyControl7 As MyControl
+    Friend WithEvents MyControl6 As UserControl.EditConfig_
+    Friend WithEvents MyControl7 As UserControl.EditConfig_
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel7 As System.Windows.Forms.Panel
-    Friend WithEvents MyControl8 As MyControl
-    Friend WithEvents MyControl9 As MyControl
-    Friend WithEvents MyControl10 As MyControl
+    Friend WithEvents MyControl8 As UserControl.EditConfig_
+    Friend WithEvents MyControl9 As UserControl.EditConfig_
+    Friend WithEvents MyControl10 As UserControl.EditConfig_
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel8 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel9 As System.Windows.Forms.Panel
-    Friend WithEvents MyControl11 As MyControl
-    Friend WithEvents MyControl12 As MyControl
+    Friend WithEvents MyControl11 As UserControl.EditConfig_
+    Friend WithEvents MyControl12 As UserControl.EditConfig_
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
@@ -717,7 +717,7 @@ Partial Class Frm_MultiSet
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel10 As System.Windows.Forms.Panel
-    Friend WithEvents MyControl13 As MyControl
-    Friend WithEvents MyControl14 As MyControl
+    Friend WithEvents MyControl13 As UserControl.EditConfig_
+    Friend WithEvents MyControl14 As UserControl.EditConfig_
     Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
 End Class

@@ -46,10 +46,10 @@ Partial Class Frm_Network
         Me.Label4 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label5 = New System.Windows.Forms.Label
-        Me.IpAddr2 = New HGM9X00.IpAddr
-        Me.IpAddr4 = New HGM9X00.IpAddr
-        Me.IpAddr3 = New HGM9X00.IpAddr
-        Me.IpAddr1 = New HGM9X00.IpAddr
+        Me.IpAddr2 = New UserControl.IpAddr
+        Me.IpAddr4 = New UserControl.IpAddr
+        Me.IpAddr3 = New UserControl.IpAddr
+        Me.IpAddr1 = New UserControl.IpAddr
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
         Me.Panel1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -395,10 +395,10 @@ Partial Class Frm_Network
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents IpAddr2 As HGM9X00.IpAddr
-    Friend WithEvents IpAddr4 As HGM9X00.IpAddr
-    Friend WithEvents IpAddr3 As HGM9X00.IpAddr
-    Friend WithEvents IpAddr1 As HGM9X00.IpAddr
+    Friend WithEvents IpAddr2 As UserControl.IpAddr
+    Friend WithEvents IpAddr4 As UserControl.IpAddr
+    Friend WithEvents IpAddr3 As UserControl.IpAddr
+    Friend WithEvents IpAddr1 As UserControl.IpAddr
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox7 As System.Windows.Forms.TextBox

@@ -77,8 +77,8 @@ Partial Class Frm_Sensor_Level
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
         Me.Panel2 = New System.Windows.Forms.Panel()
-        Me.MyControl2 = New MyControl()
-        Me.MyControl1 = New MyControl()
+        Me.MyControl2 = New UserControl.EditConfig_()
+        Me.MyControl1 = New UserControl.EditConfig_()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.Panel1.SuspendLayout()
@@ -524,7 +524,7 @@ Partial Class Frm_Sensor_Level
         Me.MyControl2.CTrackValue = CType(0, Long)
         Me.MyControl2.CUnit = "%/h"
         Me.MyControl2.CView = "CView"
-        Me.MyControl2.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl2.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl2, "MyControl2")
         Me.MyControl2.Name = "MyControl2"
         '
@@ -544,7 +544,7 @@ Partial Class Frm_Sensor_Level
         Me.MyControl1.CTrackValue = CType(0, Long)
         Me.MyControl1.CUnit = "%/h"
         Me.MyControl1.CView = "CView"
-        Me.MyControl1.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl1.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl1, "MyControl1")
         Me.MyControl1.Name = "MyControl1"
         '
@@ -653,7 +653,7 @@ Partial Class Frm_Sensor_Level
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents Label15 As System.Windows.Forms.Label
-    Friend WithEvents MyControl2 As MyControl
-    Friend WithEvents MyControl1 As MyControl
+    Friend WithEvents MyControl2 As UserControl.EditConfig_
+    Friend WithEvents MyControl1 As UserControl.EditConfig_
     Friend WithEvents Button2 As System.Windows.Forms.Button
 End Class

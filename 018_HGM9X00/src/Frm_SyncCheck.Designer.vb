@@ -28,13 +28,13 @@ Partial Class Frm_SyncCheck
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.ComboBox1 = New System.Windows.Forms.ComboBox
         Me.Label1 = New System.Windows.Forms.Label
-        Me.MyControl1 = New HGM9X00.MyControl
-        Me.MyControl2 = New HGM9X00.MyControl
-        Me.MyControl3 = New HGM9X00.MyControl
-        Me.MyControl4 = New HGM9X00.MyControl
-        Me.MyControl5 = New HGM9X00.MyControl
-        Me.MyControl6 = New HGM9X00.MyControl
-        Me.MyControl7 = New HGM9X00.MyControl
+        Me.MyControl1 = New UserControl.EditConfig_
+        Me.MyControl2 = New UserControl.EditConfig_
+        Me.MyControl3 = New UserControl.EditConfig_
+        Me.MyControl4 = New UserControl.EditConfig_
+        Me.MyControl5 = New UserControl.EditConfig_
+        Me.MyControl6 = New UserControl.EditConfig_
+        Me.MyControl7 = New UserControl.EditConfig_
         Me.Panel1.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.FlowLayoutPanel1.SuspendLayout()
@@ -124,7 +124,7 @@ Partial Class Frm_SyncCheck
         Me.MyControl1.CTrackValue = CType(10, Long)
         Me.MyControl1.CUnit = "VPh-N"
         Me.MyControl1.CView = "CView"
-        Me.MyControl1.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl1.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         Me.MyControl1.Location = New System.Drawing.Point(3, 2)
         Me.MyControl1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.MyControl1.Name = "MyControl1"
@@ -147,7 +147,7 @@ Partial Class Frm_SyncCheck
         Me.MyControl2.CTrackValue = CType(0, Long)
         Me.MyControl2.CUnit = "V"
         Me.MyControl2.CView = "CView"
-        Me.MyControl2.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl2.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         Me.MyControl2.Location = New System.Drawing.Point(3, 33)
         Me.MyControl2.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.MyControl2.Name = "MyControl2"
@@ -170,7 +170,7 @@ Partial Class Frm_SyncCheck
         Me.MyControl3.CTrackValue = CType(0, Long)
         Me.MyControl3.CUnit = "Hz"
         Me.MyControl3.CView = "CView"
-        Me.MyControl3.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl3.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         Me.MyControl3.Location = New System.Drawing.Point(3, 64)
         Me.MyControl3.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.MyControl3.Name = "MyControl3"
@@ -193,7 +193,7 @@ Partial Class Frm_SyncCheck
         Me.MyControl4.CTrackValue = CType(0, Long)
         Me.MyControl4.CUnit = "Hz"
         Me.MyControl4.CView = "CView"
-        Me.MyControl4.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl4.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         Me.MyControl4.Location = New System.Drawing.Point(3, 95)
         Me.MyControl4.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.MyControl4.Name = "MyControl4"
@@ -216,7 +216,7 @@ Partial Class Frm_SyncCheck
         Me.MyControl5.CTrackValue = CType(0, Long)
         Me.MyControl5.CUnit = "°"
         Me.MyControl5.CView = "CView"
-        Me.MyControl5.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl5.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         Me.MyControl5.Location = New System.Drawing.Point(3, 126)
         Me.MyControl5.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.MyControl5.Name = "MyControl5"
@@ -239,7 +239,7 @@ Partial Class Frm_SyncCheck
         Me.MyControl6.CTrackValue = CType(50, Long)
         Me.MyControl6.CUnit = "s"
         Me.MyControl6.CView = "CView"
-        Me.MyControl6.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl6.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         Me.MyControl6.Location = New System.Drawing.Point(3, 157)
         Me.MyControl6.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.MyControl6.Name = "MyControl6"
@@ -262,7 +262,7 @@ Partial Class Frm_SyncCheck
         Me.MyControl7.CTrackValue = CType(0, Long)
         Me.MyControl7.CUnit = "°"
         Me.MyControl7.CView = "CView"
-        Me.MyControl7.CViewStyle = MyControl.CVType.正常显示
+        Me.MyControl7.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         Me.MyControl7.Location = New System.Drawing.Point(3, 188)
         Me.MyControl7.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.MyControl7.Name = "MyControl7"
@@ -287,14 +287,14 @@ Partial Class Frm_SyncCheck
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
-    Friend WithEvents MyControl1 As HGM9X00.MyControl
-    Friend WithEvents MyControl2 As HGM9X00.MyControl
-    Friend WithEvents MyControl3 As HGM9X00.MyControl
-    Friend WithEvents MyControl4 As HGM9X00.MyControl
-    Friend WithEvents MyControl5 As HGM9X00.MyControl
-    Friend WithEvents MyControl6 As HGM9X00.MyControl
+    Friend WithEvents MyControl1 As UserControl.EditConfig_
+    Friend WithEvents MyControl2 As UserControl.EditConfig_
+    Friend WithEvents MyControl3 As UserControl.EditConfig_
+    Friend WithEvents MyControl4 As UserControl.EditConfig_
+    Friend WithEvents MyControl5 As UserControl.EditConfig_
+    Friend WithEvents MyControl6 As UserControl.EditConfig_
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents MyControl7 As HGM9X00.MyControl
+    Friend WithEvents MyControl7 As UserControl.EditConfig_
 End Class

@@ -28,27 +28,27 @@ Partial Class Frm_SyncControl
         Me.Panel5 = New System.Windows.Forms.Panel
         Me.GroupBox5 = New System.Windows.Forms.GroupBox
         Me.Panel6 = New System.Windows.Forms.Panel
-        Me.MyConAdjust13 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust12 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust10 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust11 = New HGM9X00.MyConAdjust
+        Me.MyConAdjust13 = New UserControl.MyConAdjust
+        Me.MyConAdjust12 = New UserControl.MyConAdjust
+        Me.MyConAdjust10 = New UserControl.MyConAdjust
+        Me.MyConAdjust11 = New UserControl.MyConAdjust
         Me.GroupBox6 = New System.Windows.Forms.GroupBox
         Me.Panel7 = New System.Windows.Forms.Panel
-        Me.MyConAdjust9 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust8 = New HGM9X00.MyConAdjust
+        Me.MyConAdjust9 = New UserControl.MyConAdjust
+        Me.MyConAdjust8 = New UserControl.MyConAdjust
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Panel2 = New System.Windows.Forms.Panel
-        Me.MyConAdjust1 = New HGM9X00.MyConAdjust
+        Me.MyConAdjust1 = New UserControl.MyConAdjust
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.Panel4 = New System.Windows.Forms.Panel
-        Me.MyConAdjust7 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust6 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust4 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust5 = New HGM9X00.MyConAdjust
+        Me.MyConAdjust7 = New UserControl.MyConAdjust
+        Me.MyConAdjust6 = New UserControl.MyConAdjust
+        Me.MyConAdjust4 = New UserControl.MyConAdjust
+        Me.MyConAdjust5 = New UserControl.MyConAdjust
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.Panel3 = New System.Windows.Forms.Panel
-        Me.MyConAdjust3 = New HGM9X00.MyConAdjust
-        Me.MyConAdjust2 = New HGM9X00.MyConAdjust
+        Me.MyConAdjust3 = New UserControl.MyConAdjust
+        Me.MyConAdjust2 = New UserControl.MyConAdjust
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Panel1.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
@@ -143,7 +143,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust13.CTrackValue = CType(0, Long)
         Me.MyConAdjust13.CUnit = "%"
         Me.MyConAdjust13.CView = "CView"
-        Me.MyConAdjust13.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust13.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust13.Location = New System.Drawing.Point(9, 116)
         Me.MyConAdjust13.Name = "MyConAdjust13"
         Me.MyConAdjust13.Size = New System.Drawing.Size(776, 30)
@@ -167,7 +167,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust12.CTrackValue = CType(0, Long)
         Me.MyConAdjust12.CUnit = "%"
         Me.MyConAdjust12.CView = "CView"
-        Me.MyConAdjust12.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust12.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust12.Location = New System.Drawing.Point(9, 80)
         Me.MyConAdjust12.Name = "MyConAdjust12"
         Me.MyConAdjust12.Size = New System.Drawing.Size(776, 30)
@@ -191,7 +191,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust10.CTrackValue = CType(25, Long)
         Me.MyConAdjust10.CUnit = "Hz/s"
         Me.MyConAdjust10.CView = "CView"
-        Me.MyConAdjust10.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust10.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust10.Location = New System.Drawing.Point(9, 8)
         Me.MyConAdjust10.Name = "MyConAdjust10"
         Me.MyConAdjust10.Size = New System.Drawing.Size(776, 30)
@@ -215,7 +215,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust11.CTrackValue = CType(5, Long)
         Me.MyConAdjust11.CUnit = "s"
         Me.MyConAdjust11.CView = "CView"
-        Me.MyConAdjust11.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust11.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust11.Location = New System.Drawing.Point(9, 44)
         Me.MyConAdjust11.Name = "MyConAdjust11"
         Me.MyConAdjust11.Size = New System.Drawing.Size(776, 30)
@@ -263,7 +263,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust9.CTrackValue = CType(0, Long)
         Me.MyConAdjust9.CUnit = "%"
         Me.MyConAdjust9.CView = "CView"
-        Me.MyConAdjust9.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust9.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust9.Location = New System.Drawing.Point(9, 44)
         Me.MyConAdjust9.Name = "MyConAdjust9"
         Me.MyConAdjust9.Size = New System.Drawing.Size(776, 30)
@@ -287,7 +287,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust8.CTrackValue = CType(0, Long)
         Me.MyConAdjust8.CUnit = "%"
         Me.MyConAdjust8.CView = "CView"
-        Me.MyConAdjust8.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust8.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust8.Location = New System.Drawing.Point(9, 8)
         Me.MyConAdjust8.Name = "MyConAdjust8"
         Me.MyConAdjust8.Size = New System.Drawing.Size(776, 30)
@@ -336,7 +336,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust1.CTrackValue = CType(0, Long)
         Me.MyConAdjust1.CUnit = "Hz"
         Me.MyConAdjust1.CView = "CView"
-        Me.MyConAdjust1.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust1.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust1.Location = New System.Drawing.Point(15, 3)
         Me.MyConAdjust1.Name = "MyConAdjust1"
         Me.MyConAdjust1.Size = New System.Drawing.Size(776, 30)
@@ -386,7 +386,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust7.CTrackValue = CType(0, Long)
         Me.MyConAdjust7.CUnit = "%"
         Me.MyConAdjust7.CView = "CView"
-        Me.MyConAdjust7.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust7.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust7.Location = New System.Drawing.Point(9, 116)
         Me.MyConAdjust7.Name = "MyConAdjust7"
         Me.MyConAdjust7.Size = New System.Drawing.Size(776, 30)
@@ -410,7 +410,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust6.CTrackValue = CType(0, Long)
         Me.MyConAdjust6.CUnit = "%"
         Me.MyConAdjust6.CView = "CView"
-        Me.MyConAdjust6.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust6.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust6.Location = New System.Drawing.Point(9, 80)
         Me.MyConAdjust6.Name = "MyConAdjust6"
         Me.MyConAdjust6.Size = New System.Drawing.Size(776, 30)
@@ -434,7 +434,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust4.CTrackValue = CType(25, Long)
         Me.MyConAdjust4.CUnit = "Hz/s"
         Me.MyConAdjust4.CView = "CView"
-        Me.MyConAdjust4.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust4.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust4.Location = New System.Drawing.Point(9, 8)
         Me.MyConAdjust4.Name = "MyConAdjust4"
         Me.MyConAdjust4.Size = New System.Drawing.Size(776, 30)
@@ -458,7 +458,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust5.CTrackValue = CType(5, Long)
         Me.MyConAdjust5.CUnit = "s"
         Me.MyConAdjust5.CView = "CView"
-        Me.MyConAdjust5.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust5.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust5.Location = New System.Drawing.Point(9, 44)
         Me.MyConAdjust5.Name = "MyConAdjust5"
         Me.MyConAdjust5.Size = New System.Drawing.Size(776, 30)
@@ -506,7 +506,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust3.CTrackValue = CType(0, Long)
         Me.MyConAdjust3.CUnit = "%"
         Me.MyConAdjust3.CView = "CView"
-        Me.MyConAdjust3.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust3.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust3.Location = New System.Drawing.Point(9, 44)
         Me.MyConAdjust3.Name = "MyConAdjust3"
         Me.MyConAdjust3.Size = New System.Drawing.Size(776, 30)
@@ -530,7 +530,7 @@ Partial Class Frm_SyncControl
         Me.MyConAdjust2.CTrackValue = CType(0, Long)
         Me.MyConAdjust2.CUnit = "%"
         Me.MyConAdjust2.CView = "CView"
-        Me.MyConAdjust2.CViewStyle = HGM9X00.MyConAdjust.CVType.正常显示
+        Me.MyConAdjust2.CViewStyle = UserControl.MyConAdjust.CVType.正常显示
         Me.MyConAdjust2.Location = New System.Drawing.Point(9, 8)
         Me.MyConAdjust2.Name = "MyConAdjust2"
         Me.MyConAdjust2.Size = New System.Drawing.Size(776, 30)
@@ -568,26 +568,26 @@ Partial Class Frm_SyncControl
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents MyConAdjust1 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust2 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust3 As HGM9X00.MyConAdjust
+    Friend WithEvents MyConAdjust1 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust2 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust3 As UserControl.MyConAdjust
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    Friend WithEvents MyConAdjust7 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust6 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust4 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust5 As HGM9X00.MyConAdjust
+    Friend WithEvents MyConAdjust7 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust6 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust4 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust5 As UserControl.MyConAdjust
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
-    Friend WithEvents MyConAdjust13 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust12 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust10 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust11 As HGM9X00.MyConAdjust
+    Friend WithEvents MyConAdjust13 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust12 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust10 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust11 As UserControl.MyConAdjust
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel7 As System.Windows.Forms.Panel
-    Friend WithEvents MyConAdjust9 As HGM9X00.MyConAdjust
-    Friend WithEvents MyConAdjust8 As HGM9X00.MyConAdjust
+    Friend WithEvents MyConAdjust9 As UserControl.MyConAdjust
+    Friend WithEvents MyConAdjust8 As UserControl.MyConAdjust
 End Class

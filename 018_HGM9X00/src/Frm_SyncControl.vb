@@ -110,7 +110,7 @@ Public Class Frm_SyncControl
                     MyConAdjust12.myButton1_Click, _
                     MyConAdjust13.myButton1_Click
 
-        Dim ConBtn As HGM9X00.MyConAdjust = sender
+        Dim ConBtn As UserControl.MyConAdjust = sender
         ' The buffer holds one element, the raw scaled track value rather than the shown text,
         ' e.g. a slip frequency of 0.35 Hz is sent as 35.
         ReDim JZDataBuf(0)

@@ -4,7 +4,6 @@ Imports NorleNix.Module.SysConst
 Partial Public Class HGM9530_40
     Inherits Controller
 
-    Dim _ConName As String
 
     Public Overrides Property ConName() As String
         Set(ByVal value As String)

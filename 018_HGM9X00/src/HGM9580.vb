@@ -333,11 +333,11 @@ Public Class HGM9580
             fr.Enabled = False
             fr.Enabled = True
             addr = 0
-            ' InitValue.Item(1) selects the language throughout. 0 uses the Simplified Chinese
+            ' InitValue(1) selects the language throughout. 0 uses the Simplified Chinese
             ' (_C) texts, 2 the Traditional Chinese (_TW) texts, and any other value English (_E).
-            If InitValue.Item(1) = 0 Then
+            If InitValue(1) = 0 Then
                 printString(addr) = "------------电池电压------------"
-            ElseIf InitValue.Item(1) = 2 Then
+            ElseIf InitValue(1) = 2 Then
                 printString(addr) = "------------電池電壓------------"
             Else
                 printString(addr) = "------------Battery Voltage------------"
@@ -345,39 +345,39 @@ Public Class HGM9580
             addr = addr + 1
             ' The stored value is printed raw in tenths of a volt, which is why "(V)" in the label
             ' becomes "(0.1V)". A stored 245 reads as 24.5 V.
-            printString(addr) = Replace(GetName.Item(59), "(V)", "") + "(0.1V)=" _
-                & IndataConfig.Item(59)
+            printString(addr) = Replace(GetName(59), "(V)", "") + "(0.1V)=" _
+                & IndataConfig(59)
 
             addr = addr + 1
-            printString(addr) = GetName.Item(64) + "=" + EnableLanguage(IndataConfig.Item(64))
+            printString(addr) = GetName(64) + "=" + EnableLanguage(IndataConfig(64))
 
             addr = addr + 1
-            printString(addr) = GetName.Item(65) + "=" & IndataConfig.Item(65)
+            printString(addr) = GetName(65) + "=" & IndataConfig(65)
 
             addr = addr + 1
-            printString(addr) = GetName.Item(66) + "=" & IndataConfig.Item(66)
+            printString(addr) = GetName(66) + "=" & IndataConfig(66)
 
             addr = addr + 1
-            printString(addr) = GetName.Item(67) + "=" & IndataConfig.Item(67)
+            printString(addr) = GetName(67) + "=" & IndataConfig(67)
 
             addr = addr + 1
-            printString(addr) = GetName.Item(60) + "=" + EnableLanguage(IndataConfig.Item(60))
+            printString(addr) = GetName(60) + "=" + EnableLanguage(IndataConfig(60))
 
             addr = addr + 1
-            printString(addr) = GetName.Item(61) + "=" & IndataConfig.Item(61)
+            printString(addr) = GetName(61) + "=" & IndataConfig(61)
 
             addr = addr + 1
-            printString(addr) = GetName.Item(62) + "=" & IndataConfig.Item(62)
+            printString(addr) = GetName(62) + "=" & IndataConfig(62)
 
             addr = addr + 1
-            printString(addr) = GetName.Item(63) + "=" & IndataConfig.Item(63)
+            printString(addr) = GetName(63) + "=" & IndataConfig(63)
             addr = addr + 1
             printString(addr) = ""
 
             addr = addr + 1
-            If InitValue.Item(1) = 0 Then
+            If InitValue(1) = 0 Then
                 printString(addr) = "------------母排设置------------"
-            ElseIf InitValue.Item(1) = 2 Then
+            ElseIf InitValue(1) = 2 Then
                 printString(addr) = "------------母排設置------------"
             Else
                 printString(addr) = "------------Bus------------"
@@ -388,30 +388,30 @@ Public Class HGM9580
             For i = 77 To 115
                 Select Case i
                     Case 77
-                        If InitValue.Item(1) = 0 Then
+                        If InitValue(1) = 0 Then
                             ' The stored value indexes the name table directly. A value past the
                             ' end of the table throws and aborts the whole list with the print
                             ' error message.
-                            tempstring = GetName.Item(i) + " =" + ParaSet.MainsType_C(CInt(IndataConfig.Item(i)))
-                        ElseIf InitValue.Item(1) = 2 Then
-                            tempstring = GetName.Item(i) + " =" + ParaSet.MainsType_TW(CInt(IndataConfig.Item(i)))
+                            tempstring = GetName(i) + " =" + ParaSet.MainsType_C(CInt(IndataConfig(i)))
+                        ElseIf InitValue(1) = 2 Then
+                            tempstring = GetName(i) + " =" + ParaSet.MainsType_TW(CInt(IndataConfig(i)))
                         Else
-                            tempstring = GetName.Item(i) + " =" + ParaSet.MainsType_E(CInt(IndataConfig.Item(i)))
+                            tempstring = GetName(i) + " =" + ParaSet.MainsType_E(CInt(IndataConfig(i)))
                         End If
                     Case 83
-                        tempstring = GetName.Item(i) + " =" _
-                                + EnableLanguage(IndataConfig.Item(i))
+                        tempstring = GetName(i) + " =" _
+                                + EnableLanguage(IndataConfig(i))
                     ' These labels are shared with generator settings, so the generator word is
                     ' swapped for the bus word in both Chinese scripts. The English label is
                     ' printed unchanged.
                     Case 84, 85
-                        If InitValue.Item(1) = 0 Then
-                            tempstring = Replace(GetName.Item(i), "发电", "母排") + " =" & IndataConfig.Item(i)
+                        If InitValue(1) = 0 Then
+                            tempstring = Replace(GetName(i), "发电", "母排") + " =" & IndataConfig(i)
 
-                        ElseIf InitValue.Item(1) = 2 Then
-                            tempstring = Replace(GetName.Item(i), "發電", "母排") + " =" & IndataConfig.Item(i)
+                        ElseIf InitValue(1) = 2 Then
+                            tempstring = Replace(GetName(i), "發電", "母排") + " =" & IndataConfig(i)
                         Else
-                            tempstring = GetName.Item(i) + "=" & IndataConfig.Item(i)
+                            tempstring = GetName(i) + "=" & IndataConfig(i)
                         End If
 
                     Case 78, 79, 80, 81, 82
@@ -428,9 +428,9 @@ Public Class HGM9580
             addr = addr + 1
             printString(addr) = ""
             addr = addr + 1
-            If InitValue.Item(1) = 0 Then
+            If InitValue(1) = 0 Then
                 printString(addr) = "------------开关设置------------"
-            ElseIf InitValue.Item(1) = 2 Then
+            ElseIf InitValue(1) = 2 Then
                 printString(addr) = "------------開關設置------------"
             Else
                 printString(addr) = "------------Switch------------"
@@ -438,15 +438,15 @@ Public Class HGM9580
             addr = addr + 1
             ' The raw value is in tenths of a second. A stored 50 prints as 50 under a "(0.1s)"
             ' label, meaning 5.0 s.
-            printString(addr) = Replace(GetName.Item(136), "(s)", "(0.1s)") + "=" & IndataConfig.Item(136)
+            printString(addr) = Replace(GetName(136), "(s)", "(0.1s)") + "=" & IndataConfig(136)
             addr = addr + 1
-            printString(addr) = Replace(GetName.Item(137), "(s)", "(0.1s)") + "=" & IndataConfig.Item(137)
+            printString(addr) = Replace(GetName(137), "(s)", "(0.1s)") + "=" & IndataConfig(137)
             addr = addr + 1
             printString(addr) = ""
             addr = addr + 1
-            If InitValue.Item(1) = 0 Then
+            If InitValue(1) = 0 Then
                 printString(addr) = "------------开关量输入口设置------------"
-            ElseIf InitValue.Item(1) = 2 Then
+            ElseIf InitValue(1) = 2 Then
                 printString(addr) = "------------開關量輸入口設置------------"
             Else
                 printString(addr) = "------------Digital Inputs------------"
@@ -459,42 +459,42 @@ Public Class HGM9580
             For i = 504 To 623
                 Select Case i
                     Case 504, 519, 534, 549, 564, 579, 594
-                        If InitValue.Item(1) = 0 Then
-                            tempstring = GetName.Item(i) + "=" + ConfigControl.Input_C(CInt(IndataConfig.Item(i)))
+                        If InitValue(1) = 0 Then
+                            tempstring = GetName(i) + "=" + ConfigControl.Input_C(CInt(IndataConfig(i)))
 
-                        ElseIf InitValue.Item(1) = 2 Then
-                            tempstring = GetName.Item(i) + "=" + ConfigControl.Input_TW(CInt(IndataConfig.Item(i)))
+                        ElseIf InitValue(1) = 2 Then
+                            tempstring = GetName(i) + "=" + ConfigControl.Input_TW(CInt(IndataConfig(i)))
                         Else
-                            tempstring = GetName.Item(i) + "=" + ConfigControl.Input_E(CInt(IndataConfig.Item(i)))
+                            tempstring = GetName(i) + "=" + ConfigControl.Input_E(CInt(IndataConfig(i)))
                         End If
 
                     Case 505, 520, 535, 550, 565, 580, 595
-                        If InitValue.Item(1) = 0 Then
-                            tempstring = GetName.Item(i) + "=" + ParaSet.InputAv_C(CInt(IndataConfig.Item(i)))
+                        If InitValue(1) = 0 Then
+                            tempstring = GetName(i) + "=" + ParaSet.InputAv_C(CInt(IndataConfig(i)))
 
-                        ElseIf InitValue.Item(1) = 2 Then
-                            tempstring = GetName.Item(i) + "=" + ParaSet.InputAv_TW(CInt(IndataConfig.Item(i)))
+                        ElseIf InitValue(1) = 2 Then
+                            tempstring = GetName(i) + "=" + ParaSet.InputAv_TW(CInt(IndataConfig(i)))
                         Else
-                            tempstring = GetName.Item(i) + "=" + ParaSet.InputAv_E(CInt(IndataConfig.Item(i)))
+                            tempstring = GetName(i) + "=" + ParaSet.InputAv_E(CInt(IndataConfig(i)))
                         End If
                     Case 506, 521, 536, 551, 566, 581, 596
 
-                        If InitValue.Item(1) = 0 Then
-                            tempstring = GetName.Item(i) + "=" + ParaSet.InputRanage_C(CInt(IndataConfig.Item(i)))
+                        If InitValue(1) = 0 Then
+                            tempstring = GetName(i) + "=" + ParaSet.InputRanage_C(CInt(IndataConfig(i)))
 
-                        ElseIf InitValue.Item(1) = 2 Then
-                            tempstring = GetName.Item(i) + "=" + ParaSet.InputRanage_TW(CInt(IndataConfig.Item(i)))
+                        ElseIf InitValue(1) = 2 Then
+                            tempstring = GetName(i) + "=" + ParaSet.InputRanage_TW(CInt(IndataConfig(i)))
                         Else
-                            tempstring = GetName.Item(i) + "=" + ParaSet.InputRanage_E(CInt(IndataConfig.Item(i)))
+                            tempstring = GetName(i) + "=" + ParaSet.InputRanage_E(CInt(IndataConfig(i)))
                         End If
                     Case 507, 522, 537, 552, 567, 582, 597
-                        If InitValue.Item(1) = 0 Then
-                            tempstring = GetName.Item(i) + "=" + ParaSet.Action_C(CInt(IndataConfig.Item(i)))
+                        If InitValue(1) = 0 Then
+                            tempstring = GetName(i) + "=" + ParaSet.Action_C(CInt(IndataConfig(i)))
 
-                        ElseIf InitValue.Item(1) = 2 Then
-                            tempstring = GetName.Item(i) + "=" + ParaSet.Action_TW(CInt(IndataConfig.Item(i)))
+                        ElseIf InitValue(1) = 2 Then
+                            tempstring = GetName(i) + "=" + ParaSet.Action_TW(CInt(IndataConfig(i)))
                         Else
-                            tempstring = GetName.Item(i) + "=" + ParaSet.Action_E(CInt(IndataConfig.Item(i)))
+                            tempstring = GetName(i) + "=" + ParaSet.Action_E(CInt(IndataConfig(i)))
                         End If
                     Case 508, 509, 510, 511, 512, 513, 514, 515, 516, 517, 518, 523, 524, 525, 526, 527, 528, 529, 530, 531, 532, 533, 538, 539, _
                         540, 541, 542, 543, 544, 545, 546, 547, 548, 553, 554, 555, 556, 557, 558, 559, 560, 561, 562, 563, 568, 569, 570, 571, 572, 573, 574, 575, 576, 577, 578, _
@@ -511,9 +511,9 @@ Public Class HGM9580
             addr = addr + 1
             printString(addr) = ""
             addr = addr + 1
-            If InitValue.Item(1) = 0 Then
+            If InitValue(1) = 0 Then
                 printString(addr) = "------------继电器输出口设置------------"
-            ElseIf InitValue.Item(1) = 2 Then
+            ElseIf InitValue(1) = 2 Then
                 printString(addr) = "------------繼電器輸出口設置------------"
             Else
                 printString(addr) = "------------Relay Outputs------------"
@@ -525,31 +525,31 @@ Public Class HGM9580
             For i = 684 To 869
                 Select Case i
                     Case 684, 686, 688, 690, 692, 694, 696, 698
-                        If InitValue.Item(1) = 0 Then
-                            tempstring = GetName.Item(i) + "=" + ParaSet.OutputAv_C(CInt(IndataConfig.Item(i)))
+                        If InitValue(1) = 0 Then
+                            tempstring = GetName(i) + "=" + ParaSet.OutputAv_C(CInt(IndataConfig(i)))
 
-                        ElseIf InitValue.Item(1) = 2 Then
-                            tempstring = GetName.Item(i) + "=" + ParaSet.OutputAv_TW(CInt(IndataConfig.Item(i)))
+                        ElseIf InitValue(1) = 2 Then
+                            tempstring = GetName(i) + "=" + ParaSet.OutputAv_TW(CInt(IndataConfig(i)))
                         Else
-                            tempstring = GetName.Item(i) + "=" + ParaSet.OutputAv_E(CInt(IndataConfig.Item(i)))
+                            tempstring = GetName(i) + "=" + ParaSet.OutputAv_E(CInt(IndataConfig(i)))
                         End If
                     Case 685, 687, 689, 691, 693, 695, 697, 699, 735, 737, 739, 741, 743, 745, 747, 749, 751, 753, 755, 757, 759, 761, 763, 765, 767, 769
-                        If InitValue.Item(1) = 0 Then
-                            tempstring = GetName.Item(i) + "=" + ConfigControl.Output_C(CInt(IndataConfig.Item(i)))
+                        If InitValue(1) = 0 Then
+                            tempstring = GetName(i) + "=" + ConfigControl.Output_C(CInt(IndataConfig(i)))
 
-                        ElseIf InitValue.Item(1) = 2 Then
-                            tempstring = GetName.Item(i) + "=" + ConfigControl.Output_TW(CInt(IndataConfig.Item(i)))
+                        ElseIf InitValue(1) = 2 Then
+                            tempstring = GetName(i) + "=" + ConfigControl.Output_TW(CInt(IndataConfig(i)))
                         Else
-                            tempstring = GetName.Item(i) + "=" + ConfigControl.Output_E(CInt(IndataConfig.Item(i)))
+                            tempstring = GetName(i) + "=" + ConfigControl.Output_E(CInt(IndataConfig(i)))
                         End If
                     Case 734, 736, 738, 740, 742, 744, 746, 748, 750, 752, 754, 756, 758, 760, 762, 764, 766, 768
 
-                        If InitValue.Item(1) = 0 Then
-                            tempstring = GetName.Item(i) + "=" + ParaSet.Av_C(CInt(IndataConfig.Item(i)))
-                        ElseIf InitValue.Item(1) = 2 Then
-                            tempstring = GetName.Item(i) + "=" + ParaSet.Av_TW(CInt(IndataConfig.Item(i)))
+                        If InitValue(1) = 0 Then
+                            tempstring = GetName(i) + "=" + ParaSet.Av_C(CInt(IndataConfig(i)))
+                        ElseIf InitValue(1) = 2 Then
+                            tempstring = GetName(i) + "=" + ParaSet.Av_TW(CInt(IndataConfig(i)))
                         Else
-                            tempstring = GetName.Item(i) + "=" + ParaSet.Av_E(CInt(IndataConfig.Item(i)))
+                            tempstring = GetName(i) + "=" + ParaSet.Av_E(CInt(IndataConfig(i)))
                         End If
 
                     Case 700, 701, 702, 703, 704, 705, 706, 707, 708, 709, 710, 711, 712, 713, 714, 715, 716, 717, 718, 719, 720, 721, 722, 723, 724, 725, 726, 727, 728, 729, 730, 731, 732, 733
@@ -564,155 +564,155 @@ Public Class HGM9580
             addr = addr + 1
             printString(addr) = ""
             addr = addr + 1
-            If InitValue.Item(1) = 0 Then
+            If InitValue(1) = 0 Then
                 printString(addr) = "------------模块配置------------"
-            ElseIf InitValue.Item(1) = 2 Then
+            ElseIf InitValue(1) = 2 Then
                 printString(addr) = "------------模塊配置------------"
             Else
                 printString(addr) = "------------Module Settings------------"
             End If
             addr = addr + 1
-            If InitValue.Item(1) = 0 Then
-                printString(addr) = GetName.Item(142) + "=" + ParaSet.ShangDianModule_C(CInt(IndataConfig.Item(142)))
+            If InitValue(1) = 0 Then
+                printString(addr) = GetName(142) + "=" + ParaSet.ShangDianModule_C(CInt(IndataConfig(142)))
 
-            ElseIf InitValue.Item(1) = 2 Then
-                printString(addr) = GetName.Item(142) + "=" + ParaSet.ShangDianModule_TW(CInt(IndataConfig.Item(142)))
+            ElseIf InitValue(1) = 2 Then
+                printString(addr) = GetName(142) + "=" + ParaSet.ShangDianModule_TW(CInt(IndataConfig(142)))
             Else
-                printString(addr) = GetName.Item(142) + "=" + ParaSet.ShangDianModule_E(CInt(IndataConfig.Item(142)))
+                printString(addr) = GetName(142) + "=" + ParaSet.ShangDianModule_E(CInt(IndataConfig(142)))
             End If
 
             addr = addr + 1
-            printString(addr) = GetName.Item(143) + "=" & IndataConfig.Item(143)
+            printString(addr) = GetName(143) + "=" & IndataConfig(143)
 
             addr = addr + 1
-            If InitValue.Item(1) = 0 Then
-                printString(addr) = GetName.Item(144) + "=" + ParaSet.Language_C(CInt(IndataConfig.Item(144)))
+            If InitValue(1) = 0 Then
+                printString(addr) = GetName(144) + "=" + ParaSet.Language_C(CInt(IndataConfig(144)))
 
-            ElseIf InitValue.Item(1) = 2 Then
-                printString(addr) = GetName.Item(144) + "=" + ParaSet.Language_TW(CInt(IndataConfig.Item(144)))
+            ElseIf InitValue(1) = 2 Then
+                printString(addr) = GetName(144) + "=" + ParaSet.Language_TW(CInt(IndataConfig(144)))
             Else
-                printString(addr) = GetName.Item(144) + "=" + ParaSet.Language_E(CInt(IndataConfig.Item(144)))
+                printString(addr) = GetName(144) + "=" + ParaSet.Language_E(CInt(IndataConfig(144)))
             End If
 
             addr = addr + 1
-            printString(addr) = GetName.Item(145) + "=" & IndataConfig.Item(145)
+            printString(addr) = GetName(145) + "=" & IndataConfig(145)
 
             addr = addr + 1
-            printString(addr) = GetName.Item(151) + "=" & IndataConfig.Item(151)
+            printString(addr) = GetName(151) + "=" & IndataConfig(151)
 
             addr = addr + 1
             printString(addr) = ""
             addr = addr + 1
-            If InitValue.Item(1) = 0 Then
+            If InitValue(1) = 0 Then
                 printString(addr) = "------------同步设置------------"
-            ElseIf InitValue.Item(1) = 2 Then
+            ElseIf InitValue(1) = 2 Then
                 printString(addr) = "------------同步設置------------"
             Else
                 printString(addr) = "------------Sync------------"
             End If
 
             addr = addr + 1
-            printString(addr) = GetName.Item(958) + "=" & IndataConfig.Item(958)
+            printString(addr) = GetName(958) + "=" & IndataConfig(958)
 
             addr = addr + 1
-            printString(addr) = GetName.Item(959) + "=" & IndataConfig.Item(959)
+            printString(addr) = GetName(959) + "=" & IndataConfig(959)
 
             addr = addr + 1
             ' The raw value is in tenths of a hertz, so a stored 5 means 0.5 Hz.
-            printString(addr) = GetName.Item(960) + "(0.1Hz)=" & IndataConfig.Item(960)
+            printString(addr) = GetName(960) + "(0.1Hz)=" & IndataConfig(960)
 
             addr = addr + 1
-            printString(addr) = GetName.Item(961) + "(0.1Hz)=" & IndataConfig.Item(961)
+            printString(addr) = GetName(961) + "(0.1Hz)=" & IndataConfig(961)
 
             addr = addr + 1
-            printString(addr) = GetName.Item(962) + "=" & IndataConfig.Item(962)
+            printString(addr) = GetName(962) + "=" & IndataConfig(962)
 
             addr = addr + 1
             ' The raw value is in tenths of a second, so a stored 30 means 3.0 s.
-            printString(addr) = GetName.Item(1002) + "(0.1s)=" & IndataConfig.Item(1002)
+            printString(addr) = GetName(1002) + "(0.1s)=" & IndataConfig(1002)
 
-            If InitValue.Item(1) = 0 Then
+            If InitValue(1) = 0 Then
                 addr = addr + 1
-                printString(addr) = GetName.Item(1003) + "=" + ParaSet.Action_C(CInt(IndataConfig.Item(1003)))
-            ElseIf InitValue.Item(1) = 2 Then
+                printString(addr) = GetName(1003) + "=" + ParaSet.Action_C(CInt(IndataConfig(1003)))
+            ElseIf InitValue(1) = 2 Then
                 addr = addr + 1
-                printString(addr) = GetName.Item(1003) + "=" + ParaSet.Action_TW(CInt(IndataConfig.Item(1003)))
+                printString(addr) = GetName(1003) + "=" + ParaSet.Action_TW(CInt(IndataConfig(1003)))
             Else
                 addr = addr + 1
-                printString(addr) = GetName.Item(1003) + "=" + ParaSet.Action_E(CInt(IndataConfig.Item(1003)))
+                printString(addr) = GetName(1003) + "=" + ParaSet.Action_E(CInt(IndataConfig(1003)))
             End If
 
             addr = addr + 1
-            printString(addr) = GetName.Item(1007) + "=" & IndataConfig.Item(1007)
+            printString(addr) = GetName(1007) + "=" & IndataConfig(1007)
 
             addr = addr + 1
             ' The stored value is an index into ParaSet.MSCBaudRate.
-            printString(addr) = GetName.Item(1016) + "=" + ParaSet.MSCBaudRate(CInt(IndataConfig.Item(1016)))
+            printString(addr) = GetName(1016) + "=" + ParaSet.MSCBaudRate(CInt(IndataConfig(1016)))
 
             ' Field 1008 prints only for 0, 1 or 2. Any other value still advances addr but leaves
             ' the slot Nothing, so no line appears for it.
-            If InitValue.Item(1) = 0 Then
+            If InitValue(1) = 0 Then
                 addr = addr + 1
-                Select Case IndataConfig.Item(1008)
+                Select Case IndataConfig(1008)
                     Case 0
-                        printString(addr) = GetName.Item(1008) + "=无"
+                        printString(addr) = GetName(1008) + "=无"
                     Case 1
-                        printString(addr) = GetName.Item(1008) + "=警告"
+                        printString(addr) = GetName(1008) + "=警告"
                     Case 2
-                        printString(addr) = GetName.Item(1008) + "=跳闸"
+                        printString(addr) = GetName(1008) + "=跳闸"
                 End Select
-            ElseIf InitValue.Item(1) = 2 Then
+            ElseIf InitValue(1) = 2 Then
                 addr = addr + 1
-                Select Case IndataConfig.Item(1008)
+                Select Case IndataConfig(1008)
                     Case 0
-                        printString(addr) = GetName.Item(1008) + "=無"
+                        printString(addr) = GetName(1008) + "=無"
                     Case 1
-                        printString(addr) = GetName.Item(1008) + "=警告"
+                        printString(addr) = GetName(1008) + "=警告"
                     Case 2
-                        printString(addr) = GetName.Item(1008) + "=跳閘"
+                        printString(addr) = GetName(1008) + "=跳閘"
                 End Select
             Else
                 addr = addr + 1
-                Select Case IndataConfig.Item(1008)
+                Select Case IndataConfig(1008)
                     Case 0
-                        printString(addr) = GetName.Item(1008) + "=None"
+                        printString(addr) = GetName(1008) + "=None"
                     Case 1
-                        printString(addr) = GetName.Item(1008) + "=Warn"
+                        printString(addr) = GetName(1008) + "=Warn"
                     Case 2
-                        printString(addr) = GetName.Item(1008) + "=Trip"
+                        printString(addr) = GetName(1008) + "=Trip"
                 End Select
             End If
 
             addr = addr + 1
             printString(addr) = ""
             addr = addr + 1
-            If InitValue.Item(1) = 0 Then
+            If InitValue(1) = 0 Then
                 printString(addr) = "------------同步校准------------"
-            ElseIf InitValue.Item(1) = 2 Then
+            ElseIf InitValue(1) = 2 Then
                 printString(addr) = "------------同步校準------------"
             Else
                 printString(addr) = "------------Sync Calibration------------"
             End If
 
             addr = addr + 1
-            printString(addr) = GetName.Item(1017) + "=" & IndataConfig.Item(1017)
+            printString(addr) = GetName(1017) + "=" & IndataConfig(1017)
 
             addr = addr + 1
             ' The raw value is printed under a "(0.10Hz)" label, so a stored 5 means 0.50 Hz.
-            printString(addr) = GetName.Item(963) + "(0.10Hz)=" & IndataConfig.Item(963)
+            printString(addr) = GetName(963) + "(0.10Hz)=" & IndataConfig(963)
 
             addr = addr + 1
             ' The stored value is printed as is; the % sign is only appended, not computed.
-            printString(addr) = GetName.Item(976) + "=" & IndataConfig.Item(976) & "%"
+            printString(addr) = GetName(976) + "=" & IndataConfig(976) & "%"
 
             addr = addr + 1
-            printString(addr) = GetName.Item(977) + "=" & IndataConfig.Item(977) & "%"
+            printString(addr) = GetName(977) + "=" & IndataConfig(977) & "%"
 
             addr = addr + 1
-            printString(addr) = GetName.Item(968) + "=" & IndataConfig.Item(968) & "%"
+            printString(addr) = GetName(968) + "=" & IndataConfig(968) & "%"
 
             addr = addr + 1
-            printString(addr) = GetName.Item(969) + "=" & IndataConfig.Item(969) & "%"
+            printString(addr) = GetName(969) + "=" & IndataConfig(969) & "%"
 
             ' Every slot that is not Nothing is followed by CrLf, except slot 500, the last one.
             For i = 0 To printString.GetUpperBound(0)
@@ -762,13 +762,13 @@ Public Class HGM9580
     ''' scripts.
     ''' </summary>
     Public Shared Function EnableLanguage(ByVal tmpShort As UShort) As String
-        If InitValue.Item(1) = 0 Then
+        If InitValue(1) = 0 Then
             If tmpShort = 1 Then
                 Return "使能"
             Else
                 Return "不使能"
             End If
-        ElseIf InitValue.Item(1) = 2 Then
+        ElseIf InitValue(1) = 2 Then
             If tmpShort = 1 Then
                 Return "使能"
             Else
@@ -809,7 +809,7 @@ Public Class HGM9580
         ' (50 + 7) = 114 lines, 57 per column.
         h_count = 2 * (CInt(ev.MarginBounds.Height / printFont.GetHeight(ev.Graphics)) + 7)
         PageNum += 1
-        If InitValue.Item(1) = 0 Then
+        If InitValue(1) = 0 Then
             ev.Graphics.DrawString("HGM9580模块配置清单", New Font("Arial", 14.0F), Brushes.Black, lpp, 10.0F, New StringFormat())
             ' The page number's x position is the margin width minus 100, measured from the page
             ' edge rather than from MarginBounds.Right.
@@ -838,7 +838,7 @@ Public Class HGM9580
                 lineCount += 1
             End While
 
-        ElseIf InitValue.Item(1) = 2 Then
+        ElseIf InitValue(1) = 2 Then
             ev.Graphics.DrawString("HGM9580模塊配置清單", New Font("Arial", 14.0F), Brushes.Black, lpp, 10.0F, New StringFormat())
             ev.Graphics.DrawString("第" + CStr(PageNum) + "頁", New Font("Arial", 10), Brushes.Black, CSng(ev.MarginBounds.Width - 100), 30.0F, New StringFormat())
             While lineCount < h_count
@@ -899,9 +899,9 @@ Public Class HGM9580
     ''' </summary>
     Private Shared Sub pd_BeginPrint(ByVal sender As System.Object, ByVal ev As System.Drawing.Printing.PrintEventArgs)
         PageNum = 0
-        If InitValue.Item(1) = 0 Then
+        If InitValue(1) = 0 Then
             streamToPrint = New System.IO.StreamReader(Application.StartupPath + "\PrintConfigHGM7XXXTemp.hgm", System.Text.Encoding.GetEncoding("GB2312"))
-        ElseIf InitValue.Item(1) = 2 Then
+        ElseIf InitValue(1) = 2 Then
             streamToPrint = New System.IO.StreamReader(Application.StartupPath + "\PrintConfigHGM7XXXTemp.hgm", System.Text.Encoding.GetEncoding("big5"))
         Else
             streamToPrint = New System.IO.StreamReader(Application.StartupPath + "\PrintConfigHGM7XXXTemp.hgm")

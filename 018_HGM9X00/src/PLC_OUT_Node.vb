@@ -1,5 +1,5 @@
 Partial Public Class PLC_OUT_Node
-    Inherits UserControl
+    Inherits System.Windows.Forms.UserControl
 
     ''' <summary>
     ''' Matches the designed height of 79.

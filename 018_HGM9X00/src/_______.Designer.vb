@@ -27,17 +27,17 @@ Partial Class 非重要负载设置
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.Panel2 = New System.Windows.Forms.Panel
-        Me.MyControl6 = New HGM9X00.MyControl
-        Me.MyControl7 = New HGM9X00.MyControl
+        Me.MyControl6 = New UserControl.EditConfig_
+        Me.MyControl7 = New UserControl.EditConfig_
         Me.CheckBox2 = New System.Windows.Forms.CheckBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.Panel5 = New System.Windows.Forms.Panel
-        Me.MyControl5 = New HGM9X00.MyControl
-        Me.MyControl4 = New HGM9X00.MyControl
-        Me.MyControl3 = New HGM9X00.MyControl
-        Me.MyControl2 = New HGM9X00.MyControl
+        Me.MyControl5 = New UserControl.EditConfig_
+        Me.MyControl4 = New UserControl.EditConfig_
+        Me.MyControl3 = New UserControl.EditConfig_
+        Me.MyControl2 = New UserControl.EditConfig_
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
-        Me.MyControl1 = New HGM9X00.MyControl
+        Me.MyControl1 = New UserControl.EditConfig_
         Me.GroupBox1.SuspendLayout()
         Me.Panel1.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
@@ -93,7 +93,7 @@ Partial Class 非重要负载设置
         Me.MyControl6.CTrackValue = CType(0, Long)
         Me.MyControl6.CUnit = "%"
         Me.MyControl6.CView = "CView"
-        Me.MyControl6.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl6.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl6, "MyControl6")
         Me.MyControl6.Name = "MyControl6"
         '
@@ -113,7 +113,7 @@ Partial Class 非重要负载设置
         Me.MyControl7.CTrackValue = CType(0, Long)
         Me.MyControl7.CUnit = "s"
         Me.MyControl7.CView = "CView"
-        Me.MyControl7.CViewStyle = HGM9X00.MyControl.CVType.显示时间
+        Me.MyControl7.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         resources.ApplyResources(Me.MyControl7, "MyControl7")
         Me.MyControl7.Name = "MyControl7"
         '
@@ -159,7 +159,7 @@ Partial Class 非重要负载设置
         Me.MyControl5.CTrackValue = CType(0, Long)
         Me.MyControl5.CUnit = "s"
         Me.MyControl5.CView = "CView"
-        Me.MyControl5.CViewStyle = HGM9X00.MyControl.CVType.显示时间
+        Me.MyControl5.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         resources.ApplyResources(Me.MyControl5, "MyControl5")
         Me.MyControl5.Name = "MyControl5"
         '
@@ -179,7 +179,7 @@ Partial Class 非重要负载设置
         Me.MyControl4.CTrackValue = CType(0, Long)
         Me.MyControl4.CUnit = "%"
         Me.MyControl4.CView = "CView"
-        Me.MyControl4.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl4.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl4, "MyControl4")
         Me.MyControl4.Name = "MyControl4"
         '
@@ -199,7 +199,7 @@ Partial Class 非重要负载设置
         Me.MyControl3.CTrackValue = CType(0, Long)
         Me.MyControl3.CUnit = "s"
         Me.MyControl3.CView = "CView"
-        Me.MyControl3.CViewStyle = HGM9X00.MyControl.CVType.显示时间
+        Me.MyControl3.CViewStyle = UserControl.EditConfig_.CVType.显示时间
         resources.ApplyResources(Me.MyControl3, "MyControl3")
         Me.MyControl3.Name = "MyControl3"
         '
@@ -219,7 +219,7 @@ Partial Class 非重要负载设置
         Me.MyControl2.CTrackValue = CType(0, Long)
         Me.MyControl2.CUnit = "%"
         Me.MyControl2.CView = "CView"
-        Me.MyControl2.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl2.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl2, "MyControl2")
         Me.MyControl2.Name = "MyControl2"
         '
@@ -248,7 +248,7 @@ Partial Class 非重要负载设置
         Me.MyControl1.CTrackValue = CType(1, Long)
         Me.MyControl1.CUnit = ""
         Me.MyControl1.CView = "CView"
-        Me.MyControl1.CViewStyle = HGM9X00.MyControl.CVType.正常显示
+        Me.MyControl1.CViewStyle = UserControl.EditConfig_.CVType.正常显示
         resources.ApplyResources(Me.MyControl1, "MyControl1")
         Me.MyControl1.Name = "MyControl1"
         '
@@ -271,17 +271,17 @@ Partial Class 非重要负载设置
     End Sub
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents MyControl1 As HGM9X00.MyControl
+    Friend WithEvents MyControl1 As UserControl.EditConfig_
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents MyControl2 As HGM9X00.MyControl
-    Friend WithEvents MyControl5 As HGM9X00.MyControl
-    Friend WithEvents MyControl4 As HGM9X00.MyControl
-    Friend WithEvents MyControl3 As HGM9X00.MyControl
+    Friend WithEvents MyControl2 As UserControl.EditConfig_
+    Friend WithEvents MyControl5 As UserControl.EditConfig_
+    Friend WithEvents MyControl4 As UserControl.EditConfig_
+    Friend WithEvents MyControl3 As UserControl.EditConfig_
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents MyControl6 As HGM9X00.MyControl
-    Friend WithEvents MyControl7 As HGM9X00.MyControl
+    Friend WithEvents MyControl6 As UserControl.EditConfig_
+    Friend WithEvents MyControl7 As UserControl.EditConfig_
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
 End Class

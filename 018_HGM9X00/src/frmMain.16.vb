@@ -18,7 +18,7 @@ Partial Public Class FrmMain
             Me.系统工具TToolStripMenuItem.Visible = True
             Me.打印PToolStripMenuItem.Visible = False
             Me.打开dat文件ToolStripMenuItem.Visible = False
-            Common.fr.Close()
+            NorleNix.Common.fr.Close()
             ' InitValue(0) is set first because the same value is passed to the constructor on the
             ' next line.
             Define.InitValue(0) = "HGM9410N/LT"
@@ -26,7 +26,7 @@ Partial Public Class FrmMain
             ' The tree is loaded only after CurrentContr holds the new instance, so TreeView1
             ' shows the model just chosen.
             Define.CurrentContr.LoadTree(Me.TreeView1)
-            Me.Text = "iGMP6-" & Common.ContrConfigName & "  V" & Application.ProductVersion
+            Me.Text = "iGMP6-" & NorleNix.Common.ContrConfigName & "  V" & Application.ProductVersion
             ComCheck()
             ' The label and text box are hidden and the text is cleared, so no value from the
             ' previous configuration stays on screen.
@@ -43,11 +43,11 @@ Partial Public Class FrmMain
             Me.系统工具TToolStripMenuItem.Visible = True
             Me.打印PToolStripMenuItem.Visible = False
             Me.打开dat文件ToolStripMenuItem.Visible = False
-            Common.fr.Close()
+            NorleNix.Common.fr.Close()
             Define.InitValue(0) = "HGM9420N/LT"
             Define.CurrentContr = New HGM9400N.HGM9400N(Define.InitValue(0), True)
             Define.CurrentContr.LoadTree(Me.TreeView1)
-            Me.Text = "iGMP6-" & Common.ContrConfigName & "  V" & Application.ProductVersion
+            Me.Text = "iGMP6-" & NorleNix.Common.ContrConfigName & "  V" & Application.ProductVersion
             ComCheck()
             Me.ToolStripTextBox4.Visible = False
             Me.ToolStripLabel4.Visible = False
@@ -68,11 +68,11 @@ Partial Public Class FrmMain
             Me.系统工具TToolStripMenuItem.Visible = True
             Me.打印PToolStripMenuItem.Visible = False
             Me.打开dat文件ToolStripMenuItem.Visible = False
-            Common.fr.Close()
+            NorleNix.Common.fr.Close()
             Define.InitValue(0) = "HGM9420N/LT"
             Define.CurrentContr = New HGM9400N.HGM9400N(Define.InitValue(0), True)
             Define.CurrentContr.LoadTree(Me.TreeView1)
-            Me.Text = "iGMP6-" & Common.ContrConfigName & "  V" & Application.ProductVersion
+            Me.Text = "iGMP6-" & NorleNix.Common.ContrConfigName & "  V" & Application.ProductVersion
             ComCheck()
             Me.ToolStripTextBox4.Visible = False
             Me.ToolStripLabel4.Visible = False
@@ -87,11 +87,11 @@ Partial Public Class FrmMain
             Me.系统工具TToolStripMenuItem.Visible = True
             Me.打印PToolStripMenuItem.Visible = False
             Me.打开dat文件ToolStripMenuItem.Visible = False
-            Common.fr.Close()
+            NorleNix.Common.fr.Close()
             Define.InitValue(0) = "HGM9420N/LT"
             Define.CurrentContr = New HGM9400N.HGM9400N(Define.InitValue(0), True)
             Define.CurrentContr.LoadTree(Me.TreeView1)
-            Me.Text = "iGMP6-" & Common.ContrConfigName & "  V" & Application.ProductVersion
+            Me.Text = "iGMP6-" & NorleNix.Common.ContrConfigName & "  V" & Application.ProductVersion
             ComCheck()
             Me.ToolStripTextBox4.Visible = False
             Me.ToolStripLabel4.Visible = False
@@ -111,11 +111,11 @@ Partial Public Class FrmMain
             Me.系统工具TToolStripMenuItem.Visible = True
             Me.打印PToolStripMenuItem.Visible = False
             Me.打开dat文件ToolStripMenuItem.Visible = False
-            Common.fr.Close()
+            NorleNix.Common.fr.Close()
             Define.InitValue(0) = "HES7120-PV"
             Define.CurrentContr = New HES7120_PV.HES7120_PV(Define.InitValue(0), True)
             Define.CurrentContr.LoadTree(Me.TreeView1)
-            Me.Text = "iGMP6-" & Common.ContrConfigName & "  V" & Application.ProductVersion
+            Me.Text = "iGMP6-" & NorleNix.Common.ContrConfigName & "  V" & Application.ProductVersion
             ComCheck()
             Me.ToolStripTextBox4.Visible = False
             Me.ToolStripLabel4.Visible = False
@@ -130,11 +130,11 @@ Partial Public Class FrmMain
             Me.系统工具TToolStripMenuItem.Visible = True
             Me.打印PToolStripMenuItem.Visible = False
             Me.打开dat文件ToolStripMenuItem.Visible = False
-            Common.fr.Close()
+            NorleNix.Common.fr.Close()
             Define.InitValue(0) = "HES7120-PV"
             Define.CurrentContr = New HES7120_PV.HES7120_PV(Define.InitValue(0), True)
             Define.CurrentContr.LoadTree(Me.TreeView1)
-            Me.Text = "iGMP6-" & Common.ContrConfigName & "  V" & Application.ProductVersion
+            Me.Text = "iGMP6-" & NorleNix.Common.ContrConfigName & "  V" & Application.ProductVersion
             ComCheck()
             Me.ToolStripTextBox4.Visible = False
             Me.ToolStripLabel4.Visible = False

@@ -3,7 +3,7 @@ Imports NorleNix.Common
 Partial Public Class Frm_PLC_CommRT
     Inherits System.Windows.Forms.Form
 
-    Private Sub Frm_PLC_CommRT_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_PLC_CommRT_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' These six arrays are parallel: index i in IDs, type1, data1, type2 and data2 is the same
         ' table entry, so a control moved to another position reads and writes another entry's
         ' bytes.

@@ -1,0 +1,75 @@
+' The part's images. They exist nowhere in the tree, so each is a blank placeholder (16 x 16,
+' transparent) under the name the pages load it by.
+Namespace My.Resources
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module Resources
+        Private Function Placeholder() As Global.System.Drawing.Bitmap
+            Return New Global.System.Drawing.Bitmap(16, 16)
+        End Function
+        Friend ReadOnly Property Green_Ulight() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property 开关_断() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property 开关_合() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property Led_Q_gray() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property Led_Q_red() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property 急停_断() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property 急停_合() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property start() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property _stop() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property _auto() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property LED亮() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property openfolderHS() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property 曲线() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+    End Module
+End Namespace

@@ -1,0 +1,465 @@
+' Layout of Frm_Calibrate_VoltCurrent: the designer file holds no InitializeComponent, so this one creates every
+' control the form's code uses and places them in a flow panel.
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Calibrate_VoltCurrent
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents NumericUpDown11 As New System.Windows.Forms.NumericUpDown With {.Maximum = 65535, .Name = "NumericUpDown11"}
+    Friend WithEvents NumericUpDown20 As New System.Windows.Forms.NumericUpDown With {.Maximum = 65535, .Name = "NumericUpDown20"}
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown16 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown17 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown18 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown21 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown22 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown23 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Button28 As System.Windows.Forms.Button
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents Button30 As System.Windows.Forms.Button
+    Friend WithEvents Button32 As System.Windows.Forms.Button
+    Friend WithEvents Button33 As System.Windows.Forms.Button
+    Friend WithEvents Button43 As System.Windows.Forms.Button
+    Friend WithEvents Button44 As System.Windows.Forms.Button
+    Friend WithEvents Button45 As System.Windows.Forms.Button
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents Button46 As System.Windows.Forms.Button
+    Friend WithEvents Button47 As System.Windows.Forms.Button
+    Friend WithEvents Button48 As System.Windows.Forms.Button
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+
+    ' Measured values and coefficients (as in the HGM7200N's calibration page).
+    Public Structure ReadValue
+
+        Public MainVolt() As UShort
+
+        Public GenVolt() As UShort
+
+        Public Current() As UShort
+
+        Public PFM() As UShort
+
+        Public PFG() As UShort
+
+        Public SensorD() As UShort
+
+        Public Pile() As UShort
+
+    End Structure
+
+    Public Structure ReadXishu
+
+        Public MainVolt() As UShort
+
+        Public GenVolt() As UShort
+
+        Public Current() As UShort
+
+        Public PFM() As UShort
+
+        Public PFG() As UShort
+
+        Public SensorR() As UShort
+
+        Public SensorV() As UShort
+
+        Public SensorD() As UShort
+
+        Public Pile() As UShort
+
+    End Structure
+    Dim RValue As ReadValue   '读取测量值
+    Dim RXishu As ReadXishu   '读取系数
+    Private MainsACSystem As UShort
+    Private GensACSystem As UShort
+
+    Public Sub New()
+        InitializeComponent()
+        FlowLayoutPanel1.Controls.Add(NumericUpDown11)
+        FlowLayoutPanel1.Controls.Add(NumericUpDown20)
+        ' Room for the measured values and coefficients that the timer and the write buttons use.
+        ReDim RValue.MainVolt(5) : ReDim RValue.GenVolt(5) : ReDim RValue.Current(3) : ReDim RValue.PFM(2) : ReDim RValue.PFG(2)
+        ReDim RValue.SensorD(5) : ReDim RValue.Pile(5)
+        ReDim RXishu.MainVolt(5) : ReDim RXishu.GenVolt(5) : ReDim RXishu.Current(3) : ReDim RXishu.PFM(2) : ReDim RXishu.PFG(2)
+        ReDim RXishu.SensorR(5) : ReDim RXishu.SensorV(5) : ReDim RXishu.SensorD(5) : ReDim RXishu.Pile(5)
+    End Sub
+
+    ' Reference values of the oil-pressure and sensor-1 rows start at 300 (as the sibling pages do)
+    ' until the user enters one.
+    Private Sub SetOilInitValue()
+        If NumericUpDown11.Value = 0 Then NumericUpDown11.Value = 300
+    End Sub
+    Private Sub SetParam1InitValue()
+        If NumericUpDown20.Value = 0 Then NumericUpDown20.Value = 300
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox
+        Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown
+        Me.NumericUpDown2 = New System.Windows.Forms.NumericUpDown
+        Me.NumericUpDown3 = New System.Windows.Forms.NumericUpDown
+        Me.NumericUpDown16 = New System.Windows.Forms.NumericUpDown
+        Me.NumericUpDown17 = New System.Windows.Forms.NumericUpDown
+        Me.NumericUpDown18 = New System.Windows.Forms.NumericUpDown
+        Me.NumericUpDown6 = New System.Windows.Forms.NumericUpDown
+        Me.NumericUpDown5 = New System.Windows.Forms.NumericUpDown
+        Me.NumericUpDown4 = New System.Windows.Forms.NumericUpDown
+        Me.NumericUpDown21 = New System.Windows.Forms.NumericUpDown
+        Me.NumericUpDown22 = New System.Windows.Forms.NumericUpDown
+        Me.NumericUpDown23 = New System.Windows.Forms.NumericUpDown
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.Button6 = New System.Windows.Forms.Button
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.Label33 = New System.Windows.Forms.Label
+        Me.Label35 = New System.Windows.Forms.Label
+        Me.Label39 = New System.Windows.Forms.Label
+        Me.Label11 = New System.Windows.Forms.Label
+        Me.Label9 = New System.Windows.Forms.Label
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.Label41 = New System.Windows.Forms.Label
+        Me.Label43 = New System.Windows.Forms.Label
+        Me.Label50 = New System.Windows.Forms.Label
+        Me.Label17 = New System.Windows.Forms.Label
+        Me.Label15 = New System.Windows.Forms.Label
+        Me.Label13 = New System.Windows.Forms.Label
+        Me.Label63 = New System.Windows.Forms.Label
+        Me.Label29 = New System.Windows.Forms.Label
+        Me.Label37 = New System.Windows.Forms.Label
+        Me.Label47 = New System.Windows.Forms.Label
+        Me.Label21 = New System.Windows.Forms.Label
+        Me.Label19 = New System.Windows.Forms.Label
+        Me.Label65 = New System.Windows.Forms.Label
+        Me.Label68 = New System.Windows.Forms.Label
+        Me.Button2 = New System.Windows.Forms.Button
+        Me.Button3 = New System.Windows.Forms.Button
+        Me.Button4 = New System.Windows.Forms.Button
+        Me.Button5 = New System.Windows.Forms.Button
+        Me.Button7 = New System.Windows.Forms.Button
+        Me.Button8 = New System.Windows.Forms.Button
+        Me.Button9 = New System.Windows.Forms.Button
+        Me.Button10 = New System.Windows.Forms.Button
+        Me.Button11 = New System.Windows.Forms.Button
+        Me.Button15 = New System.Windows.Forms.Button
+        Me.Button19 = New System.Windows.Forms.Button
+        Me.Button20 = New System.Windows.Forms.Button
+        Me.Button21 = New System.Windows.Forms.Button
+        Me.Button22 = New System.Windows.Forms.Button
+        Me.Button24 = New System.Windows.Forms.Button
+        Me.Button26 = New System.Windows.Forms.Button
+        Me.Button27 = New System.Windows.Forms.Button
+        Me.Button28 = New System.Windows.Forms.Button
+        Me.Button29 = New System.Windows.Forms.Button
+        Me.Button30 = New System.Windows.Forms.Button
+        Me.Button32 = New System.Windows.Forms.Button
+        Me.Button33 = New System.Windows.Forms.Button
+        Me.Button43 = New System.Windows.Forms.Button
+        Me.Button44 = New System.Windows.Forms.Button
+        Me.Button45 = New System.Windows.Forms.Button
+        Me.Button17 = New System.Windows.Forms.Button
+        Me.Button18 = New System.Windows.Forms.Button
+        Me.Button25 = New System.Windows.Forms.Button
+        Me.Button46 = New System.Windows.Forms.Button
+        Me.Button47 = New System.Windows.Forms.Button
+        Me.Button48 = New System.Windows.Forms.Button
+        Me.Button16 = New System.Windows.Forms.Button
+        Me.SuspendLayout()
+        Me.FlowLayoutPanel1.AutoScroll = True
+        Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
+        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.FlowLayoutPanel1.Controls.Add(Me.GroupBox2)
+        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.NumericUpDown1.Name = "NumericUpDown1"
+        Me.FlowLayoutPanel1.Controls.Add(Me.NumericUpDown1)
+        Me.NumericUpDown2.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.NumericUpDown2.Name = "NumericUpDown2"
+        Me.FlowLayoutPanel1.Controls.Add(Me.NumericUpDown2)
+        Me.NumericUpDown3.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.NumericUpDown3.Name = "NumericUpDown3"
+        Me.FlowLayoutPanel1.Controls.Add(Me.NumericUpDown3)
+        Me.NumericUpDown16.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.NumericUpDown16.Name = "NumericUpDown16"
+        Me.FlowLayoutPanel1.Controls.Add(Me.NumericUpDown16)
+        Me.NumericUpDown17.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.NumericUpDown17.Name = "NumericUpDown17"
+        Me.FlowLayoutPanel1.Controls.Add(Me.NumericUpDown17)
+        Me.NumericUpDown18.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.NumericUpDown18.Name = "NumericUpDown18"
+        Me.FlowLayoutPanel1.Controls.Add(Me.NumericUpDown18)
+        Me.NumericUpDown6.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.NumericUpDown6.Name = "NumericUpDown6"
+        Me.FlowLayoutPanel1.Controls.Add(Me.NumericUpDown6)
+        Me.NumericUpDown5.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.NumericUpDown5.Name = "NumericUpDown5"
+        Me.FlowLayoutPanel1.Controls.Add(Me.NumericUpDown5)
+        Me.NumericUpDown4.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.NumericUpDown4.Name = "NumericUpDown4"
+        Me.FlowLayoutPanel1.Controls.Add(Me.NumericUpDown4)
+        Me.NumericUpDown21.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.NumericUpDown21.Name = "NumericUpDown21"
+        Me.FlowLayoutPanel1.Controls.Add(Me.NumericUpDown21)
+        Me.NumericUpDown22.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.NumericUpDown22.Name = "NumericUpDown22"
+        Me.FlowLayoutPanel1.Controls.Add(Me.NumericUpDown22)
+        Me.NumericUpDown23.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.NumericUpDown23.Name = "NumericUpDown23"
+        Me.FlowLayoutPanel1.Controls.Add(Me.NumericUpDown23)
+        Me.Button1.Text = "Button1"
+        Me.Button1.Name = "Button1"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button1)
+        Me.Button6.Text = "Button6"
+        Me.Button6.Name = "Button6"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button6)
+        Me.Label2.Text = "Label2"
+        Me.Label2.AutoSize = True
+        Me.Label2.Name = "Label2"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label2)
+        Me.Label3.Text = "Label3"
+        Me.Label3.AutoSize = True
+        Me.Label3.Name = "Label3"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label3)
+        Me.Label5.Text = "Label5"
+        Me.Label5.AutoSize = True
+        Me.Label5.Name = "Label5"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label5)
+        Me.Label33.Text = "Label33"
+        Me.Label33.AutoSize = True
+        Me.Label33.Name = "Label33"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label33)
+        Me.Label35.Text = "Label35"
+        Me.Label35.AutoSize = True
+        Me.Label35.Name = "Label35"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label35)
+        Me.Label39.Text = "Label39"
+        Me.Label39.AutoSize = True
+        Me.Label39.Name = "Label39"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label39)
+        Me.Label11.Text = "Label11"
+        Me.Label11.AutoSize = True
+        Me.Label11.Name = "Label11"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label11)
+        Me.Label9.Text = "Label9"
+        Me.Label9.AutoSize = True
+        Me.Label9.Name = "Label9"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label9)
+        Me.Label7.Text = "Label7"
+        Me.Label7.AutoSize = True
+        Me.Label7.Name = "Label7"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label7)
+        Me.Label41.Text = "Label41"
+        Me.Label41.AutoSize = True
+        Me.Label41.Name = "Label41"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label41)
+        Me.Label43.Text = "Label43"
+        Me.Label43.AutoSize = True
+        Me.Label43.Name = "Label43"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label43)
+        Me.Label50.Text = "Label50"
+        Me.Label50.AutoSize = True
+        Me.Label50.Name = "Label50"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label50)
+        Me.Label17.Text = "Label17"
+        Me.Label17.AutoSize = True
+        Me.Label17.Name = "Label17"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label17)
+        Me.Label15.Text = "Label15"
+        Me.Label15.AutoSize = True
+        Me.Label15.Name = "Label15"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label15)
+        Me.Label13.Text = "Label13"
+        Me.Label13.AutoSize = True
+        Me.Label13.Name = "Label13"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label13)
+        Me.Label63.Text = "Label63"
+        Me.Label63.AutoSize = True
+        Me.Label63.Name = "Label63"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label63)
+        Me.Label29.Text = "Label29"
+        Me.Label29.AutoSize = True
+        Me.Label29.Name = "Label29"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label29)
+        Me.Label37.Text = "Label37"
+        Me.Label37.AutoSize = True
+        Me.Label37.Name = "Label37"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label37)
+        Me.Label47.Text = "Label47"
+        Me.Label47.AutoSize = True
+        Me.Label47.Name = "Label47"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label47)
+        Me.Label21.Text = "Label21"
+        Me.Label21.AutoSize = True
+        Me.Label21.Name = "Label21"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label21)
+        Me.Label19.Text = "Label19"
+        Me.Label19.AutoSize = True
+        Me.Label19.Name = "Label19"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label19)
+        Me.Label65.Text = "Label65"
+        Me.Label65.AutoSize = True
+        Me.Label65.Name = "Label65"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label65)
+        Me.Label68.Text = "Label68"
+        Me.Label68.AutoSize = True
+        Me.Label68.Name = "Label68"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label68)
+        Me.Button2.Text = "Button2"
+        Me.Button2.Name = "Button2"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button2)
+        Me.Button3.Text = "Button3"
+        Me.Button3.Name = "Button3"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button3)
+        Me.Button4.Text = "Button4"
+        Me.Button4.Name = "Button4"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button4)
+        Me.Button5.Text = "Button5"
+        Me.Button5.Name = "Button5"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button5)
+        Me.Button7.Text = "Button7"
+        Me.Button7.Name = "Button7"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button7)
+        Me.Button8.Text = "Button8"
+        Me.Button8.Name = "Button8"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button8)
+        Me.Button9.Text = "Button9"
+        Me.Button9.Name = "Button9"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button9)
+        Me.Button10.Text = "Button10"
+        Me.Button10.Name = "Button10"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button10)
+        Me.Button11.Text = "Button11"
+        Me.Button11.Name = "Button11"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button11)
+        Me.Button15.Text = "Button15"
+        Me.Button15.Name = "Button15"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button15)
+        Me.Button19.Text = "Button19"
+        Me.Button19.Name = "Button19"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button19)
+        Me.Button20.Text = "Button20"
+        Me.Button20.Name = "Button20"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button20)
+        Me.Button21.Text = "Button21"
+        Me.Button21.Name = "Button21"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button21)
+        Me.Button22.Text = "Button22"
+        Me.Button22.Name = "Button22"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button22)
+        Me.Button24.Text = "Button24"
+        Me.Button24.Name = "Button24"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button24)
+        Me.Button26.Text = "Button26"
+        Me.Button26.Name = "Button26"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button26)
+        Me.Button27.Text = "Button27"
+        Me.Button27.Name = "Button27"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button27)
+        Me.Button28.Text = "Button28"
+        Me.Button28.Name = "Button28"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button28)
+        Me.Button29.Text = "Button29"
+        Me.Button29.Name = "Button29"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button29)
+        Me.Button30.Text = "Button30"
+        Me.Button30.Name = "Button30"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button30)
+        Me.Button32.Text = "Button32"
+        Me.Button32.Name = "Button32"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button32)
+        Me.Button33.Text = "Button33"
+        Me.Button33.Name = "Button33"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button33)
+        Me.Button43.Text = "Button43"
+        Me.Button43.Name = "Button43"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button43)
+        Me.Button44.Text = "Button44"
+        Me.Button44.Name = "Button44"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button44)
+        Me.Button45.Text = "Button45"
+        Me.Button45.Name = "Button45"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button45)
+        Me.Button17.Text = "Button17"
+        Me.Button17.Name = "Button17"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button17)
+        Me.Button18.Text = "Button18"
+        Me.Button18.Name = "Button18"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button18)
+        Me.Button25.Text = "Button25"
+        Me.Button25.Name = "Button25"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button25)
+        Me.Button46.Text = "Button46"
+        Me.Button46.Name = "Button46"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button46)
+        Me.Button47.Text = "Button47"
+        Me.Button47.Name = "Button47"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button47)
+        Me.Button48.Text = "Button48"
+        Me.Button48.Name = "Button48"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button48)
+        Me.Button16.Text = "Button16"
+        Me.Button16.Name = "Button16"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Button16)
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(760, 560)
+        Me.Controls.Add(Me.FlowLayoutPanel1)
+        Me.Name = "Frm_Calibrate_VoltCurrent"
+        Me.ResumeLayout(False)
+    End Sub
+End Class

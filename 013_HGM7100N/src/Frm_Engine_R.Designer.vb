@@ -1,0 +1,148 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Engine_R
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel
+        Me.EditConfig_1 = New UserControl.EditConfig_
+        Me.EditConfig_2 = New UserControl.EditConfig_
+        Me.EditConfig_3 = New UserControl.EditConfig_
+        Me.EditConfig_4 = New UserControl.EditConfig_
+        Me.EditConfig_5 = New UserControl.EditConfig_
+        Me.EditConfig_6 = New UserControl.EditConfig_
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox
+        Me.EditConfig_7 = New UserControl.EditConfig_
+        Me.EditConfig_8 = New UserControl.EditConfig_
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox
+        Me.EditConfig_9 = New UserControl.EditConfig_
+        Me.EditConfig_10 = New UserControl.EditConfig_
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox
+        Me.EditConfig_11 = New UserControl.EditConfig_
+        Me.EditConfig_12 = New UserControl.EditConfig_
+        Me.EditConfig_13 = New UserControl.EditConfig_
+        Me.CheckBox4 = New System.Windows.Forms.CheckBox
+        Me.EditConfig_14 = New UserControl.EditConfig_
+        Me.EditConfig_15 = New UserControl.EditConfig_
+        Me.EditConfig_16 = New UserControl.EditConfig_
+        Me.FlowLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'FlowLayoutPanel1
+        '
+        Me.FlowLayoutPanel1.AutoScroll = True
+        Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
+        Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
+        Me.EditConfig_1.Name = "EditConfig_1"
+        Me.EditConfig_1.CName = "发动机类型"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
+        Me.EditConfig_2.Name = "EditConfig_2"
+        Me.EditConfig_2.CName = "发动机齿数"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
+        Me.EditConfig_3.Name = "EditConfig_3"
+        Me.EditConfig_3.CName = "发动机额定转速"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
+        Me.EditConfig_4.Name = "EditConfig_4"
+        Me.EditConfig_4.CName = "带载转速"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
+        Me.EditConfig_5.Name = "EditConfig_5"
+        Me.EditConfig_5.CName = "速度信号丢失延时"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
+        Me.EditConfig_6.Name = "EditConfig_6"
+        Me.EditConfig_6.CName = "速度信号丢失动作"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Text = "超速停机使能"
+        Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox1)
+        Me.EditConfig_7.Name = "EditConfig_7"
+        Me.EditConfig_7.CName = "超速停机百分比"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
+        Me.EditConfig_8.Name = "EditConfig_8"
+        Me.EditConfig_8.CName = "超速停机延时值"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_8)
+        Me.CheckBox2.AutoSize = True
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Text = "欠速停机使能"
+        Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox2)
+        Me.EditConfig_9.Name = "EditConfig_9"
+        Me.EditConfig_9.CName = "欠速停机百分比"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_9)
+        Me.EditConfig_10.Name = "EditConfig_10"
+        Me.EditConfig_10.CName = "欠速停机延时值"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_10)
+        Me.CheckBox3.AutoSize = True
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Text = "超速警告使能"
+        Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox3)
+        Me.EditConfig_11.Name = "EditConfig_11"
+        Me.EditConfig_11.CName = "超速警告百分比"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_11)
+        Me.EditConfig_12.Name = "EditConfig_12"
+        Me.EditConfig_12.CName = "超速警告返回值"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_12)
+        Me.EditConfig_13.Name = "EditConfig_13"
+        Me.EditConfig_13.CName = "超速警告延时值"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_13)
+        Me.CheckBox4.AutoSize = True
+        Me.CheckBox4.Name = "CheckBox4"
+        Me.CheckBox4.Text = "欠速警告使能"
+        Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox4)
+        Me.EditConfig_14.Name = "EditConfig_14"
+        Me.EditConfig_14.CName = "欠速警告百分比"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_14)
+        Me.EditConfig_15.Name = "EditConfig_15"
+        Me.EditConfig_15.CName = "欠速警告返回值"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_15)
+        Me.EditConfig_16.Name = "EditConfig_16"
+        Me.EditConfig_16.CName = "欠速警告延时值"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_16)
+        '
+        'Frm_Engine_R
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(760, 560)
+        Me.Controls.Add(Me.FlowLayoutPanel1)
+        Me.Name = "Frm_Engine_R"
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.FlowLayoutPanel1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents EditConfig_1 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_2 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_3 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_4 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_5 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_6 As UserControl.EditConfig_
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents EditConfig_7 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_8 As UserControl.EditConfig_
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents EditConfig_9 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_10 As UserControl.EditConfig_
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents EditConfig_11 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_12 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_13 As UserControl.EditConfig_
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents EditConfig_14 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_15 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_16 As UserControl.EditConfig_
+End Class

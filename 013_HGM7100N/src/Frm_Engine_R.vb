@@ -1,0 +1,83 @@
+Imports NorleNix.Common
+
+' Plain page written for the HGM7100N tree: each control is bound both ways to one parameter of
+' the block named in Mod_Enum_7100N (caption = parameter name there).
+Public Class Frm_Engine_R
+
+    ''' <summary>
+    ''' Runs each time the form is re-enabled. ReadValueFlag picks the direction: reload the
+    ''' controls from the shared table, or push the controls into it.
+    ''' </summary>
+    Private Sub Frm_Engine_R_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+        If Me.Enabled = True Then
+            If ReadValueFlag = True Then
+                ReadValue()
+            Else
+                WriteValue()
+            End If
+        End If
+    End Sub
+
+    Private Sub Frm_Engine_R_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        WriteValue()
+    End Sub
+
+    Private Sub Frm_Engine_R_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ReadValue()
+    End Sub
+
+    Private Sub ReadValue()
+        Try
+            EditConfig_1.CValue = BigConfig_1200.ConfigList(0).IndataValue
+            EditConfig_2.CValue = BigConfig_1200.ConfigList(1).IndataValue
+            EditConfig_3.CValue = BigConfig_1200.ConfigList(2).IndataValue
+            EditConfig_4.CValue = BigConfig_1200.ConfigList(3).IndataValue
+            EditConfig_5.CValue = BigConfig_1200.ConfigList(4).IndataValue
+            EditConfig_6.CValue = BigConfig_1200.ConfigList(5).IndataValue
+            CheckBox1.Checked = IIf(BigConfig_1200.ConfigList(6).IndataValue = 1, True, False)
+            EditConfig_7.CValue = BigConfig_1200.ConfigList(7).IndataValue
+            EditConfig_8.CValue = BigConfig_1200.ConfigList(8).IndataValue
+            CheckBox2.Checked = IIf(BigConfig_1200.ConfigList(9).IndataValue = 1, True, False)
+            EditConfig_9.CValue = BigConfig_1200.ConfigList(10).IndataValue
+            EditConfig_10.CValue = BigConfig_1200.ConfigList(11).IndataValue
+            CheckBox3.Checked = IIf(BigConfig_1200.ConfigList(12).IndataValue = 1, True, False)
+            EditConfig_11.CValue = BigConfig_1200.ConfigList(13).IndataValue
+            EditConfig_12.CValue = BigConfig_1200.ConfigList(14).IndataValue
+            EditConfig_13.CValue = BigConfig_1200.ConfigList(15).IndataValue
+            CheckBox4.Checked = IIf(BigConfig_1200.ConfigList(16).IndataValue = 1, True, False)
+            EditConfig_14.CValue = BigConfig_1200.ConfigList(17).IndataValue
+            EditConfig_15.CValue = BigConfig_1200.ConfigList(18).IndataValue
+            EditConfig_16.CValue = BigConfig_1200.ConfigList(19).IndataValue
+        Catch ex As Exception
+            MsgBox(Text & " - " & "ReadValue() Error!", MsgBoxStyle.Information, "提示")
+        End Try
+    End Sub
+
+    Private Sub WriteValue()
+        Try
+            BigConfig_1200.ConfigList(0).IndataValue = EditConfig_1.CValue
+            BigConfig_1200.ConfigList(1).IndataValue = EditConfig_2.CValue
+            BigConfig_1200.ConfigList(2).IndataValue = EditConfig_3.CValue
+            BigConfig_1200.ConfigList(3).IndataValue = EditConfig_4.CValue
+            BigConfig_1200.ConfigList(4).IndataValue = EditConfig_5.CValue
+            BigConfig_1200.ConfigList(5).IndataValue = EditConfig_6.CValue
+            BigConfig_1200.ConfigList(6).IndataValue = IIf(CheckBox1.Checked = True, 1, 0)
+            BigConfig_1200.ConfigList(7).IndataValue = EditConfig_7.CValue
+            BigConfig_1200.ConfigList(8).IndataValue = EditConfig_8.CValue
+            BigConfig_1200.ConfigList(9).IndataValue = IIf(CheckBox2.Checked = True, 1, 0)
+            BigConfig_1200.ConfigList(10).IndataValue = EditConfig_9.CValue
+            BigConfig_1200.ConfigList(11).IndataValue = EditConfig_10.CValue
+            BigConfig_1200.ConfigList(12).IndataValue = IIf(CheckBox3.Checked = True, 1, 0)
+            BigConfig_1200.ConfigList(13).IndataValue = EditConfig_11.CValue
+            BigConfig_1200.ConfigList(14).IndataValue = EditConfig_12.CValue
+            BigConfig_1200.ConfigList(15).IndataValue = EditConfig_13.CValue
+            BigConfig_1200.ConfigList(16).IndataValue = IIf(CheckBox4.Checked = True, 1, 0)
+            BigConfig_1200.ConfigList(17).IndataValue = EditConfig_14.CValue
+            BigConfig_1200.ConfigList(18).IndataValue = EditConfig_15.CValue
+            BigConfig_1200.ConfigList(19).IndataValue = EditConfig_16.CValue
+        Catch ex As Exception
+            MsgBox(Text & " - " & "WriteValue() Error!", MsgBoxStyle.Information, "提示")
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,102 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Gens
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel
+        Me.EditConfig_1 = New UserControl.EditConfig_
+        Me.EditConfig_2 = New UserControl.EditConfig_
+        Me.EditConfig_3 = New UserControl.EditConfig_
+        Me.EditConfig_4 = New UserControl.EditConfig_
+        Me.EditConfig_5 = New UserControl.EditConfig_
+        Me.EditConfig_6 = New UserControl.EditConfig_
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox
+        Me.EditConfig_7 = New UserControl.EditConfig_
+        Me.EditConfig_8 = New UserControl.EditConfig_
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox
+        Me.FlowLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'FlowLayoutPanel1
+        '
+        Me.FlowLayoutPanel1.AutoScroll = True
+        Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
+        Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
+        Me.EditConfig_1.Name = "EditConfig_1"
+        Me.EditConfig_1.CName = "交流供电模式"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
+        Me.EditConfig_2.Name = "EditConfig_2"
+        Me.EditConfig_2.CName = "发电机极数"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
+        Me.EditConfig_3.Name = "EditConfig_3"
+        Me.EditConfig_3.CName = "发电额定电压"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
+        Me.EditConfig_4.Name = "EditConfig_4"
+        Me.EditConfig_4.CName = "带载电压"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
+        Me.EditConfig_5.Name = "EditConfig_5"
+        Me.EditConfig_5.CName = "发电额定频率"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
+        Me.EditConfig_6.Name = "EditConfig_6"
+        Me.EditConfig_6.CName = "带载频率"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Text = "电压互感器使能"
+        Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox1)
+        Me.EditConfig_7.Name = "EditConfig_7"
+        Me.EditConfig_7.CName = "电压互感器初级电压"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
+        Me.EditConfig_8.Name = "EditConfig_8"
+        Me.EditConfig_8.CName = "电压互感器次级电压"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_8)
+        Me.CheckBox2.AutoSize = True
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Text = "缺相监测使能"
+        Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox2)
+        Me.CheckBox3.AutoSize = True
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Text = "逆相序监测使能"
+        Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox3)
+        '
+        'Frm_Gens
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(760, 560)
+        Me.Controls.Add(Me.FlowLayoutPanel1)
+        Me.Name = "Frm_Gens"
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.FlowLayoutPanel1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents EditConfig_1 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_2 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_3 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_4 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_5 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_6 As UserControl.EditConfig_
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents EditConfig_7 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_8 As UserControl.EditConfig_
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,103 @@
+' The part's images: none of them exists anywhere, so each is a blank placeholder of the usual icon size.
+Namespace My.Resources
+    Friend Module Resources
+        Private Function Blank() As System.Drawing.Bitmap
+            Return New System.Drawing.Bitmap(16, 16)
+        End Function
+        Friend ReadOnly Property Green_Ulight() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property LeftNew() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property LeftNewRed() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property Logo() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property RightNew() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property RightNewRed() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property move() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property movered() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property openfolderHS() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property saveHS() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 关闭灰() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 关闭红() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 加页1() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 加页2() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 开关_断() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 急停_合() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 急停_断() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 睁眼() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 闭眼() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+    End Module
+End Namespace

@@ -1,0 +1,245 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_GSM
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.EditConfig_1 = New UserControl.EditConfig_
+        Me.EditConfig_2 = New UserControl.EditConfig_
+        Me.EditConfig_3 = New UserControl.EditConfig_
+        Me.EditConfig_4 = New UserControl.EditConfig_
+        Me.EditConfig_5 = New UserControl.EditConfig_
+        Me.EditConfig_6 = New UserControl.EditConfig_
+        Me.EditConfig_7 = New UserControl.EditConfig_
+        Me.EditConfig_8 = New UserControl.EditConfig_
+        Me.EditConfig_9 = New UserControl.EditConfig_
+        Me.EditConfig_10 = New UserControl.EditConfig_
+        Me.EditConfig_11 = New UserControl.EditConfig_
+        Me.EditConfig_12 = New UserControl.EditConfig_
+        Me.EditConfig_13 = New UserControl.EditConfig_
+        Me.EditConfig_14 = New UserControl.EditConfig_
+        Me.EditConfig_15 = New UserControl.EditConfig_
+        Me.EditConfig_16 = New UserControl.EditConfig_
+        Me.EditConfig_17 = New UserControl.EditConfig_
+        Me.EditConfig_18 = New UserControl.EditConfig_
+        Me.EditConfig_19 = New UserControl.EditConfig_
+        Me.EditConfig_20 = New UserControl.EditConfig_
+        Me.EditConfig_21 = New UserControl.EditConfig_
+        Me.EditConfig_22 = New UserControl.EditConfig_
+        Me.EditConfig_23 = New UserControl.EditConfig_
+        Me.EditConfig_24 = New UserControl.EditConfig_
+        Me.EditConfig_25 = New UserControl.EditConfig_
+        Me.EditConfig_26 = New UserControl.EditConfig_
+        Me.EditConfig_27 = New UserControl.EditConfig_
+        Me.EditConfig_28 = New UserControl.EditConfig_
+        Me.EditConfig_29 = New UserControl.EditConfig_
+        Me.EditConfig_30 = New UserControl.EditConfig_
+        Me.EditConfig_31 = New UserControl.EditConfig_
+        Me.EditConfig_32 = New UserControl.EditConfig_
+        Me.EditConfig_33 = New UserControl.EditConfig_
+        Me.EditConfig_34 = New UserControl.EditConfig_
+        Me.EditConfig_35 = New UserControl.EditConfig_
+        Me.EditConfig_36 = New UserControl.EditConfig_
+        Me.EditConfig_37 = New UserControl.EditConfig_
+        Me.EditConfig_38 = New UserControl.EditConfig_
+        Me.FlowLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'FlowLayoutPanel1
+        '
+        Me.FlowLayoutPanel1.AutoScroll = True
+        Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
+        Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
+        Me.Label1.AutoSize = True
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "站点信息"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label1)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(240, 21)
+        Me.FlowLayoutPanel1.Controls.Add(Me.TextBox1)
+        Me.EditConfig_1.Name = "EditConfig_1"
+        Me.EditConfig_1.CName = "SGE02-4G 0"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
+        Me.EditConfig_2.Name = "EditConfig_2"
+        Me.EditConfig_2.CName = "SGE02-4G 1"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
+        Me.EditConfig_3.Name = "EditConfig_3"
+        Me.EditConfig_3.CName = "SGE02-4G 2"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
+        Me.EditConfig_4.Name = "EditConfig_4"
+        Me.EditConfig_4.CName = "SGE02-4G 3"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
+        Me.EditConfig_5.Name = "EditConfig_5"
+        Me.EditConfig_5.CName = "SGE02-4G 4"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
+        Me.EditConfig_6.Name = "EditConfig_6"
+        Me.EditConfig_6.CName = "SGE02-4G 5"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
+        Me.EditConfig_7.Name = "EditConfig_7"
+        Me.EditConfig_7.CName = "SGE02-4G 6"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
+        Me.EditConfig_8.Name = "EditConfig_8"
+        Me.EditConfig_8.CName = "SGE02-4G 7"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_8)
+        Me.EditConfig_9.Name = "EditConfig_9"
+        Me.EditConfig_9.CName = "SGE02-4G 8"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_9)
+        Me.EditConfig_10.Name = "EditConfig_10"
+        Me.EditConfig_10.CName = "SGE02-4G 9"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_10)
+        Me.EditConfig_11.Name = "EditConfig_11"
+        Me.EditConfig_11.CName = "SGE02-4G 10"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_11)
+        Me.EditConfig_12.Name = "EditConfig_12"
+        Me.EditConfig_12.CName = "SGE02-4G 11"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_12)
+        Me.EditConfig_13.Name = "EditConfig_13"
+        Me.EditConfig_13.CName = "SGE02-4G 12"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_13)
+        Me.EditConfig_14.Name = "EditConfig_14"
+        Me.EditConfig_14.CName = "SGE02-4G 13"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_14)
+        Me.EditConfig_15.Name = "EditConfig_15"
+        Me.EditConfig_15.CName = "SGE02-4G 14"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_15)
+        Me.EditConfig_16.Name = "EditConfig_16"
+        Me.EditConfig_16.CName = "SGE02-4G 15"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_16)
+        Me.EditConfig_17.Name = "EditConfig_17"
+        Me.EditConfig_17.CName = "SGE02-4G 16"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_17)
+        Me.EditConfig_18.Name = "EditConfig_18"
+        Me.EditConfig_18.CName = "SGE02-4G 17"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_18)
+        Me.EditConfig_19.Name = "EditConfig_19"
+        Me.EditConfig_19.CName = "SGE02-4G 18"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_19)
+        Me.EditConfig_20.Name = "EditConfig_20"
+        Me.EditConfig_20.CName = "SGE02-4G 19"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_20)
+        Me.EditConfig_21.Name = "EditConfig_21"
+        Me.EditConfig_21.CName = "SGE02-4G 20"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_21)
+        Me.EditConfig_22.Name = "EditConfig_22"
+        Me.EditConfig_22.CName = "SGE02-4G 21"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_22)
+        Me.EditConfig_23.Name = "EditConfig_23"
+        Me.EditConfig_23.CName = "SGE02-4G 22"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_23)
+        Me.EditConfig_24.Name = "EditConfig_24"
+        Me.EditConfig_24.CName = "SGE02-4G 23"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_24)
+        Me.EditConfig_25.Name = "EditConfig_25"
+        Me.EditConfig_25.CName = "SGE02-4G 24"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_25)
+        Me.EditConfig_26.Name = "EditConfig_26"
+        Me.EditConfig_26.CName = "SGE02-4G 25"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_26)
+        Me.EditConfig_27.Name = "EditConfig_27"
+        Me.EditConfig_27.CName = "SGE02-4G 26"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_27)
+        Me.EditConfig_28.Name = "EditConfig_28"
+        Me.EditConfig_28.CName = "SGE02-4G 27"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_28)
+        Me.EditConfig_29.Name = "EditConfig_29"
+        Me.EditConfig_29.CName = "SGE02-4G 28"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_29)
+        Me.EditConfig_30.Name = "EditConfig_30"
+        Me.EditConfig_30.CName = "SGE02-4G 29"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_30)
+        Me.EditConfig_31.Name = "EditConfig_31"
+        Me.EditConfig_31.CName = "SGE02-4G 30"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_31)
+        Me.EditConfig_32.Name = "EditConfig_32"
+        Me.EditConfig_32.CName = "SGE02-4G 31"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_32)
+        Me.EditConfig_33.Name = "EditConfig_33"
+        Me.EditConfig_33.CName = "SGE02-4G 32"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_33)
+        Me.EditConfig_34.Name = "EditConfig_34"
+        Me.EditConfig_34.CName = "SGE02-4G 33"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_34)
+        Me.EditConfig_35.Name = "EditConfig_35"
+        Me.EditConfig_35.CName = "SGE02-4G 34"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_35)
+        Me.EditConfig_36.Name = "EditConfig_36"
+        Me.EditConfig_36.CName = "SGE02-4G 35"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_36)
+        Me.EditConfig_37.Name = "EditConfig_37"
+        Me.EditConfig_37.CName = "SGE02-4G 36"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_37)
+        Me.EditConfig_38.Name = "EditConfig_38"
+        Me.EditConfig_38.CName = "SGE02-4G 37"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_38)
+        '
+        'Frm_GSM
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(760, 560)
+        Me.Controls.Add(Me.FlowLayoutPanel1)
+        Me.Name = "Frm_GSM"
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.FlowLayoutPanel1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents EditConfig_1 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_2 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_3 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_4 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_5 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_6 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_7 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_8 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_9 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_10 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_11 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_12 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_13 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_14 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_15 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_16 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_17 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_18 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_19 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_20 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_21 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_22 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_23 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_24 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_25 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_26 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_27 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_28 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_29 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_30 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_31 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_32 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_33 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_34 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_35 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_36 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_37 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_38 As UserControl.EditConfig_
+End Class

@@ -1,0 +1,13 @@
+' Fields of Frm_GenStatus that its code uses and no file declared.
+Partial Class Frm_GenStatus
+    Private components As System.ComponentModel.IContainer
+    ' Alarm texts of the current tick, one list per alarm kind (filled by GetAlarmStr2).
+    Private List停机报警 As New List(Of String)
+    Private List跳闸停机 As New List(Of String)
+    Private List警告 As New List(Of String)
+    Private List跳闸不停机 As New List(Of String)
+    Private List指示 As New List(Of String)
+    Private ifFirst As Boolean
+    ' The QR bitmap that Btn_print makes and the PrintPage handler draws.
+    Private image As System.Drawing.Image
+End Class

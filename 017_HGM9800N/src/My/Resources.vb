@@ -1,0 +1,284 @@
+' The part's images (PLC ladder icons and buttons): none of them exists anywhere, so each is a
+' blank placeholder of the usual icon size.
+Namespace My.Resources
+    Friend Module Resources
+        Private Function Blank() As System.Drawing.Bitmap
+            Return New System.Drawing.Bitmap(16, 16)
+        End Function
+        Friend ReadOnly Property Button() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property CloseBlank() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property CloseBlue() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property CloseRed() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property Counter() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property DayOfMonth() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property DayOfWeek() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property DecrementCounter() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property Delay() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property DriveFlag() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property Green_Ulight() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property IncrementCounter() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property Instrument() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property LED() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property Month() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property NoteHS() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property OUTBlank() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property OUTBlue() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property OUTRed() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property PrintPreviewHS() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property ResetAlarm() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property ResetCounter() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property ResetFlag() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property SetCounter() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property SetFlag() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property SetTimer() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property SetTriggerFunction() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property Time() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property Timer() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property ToggleFlag() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property TriggerFunction() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property Updown() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property Variable() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property WeekInMonth() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property XLK() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property XLK1() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property Year() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property delete1() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property flag() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property folder_13() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property openBlank() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property openBlue() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property openRed() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property separate() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property ts() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property xy() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property warning() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 开关_断() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 开关_合() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 曲线() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 急停_断() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 急停_合() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 闭眼() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 睁眼() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property LED亮() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+    End Module
+End Namespace

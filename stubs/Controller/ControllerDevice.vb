@@ -1,0 +1,278 @@
+' STAND-IN for the controller device (a generator-set / fire-pump controller). It is no rebuild of
+' the device: it answers the Modbus frames the program sends from a plain register store, so that
+' reads return what writes stored. Function codes, as the program's Mod_ReadWriteData, ModbusTCP,
+' Common.ReadWriteData and the parts' Common_* build them:
+'   1 read coils, 3 read holding registers, 4 read input registers, 5 write coil, 6 write register,
+'   16 write registers, and the program's own 9 (32-bit address + 16-bit length, answered with the
+'   echo of the request) and &HA (32-bit address, a byte count and the bytes, kept in a byte store;
+'   answered with the echo of the header, and over TCP with the whole request as ModbusTCP expects).
+' Input registers 0..15 hold the module information that model detection (ReadMoudleInfo) reads:
+' words 0..9 the model name and 10..14 the version (two characters a word, low byte first) and
+' word 15 the option number.
+' It is reached over Modbus TCP (MBAP header, as ModbusTCP frames it), over a raw RTU byte stream
+' with CRC (the USB-HID stand-in's TCP port, and a pseudo-terminal made by socat), all bound to
+' 127.0.0.1. Whatever address byte a request carries is echoed (on USB it is the program's
+' sequence number, which the replies must repeat).
+Imports System.Collections.Generic
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading
+
+Public Class ControllerDevice
+    ''' <summary>Holding registers (functions 3, 6, 16).</summary>
+    Public ReadOnly Holding(65535) As UInt16
+    ''' <summary>Input registers (function 4); 0..15 are the module information.</summary>
+    Public ReadOnly Input(65535) As UInt16
+    ''' <summary>Coils (functions 1, 5).</summary>
+    Public ReadOnly Coils(65535) As Boolean
+    ''' <summary>Bytes written with function &amp;HA, by their 32-bit address.</summary>
+    Public ReadOnly Bytes As New Dictionary(Of UInt32, Byte)
+
+    Private ReadOnly Gate As New Object
+    Private ReadOnly Listeners As New List(Of TcpListener)
+    Private ReadOnly Streams As New List(Of Stream)
+    Private Running As Boolean
+
+    Public Sub New(Optional ByVal modelName As String = "", Optional ByVal optionNum As UInt16 = 0, Optional ByVal version As String = "")
+        SetModuleInfo(modelName, optionNum, version)
+    End Sub
+
+    ''' <summary>Writes the module information into input registers 0..15.</summary>
+    Public Sub SetModuleInfo(ByVal modelName As String, ByVal optionNum As UInt16, ByVal version As String)
+        SyncLock Gate
+            PutText(0, 10, modelName)
+            PutText(10, 5, version)
+            Input(15) = optionNum
+        End SyncLock
+    End Sub
+
+    Private Sub PutText(ByVal first As Integer, ByVal words As Integer, ByVal text As String)
+        Dim s As String = If(text, "").PadRight(words * 2)
+        For i As Integer = 0 To words - 1
+            Input(first + i) = CUShort((AscW(s(2 * i + 1)) And &HFF) << 8 Or (AscW(s(2 * i)) And &HFF))
+        Next
+    End Sub
+
+#Region "Answering"
+    ''' <summary>
+    ''' Answers one request (address byte, function, ...; no CRC) with the reply (no CRC).
+    ''' overTcp: a function &amp;HA reply carries the whole request back, as ModbusTCP waits for it.
+    ''' </summary>
+    Public Function Answer(ByVal req() As Byte, Optional ByVal overTcp As Boolean = False) As Byte()
+        SyncLock Gate
+            Dim fn As Byte = req(1)
+            Dim addr As Integer = 0, count As Integer = 0
+            If req.Length >= 6 Then
+                addr = CInt(req(2)) << 8 Or req(3)
+                count = CInt(req(4)) << 8 Or req(5)
+            End If
+            Dim r As New List(Of Byte) From {req(0), fn}
+            Select Case fn
+                Case 1
+                    Dim n As Integer = (count + 7) \ 8
+                    r.Add(CByte(n))
+                    For b As Integer = 0 To n - 1
+                        Dim v As Integer = 0
+                        For k As Integer = 0 To 7
+                            Dim a As Integer = addr + b * 8 + k
+                            If b * 8 + k < count AndAlso a <= 65535 AndAlso Coils(a) Then v = v Or (1 << k)
+                        Next
+                        r.Add(CByte(v))
+                    Next
+                Case 3, 4
+                    If count < 1 OrElse count > 125 OrElse addr + count > 65536 Then Return Fault(req, 3)
+                    Dim regs() As UInt16 = If(fn = 3, Holding, Input)
+                    r.Add(CByte(count * 2))
+                    For i As Integer = 0 To count - 1
+                        r.Add(CByte(regs(addr + i) >> 8))
+                        r.Add(CByte(regs(addr + i) And &HFF))
+                    Next
+                Case 5
+                    Coils(addr) = (count = &HFF00)
+                    r.AddRange(Sub6(req, 2, 4))
+                Case 6
+                    Holding(addr) = CUShort(count)
+                    r.AddRange(Sub6(req, 2, 4))
+                Case 16
+                    If addr + count > 65536 OrElse req.Length < 7 + count * 2 Then Return Fault(req, 3)
+                    For i As Integer = 0 To count - 1
+                        Holding(addr + i) = CUShort(CInt(req(7 + 2 * i)) << 8 Or req(8 + 2 * i))
+                    Next
+                    r.AddRange(Sub6(req, 2, 4))
+                Case 9
+                    r.AddRange(Sub6(req, 2, 6))
+                Case &HA
+                    Dim at As UInt32 = CUInt(req(2)) << 24 Or CUInt(req(3)) << 16 Or CUInt(req(4)) << 8 Or req(5)
+                    Dim n As Integer = req(6)
+                    For i As Integer = 0 To n - 1
+                        If 7 + i < req.Length Then Bytes(CUInt(at + i)) = req(7 + i)
+                    Next
+                    r.AddRange(Sub6(req, 2, If(overTcp, req.Length - 2, 5)))
+                Case Else
+                    Return Fault(req, 1)
+            End Select
+            Return r.ToArray()
+        End SyncLock
+    End Function
+
+    Private Shared Function Sub6(ByVal a() As Byte, ByVal start As Integer, ByVal len As Integer) As Byte()
+        Dim b(len - 1) As Byte
+        Array.Copy(a, start, b, 0, Math.Min(len, a.Length - start))
+        Return b
+    End Function
+
+    Private Shared Function Fault(ByVal req() As Byte, ByVal code As Byte) As Byte()
+        Return New Byte() {req(0), CByte(req(1) Or &H80), code}
+    End Function
+
+    ''' <summary>Modbus CRC-16 (start &amp;HFFFF, polynomial &amp;HA001), appended low byte first.</summary>
+    Public Shared Function WithCrc(ByVal frame() As Byte) As Byte()
+        Dim crc As Integer = &HFFFF
+        For Each b As Byte In frame
+            crc = crc Xor b
+            For i As Integer = 0 To 7
+                If (crc And 1) <> 0 Then crc = (crc >> 1) Xor &HA001 Else crc >>= 1
+            Next
+        Next
+        Dim r(frame.Length + 1) As Byte
+        frame.CopyTo(r, 0)
+        r(frame.Length) = CByte(crc And &HFF)
+        r(frame.Length + 1) = CByte(crc >> 8)
+        Return r
+    End Function
+
+    ''' <summary>Length of the RTU request that starts with these bytes (0 = not yet known).</summary>
+    Private Shared Function RtuLength(ByVal buf As List(Of Byte)) As Integer
+        If buf.Count < 2 Then Return 0
+        Select Case buf(1)
+            Case 1 To 6 : Return 8
+            Case 9 : Return 10
+            Case &HA : Return If(buf.Count >= 7, 9 + buf(6), 0)
+            Case 16 : Return If(buf.Count >= 7, 9 + buf(6), 0)
+            Case Else : Return -1
+        End Select
+    End Function
+#End Region
+
+#Region "Links"
+    ''' <summary>
+    ''' Starts answering on 127.0.0.1: Modbus TCP on tcpPort (0 = none) and raw RTU frames - the
+    ''' USB-HID stand-in's link - on rtuPort (0 = none).
+    ''' </summary>
+    Public Sub Start(ByVal tcpPort As Integer, Optional ByVal rtuPort As Integer = 0)
+        Running = True
+        If tcpPort > 0 Then Listen(tcpPort, True)
+        If rtuPort > 0 Then Listen(rtuPort, False)
+    End Sub
+
+    ''' <summary>Listens on 127.0.0.1:port; mbap: Modbus TCP framing, else raw RTU frames with CRC.</summary>
+    Private Sub Listen(ByVal port As Integer, ByVal mbap As Boolean)
+        Dim l As New TcpListener(IPAddress.Loopback, port)
+        l.Start()
+        Listeners.Add(l)
+        Dim t As New Thread(Sub()
+                                Try
+                                    While Running
+                                        Dim c As TcpClient = l.AcceptTcpClient()
+                                        Dim s As Stream = c.GetStream()
+                                        SyncLock Streams : Streams.Add(s) : End SyncLock
+                                        Dim w As New Thread(Sub() If mbap Then ServeTcp(s) Else ServeRtu(s))
+                                        w.IsBackground = True
+                                        w.Start()
+                                    End While
+                                Catch ex As Exception
+                                End Try
+                            End Sub)
+        t.IsBackground = True
+        t.Start()
+    End Sub
+
+    ''' <summary>Answers RTU frames from a serial line: the device end of a socat pseudo-terminal pair.</summary>
+    Public Sub StartSerial(ByVal devicePath As String)
+        Running = True
+        Dim s As New FileStream(devicePath, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+        SyncLock Streams : Streams.Add(s) : End SyncLock
+        Dim w As New Thread(Sub() ServeRtu(s))
+        w.IsBackground = True
+        w.Start()
+    End Sub
+
+    Public Sub [Stop]()
+        Running = False
+        For Each l As TcpListener In Listeners
+            l.Stop()
+        Next
+        Listeners.Clear()
+        SyncLock Streams
+            For Each s As Stream In Streams
+                Try
+                    s.Close()
+                Catch ex As Exception
+                End Try
+            Next
+            Streams.Clear()
+        End SyncLock
+    End Sub
+
+    Private Sub ServeTcp(ByVal s As Stream)
+        Try
+            Dim head(5) As Byte
+            While Running AndAlso ReadAll(s, head, 6)
+                Dim len As Integer = CInt(head(4)) << 8 Or head(5)
+                Dim pdu(len - 1) As Byte
+                If Not ReadAll(s, pdu, len) Then Exit While
+                Dim rep() As Byte = Answer(pdu, True)
+                Dim out(5 + rep.Length) As Byte
+                out(0) = head(0) : out(1) = head(1)
+                out(4) = CByte(rep.Length >> 8) : out(5) = CByte(rep.Length And &HFF)
+                rep.CopyTo(out, 6)
+                s.Write(out, 0, out.Length)
+                s.Flush()
+            End While
+        Catch ex As Exception
+        End Try
+        s.Close()
+    End Sub
+
+    Private Sub ServeRtu(ByVal s As Stream)
+        Dim buf As New List(Of Byte)
+        Dim one(255) As Byte
+        Try
+            While Running
+                Dim n As Integer = s.Read(one, 0, one.Length)
+                If n <= 0 Then Exit While
+                For i As Integer = 0 To n - 1
+                    buf.Add(one(i))
+                Next
+                Do
+                    Dim need As Integer = RtuLength(buf)
+                    If need < 0 Then buf.Clear() : Exit Do
+                    If need = 0 OrElse buf.Count < need Then Exit Do
+                    Dim frame() As Byte = buf.GetRange(0, need).ToArray()
+                    buf.RemoveRange(0, need)
+                    Dim body(need - 3) As Byte
+                    Array.Copy(frame, body, need - 2)
+                    ' A frame whose CRC does not fit gets no answer, as on a real line.
+                    If WithCrc(body)(need - 2) <> frame(need - 2) OrElse WithCrc(body)(need - 1) <> frame(need - 1) Then Continue Do
+                    Dim rep() As Byte = WithCrc(Answer(body))
+                    s.Write(rep, 0, rep.Length)
+                    s.Flush()
+                Loop
+            End While
+        Catch ex As Exception
+        End Try
+        s.Close()
+    End Sub
+
+    Private Shared Function ReadAll(ByVal s As Stream, ByVal b() As Byte, ByVal n As Integer) As Boolean
+        Dim got As Integer = 0
+        While got < n
+            Dim k As Integer = s.Read(b, got, n - got)
+            If k <= 0 Then Return False
+            got += k
+        End While
+        Return True
+    End Function
+#End Region
+End Class
