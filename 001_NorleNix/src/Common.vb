@@ -174,7 +174,7 @@ Public Class Common
         Warning = 1 : Alarm = 1 : 警告 = 1 : 报警 = 1 : gaojing = 1 : 故障报警 = 1
         Shutdown = 2 : [Stop] = 2 : Sd = 2 : 紧急停机 = 2 : 停机报警 = 2 : 关机故障 = 2 : tingji = 2 : shengao = 2
         Trip = 3 : TripStop = 3 : 跳闸停机 = 3 : 分闸 = 3 : 跳闸 = 3 : tiaozha = 3
-        减载 = 4 : 卸载 = 5 : 锁定跳闸 = 6 : SafetyShutdown = 7 : SafetyTrip = 8 : Block = 9
+        TrpNoSdAlm = 3 : 减载 = 4 : 卸载 = 5 : 锁定跳闸 = 6 : SafetyShutdown = 7 : CommTrip = 7 : SafetyTrip = 8 : CommTripNoSdAlm = 8 : Block = 9 : CommBlock = 9
     End Enum
 #End Region
 

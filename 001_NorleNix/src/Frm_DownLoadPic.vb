@@ -24,3 +24,7 @@ End Class
 Public Class Frm_DownLoadPic95
     Inherits Frm_DownLoadPic
 End Class
+
+Public Class Frm_DownLoadPic7200
+    Inherits Frm_DownLoadPic
+End Class

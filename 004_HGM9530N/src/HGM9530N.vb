@@ -450,6 +450,9 @@ Public Class HGM9530N
         ' The previous page is closed before the next one is created, so the two never
         ' coexist.
         If Not fr Is Nothing Then fr.Close()
+        ' Frm_Out_Delay_User (019) serves several models: it works on this model's output block.
+        Frm_Out_Delay_User.OutputConfig = BigConfig_Output
+        Frm_Out_Delay_User.ReadValueFlagOf = Function() ReadValueFlag
         Select Case e.Node.Name
             ' A group node opens the same page as its first child. For example, "Mains" opens
             ' the Mains Options page.

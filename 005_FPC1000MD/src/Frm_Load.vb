@@ -182,11 +182,11 @@ Public Class Frm_Load
 
     End Sub
 
-    Private Sub EditConfig_3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditConfig_3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_3.Load
 
     End Sub
 
-    Private Sub EditConfig_9_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditConfig_9_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_9.Load
 
     End Sub
 

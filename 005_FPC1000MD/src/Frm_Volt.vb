@@ -49,7 +49,7 @@ Partial Public Class Frm_Volt
     ''' decides which way the data flows: when set, stored values overwrite whatever is on screen;
     ''' otherwise the current entries are saved.
     ''' </summary>
-    Private Sub Frm_Mains_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Mains_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Me.Enabled Then
             If Define_FPC1000M_D.ReadValueFlag Then
                 ReadValue()
@@ -63,11 +63,11 @@ Partial Public Class Frm_Volt
     ''' Saves on every close, whatever ReadValueFlag holds, so edits are kept even if the form is
     ''' never re-enabled.
     ''' </summary>
-    Private Sub Frm_Mains_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Frm_Mains_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         WriteValue()
     End Sub
 
-    Private Sub Frm_Mains_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_Mains_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Linguister()
         ' ComboBox1 to ComboBox8 all get the same action list in three languages. ComboBox9 gets
         ' the main-use list instead.

@@ -103,6 +103,7 @@ Public Module Define
         简体中文
         英文
         繁体中文
+        Sim_Chinese = 0 : Eng = 1 : Trad_Chinese = 2   ' the names FrmMain.3 and Common use
     End Enum
     ''' <summary>
     ''' 总数 equals the count of the members before it (5); keep it last.
@@ -202,6 +203,21 @@ Public Module Define
     ''' </summary>
     Public InitStr() As String = {"模块", "语言", "端口", "技术员1", "技术员2", "工程师", "Update"}
     Public InitValue(6) As String
+    ''' <summary>The InitValue slots by name, in InitStr's order (模块, 语言, 端口).</summary>
+    Public Enum EnumIni
+        Contr = 0
+        language = 1
+        ComRecord = 2
+    End Enum
+    ''' <summary>BitData word of the common alarms (bit 1 shutdown, 2 warning, 3 trip and stop, 4 trip).</summary>
+    Public Enum _DemoDataINI
+        IniAlarm = 0
+    End Enum
+    ''' <summary>RealTimeData words: 170 the controller's model code (non-zero once synchronised), 171 its software version.</summary>
+    Public Enum _realtime
+        ConfigNum = 170
+        SoftVer = 171
+    End Enum
     Public PortShowSelectItemStr As String = ""
     ''' <summary>
     ''' A 2 by 2 table.
@@ -413,6 +429,10 @@ Public Module Define
 
 #End Region
     Public ConfigIndex As Byte
+    ' Picture upload progress: phase, offset and count (ComCheck starts them again).
+    Public photoUpPhase As Integer
+    Public PhotoUpO As Integer
+    Public PhotoUpNum As Integer
     ''' <summary>
     ''' Ten words.
     ''' </summary>

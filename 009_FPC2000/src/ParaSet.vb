@@ -120,6 +120,10 @@ Public Module ParaSet
     Public MainState_C() As String = {"市电正常", "市电正常延时", "市电异常", "市电异常延时"}
     Public MainState_TW() As String = {"市電正常", "市電正常延時", "市電異常", "市電異常延時"}
     Public MainState_E() As String = {"Mains OK", "Normal Delay", "Mains Abnormal", "Abnormal Delay"}
+    '延时类型
+    Public DelayType_C() As String = {"定时限延时", "反时限延时"}
+    Public DelayType_TW() As String = {"定時限延時", "反時限延時"}
+    Public DelayType_E() As String = {"Definite Time", "IDMT(Inverse Definite Minimum Time)"}
     '传感器类型
     Public SensorType_C() As String = {"不使用", "温度传感器", "压力传感器", "液位传感器"}
     Public SensorType_TW() As String = {"不使用", "溫度傳感器", "壓力傳感器", "液位傳感器"}

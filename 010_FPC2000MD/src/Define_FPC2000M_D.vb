@@ -57,6 +57,8 @@ Module Define_FPC2000M_D
         MPa曲线
         水压曲线
         流量曲线_出水压力
+        ' The names Frm_curve uses for the same curves.
+        Temperature = 0 : kPa = 1 : Fuel = 2 : Flow = 3 : MPa = 4 : Pressure = 5 : FLT = 6
     End Enum
 
     Public Enum _Curve_Type

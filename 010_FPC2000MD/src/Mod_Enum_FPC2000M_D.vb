@@ -707,6 +707,8 @@ Module Mod_Enum_FPC2000M_D
         JianKong15
         JianKong16
         总数
+        ' Live-data words of the sensors 5-7 that Frm_Monitor reads past 总数 (sensors 1-4 are 11, 13, 15, 17).
+        JianKong20 = 20 : JianKong22 = 22 : JianKong24 = 24
     End Enum
     ''' <summary>
     ''' Sixteen members, indexes 0 to 15, and no 总数 member, unlike the other JianKong groups.

@@ -15,7 +15,7 @@ Partial Public Class frm_Adjust
     Dim RSensorType4 As UInt16
     Dim RSensorType5 As UInt16
 
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' A zero reading is ignored silently, with nothing queued. This also keeps the factor
         ' branches from dividing by zero.
         If RealTimeData(12) = 0 Then
@@ -66,7 +66,7 @@ Partial Public Class frm_Adjust
         End If
     End Sub
 
-    Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If RealTimeData(14) = 0 Then
 
         Else
@@ -107,7 +107,7 @@ Partial Public Class frm_Adjust
         End If
     End Sub
 
-    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If RealTimeData(16) = 0 Then
 
         Else
@@ -145,7 +145,7 @@ Partial Public Class frm_Adjust
         End If
     End Sub
 
-    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         If RealTimeData(18) = 0 Then
 
         Else
@@ -189,7 +189,7 @@ Partial Public Class frm_Adjust
     ''' and entries 10 to 14 to an offset of 0. Does nothing, with no message, while WriteJZData is
     ''' nonzero, so a pending calibration write blocks the reset.
     ''' </summary>
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         If WriteJZData <> 0 Then
 
         Else

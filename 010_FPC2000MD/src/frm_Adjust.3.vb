@@ -16,7 +16,7 @@ Partial Public Class frm_Adjust
     Dim ExtRSensorType As UInt16
     Dim ExtRSensorType2 As UInt16
 #Region "电压"
-    Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' A non-zero value means a write is still queued, so the buffer it reads from is left
         ' untouched.
         If ComCmd.WriteJZData <> 0 Then Exit Sub
@@ -197,7 +197,7 @@ Partial Public Class frm_Adjust
     End Sub
 
 
-    Private Sub Button15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         ' A zero reading leaves without queuing anything. This also blocks the offset branch,
         ' which does not divide.
         If RealTimeData(20) = 0 Then Exit Sub
@@ -233,7 +233,7 @@ Partial Public Class frm_Adjust
         End If
     End Sub
 
-    Private Sub Button14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         ' Same zero-reading rule as Button15: no division by zero, and no offset write either.
         If RealTimeData(22) = 0 Then Exit Sub
         ReDim JZDataBuf(0)
@@ -265,7 +265,7 @@ Partial Public Class frm_Adjust
 
 
 #End Region
-    Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         ' Same pending-write guard as the voltage write.
         If ComCmd.WriteJZData <> 0 Then Exit Sub
         '写阻值校准

@@ -14,7 +14,7 @@ Partial Public Class frm_Adjust
     ''' Builds one six-slot write for both channels. Only the slot picked by each sensor type gets a
     ''' computed value. Every other slot keeps &amp;HFFFF, and so does any rejected result.
     ''' </summary>
-    Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim I As Integer
         ' A nonzero WriteJZData means an earlier write is still queued. Returning here leaves that
         ' write and its buffer untouched.
@@ -103,7 +103,7 @@ Partial Public Class frm_Adjust
     ''' Calibrates the channel read at RealTimeData(50) on its own. It writes only register 20 +
     ''' Addr_9000, whose current factor is JZSJData(20).
     ''' </summary>
-    Private Sub Button18_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         If RealTimeData(50) = 0 Then Exit Sub
         If Common.ComCmd.WriteJZData <> 0 Then Exit Sub
         If RealTimeData(50) = 0 Then
@@ -127,7 +127,7 @@ Partial Public Class frm_Adjust
     ''' Same as Button18_Click_1 for NumericUpDown12, RealTimeData(48), JZSJData(18) and register
     ''' 18.
     ''' </summary>
-    Private Sub Button17_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         If RealTimeData(48) = 0 Then Exit Sub
         If Common.ComCmd.WriteJZData <> 0 Then Exit Sub
         If RealTimeData(48) = 0 Then
@@ -146,7 +146,7 @@ Partial Public Class frm_Adjust
     ''' <summary>
     ''' Same as Button18_Click_1 for NumericUpDown9, RealTimeData(51), JZSJData(21) and register 21.
     ''' </summary>
-    Private Sub Button16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         If RealTimeData(51) = 0 Then Exit Sub
         If Common.ComCmd.WriteJZData <> 0 Then Exit Sub
         If RealTimeData(51) = 0 Then
@@ -166,7 +166,7 @@ Partial Public Class frm_Adjust
     ''' Same as Button18_Click_1 for NumericUpDown13, RealTimeData(49), JZSJData(19) and register
     ''' 19.
     ''' </summary>
-    Private Sub Button21_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         If RealTimeData(49) = 0 Then Exit Sub
         If Common.ComCmd.WriteJZData <> 0 Then Exit Sub
         If RealTimeData(49) = 0 Then
@@ -187,7 +187,7 @@ Partial Public Class frm_Adjust
     ''' Resets the four factors at registers 18–21 to 1000 in one write and clears every error icon
     ''' on the form.
     ''' </summary>
-    Private Sub Button20_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         If Common.ComCmd.WriteJZData <> 0 Then Exit Sub                                 ''有无发送命令
         ReDim JZDataBuf(3)
         JZDataBuf(0) = 1000
@@ -203,7 +203,7 @@ Partial Public Class frm_Adjust
     ''' single-channel buttons, a zero reading or an out-of-range result does not stop the write;
     ''' that slot just carries &amp;HFFFF.
     ''' </summary>
-    Private Sub Button19_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         If Common.ComCmd.WriteJZData <> 0 Then Exit Sub                                 ''有无发送命令
         ReDim JZDataBuf(3)
         If RealTimeData(48) = 0 Then
@@ -260,7 +260,7 @@ Partial Public Class frm_Adjust
     ''' <summary>
     ''' Same as Button18_Click_1 for NumericUpDown3, RealTimeData(46), JZSJData(16) and register 16.
     ''' </summary>
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         If RealTimeData(46) = 0 Then Exit Sub
         If Common.ComCmd.WriteJZData <> 0 Then Exit Sub
         If RealTimeData(46) = 0 Then
@@ -281,7 +281,7 @@ Partial Public Class frm_Adjust
     ''' Same as Button18_Click_1 for NumericUpDown15, RealTimeData(47), JZSJData(17) and register
     ''' 17.
     ''' </summary>
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         If RealTimeData(47) = 0 Then Exit Sub
         If Common.ComCmd.WriteJZData <> 0 Then Exit Sub
         If RealTimeData(47) = 0 Then
@@ -301,7 +301,7 @@ Partial Public Class frm_Adjust
     ''' <summary>
     ''' Same reset as Button20_Click_1, but only for registers 16 and 17.
     ''' </summary>
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         If Common.ComCmd.WriteJZData <> 0 Then Exit Sub                                 ''有无发送命令
         ReDim JZDataBuf(1)
         JZDataBuf(0) = 1000
@@ -313,7 +313,7 @@ Partial Public Class frm_Adjust
     ''' <summary>
     ''' Same as Button19_Click_1 for registers 16 and 17, in slots 0 and 1.
     ''' </summary>
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         If Common.ComCmd.WriteJZData <> 0 Then Exit Sub                                 ''有无发送命令
         ReDim JZDataBuf(1)
         If RealTimeData(46) = 0 Then

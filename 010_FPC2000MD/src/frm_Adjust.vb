@@ -8,7 +8,7 @@ Partial Public Class frm_Adjust
     ''' Runs on every timer tick to refresh the live readings and to switch the buttons on or off to
     ''' match the link state and the connected controller type.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim CommErr As Boolean
         ' The screen blanks only when a raw error (ComData_Err or Com_Err) and a display error
         ' (ComDataShow_Err or Com_ErrShow) are both set. A raw error on its own leaves the last
@@ -444,7 +444,7 @@ Partial Public Class frm_Adjust
     ''' <summary>
     ''' The read flag is cleared before SaveXSValue is called.
     ''' </summary>
-    Private Sub frmAdjust_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmAdjust_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         '  时间到或取消,j检测按键立即停止发送数据包
         ComCmd.ReadJZData = False
         '保存校准值
@@ -633,7 +633,7 @@ Partial Public Class frm_Adjust
     ''' Both the flag and command code 10 are set here. The actual send happens elsewhere when those
     ''' fields are read.
     ''' </summary>
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         RemoteContorlFlag = 1
         ComCmd.RemoteControl = 10
     End Sub
@@ -641,7 +641,7 @@ Partial Public Class frm_Adjust
     ''' <summary>
     ''' This handler is the same as Button12 except that it sends command code 11.
     ''' </summary>
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         RemoteContorlFlag = 1
         ComCmd.RemoteControl = 11
     End Sub
@@ -651,7 +651,7 @@ Partial Public Class frm_Adjust
     ''' reading. For example, a reference of 230 with a factor of 1000 and a reading of 225 gives
     ''' about 1022.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' A non-zero WriteJZData means an earlier write is still queued. The click is ignored
         ' until that write has been sent.
         If ComCmd.WriteJZData <> 0 Then Exit Sub
@@ -679,7 +679,7 @@ Partial Public Class frm_Adjust
     ''' Writes Default_NorV to the same address that Button3 uses. There is no reference reading, so
     ''' no range check is done.
     ''' </summary>
-    Private Sub ButtonDefault1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDefault1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDefault1.Click
         If ComCmd.WriteJZData <> 0 Then Exit Sub
         ReDim JZDataBuf(0)
         JZDataBuf(0) = Default_NorV
@@ -693,7 +693,7 @@ Partial Public Class frm_Adjust
     ''' The formula used depends on the cached RSensorType. Types 1 and 2 compute a ratio factor,
     ''' and type 0 computes a signed offset.
     ''' </summary>
-    Private Sub Button11_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         ' A zero reading would divide by zero in the ratio branches, so it stops all three
         ' branches.
         If RealTimeData(10) = 0 Then Exit Sub

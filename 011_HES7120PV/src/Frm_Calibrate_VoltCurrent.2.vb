@@ -88,42 +88,20 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
     ' Measured values and coefficients (the layout the other calibration pages declare).
     Public Structure ReadValue
-
         Public MainVolt() As UShort
-
         Public GenVolt() As UShort
-
         Public Current() As UShort
-
-        Public PFM() As UShort
-
-        Public PFG() As UShort
-
-        Public SensorD() As UShort
-
-        Public Pile() As UShort
-
+        Public Sensor() As UShort
+        Public DCvoltage() As UShort
     End Structure
 
     Public Structure ReadXishu
-
         Public MainVolt() As UShort
-
         Public GenVolt() As UShort
-
         Public Current() As UShort
-
-        Public PFM() As UShort
-
-        Public PFG() As UShort
-
         Public SensorR() As UShort
-
         Public SensorV() As UShort
-
-        Public SensorD() As UShort
-
-        Public Pile() As UShort
-
+        Public SensorC() As UShort
+        Public DCvoltage() As UShort
     End Structure
 End Class

@@ -670,4 +670,58 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
     End Sub
 
+    Private Sub RadioButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.Click
+
+        ' Three decimals match the factor of 1000 used by the ModValue 3 path in Button27.
+        Me.NumericUpDown11.Value = 5
+        Me.NumericUpDown11.DecimalPlaces = 3
+        Me.NumericUpDown11.Increment = 0.001D
+
+    End Sub
+
+    ' Flexible sensor 4 (GroupBox8): RadioButton6, RadioButton11 and RadioButton10 set NumericUpDown13
+    ' as RadioButton3, RadioButton4 and RadioButton5 set NumericUpDown11 for sensor 2.
+    Private Sub RadioButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.Click
+
+        Me.NumericUpDown13.Value = 300
+        Me.NumericUpDown13.DecimalPlaces = 1
+        Me.NumericUpDown13.Increment = 0.1D
+
+    End Sub
+
+    Private Sub RadioButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.Click
+
+        Me.NumericUpDown13.Value = 12
+        Me.NumericUpDown13.DecimalPlaces = 2
+        Me.NumericUpDown13.Increment = 0.01D
+
+    End Sub
+
+    Private Sub RadioButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.Click
+
+        Me.NumericUpDown13.Value = 5
+        Me.NumericUpDown13.DecimalPlaces = 3
+        Me.NumericUpDown13.Increment = 0.001D
+
+    End Sub
+
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
+
+        If ComCmd.WriteJZData > 0 Then Exit Sub
+
+        ReDim JZDataBuf(0)
+
+        ' Sensor 4's type, as Button51 writes sensor 2's: the entry Button27 reads it from.
+        If RadioButton11.Checked Then
+            JZDataBuf(0) = 2
+        ElseIf RadioButton10.Checked Then
+            JZDataBuf(0) = 3
+        Else
+            JZDataBuf(0) = BigConfig_Sensor.ConfigList(3 * 40 - 2).InitValue
+        End If
+
+        ComCmd.WriteJZData = CUInt(3 * 40 - 2) + Addr_Config_Sensor
+
+    End Sub
+
 End Class

@@ -1205,6 +1205,17 @@ Module Mod_Enum_HES7120_PV
         传感器5第7个点Y值
         传感器5第8个点Y值
         总数
+        ' The names the status page (Frm_PVStatus) reads the sensor and curve types by.
+        AIN_VDO1 = 传感器1类型
+        AIN_VDO1_TYPE = 传感器1曲线类型
+        AIN_VDO2 = 传感器2类型
+        AIN_VDO2_TYPE = 传感器2曲线类型
+        AIN_VDO3 = 传感器3类型
+        AIN_VDO3_TYPE = 传感器3曲线类型
+        AIN_VDO4 = 传感器4类型
+        AIN_VDO4_TYPE = 传感器4曲线类型
+        AIN_VDO5 = 传感器5类型
+        AIN_VDO5_TYPE = 传感器5曲线类型
     End Enum
 
     ''' <summary>

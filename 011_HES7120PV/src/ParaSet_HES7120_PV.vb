@@ -784,5 +784,10 @@ Module ParaSet_HES7120_PV
     Public GSMBack_C() As String = {"工作模式", "市电电压", "发电电压", "负载电流", "市电频率", "发电频率", "有功功率", "视在功率", "功率因数", "电池电压", "D+电压", "水温", "油压", "液位", "转速", "累计运行时间", "油机状态", "电池组电压", "机房温度", "ATS状态", "报警状态"}
     Public GSMBack_TW() As String = {"工作模式", "市電電壓", "發電電壓", "負載電流", "市電頻率", "發電頻率", "有功功率", "視在功率", "功率因數", "電池電壓", "D+電壓", "水溫", "油壓", "液位", "轉速", "累計運行時間", "油機狀態", "電池組電壓", "機房溫度", "ATS狀態", "報警狀態"}
     Public GSMBack_E() As String = {"Works Mode", "Mains Volt", "Gen Volt", "Load Current", "Mains Freq", "Gen Freq", "Load kW", "Load kVA", "Load PF", "Battery Volt", "Charge Volt(D+)", "Water Temperature", "Oil Press(OP)", "Fuel Level", "Speed", "Total Hour", "Engine State", "Pile Volt", "Room Temperature", "ATS State", "Alarm State"}
+    ' Suffixes the status page joins to a user-named sensor alarm (Frm_PVStatus.GetUserDefineStr), in
+    ' the order of its JoinStr enum: open circuit, high 1, low 1, high 2, low 2.
+    Public JoinStr_C() As String = {"开路", "过高1", "过低1", "过高2", "过低2"}
+    Public JoinStr_TW() As String = {"開路", "過高1", "過低1", "過高2", "過低2"}
+    Public JoinStr_E() As String = {" Open", " High 1", " Low 1", " High 2", " Low 2"}
 
 End Module

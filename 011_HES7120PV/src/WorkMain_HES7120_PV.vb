@@ -1,5 +1,6 @@
 Imports NorleNix
 Imports HES7120_PV.ParaSet_HES7120_PV
+Imports NorleNix.Common ' file-level, so ProgressBar is Common.ProgressBar, not the System.Windows.Forms type
 
 Module WorkMain_HES7120_PV
 

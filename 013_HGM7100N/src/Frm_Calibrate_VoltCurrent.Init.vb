@@ -462,4 +462,18 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.Name = "Frm_Calibrate_VoltCurrent"
         Me.ResumeLayout(False)
     End Sub
+
+    ' As on the sibling page (011): while the page is open the polling loop reads the calibration
+    ' table (ComCmd.ReadJZData) and Timer1 shows the readings and coefficients.
+    Private Sub Frm_Calibrate_VoltCurrent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReadModdataCount = 5
+        NorleNix.Common.ComCmd.ReadJZData = True
+        Timer1.Interval = 500
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub Frm_Calibrate_VoltCurrent_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Timer1.Enabled = False
+        NorleNix.Common.ComCmd.ReadJZData = False
+    End Sub
 End Class

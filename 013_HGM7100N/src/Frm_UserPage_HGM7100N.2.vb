@@ -113,6 +113,11 @@ Partial Public Class Frm_UserPage_HGM7100N
             End Try
         End If
     End Sub
+    Private Sub TreeView1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles TreeView1.MouseDown
+        ' Sets the box ItemDrag waits for: the system drag size centred on the press point.
+        Dim DragSize As Size = SystemInformation.DragSize
+        dragBoxFromMouseDown = New Rectangle(New Point(e.X - DragSize.Width \ 2, e.Y - DragSize.Height \ 2), DragSize)
+    End Sub
     Private Sub TreeView1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles TreeView1.MouseMove
     End Sub
     Private Sub TreeView1_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles TreeView1.MouseUp

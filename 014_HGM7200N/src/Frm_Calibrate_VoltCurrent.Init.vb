@@ -42,9 +42,9 @@ Partial Class Frm_Calibrate_VoltCurrent
         InitializeComponent()
         ' Room for the measured values and coefficients that the timer and the write buttons use.
         ReDim RValue.MainVolt(5) : ReDim RValue.GenVolt(5) : ReDim RValue.Current(3) : ReDim RValue.PFM(2) : ReDim RValue.PFG(2)
-        ReDim RValue.SensorD(5) : ReDim RValue.Pile(5)
-        ReDim RXishu.MainVolt(5) : ReDim RXishu.GenVolt(5) : ReDim RXishu.Current(3) : ReDim RXishu.PFM(2) : ReDim RXishu.PFG(2)
-        ReDim RXishu.SensorR(5) : ReDim RXishu.SensorV(5) : ReDim RXishu.SensorD(5) : ReDim RXishu.Pile(5)
+        ReDim RValue.SensorD(6) : ReDim RValue.Pile(5)
+        ReDim RXishu.MainVolt(5) : ReDim RXishu.GenVolt(5) : ReDim RXishu.Current(3) : ReDim RXishu.PFM(2) : ReDim RXishu.PFG(5)
+        ReDim RXishu.SensorR(5) : ReDim RXishu.SensorV(5) : ReDim RXishu.SensorD(6) : ReDim RXishu.Pile(5)
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -516,5 +516,19 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.Controls.Add(Me.FlowLayoutPanel1)
         Me.Name = "Frm_Calibrate_VoltCurrent"
         Me.ResumeLayout(False)
+    End Sub
+
+    ' As on the sibling page (011): while the page is open the polling loop reads the calibration
+    ' table (ComCmd.ReadJZData) and Timer1 shows the readings and coefficients.
+    Private Sub Frm_Calibrate_VoltCurrent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReadModdataCount = 5
+        NorleNix.Common.ComCmd.ReadJZData = True
+        Timer1.Interval = 500
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub Frm_Calibrate_VoltCurrent_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Timer1.Enabled = False
+        NorleNix.Common.ComCmd.ReadJZData = False
     End Sub
 End Class

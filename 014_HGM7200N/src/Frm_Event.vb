@@ -7,11 +7,11 @@ Imports NorleNix.Common
 Public Class Frm_Event
     Dim strName As String    'record item string 
 
-    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If DataGridView1.RowCount > 2 Or DataGridView1.RowCount >= 2 Then
             DataGridView1.Rows.Clear()
             DataGridView1.Refresh()
@@ -81,7 +81,7 @@ Public Class Frm_Event
         DataGridView1.Refresh()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If MsgBox(Info(ParaSet_7200N.info_Text.清除历史记录提示), MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, Info(ParaSet_7200N.info_Text.警告)) = MsgBoxResult.Ok Then
             ' Only the request is sent here; the grid empties when Clear_Event fires.
             ComCmd.ClrEventLog = True
@@ -89,7 +89,7 @@ Public Class Frm_Event
         End If
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         Dim i_column, i_row As Integer
         Dim FileName As String
@@ -171,7 +171,7 @@ Public Class Frm_Event
     ''' <summary>
     ''' Runs every 500 ms, so the panel follows ComData_Err while the form is open.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If ComData_Err Then
             Panel1.Enabled = False
         Else

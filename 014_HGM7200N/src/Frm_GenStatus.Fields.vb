@@ -10,4 +10,12 @@ Partial Class Frm_GenStatus
     Private ifFirst As Boolean
     ' The QR bitmap that Btn_print makes and the PrintPage handler draws.
     Private image As System.Drawing.Image
+
+    ' The designer has no constructor of its own: build the layout and size the caption copies
+    ' that Load fills by index (inputs 0-6, outputs 0-5).
+    Public Sub New()
+        InitializeComponent()
+        ReDim InputStr(6)
+        ReDim OutputStr(5)
+    End Sub
 End Class

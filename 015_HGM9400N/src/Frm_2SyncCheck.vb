@@ -33,7 +33,7 @@ Public Class Frm_2SyncCheck
     Private Sub ReadValue()
         Try
             ' Only a stored 1 checks the box; any other value unchecks it and is saved back as 0.
-            Me.CheckBox1.Checked = IIf(HGM9400N.BigConfig_Sync.ConfigList(0).IndataValue = 1, True, False)
+            Me.CheckBox1.Checked = IIf(Global.HGM9400N.BigConfig_Sync.ConfigList(0).IndataValue = 1, True, False)
 
             Me.EditConfig_2.CValue = BigConfig_Sync.ConfigList(1).IndataValue
             Me.EditConfig_3.CValue = BigConfig_Sync.ConfigList(2).IndataValue

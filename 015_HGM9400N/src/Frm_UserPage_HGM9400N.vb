@@ -238,7 +238,7 @@ Partial Public Class Frm_UserPage_HGM9400N
         FlowLayoutPanel2.Left = FlowLayoutPanel1.Left
         FlowLayoutPanel3.Left = FlowLayoutPanel1.Left
 
-        Select Case NorleNix.Language
+        Select Case NorleNix.Common.Language
             Case _Language.Chinese
                 Label1.Text = "主题选择"
                 Button1.Text = " " & "恢复默认值"

@@ -619,6 +619,9 @@ Public Class HGM9400N
     Public Overrides Sub TreeViewEvents(ByVal e As System.Windows.Forms.TreeViewEventArgs)
         ' Only one page is open at a time; the previous one is closed before the next is created.
         If fr IsNot Nothing Then fr.Close()
+        ' The shared user-time page (019) edits this model's output block.
+        Frm_Out_Delay_User.OutputConfig = BigConfig_Output
+        Frm_Out_Delay_User.ReadValueFlagOf = Function() ReadValueFlag
         Dim tempstr1 As String = ""
         Select Case e.Node.Name
             Case "Config", "Module" : fr = New Frm_Module
@@ -1073,7 +1076,8 @@ Public Class HGM9400N
         If fr Is Nothing Then Exit Sub
         fr.Text = e.Node.Text + tempstr1
         fr.AutoScroll = True
-        fr.AutoSize = True
+        ' Under Mono a maximized MDI child that sizes itself never settles (its layout loops).
+        fr.AutoSize = Type.GetType("Mono.Runtime") Is Nothing
         fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
         fr.MdiParent = Common.Frm_MDI
         fr.ControlBox = False

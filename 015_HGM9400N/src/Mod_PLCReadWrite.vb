@@ -1,6 +1,5 @@
 Imports NorleNix.Common
 Imports NorleNix.SharedFun
-Imports System.Windows.Forms.ToolBarButtonStyle
 Imports NorleNix.ModbusCommClass
 
 Module Mod_PLCReadWrite

@@ -64,6 +64,7 @@ Public Class PLC_Information
     ''' </summary>
     Sub InsertToOUTList(ByVal value As PLC_OUT_Node, ByVal Loc As Byte)
         PLC_OUT_NodeList.Insert(Loc, value)
+        value.PLC_InfoClass = Me
     End Sub
 
     Sub DeleteFromOUTList(ByVal value As PLC_OUT_Node)

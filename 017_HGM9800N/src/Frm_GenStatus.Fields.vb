@@ -1,9 +1,14 @@
 ''' <summary>
-''' Fields Frm_GenStatus.2 uses and no file declared: the user-defined alarm names (16 per status
+''' The constructor, and the fields Frm_GenStatus.2 uses and no file declared: the user-defined alarm names (16 per status
 ''' word: shutdown words 1-11, trip and stop 12-15, trip 16-19, warning 20-30, indication 31-34)
 ''' and the alarm lists shown in the list boxes.
 ''' </summary>
 Partial Public Class Frm_GenStatus
+    ''' <summary>The designer part carries no DesignerGenerated attribute, so the constructor is written out.</summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Private ShutDown_user(175) As String
     Private Trip_user(63) As String
     Private Brake_user(63) As String

@@ -656,7 +656,8 @@ Public Class HGM9800N : Inherits NorleNix.Common
             fr.Text = e.Node.Text
 
             fr.AutoScroll = True
-            fr.AutoSize = True
+            ' Under Mono a maximized MDI child that sizes itself never settles (its layout loops).
+            fr.AutoSize = Type.GetType("Mono.Runtime") Is Nothing
             fr.AutoSizeMode = Windows.Forms.AutoSizeMode.GrowAndShrink
             ' The page is an MDI child. With no control box and a maximised window, it fills the
             ' client area and is changed only through the tree.

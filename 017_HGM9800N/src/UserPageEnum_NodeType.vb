@@ -15,6 +15,13 @@ Public Enum UserPageEnum_NodeType As Byte
     HalfRow_Str     '半行字串
     HalfRow_Icon    '半行行图标
     HalfRow_Value   '半行参数
+    ' The user-page editor names the full-row (two-column) and half-row (one-column) kinds so.
+    ASSIGNMENTCOMBOX = FullRow_Str
+    ASSIGNMENTINPUT = FullRow_Icon
+    CELLTEXT = FullRow_Value
+    ASSIGNMENTLABEL = HalfRow_Str
+    SELECTCOMBOX = HalfRow_Icon
+    SELECTINPUT = HalfRow_Value
 
 
 End Enum

@@ -6,6 +6,9 @@ Module Define
     Public WithEvents fr As New System.Windows.Forms.Form
     Public CurrentContr As NorleNix.Common
     Public CurrentMonitorContr As New NorleNix.Common
+    '云平台启动(带 hostid 参数)时为 True; GuidStr 为本次启动的标识
+    Public Cloud_Flag As Boolean
+    Public GuidStr As String = ""
     ''' <summary>
     ''' 总数 is the member count, one past the last action value, not an action.
     ''' </summary>

@@ -153,7 +153,8 @@ Partial Public Class FrmMain
 
         '设置子窗口自动调整,如果不设置，会出现闪烁
         fr.AutoScroll = True
-        fr.AutoSize = True
+        ' A maximized page keeps its size: .NET ignores AutoSize for it, Mono would resize it without end.
+        fr.AutoSize = False
         fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
 
         fr.MdiParent = Me
@@ -234,7 +235,8 @@ Partial Public Class FrmMain
 
                             '设置子窗口自动调整,如果不设置，会出现闪烁
                             fr.AutoScroll = True
-                            fr.AutoSize = True
+                            ' A maximized page keeps its size: .NET ignores AutoSize for it, Mono would resize it without end.
+                            fr.AutoSize = False
                             fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
                             fr.MdiParent = Me
                             fr.ControlBox = False

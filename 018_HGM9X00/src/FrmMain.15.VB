@@ -286,7 +286,7 @@ Partial Public Class FrmMain
         Define.fr.Close()
 
     End Sub
-    Private Sub HPC9810ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HPC9810ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HGMToolStripMenuItem2.Click
         If MsgBox(Common.Info(info_Text.新建), MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, Common.Info(info_Text.警告)) = MsgBoxResult.Cancel Then
             Exit Sub
         End If
@@ -309,7 +309,7 @@ Partial Public Class FrmMain
         Define.fr.Close()
     End Sub
 
-    Private Sub HPC9820ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HGMToolStripMenuItem2.Click, HGM98XXNToolStripMenuItem.Click
+    Private Sub HPC9820ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HGM98XXNToolStripMenuItem.Click
         If MsgBox(Common.Info(info_Text.新建), MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, Common.Info(info_Text.警告)) = MsgBoxResult.Cancel Then
             Exit Sub
         End If

@@ -270,6 +270,7 @@ Partial Public Class FrmMain
         '
         Me.NewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HGM91XXToolStripMenuItem, Me.HGM92XXToolStripMenuItem, Me.HGM93XXToolStripMenuItem, Me.HGM94XXToolStripMenuItem, Me.HGM95XXToolStripMenuItem, Me.HGM96XXToolStripMenuItem, Me.ToolStripSeparator3, Me.HGM6100NToolStripMenuItem, Me.HGM61XXLTToolStripMenuItem, Me.HGMToolStripMenuItem, Me.HGM1790NToolStripMenuItem, Me.HGM4000NToolStripMenuItem, Me.HGM4100LTToolStripMenuItem, Me.HGM71XXNToolStripMenuItem, Me.HGM7220SToolStripMenuItem, Me.HGM7220NToolStripMenuItem, Me.HGM9410NToolStripMenuItem, Me.HGM9420NToolStripMenuItem, Me.HGM94XXNToolStripMenuItem, Me.HGM9510NToolStripMenuItem, Me.HGM9520NToolStripMenuItem, Me.HGM9530NToolStripMenuItem, Me.HGMToolStripMenuItem2, Me.HES7120PVToolStripMenuItem})
         Me.NewToolStripMenuItem.Name = "NewToolStripMenuItem"
+        Me.NewToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
         resources.ApplyResources(Me.NewToolStripMenuItem, "NewToolStripMenuItem")
         '
         'HGM91XXToolStripMenuItem
@@ -540,11 +541,13 @@ Partial Public Class FrmMain
         'OpenToolStripMenuItem
         '
         Me.OpenToolStripMenuItem.Name = "OpenToolStripMenuItem"
+        Me.OpenToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.O), System.Windows.Forms.Keys)
         resources.ApplyResources(Me.OpenToolStripMenuItem, "OpenToolStripMenuItem")
         '
         'SaveToolStripMenuItem
         '
         Me.SaveToolStripMenuItem.Name = "SaveToolStripMenuItem"
+        Me.SaveToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
         resources.ApplyResources(Me.SaveToolStripMenuItem, "SaveToolStripMenuItem")
         '
         '另存为ToolStripMenuItem

@@ -9,7 +9,7 @@ Public Class Frm_PLC_OUT
         Cbo_ActionType.Items.Clear()
         ' InitValue(1) selects the language: 0 is simplified Chinese, 2 is traditional Chinese,
         ' and any other value is English.
-        If Define.InitValue.Item(1) = 0 Then
+        If Define.InitValue(1) = 0 Then
             Cbo_ActionType.Items.AddRange(PLC_Define.Str_OUTType_C)
             Me.Text = "结果"
             Lbl_ConditionType.Text = "结果类型"
@@ -22,7 +22,7 @@ Public Class Frm_PLC_OUT
             TSPTrip.Text = "跳闸报警"
             TSPWarn.Text = "警告报警"
 
-        ElseIf Define.InitValue.Item(1) = 2 Then
+        ElseIf Define.InitValue(1) = 2 Then
             Cbo_ActionType.Items.AddRange(PLC_Define.Str_OUTType_TW)
             Me.Text = "結果"
             Lbl_ConditionType.Text = "結果類型"
@@ -129,9 +129,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 40
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Define.InitValue.Item(1) = 0 Then
+                If Define.InitValue(1) = 0 Then
                     Lbl_Counter.Text = "标志"
-                ElseIf Define.InitValue.Item(1) = 2 Then
+                ElseIf Define.InitValue(1) = 2 Then
                     Lbl_Counter.Text = "標誌"
                 Else
                     Lbl_Counter.Text = "Flag#"
@@ -148,9 +148,9 @@ Public Class Frm_PLC_OUT
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
 
-                If Define.InitValue.Item(1) = 0 Then
+                If Define.InitValue(1) = 0 Then
                     Lbl_Counter.Text = "标志"
-                ElseIf Define.InitValue.Item(1) = 2 Then
+                ElseIf Define.InitValue(1) = 2 Then
                     Lbl_Counter.Text = "標誌"
                 Else
                     Lbl_Counter.Text = "Flag#"
@@ -163,9 +163,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 40
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Define.InitValue.Item(1) = 0 Then
+                If Define.InitValue(1) = 0 Then
                     Lbl_Counter.Text = "标志"
-                ElseIf Define.InitValue.Item(1) = 2 Then
+                ElseIf Define.InitValue(1) = 2 Then
                     Lbl_Counter.Text = "標誌"
                 Else
                     Lbl_Counter.Text = "Flag#"
@@ -177,9 +177,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 40
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Define.InitValue.Item(1) = 0 Then
+                If Define.InitValue(1) = 0 Then
                     Lbl_Counter.Text = "标志"
-                ElseIf Define.InitValue.Item(1) = 2 Then
+                ElseIf Define.InitValue(1) = 2 Then
                     Lbl_Counter.Text = "標誌"
                 Else
                     Lbl_Counter.Text = "Flag#"
@@ -191,9 +191,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 20
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Define.InitValue.Item(1) = 0 Then
+                If Define.InitValue(1) = 0 Then
                     Lbl_Counter.Text = "计数器"
-                ElseIf Define.InitValue.Item(1) = 2 Then
+                ElseIf Define.InitValue(1) = 2 Then
                     Lbl_Counter.Text = "計數器"
                 Else
                     Lbl_Counter.Text = "Counter#"
@@ -206,9 +206,9 @@ Public Class Frm_PLC_OUT
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
 
-                If Define.InitValue.Item(1) = 0 Then
+                If Define.InitValue(1) = 0 Then
                     Lbl_Counter.Text = "计数器"
-                ElseIf Define.InitValue.Item(1) = 2 Then
+                ElseIf Define.InitValue(1) = 2 Then
                     Lbl_Counter.Text = "計數器"
                 Else
                     Lbl_Counter.Text = "Counter#"
@@ -220,9 +220,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 20
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Define.InitValue.Item(1) = 0 Then
+                If Define.InitValue(1) = 0 Then
                     Lbl_Counter.Text = "计数器"
-                ElseIf Define.InitValue.Item(1) = 2 Then
+                ElseIf Define.InitValue(1) = 2 Then
                     Lbl_Counter.Text = "計數器"
                 Else
                     Lbl_Counter.Text = "Counter#"
@@ -234,9 +234,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 20
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Define.InitValue.Item(1) = 0 Then
+                If Define.InitValue(1) = 0 Then
                     Lbl_Counter.Text = "定时器"
-                ElseIf Define.InitValue.Item(1) = 2 Then
+                ElseIf Define.InitValue(1) = 2 Then
                     Lbl_Counter.Text = "定時器"
                 Else
                     Lbl_Counter.Text = "Timer#"
@@ -248,9 +248,9 @@ Public Class Frm_PLC_OUT
                 Nud_Counter.Maximum = 20
                 Pnl_Counter.Visible = True
                 Panel2.Visible = False
-                If Define.InitValue.Item(1) = 0 Then
+                If Define.InitValue(1) = 0 Then
                     Lbl_Counter.Text = "功能函数"
-                ElseIf Define.InitValue.Item(1) = 2 Then
+                ElseIf Define.InitValue(1) = 2 Then
                     Lbl_Counter.Text = "功能函數"
                 Else
                     Lbl_Counter.Text = "Function#"

@@ -64,4 +64,9 @@ Partial Public Class Frm_电量显示9560
         End If
     End Sub
 
+    ' GBPaint draws these group boxes' frames and titles.
+    Private Sub GroupBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles GroupBox2.Paint, GroupBox3.Paint
+        GBPaint(CType(sender, GroupBox), e)
+    End Sub
+
 End Class

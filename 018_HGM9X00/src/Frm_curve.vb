@@ -97,14 +97,14 @@ Public Class Frm_curve
         ' Exactly eight points are read, so ParaSet.DisCurve.Points must have at least eight
         ' entries. The extremes start at 0, so both axes always include 0.
         For i = 0 To 7
-            AxTChart1.Series(0).AddXY(ParaSet.DisCurve.Points.Item(i).X, ParaSet.DisCurve.Points.Item(i).Y, "")
-            If Xmax < ParaSet.DisCurve.Points.Item(i).X Then Xmax = ParaSet.DisCurve.Points.Item(i).X
-            If Xmin > ParaSet.DisCurve.Points.Item(i).X Then Xmin = ParaSet.DisCurve.Points.Item(i).X
-            If Ymax < ParaSet.DisCurve.Points.Item(i).Y Then Ymax = ParaSet.DisCurve.Points.Item(i).Y
-            If Ymin > ParaSet.DisCurve.Points.Item(i).Y Then Ymin = ParaSet.DisCurve.Points.Item(i).Y
+            AxTChart1.Series(0).AddXY(ParaSet.DisCurve.Points(i).X, ParaSet.DisCurve.Points(i).Y, "")
+            If Xmax < ParaSet.DisCurve.Points(i).X Then Xmax = ParaSet.DisCurve.Points(i).X
+            If Xmin > ParaSet.DisCurve.Points(i).X Then Xmin = ParaSet.DisCurve.Points(i).X
+            If Ymax < ParaSet.DisCurve.Points(i).Y Then Ymax = ParaSet.DisCurve.Points(i).Y
+            If Ymin > ParaSet.DisCurve.Points(i).Y Then Ymin = ParaSet.DisCurve.Points(i).Y
 
-            XNums(i).Value = ParaSet.DisCurve.Points.Item(i).X
-            YNums(i).Value = ParaSet.DisCurve.Points.Item(i).Y
+            XNums(i).Value = ParaSet.DisCurve.Points(i).X
+            YNums(i).Value = ParaSet.DisCurve.Points(i).Y
         Next
 
         ' The X axis gets a margin of 10% and 5 below, and 10% above. Y gets 20% above. Y values

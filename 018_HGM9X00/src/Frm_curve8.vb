@@ -582,7 +582,7 @@ Public Class Frm_curve8
         Dim MinX As Integer
         ' The point index is the last character of the name minus 1. This works only while the X
         ' boxes are NumericUpDown1 to NumericUpDown8, each with a one-digit suffix.
-        CurrentPoint = Strings.Right(CType(sender, NumericUpDown).Name, 1) - 1
+        CurrentPoint = Microsoft.VisualBasic.Right(CType(sender, NumericUpDown).Name, 1) - 1
         If CurrentPoint > 0 And CurrentPoint < 7 Then
             If XNums(CurrentPoint).Value < XNums(CurrentPoint - 1).Value Then
                 XNums(CurrentPoint).Value = XNums(CurrentPoint - 1).Value
@@ -662,7 +662,7 @@ Public Class Frm_curve8
     Private Sub NumericUpDown8_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles NumericUpDown1.KeyUp, NumericUpDown2.KeyUp, NumericUpDown3.KeyUp, NumericUpDown4.KeyUp, NumericUpDown5.KeyUp, NumericUpDown6.KeyUp, NumericUpDown7.KeyUp, NumericUpDown8.KeyUp
         If e.KeyCode = Keys.Enter Then
             ' Enter in an X box moves to the Y box of the same point.
-            Dim num As Byte = Strings.Right(CType(sender, NumericUpDown).Name, 1) - 1
+            Dim num As Byte = Microsoft.VisualBasic.Right(CType(sender, NumericUpDown).Name, 1) - 1
             YNums(num).Focus()
             YNums(num).Select(0, Len(YNums(num).Value))
         End If

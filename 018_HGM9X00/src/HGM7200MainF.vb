@@ -2,17 +2,17 @@ Imports HGM9X00.Mod_ComProtocol
 Module HGM7200MainF
     Public Sub Works()
 
-        ' IndataConfig, ModConfig and InitConfig must keep the same length (3269 entries, 0 to
-        ' 3268). WriteConfig walks IndataConfig's length and indexes ModConfig with it, and CopyTo
-        ' needs the room. 3268 is the last word of the label at 3259.
-        ReDim IndataConfig(3268)
-        ReDim ModConfig(3268)
+        ' IndataConfig, ModConfig and InitConfig must keep the same length (3306 entries, 0 to
+        ' 3305, the length Initial_Value.IndataConfig_Init gives InitConfig). WriteConfig walks
+        ' IndataConfig's length and indexes ModConfig with it, and CopyTo needs the room.
+        ReDim IndataConfig(3305)
+        ReDim ModConfig(3305)
         ReDim BitData(51)
         ReDim RealTimeData(265)
         ReDim JZSJData(56)
         ReDim GetName(869)        'HGM9510
 
-        ReDim InitConfig(3268)
+        ReDim InitConfig(3305)
         ' InitConfig must be sized before IndataConfig_Init fills it and before it is copied
         ' below.
         Initial_Value.IndataConfig_Init()

@@ -1,5 +1,5 @@
 Partial Public Class HGM95XX
-    Inherits HGM9X00.Controller
+    Inherits Controller
 
 
 #Region "Controller"

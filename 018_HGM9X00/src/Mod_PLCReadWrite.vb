@@ -163,7 +163,7 @@ Module Mod_PLCReadWrite
             Case CByte(Enum_NodeConditionType.Timer)
                 tempNode.Timer = tempPLCData(i, 5)
                 tempNode.LblTop.Text = GetLanStr("定时器 ", "Timer# ", "定時器 ") & (tempNode.Timer + 1).ToString
-            Case CByte(Enum_NodeConditionType.Data)
+            Case CByte(Enum_NodeConditionType.Time)
                 tempNode.Instrument = tempPLCData(i, 5)
                 tempNode.InstrumentOperator_ID = tempPLCData(i, 7)
                 ' Bytes 8..11 are a little-endian 32-bit value; 0x10,0x27,0,0 gives 10000. The sum
@@ -271,12 +271,12 @@ Module Mod_PLCReadWrite
                 tempNode.EndTime = CUShort(tempPLCData(i, 11) * 256 + tempPLCData(i, 10))
                 ' Byte 9 is printed before the colon and byte 8 after it; 9 and 30 show as 09:30.
                 tempNode.LblTop.Text = Format(tempNode.StartTime >> 8, "00") & ":" & Format(tempNode.StartTime And &HFF, "00") & "->" & Format(tempNode.EndTime >> 8, "00") & ":" & Format(tempNode.EndTime And &HFF, "00")
-            Case CByte(Enum_NodeConditionType.Week)
+            Case CByte(Enum_NodeConditionType.DayOfWeek)
                 tempNode.DayOfWeek = tempPLCData(i, 8)
                 ' Week, day, week-in-month, month and button values are bitmasks decoded by
                 ' GetDisplayStr.
                 tempNode.LblTop.Text = GetDisplayStr(tempNode.DayOfWeek, PLC_Define.Str_Week_C, PLC_Define.Str_Week_E, PLC_Define.Str_Week_TW)
-            Case CByte(Enum_NodeConditionType.Day)
+            Case CByte(Enum_NodeConditionType.DayOfMonth)
                 tempNode.DayOfMonth = CUInt(CDbl(CUInt(tempPLCData(i, 11))) * CDbl((&H1000000)) + CDbl(CUInt(tempPLCData(i, 10))) * CDbl(&H10000) + CDbl(CUInt(tempPLCData(i, 9))) * CDbl(&H100) + CUInt(tempPLCData(i, 8)))
                 tempNode.LblTop.Text = GetDisplayStr(tempNode.DayOfMonth, PLC_Define.Str_Day_C, PLC_Define.Str_Day_E, PLC_Define.Str_Day_TW)
             Case CByte(Enum_NodeConditionType.WeekInMonth)

@@ -48,7 +48,7 @@ Module WorkMain
                 ' the value differs, normal monitoring below runs instead. WorkNum = 1 on success
                 ' makes the next call repeat step 2, so steps 3 to 15 are skipped while fr is this
                 ' form, apart from the forced jumps at the top.
-                If (fr Is m_Frm_Calibrate_E01) AndAlso ReadWriteData(ModAddr, 3, 0, 1) AndAlso InData(0) = 3585 Then
+                If (fr Is My.Forms.m_Frm_Calibrate_E01) AndAlso ReadWriteData(ModAddr, 3, 0, 1) AndAlso InData(0) = 3585 Then
                     RealTimeData(170) = 3585
                     If Not ReadWriteData(NorleNix.Common.ModAddr, 3, Mod_ComProtocol.Addr_JZE01, 6) Then
                         WorkNum = 0
@@ -69,7 +69,7 @@ Module WorkMain
                     ' AIN24 boards are identified by register 25 reading 2596 or 10788, and both
                     ' codes take the same three reads. Any other value falls through to normal
                     ' monitoring. Exit Select keeps these paths away from the monitor reads.
-                    If ((fr Is m_Frm_Calibrate_AIN24) Or (fr Is m_Frm_Calibrate_AIN24_S02)) AndAlso ReadWriteData(ModAddr, 3, 25, 1) Then
+                    If ((fr Is My.Forms.m_Frm_Calibrate_AIN24) Or (fr Is My.Forms.m_Frm_Calibrate_AIN24_S02)) AndAlso ReadWriteData(ModAddr, 3, 25, 1) Then
                         If InData(0) = 2596 Then '21
                             RealTimeData(170) = 2596
                             If Not ReadWriteData(ModAddr, 3, 0, 27) Then
@@ -139,7 +139,7 @@ Module WorkMain
                         End If
                         ' On m_Frm_PLC with no config transfer pending, only values 170 and 171
                         ' are refreshed. The rest of RealTimeData stays as last read.
-                        If (fr Is m_Frm_PLC) And ComCmd.RConfig = False And ComCmd.WConfig = False Then
+                        If (fr Is My.Forms.m_Frm_PLC) And ComCmd.RConfig = False And ComCmd.WConfig = False Then
                             If Not ReadWriteData([ModAddr], 3, CType((Mod_ComProtocol.JianKongAddr + 170), UShort), CType(2, UShort)) Then
                                 WorkNum = 0
                             Else
@@ -166,7 +166,7 @@ Module WorkMain
                                     Next
                                     ReadSyncFlag = False
 
-                                    If fr Is m_Frm_AIN24_Monitor Then
+                                    If fr Is My.Forms.m_Frm_AIN24_Monitor Then
                                         ReadAIN24Flag = True
                                         ' There are two reads of 438 registers each. Address 7000
                                         ' fills index 1583..2020 and address 7438 fills index
@@ -190,7 +190,7 @@ Module WorkMain
                                             End If
                                         End If
                                     End If
-                                    If fr Is m_Frm_AIN8_Minitor Then
+                                    If fr Is My.Forms.m_Frm_AIN8_Minitor Then
                                         ' 9311/9321 (value 171 at least 47) and 9530/9540 (at
                                         ' least 52) both read from address 32768. They differ in
                                         ' length, 360 versus 346, and in ModConfig range,

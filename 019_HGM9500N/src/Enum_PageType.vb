@@ -6,4 +6,8 @@ Public Enum Enum_PageType As Byte
     NormalPage
     FullPage_Alarm
     FullPage_UserPage
+    ' The HGM9800N user-page editor names the empty page so.
+    EmtryPage = NewPage
+    ' ... and the HGM9400N one so.
+    Null_PageType = NewPage
 End Enum

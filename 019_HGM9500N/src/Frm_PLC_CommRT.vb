@@ -67,13 +67,12 @@ Partial Public Class Frm_PLC_CommRT
     ''' </summary>
     Private Const charSet As String = "0123456789"
     ''' <summary>
-    ''' LastSelect1 is Nothing until an array is assigned to it. Indexing it earlier throws, and
-    ''' indexing it past its upper bound throws IndexOutOfRangeException.
+    ''' The last choice of each of the twenty first operands (T1-T20); indexing past 19 throws
+    ''' IndexOutOfRangeException.
     ''' </summary>
-    Private LastSelect1() As _LastSelect
+    Private LastSelect1(19) As _LastSelect
     ''' <summary>
-    ''' LastSelect2 follows the same rules as LastSelect1. Its length has to cover every index used
-    ''' with it.
+    ''' The same for the twenty second operands.
     ''' </summary>
-    Private LastSelect2() As _LastSelect
+    Private LastSelect2(19) As _LastSelect
 End Class

@@ -87,6 +87,13 @@ Public Module PLC_Define
     Public Str_InstrumentBus_10_E() As String = Str_Instrument_E.Select(Function(s) If(s.StartsWith("Mains"), "Reserved", s)).ToArray
 #End Region
 
+#Region "输出源"
+    ''' <summary>The sources of a flag condition: the output functions (the 20 list of the HGM9x00 models).</summary>
+    Public Str_Output_20_C() As String = ParaSet_9500N.Output_20_C
+    Public Str_Output_20_TW() As String = ParaSet_9500N.Output_20_TW
+    Public Str_Output_20_E() As String = ParaSet_9500N.Output_20_E
+#End Region
+
 #Region "变量"
     ''' <summary>The 40 PLC variables X1-X40 and the 20 communication variables T1-T20.</summary>
     Public Str_XVar() As String = Enumerable.Range(1, 40).Select(Function(i) "X" & i).ToArray

@@ -1,5 +1,5 @@
 ' The part's images. They exist nowhere in the tree, so each is a blank placeholder (16 x 16,
-' transparent) under the name the pages load it by.
+' transparent) under the name the pages (and 010's InPW, built here) load it by.
 Namespace My.Resources
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
     Friend Module Resources
@@ -67,6 +67,16 @@ Namespace My.Resources
             End Get
         End Property
         Friend ReadOnly Property 曲线() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property 闭眼() As Global.System.Drawing.Bitmap
+            Get
+                Return Placeholder()
+            End Get
+        End Property
+        Friend ReadOnly Property 睁眼() As Global.System.Drawing.Bitmap
             Get
                 Return Placeholder()
             End Get

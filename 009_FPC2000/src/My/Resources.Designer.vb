@@ -80,5 +80,10 @@ Namespace My.Resources
                 Return CType(ResourceManager.GetObject("通讯连接", resourceCulture), System.Drawing.Bitmap)
             End Get
         End Property
+        Friend ReadOnly Property NEW0() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("NEW0", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace

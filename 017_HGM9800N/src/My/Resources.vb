@@ -280,5 +280,60 @@ Namespace My.Resources
                 Return Blank()
             End Get
         End Property
+        Friend ReadOnly Property LeftNew() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property LeftNewRed() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property Logo() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property RightNew() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property RightNewRed() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property move() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property movered() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 关闭灰() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 关闭红() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 加页1() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 加页2() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
     End Module
 End Namespace

@@ -1,3 +1,4 @@
+' The images of FPC2000M_D (blank placeholders in Resources.resx: the images exist nowhere).
 Option Strict On
 Option Explicit On
 

@@ -1,0 +1,296 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Input
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel
+        Me.EditConfig_1 = New UserControl.EditConfig_
+        Me.EditConfig_2 = New UserControl.EditConfig_
+        Me.EditConfig_3 = New UserControl.EditConfig_
+        Me.EditConfig_4 = New UserControl.EditConfig_
+        Me.EditConfig_5 = New UserControl.EditConfig_
+        Me.EditConfig_6 = New UserControl.EditConfig_
+        Me.EditConfig_7 = New UserControl.EditConfig_
+        Me.EditConfig_8 = New UserControl.EditConfig_
+        Me.EditConfig_9 = New UserControl.EditConfig_
+        Me.EditConfig_10 = New UserControl.EditConfig_
+        Me.EditConfig_11 = New UserControl.EditConfig_
+        Me.EditConfig_12 = New UserControl.EditConfig_
+        Me.EditConfig_13 = New UserControl.EditConfig_
+        Me.EditConfig_14 = New UserControl.EditConfig_
+        Me.EditConfig_15 = New UserControl.EditConfig_
+        Me.EditConfig_16 = New UserControl.EditConfig_
+        Me.EditConfig_17 = New UserControl.EditConfig_
+        Me.EditConfig_18 = New UserControl.EditConfig_
+        Me.EditConfig_19 = New UserControl.EditConfig_
+        Me.EditConfig_20 = New UserControl.EditConfig_
+        Me.EditConfig_21 = New UserControl.EditConfig_
+        Me.EditConfig_22 = New UserControl.EditConfig_
+        Me.EditConfig_23 = New UserControl.EditConfig_
+        Me.EditConfig_24 = New UserControl.EditConfig_
+        Me.EditConfig_25 = New UserControl.EditConfig_
+        Me.EditConfig_26 = New UserControl.EditConfig_
+        Me.EditConfig_27 = New UserControl.EditConfig_
+        Me.EditConfig_28 = New UserControl.EditConfig_
+        Me.EditConfig_29 = New UserControl.EditConfig_
+        Me.EditConfig_30 = New UserControl.EditConfig_
+        Me.EditConfig_31 = New UserControl.EditConfig_
+        Me.EditConfig_32 = New UserControl.EditConfig_
+        Me.EditConfig_33 = New UserControl.EditConfig_
+        Me.EditConfig_34 = New UserControl.EditConfig_
+        Me.EditConfig_35 = New UserControl.EditConfig_
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.TextBox2 = New System.Windows.Forms.TextBox
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.TextBox3 = New System.Windows.Forms.TextBox
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.TextBox4 = New System.Windows.Forms.TextBox
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.TextBox5 = New System.Windows.Forms.TextBox
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.TextBox6 = New System.Windows.Forms.TextBox
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.TextBox7 = New System.Windows.Forms.TextBox
+        Me.FlowLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'FlowLayoutPanel1
+        '
+        Me.FlowLayoutPanel1.AutoScroll = True
+        Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
+        Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
+        Me.EditConfig_1.Name = "EditConfig_1"
+        Me.EditConfig_1.CName = "开关量输入口1设置"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
+        Me.EditConfig_2.Name = "EditConfig_2"
+        Me.EditConfig_2.CName = "开关量输入口1有效类型"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
+        Me.EditConfig_3.Name = "EditConfig_3"
+        Me.EditConfig_3.CName = "开关量输入口1有效范围"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
+        Me.EditConfig_4.Name = "EditConfig_4"
+        Me.EditConfig_4.CName = "开关量输入口1有效动作"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
+        Me.EditConfig_5.Name = "EditConfig_5"
+        Me.EditConfig_5.CName = "开关量输入口1输入延时"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
+        Me.EditConfig_6.Name = "EditConfig_6"
+        Me.EditConfig_6.CName = "开关量输入口2设置"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
+        Me.EditConfig_7.Name = "EditConfig_7"
+        Me.EditConfig_7.CName = "开关量输入口2有效类型"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
+        Me.EditConfig_8.Name = "EditConfig_8"
+        Me.EditConfig_8.CName = "开关量输入口2有效范围"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_8)
+        Me.EditConfig_9.Name = "EditConfig_9"
+        Me.EditConfig_9.CName = "开关量输入口2有效动作"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_9)
+        Me.EditConfig_10.Name = "EditConfig_10"
+        Me.EditConfig_10.CName = "开关量输入口2输入延时"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_10)
+        Me.EditConfig_11.Name = "EditConfig_11"
+        Me.EditConfig_11.CName = "开关量输入口3设置"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_11)
+        Me.EditConfig_12.Name = "EditConfig_12"
+        Me.EditConfig_12.CName = "开关量输入口3有效类型"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_12)
+        Me.EditConfig_13.Name = "EditConfig_13"
+        Me.EditConfig_13.CName = "开关量输入口3有效范围"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_13)
+        Me.EditConfig_14.Name = "EditConfig_14"
+        Me.EditConfig_14.CName = "开关量输入口3有效动作"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_14)
+        Me.EditConfig_15.Name = "EditConfig_15"
+        Me.EditConfig_15.CName = "开关量输入口3输入延时"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_15)
+        Me.EditConfig_16.Name = "EditConfig_16"
+        Me.EditConfig_16.CName = "开关量输入口4设置"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_16)
+        Me.EditConfig_17.Name = "EditConfig_17"
+        Me.EditConfig_17.CName = "开关量输入口4有效类型"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_17)
+        Me.EditConfig_18.Name = "EditConfig_18"
+        Me.EditConfig_18.CName = "开关量输入口4有效范围"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_18)
+        Me.EditConfig_19.Name = "EditConfig_19"
+        Me.EditConfig_19.CName = "开关量输入口4有效动作"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_19)
+        Me.EditConfig_20.Name = "EditConfig_20"
+        Me.EditConfig_20.CName = "开关量输入口4输入延时"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_20)
+        Me.EditConfig_21.Name = "EditConfig_21"
+        Me.EditConfig_21.CName = "开关量输入口5设置"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_21)
+        Me.EditConfig_22.Name = "EditConfig_22"
+        Me.EditConfig_22.CName = "开关量输入口5有效类型"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_22)
+        Me.EditConfig_23.Name = "EditConfig_23"
+        Me.EditConfig_23.CName = "开关量输入口5有效范围"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_23)
+        Me.EditConfig_24.Name = "EditConfig_24"
+        Me.EditConfig_24.CName = "开关量输入口5有效动作"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_24)
+        Me.EditConfig_25.Name = "EditConfig_25"
+        Me.EditConfig_25.CName = "开关量输入口5输入延时"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_25)
+        Me.EditConfig_26.Name = "EditConfig_26"
+        Me.EditConfig_26.CName = "开关量输入口6设置"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_26)
+        Me.EditConfig_27.Name = "EditConfig_27"
+        Me.EditConfig_27.CName = "开关量输入口6有效类型"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_27)
+        Me.EditConfig_28.Name = "EditConfig_28"
+        Me.EditConfig_28.CName = "开关量输入口6有效范围"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_28)
+        Me.EditConfig_29.Name = "EditConfig_29"
+        Me.EditConfig_29.CName = "开关量输入口6有效动作"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_29)
+        Me.EditConfig_30.Name = "EditConfig_30"
+        Me.EditConfig_30.CName = "开关量输入口6输入延时"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_30)
+        Me.EditConfig_31.Name = "EditConfig_31"
+        Me.EditConfig_31.CName = "开关量输入口7设置"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_31)
+        Me.EditConfig_32.Name = "EditConfig_32"
+        Me.EditConfig_32.CName = "开关量输入口7有效类型"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_32)
+        Me.EditConfig_33.Name = "EditConfig_33"
+        Me.EditConfig_33.CName = "开关量输入口7有效范围"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_33)
+        Me.EditConfig_34.Name = "EditConfig_34"
+        Me.EditConfig_34.CName = "开关量输入口7有效动作"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_34)
+        Me.EditConfig_35.Name = "EditConfig_35"
+        Me.EditConfig_35.CName = "开关量输入口7输入延时"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_35)
+        Me.Label1.AutoSize = True
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "输入口1显示字符串"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label1)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(240, 21)
+        Me.FlowLayoutPanel1.Controls.Add(Me.TextBox1)
+        Me.Label2.AutoSize = True
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "输入口2显示字符串"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label2)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(240, 21)
+        Me.FlowLayoutPanel1.Controls.Add(Me.TextBox2)
+        Me.Label3.AutoSize = True
+        Me.Label3.Name = "Label3"
+        Me.Label3.Text = "输入口3显示字符串"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label3)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New System.Drawing.Size(240, 21)
+        Me.FlowLayoutPanel1.Controls.Add(Me.TextBox3)
+        Me.Label4.AutoSize = True
+        Me.Label4.Name = "Label4"
+        Me.Label4.Text = "输入口4显示字符串"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label4)
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.Size = New System.Drawing.Size(240, 21)
+        Me.FlowLayoutPanel1.Controls.Add(Me.TextBox4)
+        Me.Label5.AutoSize = True
+        Me.Label5.Name = "Label5"
+        Me.Label5.Text = "输入口5显示字符串"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label5)
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Size = New System.Drawing.Size(240, 21)
+        Me.FlowLayoutPanel1.Controls.Add(Me.TextBox5)
+        Me.Label6.AutoSize = True
+        Me.Label6.Name = "Label6"
+        Me.Label6.Text = "输入口6显示字符串"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label6)
+        Me.TextBox6.Name = "TextBox6"
+        Me.TextBox6.Size = New System.Drawing.Size(240, 21)
+        Me.FlowLayoutPanel1.Controls.Add(Me.TextBox6)
+        Me.Label7.AutoSize = True
+        Me.Label7.Name = "Label7"
+        Me.Label7.Text = "输入口7显示字符串"
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label7)
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.Size = New System.Drawing.Size(240, 21)
+        Me.FlowLayoutPanel1.Controls.Add(Me.TextBox7)
+        '
+        'Frm_Input
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(760, 560)
+        Me.Controls.Add(Me.FlowLayoutPanel1)
+        Me.Name = "Frm_Input"
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.FlowLayoutPanel1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents EditConfig_1 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_2 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_3 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_4 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_5 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_6 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_7 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_8 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_9 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_10 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_11 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_12 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_13 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_14 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_15 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_16 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_17 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_18 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_19 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_20 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_21 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_22 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_23 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_24 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_25 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_26 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_27 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_28 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_29 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_30 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_31 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_32 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_33 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_34 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_35 As UserControl.EditConfig_
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+End Class

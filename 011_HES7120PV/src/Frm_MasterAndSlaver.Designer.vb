@@ -1,0 +1,70 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_MasterAndSlaver
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox
+        Me.EditConfig_1 = New UserControl.EditConfig_
+        Me.EditConfig_2 = New UserControl.EditConfig_
+        Me.EditConfig_3 = New UserControl.EditConfig_
+        Me.EditConfig_4 = New UserControl.EditConfig_
+        Me.FlowLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'FlowLayoutPanel1
+        '
+        Me.FlowLayoutPanel1.AutoScroll = True
+        Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
+        Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Text = "主备循环开机使能"
+        Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox1)
+        Me.EditConfig_1.Name = "EditConfig_1"
+        Me.EditConfig_1.CName = "主备机选择"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
+        Me.EditConfig_2.Name = "EditConfig_2"
+        Me.EditConfig_2.CName = "循环运行时间分"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
+        Me.EditConfig_3.Name = "EditConfig_3"
+        Me.EditConfig_3.CName = "循环停机时间分"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
+        Me.EditConfig_4.Name = "EditConfig_4"
+        Me.EditConfig_4.CName = "主备通信端口设置"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
+        '
+        'Frm_MasterAndSlaver
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(760, 560)
+        Me.Controls.Add(Me.FlowLayoutPanel1)
+        Me.Name = "Frm_MasterAndSlaver"
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.FlowLayoutPanel1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents EditConfig_1 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_2 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_3 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_4 As UserControl.EditConfig_
+End Class

@@ -1,0 +1,69 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Out_Delay_User
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel
+        Me.EditConfig_1 = New UserControl.EditConfig_
+        Me.EditConfig_2 = New UserControl.EditConfig_
+        Me.EditConfig_3 = New UserControl.EditConfig_
+        Me.EditConfig_4 = New UserControl.EditConfig_
+        Me.EditConfig_5 = New UserControl.EditConfig_
+        Me.FlowLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'FlowLayoutPanel1
+        '
+        Me.FlowLayoutPanel1.AutoScroll = True
+        Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
+        Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
+        Me.EditConfig_1.Name = "EditConfig_1"
+        Me.EditConfig_1.CName = "自定义时间段配置有效时间段"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
+        Me.EditConfig_2.Name = "EditConfig_2"
+        Me.EditConfig_2.CName = "自定义时间段配置延时输出时间"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
+        Me.EditConfig_3.Name = "EditConfig_3"
+        Me.EditConfig_3.CName = "自定义时间段配置输出时间"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
+        Me.EditConfig_4.Name = "EditConfig_4"
+        Me.EditConfig_4.CName = "自定义时间段配置与输出有效类型"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
+        Me.EditConfig_5.Name = "EditConfig_5"
+        Me.EditConfig_5.CName = "自定义时间段配置与输出内容"
+        Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
+        '
+        'Frm_Out_Delay_User
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(760, 560)
+        Me.Controls.Add(Me.FlowLayoutPanel1)
+        Me.Name = "Frm_Out_Delay_User"
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.FlowLayoutPanel1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents EditConfig_1 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_2 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_3 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_4 As UserControl.EditConfig_
+    Friend WithEvents EditConfig_5 As UserControl.EditConfig_
+End Class

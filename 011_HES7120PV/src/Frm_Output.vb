@@ -1,0 +1,83 @@
+Imports NorleNix.Common
+
+' Plain page written for the HES7120-PV tree: each control is bound both ways to one parameter of
+' the block named in Mod_Enum_HES7120_PV (caption = parameter name there).
+Public Class Frm_Output
+
+    ''' <summary>
+    ''' Runs each time the form is re-enabled. ReadValueFlag picks the direction: reload the
+    ''' controls from the shared table, or push the controls into it.
+    ''' </summary>
+    Private Sub Frm_Output_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+        If Me.Enabled = True Then
+            If ReadValueFlag = True Then
+                ReadValue()
+            Else
+                WriteValue()
+            End If
+        End If
+    End Sub
+
+    Private Sub Frm_Output_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        WriteValue()
+    End Sub
+
+    Private Sub Frm_Output_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ReadValue()
+    End Sub
+
+    Private Sub ReadValue()
+        Try
+            EditConfig_1.CValue = BigConfig_Output.ConfigList(0).IndataValue
+            EditConfig_2.CValue = BigConfig_Output.ConfigList(1).IndataValue
+            EditConfig_3.CValue = BigConfig_Output.ConfigList(2).IndataValue
+            EditConfig_4.CValue = BigConfig_Output.ConfigList(3).IndataValue
+            EditConfig_5.CValue = BigConfig_Output.ConfigList(4).IndataValue
+            EditConfig_6.CValue = BigConfig_Output.ConfigList(5).IndataValue
+            EditConfig_7.CValue = BigConfig_Output.ConfigList(6).IndataValue
+            EditConfig_8.CValue = BigConfig_Output.ConfigList(7).IndataValue
+            EditConfig_9.CValue = BigConfig_Output.ConfigList(8).IndataValue
+            EditConfig_10.CValue = BigConfig_Output.ConfigList(9).IndataValue
+            EditConfig_11.CValue = BigConfig_Output.ConfigList(10).IndataValue
+            EditConfig_12.CValue = BigConfig_Output.ConfigList(11).IndataValue
+            EditConfig_13.CValue = BigConfig_Output.ConfigList(12).IndataValue
+            EditConfig_14.CValue = BigConfig_Output.ConfigList(13).IndataValue
+            EditConfig_15.CValue = BigConfig_Output.ConfigList(14).IndataValue
+            EditConfig_16.CValue = BigConfig_Output.ConfigList(15).IndataValue
+            EditConfig_17.CValue = BigConfig_Output.ConfigList(16).IndataValue
+            EditConfig_18.CValue = BigConfig_Output.ConfigList(17).IndataValue
+            EditConfig_19.CValue = BigConfig_Output.ConfigList(18).IndataValue
+            EditConfig_20.CValue = BigConfig_Output.ConfigList(19).IndataValue
+        Catch ex As Exception
+            MsgBox(Text & " - " & "ReadValue() Error!", MsgBoxStyle.Information, "提示")
+        End Try
+    End Sub
+
+    Private Sub WriteValue()
+        Try
+            BigConfig_Output.ConfigList(0).IndataValue = EditConfig_1.CValue
+            BigConfig_Output.ConfigList(1).IndataValue = EditConfig_2.CValue
+            BigConfig_Output.ConfigList(2).IndataValue = EditConfig_3.CValue
+            BigConfig_Output.ConfigList(3).IndataValue = EditConfig_4.CValue
+            BigConfig_Output.ConfigList(4).IndataValue = EditConfig_5.CValue
+            BigConfig_Output.ConfigList(5).IndataValue = EditConfig_6.CValue
+            BigConfig_Output.ConfigList(6).IndataValue = EditConfig_7.CValue
+            BigConfig_Output.ConfigList(7).IndataValue = EditConfig_8.CValue
+            BigConfig_Output.ConfigList(8).IndataValue = EditConfig_9.CValue
+            BigConfig_Output.ConfigList(9).IndataValue = EditConfig_10.CValue
+            BigConfig_Output.ConfigList(10).IndataValue = EditConfig_11.CValue
+            BigConfig_Output.ConfigList(11).IndataValue = EditConfig_12.CValue
+            BigConfig_Output.ConfigList(12).IndataValue = EditConfig_13.CValue
+            BigConfig_Output.ConfigList(13).IndataValue = EditConfig_14.CValue
+            BigConfig_Output.ConfigList(14).IndataValue = EditConfig_15.CValue
+            BigConfig_Output.ConfigList(15).IndataValue = EditConfig_16.CValue
+            BigConfig_Output.ConfigList(16).IndataValue = EditConfig_17.CValue
+            BigConfig_Output.ConfigList(17).IndataValue = EditConfig_18.CValue
+            BigConfig_Output.ConfigList(18).IndataValue = EditConfig_19.CValue
+            BigConfig_Output.ConfigList(19).IndataValue = EditConfig_20.CValue
+        Catch ex As Exception
+            MsgBox(Text & " - " & "WriteValue() Error!", MsgBoxStyle.Information, "提示")
+        End Try
+    End Sub
+
+End Class

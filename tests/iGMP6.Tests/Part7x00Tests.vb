@@ -1,0 +1,246 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports NorleNix
+Imports Xunit
+
+''' <summary>
+''' Parts 011 (HES7120-PV), 013 (HGM7100N: HGM7110N/HGM7120N) and 014 (HGM7200N: HGM7220N), through
+''' the model classes as FrmMain creates them. The polling loops talk to the controller stand-in
+''' over Modbus TCP.
+''' </summary>
+Public Class Part7x00Tests
+
+    Private Shared Device As StandIn.ControllerDevice
+
+    ''' <summary>One controller stand-in for the class, on a free port, reached over Modbus TCP.</summary>
+    Private Shared Sub UseStandIn()
+        If Device Is Nothing Then
+            Dim l As New TcpListener(IPAddress.Loopback, 0)
+            l.Start()
+            Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+            l.Stop()
+            Device = New StandIn.ControllerDevice("HES7120-PV", 0, "1.0")
+            Device.Start(port)
+            Common.TCPClient = New ModbusTCP("127.0.0.1", port)
+            Common.TCPClient.Connect()
+        End If
+        ' A controller holds a character table (count of characters, then their codes); the loops
+        ' read it before anything else.
+        Device.Holding(&H4E20) = 1
+        Device.Holding(&H4E24) = AscW("A")
+        Common.ComStyle = 3
+        Common.Com_Err = False
+        Common.ComData_Err = False
+    End Sub
+
+    ''' <summary>Runs the model's polling loop until the request flag is cleared, answering its message boxes.</summary>
+    Private Shared Sub Cycle(ByVal contr As Common, ByVal pending As Func(Of Boolean))
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                        If f.GetType.Name.Contains("MessageBox") Then f.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            For i As Integer = 1 To 30
+                contr.Main_Cycle()
+                If Not pending() Then Exit For
+            Next
+        Finally
+            closer.Stop()
+        End Try
+    End Sub
+
+    Private Shared Function NewModel(ByVal name As String) As Common
+        Common.Language = Common._Language.English
+        Select Case name
+            Case "HES7120-PV" : Return New HES7120_PV.HES7120_PV(name, True)
+            Case "HGM7110N" : Return New HGM7100N.HGM7100N(name, True)
+            Case Else : Return New HGM7200N.HGM7200N(name, True)
+        End Select
+    End Function
+
+    Private Shared Sub OpenNode(ByVal contr As Common, ByVal tv As TreeView, ByVal key As String)
+        If Common.Frm_MDI Is Nothing OrElse Common.Frm_MDI.IsDisposed Then
+            Common.Frm_MDI = New Form With {.IsMdiContainer = True}
+            Common.Frm_MDI.Show()
+        End If
+        Dim node As TreeNode = tv.Nodes.Find(key, True)(0)
+        contr.TreeViewEvents(New TreeViewEventArgs(node))
+    End Sub
+
+    <Fact>
+    Public Sub HES7120PV_EveryTreeNode_OpensAPage()
+        Dim contr As Common = NewModel("HES7120-PV")
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Assert.Equal(3, tv.Nodes.Count)
+        For Each node As TreeNode In tv.Nodes.Find("Config", False).Concat(tv.Nodes.Find("Monitor", False)).Concat(tv.Nodes.Find("Adjust", False)) _
+                .SelectMany(Function(n) n.Nodes.Cast(Of TreeNode).SelectMany(Function(c) {c}.Concat(c.Nodes.Cast(Of TreeNode)))).ToArray
+            OpenNode(contr, tv, node.Name)
+            Assert.True(Common.fr IsNot Nothing AndAlso Common.fr.Visible, node.Name)
+        Next
+        Common.fr.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HES7120PV_TimerPage_ShowsTheValue_AndItsEditReachesTheConfiguration()
+        Dim contr As Common = NewModel("HES7120-PV")
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        HES7120_PV.Define_HES7120_PV.BigConfig_Timer.ConfigList(0).IndataValue = 7
+        OpenNode(contr, tv, "Timer")
+        Dim page As HES7120_PV.Frm_Timer = DirectCast(Common.fr, HES7120_PV.Frm_Timer)
+        Assert.Equal(7L, page.EditConfig_1.CValue)
+        page.EditConfig_1.CValue = 9
+        page.Close()
+        Assert.Equal(9US, HES7120_PV.Define_HES7120_PV.BigConfig_Timer.ConfigList(0).IndataValue)
+    End Sub
+
+    <Fact>
+    Public Sub HES7120PV_SaveFile_ThenLoadFile_RoundTripsTheConfigurationAndStrings()
+        Dim contr As Common = NewModel("HES7120-PV")
+        Dim file As String = Path.Combine(Path.GetTempPath(), "p7x_" & Guid.NewGuid.ToString("N") & ".hgm")
+        HES7120_PV.Define_HES7120_PV.BigConfig_PVPower.ConfigList(4).IndataValue = 123
+        HES7120_PV.Define_HES7120_PV.IndataValue_Strings.输入口3显示字符串 = "Door"
+        Assert.True(contr.SaveFile(file))
+        HES7120_PV.Define_HES7120_PV.BigConfig_PVPower.ConfigList(4).IndataValue = 1
+        HES7120_PV.Define_HES7120_PV.IndataValue_Strings.输入口3显示字符串 = ""
+        Assert.True(contr.LoadFile(file))
+        Assert.Equal(123US, HES7120_PV.Define_HES7120_PV.BigConfig_PVPower.ConfigList(4).IndataValue)
+        Assert.Equal("Door", HES7120_PV.Define_HES7120_PV.IndataValue_Strings.输入口3显示字符串)
+        Assert.False(contr.SaveFile(Path.ChangeExtension(file, ".txt")))
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub HES7120PV_MainCycle_ReadsLiveDataAndTheConfiguration()
+        UseStandIn()
+        Dim contr As Common = NewModel("HES7120-PV")
+        Device.Holding(HES7120_PV.Mod_Enum_HES7120_PV.Addr_Monitor + HES7120_PV.Mod_Enum_HES7120_PV.Monitor.母排UA) = 231
+        Device.Holding(HES7120_PV.Mod_Enum_HES7120_PV.Addr_Config_Timer + 2) = 44
+        Common.ComCmd.ReadMonitorData = True
+        HES7120_PV.Define_HES7120_PV.WorkNum = 1
+        contr.Main_Cycle()
+        contr.Main_Cycle()
+        Common.ComCmd.ReadMonitorData = False
+        Assert.False(Common.ComData_Err)
+        Assert.Equal(231US, HES7120_PV.Define_HES7120_PV.RealTimeData(HES7120_PV.Mod_Enum_HES7120_PV.Monitor.母排UA))
+        Common.ComCmd.RConfig = True
+        Cycle(contr, Function() Common.ComCmd.RConfig)
+        Assert.Equal(44US, HES7120_PV.Define_HES7120_PV.BigConfig_Timer.ConfigList(2).IndataValue)
+    End Sub
+
+    <Fact>
+    Public Sub HES7120PV_Calibration_Sensor4TypeButton_WritesTheVoltageType()
+        UseStandIn()
+        Dim contr As Common = NewModel("HES7120-PV")
+        Dim page As New HES7120_PV.Frm_Calibrate_VoltCurrent
+        page.Show()
+        page.RadioButton10.Checked = True
+        page.Button23.PerformClick()
+        Dim target As Integer = HES7120_PV.Mod_Enum_HES7120_PV.Addr_Config_Sensor + 3 * 40 - 2
+        Assert.Equal(CLng(target), CLng(Common.ComCmd.WriteJZData))
+        HES7120_PV.Define_HES7120_PV.ModPassword = 0
+        HES7120_PV.Define_HES7120_PV.InputPassword = 0
+        Cycle(contr, Function() Common.ComCmd.WriteJZData > 0)
+        page.Close()
+        Assert.Equal(3US, Device.Holding(target))
+    End Sub
+
+    <Fact>
+    Public Sub HES7120PV_EventLog_NewestRecordFirst()
+        UseStandIn()
+        NewModel("HES7120-PV")
+        Device.Holding(10000) = 2
+        Device.Holding(10001) = 0
+        Device.Holding(10002) = (2 << 8) Or 1
+        Device.Holding(10002 + 6) = (2 << 8) Or 2
+        Assert.True(HES7120_PV.Common_HES7120_PV.ReadEventlog())
+        Assert.Equal(2, HES7120_PV.Define_HES7120_PV.EventRecord.Length)
+        Assert.Equal(HES7120_PV.ParaSet_HES7120_PV.AlarmStr_E(2), HES7120_PV.Define_HES7120_PV.EventRecord(0).EventItem)
+    End Sub
+
+    <Fact>
+    Public Sub HGM7110N_LoadTree_SaveFile_LoadFile()
+        Dim contr As Common = NewModel("HGM7110N")
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Assert.True(tv.Nodes("Config").Nodes.ContainsKey("Mains"))
+        Dim file As String = Path.Combine(Path.GetTempPath(), "p7x_" & Guid.NewGuid.ToString("N") & ".hgm")
+        HGM7100N.Define_7100N.BigConfig_1100.ConfigList(1).IndataValue = 17
+        Assert.True(contr.SaveFile(file))
+        HGM7100N.Define_7100N.BigConfig_1100.ConfigList(1).IndataValue = 1
+        Assert.True(contr.LoadFile(file))
+        Assert.Equal(17US, HGM7100N.Define_7100N.BigConfig_1100.ConfigList(1).IndataValue)
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub HGM7110N_MainCycle_ReadsTheConfiguration()
+        UseStandIn()
+        Dim contr As Common = NewModel("HGM7110N")
+        Device.Holding(HGM7100N.Mod_Enum_7100N.Addr_Config_1100 + 3) = 21
+        ' Past the loop's reset step (case 1 clears every request), as when a user asks later.
+        HGM7100N.Define_7100N.WorkNum = 1
+        Common.ComCmd.RConfig = True
+        Cycle(contr, Function() Common.ComCmd.RConfig)
+        Assert.Equal(21US, HGM7100N.Define_7100N.BigConfig_1100.ConfigList(3).IndataValue)
+    End Sub
+
+    <Fact>
+    Public Sub HGM7220N_EveryTreeNode_OpensAPage_AndSaveLoadRoundTrips()
+        Dim contr As Common = NewModel("HGM7220N")
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        For Each key As String In {"Module", "Mains", "Timer", "Input", "Output", "NetWork", "Control", "TimeAdjust"}
+            If tv.Nodes.Find(key, True).Length = 0 Then Continue For
+            OpenNode(contr, tv, key)
+            Assert.True(Common.fr.Visible, key)
+        Next
+        Common.fr.Close()
+        Dim file As String = Path.Combine(Path.GetTempPath(), "p7x_" & Guid.NewGuid.ToString("N") & ".hgm")
+        HGM7200N.Define_7200N.BigConfig_1100.ConfigList(2).IndataValue = 19
+        Assert.True(contr.SaveFile(file))
+        HGM7200N.Define_7200N.BigConfig_1100.ConfigList(2).IndataValue = 1
+        Assert.True(contr.LoadFile(file))
+        Assert.Equal(19US, HGM7200N.Define_7200N.BigConfig_1100.ConfigList(2).IndataValue)
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub HGM7220N_Calibration_DcVoltageButton_RefusesAFactorOutOfRange()
+        NewModel("HGM7220N")
+        Common.ComCmd.WriteJZData = 0
+        Dim page As New HGM7200N.Frm_Calibrate_VoltCurrent
+        page.Show()
+        HGM7200N.Define_7200N.JZSJData(18) = 1000
+        HGM7200N.Define_7200N.RealTimeData(96) = 240
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                        If f.GetType.Name.Contains("MessageBox") Then f.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        ' The timer fills the readings; 24.0 V entered against a reading of 240 is a factor of 1000.
+        Dim t As Date = Now.AddMilliseconds(1500)
+        While Now < t
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        page.NumericUpDown19.Value = 24
+        page.Button19.PerformClick()
+        Assert.Equal(18 + HGM7200N.Mod_Enum_7200N.Addr_Adjust_9000, CInt(Common.ComCmd.WriteJZData))
+        Assert.Equal(1000L, HGM7200N.Define_7200N.JZDataBuf(0))
+        ' 48.0 V against the same reading is twice the factor: refused, nothing new is queued.
+        Common.ComCmd.WriteJZData = 0
+        page.NumericUpDown19.Value = 48
+        page.Button19.PerformClick()
+        closer.Stop()
+        Assert.Equal(0, CInt(Common.ComCmd.WriteJZData))
+        page.Close()
+    End Sub
+End Class
