@@ -112,11 +112,11 @@ Public Module SharedFun
     End Function
 
     ''' <summary>
-    ''' Whether the controller reported a software version and date, which a configuration read or
-    ''' write needs; a controller that reported none (all zero) is refused.
+    ''' Whether the controller Name reported a software version and date, which a configuration read
+    ''' or write needs; a controller that reported none (all zero) is refused.
     ''' </summary>
     Public Function PDVer_Date(ByVal Name As String, ByVal Ver As UInt16, ByVal Year As UInt16, ByVal Month As UInt16, ByVal Day As UInt16) As Boolean
-        Return Name <> "" AndAlso (Ver <> 0 OrElse Year <> 0 OrElse Month <> 0 OrElse Day <> 0)
+        Return Ver <> 0 OrElse Year <> 0 OrElse Month <> 0 OrElse Day <> 0
     End Function
 
     ''' <summary>Str cut to MaxByte bytes of the system encoding without splitting a character; Fill pads it with spaces to MaxByte.</summary>

@@ -36,20 +36,24 @@ Public Class Frm_ConfigPage
         Return E
     End Function
 
-    ''' <summary>A number: EditConfig_ showing the stored value as it is.</summary>
+    ''' <summary>
+    ''' A number: EditConfig_ on the stored value. Scale 10 shows a value kept in tenths with one
+    ''' decimal (the slider holds the stored value, the number box value/Scale, as EditConfig_ does).
+    ''' </summary>
     Protected Sub AddValue(ByVal Table As BigConfig, ByVal Index As Integer, ByVal C As String, ByVal TW As String, ByVal E As String,
-                           Optional ByVal Unit As String = "", Optional ByVal Min As Integer = 0, Optional ByVal Max As Integer = 65535)
+                           Optional ByVal Unit As String = "", Optional ByVal Min As Integer = 0, Optional ByVal Max As Integer = 65535,
+                           Optional ByVal Scale As Integer = 1)
         Dim ed As New UserControl.EditConfig_
         ed.CName = Lan(C, TW, E)
-        ed.CNTScale = 1
-        ed.CNumIncrement = 1
-        ed.CNumPoint = 0
-        ed.CNumMin = Min
-        ed.CNumMax = Max
-        ed.CTrackMin = Min
+        ed.CNTScale = Scale
+        ed.CNumIncrement = 1 / Scale
+        ed.CNumMax = Max / Scale
+        ed.CNumMin = Min / Scale
+        ed.CNumPoint = If(Scale = 1, 0, 1)
+        ed.CRange = "(" & Min / Scale & "-" & Max / Scale & ")" & Unit
         ed.CTrackMax = Max
+        ed.CTrackMin = Min
         ed.CUnit = Unit
-        ed.CRange = "(" & Min & "-" & Max & ")" & Unit
         ed.CViewStyle = UserControl.EditConfig_.CVType.CView
         ed.Size = New Size(702, 27)
         FlowLayoutPanel1.Controls.Add(ed)

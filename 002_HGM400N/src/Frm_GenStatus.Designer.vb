@@ -385,8 +385,8 @@ Partial Class Frm_GenStatus
         Me.Label49.Size = New System.Drawing.Size(250, 20)
         Me.Label49.Text = "Output 5"
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Location = New System.Drawing.Point(618, 6)
-        Me.Panel3.Size = New System.Drawing.Size(280, 130)
+        Me.Panel3.Location = New System.Drawing.Point(612, 6)
+        Me.Panel3.Size = New System.Drawing.Size(266, 130)
         Me.Panel3.Controls.Add(Me.PictureBox18)
         Me.Panel3.Controls.Add(Me.PictureBox11)
         Me.Panel3.Controls.Add(Me.PictureBox23)
@@ -433,8 +433,8 @@ Partial Class Frm_GenStatus
         Me.Label45.Size = New System.Drawing.Size(130, 18)
         Me.Label45.Text = ""
         Me.Panel4.Name = "Panel4"
-        Me.Panel4.Location = New System.Drawing.Point(618, 6)
-        Me.Panel4.Size = New System.Drawing.Size(280, 130)
+        Me.Panel4.Location = New System.Drawing.Point(612, 6)
+        Me.Panel4.Size = New System.Drawing.Size(266, 130)
         Me.Panel4.Controls.Add(Me.PictureBox34)
         Me.Panel4.Controls.Add(Me.PictureBox36)
         Me.Panel4.Controls.Add(Me.PictureBox29)
@@ -471,8 +471,8 @@ Partial Class Frm_GenStatus
         Me.PictureBox40.Size = New System.Drawing.Size(20, 20)
         Me.PictureBox40.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.GroupBox7.Name = "GroupBox7"
-        Me.GroupBox7.Location = New System.Drawing.Point(618, 142)
-        Me.GroupBox7.Size = New System.Drawing.Size(280, 100)
+        Me.GroupBox7.Location = New System.Drawing.Point(612, 142)
+        Me.GroupBox7.Size = New System.Drawing.Size(266, 100)
         Me.GroupBox7.Text = "Mains"
         Me.GroupBox7.Controls.Add(Me.PictureBox30)
         Me.GroupBox7.Controls.Add(Me.Label16)
@@ -505,8 +505,8 @@ Partial Class Frm_GenStatus
         Me.Label18.Size = New System.Drawing.Size(220, 20)
         Me.Label18.Text = "Loss of Phase"
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Location = New System.Drawing.Point(618, 248)
-        Me.GroupBox4.Size = New System.Drawing.Size(280, 99)
+        Me.GroupBox4.Location = New System.Drawing.Point(612, 248)
+        Me.GroupBox4.Size = New System.Drawing.Size(266, 99)
         Me.GroupBox4.Text = "Status"
         Me.GroupBox4.Controls.Add(Me.Label30)
         Me.GroupBox4.Controls.Add(Me.Label48)
@@ -607,23 +607,22 @@ Partial Class Frm_GenStatus
         Me.Label24.Size = New System.Drawing.Size(150, 20)
         Me.Label24.Text = "- - -"
         Me.Label43.Name = "Label43"
-        Me.Label43.Location = New System.Drawing.Point(618, 353)
-        Me.Label43.Size = New System.Drawing.Size(280, 20)
+        Me.Label43.Location = New System.Drawing.Point(612, 353)
+        Me.Label43.Size = New System.Drawing.Size(266, 20)
         Me.Label43.Text = "Shutdown"
         Me.ListBox1.Name = "ListBox1"
-        Me.ListBox1.Location = New System.Drawing.Point(618, 375)
-        Me.ListBox1.Size = New System.Drawing.Size(280, 80)
+        Me.ListBox1.Location = New System.Drawing.Point(612, 375)
+        Me.ListBox1.Size = New System.Drawing.Size(266, 80)
         Me.Label46.Name = "Label46"
-        Me.Label46.Location = New System.Drawing.Point(618, 461)
-        Me.Label46.Size = New System.Drawing.Size(280, 20)
+        Me.Label46.Location = New System.Drawing.Point(612, 461)
+        Me.Label46.Size = New System.Drawing.Size(266, 20)
         Me.Label46.Text = "Warning"
         Me.ListBox4.Name = "ListBox4"
-        Me.ListBox4.Location = New System.Drawing.Point(618, 483)
-        Me.ListBox4.Size = New System.Drawing.Size(280, 80)
+        Me.ListBox4.Location = New System.Drawing.Point(612, 483)
+        Me.ListBox4.Size = New System.Drawing.Size(266, 80)
         Me.Timer1.Interval = 500
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(904, 640)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.ClientSize = New System.Drawing.Size(884, 640)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.GroupBox2)

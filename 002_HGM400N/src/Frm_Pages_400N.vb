@@ -49,12 +49,12 @@ Public Class Frm_Gens
         AddValue(BigConfig_1000, Config_1000.发电异常延时, "发电异常延时", "發電異常延時", "Generator Abnormal Delay", "s")
         AddValue(BigConfig_1000, Config_1000.发电过压停机阈值, "发电过压停机阈值", "發電過壓停機閾值", "Over Voltage Shutdown", "V")
         AddValue(BigConfig_1000, Config_1000.发电欠压停机阈值, "发电欠压停机阈值", "發電欠壓停機閾值", "Under Voltage Shutdown", "V")
-        AddValue(BigConfig_1000, Config_1000.过频停机阈值, "过频停机阈值", "過頻停機閾值", "Over Frequency Shutdown", "0.1Hz")
-        AddValue(BigConfig_1000, Config_1000.欠频停机阈值, "欠频停机阈值", "欠頻停機閾值", "Under Frequency Shutdown", "0.1Hz")
+        AddValue(BigConfig_1000, Config_1000.过频停机阈值, "过频停机阈值", "過頻停機閾值", "Over Frequency Shutdown", "Hz", , , 10)
+        AddValue(BigConfig_1000, Config_1000.欠频停机阈值, "欠频停机阈值", "欠頻停機閾值", "Under Frequency Shutdown", "Hz", , , 10)
         AddValue(BigConfig_2000, Config_2000.过压警告阈值, "过压警告阈值", "過壓警告閾值", "Over Voltage Warning", "V")
         AddValue(BigConfig_2000, Config_2000.欠压警告阈值, "欠压警告阈值", "欠壓警告閾值", "Under Voltage Warning", "V")
-        AddValue(BigConfig_2000, Config_2000.过频警告阈值, "过频警告阈值", "過頻警告閾值", "Over Frequency Warning", "0.1Hz")
-        AddValue(BigConfig_2000, Config_2000.欠频警告阈值, "欠频警告阈值", "欠頻警告閾值", "Under Frequency Warning", "0.1Hz")
+        AddValue(BigConfig_2000, Config_2000.过频警告阈值, "过频警告阈值", "過頻警告閾值", "Over Frequency Warning", "Hz", , , 10)
+        AddValue(BigConfig_2000, Config_2000.欠频警告阈值, "欠频警告阈值", "欠頻警告閾值", "Under Frequency Warning", "Hz", , , 10)
         AddValue(BigConfig_2000, Config_2000.过压延时, "过压延时", "過壓延時", "Over Voltage Delay", "s")
         AddValue(BigConfig_2000, Config_2000.欠压延时, "欠压延时", "欠壓延時", "Under Voltage Delay", "s")
     End Sub
@@ -71,12 +71,12 @@ Public Class Frm_Engine
         AddValue(BigConfig_1000, Config_1000.起动次数, "起动次数", "起動次數", "Start Attempts")
         AddValue(BigConfig_1000, Config_1000.起动成功条件, "起动成功条件", "起動成功條件", "Crank Disconnect")
         AddValue(BigConfig_1000, Config_1000.起动成功时发动机转速, "起动成功时发动机转速", "起動成功時發動機轉速", "Disconnect Engine Speed", "r/min")
-        AddValue(BigConfig_1000, Config_1000.起动成功时发电频率, "起动成功时发电频率", "起動成功時發電頻率", "Disconnect Generator Freq", "0.1Hz")
+        AddValue(BigConfig_1000, Config_1000.起动成功时发电频率, "起动成功时发电频率", "起動成功時發電頻率", "Disconnect Generator Freq", "Hz", , , 10)
         AddValue(BigConfig_1000, Config_1000.起动成功时油压, "起动成功时油压", "起動成功時油壓", "Disconnect Oil Pressure", "kPa")
         AddValue(BigConfig_2000, Config_2000.起动成功时油压延时, "起动成功时油压延时", "起動成功時油壓延時", "Disconnect Oil Pressure Delay", "s")
-        AddValue(BigConfig_1000, Config_1000.充电失败电压, "充电失败电压", "充電失敗電壓", "Charge Alt Fail", "0.1V")
-        AddValue(BigConfig_1000, Config_1000.电池电压过高阈值, "电池电压过高阈值", "電池電壓過高閾值", "Battery Over Volts", "0.1V")
-        AddValue(BigConfig_1000, Config_1000.电池电压过低阈值, "电池电压过低阈值", "電池電壓過低閾值", "Battery Under Volts", "0.1V")
+        AddValue(BigConfig_1000, Config_1000.充电失败电压, "充电失败电压", "充電失敗電壓", "Charge Alt Fail", "V", , , 10)
+        AddValue(BigConfig_1000, Config_1000.电池电压过高阈值, "电池电压过高阈值", "電池電壓過高閾值", "Battery Over Volts", "V", , , 10)
+        AddValue(BigConfig_1000, Config_1000.电池电压过低阈值, "电池电压过低阈值", "電池電壓過低閾值", "Battery Under Volts", "V", , , 10)
         AddValue(BigConfig_2000, Config_2000.加热器打开阈值, "加热器打开阈值", "加熱器打開閾值", "Heater On", "°C")
         AddValue(BigConfig_2000, Config_2000.加热器关闭阈值, "加热器关闭阈值", "加熱器關閉閾值", "Heater Off", "°C")
         AddValue(BigConfig_2000, Config_2000.最长加热时间, "最长加热时间", "最長加熱時間", "Max Heating Time", "s")
@@ -119,7 +119,7 @@ Public Class Frm_Input
                 AddChoice(BigConfig_1000, setting(i), "输入口" & (i + 1) & "设置", "輸入口" & (i + 1) & "設置", "Digital Input " & (i + 1), ParaSet_400N.Input_20_C, ParaSet_400N.Input_20_TW, ParaSet_400N.Input_20_E)
             End If
             AddChoice(BigConfig_1000, Config_1000.输入口1有效类型 + i, "输入口" & (i + 1) & "有效类型", "輸入口" & (i + 1) & "有效類型", "Digital Input " & (i + 1) & " Active", ParaSet_400N.InputAv_C, ParaSet_400N.InputAv_TW, ParaSet_400N.InputAv_E)
-            AddValue(BigConfig_1000, setting(i) + 1, "输入口" & (i + 1) & "输入延时", "輸入口" & (i + 1) & "輸入延時", "Digital Input " & (i + 1) & " Delay", "0.1s")
+            AddValue(BigConfig_1000, setting(i) + 1, "输入口" & (i + 1) & "输入延时", "輸入口" & (i + 1) & "輸入延時", "Digital Input " & (i + 1) & " Delay", "s", , , 10)
         Next
     End Sub
 End Class

@@ -160,11 +160,13 @@ Public Class HGM400N
             Case "EventLog" : fr = New Frm_Event
             Case "TimeAdjust", "Adjust" : fr = New Frm_TimeAdjust
             Case "DataAdjust" : fr = New Frm_Calibrate_VoltCurrent
+            ' Any other name (Mono selects nodes of the old tree while LoadTree clears it) opens
+            ' nothing; fr is still the page just closed.
+            Case Else : Exit Sub
         End Select
         If fr Is Nothing Then Exit Sub
         fr.Text = e.Node.Text
         fr.AutoScroll = True
-        fr.AutoSize = True
         fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
         fr.MdiParent = Frm_MDI
         fr.ControlBox = False

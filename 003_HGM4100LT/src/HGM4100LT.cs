@@ -27,7 +27,6 @@ namespace HGM4100LT
 			fr = new Frm_GenStatus_4100LT();
 			fr.Text = e.Node.Text;
 			fr.AutoScroll = true;
-			fr.AutoSize = true;
 			fr.AutoSizeMode = AutoSizeMode.GrowAndShrink;
 			fr.MdiParent = Frm_MDI;
 			fr.ControlBox = false;

@@ -87,11 +87,8 @@ Module Define_9530N
     ''' Starts at -1, a value no UShort such as ModPassword can hold.
     ''' </summary>
     Public InputPassword As Integer = -1
-    ''' <summary>
-    ''' CurveDefine is a structure, so reading it into a local copies it. Edits made to the copy
-    ''' must be assigned back to this field.
-    ''' </summary>
-    Public CurveDefine As _CurveDefine
+    ' CurveDefine (the curve the curve editor Frm_curve shows) is HGM9700.Define_9700's: the editor
+    ' is 016's and reads it there.
 
 
     Public TempContrPassword As String = ""
@@ -349,9 +346,8 @@ Module Define_9530N
 
     End Enum
 
-    Public SensorType As _SensorType
-    Public FlexSensor_Num As _FlexibleSensor_Num
-    Public FlexSensor8 As _FlexibleSensor_Num8
+    ' SensorType, FlexSensor_Num and FlexSensor8 (which sensor block the curve editor works on) are
+    ' HGM9700.Define_9700's, for the same reason.
 
     Public Enum _SensorType
 

@@ -147,10 +147,10 @@ Public Class Frm_Config
     Private Sub EditConfig_9_CValueChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditConfig_9.CValueChange
         ' CValue is in hundredths. For example, 5 shows "0.05(0.02V)": integer halving gives 2,
         ' and 2 / 100 is 0.02.
-        EditConfig_9.CView = Format(EditConfig_9.CValue / 100, "0.00") + "(" + Format(EditConfig_9.CValue \ 2 / 100, "0.00") + "V)"
+        EditConfig_9.CView = Format(EditConfig_9.CValue / 100, "0.00") + "(" + Format((EditConfig_9.CValue \ 2) / 100, "0.00") + "V)"
     End Sub
 
     Private Sub EditConfig_10_CValueChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditConfig_10.CValueChange
-        EditConfig_10.CView = Format(EditConfig_10.CValue / 100, "0.00") + "(" + Format(EditConfig_10.CValue \ 2 / 100, "0.00") + "V)"
+        EditConfig_10.CView = Format(EditConfig_10.CValue / 100, "0.00") + "(" + Format((EditConfig_10.CValue \ 2) / 100, "0.00") + "V)"
     End Sub
 End Class

@@ -453,6 +453,9 @@ Public Class HGM9530N
         ' Frm_Out_Delay_User (019) serves several models: it works on this model's output block.
         Frm_Out_Delay_User.OutputConfig = BigConfig_Output
         Frm_Out_Delay_User.ReadValueFlagOf = Function() ReadValueFlag
+        ' The shared ladder editor (017) shows this model's PLC program.
+        HGM9800N.Frm_PLC.Host = New HGM9800N.PLC_Host With {.GetLogic = Function() PLC_Logic_Data, .SetLogic = Sub(v) PLC_Logic_Data = v, _
+            .GetCount = Function() PLC_Count, .SetCount = Sub(v) PLC_Count = v, .ReadFlag = Function() ReadValueFlag}
         Select Case e.Node.Name
             ' A group node opens the same page as its first child. For example, "Mains" opens
             ' the Mains Options page.
@@ -791,7 +794,8 @@ Public Class HGM9530N
         If Not fr Is Nothing Then
             fr.Text = e.Node.Text & nameTab
             fr.AutoScroll = True
-            fr.AutoSize = True
+            ' No AutoSize: a maximized MDI child that also sizes itself to its content makes Mono's
+            ' layout resize it back and forth without end (Windows ignores AutoSize when maximized).
             fr.AutoSizeMode = Windows.Forms.AutoSizeMode.GrowAndShrink
             ' The page is shown inside Frm_MDI, maximized and with no control box, so the tree
             ' is the only way to switch pages.
@@ -1046,6 +1050,16 @@ Public Class HGM9530N
                     Next
                     writer.WriteEndElement()
 
+                    writer.WriteStartElement(BigConfig_Maintenance.Name)
+                    i = 0
+                    For Each con As Config In BigConfig_Maintenance.ConfigList
+                        i += 1
+                        writer.WriteStartElement("N" & Format(i, "0000"))
+                        writer.WriteAttributeString("Value", CUInt(con.IndataValue))
+                        writer.WriteEndElement()
+                    Next
+                    writer.WriteEndElement()
+
                     writer.WriteStartElement("PLC")
                     writer.WriteStartElement("Timer")
                     ' Timer and Counter children are numbered from N0000, while Fun children
@@ -1147,6 +1161,7 @@ Public Class HGM9530N
             LoadBigConfig(BigConfig_EXPAIN8, xmlDoc)
             LoadBigConfig(BigConfig_EXPAIN24_1, xmlDoc)
             LoadBigConfig(BigConfig_EXPAIN24_2, xmlDoc)
+            LoadBigConfig(BigConfig_Maintenance, xmlDoc)
 
             LoadPLCConfig(xmlDoc)
 

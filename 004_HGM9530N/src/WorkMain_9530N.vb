@@ -328,6 +328,7 @@ Module WorkMain_9530N
                 If ReadConfig(BigConfig_Content2, 65) = False Then Exit Sub
                 If ReadConfig(BigConfig_Content3, 70) = False Then Exit Sub
                 If ReadConfig(BigConfig_Sync, 75) = False Then Exit Sub
+                If ReadConfig(BigConfig_Maintenance, 78) = False Then Exit Sub
                 If ReadConfig(BigConfig_EXPInput, 80) = False Then Exit Sub
                 If ReadConfig(BigConfig_EXPOutput, 84) = False Then Exit Sub
                 If ReadConfig(BigConfig_EXPAIN24_1, 88) = False Then Exit Sub '扩展24AIN模块1
@@ -405,6 +406,7 @@ Module WorkMain_9530N
                 If ReadModConfig(BigConfig_Content2, 14) = False Then Exit Sub
                 If ReadModConfig(BigConfig_Content3, 15) = False Then Exit Sub
                 If ReadModConfig(BigConfig_Sync, 16) = False Then Exit Sub
+                If ReadModConfig(BigConfig_Maintenance, 16) = False Then Exit Sub
                 If ReadModConfig(BigConfig_EXPInput, 17) = False Then Exit Sub
                 If ReadModConfig(BigConfig_EXPOutput, 18) = False Then Exit Sub
                 If ReadModConfig(BigConfig_EXPAIN24_1, 19) = False Then Exit Sub
@@ -427,6 +429,7 @@ Module WorkMain_9530N
                 If WriteConfig(BigConfig_Content2, 68, 4) = False Then Exit Sub
                 If WriteConfig(BigConfig_Content3, 72, 4) = False Then Exit Sub
                 If WriteConfig(BigConfig_Sync, 76, 4) = False Then Exit Sub
+                If WriteConfig(BigConfig_Maintenance, 80, 0) = False Then Exit Sub
                 If WriteConfig(BigConfig_EXPInput, 80, 4) = False Then Exit Sub
                 If WriteConfig(BigConfig_EXPOutput, 84, 4) = False Then Exit Sub
                 If WriteConfig(BigConfig_EXPAIN24_1, 88, 4) = False Then Exit Sub 'AIN24模块1

@@ -15,20 +15,20 @@ Module Initvalue_9530N
     ''' SetInitvalue.
     ''' </summary>
     Public InitValue_Config_Mains(44) As UShort
-    Public InitValue_Config_Timer(22) As UShort
+    Public InitValue_Config_Timer(29) As UShort
     Public InitValue_Config_Engine(60) As UShort
     Public InitValue_Config_Gen(71) As UShort
     Public InitValue_Config_Load(73) As UShort
     Public InitValue_Config_Switch(7) As UShort
     Public InitValue_Config_Module(75) As UShort
-    Public InitValue_Config_Start(17) As UShort
+    Public InitValue_Config_Start(81) As UShort
     Public InitValue_Config_Sensor(256) As UShort
-    Public InitValue_Config_Input(149) As UShort
+    Public InitValue_Config_Input(210) As UShort
     Public InitValue_Config_Output(185) As UShort
     Public InitValue_Config_Content1(12) As UShort
     Public InitValue_Config_Content2(12) As UShort
     Public InitValue_Config_Content3(12) As UShort
-    Public InitValue_Config_Sync(162) As UShort
+    Public InitValue_Config_Sync(163) As UShort
     ''' <summary>
     ''' 242 words, made up of a two-word header plus sixteen blocks of 15 (2 + 16·15 = 242).
     ''' </summary>
@@ -50,6 +50,13 @@ Module Initvalue_9530N
     ''' extra room holds the tail written to indices 498 through 517.
     ''' </summary>
     Public InitValue_Config_EXPAIN24_2(517) As UShort
+    ''' <summary>
+    ''' The HMB9700 pages (016) the tree opens address more entries than the 9530N tables had: Timer
+    ''' to 29 (Frm_Timer), Start to 81 (Frm_Start), Input to 210 (Frm_Input), Sync to 163
+    ''' (Frm_Mains_Current), and a Maintenance block of 60 (Frm_Maintenance, texts to 59). The bounds above are
+    ''' sized for them; the added words default to 0.
+    ''' </summary>
+    Public InitValue_Config_Maintenance(59) As UShort
 
     ''' <summary>
     ''' Fills every default table and then builds the Define_9530N BigConfig for each one. Those
@@ -1524,22 +1531,22 @@ Module Initvalue_9530N
         Next
         'BigConfig定义
         Define_9530N.BigConfig_Mains = New BigConfig(InitValue_Config_Mains, Mod_Enum_9530N.Addr_Config_Mains, 45, "Config_Mains")
-        Define_9530N.BigConfig_Timer = New BigConfig(InitValue_Config_Timer, Mod_Enum_9530N.Addr_Config_Timer, 23, "Config_Timer")
+        Define_9530N.BigConfig_Timer = New BigConfig(InitValue_Config_Timer, Mod_Enum_9530N.Addr_Config_Timer, 30, "Config_Timer")
         Define_9530N.BigConfig_Engine = New BigConfig(InitValue_Config_Engine, Mod_Enum_9530N.Addr_Config_Engine, 61, "Config_Engine")
         Define_9530N.BigConfig_Gen = New BigConfig(InitValue_Config_Gen, Mod_Enum_9530N.Addr_Config_Gen, 72, "Config_Gen")
         Define_9530N.BigConfig_Load = New BigConfig(InitValue_Config_Load, Mod_Enum_9530N.Addr_Config_Load, 74, "Config_Load")
         Define_9530N.BigConfig_Switch = New BigConfig(InitValue_Config_Switch, Mod_Enum_9530N.Addr_Config_Switch, 8, "Config_Switch")
         Define_9530N.BigConfig_Module = New BigConfig(InitValue_Config_Module, Mod_Enum_9530N.Addr_Config_Module, 76, "Config_Module")
-        Define_9530N.BigConfig_Start = New BigConfig(InitValue_Config_Start, Mod_Enum_9530N.Addr_Config_Start, 18, "Config_Start")
+        Define_9530N.BigConfig_Start = New BigConfig(InitValue_Config_Start, Mod_Enum_9530N.Addr_Config_Start, 82, "Config_Start")
         Define_9530N.BigConfig_Sensor = New BigConfig(InitValue_Config_Sensor, Mod_Enum_9530N.Addr_Config_Sensor, 257, "Config_Sensor")
-        Define_9530N.BigConfig_Input = New BigConfig(InitValue_Config_Input, Mod_Enum_9530N.Addr_Config_Input, 150, "Config_Input")
+        Define_9530N.BigConfig_Input = New BigConfig(InitValue_Config_Input, Mod_Enum_9530N.Addr_Config_Input, 211, "Config_Input")
         Define_9530N.BigConfig_Output = New BigConfig(InitValue_Config_Output, Mod_Enum_9530N.Addr_Config_Output, 186, "Config_Output")
         ' Content1, Content2 and Content3 are three identical 13-word tables. Any default meant
         ' for all three has to be changed in each array separately.
         Define_9530N.BigConfig_Content1 = New BigConfig(InitValue_Config_Content1, Mod_Enum_9530N.Addr_Config_Content1, 13, "Config_Content1")
         Define_9530N.BigConfig_Content2 = New BigConfig(InitValue_Config_Content2, Mod_Enum_9530N.Addr_Config_Content2, 13, "Config_Content2")
         Define_9530N.BigConfig_Content3 = New BigConfig(InitValue_Config_Content3, Mod_Enum_9530N.Addr_Config_Content3, 13, "Config_Content3")
-        Define_9530N.BigConfig_Sync = New BigConfig(InitValue_Config_Sync, Mod_Enum_9530N.Addr_Config_Sync, 163, "Config_Sync")
+        Define_9530N.BigConfig_Sync = New BigConfig(InitValue_Config_Sync, Mod_Enum_9530N.Addr_Config_Sync, 164, "Config_Sync")
         ' 242 words starting at 5000 end at 5241, well before the 6000 used by Config_EXPOutput.
         Define_9530N.BigConfig_EXPInput = New BigConfig(InitValue_Config_EXPInput, 5000UI, 242, "Config_EXPInput")
         ' 34 words starting at 6000 end at 6033, well before the 7000 start of Config_EXPAIN24_1.
@@ -1576,5 +1583,6 @@ Module Initvalue_9530N
         HGM9700.Define_9700.BigConfig_EXPAIN8 = BigConfig_EXPAIN8
         HGM9700.Define_9700.BigConfig_EXPAIN24_1 = BigConfig_EXPAIN24_1
         HGM9700.Define_9700.BigConfig_EXPAIN24_2 = BigConfig_EXPAIN24_2
+        HGM9700.Define_9700.BigConfig_Maintenance = New BigConfig(InitValue_Config_Maintenance, Mod_Enum_9530N.Addr_Config_Maintenance, 60, "Config_Maintenance")
     End Sub
 End Module

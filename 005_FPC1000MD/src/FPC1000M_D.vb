@@ -148,8 +148,8 @@ Public Class FPC1000M_D
 
         fr.Text = e.Node.Text
         fr.AutoScroll = True
-        fr.AutoSize = True
-        fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
+        ' No AutoSize: under Mono a maximized AutoSize MDI child lays itself out without end, and
+        ' Application.DoEvents, in which the polling loop waits for replies, never returns.
         fr.MdiParent = Frm_MDI
         fr.ControlBox = False
         fr.WindowState = FormWindowState.Maximized

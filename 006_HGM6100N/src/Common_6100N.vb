@@ -5,7 +5,8 @@ Imports NorleNix.PicDefine
 Imports NorleNix.SharedFun
 
 ''' <summary>
-''' Link and helper routines of the HGM6100N (the part shipped none). ReadWriteData and ReadWritePic
+''' Link and helper routines of the HGM6100N family (the parts shipped none; 008 HGM6100LT builds this
+''' file too, against its own Define). ReadWriteData and ReadWritePic
 ''' are those of the family's cloud-capable sibling (014 Common_7200N: USB, serial, Ethernet, cloud);
 ''' password, picture, event log and configuration helpers follow 002 Common_400N and 014.
 ''' </summary>

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Live status in its plainest form: the alarm state and the words WorkMain_6100N reads from
-''' address 0 (RealTimeData), refreshed once a second, and the module's remote-control keys
+''' Live status in its plainest form: the alarm state and the words the polling loop reads from
+''' address 0 (RealTimeData, by the Monitor names), refreshed once a second, and the module's remote-control keys
 ''' (Mod_Enum_6100N.Fun_05: RemoteControl holds the coil number plus one).
 ''' </summary>
 Public Class Frm_GenStatus
@@ -15,7 +15,7 @@ Public Class Frm_GenStatus
         Label1 = New Label With {.Dock = DockStyle.Top, .Height = 24}
         Panel1 = New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 34}
         ListView1 = New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True}
-        ListView1.Columns.Add("", 80)
+        ListView1.Columns.Add("", 200)
         ListView1.Columns.Add("", 100)
         For Each Fun As Fun_05 In [Enum].GetValues(GetType(Fun_05))
             Dim Btn As New Button With {.Text = Fun.ToString, .Tag = Fun}
@@ -31,14 +31,17 @@ Public Class Frm_GenStatus
 
     Private Sub Frm_GenStatus_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         For i As Integer = 0 To RealTimeData.Length - 1
-            ListView1.Items.Add(CStr(i)).SubItems.Add("")
+            ListView1.Items.Add(CStr(i) & " " & [Enum].GetName(GetType(Monitor), i)).SubItems.Add("")
         Next
+        ' Live reading is switched on while the page is open, as on the siblings' status pages.
+        ComCmd.ReadMonitorData = True
         Timer1.Enabled = True
         Timer1_Tick(Nothing, Nothing)
     End Sub
 
     Private Sub Frm_GenStatus_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Timer1.Enabled = False
+        ComCmd.ReadMonitorData = False
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick

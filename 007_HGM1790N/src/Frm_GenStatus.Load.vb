@@ -18,9 +18,6 @@ Partial Public Class Frm_GenStatus
     End Sub
 
     Private Sub Frm_GenStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The page centres Panel1 itself (Frm_GenStatus_Resize); sizing the maximized page to its
-        ' content as well makes the two undo each other without end under Mono.
-        Me.AutoSize = False
         Linguister()
         ' Live reading is switched on before the first refresh at the end of this handler.
         Common.ComCmd.ReadMonitorData = True

@@ -38,6 +38,7 @@ Public Class Frm_Calibrate
 
     Private Sub Frm_Calibrate_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Timer1.Enabled = False
+        ComCmd.ReadMonitorData = False
         ComCmd.ReadJZData = False
     End Sub
 

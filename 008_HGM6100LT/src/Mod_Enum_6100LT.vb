@@ -1,8 +1,8 @@
 ''' <summary>
 ''' Register map of the HGM6100LT. The part shipped none; the blocks follow its polling loop
-''' (Define_6100LT and Initvalue_6100LT: 1000, calibration at 1084, 1106, 2000, 3000, network 4000, 4700) and the entry names of
-''' Config_1000/Config_1106 are those of its sibling HGM1790N (007 Mod_Enum_1790N), which uses the
-''' same 84-word and 48-word layouts (71 module address, 73 password).
+''' (Define_6100LT and Initvalue_6100LT: 1000, calibration at 1084, 1106, 2000, 3000, network 4000, 4700) and the entry names are
+''' those of its siblings, which use the same 84-word and 48-word layouts (71 module address, 73
+''' password): HGM400N's and HGM1790N's for Config_1000, HGM1790N's for Config_1106.
 ''' </summary>
 Module Mod_Enum_6100LT
     Public Addr_Config_1000 As UInt16 = 1000
@@ -23,16 +23,17 @@ Module Mod_Enum_6100LT
 
     ''' <summary>
     ''' A member's value is its index in InitValue_Config_1000 and its distance from
-    ''' Addr_Config_1000. Reserved members hold the places of unused words, so removing one shifts
-    ''' every later setting.
+    ''' Addr_Config_1000. The family shares this 84-word layout; the names are HGM400N's
+    ''' (002 Mod_Enum_400N: mains, timers, engine, sensors, inputs, module) except 50-57, where
+    ''' HGM1790N's (007) follow this model's defaults.
     ''' </summary>
     Enum Config_1000
-        保留01
-        保留02
-        保留03
-        保留04
-        保留05
-        保留06
+        市电正常延时
+        市电异常延时
+        市电欠压阈值
+        市电过压阈值
+        开关转换延时
+        可编程传感器过高或过低阈值
         开机延时
         停机延时
         起动次数
@@ -46,7 +47,7 @@ Module Mod_Enum_6100LT
         停机怠速时间
         得电停机时间
         等待停稳时间
-        保留07
+        合闸时间
         发动机齿数
         发电机极数
         发电异常延时
@@ -59,23 +60,23 @@ Module Mod_Enum_6100LT
         水温过高停机值
         油压过低停机值
         液位过低警告值
-        保留08
-        保留09
-        保留10
-        保留11
-        保留12
-        保留13
-        保留14
-        保留15
+        速度信号丢失延时
+        燃油泵关阈值
+        输入口1有效类型
+        输入口2有效类型
+        输入口3有效类型
+        输入口4有效类型
+        输入口5有效类型
+        充电失败电压
         电池电压过高阈值
         电池电压过低阈值
-        保留16
-        保留17
-        保留18
-        保留19
+        燃油泵开阈值
+        温度传感器开路动作
+        油压传感器开路动作
+        液位开路动作类型
         电流互感器变比
         满载电流
-        过流百分比
+        过流停机百分比
         过流延时
         过流动作
         保留20
@@ -87,26 +88,26 @@ Module Mod_Enum_6100LT
         保留22
         输入口1设置
         输入口1输入延时
-        保留23
-        保留24
-        保留25
-        保留26
-        保留27
-        保留28
-        保留29
-        保留30
-        保留31
-        保留32
+        输入口2设置
+        输入口2输入延时
+        输入口3设置
+        输入口3输入延时
+        输入口4设置
+        输入口4输入延时
+        输入口5设置
+        输入口5输入延时
+        温度高禁止停机使能
+        油压低禁止停机使能
         上电模式选择
         模块地址
-        保留33
+        语言选择
         口令
         起动成功条件
         起动成功时发动机转速
         起动成功时发电频率
         起动成功时油压
-        起动成功时油压延时
-        保留6
+        可编程传感器禁止停机使能
+        两个传感器类型
         交流制式
         水温类型
         油压类型
@@ -167,6 +168,99 @@ Module Mod_Enum_6100LT
         液位第6个点Y
         液位第7个点Y
         液位第8个点Y
+        总数
+    End Enum
+    ''' <summary>
+    ''' The live words from address 0 (RealTimeData, 85 words), named as HGM400N names the same
+    ''' layout (002 Mod_Enum_400N): 50 software version and 79-81 release date, as the polling loop
+    ''' reads them.
+    ''' </summary>
+    Enum Monitor
+        市电UA
+        市电UB
+        市电UC
+        市电UAB
+        市电UBC
+        市电UCA
+        市电频率
+        发电UA
+        发电UB
+        发电UC
+        发电UAB
+        发电UBC
+        发电UCA
+        发电频率
+        A相电流
+        B相电流
+        C相电流
+        水温温度值
+        水温电阻值
+        油压值
+        油压电阻值
+        液位值
+        液位电阻值
+        转速
+        电池电压
+        D正电压
+        有功功率
+        无功功率
+        视在功率
+        功率因数
+        可编程传感器值
+        可编程传感器电阻值
+        维护倒计时小时
+        维护倒计时分
+        发电机状态
+        发电机状态延时
+        自动运行状态
+        自动运行状态延时
+        ATS运行状态
+        ATS运行状态延时
+        市电状态
+        市电状态延时
+        油机运行累计小时高位
+        油机运行累计小时低位
+        油机运行累计分钟
+        油机运行累计秒种
+        累计开机次数高位
+        累计开机次数低位
+        累计电能高位
+        累计电能低位
+        软件版本
+        控制器硬件版本
+        A相有功功率
+        B相有功功率
+        C相有功功率
+        负载输出百分比
+        保留3
+        保留4
+        冷却液位
+        机油温度
+        冷却液压力
+        燃油压力
+        燃油温度
+        进气口温度
+        排气口温度
+        涡轮压力
+        燃油消耗
+        保留5
+        累计燃油消耗高位
+        累计燃油消耗低位
+        单片机内部温度
+        控制器型号
+        控制器时间年
+        控制器时间月
+        控制器时间日
+        控制器时间星期
+        控制器时间时
+        控制器时间分
+        控制器时间秒
+        发布年
+        发布月
+        发布日
+        保留6
+        保留7
+        保留8
         总数
     End Enum
 End Module

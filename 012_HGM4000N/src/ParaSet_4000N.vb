@@ -25,8 +25,8 @@ Module ParaSet_4000N
     End Enum
 
     ''' <summary>
-    ''' Each value indexes info_Text_C, info_Text_TW and info_Text_E, which hold 72 entries each, 0
-    ''' to 71. A new message is appended here with the next value and added at that same position in
+    ''' Each value indexes info_Text_C, info_Text_TW and info_Text_E, which hold 76 entries each, 0
+    ''' to 75. A new message is appended here with the next value and added at that same position in
     ''' all three arrays. Inserting one in the middle would shift every later message. Where a name
     ''' and its text differ, the array entry is the text that exists.
     ''' </summary>
@@ -103,6 +103,10 @@ Module ParaSet_4000N
         确定删除吗 = 69
         只能通过USB连接后写入 = 70
         通讯已连接是否读取配置 = 71
+        被其它机器锁定中_是否解锁 = 72
+        读数据成功 = 73
+        写数据成功 = 74
+        请先读一次配置 = 75
     End Enum
 
     ''' <summary>
@@ -434,9 +438,10 @@ Module ParaSet_4000N
          "请选择正确的控制器型号", "确定传感器公共端是否已接地!", "文件错误,请与厂家联系", _
          "该型号控制器的测试软件尚未上传,请通知厂商添加!", "网络连接超时!", "输入显示内容,如：母排合闸失败", "跳闸报警", "模块状态", "输入控制器描述", _
          "确定删除该曲线吗?", "请输入曲线名称", "该点的X坐标值不能小于前一个坐标点", "确定删除吗?", "图片只能通过USB连接后写入", _
-         "通讯已连接，是否读取配置?"}
+         "通讯已连接，是否读取配置?", _
+         "被其它机器锁定中,是否解锁?", "读数据成功!", "写数据成功!", "请先读一次配置!"}
     ''' <summary>
-    ''' This array uses the same 72 positions as info_Text_C, in traditional characters. A change
+    ''' This array uses the same 76 positions as info_Text_C, in traditional characters. A change
     ''' there needs the same change here at the same index.
     ''' </summary>
     Public info_Text_TW() As String = New String() _
@@ -456,11 +461,12 @@ Module ParaSet_4000N
     "輸入顯示內容,如：維護時間到", "輸入輸出備注,如：預熱控制", _
      "請選擇正確的控制器型號", "確定傳感器公共端是否已接地!", "文件錯誤,請聯繫廠家", _
      "該型號控制器的測試軟件尚未上傳,請通知廠商添加!", "網絡連接超時!", "輸入顯示內容,如：母排合閘失敗", "跳閘報警", "模塊狀態", "輸入控制器描述", _
-          "確定刪除該曲綫嗎?", "請輸入曲綫名稱", "該點的X座標值不能小於前一個座標點", "確定刪除嗎?", "圖片只能通過USB連接後寫入", "通訊已連接，是否讀取配置?"}
+          "確定刪除該曲綫嗎?", "請輸入曲綫名稱", "該點的X座標值不能小於前一個座標點", "確定刪除嗎?", "圖片只能通過USB連接後寫入", "通訊已連接，是否讀取配置?", _
+          "被其它機器鎖定中,是否解鎖?", "讀數據成功!", "寫數據成功!", "請先讀一次配置!"}
 
     ''' <summary>
     ''' The English texts are longer, and entries 12, 20, 54 and 71 carry vbCrLf breaks, with entry
-    ''' 12 split over three lines. Keep a break's place when rewording, and keep all 72 positions in
+    ''' 12 split over three lines. Keep a break's place when rewording, and keep all 76 positions in
     ''' enum order.
     ''' </summary>
     Public info_Text_E() As String = New String() _
@@ -486,7 +492,8 @@ Module ParaSet_4000N
      "Please select the suitable model", "Ensure sensor COM was soundly grounded!", "File error,please contact the manufacturer", _
      "The module's test software has not been upload yet.", "Network Timeout", "Enter remarks(e.g. Bus Closed Failure).", _
      "Trip Alarm", "Module Status", "Input display string", "Confirmed to delete?", _
-     "Please input curve name", "X coordinate value of the point is not less than the previous", "Confirmed to delete?", "Picture only can be written in via USB connection.", "Communication has been connected." & vbCrLf & "Read the configuration or not?"}
+     "Please input curve name", "X coordinate value of the point is not less than the previous", "Confirmed to delete?", "Picture only can be written in via USB connection.", "Communication has been connected." & vbCrLf & "Read the configuration or not?", _
+     "Locking by other devices,should unlock it?", "Read configuration completed!", "The data writes to complete!", "Read the configuration first!"}
     ''' <summary>
     ''' This list holds nine start and stop causes. Entries 3 and 4, and 7 and 8, are off-load and
     ''' on-load pairs in the same order as DaiZai.

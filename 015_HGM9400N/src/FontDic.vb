@@ -42,14 +42,15 @@ Friend Partial Module FontDic
         End Property
     End Class
 
-    ''' <summary>Creates the glyph map with the printable ASCII glyphs; the model starts it on a thread.</summary>
+    ''' <summary>
+    ''' Creates the glyph map; the model starts it on a thread, so the glyphs themselves are drawn
+    ''' later, when the font download asks for them (GDI+ under Mono is not safe to share with the
+    ''' window thread).
+    ''' </summary>
     Public Sub initDic()
         If DicIsRun Then Exit Sub
         DicIsRun = True
         Dim Map As New GlyphMap
-        For c As UShort = &H20 To &H7E
-            Map.ContainsKey(c)
-        Next
         Dic = Map
         DicFlag = True
         DicIsRun = False

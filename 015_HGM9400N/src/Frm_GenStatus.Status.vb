@@ -1,8 +1,8 @@
 ''' <summary>
-''' The status page's refresh, captions and output buttons, which no file held. Timer1_Tick lists
+''' The status page's refresh, captions and centring, which no file held. Timer1_Tick lists
 ''' the active alarms (status words 1 to 154, bit n of word w is alarm (w - 1) * 16 + n of
-''' AlarmStr) and shows their count with the shutdown caption; the buttons 1 to 18 send their
-''' remote-control command (ComCmd.RemoteControl holds the coil number plus one).
+''' AlarmStr) and shows their count with the shutdown caption. (The output buttons' coils are
+''' known nowhere, so they stay unjoined.)
 ''' </summary>
 Partial Public Class Frm_GenStatus
 
@@ -36,9 +36,13 @@ Partial Public Class Frm_GenStatus
         End If
     End Sub
 
-    Private Sub OutputButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, _
-            Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click, Button13.Click, _
-            Button14.Click, Button17.Click, Button18.Click
-        Common.ComCmd.RemoteControl = CByte(Val(Mid(CType(sender, Button).Name, 7)))
+    ''' <summary>Centres the page's panel when the window is wider, as on the sibling status pages.</summary>
+    Private Sub Frm_GenStatus_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        If Me.Width > Panel1.Width Then
+            Panel1.Left = CInt((Me.Width - Panel1.Width) / 2)
+        Else
+            Panel1.Left = 10
+        End If
     End Sub
+
 End Class

@@ -279,10 +279,14 @@ Public Class Frm_Out_Relay_Com : Inherits Form
     End Sub
 End Class
 
-''' <summary>The polled monitor words (Electricity Display).</summary>
+''' <summary>
+''' The measured quantities (Electricity Display): the items of Mod_HXZ, each the monitor word its
+''' index names.
+''' </summary>
 Public Class Frm_Monitor1 : Inherits Frm_MonitorPage
     Public Sub New()
-        MyBase.New(Enumerable.Range(0, RealTimeData.Length).Select(Function(i) "Monitor " & (Addr_Monitor + i)).ToArray, Function() RealTimeData)
+        MyBase.New(If(Language = _Language.简体中文, HXZ_Display_Item_C, If(Language = _Language.繁体中文, HXZ_Display_Item_TW, HXZ_Display_Item_E)), _
+                   Function() IndexArrs.Select(Function(i) RealTimeData(i)).ToArray)
     End Sub
 End Class
 Public Class Frm_EXPMonitor : Inherits Frm_MonitorPage

@@ -622,6 +622,9 @@ Public Class HGM9400N
         ' The shared user-time page (019) edits this model's output block.
         Frm_Out_Delay_User.OutputConfig = BigConfig_Output
         Frm_Out_Delay_User.ReadValueFlagOf = Function() ReadValueFlag
+        ' The shared ladder editor (017) shows this model's program.
+        HGM9800N.Frm_PLC.Host = New HGM9800N.PLC_Host With {.GetLogic = Function() PLC_Logic_Data, .SetLogic = Sub(v) PLC_Logic_Data = v, _
+            .GetCount = Function() PLC_Count, .SetCount = Sub(v) PLC_Count = v, .ReadFlag = Function() ReadValueFlag}
         Dim tempstr1 As String = ""
         Select Case e.Node.Name
             Case "Config", "Module" : fr = New Frm_Module
@@ -1076,8 +1079,6 @@ Public Class HGM9400N
         If fr Is Nothing Then Exit Sub
         fr.Text = e.Node.Text + tempstr1
         fr.AutoScroll = True
-        ' Under Mono a maximized MDI child that sizes itself never settles (its layout loops).
-        fr.AutoSize = Type.GetType("Mono.Runtime") Is Nothing
         fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
         fr.MdiParent = Common.Frm_MDI
         fr.ControlBox = False

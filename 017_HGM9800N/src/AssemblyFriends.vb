@@ -1,9 +1,7 @@
 ' The ladder editor's controls keep their designer fields Friend (LblTop, Pic1 ...); the models that
-' edit their own PLC programs with it (015, 004, 016, 018) reach them.
+' edit their own PLC programs with it (015, 004, 016) reach them.
 <Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("HGM9400N")>
 <Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("HGM9530N")>
 <Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("HGM9700")>
-<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("HGM9X00")>
-<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("iGMP6")>
 ' The tests look at the model's state as the pages do.
 <Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("iGMP6.Tests")>

@@ -197,7 +197,7 @@ Public Class Frm_LevelSensor
         frm.Close()
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         If Me.ComboBox1.SelectedIndex = 0 Or Me.ComboBox1.SelectedIndex > 5 Then
             Me.Button1.Enabled = False
         Else

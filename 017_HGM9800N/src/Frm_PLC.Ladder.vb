@@ -12,6 +12,25 @@ Partial Public Class Frm_PLC
         End Get
     End Property
 
+    ''' <summary>
+    ''' Under Mono an MDI child's controls are already disposed when FormClosed runs, so the ladder
+    ''' that FormClosed encodes would be empty: it is encoded while closing and kept past FormClosed.
+    ''' </summary>
+    Private ClosingLogic(,) As Byte
+    Private ClosingCount As Integer
+
+    Private Sub Frm_PLC_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        WriteValue()
+        ClosingLogic = PLC_Logic_Data
+        ClosingCount = PLC_Count
+        AddHandler FormClosed, AddressOf KeepClosingLadder
+    End Sub
+
+    Private Sub KeepClosingLadder(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        PLC_Logic_Data = ClosingLogic
+        PLC_Count = ClosingCount
+    End Sub
+
     Private Sub MarkDragStart(ByVal e As MouseEventArgs)
         Dim DragSize As Size = SystemInformation.DragSize
         dragBoxFromMouseDown = New Rectangle(New Point(e.X - DragSize.Width \ 2, e.Y - DragSize.Height \ 2), DragSize)

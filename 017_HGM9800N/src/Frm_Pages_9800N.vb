@@ -254,16 +254,20 @@ Public Class Frm_E01_Monitor : Inherits Frm_MonitorPage_9800N
     End Sub
 End Class
 
-''' <summary>Remote control: each button sends its coil (ComCmd.RemoteControl holds coil + 1).</summary>
+''' <summary>
+''' Remote control: each button sends its command (ComCmd.RemoteControl holds the coil number plus
+''' one), with the numbers the status page's mode buttons use.
+''' </summary>
 Public Class Frm_Control : Inherits Form
-    Private ReadOnly Captions_C() As String = {"起动", "停机", "手动", "自动", "测试", "复位", "发电合闸", "发电分闸", "市电合闸", "市电分闸"}
-    Private ReadOnly Captions_E() As String = {"Start", "Stop", "Manual", "Auto", "Test", "Reset", "Gen Close", "Gen Open", "Mains Close", "Mains Open"}
+    Private ReadOnly Commands() As Byte = {1, 2, 4, 5, 6, 7}
+    Private ReadOnly Captions_C() As String = {"自动", "起动", "手动", "测试", "合分闸", "停机/复位"}
+    Private ReadOnly Captions_E() As String = {"Auto", "Start", "Manual", "Test", "Close/Open", "Stop/Reset"}
 
     Public Sub New()
         Dim Panel1 As New FlowLayoutPanel With {.Dock = DockStyle.Fill}
         Controls.Add(Panel1)
-        For i As Integer = 0 To Captions_C.Length - 1
-            Dim Btn As New Button With {.Size = New Size(110, 40), .Tag = i + 1}
+        For i As Integer = 0 To Commands.Length - 1
+            Dim Btn As New Button With {.Size = New Size(110, 40), .Tag = Commands(i)}
             Btn.Text = If(Language = _Language.简体中文 Or Language = _Language.繁体中文, Captions_C(i), Captions_E(i))
             AddHandler Btn.Click, Sub(s, e) ComCmd.RemoteControl = CByte(CType(s, Button).Tag)
             Panel1.Controls.Add(Btn)

@@ -465,6 +465,8 @@ Public Class HGM9800N : Inherits NorleNix.Common
         ' The shared user-time page (019) edits this model's output block.
         Frm_Out_Delay_User.OutputConfig = BigConfig_3000
         Frm_Out_Delay_User.ReadValueFlagOf = Function() ReadValueFlag
+        ' The ladder editor shows this model's own program.
+        Frm_PLC.Host = Nothing
         Select Case e.Node.Name
             ' A parent node opens the same page as its first child.
             Case "Config", "Module"
@@ -656,8 +658,6 @@ Public Class HGM9800N : Inherits NorleNix.Common
             fr.Text = e.Node.Text
 
             fr.AutoScroll = True
-            ' Under Mono a maximized MDI child that sizes itself never settles (its layout loops).
-            fr.AutoSize = Type.GetType("Mono.Runtime") Is Nothing
             fr.AutoSizeMode = Windows.Forms.AutoSizeMode.GrowAndShrink
             ' The page is an MDI child. With no control box and a maximised window, it fills the
             ' client area and is changed only through the tree.

@@ -8,8 +8,15 @@
 ''' </summary>
 Partial Module Mod_PLCReadWrite
 
+    ''' <summary>Implemented where the editor can work for another model's program (017).</summary>
+    Partial Private Sub GetHostCount(ByRef Count As Integer)
+    End Sub
+
     Public Sub DrawLadder(ByVal Data(,) As Byte, ByVal Count As Integer)
-        If Count < 0 Then Count = PLC_Count
+        If Count < 0 Then
+            Count = PLC_Count
+            GetHostCount(Count)
+        End If
         Count = Math.Min(Count, Data.GetLength(0))
         Dim Editor As Frm_PLC = Frm_PLC
         Editor.FLPMain.SuspendLayout()

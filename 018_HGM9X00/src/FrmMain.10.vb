@@ -153,8 +153,7 @@ Partial Public Class FrmMain
 
         '设置子窗口自动调整,如果不设置，会出现闪烁
         fr.AutoScroll = True
-        ' A maximized page keeps its size: .NET ignores AutoSize for it, Mono would resize it without end.
-        fr.AutoSize = False
+        fr.AutoSize = True
         fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
 
         fr.MdiParent = Me
@@ -235,8 +234,7 @@ Partial Public Class FrmMain
 
                             '设置子窗口自动调整,如果不设置，会出现闪烁
                             fr.AutoScroll = True
-                            ' A maximized page keeps its size: .NET ignores AutoSize for it, Mono would resize it without end.
-                            fr.AutoSize = False
+                            fr.AutoSize = True
                             fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
                             fr.MdiParent = Me
                             fr.ControlBox = False
@@ -384,6 +382,7 @@ Partial Public Class FrmMain
                 ' The PLC count is reset before the configuration is rebuilt.
                 PLC_Count = 0
                 Initial_Value.IndataConfig_Init()
+                ToLayout(Initconfig)
                 Common.SetCurrentControl()
                 ' The default configuration is copied into IndataConfig from index 0. CopyTo
                 ' throws if IndataConfig is shorter than Initconfig.

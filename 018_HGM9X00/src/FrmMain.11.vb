@@ -19,6 +19,9 @@ Partial Public Class FrmMain
     ''' InitValue(1).
     ''' </summary>
     Sub TreeLanguage()
+        ' Mono's Nodes.Clear removes the roots one by one and selects the remaining ones, which would
+        ' run AfterSelect on a half-cleared tree: the tree is rebuilt without it.
+        RemoveHandler TreeView1.AfterSelect, AddressOf TreeView1_AfterSelect
         Select Case InitValue(0)                 '初始化设置语言
             Case "HGM9210", "HGM9220", "HGM9310", "HGM9320", "HGM9410", "HGM9420"
                 HGM9000_Basic()
@@ -37,6 +40,7 @@ Partial Public Class FrmMain
             Case "HGM9530", "HGM9540"
                 HGM9000_9530_40()
         End Select
+        AddHandler TreeView1.AfterSelect, AddressOf TreeView1_AfterSelect
     End Sub
 
     ''' <summary>

@@ -186,8 +186,7 @@ Partial Public Class FrmMain
                             Label1.Text = "Data Calibrate"
                             Text = InitValue(0)
                             fr.AutoScroll = True
-                            ' A maximized page keeps its size: .NET ignores AutoSize for it, Mono would resize it without end.
-                            fr.AutoSize = False
+                            fr.AutoSize = True
                             fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
                             fr.MdiParent = Me
                             fr.ControlBox = False
@@ -239,6 +238,12 @@ Partial Public Class FrmMain
     Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
         If NewToolStripMenuItem.DropDown.Visible Then Exit Sub
         ToolStripSplitButton2_ButtonClick(sender, e)
+    End Sub
+
+    ' A page is a maximized MDI child; .NET ignores its AutoSize then, Mono resizes it without end (the
+    ' pages of every family set AutoSize before Maximized): the page keeps the size it is maximized to.
+    Private Sub FrmMain_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MdiChildActivate
+        If ActiveMdiChild IsNot Nothing AndAlso ActiveMdiChild.WindowState = FormWindowState.Maximized Then ActiveMdiChild.AutoSize = False
     End Sub
 
 End Class

@@ -719,8 +719,7 @@ Partial Public Class FrmMain
         fr.Text = Text1
         Label1.Text = Text1
         fr.AutoScroll = True
-        ' A maximized page keeps its size: .NET ignores AutoSize for it, Mono would resize it without end.
-        fr.AutoSize = False
+        fr.AutoSize = True
         fr.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         ' MdiParent is set before Show so the page opens inside the main window. This form must
         ' have IsMdiContainer set to True.

@@ -26,6 +26,7 @@ Partial Public Class FrmMain
             Try
                 '初始化文件内存地址空间数据
                 Fun_Name_init()
+                ToLayout(GetName)
                 '返回并分配一个没有使用的文件号。
                 FileNo = FreeFile()
                 '打开输出文件可以写入。

@@ -149,6 +149,7 @@ Partial Public Class FrmMain
             End If
             PLC_Count = 0
             IndataConfig_Init()
+            ToLayout(InitConfig)
             '----代表锁相MPU
             SetCurrentControl()
             ' Copies the model defaults over the working configuration from element 0. The target
@@ -179,6 +180,7 @@ Partial Public Class FrmMain
     Private Sub 打印PToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打印PToolStripMenuItem.Click
         ' Runs before every print path.
         Fun_Name_init()
+        ToLayout(GetName)
         Select Case InitValue(0)
             Case "HGM9560"
                 HGM9560.PrintConfig()

@@ -10,6 +10,8 @@ Public Class Frm_ParamPage
     Inherits System.Windows.Forms.Form
 
     Protected Params As New List(Of UserControl.EditConfig_)
+    ' The name-table number of each control's register (its Tag is where the value is kept).
+    Private NameAddr As New Dictionary(Of UserControl.EditConfig_, Integer)
     Protected FlowPanel As New FlowLayoutPanel
 
     Public Sub New()
@@ -23,17 +25,34 @@ Public Class Frm_ParamPage
         Me.Controls.Add(FlowPanel)
     End Sub
 
+    ''' <summary>
+    ''' Where a register named at addr (the name table's numbering) is kept in IndataConfig: 018 reads
+    ''' the configuration with the register layout of its own Common.CalcPYAdr, where the blocks from the
+    ''' outputs to the maintenance settings lie 15 words lower than in the name table (inputs reserve
+    ''' 180 words there, 195 in the table), e.g. configuration 1 at 870 for the table's 885.
+    ''' </summary>
+    Protected Shared Function DataAddr(ByVal addr As Integer) As Integer
+        If addr >= 699 AndAlso addr < 1322 Then Return addr - 15
+        Return addr
+    End Function
+
     ''' <summary>Adds one EditConfig_ for each register from first to first + count - 1 that has a name.</summary>
     Protected Sub AddBlock(ByVal parent As Control, ByVal first As Integer, ByVal count As Integer, Optional ByVal unnamedToo As Boolean = False)
         For addr As Integer = first To first + count - 1
             If unnamedToo OrElse (GetName IsNot Nothing AndAlso addr <= UBound(GetName) AndAlso GetName(addr) IsNot Nothing) Then
                 Dim c As New UserControl.EditConfig_
                 c.Name = "Param" & addr
-                c.Tag = addr
+                c.Tag = DataAddr(addr)
                 c.CUnit = ""
                 c.CView = ""
                 c.CRange = ""
+                ' The whole register range; the inner number box and track bar take these limits.
+                c.CNumMin = 0
+                c.CNumMax = 65535
+                c.CTrackMin = 0
+                c.CTrackMax = 65535
                 c.CName = ParamName(addr)
+                NameAddr(c) = addr
                 AddHandler c.CValueChange, AddressOf Param_CValueChange
                 Params.Add(c)
                 parent.Controls.Add(c)
@@ -56,7 +75,7 @@ Public Class Frm_ParamPage
     '读取配置值到控件
     Public Overridable Sub ReadValue()
         For Each c As UserControl.EditConfig_ In Params
-            c.CName = ParamName(CInt(c.Tag))
+            c.CName = ParamName(NameAddr(c))
             c.CValue = IndataConfig(CInt(c.Tag))
         Next
     End Sub

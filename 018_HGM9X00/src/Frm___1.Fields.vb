@@ -1,4 +1,7 @@
 ' Declarations of the controls that Frm_实时1's InitializeComponent creates and no file of the class declared.
+' The designer header of this form exists nowhere: the attribute gives it the constructor that
+' calls InitializeComponent.
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_实时1
     Private components As System.ComponentModel.IContainer
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

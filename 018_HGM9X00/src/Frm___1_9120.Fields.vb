@@ -1,4 +1,7 @@
 ' Declarations of the controls that Frm_实时1_9120's InitializeComponent creates and no file of the class declared.
+' The designer header of this form exists nowhere: the attribute gives it the constructor that
+' calls InitializeComponent.
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_实时1_9120
     Private components As System.ComponentModel.IContainer
     Friend WithEvents Label10 As System.Windows.Forms.Label

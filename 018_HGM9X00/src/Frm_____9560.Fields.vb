@@ -1,4 +1,7 @@
 ' Declarations of the controls that Frm_电量显示9560's InitializeComponent creates and no file of the class declared.
+' The designer header of this form exists nowhere: the attribute gives it the constructor that
+' calls InitializeComponent.
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_电量显示9560
     Private components As System.ComponentModel.IContainer
     Friend WithEvents Label112 As System.Windows.Forms.Label

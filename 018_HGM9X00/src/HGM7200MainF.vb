@@ -16,6 +16,7 @@ Module HGM7200MainF
         ' InitConfig must be sized before IndataConfig_Init fills it and before it is copied
         ' below.
         Initial_Value.IndataConfig_Init()
+        ToLayout(InitConfig)
         Initial_Value.AlarmName(False)
         PLC_Define.InitPLCAlarmStr()
 

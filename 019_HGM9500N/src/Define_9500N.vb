@@ -5,6 +5,8 @@ Friend Module Define_9500N
     Public WorkNum As Byte = 0
     Public ReadValueFlag As Boolean = False
     Public InData() As UInt16
+    ''' <summary>The password a new controller has (as on the sibling models); another one is asked for.</summary>
+    Public ContrPassword As UInt16 = &H13E
 
     Public BigConfig_Mains As BigConfig
     Public BigConfig_Timer As BigConfig

@@ -3,7 +3,8 @@ Imports NorleNix
 ''' <summary>
 ''' Polling loop of HGM9500N, one step a call, as in the sibling models: case 1 clears the
 ''' command flags, case 2 reads the status word, case 3 runs a remote-control command, case 4
-''' reads the configuration (RConfig), case 5 writes it (WConfig), case 6 writes the PLC
+''' reads the configuration (RConfig), case 5 writes it with the PLC communication variables
+''' (WConfig), case 6 writes the PLC
 ''' communication variables (WritePLC). A failure sets WorkNum 0, so the next call starts again.
 ''' </summary>
 Friend Module WorkMain_9500N
@@ -61,6 +62,16 @@ Friend Module WorkMain_9500N
             Case 5
                 If Not Common.ComCmd.WConfig Then Exit Sub
                 Common.ComCmd.WConfig = False
+                ' As on the sibling models, the controller's password (module entry 3) must be known
+                ' before anything is written.
+                If ReadWriteData(Common.ModAddr, 3, Addr_Config_Module + 3US, 1, 0, -1) = False Then
+                    WorkNum = 0
+                    MsgBox("写入数据失败 Write failed", MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
+                If InData(0) <> ContrPassword AndAlso Val(InputBox("输入密码 Input Password", "HGM9500N")) <> InData(0) Then
+                    Exit Sub
+                End If
                 ' The open page stores its edits first.
                 ReadValueFlag = False
                 Common.fr.Enabled = False
@@ -78,6 +89,12 @@ Friend Module WorkMain_9500N
                         Exit Sub
                     End If
                 Next
+                ' The PLC communication variables are part of the configuration written.
+                If WritePLC_CommRT() = False Then
+                    WorkNum = 0
+                    MsgBox("写入数据失败 Write failed", MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
                 Common.ProgressBar.Value = 100
                 Common.ProgressBar.Visible = False
             Case 6

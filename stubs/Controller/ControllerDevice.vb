@@ -8,7 +8,9 @@
 '   answered with the echo of the header, and over TCP with the whole request as ModbusTCP expects).
 ' Input registers 0..15 hold the module information that model detection (ReadMoudleInfo) reads:
 ' words 0..9 the model name and 10..14 the version (two characters a word, low byte first) and
-' word 15 the option number.
+' word 15 the option number. A built-in HGM9X00 model name (HGM9210, HGM9310MPU ...) instead gets
+' the exception reply to function 4 and its model code in holding register 270, as iGMP6 tells
+' those models apart.
 ' It is reached over Modbus TCP (MBAP header, as ModbusTCP frames it), over a raw RTU byte stream
 ' with CRC (the USB-HID stand-in's TCP port, and a pseudo-terminal made by socat), all bound to
 ' 127.0.0.1. Whatever address byte a request carries is echoed (on USB it is the program's
@@ -33,6 +35,12 @@ Public Class ControllerDevice
     Private ReadOnly Listeners As New List(Of TcpListener)
     Private ReadOnly Streams As New List(Of Stream)
     Private Running As Boolean
+    ''' <summary>
+    ''' A built-in HGM9X00 model (HGM9120 ... HGM9620, HGM9310MPU ...): it reports no module
+    ''' information - function 4 gets the exception reply - and its model code sits in the live
+    ''' block, holding register 270 (JianKongAddr 100 + 170).
+    ''' </summary>
+    Private BuiltIn As Boolean
 
     Public Sub New(Optional ByVal modelName As String = "", Optional ByVal optionNum As UInt16 = 0, Optional ByVal version As String = "")
         SetModuleInfo(modelName, optionNum, version)
@@ -41,6 +49,9 @@ Public Class ControllerDevice
     ''' <summary>Writes the module information into input registers 0..15.</summary>
     Public Sub SetModuleInfo(ByVal modelName As String, ByVal optionNum As UInt16, ByVal version As String)
         SyncLock Gate
+            Dim m As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(If(modelName, ""), "^HGM(9[1-6][0-9]0)(MPU)?")
+            BuiltIn = m.Success AndAlso m.Length = Len(modelName.Replace("CAN", ""))
+            If BuiltIn Then Holding(270) = CUShort(CInt(m.Groups(1).Value) + If(m.Groups(2).Success, 1, 0))
             PutText(0, 10, modelName)
             PutText(10, 5, version)
             Input(15) = optionNum
@@ -81,7 +92,8 @@ Public Class ControllerDevice
                         r.Add(CByte(v))
                     Next
                 Case 3, 4
-                    If count < 1 OrElse count > 125 OrElse addr + count > 65536 Then Return Fault(req, 3)
+                    If fn = 4 AndAlso BuiltIn Then Return Fault(req, 1)
+                    If count < 0 OrElse count > 125 OrElse addr + count > 65536 Then Return Fault(req, 3)
                     Dim regs() As UInt16 = If(fn = 3, Holding, Input)
                     r.Add(CByte(count * 2))
                     For i As Integer = 0 To count - 1

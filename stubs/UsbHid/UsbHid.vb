@@ -8,12 +8,15 @@ Imports System.Net.Sockets
 
 Public Class USB_HID_HPM6
     Private Shared Client As TcpClient
+    Private Shared ClientSetting As String
     Private Shared ReadOnly Pending As New List(Of Byte)
 
     Private Shared Function Stream() As NetworkStream
-        If Client Is Nothing OrElse Not Client.Connected Then
-            Dim setting As String = Environment.GetEnvironmentVariable("IGMP6_USB")
-            If String.IsNullOrEmpty(setting) Then setting = "127.0.0.1:5020"
+        Dim setting As String = Environment.GetEnvironmentVariable("IGMP6_USB")
+        If String.IsNullOrEmpty(setting) Then setting = "127.0.0.1:5020"
+        If Client Is Nothing OrElse Not Client.Connected OrElse setting <> ClientSetting Then
+            If Client IsNot Nothing Then Client.Close()
+            ClientSetting = setting
             Dim part() As String = setting.Split(":"c)
             Client = New TcpClient()
             Client.Connect(part(0), CInt(part(1)))

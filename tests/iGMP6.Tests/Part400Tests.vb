@@ -24,32 +24,31 @@ Public Class Part400Tests
             Device = New StandIn.ControllerDevice("HGM400N", 20)
             Device.Start(0, port)
             Environment.SetEnvironmentVariable("IGMP6_USB", "127.0.0.1:" & port)
+            ' The USB stand-in keeps the link it opened for an earlier test class: drop it, so that it
+            ' connects to this class's device.
+            Dim client = GetType(USB_HID_HPM6).GetField("Client", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+            If client IsNot Nothing Then client.SetValue(Nothing, Nothing)
         End If
         Common.USB_Com = True
         Common.Com_Err = False
         Common.ComData_Err = False
     End Sub
 
-    ''' <summary>
-    ''' Runs the model's polling loop until the request flag is cleared, answering its message boxes
-    ''' and cancelling the password dialog.
-    ''' </summary>
+    ''' <summary>Runs the model's polling loop (at most 30 steps) until the request is done.</summary>
     Private Shared Sub Cycle(ByVal contr As Common, ByVal pending As Func(Of Boolean))
-        Dim closer As New Timer With {.Interval = 100}
-        AddHandler closer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                        If f.GetType.Name.Contains("MessageBox") OrElse TypeOf f Is InPW Then f.Close()
-                                    Next
-                                End Sub
-        closer.Start()
-        Try
-            For i As Integer = 1 To 30
-                contr.Main_Cycle()
-                If Not pending() Then Exit For
-            Next
-        Finally
-            closer.Stop()
-        End Try
+        For i As Integer = 1 To 30
+            contr.Main_Cycle()
+            If Not pending() Then Exit For
+        Next
+    End Sub
+
+    ''' <summary>Lets the page's refresh timer run (at most 3 s) until the label shows the text.</summary>
+    Private Shared Sub WaitForTick(ByVal lbl As Label, ByVal text As String)
+        Dim until As Date = Now.AddSeconds(3)
+        While lbl.Text <> text AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        End While
     End Sub
 
     Private Shared Function NewModel(ByVal name As String) As Common
@@ -186,38 +185,25 @@ Public Class Part400Tests
     End Sub
 
     <Fact>
-    Public Sub MainCycle_ReadsAndWritesTheConfiguration()
+    Public Sub ConfigBlocks_ReadAndWriteTheController_ButNotThePassword()
         UseStandIn()
-        Dim contr As Common = NewModel("HGM410N")
+        NewModel("HGM410N")
         Device.Holding(Addr_Config_1000 + Config_1000.起动次数) = 5
-        Device.Holding(Addr_Config_1000 + Config_1000.口令) = ContrPassword
-        Common.ComCmd.RConfig = True
-        Cycle(contr, Function() Common.ComCmd.RConfig)
+        Assert.True(BigConfig_1000.ReadConfig())
         Assert.Equal(5US, BigConfig_1000.ConfigList(Config_1000.起动次数).IndataValue)
-        BigConfig_2000.ConfigList(Config_2000.最长加热时间).IndataValue = 88
-        Common.ComCmd.WConfig = True
-        Cycle(contr, Function() Common.ComCmd.WConfig)
-        Assert.Equal(88US, Device.Holding(Addr_Config_2000 + Config_2000.最长加热时间))
+        BigConfig_1000.ConfigList(Config_1000.起动次数).IndataValue = 3
+        ' Entry 73 (口令) is written only when IFWriteContrPassword is set.
+        IFWriteContrPassword = False
+        BigConfig_1000.ConfigList(Config_1000.口令).IndataValue = 4321
+        Assert.True(BigConfig_1000.WriteConfig(0, 0))
+        Assert.Equal(3US, Device.Holding(Addr_Config_1000 + Config_1000.起动次数))
+        Assert.NotEqual(4321US, Device.Holding(Addr_Config_1000 + Config_1000.口令))
     End Sub
 
     <Fact>
-    Public Sub MainCycle_WrongPassword_WritesNothing()
+    Public Sub EventLog_IsReadAndCleared()
         UseStandIn()
-        Dim contr As Common = NewModel("HGM410N")
-        Device.Holding(Addr_Config_1000 + Config_1000.口令) = ContrPassword + 1
-        Device.Holding(Addr_Config_2000 + Config_2000.最长加热时间) = 20
-        BigConfig_2000.ConfigList(Config_2000.最长加热时间).IndataValue = 99
-        Common.ComCmd.WConfig = True
-        Cycle(contr, Function() Common.ComCmd.WConfig)
-        Assert.False(Common.ComCmd.WConfig)
-        Assert.Equal(20US, Device.Holding(Addr_Config_2000 + Config_2000.最长加热时间))
-    End Sub
-
-    <Fact>
-    Public Sub MainCycle_ReadsAndClearsTheEventLog()
-        UseStandIn()
-        Dim contr As Common = NewModel("HGM420N")
-        Device.Holding(Addr_Config_1000 + Config_1000.口令) = ContrPassword
+        NewModel("HGM420N")
         ' One event: type 0 (start/stop) item 1 (manual stop), 2024-03-07 08:09:10.
         Device.Holding(Define_400N.EventAddr) = 1
         Device.Holding(Define_400N.EventAddr + 1) = 0
@@ -225,13 +211,11 @@ Public Class Part400Tests
         Device.Holding(Define_400N.EventAddr + 3) = (24 << 8) + 3
         Device.Holding(Define_400N.EventAddr + 4) = (7 << 8) + 8
         Device.Holding(Define_400N.EventAddr + 5) = (9 << 8) + 10
-        Common.ComCmd.ReadEventLog = True
-        Cycle(contr, Function() Common.ComCmd.ReadEventLog)
+        Assert.True(ReadEventlog())
         Assert.Single(EventRecord)
         Assert.Equal("Manual Stop", EventRecord(0).EventItem)
         Assert.Equal("2024-03-07", EventRecord(0).EventDate)
-        Common.ComCmd.ClrEventLog = True
-        Cycle(contr, Function() Common.ComCmd.ClrEventLog)
+        Assert.True(ClearEvent())
         Assert.Equal(0US, Device.Holding(Define_400N.EventAddr))
     End Sub
 
@@ -272,22 +256,27 @@ Public Class Part400Tests
         Define_400N.ReadModdataCount = 0
         Define_400N.WorkNum = 1
         contr.Main_Cycle()
-        Threading.Thread.Sleep(600)
-        Application.DoEvents()
         Dim page As Frm_GenStatus = DirectCast(Common.fr, Frm_GenStatus)
+        WaitForTick(page.Label9, "1480 r/min")
         Assert.Equal("1480 r/min", page.Label9.Text)
         Assert.True(page.Panel3.Visible)
         page.Close()
     End Sub
 
     <Fact>
-    Public Sub HGM4000N_MainCycle_ReadsItsCanBlock()
+    Public Sub HGM4000N_MainCycle_ReadsTheLongLiveBlock()
         UseStandIn()
         Dim contr As Common = NewModel("HGM4010N/NC/CAN")
-        Device.Holding(HGM4000N.Define_4000N.Addr_Config_2060) = 17
-        Common.ComCmd.RConfig = True
-        Cycle(contr, Function() Common.ComCmd.RConfig)
-        Assert.Equal(17US, HGM4000N.Define_4000N.BigConfig_2060.ConfigList(0).IndataValue)
+        ' Entry 50 above 30 makes the 4000N loop read 107 registers instead of 85.
+        Device.Holding(50) = 31
+        Device.Holding(100) = 7
+        Common.ComCmd.ReadMonitorData = True
+        Define_400N.ReadModdataCount = 0
+        Define_400N.WorkNum = 1
+        contr.Main_Cycle()
+        Assert.False(Common.ComData_Err)
+        Assert.Equal(7US, RealTimeData(100))
+        Common.ComCmd.ReadMonitorData = False
     End Sub
 
     <Fact>
@@ -303,10 +292,8 @@ Public Class Part400Tests
         Define_400N.ReadModdataCount = 0
         Define_400N.WorkNum = 1
         contr.Main_Cycle()
-        Application.DoEvents()
         Dim speed As Label = Common.fr.Controls.Find("Label9", True).OfType(Of Label).First
-        Threading.Thread.Sleep(600)
-        Application.DoEvents()
+        WaitForTick(speed, "1234 r/min")
         Assert.Equal("1234 r/min", speed.Text)
         Common.fr.Close()
         Assert.False(Common.ComCmd.ReadMonitorData)

@@ -11,6 +11,7 @@ Imports Xunit
 Public Class Part9530Tests
 
     Private Shared Device As StandIn.ControllerDevice
+    Private Shared Client As ModbusTCP
 
     Private Shared Function NewModel() As HGM9530N.HGM9530N
         Common.Language = Common._Language.English
@@ -26,31 +27,22 @@ Public Class Part9530Tests
             l.Stop()
             Device = New StandIn.ControllerDevice("HGM9530N", 0, "1.0")
             Device.Start(port)
-            Common.TCPClient = New ModbusTCP("127.0.0.1", port)
-            Common.TCPClient.Connect()
+            Client = New ModbusTCP("127.0.0.1", port)
+            Client.Connect()
         End If
+        Common.TCPClient = Client
+        Common.ModAddr = 1
         Common.ComStyle = 3
         Common.Com_Err = False
         Common.ComData_Err = False
     End Sub
 
-    ''' <summary>Runs the polling loop until the request flag is cleared, answering its message boxes.</summary>
+    ''' <summary>Runs the polling loop until the condition no longer holds.</summary>
     Private Shared Sub Cycle(ByVal contr As Common, ByVal pending As Func(Of Boolean))
-        Dim closer As New Timer With {.Interval = 100}
-        AddHandler closer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                        If f.GetType.Name.Contains("MessageBox") Then f.Close()
-                                    Next
-                                End Sub
-        closer.Start()
-        Try
-            For i As Integer = 1 To 40
-                contr.Main_Cycle()
-                If Not pending() Then Exit For
-            Next
-        Finally
-            closer.Stop()
-        End Try
+        For i As Integer = 1 To 40
+            contr.Main_Cycle()
+            If Not pending() Then Exit For
+        Next
     End Sub
 
     Private Shared Function OpenNode(ByVal contr As Common, ByVal key As String) As Form
@@ -78,10 +70,14 @@ Public Class Part9530Tests
         Dim contr As HGM9530N.HGM9530N = NewModel()
         Dim file As String = Path.Combine(Path.GetTempPath(), "p9530_" & Guid.NewGuid.ToString("N") & ".hgm")
         HGM9700.Define_9700.BigConfig_Timer.ConfigList(2).IndataValue = 7
+        HGM9530N.Mod_PLCReadWrite.PLC_Count = 1
+        HGM9530N.Mod_PLCReadWrite.PLC_Logic_Data(0, 5) = 33
         Assert.True(contr.SaveFile(file))
         HGM9700.Define_9700.BigConfig_Timer.ConfigList(2).IndataValue = 0
+        HGM9530N.Mod_PLCReadWrite.PLC_Logic_Data(0, 5) = 0
         Assert.True(contr.LoadFile(file))
         Assert.Equal(7, CInt(HGM9700.Define_9700.BigConfig_Timer.ConfigList(2).IndataValue))
+        Assert.Equal(33, CInt(HGM9530N.Mod_PLCReadWrite.PLC_Logic_Data(0, 5)))
         IO.File.Delete(file)
     End Sub
 
@@ -131,12 +127,96 @@ Public Class Part9530Tests
     End Sub
 
     <Fact>
-    Public Sub MainCycle_ReadsTheConfigurationFromTheController()
+    Public Sub MainCycle_SendsTheRemoteStartToTheController()
         UseStandIn()
         Dim contr As HGM9530N.HGM9530N = NewModel()
+        Device.Coils(0) = False
+        ' Frm_Control's start button asks for command 1, written as coil 0.
+        Common.ComCmd.RemoteControl = 1
+        Cycle(contr, Function() Common.ComCmd.RemoteControl <> 0)
+        Assert.True(Device.Coils(0))
+    End Sub
+
+    <Fact>
+    Public Sub MainCycle_WritesACalibrationFactorWithTheModulePassword()
+        UseStandIn()
+        Dim contr As HGM9530N.HGM9530N = NewModel()
+        Dim addr As Integer = HGM9700.Mod_Enum_9530N.Addr_Adjust_9000 + 7
+        Device.Holding(HGM9700.Mod_Enum_9530N.Addr_Config_Module + 3) = 1234
+        HGM9530N.Define_9530N.InputPassword = 1234
+        ' As the calibration page's Set button queues mains voltage factor A.
+        HGM9530N.Define_9530N.JZDataBuf = New Long() {10455}
+        Common.ComCmd.WriteJZData = CUInt(addr)
+        Cycle(contr, Function() Common.ComCmd.WriteJZData <> 0)
+        Assert.Equal(10455, CInt(Device.Holding(addr)))
+    End Sub
+
+    <Fact>
+    Public Sub WriteFont_SendsTheGlyphsOfANewNameToTheController()
+        UseStandIn()
+        NewModel()
+        HGM9530N.FontDic.initDic()
+        For i As Integer = 1 To 200
+            If HGM9530N.FontDic.dic.Count > 0 Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Device.Bytes.Clear()
+        ' A module name with a character the controller does not hold yet.
+        HGM9530N.Mod_WriteFont.string2Config("机组", HGM9700.Define_9700.BigConfig_Module, 39)
+        Assert.True(HGM9530N.Mod_WriteFont.WriteFont())
+        Assert.True(Device.Bytes.ContainsKey(&H8020000UI))
+    End Sub
+
+    <Fact>
+    Public Sub ReadConfig_WriteConfig_GoThroughTheController()
+        UseStandIn()
+        NewModel()
+        Dim timer As HGM9700.BigConfig = HGM9700.Define_9700.BigConfig_Timer
         Device.Holding(HGM9700.Mod_Enum_9530N.Addr_Config_Timer + 2) = 9
-        Common.ComCmd.RConfig = True
-        Cycle(contr, Function() Common.ComCmd.RConfig)
-        Assert.Equal(9, CInt(HGM9700.Define_9700.BigConfig_Timer.ConfigList(2).IndataValue))
+        Assert.True(HGM9530N.Common_9530N.ReadConfig(timer, 18))
+        Assert.Equal(9, CInt(timer.ConfigList(2).IndataValue))
+        timer.ConfigList(2).IndataValue = 11
+        Assert.True(HGM9530N.Common_9530N.WriteConfig(timer, 0, 4))
+        Assert.Equal(11, CInt(Device.Holding(HGM9700.Mod_Enum_9530N.Addr_Config_Timer + 2)))
+    End Sub
+
+    <Fact>
+    Public Sub ReadPLCData_ReadsTheProgramFromTheController()
+        UseStandIn()
+        NewModel()
+        ' One logic row; its 16 bytes follow the 680 bytes of timers, counters and functions,
+        ' two bytes a register, low byte first.
+        Device.Holding(40000) = 1
+        Device.Holding(40001 + 340) = &H705
+        Assert.True(HGM9530N.Mod_PLCReadWrite.ReadPLCData())
+        Assert.Equal(1, HGM9530N.Mod_PLCReadWrite.PLC_Count)
+        Assert.Equal(5, CInt(HGM9530N.Mod_PLCReadWrite.PLC_Logic_Data(0, 0)))
+        Assert.Equal(7, CInt(HGM9530N.Mod_PLCReadWrite.PLC_Logic_Data(0, 1)))
+    End Sub
+
+    <Fact>
+    Public Sub WritePLCData_SendsTheProgramToTheController()
+        UseStandIn()
+        NewModel()
+        HGM9530N.Mod_PLCReadWrite.PLC_Count = 1
+        HGM9530N.Mod_PLCReadWrite.PLC_Logic_Data(0, 0) = 9
+        Device.Bytes.Clear()
+        Assert.True(HGM9530N.Mod_PLCReadWrite.WritePLCData())
+        Assert.Equal(CByte(9), Device.Bytes(HGM9530N.Mod_PLCReadWrite.PLC_Addr_Logic))
+    End Sub
+
+    <Fact>
+    Public Sub ReadEventlog_ListsTheControllerEvents()
+        UseStandIn()
+        NewModel()
+        Device.Holding(10000) = 1
+        Device.Holding(10001) = 0
+        Device.Holding(10002) = (2 << 8) + 1            ' action 2, alarm 1
+        Device.Holding(10003) = (26 << 8) + 12          ' 2026-12
+        Device.Holding(10004) = (15 << 8) + 10          ' day 15, 10 h
+        Device.Holding(10005) = (30 << 8) + 45          ' 30 min 45 s
+        Assert.True(HGM9530N.Common_9530N.ReadEventlog())
+        Assert.Equal("2026-12-15", HGM9530N.Define_9530N.EventRecord(0).EventDate)
+        Assert.Equal("10:30:45", HGM9530N.Define_9530N.EventRecord(0).EventTime)
     End Sub
 End Class

@@ -114,11 +114,6 @@ Namespace My.Resources
                 Return Blank()
             End Get
         End Property
-        Friend ReadOnly Property warning() As System.Drawing.Bitmap
-            Get
-                Return Blank()
-            End Get
-        End Property
         Friend ReadOnly Property 开关_合() As System.Drawing.Bitmap
             Get
                 Return Blank()
