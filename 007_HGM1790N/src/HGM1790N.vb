@@ -150,6 +150,8 @@ Public Class HGM1790N
                 fr = New Frm_TimeAdjust
             Case "DataAdjust"
                 fr = New Frm_Calibrate_VoltCurrent
+            Case Else
+                Exit Sub
         End Select
         If fr Is Nothing Then Exit Sub
 

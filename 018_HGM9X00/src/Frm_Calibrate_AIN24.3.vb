@@ -1,5 +1,5 @@
 ''' <summary>
-''' The write buttons of channels 6 to 23, which nothing joined. Each does what the buttons of
+''' The write buttons of channels 6 to 23 and Button33/Button49, which nothing joined. Each does what the buttons of
 ''' channels 0 to 5 do (Button26, Button11, Button10, Button44, Button45, Button1): the entered value
 ''' of its channel, scaled by the channel's coefficients, is queued for register &amp;H2710 + channel
 ''' when it lies within 700..1300. A button's channel is that of the box declared beside it (the
@@ -43,5 +43,34 @@ Partial Public Class Frm_Calibrate_AIN24
             Exit Sub
         End Try
         ComCmd.WriteJZData = &H2710 + n
+    End Sub
+
+    ' The two remaining buttons do what they do on the sibling page Frm_Calibrate_AIN24_S02:
+    ' Button49 queues &HFF under code 10024, Button33 resets the corrections (the five PT100 ones in
+    ' PT100 mode, otherwise all 24 channels).
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
+        ReDim JZDataBuf(0)
+        JZDataBuf(0) = &HFF
+        ComCmd.WriteJZData = 10024
+    End Sub
+
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
+        Err1.Clear()
+        If CheckBox1.Checked Then
+            ReDim JZDataBuf(4)
+            For i As Integer = 0 To 4
+                JZDataBuf(i) = 0
+            Next
+            ComCmd.WriteJZData = AIN24_15_19_Addr
+        Else
+            ReDim JZDataBuf(23)
+            For i As Byte = 0 To 13
+                JZDataBuf(i) = &HFFC5          ' the offset constant as the 16-bit word written
+            Next
+            For i As Byte = 14 To 23
+                JZDataBuf(i) = 1000
+            Next
+            ComCmd.WriteJZData = 10000
+        End If
     End Sub
 End Class

@@ -606,11 +606,11 @@ Public Class Frm_Calibrate_AIN24_S02
             Next
             ComCmd.WriteJZData = AIN24_15_19_Addr
         Else
-            ' Otherwise all 24 channels are reset. Channels 0 to 13 get the offset constant,
-            ' reinterpreted as signed 16-bit, and channels 14 to 23 get the ratio 1000.
+            ' Otherwise all 24 channels are reset. Channels 0 to 13 get the offset word &HFFC5 (-59
+            ' as a signed 16-bit value), and channels 14 to 23 get the ratio 1000.
             ReDim JZDataBuf(23)
             For i As Byte = 0 To 13
-                JZDataBuf(i) = SharedFun.Cint16(&HFFC5)
+                JZDataBuf(i) = &HFFC5
             Next
             For i As Byte = 14 To 23
                 JZDataBuf(i) = 1000

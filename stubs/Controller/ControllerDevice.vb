@@ -6,6 +6,7 @@
 '   16 write registers, and the program's own 9 (32-bit address + 16-bit length, answered with the
 '   echo of the request) and &HA (32-bit address, a byte count and the bytes, kept in a byte store;
 '   answered with the echo of the header, and over TCP with the whole request as ModbusTCP expects).
+'   The picture uploads' short forms of 9 and &HA (16-bit address) get the echo of the whole request.
 ' Input registers 0..15 hold the module information that model detection (ReadMoudleInfo) reads:
 ' words 0..9 the model name and 10..14 the version (two characters a word, low byte first) and
 ' word 15 the option number. A built-in HGM9X00 model name (HGM9210, HGM9310MPU ...) instead gets
@@ -155,6 +156,18 @@ Public Class ControllerDevice
     End Function
 
     ''' <summary>Length of the RTU request that starts with these bytes (0 = not yet known).</summary>
+    ''' <summary>
+    ''' Length of a short function 9 (addr, 9, start16, count16, CRC) or &amp;HA (addr, &amp;HA,
+    ''' offset16, n, n bytes, CRC) frame at the head of buf, told from the long forms by its CRC; 0 if none.
+    ''' </summary>
+    Private Shared Function ShortLength(ByVal buf As List(Of Byte)) As Integer
+        If buf.Count < 5 Then Return 0
+        Dim len As Integer = If(buf(1) = 9, 8, If(buf(1) = &HA, 7 + buf(4), 0))
+        If len = 0 OrElse buf.Count < len Then Return 0
+        Dim crc() As Byte = WithCrc(buf.GetRange(0, len - 2).ToArray())
+        Return If(crc(len - 2) = buf(len - 2) AndAlso crc(len - 1) = buf(len - 1), len, 0)
+    End Function
+
     Private Shared Function RtuLength(ByVal buf As List(Of Byte)) As Integer
         If buf.Count < 2 Then Return 0
         Select Case buf(1)
@@ -258,6 +271,23 @@ Public Class ControllerDevice
                     buf.Add(one(i))
                 Next
                 Do
+                    ' The picture upload's short forms (16-bit address) get the echo of the request.
+                    Dim shortLen As Integer = ShortLength(buf)
+                    If shortLen > 0 Then
+                        Dim req() As Byte = buf.GetRange(0, shortLen - 2).ToArray()
+                        buf.RemoveRange(0, shortLen)
+                        SyncLock Gate
+                            If req(1) = &HA Then
+                                For i As Integer = 0 To req(4) - 1
+                                    Bytes(CUInt((CInt(req(2)) << 8 Or req(3)) + i)) = req(5 + i)
+                                Next
+                            End If
+                        End SyncLock
+                        Dim echo() As Byte = WithCrc(req)
+                        s.Write(echo, 0, echo.Length)
+                        s.Flush()
+                        Continue Do
+                    End If
                     Dim need As Integer = RtuLength(buf)
                     If need < 0 Then buf.Clear() : Exit Do
                     If need = 0 OrElse buf.Count < need Then Exit Do

@@ -32,6 +32,16 @@ Public Class Part400Tests
         Common.USB_Com = True
         Common.Com_Err = False
         Common.ComData_Err = False
+        ' No request left from another test; the module's password is the program's, so no step asks for it.
+        Common.ComCmd.WriteJZData = 0
+        Common.ComCmd.RemoteControl = 0
+        Common.ComCmd.RConfig = False
+        Common.ComCmd.WConfig = False
+        Common.ComCmd.ReadEventLog = False
+        Common.ComCmd.ClrEventLog = False
+        Device.Holding(Addr_Config_1000 + Config_1000.口令) = ContrPassword
+        ' A test whose link failed would meet the program's failure message boxes: stop here instead.
+        Assert.True(ReadWriteData(Common.ModAddr, 3, 0, 1), "controller stand-in not reached over the USB link")
     End Sub
 
     ''' <summary>Runs the model's polling loop (at most 30 steps) until the request is done.</summary>
@@ -233,7 +243,6 @@ Public Class Part400Tests
     Public Sub CalibrationWrite_ReachesTheController()
         UseStandIn()
         Dim contr As Common = NewModel("HGM410N")
-        Device.Holding(Addr_Config_1000 + Config_1000.口令) = ContrPassword
         ReDim JZDataBuf(Adjust.总数 - 1)
         For i As Integer = 0 To JZDataBuf.Length - 1
             JZDataBuf(i) = &HFFFF&
