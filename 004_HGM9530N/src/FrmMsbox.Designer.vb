@@ -55,7 +55,7 @@ Partial Class FrmMsbox
         resources.ApplyResources(Me.PictureBox1, "PictureBox1")
         Me.PictureBox1.BackgroundImage = Nothing
         Me.PictureBox1.Font = Nothing
-        Me.PictureBox1.Image = Global.HGM9530N.My.Resources.Resources.warning
+        Me.PictureBox1.Image = My.Resources.Resources.warning
         Me.PictureBox1.ImageLocation = Nothing
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.TabStop = False

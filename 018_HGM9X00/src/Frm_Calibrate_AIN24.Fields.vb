@@ -3,4 +3,15 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_Calibrate_AIN24
     Private components As System.ComponentModel.IContainer
+    'Form 重写 Dispose，以清理组件列表。 (the header's Dispose: without it a closed page's timer went on ticking)
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
 End Class

@@ -57,7 +57,10 @@ Public Class Frm_Mains
         Panel2.Controls.Add(GroupBox2)
         Panel2.Visible = False
         FlowPanel.Controls.Add(Panel1)
-        FlowPanel.Controls.Add(Panel2)
+        ' Panel2 lies on the form itself, over FlowPanel: FrmMain.5 places and anchors it there (in the
+        ' flow panel, Mono's scroll bars threw on the anchored panel's resize).
+        Me.Controls.Add(Panel2)
+        Panel2.BringToFront()
     End Sub
 
     Protected Overrides Sub BuildPage()

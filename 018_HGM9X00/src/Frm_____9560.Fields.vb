@@ -4,6 +4,17 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_电量显示9560
     Private components As System.ComponentModel.IContainer
+    'Form 重写 Dispose，以清理组件列表。 (the header's Dispose: without it a closed page's timer went on ticking)
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
     Friend WithEvents Label112 As System.Windows.Forms.Label
     Friend WithEvents Label115 As System.Windows.Forms.Label
     Friend WithEvents Label111 As System.Windows.Forms.Label
