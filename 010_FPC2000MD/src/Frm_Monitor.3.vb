@@ -5,7 +5,7 @@ Imports NorleNix.Common
 Partial Public Class Frm_Monitor
     Inherits System.Windows.Forms.Form
 
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
 
         ' Placeholders are shown only when both error flags are set; with just one set, the live

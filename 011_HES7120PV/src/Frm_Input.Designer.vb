@@ -77,109 +77,109 @@ Partial Class Frm_Input
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "开关量输入口1设置"
+        Me.EditConfig_1.CName = "开关量输入口1设置" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "开关量输入口1有效类型"
+        Me.EditConfig_2.CName = "开关量输入口1有效类型" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "开关量输入口1有效范围"
+        Me.EditConfig_3.CName = "开关量输入口1有效范围" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "开关量输入口1有效动作"
+        Me.EditConfig_4.CName = "开关量输入口1有效动作" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "开关量输入口1输入延时"
+        Me.EditConfig_5.CName = "开关量输入口1输入延时" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "开关量输入口2设置"
+        Me.EditConfig_6.CName = "开关量输入口2设置" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         Me.EditConfig_7.Name = "EditConfig_7"
-        Me.EditConfig_7.CName = "开关量输入口2有效类型"
+        Me.EditConfig_7.CName = "开关量输入口2有效类型" : Me.EditConfig_7.CUnit = "" : Me.EditConfig_7.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
         Me.EditConfig_8.Name = "EditConfig_8"
-        Me.EditConfig_8.CName = "开关量输入口2有效范围"
+        Me.EditConfig_8.CName = "开关量输入口2有效范围" : Me.EditConfig_8.CUnit = "" : Me.EditConfig_8.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_8)
         Me.EditConfig_9.Name = "EditConfig_9"
-        Me.EditConfig_9.CName = "开关量输入口2有效动作"
+        Me.EditConfig_9.CName = "开关量输入口2有效动作" : Me.EditConfig_9.CUnit = "" : Me.EditConfig_9.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_9)
         Me.EditConfig_10.Name = "EditConfig_10"
-        Me.EditConfig_10.CName = "开关量输入口2输入延时"
+        Me.EditConfig_10.CName = "开关量输入口2输入延时" : Me.EditConfig_10.CUnit = "" : Me.EditConfig_10.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_10)
         Me.EditConfig_11.Name = "EditConfig_11"
-        Me.EditConfig_11.CName = "开关量输入口3设置"
+        Me.EditConfig_11.CName = "开关量输入口3设置" : Me.EditConfig_11.CUnit = "" : Me.EditConfig_11.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_11)
         Me.EditConfig_12.Name = "EditConfig_12"
-        Me.EditConfig_12.CName = "开关量输入口3有效类型"
+        Me.EditConfig_12.CName = "开关量输入口3有效类型" : Me.EditConfig_12.CUnit = "" : Me.EditConfig_12.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_12)
         Me.EditConfig_13.Name = "EditConfig_13"
-        Me.EditConfig_13.CName = "开关量输入口3有效范围"
+        Me.EditConfig_13.CName = "开关量输入口3有效范围" : Me.EditConfig_13.CUnit = "" : Me.EditConfig_13.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_13)
         Me.EditConfig_14.Name = "EditConfig_14"
-        Me.EditConfig_14.CName = "开关量输入口3有效动作"
+        Me.EditConfig_14.CName = "开关量输入口3有效动作" : Me.EditConfig_14.CUnit = "" : Me.EditConfig_14.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_14)
         Me.EditConfig_15.Name = "EditConfig_15"
-        Me.EditConfig_15.CName = "开关量输入口3输入延时"
+        Me.EditConfig_15.CName = "开关量输入口3输入延时" : Me.EditConfig_15.CUnit = "" : Me.EditConfig_15.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_15)
         Me.EditConfig_16.Name = "EditConfig_16"
-        Me.EditConfig_16.CName = "开关量输入口4设置"
+        Me.EditConfig_16.CName = "开关量输入口4设置" : Me.EditConfig_16.CUnit = "" : Me.EditConfig_16.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_16)
         Me.EditConfig_17.Name = "EditConfig_17"
-        Me.EditConfig_17.CName = "开关量输入口4有效类型"
+        Me.EditConfig_17.CName = "开关量输入口4有效类型" : Me.EditConfig_17.CUnit = "" : Me.EditConfig_17.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_17)
         Me.EditConfig_18.Name = "EditConfig_18"
-        Me.EditConfig_18.CName = "开关量输入口4有效范围"
+        Me.EditConfig_18.CName = "开关量输入口4有效范围" : Me.EditConfig_18.CUnit = "" : Me.EditConfig_18.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_18)
         Me.EditConfig_19.Name = "EditConfig_19"
-        Me.EditConfig_19.CName = "开关量输入口4有效动作"
+        Me.EditConfig_19.CName = "开关量输入口4有效动作" : Me.EditConfig_19.CUnit = "" : Me.EditConfig_19.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_19)
         Me.EditConfig_20.Name = "EditConfig_20"
-        Me.EditConfig_20.CName = "开关量输入口4输入延时"
+        Me.EditConfig_20.CName = "开关量输入口4输入延时" : Me.EditConfig_20.CUnit = "" : Me.EditConfig_20.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_20)
         Me.EditConfig_21.Name = "EditConfig_21"
-        Me.EditConfig_21.CName = "开关量输入口5设置"
+        Me.EditConfig_21.CName = "开关量输入口5设置" : Me.EditConfig_21.CUnit = "" : Me.EditConfig_21.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_21)
         Me.EditConfig_22.Name = "EditConfig_22"
-        Me.EditConfig_22.CName = "开关量输入口5有效类型"
+        Me.EditConfig_22.CName = "开关量输入口5有效类型" : Me.EditConfig_22.CUnit = "" : Me.EditConfig_22.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_22)
         Me.EditConfig_23.Name = "EditConfig_23"
-        Me.EditConfig_23.CName = "开关量输入口5有效范围"
+        Me.EditConfig_23.CName = "开关量输入口5有效范围" : Me.EditConfig_23.CUnit = "" : Me.EditConfig_23.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_23)
         Me.EditConfig_24.Name = "EditConfig_24"
-        Me.EditConfig_24.CName = "开关量输入口5有效动作"
+        Me.EditConfig_24.CName = "开关量输入口5有效动作" : Me.EditConfig_24.CUnit = "" : Me.EditConfig_24.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_24)
         Me.EditConfig_25.Name = "EditConfig_25"
-        Me.EditConfig_25.CName = "开关量输入口5输入延时"
+        Me.EditConfig_25.CName = "开关量输入口5输入延时" : Me.EditConfig_25.CUnit = "" : Me.EditConfig_25.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_25)
         Me.EditConfig_26.Name = "EditConfig_26"
-        Me.EditConfig_26.CName = "开关量输入口6设置"
+        Me.EditConfig_26.CName = "开关量输入口6设置" : Me.EditConfig_26.CUnit = "" : Me.EditConfig_26.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_26)
         Me.EditConfig_27.Name = "EditConfig_27"
-        Me.EditConfig_27.CName = "开关量输入口6有效类型"
+        Me.EditConfig_27.CName = "开关量输入口6有效类型" : Me.EditConfig_27.CUnit = "" : Me.EditConfig_27.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_27)
         Me.EditConfig_28.Name = "EditConfig_28"
-        Me.EditConfig_28.CName = "开关量输入口6有效范围"
+        Me.EditConfig_28.CName = "开关量输入口6有效范围" : Me.EditConfig_28.CUnit = "" : Me.EditConfig_28.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_28)
         Me.EditConfig_29.Name = "EditConfig_29"
-        Me.EditConfig_29.CName = "开关量输入口6有效动作"
+        Me.EditConfig_29.CName = "开关量输入口6有效动作" : Me.EditConfig_29.CUnit = "" : Me.EditConfig_29.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_29)
         Me.EditConfig_30.Name = "EditConfig_30"
-        Me.EditConfig_30.CName = "开关量输入口6输入延时"
+        Me.EditConfig_30.CName = "开关量输入口6输入延时" : Me.EditConfig_30.CUnit = "" : Me.EditConfig_30.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_30)
         Me.EditConfig_31.Name = "EditConfig_31"
-        Me.EditConfig_31.CName = "开关量输入口7设置"
+        Me.EditConfig_31.CName = "开关量输入口7设置" : Me.EditConfig_31.CUnit = "" : Me.EditConfig_31.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_31)
         Me.EditConfig_32.Name = "EditConfig_32"
-        Me.EditConfig_32.CName = "开关量输入口7有效类型"
+        Me.EditConfig_32.CName = "开关量输入口7有效类型" : Me.EditConfig_32.CUnit = "" : Me.EditConfig_32.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_32)
         Me.EditConfig_33.Name = "EditConfig_33"
-        Me.EditConfig_33.CName = "开关量输入口7有效范围"
+        Me.EditConfig_33.CName = "开关量输入口7有效范围" : Me.EditConfig_33.CUnit = "" : Me.EditConfig_33.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_33)
         Me.EditConfig_34.Name = "EditConfig_34"
-        Me.EditConfig_34.CName = "开关量输入口7有效动作"
+        Me.EditConfig_34.CName = "开关量输入口7有效动作" : Me.EditConfig_34.CUnit = "" : Me.EditConfig_34.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_34)
         Me.EditConfig_35.Name = "EditConfig_35"
-        Me.EditConfig_35.CName = "开关量输入口7输入延时"
+        Me.EditConfig_35.CName = "开关量输入口7输入延时" : Me.EditConfig_35.CUnit = "" : Me.EditConfig_35.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_35)
         Me.Label1.AutoSize = True
         Me.Label1.Name = "Label1"

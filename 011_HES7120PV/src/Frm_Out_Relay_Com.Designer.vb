@@ -40,40 +40,40 @@ Partial Class Frm_Out_Relay_Com
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "自定义组合输出配置内容A或输出1有效类型"
+        Me.EditConfig_1.CName = "自定义组合输出配置内容A或输出1有效类型" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "自定义组合输出配置内容A或输出1内容"
+        Me.EditConfig_2.CName = "自定义组合输出配置内容A或输出1内容" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "自定义组合输出配置内容A或输出2有效类型"
+        Me.EditConfig_3.CName = "自定义组合输出配置内容A或输出2有效类型" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "自定义组合输出配置内容A或输出2内容"
+        Me.EditConfig_4.CName = "自定义组合输出配置内容A或输出2内容" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "自定义组合输出配置内容A与输出有效类型"
+        Me.EditConfig_5.CName = "自定义组合输出配置内容A与输出有效类型" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "自定义组合输出配置内容A与输出内容"
+        Me.EditConfig_6.CName = "自定义组合输出配置内容A与输出内容" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         Me.EditConfig_7.Name = "EditConfig_7"
-        Me.EditConfig_7.CName = "自定义组合输出配置内容B或输出1有效类型"
+        Me.EditConfig_7.CName = "自定义组合输出配置内容B或输出1有效类型" : Me.EditConfig_7.CUnit = "" : Me.EditConfig_7.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
         Me.EditConfig_8.Name = "EditConfig_8"
-        Me.EditConfig_8.CName = "自定义组合输出配置内容B或输出1内容"
+        Me.EditConfig_8.CName = "自定义组合输出配置内容B或输出1内容" : Me.EditConfig_8.CUnit = "" : Me.EditConfig_8.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_8)
         Me.EditConfig_9.Name = "EditConfig_9"
-        Me.EditConfig_9.CName = "自定义组合输出配置内容B或输出2有效类型"
+        Me.EditConfig_9.CName = "自定义组合输出配置内容B或输出2有效类型" : Me.EditConfig_9.CUnit = "" : Me.EditConfig_9.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_9)
         Me.EditConfig_10.Name = "EditConfig_10"
-        Me.EditConfig_10.CName = "自定义组合输出配置内容B或输出2内容"
+        Me.EditConfig_10.CName = "自定义组合输出配置内容B或输出2内容" : Me.EditConfig_10.CUnit = "" : Me.EditConfig_10.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_10)
         Me.EditConfig_11.Name = "EditConfig_11"
-        Me.EditConfig_11.CName = "自定义组合输出配置内容B与输出有效类型"
+        Me.EditConfig_11.CName = "自定义组合输出配置内容B与输出有效类型" : Me.EditConfig_11.CUnit = "" : Me.EditConfig_11.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_11)
         Me.EditConfig_12.Name = "EditConfig_12"
-        Me.EditConfig_12.CName = "自定义组合输出配置内容B与输出内容"
+        Me.EditConfig_12.CName = "自定义组合输出配置内容B与输出内容" : Me.EditConfig_12.CUnit = "" : Me.EditConfig_12.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_12)
         '
         'Frm_Out_Relay_Com

@@ -41,25 +41,25 @@ Partial Class Frm_Cloud
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "经度2"
+        Me.EditConfig_1.CName = "经度2" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "纬度1"
+        Me.EditConfig_2.CName = "纬度1" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "纬度2"
+        Me.EditConfig_3.CName = "纬度2" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "海拔1"
+        Me.EditConfig_4.CName = "海拔1" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "海拔2"
+        Me.EditConfig_5.CName = "海拔2" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "历史数据间隔"
+        Me.EditConfig_6.CName = "历史数据间隔" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         Me.EditConfig_7.Name = "EditConfig_7"
-        Me.EditConfig_7.CName = "实时数据上传间隔"
+        Me.EditConfig_7.CName = "实时数据上传间隔" : Me.EditConfig_7.CUnit = "" : Me.EditConfig_7.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
         Me.Label1.AutoSize = True
         Me.Label1.Name = "Label1"

@@ -46,46 +46,46 @@ Partial Class Frm_Gens_V
         Me.CheckBox1.Text = "发电过压停机使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox1)
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "发电过压停机百分比"
+        Me.EditConfig_1.CName = "发电过压停机百分比" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "发电过压停机延时值"
+        Me.EditConfig_2.CName = "发电过压停机延时值" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.CheckBox2.AutoSize = True
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Text = "发电欠压停机使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "发电欠压停机百分比"
+        Me.EditConfig_3.CName = "发电欠压停机百分比" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "发电欠压停机延时值"
+        Me.EditConfig_4.CName = "发电欠压停机延时值" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.CheckBox3.AutoSize = True
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Text = "发电过压警告使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox3)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "发电过压警告百分比"
+        Me.EditConfig_5.CName = "发电过压警告百分比" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "发电过压警告返回值"
+        Me.EditConfig_6.CName = "发电过压警告返回值" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         Me.EditConfig_7.Name = "EditConfig_7"
-        Me.EditConfig_7.CName = "发电过压警告延时值"
+        Me.EditConfig_7.CName = "发电过压警告延时值" : Me.EditConfig_7.CUnit = "" : Me.EditConfig_7.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
         Me.CheckBox4.AutoSize = True
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Text = "发电欠压警告使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox4)
         Me.EditConfig_8.Name = "EditConfig_8"
-        Me.EditConfig_8.CName = "发电欠压警告百分比"
+        Me.EditConfig_8.CName = "发电欠压警告百分比" : Me.EditConfig_8.CUnit = "" : Me.EditConfig_8.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_8)
         Me.EditConfig_9.Name = "EditConfig_9"
-        Me.EditConfig_9.CName = "发电欠压警告返回值"
+        Me.EditConfig_9.CName = "发电欠压警告返回值" : Me.EditConfig_9.CUnit = "" : Me.EditConfig_9.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_9)
         Me.EditConfig_10.Name = "EditConfig_10"
-        Me.EditConfig_10.CName = "发电欠压警告延时值"
+        Me.EditConfig_10.CName = "发电欠压警告延时值" : Me.EditConfig_10.CUnit = "" : Me.EditConfig_10.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_10)
         '
         'Frm_Gens_V

@@ -65,120 +65,120 @@ Partial Class Frm_LevelSensor
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "传感器3类型"
+        Me.EditConfig_1.CName = "传感器3类型" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "传感器3曲线类型"
+        Me.EditConfig_2.CName = "传感器3曲线类型" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "传感器3开路动作"
+        Me.EditConfig_3.CName = "传感器3开路动作" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Text = "传感器3上限停机值使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox1)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "传感器3上限停机值阈值或百分比"
+        Me.EditConfig_4.CName = "传感器3上限停机值阈值或百分比" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "传感器3上限停机值延时值"
+        Me.EditConfig_5.CName = "传感器3上限停机值延时值" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.CheckBox2.AutoSize = True
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Text = "传感器3下限停机值使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox2)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "传感器3下限停机值阈值或百分比"
+        Me.EditConfig_6.CName = "传感器3下限停机值阈值或百分比" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         Me.EditConfig_7.Name = "EditConfig_7"
-        Me.EditConfig_7.CName = "传感器3下限停机值延时值"
+        Me.EditConfig_7.CName = "传感器3下限停机值延时值" : Me.EditConfig_7.CUnit = "" : Me.EditConfig_7.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
         Me.CheckBox3.AutoSize = True
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Text = "传感器3上限警告值使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox3)
         Me.EditConfig_8.Name = "EditConfig_8"
-        Me.EditConfig_8.CName = "传感器3上限警告值阈值或百分比"
+        Me.EditConfig_8.CName = "传感器3上限警告值阈值或百分比" : Me.EditConfig_8.CUnit = "" : Me.EditConfig_8.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_8)
         Me.EditConfig_9.Name = "EditConfig_9"
-        Me.EditConfig_9.CName = "传感器3上限警告值返回值或百分比"
+        Me.EditConfig_9.CName = "传感器3上限警告值返回值或百分比" : Me.EditConfig_9.CUnit = "" : Me.EditConfig_9.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_9)
         Me.EditConfig_10.Name = "EditConfig_10"
-        Me.EditConfig_10.CName = "传感器3上限警告值延时值"
+        Me.EditConfig_10.CName = "传感器3上限警告值延时值" : Me.EditConfig_10.CUnit = "" : Me.EditConfig_10.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_10)
         Me.CheckBox4.AutoSize = True
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Text = "传感器3下限警告值使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox4)
         Me.EditConfig_11.Name = "EditConfig_11"
-        Me.EditConfig_11.CName = "传感器3下限警告值阈值或百分比"
+        Me.EditConfig_11.CName = "传感器3下限警告值阈值或百分比" : Me.EditConfig_11.CUnit = "" : Me.EditConfig_11.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_11)
         Me.EditConfig_12.Name = "EditConfig_12"
-        Me.EditConfig_12.CName = "传感器3下限警告值返回值或百分比"
+        Me.EditConfig_12.CName = "传感器3下限警告值返回值或百分比" : Me.EditConfig_12.CUnit = "" : Me.EditConfig_12.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_12)
         Me.EditConfig_13.Name = "EditConfig_13"
-        Me.EditConfig_13.CName = "传感器3下限警告值延时值"
+        Me.EditConfig_13.CName = "传感器3下限警告值延时值" : Me.EditConfig_13.CUnit = "" : Me.EditConfig_13.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_13)
         Me.EditConfig_14.Name = "EditConfig_14"
-        Me.EditConfig_14.CName = "传感器3第1个点X电阻"
+        Me.EditConfig_14.CName = "传感器3第1个点X电阻" : Me.EditConfig_14.CUnit = "" : Me.EditConfig_14.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_14)
         Me.EditConfig_15.Name = "EditConfig_15"
-        Me.EditConfig_15.CName = "传感器3第2个点X电阻"
+        Me.EditConfig_15.CName = "传感器3第2个点X电阻" : Me.EditConfig_15.CUnit = "" : Me.EditConfig_15.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_15)
         Me.EditConfig_16.Name = "EditConfig_16"
-        Me.EditConfig_16.CName = "传感器3第3个点X电阻"
+        Me.EditConfig_16.CName = "传感器3第3个点X电阻" : Me.EditConfig_16.CUnit = "" : Me.EditConfig_16.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_16)
         Me.EditConfig_17.Name = "EditConfig_17"
-        Me.EditConfig_17.CName = "传感器3第4个点X电阻"
+        Me.EditConfig_17.CName = "传感器3第4个点X电阻" : Me.EditConfig_17.CUnit = "" : Me.EditConfig_17.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_17)
         Me.EditConfig_18.Name = "EditConfig_18"
-        Me.EditConfig_18.CName = "传感器3第5个点X电阻"
+        Me.EditConfig_18.CName = "传感器3第5个点X电阻" : Me.EditConfig_18.CUnit = "" : Me.EditConfig_18.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_18)
         Me.EditConfig_19.Name = "EditConfig_19"
-        Me.EditConfig_19.CName = "传感器3第6个点X电阻"
+        Me.EditConfig_19.CName = "传感器3第6个点X电阻" : Me.EditConfig_19.CUnit = "" : Me.EditConfig_19.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_19)
         Me.EditConfig_20.Name = "EditConfig_20"
-        Me.EditConfig_20.CName = "传感器3第7个点X电阻"
+        Me.EditConfig_20.CName = "传感器3第7个点X电阻" : Me.EditConfig_20.CUnit = "" : Me.EditConfig_20.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_20)
         Me.EditConfig_21.Name = "EditConfig_21"
-        Me.EditConfig_21.CName = "传感器3第8个点X电阻"
+        Me.EditConfig_21.CName = "传感器3第8个点X电阻" : Me.EditConfig_21.CUnit = "" : Me.EditConfig_21.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_21)
         Me.EditConfig_22.Name = "EditConfig_22"
-        Me.EditConfig_22.CName = "传感器3第1个点Y值"
+        Me.EditConfig_22.CName = "传感器3第1个点Y值" : Me.EditConfig_22.CUnit = "" : Me.EditConfig_22.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_22)
         Me.EditConfig_23.Name = "EditConfig_23"
-        Me.EditConfig_23.CName = "传感器3第2个点Y值"
+        Me.EditConfig_23.CName = "传感器3第2个点Y值" : Me.EditConfig_23.CUnit = "" : Me.EditConfig_23.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_23)
         Me.EditConfig_24.Name = "EditConfig_24"
-        Me.EditConfig_24.CName = "传感器3第3个点Y值"
+        Me.EditConfig_24.CName = "传感器3第3个点Y值" : Me.EditConfig_24.CUnit = "" : Me.EditConfig_24.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_24)
         Me.EditConfig_25.Name = "EditConfig_25"
-        Me.EditConfig_25.CName = "传感器3第4个点Y值"
+        Me.EditConfig_25.CName = "传感器3第4个点Y值" : Me.EditConfig_25.CUnit = "" : Me.EditConfig_25.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_25)
         Me.EditConfig_26.Name = "EditConfig_26"
-        Me.EditConfig_26.CName = "传感器3第5个点Y值"
+        Me.EditConfig_26.CName = "传感器3第5个点Y值" : Me.EditConfig_26.CUnit = "" : Me.EditConfig_26.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_26)
         Me.EditConfig_27.Name = "EditConfig_27"
-        Me.EditConfig_27.CName = "传感器3第6个点Y值"
+        Me.EditConfig_27.CName = "传感器3第6个点Y值" : Me.EditConfig_27.CUnit = "" : Me.EditConfig_27.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_27)
         Me.EditConfig_28.Name = "EditConfig_28"
-        Me.EditConfig_28.CName = "传感器3第7个点Y值"
+        Me.EditConfig_28.CName = "传感器3第7个点Y值" : Me.EditConfig_28.CUnit = "" : Me.EditConfig_28.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_28)
         Me.EditConfig_29.Name = "EditConfig_29"
-        Me.EditConfig_29.CName = "传感器3第8个点Y值"
+        Me.EditConfig_29.CName = "传感器3第8个点Y值" : Me.EditConfig_29.CUnit = "" : Me.EditConfig_29.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_29)
         Me.CheckBox5.AutoSize = True
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Text = "燃油泵控制内容警告使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox5)
         Me.EditConfig_30.Name = "EditConfig_30"
-        Me.EditConfig_30.CName = "燃油泵控制内容警告阈值或百分比"
+        Me.EditConfig_30.CName = "燃油泵控制内容警告阈值或百分比" : Me.EditConfig_30.CUnit = "" : Me.EditConfig_30.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_30)
         Me.EditConfig_31.Name = "EditConfig_31"
-        Me.EditConfig_31.CName = "燃油泵控制内容警告返回值或百分比"
+        Me.EditConfig_31.CName = "燃油泵控制内容警告返回值或百分比" : Me.EditConfig_31.CUnit = "" : Me.EditConfig_31.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_31)
         Me.EditConfig_32.Name = "EditConfig_32"
-        Me.EditConfig_32.CName = "燃油泵控制内容警告延时值"
+        Me.EditConfig_32.CName = "燃油泵控制内容警告延时值" : Me.EditConfig_32.CUnit = "" : Me.EditConfig_32.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_32)
         '
         'Frm_LevelSensor

@@ -38,29 +38,29 @@ Partial Class Frm_Mains
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "市电供电系统"
+        Me.EditConfig_1.CName = "市电供电系统" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "市电额定电压"
+        Me.EditConfig_2.CName = "市电额定电压" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "市电额定频率"
+        Me.EditConfig_3.CName = "市电额定频率" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "市电正常延时"
+        Me.EditConfig_4.CName = "市电正常延时" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "市电异常延时"
+        Me.EditConfig_5.CName = "市电异常延时" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Text = "电压互感器使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox1)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "电压互感器初级电压"
+        Me.EditConfig_6.CName = "电压互感器初级电压" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         Me.EditConfig_7.Name = "EditConfig_7"
-        Me.EditConfig_7.CName = "电压互感器次级电压"
+        Me.EditConfig_7.CName = "电压互感器次级电压" : Me.EditConfig_7.CUnit = "" : Me.EditConfig_7.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
         Me.CheckBox2.AutoSize = True
         Me.CheckBox2.Name = "CheckBox2"

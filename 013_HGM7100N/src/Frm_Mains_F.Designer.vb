@@ -40,26 +40,26 @@ Partial Class Frm_Mains_F
         Me.CheckBox1.Text = "市电过频使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox1)
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "市电过频阈值"
+        Me.EditConfig_1.CName = "市电过频阈值" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "市电过频返回值"
+        Me.EditConfig_2.CName = "市电过频返回值" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "市电过频延时"
+        Me.EditConfig_3.CName = "市电过频延时" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.CheckBox2.AutoSize = True
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Text = "市电欠频使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox2)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "市电欠频阈值"
+        Me.EditConfig_4.CName = "市电欠频阈值" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "市电欠频返回值"
+        Me.EditConfig_5.CName = "市电欠频返回值" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "市电欠频延时"
+        Me.EditConfig_6.CName = "市电欠频延时" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         '
         'Frm_Mains_F

@@ -38,19 +38,19 @@ Partial Class Frm_Maintenance
         Me.CheckBox1.Text = "维护使能设置"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox1)
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "维护时间设置"
+        Me.EditConfig_1.CName = "维护时间设置" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "维护时间到动作类型"
+        Me.EditConfig_2.CName = "维护时间到动作类型" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "维护日期年"
+        Me.EditConfig_3.CName = "维护日期年" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "维护日期月"
+        Me.EditConfig_4.CName = "维护日期月" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "维护日期日"
+        Me.EditConfig_5.CName = "维护日期日" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         '
         'Frm_Maintenance

@@ -36,13 +36,13 @@ Partial Class Frm_MasterAndSlaver
         Me.CheckBox1.Text = "主备循环开机使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox1)
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "主备机选择"
+        Me.EditConfig_1.CName = "主备机选择" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "循环运行时间分"
+        Me.EditConfig_2.CName = "循环运行时间分" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "循环停机时间分"
+        Me.EditConfig_3.CName = "循环停机时间分" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         '
         'Frm_MasterAndSlaver

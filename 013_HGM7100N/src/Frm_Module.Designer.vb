@@ -39,38 +39,38 @@ Partial Class Frm_Module
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "模块上电模式"
+        Me.EditConfig_1.CName = "模块上电模式" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "模块地址"
+        Me.EditConfig_2.CName = "模块地址" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "语言选择"
+        Me.EditConfig_3.CName = "语言选择" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "口令设置"
+        Me.EditConfig_4.CName = "口令设置" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "通信口1设置"
+        Me.EditConfig_5.CName = "通信口1设置" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "通信口2设置"
+        Me.EditConfig_6.CName = "通信口2设置" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         Me.EditConfig_7.Name = "EditConfig_7"
-        Me.EditConfig_7.CName = "主页显示选择"
+        Me.EditConfig_7.CName = "主页显示选择" : Me.EditConfig_7.CUnit = "" : Me.EditConfig_7.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Text = "开机界面使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox1)
         Me.EditConfig_8.Name = "EditConfig_8"
-        Me.EditConfig_8.CName = "开机界面延时"
+        Me.EditConfig_8.CName = "开机界面延时" : Me.EditConfig_8.CUnit = "" : Me.EditConfig_8.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_8)
         Me.EditConfig_9.Name = "EditConfig_9"
-        Me.EditConfig_9.CName = "通信停止位设置"
+        Me.EditConfig_9.CName = "通信停止位设置" : Me.EditConfig_9.CUnit = "" : Me.EditConfig_9.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_9)
         Me.EditConfig_10.Name = "EditConfig_10"
-        Me.EditConfig_10.CName = "背光亮时间"
+        Me.EditConfig_10.CName = "背光亮时间" : Me.EditConfig_10.CUnit = "" : Me.EditConfig_10.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_10)
         '
         'Frm_Module

@@ -34,22 +34,22 @@ Partial Class Frm_Out_Relay_Com
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "自定义组合输出配置或输出1有效类型"
+        Me.EditConfig_1.CName = "自定义组合输出配置或输出1有效类型" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "自定义组合输出配置或输出1内容"
+        Me.EditConfig_2.CName = "自定义组合输出配置或输出1内容" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "自定义组合输出配置或输出2有效类型"
+        Me.EditConfig_3.CName = "自定义组合输出配置或输出2有效类型" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "自定义组合输出配置或输出2内容"
+        Me.EditConfig_4.CName = "自定义组合输出配置或输出2内容" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "自定义组合输出配置与输出有效类型"
+        Me.EditConfig_5.CName = "自定义组合输出配置与输出有效类型" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "自定义组合输出配置与输出内容"
+        Me.EditConfig_6.CName = "自定义组合输出配置与输出内容" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         '
         'Frm_Out_Relay_Com

@@ -48,64 +48,64 @@ Partial Class Frm_Output
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "开关量输出口1有效类型"
+        Me.EditConfig_1.CName = "开关量输出口1有效类型" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "开关量输出口1设置"
+        Me.EditConfig_2.CName = "开关量输出口1设置" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "开关量输出口2有效类型"
+        Me.EditConfig_3.CName = "开关量输出口2有效类型" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "开关量输出口2设置"
+        Me.EditConfig_4.CName = "开关量输出口2设置" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "开关量输出口3有效类型"
+        Me.EditConfig_5.CName = "开关量输出口3有效类型" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "开关量输出口3设置"
+        Me.EditConfig_6.CName = "开关量输出口3设置" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         Me.EditConfig_7.Name = "EditConfig_7"
-        Me.EditConfig_7.CName = "开关量输出口4有效类型"
+        Me.EditConfig_7.CName = "开关量输出口4有效类型" : Me.EditConfig_7.CUnit = "" : Me.EditConfig_7.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
         Me.EditConfig_8.Name = "EditConfig_8"
-        Me.EditConfig_8.CName = "开关量输出口4设置"
+        Me.EditConfig_8.CName = "开关量输出口4设置" : Me.EditConfig_8.CUnit = "" : Me.EditConfig_8.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_8)
         Me.EditConfig_9.Name = "EditConfig_9"
-        Me.EditConfig_9.CName = "开关量输出口5有效类型"
+        Me.EditConfig_9.CName = "开关量输出口5有效类型" : Me.EditConfig_9.CUnit = "" : Me.EditConfig_9.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_9)
         Me.EditConfig_10.Name = "EditConfig_10"
-        Me.EditConfig_10.CName = "开关量输出口5设置"
+        Me.EditConfig_10.CName = "开关量输出口5设置" : Me.EditConfig_10.CUnit = "" : Me.EditConfig_10.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_10)
         Me.EditConfig_11.Name = "EditConfig_11"
-        Me.EditConfig_11.CName = "开关量输出口6有效类型"
+        Me.EditConfig_11.CName = "开关量输出口6有效类型" : Me.EditConfig_11.CUnit = "" : Me.EditConfig_11.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_11)
         Me.EditConfig_12.Name = "EditConfig_12"
-        Me.EditConfig_12.CName = "开关量输出口6设置"
+        Me.EditConfig_12.CName = "开关量输出口6设置" : Me.EditConfig_12.CUnit = "" : Me.EditConfig_12.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_12)
         Me.EditConfig_13.Name = "EditConfig_13"
-        Me.EditConfig_13.CName = "开关量输出口7有效类型"
+        Me.EditConfig_13.CName = "开关量输出口7有效类型" : Me.EditConfig_13.CUnit = "" : Me.EditConfig_13.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_13)
         Me.EditConfig_14.Name = "EditConfig_14"
-        Me.EditConfig_14.CName = "开关量输出口7设置"
+        Me.EditConfig_14.CName = "开关量输出口7设置" : Me.EditConfig_14.CUnit = "" : Me.EditConfig_14.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_14)
         Me.EditConfig_15.Name = "EditConfig_15"
-        Me.EditConfig_15.CName = "开关量输出口8有效类型"
+        Me.EditConfig_15.CName = "开关量输出口8有效类型" : Me.EditConfig_15.CUnit = "" : Me.EditConfig_15.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_15)
         Me.EditConfig_16.Name = "EditConfig_16"
-        Me.EditConfig_16.CName = "开关量输出口8设置"
+        Me.EditConfig_16.CName = "开关量输出口8设置" : Me.EditConfig_16.CUnit = "" : Me.EditConfig_16.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_16)
         Me.EditConfig_17.Name = "EditConfig_17"
-        Me.EditConfig_17.CName = "开关量输出口9有效类型"
+        Me.EditConfig_17.CName = "开关量输出口9有效类型" : Me.EditConfig_17.CUnit = "" : Me.EditConfig_17.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_17)
         Me.EditConfig_18.Name = "EditConfig_18"
-        Me.EditConfig_18.CName = "开关量输出口9设置"
+        Me.EditConfig_18.CName = "开关量输出口9设置" : Me.EditConfig_18.CUnit = "" : Me.EditConfig_18.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_18)
         Me.EditConfig_19.Name = "EditConfig_19"
-        Me.EditConfig_19.CName = "开关量输出口10有效类型"
+        Me.EditConfig_19.CName = "开关量输出口10有效类型" : Me.EditConfig_19.CUnit = "" : Me.EditConfig_19.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_19)
         Me.EditConfig_20.Name = "EditConfig_20"
-        Me.EditConfig_20.CName = "开关量输出口10设置"
+        Me.EditConfig_20.CName = "开关量输出口10设置" : Me.EditConfig_20.CUnit = "" : Me.EditConfig_20.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_20)
         '
         'Frm_Output

@@ -40,25 +40,25 @@ Partial Class Frm_Start
         Me.CheckBox1.Text = "定时开机使能设置"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox1)
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "定时开机帯载设置"
+        Me.EditConfig_1.CName = "定时开机帯载设置" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "定时开机循环选择"
+        Me.EditConfig_2.CName = "定时开机循环选择" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "定时开机每月的日设置"
+        Me.EditConfig_3.CName = "定时开机每月的日设置" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "定时开机每周周几设置"
+        Me.EditConfig_4.CName = "定时开机每周周几设置" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "定时开机时间小时"
+        Me.EditConfig_5.CName = "定时开机时间小时" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "定时开机时间分钟"
+        Me.EditConfig_6.CName = "定时开机时间分钟" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         Me.EditConfig_7.Name = "EditConfig_7"
-        Me.EditConfig_7.CName = "定时开机运行时间"
+        Me.EditConfig_7.CName = "定时开机运行时间" : Me.EditConfig_7.CUnit = "" : Me.EditConfig_7.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
         '
         'Frm_Start

@@ -35,16 +35,16 @@ Partial Class Frm_Switch
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "开关转换间隔"
+        Me.EditConfig_1.CName = "开关转换间隔" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "合闸时间"
+        Me.EditConfig_2.CName = "合闸时间" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "分闸时间"
+        Me.EditConfig_3.CName = "分闸时间" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "转换检测延时"
+        Me.EditConfig_4.CName = "转换检测延时" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Name = "CheckBox1"
@@ -55,7 +55,7 @@ Partial Class Frm_Switch
         Me.CheckBox2.Text = "分闸检测使能"
         Me.FlowLayoutPanel1.Controls.Add(Me.CheckBox2)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "市电失败ATS动作"
+        Me.EditConfig_5.CName = "市电失败ATS动作" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         '
         'Frm_Switch

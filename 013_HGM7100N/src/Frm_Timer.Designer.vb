@@ -41,43 +41,43 @@ Partial Class Frm_Timer
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "开机延时"
+        Me.EditConfig_1.CName = "开机延时" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "停机延时"
+        Me.EditConfig_2.CName = "停机延时" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "预热时间"
+        Me.EditConfig_3.CName = "预热时间" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "起动时间"
+        Me.EditConfig_4.CName = "起动时间" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "起动间隔时间"
+        Me.EditConfig_5.CName = "起动间隔时间" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "安全运行时间"
+        Me.EditConfig_6.CName = "安全运行时间" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         Me.EditConfig_7.Name = "EditConfig_7"
-        Me.EditConfig_7.CName = "开机怠速时间"
+        Me.EditConfig_7.CName = "开机怠速时间" : Me.EditConfig_7.CUnit = "" : Me.EditConfig_7.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
         Me.EditConfig_8.Name = "EditConfig_8"
-        Me.EditConfig_8.CName = "高速暖机时间"
+        Me.EditConfig_8.CName = "高速暖机时间" : Me.EditConfig_8.CUnit = "" : Me.EditConfig_8.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_8)
         Me.EditConfig_9.Name = "EditConfig_9"
-        Me.EditConfig_9.CName = "高速散热时间"
+        Me.EditConfig_9.CName = "高速散热时间" : Me.EditConfig_9.CUnit = "" : Me.EditConfig_9.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_9)
         Me.EditConfig_10.Name = "EditConfig_10"
-        Me.EditConfig_10.CName = "停机怠速时间"
+        Me.EditConfig_10.CName = "停机怠速时间" : Me.EditConfig_10.CUnit = "" : Me.EditConfig_10.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_10)
         Me.EditConfig_11.Name = "EditConfig_11"
-        Me.EditConfig_11.CName = "得电停机时间"
+        Me.EditConfig_11.CName = "得电停机时间" : Me.EditConfig_11.CUnit = "" : Me.EditConfig_11.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_11)
         Me.EditConfig_12.Name = "EditConfig_12"
-        Me.EditConfig_12.CName = "机组停稳时间"
+        Me.EditConfig_12.CName = "机组停稳时间" : Me.EditConfig_12.CUnit = "" : Me.EditConfig_12.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_12)
         Me.EditConfig_13.Name = "EditConfig_13"
-        Me.EditConfig_13.CName = "机组过停稳时间"
+        Me.EditConfig_13.CName = "机组过停稳时间" : Me.EditConfig_13.CUnit = "" : Me.EditConfig_13.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_13)
         '
         'Frm_Timer

@@ -75,118 +75,118 @@ Partial Class Frm_GSM
         Me.TextBox1.Size = New System.Drawing.Size(240, 21)
         Me.FlowLayoutPanel1.Controls.Add(Me.TextBox1)
         Me.EditConfig_1.Name = "EditConfig_1"
-        Me.EditConfig_1.CName = "SGE02-4G 0"
+        Me.EditConfig_1.CName = "SGE02-4G 0" : Me.EditConfig_1.CUnit = "" : Me.EditConfig_1.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_1)
         Me.EditConfig_2.Name = "EditConfig_2"
-        Me.EditConfig_2.CName = "SGE02-4G 1"
+        Me.EditConfig_2.CName = "SGE02-4G 1" : Me.EditConfig_2.CUnit = "" : Me.EditConfig_2.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_2)
         Me.EditConfig_3.Name = "EditConfig_3"
-        Me.EditConfig_3.CName = "SGE02-4G 2"
+        Me.EditConfig_3.CName = "SGE02-4G 2" : Me.EditConfig_3.CUnit = "" : Me.EditConfig_3.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_3)
         Me.EditConfig_4.Name = "EditConfig_4"
-        Me.EditConfig_4.CName = "SGE02-4G 3"
+        Me.EditConfig_4.CName = "SGE02-4G 3" : Me.EditConfig_4.CUnit = "" : Me.EditConfig_4.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_4)
         Me.EditConfig_5.Name = "EditConfig_5"
-        Me.EditConfig_5.CName = "SGE02-4G 4"
+        Me.EditConfig_5.CName = "SGE02-4G 4" : Me.EditConfig_5.CUnit = "" : Me.EditConfig_5.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_5)
         Me.EditConfig_6.Name = "EditConfig_6"
-        Me.EditConfig_6.CName = "SGE02-4G 5"
+        Me.EditConfig_6.CName = "SGE02-4G 5" : Me.EditConfig_6.CUnit = "" : Me.EditConfig_6.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_6)
         Me.EditConfig_7.Name = "EditConfig_7"
-        Me.EditConfig_7.CName = "SGE02-4G 6"
+        Me.EditConfig_7.CName = "SGE02-4G 6" : Me.EditConfig_7.CUnit = "" : Me.EditConfig_7.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_7)
         Me.EditConfig_8.Name = "EditConfig_8"
-        Me.EditConfig_8.CName = "SGE02-4G 7"
+        Me.EditConfig_8.CName = "SGE02-4G 7" : Me.EditConfig_8.CUnit = "" : Me.EditConfig_8.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_8)
         Me.EditConfig_9.Name = "EditConfig_9"
-        Me.EditConfig_9.CName = "SGE02-4G 8"
+        Me.EditConfig_9.CName = "SGE02-4G 8" : Me.EditConfig_9.CUnit = "" : Me.EditConfig_9.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_9)
         Me.EditConfig_10.Name = "EditConfig_10"
-        Me.EditConfig_10.CName = "SGE02-4G 9"
+        Me.EditConfig_10.CName = "SGE02-4G 9" : Me.EditConfig_10.CUnit = "" : Me.EditConfig_10.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_10)
         Me.EditConfig_11.Name = "EditConfig_11"
-        Me.EditConfig_11.CName = "SGE02-4G 10"
+        Me.EditConfig_11.CName = "SGE02-4G 10" : Me.EditConfig_11.CUnit = "" : Me.EditConfig_11.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_11)
         Me.EditConfig_12.Name = "EditConfig_12"
-        Me.EditConfig_12.CName = "SGE02-4G 11"
+        Me.EditConfig_12.CName = "SGE02-4G 11" : Me.EditConfig_12.CUnit = "" : Me.EditConfig_12.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_12)
         Me.EditConfig_13.Name = "EditConfig_13"
-        Me.EditConfig_13.CName = "SGE02-4G 12"
+        Me.EditConfig_13.CName = "SGE02-4G 12" : Me.EditConfig_13.CUnit = "" : Me.EditConfig_13.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_13)
         Me.EditConfig_14.Name = "EditConfig_14"
-        Me.EditConfig_14.CName = "SGE02-4G 13"
+        Me.EditConfig_14.CName = "SGE02-4G 13" : Me.EditConfig_14.CUnit = "" : Me.EditConfig_14.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_14)
         Me.EditConfig_15.Name = "EditConfig_15"
-        Me.EditConfig_15.CName = "SGE02-4G 14"
+        Me.EditConfig_15.CName = "SGE02-4G 14" : Me.EditConfig_15.CUnit = "" : Me.EditConfig_15.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_15)
         Me.EditConfig_16.Name = "EditConfig_16"
-        Me.EditConfig_16.CName = "SGE02-4G 15"
+        Me.EditConfig_16.CName = "SGE02-4G 15" : Me.EditConfig_16.CUnit = "" : Me.EditConfig_16.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_16)
         Me.EditConfig_17.Name = "EditConfig_17"
-        Me.EditConfig_17.CName = "SGE02-4G 16"
+        Me.EditConfig_17.CName = "SGE02-4G 16" : Me.EditConfig_17.CUnit = "" : Me.EditConfig_17.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_17)
         Me.EditConfig_18.Name = "EditConfig_18"
-        Me.EditConfig_18.CName = "SGE02-4G 17"
+        Me.EditConfig_18.CName = "SGE02-4G 17" : Me.EditConfig_18.CUnit = "" : Me.EditConfig_18.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_18)
         Me.EditConfig_19.Name = "EditConfig_19"
-        Me.EditConfig_19.CName = "SGE02-4G 18"
+        Me.EditConfig_19.CName = "SGE02-4G 18" : Me.EditConfig_19.CUnit = "" : Me.EditConfig_19.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_19)
         Me.EditConfig_20.Name = "EditConfig_20"
-        Me.EditConfig_20.CName = "SGE02-4G 19"
+        Me.EditConfig_20.CName = "SGE02-4G 19" : Me.EditConfig_20.CUnit = "" : Me.EditConfig_20.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_20)
         Me.EditConfig_21.Name = "EditConfig_21"
-        Me.EditConfig_21.CName = "SGE02-4G 20"
+        Me.EditConfig_21.CName = "SGE02-4G 20" : Me.EditConfig_21.CUnit = "" : Me.EditConfig_21.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_21)
         Me.EditConfig_22.Name = "EditConfig_22"
-        Me.EditConfig_22.CName = "SGE02-4G 21"
+        Me.EditConfig_22.CName = "SGE02-4G 21" : Me.EditConfig_22.CUnit = "" : Me.EditConfig_22.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_22)
         Me.EditConfig_23.Name = "EditConfig_23"
-        Me.EditConfig_23.CName = "SGE02-4G 22"
+        Me.EditConfig_23.CName = "SGE02-4G 22" : Me.EditConfig_23.CUnit = "" : Me.EditConfig_23.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_23)
         Me.EditConfig_24.Name = "EditConfig_24"
-        Me.EditConfig_24.CName = "SGE02-4G 23"
+        Me.EditConfig_24.CName = "SGE02-4G 23" : Me.EditConfig_24.CUnit = "" : Me.EditConfig_24.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_24)
         Me.EditConfig_25.Name = "EditConfig_25"
-        Me.EditConfig_25.CName = "SGE02-4G 24"
+        Me.EditConfig_25.CName = "SGE02-4G 24" : Me.EditConfig_25.CUnit = "" : Me.EditConfig_25.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_25)
         Me.EditConfig_26.Name = "EditConfig_26"
-        Me.EditConfig_26.CName = "SGE02-4G 25"
+        Me.EditConfig_26.CName = "SGE02-4G 25" : Me.EditConfig_26.CUnit = "" : Me.EditConfig_26.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_26)
         Me.EditConfig_27.Name = "EditConfig_27"
-        Me.EditConfig_27.CName = "SGE02-4G 26"
+        Me.EditConfig_27.CName = "SGE02-4G 26" : Me.EditConfig_27.CUnit = "" : Me.EditConfig_27.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_27)
         Me.EditConfig_28.Name = "EditConfig_28"
-        Me.EditConfig_28.CName = "SGE02-4G 27"
+        Me.EditConfig_28.CName = "SGE02-4G 27" : Me.EditConfig_28.CUnit = "" : Me.EditConfig_28.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_28)
         Me.EditConfig_29.Name = "EditConfig_29"
-        Me.EditConfig_29.CName = "SGE02-4G 28"
+        Me.EditConfig_29.CName = "SGE02-4G 28" : Me.EditConfig_29.CUnit = "" : Me.EditConfig_29.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_29)
         Me.EditConfig_30.Name = "EditConfig_30"
-        Me.EditConfig_30.CName = "SGE02-4G 29"
+        Me.EditConfig_30.CName = "SGE02-4G 29" : Me.EditConfig_30.CUnit = "" : Me.EditConfig_30.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_30)
         Me.EditConfig_31.Name = "EditConfig_31"
-        Me.EditConfig_31.CName = "SGE02-4G 30"
+        Me.EditConfig_31.CName = "SGE02-4G 30" : Me.EditConfig_31.CUnit = "" : Me.EditConfig_31.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_31)
         Me.EditConfig_32.Name = "EditConfig_32"
-        Me.EditConfig_32.CName = "SGE02-4G 31"
+        Me.EditConfig_32.CName = "SGE02-4G 31" : Me.EditConfig_32.CUnit = "" : Me.EditConfig_32.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_32)
         Me.EditConfig_33.Name = "EditConfig_33"
-        Me.EditConfig_33.CName = "SGE02-4G 32"
+        Me.EditConfig_33.CName = "SGE02-4G 32" : Me.EditConfig_33.CUnit = "" : Me.EditConfig_33.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_33)
         Me.EditConfig_34.Name = "EditConfig_34"
-        Me.EditConfig_34.CName = "SGE02-4G 33"
+        Me.EditConfig_34.CName = "SGE02-4G 33" : Me.EditConfig_34.CUnit = "" : Me.EditConfig_34.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_34)
         Me.EditConfig_35.Name = "EditConfig_35"
-        Me.EditConfig_35.CName = "SGE02-4G 34"
+        Me.EditConfig_35.CName = "SGE02-4G 34" : Me.EditConfig_35.CUnit = "" : Me.EditConfig_35.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_35)
         Me.EditConfig_36.Name = "EditConfig_36"
-        Me.EditConfig_36.CName = "SGE02-4G 35"
+        Me.EditConfig_36.CName = "SGE02-4G 35" : Me.EditConfig_36.CUnit = "" : Me.EditConfig_36.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_36)
         Me.EditConfig_37.Name = "EditConfig_37"
-        Me.EditConfig_37.CName = "SGE02-4G 36"
+        Me.EditConfig_37.CName = "SGE02-4G 36" : Me.EditConfig_37.CUnit = "" : Me.EditConfig_37.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_37)
         Me.EditConfig_38.Name = "EditConfig_38"
-        Me.EditConfig_38.CName = "SGE02-4G 37"
+        Me.EditConfig_38.CName = "SGE02-4G 37" : Me.EditConfig_38.CUnit = "" : Me.EditConfig_38.CRange = ""
         Me.FlowLayoutPanel1.Controls.Add(Me.EditConfig_38)
         '
         'Frm_GSM

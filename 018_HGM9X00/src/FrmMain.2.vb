@@ -853,7 +853,7 @@ Partial Public Class FrmMain
         '
         'ToolStrip
         '
-        Me.ToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSplitButton2, Me.OpenToolStripButton, Me.SaveToolStripButton, Me.ToolStripSeparator1, Me.TLSBtn_ReadConfig, Me.TLSBtn_WriteConfig, Me.ToolStripLabel5, Me.ToolStripSplitButton1, Me.ToolStripButton7, Me.ToolStripLabel3, Me.ToolStripTextBox3, Me.ToolStripLabel1, Me.TLSBtnCancel, Me.ToolStripLabel4, Me.ToolStripTextBox4})
+        Me.ToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSplitButton2, Me.OpenToolStripButton, Me.SaveToolStripButton, Me.ToolStripSeparator1, Me.TLSBtn_ReadConfig, Me.TLSBtn_WriteConfig, Me.ToolStripLabel1, Me.ToolStripLabel5, Me.ToolStripSplitButton1, Me.ToolStripButton7, Me.ToolStripLabel3, Me.ToolStripTextBox3, Me.TLSBtnCancel, Me.ToolStripLabel4, Me.ToolStripTextBox4})
         Me.ToolStrip.Location = New System.Drawing.Point(0, 25)
         Me.ToolStrip.Name = "ToolStrip"
         Me.ToolStrip.Size = New System.Drawing.Size(1016, 25)
@@ -1190,7 +1190,7 @@ Partial Public Class FrmMain
         'ToolStripLabel1
         '
         Me.ToolStripLabel1.AutoSize = False
-        Me.ToolStripLabel1.Size = New System.Drawing.Size(170, 22)
+        Me.ToolStripLabel1.Size = New System.Drawing.Size(300, 22)
         Me.ToolStripLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ToolStripLabel1.Name = "ToolStripLabel1"
         resources.ApplyResources(Me.ToolStripLabel1, "ToolStripLabel1")
@@ -1211,6 +1211,7 @@ Partial Public Class FrmMain
         'ToolStripTextBox4
         '
         Me.ToolStripTextBox4.ReadOnly = True
+        Me.ToolStripTextBox4.AutoSize = False
         Me.ToolStripTextBox4.Size = New System.Drawing.Size(300, 25)
         Me.ToolStripTextBox4.Visible = False
         Me.ToolStripTextBox4.Name = "ToolStripTextBox4"
@@ -1320,7 +1321,7 @@ Partial Public Class FrmMain
         '
         Me.IpAddr1.Location = New System.Drawing.Point(360, 26)
         Me.IpAddr1.Name = "IpAddr1"
-        Me.IpAddr1.Size = New System.Drawing.Size(130, 22)
+        Me.IpAddr1.Size = New System.Drawing.Size(151, 22)
         Me.IpAddr1.TabIndex = 12
         Me.IpAddr1.Visible = False
         '

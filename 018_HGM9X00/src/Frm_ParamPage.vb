@@ -53,9 +53,10 @@ Public Class Frm_ParamPage
                 c.CTrackMax = 65535
                 c.CName = ParamName(addr)
                 NameAddr(c) = addr
-                AddHandler c.CValueChange, AddressOf Param_CValueChange
                 Params.Add(c)
                 parent.Controls.Add(c)
+                ' Joined after Add: added while the page loads, the control loads at once and sets its value to 0.
+                AddHandler c.CValueChange, AddressOf Param_CValueChange
             End If
         Next
     End Sub

@@ -10,7 +10,7 @@ Partial Public Class Frm_实时1
     ''' Alarms snapshot from the previous call, same 6 x 51 shape; AlarmsDisplay compares against it
     ''' to decide which lists to rebuild.
     ''' </summary>
-    Public ActionStr(,) As String '动作记录'
+    Public ActionStr(5, 50) As String '动作记录'
 
     Friend WithEvents ListBox5 As System.Windows.Forms.ListBox
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox

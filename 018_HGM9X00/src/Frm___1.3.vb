@@ -26,7 +26,7 @@ Partial Class Frm_实时1_9120
     Private MainsACSystem As UShort
     Private GensACSystem As UShort
     '显示报警
-    Public ActionStr(,) As String   '判断标志
+    Public ActionStr(5, 50) As String   '判断标志
 
     ''' <summary>
     ''' Labels the inputs and outputs from the configuration and shows the manual buttons.

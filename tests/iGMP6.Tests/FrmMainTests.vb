@@ -68,6 +68,24 @@ Public Class FrmMainTests
         Assert.Equal(20US, HGM9X00.Define.IndataConfig(26))
     End Sub
 
+    ''' <summary>
+    ''' A page shown on screen keeps the configuration: its controls, added while it loads, load at once
+    ''' and must not store their empty start value (all of a shown page's values became 0).
+    ''' </summary>
+    <Fact>
+    Public Sub ShownPage_KeepsTheConfigurationValues()
+        Started()
+        HGM9X00.Define.IndataConfig(26) = 15
+        Dim page As New HGM9X00.Frm_StateDelay
+        page.Show()
+        Try
+            Assert.Equal(15US, HGM9X00.Define.IndataConfig(26))
+            Assert.Equal(15L, CType(page.Controls.Find("Param26", True)(0), UserControl.EditConfig_).CValue)
+        Finally
+            page.Close()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub English_RenamesTheTreeAndTheMenus_ChineseBrings_ThemBack()
         Dim f As HGM9X00.FrmMain = Started()
