@@ -41,16 +41,21 @@ Public Class USB_HID_HPM6
         End Try
     End Function
 
-    ''' <summary>True once a whole reply (data.Length bytes) has arrived; it is copied into data.</summary>
+    ''' <summary>
+    ''' True once a whole reply has arrived - data.Length bytes, or the 5-byte exception frame (function
+    ''' byte with &amp;H80 set), since a report carries one whole frame - and it is copied into data.
+    ''' </summary>
     Public Shared Function ReadReport(ByRef data() As Byte) As Boolean
         Try
             Dim s As NetworkStream = Stream()
             While s.DataAvailable
                 Pending.Add(CByte(s.ReadByte()))
             End While
-            If Pending.Count < data.Length Then Return False
-            Pending.CopyTo(0, data, 0, data.Length)
-            Pending.RemoveRange(0, data.Length)
+            Dim n As Integer = data.Length
+            If Pending.Count >= 5 AndAlso (Pending(1) And &H80) <> 0 Then n = Math.Min(5, n)
+            If Pending.Count < n Then Return False
+            Pending.CopyTo(0, data, 0, n)
+            Pending.RemoveRange(0, n)
             Return True
         Catch ex As Exception
             Client = Nothing
