@@ -62,8 +62,9 @@ Public Class IpAddr
         Next
     End Sub
 
-    Protected Overrides Sub OnResize(ByVal e As EventArgs)
-        MyBase.OnResize(e)
+    ''' <summary>Also after the form's auto-scaling has moved the boxes.</summary>
+    Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
+        MyBase.OnLayout(e)
         LayoutBoxes()
     End Sub
 
