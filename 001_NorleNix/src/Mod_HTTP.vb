@@ -41,6 +41,7 @@ Public Module Mod_HTTP
     Private Sub CloudAnswered(ByVal sender As Object, ByVal e As UploadValuesCompletedEventArgs)
         If e.Error IsNot Nothing Then
             Cloud_RetrunData.errorMsg = e.Error.Message
+            Cloud_RetrunData.Retrun_SuccessFlag = True
             Return
         End If
         Dim reply As String = System.Text.Encoding.UTF8.GetString(e.Result).Trim()

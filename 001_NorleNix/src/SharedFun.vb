@@ -88,10 +88,11 @@ Public Module SharedFun
         Return Value.ToString("F" & Math.Max(Point, 0))
     End Function
 
-    ''' <summary>A live register with Point decimal places (negative Point multiplies by ten per step); Signed reads it as two's complement.</summary>
+    ''' <summary>A live register with Point decimal places (a negative Point shows it as read); Signed reads it as two's complement.</summary>
     Public Function GetMonitorValue(ByVal Data As UInt16, Optional ByVal Point As Integer = 0, Optional ByVal Signed As Boolean = False) As String
         Dim v As Double = IIf(Signed, CDbl(Cint16(Data)), CDbl(Data))
-        Return GetDoubleNum(v / 10 ^ Point, Math.Max(Point, 0))
+        If Point < 0 Then Point = 0
+        Return GetDoubleNum(v / 10 ^ Point, Point)
     End Function
     ''' <summary>A temperature register (signed) with Point decimal places, in °C.</summary>
     Public Function GetTempValue(ByVal Data As UInt16, Optional ByVal Point As Integer = 0) As String

@@ -1,5 +1,5 @@
 Imports FPC1000M_D.Define_FPC1000M_D
-Imports FPC1000M_D.Common_FPC1000M_D
+Imports FPC1000M_D.Common_FPC2000M_D
 Imports FPC1000M_D.ParaSet_FPC1000M_D
 Imports NorleNix.SharedFun
 

@@ -1,10 +1,11 @@
 ''' <summary>
-''' Register map of the HGM6100N. The part shipped none; the blocks follow its polling loop
+''' Register map of the HGM6100N, and of the HGM6100LT, which builds this file too (its network tables'
+''' addresses are in 008 Mod_Enum_6100LT.vb). The parts shipped none; the blocks follow the polling loop
 ''' (WorkMain_6100N: 1000, calibration at 1084, 1106, 2000, 3000 on CAN) and the entry names are
 ''' those of its siblings, which use the same 84-word and 48-word layouts (71 module address, 73
 ''' password): HGM400N's and HGM1790N's for Config_1000, HGM1790N's for Config_1106.
 ''' </summary>
-Module Mod_Enum_6100N
+Partial Module Mod_Enum_6100N
     Public Addr_Config_1000 As UInt16 = 1000
     Public Addr_Adjust_1084 As UInt16 = 1084
     Public Addr_Config_1106 As UInt16 = 1106

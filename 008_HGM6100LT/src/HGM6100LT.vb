@@ -14,6 +14,7 @@ Public Class HGM6100LT
         If ifSetContrName Then ContrConfigName = _Name
         ContrMonitorName = _Name
         Call Initvalue_6100LT.SetInitvalue()
+        Call Initvalue_6100LT.SetInitvalue_Network()
     End Sub
 
     ''' <summary>

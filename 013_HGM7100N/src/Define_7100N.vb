@@ -242,4 +242,96 @@ Module Define_7100N
     Public DisCurve As Curve
     Public CurveDefine As _CurveDefine
 
+    ' Positions that the status page (Frm_GenStatus) reads. RTONO: RealTimeData index (register
+    ' Addr_Monitor + n, as Mod_Enum_7100N.Monitor); BTONO: RealTimeByteData index (register n);
+    ' the others: ConfigList index in the named BigConfig block.
+    Public Enum RTONO
+        SPEED = 94                          '发动机转速
+        Ubatt = 95                          '电池电压
+        MainVoltAN = 96                     '充电机电压
+        OilT = 102                          '传感器1数值
+        OilP = 104                          '传感器2数值
+        OilLev = 106                        '传感器3数值
+        Genstatus = 142                     '发电机状态
+        SDtime = 143                        '发电延时值
+        RemoteStatus = 144                  '远程开机状态
+        Timer_Remote = 145                  '远程开机延时值
+        ATSStatus = 146                     'ATS状态
+        Timer_ATS = 147                     'ATS转换延时值
+        MainStatus = 148                    '市电状态
+        MainsVoltTime = 149                 '市电延时值
+        RmainsHh = 152                      '累计运行小时
+        RmainsMh = 153                      '累计运行分钟
+        RmainsSh = 154                      '累计运行秒种
+        SysportV = 155                      '累计开机次数
+        MotoroilmIl = 156                   '累计电能Kwh低
+        MotoroilmIh = 157                   '累计电能Kwh高
+        MotorfuelmIl = 160                  '累计电能KVAh低位
+        MotorfuelmIh = 161                  '累计电能KVAh高位
+        Motor100ch = 164                    '维护剩余时间小时
+        Motor100cm = 165                    '维护剩余时间分钟
+        Motor100cs = 166                    '维护剩余时间秒钟
+        DCVoltage1 = 171                    '控制器软件版本
+        DCVoltage2 = 172                    '控制器硬件版本
+        DTCYe = 173                         '发布年
+        DTCMo = 174                         '发布月
+        DTCDa = 175                         '发布日
+        RTCYe = 178                         '控制器时间年
+        RTCMo = 179
+        RTCDa = 180
+        RTCWe = 181
+        RTCH = 182
+        RTCM = 183
+        RTCS = 184
+        an_ChangeTripInputLow_a = 223       'MCUID_H1低位
+        an_ChangeTripInputHigh_a = 224      'MCUID_H1高位
+        an_ChangeShutdownInputLow_a = 225   'MCUID_H2低位
+        an_ChangeShutdownInputHigh_a = 226  'MCUID_H2高位
+        an_ChangeWarnInputLow_a = 227       'MCUID_L低位
+        an_ChangeWarnInputHigh_a = 228      'MCUID_L高位
+    End Enum
+    Public Enum BTONO
+        InputStatus = 35                    '输入口状态 (bit0 急停, bit1-7 输入口1-7)
+        Out1toout8 = 37                     '输出口状态
+    End Enum
+    Public Enum ParaO                       'BigConfig_2000
+        ParaOne1 = 142                      '可编程传感器1 类型
+        ParaTwo1 = 186                      '可编程传感器2 类型
+    End Enum
+    Public Enum Parade_1900
+        IsFuelOilConsume = 8
+    End Enum
+    Public Enum Parade_2500                 '每个输入口 15 项
+        U10Function_Input1 = 0
+        U10Function_Input2 = 15
+        U10Function_Input3 = 30
+        U10Function_Input4 = 45
+        U10Function_Input5 = 60
+        U10Function_Input6 = 75
+        U10Function_Input7 = 90
+    End Enum
+    Public Enum Parade_3000
+        U10Function_Output1 = 1
+        U10Function_Output2 = 3
+        U10Function_Output3 = 5
+        U10Function_Output4 = 7
+        U10Function_Output5 = 9
+        U10Function_Output6 = 11
+    End Enum
+    '报警字在 RealTimeByteData 中的起止序号
+    Public Enum AlarmStartRTB
+        ShutDown0_Start = 0
+        Trip_Start = 12
+        Brake_Start = 16
+        Alarm0_Start = 20
+        Reminder_Start = 31
+    End Enum
+    Public Enum AlarmEndRTB
+        ShutDown0_End = 11
+        Trip_End = 15
+        Brake_End = 19
+        Alarm0_End = 30
+        Reminder_End = 34
+    End Enum
+
 End Module

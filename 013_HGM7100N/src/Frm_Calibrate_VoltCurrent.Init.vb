@@ -129,9 +129,40 @@ Partial Class Frm_Calibrate_VoltCurrent
         FlowLayoutPanel1.Controls.Add(NumericUpDown20)
         ' Room for the measured values and coefficients that the timer and the write buttons use.
         ReDim RValue.MainVolt(5) : ReDim RValue.GenVolt(5) : ReDim RValue.Current(3) : ReDim RValue.PFM(2) : ReDim RValue.PFG(2)
-        ReDim RValue.SensorD(5) : ReDim RValue.Pile(5)
-        ReDim RXishu.MainVolt(5) : ReDim RXishu.GenVolt(5) : ReDim RXishu.Current(3) : ReDim RXishu.PFM(2) : ReDim RXishu.PFG(2)
-        ReDim RXishu.SensorR(5) : ReDim RXishu.SensorV(5) : ReDim RXishu.SensorD(5) : ReDim RXishu.Pile(5)
+        ReDim RValue.SensorD(6) : ReDim RValue.Pile(5)
+        ReDim RXishu.MainVolt(5) : ReDim RXishu.GenVolt(5) : ReDim RXishu.Current(3) : ReDim RXishu.PFM(2) : ReDim RXishu.PFG(5)
+        ReDim RXishu.SensorR(5) : ReDim RXishu.SensorV(5) : ReDim RXishu.SensorD(6) : ReDim RXishu.Pile(5)
+        ArrangeRows()
+    End Sub
+
+    ' The calibrations the page's buttons perform, one row each at the top of the flow: a caption,
+    ' the reading (Timer1), the reference value the user enters and the button(s).
+    Private Sub ArrangeRows()
+        Dim rows As Object()() = {
+            New Object() {"市电电压 AB", "市電電壓 AB", "Mains Voltage AB", Label2, NumericUpDown1, Button1},
+            New Object() {"市电电压 BC", "市電電壓 BC", "Mains Voltage BC", Label3, NumericUpDown2, Button2},
+            New Object() {"市电电压 CA", "市電電壓 CA", "Mains Voltage CA", Label5, NumericUpDown3, Button3},
+            New Object() {"市电相电压 A/B/C", "市電相電壓 A/B/C", "Mains Voltage A/B/C", Label33, NumericUpDown16, Label35, NumericUpDown17, Label39, NumericUpDown18, Button20, Button28},
+            New Object() {"发电电压 AB", "發電電壓 AB", "Gen Voltage AB", Label11, NumericUpDown6, Button6},
+            New Object() {"发电电压 BC", "發電電壓 BC", "Gen Voltage BC", Label9, NumericUpDown5, Button5},
+            New Object() {"发电电压 CA", "發電電壓 CA", "Gen Voltage CA", Label7, NumericUpDown4, Button4}}
+        Dim index As Integer = 0
+        For Each row As Object() In rows
+            Dim items As New List(Of Control) From {New Label With {.Width = 150, .Text = GetLanString(0, {row(0)}, {row(1)}, {row(2)})}}
+            For k As Integer = 3 To row.Length - 1
+                items.Add(CType(row(k), Control))
+            Next
+            For Each c As Control In items
+                FlowLayoutPanel1.Controls.Add(c)
+                FlowLayoutPanel1.Controls.SetChildIndex(c, index)
+                index += 1
+            Next
+            FlowLayoutPanel1.SetFlowBreak(items.Last, True)
+        Next
+        For Each b As Button In {Button1, Button2, Button3, Button20, Button6, Button5, Button4}
+            b.Text = GetLanString(0, {"校准"}, {"校準"}, {"Calibrate"})
+        Next
+        Button28.Text = GetLanString(0, {"恢复"}, {"恢復"}, {"Reset"})
     End Sub
 
     ' Reference values of the oil-pressure and sensor-1 rows start at 300 (as the sibling pages do)

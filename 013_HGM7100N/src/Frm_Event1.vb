@@ -98,7 +98,7 @@ Public Class Frm_Event1
 
         Try
             ' An empty first cell means nothing has been read; Trim turns a Nothing value into "".
-            If Trim(DataGridView1.Rows(0).Cells(0).Value) = "" Then
+            If DataGridView1.Rows.Count = 0 OrElse Trim(DataGridView1.Rows(0).Cells(0).Value) = "" Then
                 MsgBox(Info(ParaSet_7100N.info_Text.没有要保存的内容), MsgBoxStyle.Information, Info(ParaSet_7100N.info_Text.提示))
                 Exit Sub
             End If

@@ -33,7 +33,7 @@ Partial Public Class Frm_GenStatus
     ''' Order matters here: language first, then monitoring flags, then caption copies, then the
     ''' refresh timer.
     ''' </summary>
-    Private Sub Frm_GenStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_GenStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Linguister()
         ' Monitoring reads are enabled before the first refresh so that it can show live data.
         NorleNix.Common.ComCmd.ReadMonitorData = True

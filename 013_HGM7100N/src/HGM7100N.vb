@@ -91,12 +91,19 @@ Public Class HGM7100N
                     End With
                     .Add("MasterSlave", "主备循环开机设置")
                     .Add("Cloud", "云设置")
+                    .Add("UserPage", "用户界面")
                 End With
                 TV.Nodes.Add("Monitor", "模块监控")
                 With TV.Nodes("Monitor").Nodes
+                    .Add("GenStatus", "发电机组状态")
                     .Add("Electricity Display", "电量显示")
                     .Add("EventLog", "历史记录")
                     .Add("EventLog1", "数据分析")
+                End With
+
+                TV.Nodes.Add("Adjust", "模块校准")
+                With TV.Nodes("Adjust").Nodes
+                    .Add("TimeAdjust", "日期/时间及累计数据")
                 End With
             Case _Language.TraditionalChinese
                 TV.Nodes.Add("Config", "模塊配置")
@@ -157,12 +164,19 @@ Public Class HGM7100N
                     End With
                     .Add("MasterSlave", "主備循環開機設置")
                     .Add("Cloud", "雲設置")
+                    .Add("UserPage", "用戶界面")
                 End With
                 TV.Nodes.Add("Monitor", "模塊監控")
                 With TV.Nodes("Monitor").Nodes
+                    .Add("GenStatus", "發電機組狀態")
                     .Add("Electricity Display", "電量顯示")
                     .Add("EventLog", "歷史記錄")
                     .Add("EventLog1", "數據分析")
+                End With
+
+                TV.Nodes.Add("Adjust", "模塊校準")
+                With TV.Nodes("Adjust").Nodes
+                    .Add("TimeAdjust", "日期/時間及累計數據")
                 End With
             Case Else
                 TV.Nodes.Add("Config", "Module")
@@ -222,18 +236,27 @@ Public Class HGM7100N
                     End With
                     .Add("MasterSlave", "Cycle Start")
                     .Add("Cloud", "Cloud")
+                    .Add("UserPage", "User Page")
                 End With
                 TV.Nodes.Add("Monitor", "Module Monitoring")
                 With TV.Nodes("Monitor").Nodes
+                    .Add("GenStatus", "Generator Status")
                     .Add("Electricity Display", "Electricity Display")
                     .Add("EventLog", "Event Log")
                     .Add("EventLog1", "Data Analysis")
                 End With
+
+                TV.Nodes.Add("Adjust", "Module Calibrate")
+                With TV.Nodes("Adjust").Nodes
+                    .Add("TimeAdjust", "Date/Time and Accumulation")
+                End With
         End Select
-        ' Every language branch must add exactly two root nodes (Config, Monitor). Fewer
-        ' would make these index lookups throw.
+        ' Every language branch must add exactly three root nodes (Config, Monitor, Adjust: FrmMain's
+        ' Ctrl+J Ctrl+Z adds the hidden calibration node under the third). Fewer would make these
+        ' index lookups throw.
         TV.Nodes(0).Expand()
         TV.Nodes(1).Expand()
+        TV.Nodes(2).Expand()
         TV.SelectedNode = TV.Nodes(0)
     End Sub
     ''' <summary>
@@ -356,10 +379,14 @@ Public Class HGM7100N
                 fr = New Frm_Cloud
             Case "Electricity Display"
                 fr = New Frm_Electric
-            Case "Monitor", "EventLog"
+            Case "Monitor", "GenStatus"
+                fr = New Frm_GenStatus
+            Case "EventLog"
                 fr = New Frm_Event1
             Case "EventLog1"
                 fr = New Frm_DataAnlysis
+            Case "TimeAdjust", "Adjust"
+                fr = New Frm_TimeAdjust
             Case "DataAdjust"
                 fr = New Frm_Calibrate_VoltCurrent
             Case "UserPage"

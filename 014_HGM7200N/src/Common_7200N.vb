@@ -671,8 +671,8 @@ L1:
     ''' after it; the image itself moves the progress bar from 90 to 100.
     ''' </summary>
     Public Function WritePicture() As Boolean
-        If ReadWritePic(0, 9, Mod_Enum_7200N.StartPic_Addr, 0) = False Then Return False
-        If ReadWritePic(0, 9, Mod_Enum_7200N.StartPic_Addr, 1) = False Then Return False
+        If ReadWritePic(0, 9, Define_7200N.StartPic_Addr, 0) = False Then Return False
+        If ReadWritePic(0, 9, Define_7200N.StartPic_Addr, 1) = False Then Return False
 
         Dim Row, Col As Integer
         Dim PicStr As String = ""
@@ -684,7 +684,7 @@ L1:
             Next
         Next
 
-        If ReadWritePic(0, 10, Mod_Enum_7200N.StartPic_Addr, Len(PicStr) / 2, PicStr, 90, 100) = False Then Return False
+        If ReadWritePic(0, 10, Define_7200N.StartPic_Addr, Len(PicStr) / 2, PicStr, 90, 100) = False Then Return False
         If ReadWritePic(0, 9, 0, 2) = False Then Return False
         ProgressBar.Value = 100
         Return True

@@ -128,7 +128,7 @@ Public Class Frm_Translate
             ' The limit is 22, as in SaveOtherChange, but the third argument is True here and
             ' False when saving.
             strParaItem = NorleNix.SharedFun.GetStrByByteNum(strParaItem, 22, True)
-            HGM7200NMain_F.WriteZiKu(strParaItem)
+            Mod_RWZiku_7200N.WriteZiKu(strParaItem)
             Dim ItemName As String
             For j As Int32 = 0 To strParaItem.Length - 1
                 ItemName = strParaItem.Chars(j)

@@ -59,4 +59,77 @@ Module Mod_RWZiku_7200N
         If MenuString Is Nothing OrElse MenuString.Length = 0 Then Return True
         Return ReadWriteZiKu(0, 10, mainotherString_Addr, MenuString.Length \ 2, MenuString, 2, 100)
     End Function
+    ' Font-list builder for one string (as in the HGM7100N's Common_7100N).
+    Public Sub WriteZiKu(ByVal DataGridstr As String, Optional ByVal LabelStr As Boolean = False, Optional ByVal length As Integer = 22)
+        Dim strtemp As String
+        Dim i As Integer, j As Integer = 1
+        For i = 1 To length
+            ' 生成自定义字库
+
+
+            If Len(DataGridstr) < j Then
+                strtemp = " "
+
+            Else
+                strtemp = Mid(DataGridstr, j, 1)
+                j += 1
+            End If
+
+            ' Characters outside ASCII take two positions, hence i += 1 below. Those below 247
+            ' skip the font list and are coded by Asc.
+            If Asc(strtemp) < 0 Or AscW(strtemp) >= 128 Then  ' 拆字
+
+                If Asc(strtemp) = 128 Or AscW(strtemp) < 247 Then
+                    GoTo 100
+                End If
+                ' A wide character on position 22 is replaced by a space, as it would need
+                ' position 23.
+                If i = 22 Then strtemp = " "
+                i += 1
+                ' Each character enters the font list only once. The Text compare ignores case.
+                If InStr(StrWord, strtemp, CompareMethod.Text) = 0 And InStr(OtherStrWord, strtemp, CompareMethod.Text) = 0 Then   ' 增加汉字
+                    If LabelStr = False Then
+                        OtherStrWord &= strtemp
+                        ' Adding 65536 forces five hex digits and Mid drops the leading 1, giving
+                        ' four zero-padded digits: code 41h gives "0041".
+                        OtherStrWordUcode &= Mid(Hex(AscW(strtemp) + 65536), 2, 4)
+                        ByteNum &= strtemp
+                        ZK_Num_OHZ += 1
+
+                        Wi += 1
+                    Else
+                        If InStr(LabelStrWord, strtemp, CompareMethod.Text) = 0 Then
+                            LabelStrWord &= strtemp
+                            LabelStrWordUcode &= Mid(Hex(AscW(strtemp) + 65536), 2, 4)
+                            ByteNum &= strtemp
+                            ZK_Num_Label += 1
+
+                            Wi += 1
+                        End If
+                    End If
+                End If
+                WriteChinese = True ' 要写汉子
+            End If
+100:
+            '-----------------------------------------------------------------------------------------
+            ' 生成对应的菜单字符串
+            If LabelStr = False Then
+                If InStr(StrWord, strtemp, CompareMethod.Text) > 0 Then
+                    ' Font characters are coded from 64000 up by their position, those in StrWord
+                    ' first and OtherStrWord after them. With a 10-character StrWord, the third
+                    ' OtherStrWord character gives Hex(64012) = "FA0C".
+                    MenuString &= Hex(InStr(StrWord, strtemp, CompareMethod.Text) + 64000 - 1)
+                Else
+                    If InStr(OtherStrWord, strtemp, CompareMethod.Text) > 0 Then
+                        MenuString &= Hex(InStr(OtherStrWord, strtemp, CompareMethod.Text) + 64000 + Len(StrWord) - 1)
+                    Else
+                        ' Any other character is coded by its Asc value, so a space gives "20".
+                        MenuString &= Hex(Asc(strtemp))
+                    End If
+                End If
+            End If
+        Next i
+
+
+    End Sub
 End Module

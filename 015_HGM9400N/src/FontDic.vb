@@ -48,13 +48,13 @@ Friend Partial Module FontDic
     ''' window thread).
     ''' </summary>
     Public Sub initDic()
-        If DicIsRun Then Exit Sub
-        DicIsRun = True
-        Dim Map As New GlyphMap
-        Dic = Map
-        DicFlag = True
-        DicIsRun = False
+        ' The lock makes a caller wait while the model's thread creates the map.
+        SyncLock DicLock
+            If Dic Is Nothing Then Dic = New GlyphMap
+            DicFlag = True
+        End SyncLock
     End Sub
+    Private ReadOnly DicLock As New Object
 
     Private Function RenderBits(ByVal Ch As Char, ByVal Width As Integer, ByVal Height As Integer) As Byte()
         Dim RowBytes As Integer = (Width + 7) \ 8

@@ -192,9 +192,58 @@ Public Class Frm_AIN16_M02_2_Basic : Inherits Frm_ConfigPage
         MyBase.New(BigConfig_AIN16_M02_2, Nothing, 0, 2, AddressOf ReadFlag)
     End Sub
 End Class
-Public Class Frm_DefXY : Inherits Frm_ConfigPage
+''' <summary>
+''' The custom user protocol: each entry of the DefXY block is the point its register carries,
+''' chosen from the model's point table (Mod_Def_XY), bound both ways like the parameter pages.
+''' </summary>
+Public Class Frm_DefXY : Inherits Form
+    Private ReadOnly Panel1 As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}
+    Friend ReadOnly Points As New List(Of ComboBox)
+
     Public Sub New()
-        MyBase.New(BigConfig_DefXY, Nothing, 0, -1, AddressOf ReadFlag)
+        Dim Table() As Object
+        If ContrConfigName = "HGM9420N/LT" Then
+            Table = If(Language = _Language.简体中文, Def_XY_HGM9420N_Str_C, If(Language = _Language.繁体中文, Def_XY_HGM9420N_Str_TW, Def_XY_HGM9420N_Str_E))
+        Else
+            Table = If(Language = _Language.简体中文, Def_XY_HGM9410N_Str_C, If(Language = _Language.繁体中文, Def_XY_HGM9410N_Str_TW, Def_XY_HGM9410N_Str_E))
+        End If
+        For Each C As Config In BigConfig_DefXY.ConfigList
+            Dim Point As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Width = 300}
+            Point.Items.AddRange(Table)
+            Points.Add(Point)
+            Panel1.Controls.Add(New Label With {.Text = CStr(C.Address), .Width = 60, .TextAlign = ContentAlignment.MiddleLeft})
+            Panel1.Controls.Add(Point)
+            Panel1.SetFlowBreak(Point, True)
+        Next
+        Controls.Add(Panel1)
+        ClientSize = New Size(420, 480)
+    End Sub
+
+    Private Sub Frm_DefXY_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReadValue()
+    End Sub
+
+    Private Sub Frm_DefXY_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+        If Me.Enabled Then
+            If ReadValueFlag Then ReadValue() Else WriteValue()
+        End If
+    End Sub
+
+    Private Sub Frm_DefXY_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        WriteValue()
+    End Sub
+
+    Private Sub ReadValue()
+        For i As Integer = 0 To Points.Count - 1
+            Dim V As Integer = BigConfig_DefXY.ConfigList(i).IndataValue
+            Points(i).SelectedIndex = If(V < Points(i).Items.Count, V, -1)
+        Next
+    End Sub
+
+    Private Sub WriteValue()
+        For i As Integer = 0 To Points.Count - 1
+            If Points(i).SelectedIndex >= 0 Then BigConfig_DefXY.ConfigList(i).IndataValue = CUShort(Points(i).SelectedIndex)
+        Next
     End Sub
 End Class
 

@@ -206,6 +206,7 @@ Public Class HGM9400N
                     .Add("NetWork", "网络设置")
                     .Add("DefXY", "自定义用户协议")
                     .Add("PLC", "PLC")
+                    .Add("UserPage", "用户界面")
                 End With
 
                 TV.Nodes.Add("Monitor", "模块监控")
@@ -392,6 +393,7 @@ Public Class HGM9400N
                     .Add("NetWork", "網絡設置")
                     .Add("DefXY", "自定義用戶協議")
                     .Add("PLC", "PLC")
+                    .Add("UserPage", "用戶界面")
                 End With
 
                 TV.Nodes.Add("Monitor", "模塊監控")
@@ -578,6 +580,7 @@ Public Class HGM9400N
                     .Add("NetWork", "NetWork")
                     .Add("DefXY", "Custom Protocol")
                     .Add("PLC", "PLC")
+                    .Add("UserPage", "User Page")
                 End With
 
                 TV.Nodes.Add("Monitor", "Module Monitoring")

@@ -20,7 +20,7 @@ Module Initvalue_9400N
         BigConfig_SGE02_4G_1700 = Block(Addr_Config_SGE02_4G, 40, "Config_SGE02_4G")
         BigConfig_Network = Block(Addr_Config_Network, 40, "Config_Network")
         BigConfig_Start = Block(Addr_Config_Start, 18, "Config_Start")
-        BigConfig_Sensor = Block(Addr_Config_Sensor, 257, "Config_Sensor")
+        BigConfig_Sensor = Block(Addr_Config_Sensor, 306, "Config_Sensor")  ' to entry 305: the font download reads the sensor names at 198, 247 and 296
         BigConfig_Input = Block(Addr_Config_Input, 150, "Config_Input")
         BigConfig_Output = New BigConfig(InitValue_Config_Output, Addr_Config_Output, 186, "Config_Output")
         BigConfig_Content1 = Block(Addr_Config_Content1, 13, "Config_Content1")

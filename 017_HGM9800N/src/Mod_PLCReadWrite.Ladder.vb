@@ -12,11 +12,16 @@ Partial Module Mod_PLCReadWrite
     Partial Private Sub GetHostCount(ByRef Count As Integer)
     End Sub
 
+    ''' <summary>Implemented where the editor's own rows mark their kinds with other codes (018): a copy in Enum_LineID's.</summary>
+    Partial Private Sub ToLineKinds(ByRef Data(,) As Byte)
+    End Sub
+
     Public Sub DrawLadder(ByVal Data(,) As Byte, ByVal Count As Integer)
         If Count < 0 Then
             Count = PLC_Count
             GetHostCount(Count)
         End If
+        ToLineKinds(Data)
         Count = Math.Min(Count, Data.GetLength(0))
         Dim Editor As Frm_PLC = Frm_PLC
         Editor.FLPMain.SuspendLayout()

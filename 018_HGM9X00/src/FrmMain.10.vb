@@ -129,8 +129,9 @@ Partial Public Class FrmMain
 
     Private Sub 系统工具TToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 系统工具TToolStripMenuItem.Click
         ' The current child form is closed before the translation form is assigned to fr, so
-        ' only one MDI child is shown.
+        ' only one MDI child is shown (the other families' pages are NorleNix.Common.fr).
         fr.Close()
+        NorleNix.Common.fr.Close()
         ' Clearing the selection removes the blue highlight from the tree.
         TreeView1.SelectedNode = Nothing  '//去蓝色背景色
         ' These model lists must match the cases below that make the system tools menu

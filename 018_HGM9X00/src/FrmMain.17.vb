@@ -83,8 +83,13 @@ Partial Public Class FrmMain
         Select Case InitValue(0)
             Case "HGM9120", "HGM9210", "HGM9220", "HGM9310", "HGM9320", "HGM9310MPU(CAN)", "HGM9320MPU(CAN)", "HGM9410", "HGM9420", "HGM9510", "HGM9520", _
                  "HGM9560", "HGM9580", "HGM9610", "HGM9620", "HGM9530", "HGM9540"
-                ' HGM7200_Main (step 6) reads the configuration and reloads the open page.
+                ' HGM7200_Main (step 6) reads the configuration and reloads the open page. It runs
+                ' only while no other family's controller is connected (OtherContr).
                 If ComCmd.RConfig = True Then Exit Sub                   '读取配置命令发送中
+                If OtherContr Then
+                    MsgBox(Common.Info(ParaSet.info_Text.请选择正确的控制器型号), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
+                    Exit Sub
+                End If
                 ComCmd.RConfig = True
             Case Else
                 If NorleNix.Common.ComCmd.RConfig = True Then Exit Sub   '读取配置命令发送中
@@ -113,6 +118,10 @@ Partial Public Class FrmMain
             Case "HGM9120", "HGM9210", "HGM9220", "HGM9310", "HGM9320", "HGM9310MPU(CAN)", "HGM9320MPU(CAN)", "HGM9410", "HGM9420", "HGM9510", "HGM9520", _
                  "HGM9560", "HGM9580", "HGM9610", "HGM9620", "HGM9530", "HGM9540"
                 If ComCmd.WConfig = True Then Exit Sub                   '写配置正在发送
+                If OtherContr Then
+                    MsgBox(Common.Info(ParaSet.info_Text.请选择正确的控制器型号), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
+                    Exit Sub
+                End If
                 ' HGM7200_Main (step 7) asks for the password and writes the configuration.
                 If tempWarnfr.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     fr.Enabled = False

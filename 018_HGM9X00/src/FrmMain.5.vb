@@ -16,6 +16,9 @@ Partial Public Class FrmMain
         Or Text1 = "模块状态" Or Text1 = "模塊狀態" Or Text1 = "Module Status" Or Text1 = "扩展AIN24模块" Or Text1 = "擴展AIN24模塊" Or Text1 = "Expansion AIN24" Or Text1 = "扩展AIN8模块" Or Text1 = "擴展AIN8模塊" Or Text1 = "Expansion AIN8") Then
             Me.Text = InitValue(0)
         ElseIf RealTimeData(170) > 9000 Then
+            ' As in TreeLanguage: Mono's Nodes.Clear selects the remaining nodes, which would run
+            ' AfterSelect (and this method) again on the half-rebuilt monitoring branch.
+            RemoveHandler TreeView1.AfterSelect, AddressOf TreeView1_AfterSelect
             If RealTimeData(170) = 9311 Then
                 ' 9311 and 9321 get full names instead of the four-digit form. These exact strings
                 ' are compared against InitValue(0) further down, so they must stay in step.
@@ -122,6 +125,7 @@ Partial Public Class FrmMain
                     End If
                 End If
             End If
+            AddHandler TreeView1.AfterSelect, AddressOf TreeView1_AfterSelect
 
         Else
             If InitValue(1) = 0 Then

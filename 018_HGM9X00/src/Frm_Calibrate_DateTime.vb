@@ -53,9 +53,9 @@ Public Class Frm_Calibrate_DateTime
             ' Each total is a 32-bit count of tenths split over two 16-bit registers, low word
             ' first. For example, a high word of 1 and a low word of 34464 give 100000, shown as
             ' "10000.0".
-            _Run_Label_2.Text = Format$(((RealTimeData(157) << 16) + RealTimeData(156)) / 10, "0.0")
-            Label6.Text = Format$(((RealTimeData(159) << 16) + RealTimeData(158)) / 10, "0.0")
-            Label4.Text = Format$(((RealTimeData(161) << 16) + RealTimeData(160)) / 10, "0.0")
+            _Run_Label_2.Text = Format$(((CUInt(RealTimeData(157)) << 16) + RealTimeData(156)) / 10, "0.0")
+            Label6.Text = Format$(((CUInt(RealTimeData(159)) << 16) + RealTimeData(158)) / 10, "0.0")
+            Label4.Text = Format$(((CUInt(RealTimeData(161)) << 16) + RealTimeData(160)) / 10, "0.0")
 
             TimeSet_Command.Enabled = True
             PCTime_Command.Enabled = True
@@ -72,10 +72,10 @@ Public Class Frm_Calibrate_DateTime
                 GroupBox6.Visible = True
                 Label16.Text = RealTimeData(223) & ":" & RealTimeData(224) & ":" & RealTimeData(225)
                 Label10.Text = RealTimeData(226)
-                Label14.Text = Format$(((RealTimeData(228) << 16) + RealTimeData(227)) / 10, "0.0") + "kWh"
+                Label14.Text = Format$(((CUInt(RealTimeData(228)) << 16) + RealTimeData(227)) / 10, "0.0") + "kWh"
                 Label15.Text = RealTimeData(229) & ":" & RealTimeData(230) & ":" & RealTimeData(231)
                 Label7.Text = RealTimeData(232)
-                Label13.Text = Format$(((RealTimeData(234) << 16) + RealTimeData(233)) / 10, "0.0") + "kWh"
+                Label13.Text = Format$(((CUInt(RealTimeData(234)) << 16) + RealTimeData(233)) / 10, "0.0") + "kWh"
             Else
                 GroupBox6.Visible = False
             End If
@@ -123,7 +123,7 @@ Public Class Frm_Calibrate_DateTime
         JZDataBuf(6) = DateTimePicker2.Value.Second
         ' The clock block is seven registers from 178: year, month, day, weekday, hour, minute and
         ' second. ModAddr goes in the upper 16 bits of the request.
-        ComCmd.WriteJZData = (ModAddr << 16) + JianKongAddr + 178
+        ComCmd.WriteJZData = (CUInt(ModAddr) << 16) + JianKongAddr + 178
     End Sub
 
     Private Sub PCTime_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PCTime_Command.Click
@@ -135,7 +135,7 @@ Public Class Frm_Calibrate_DateTime
         JZDataBuf(4) = Now.Hour
         JZDataBuf(5) = Now.Minute
         JZDataBuf(6) = Now.Second
-        ComCmd.WriteJZData = (ModAddr << 16) + JianKongAddr + 178
+        ComCmd.WriteJZData = (CUInt(ModAddr) << 16) + JianKongAddr + 178
     End Sub
 
     Private Sub RuntimeSet_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RuntimeSet_Command.Click

@@ -396,9 +396,24 @@ Public Class Frm_GSMDetail1
     End Sub
 End Class
 
-'历史记录: the same page as Frm_Event_More (its grid and ReadLog)
+'历史记录: the same page as Frm_Event_More (its grid); HGM7200MainF.ReadEventlog fills EventLog with the four
+'fields of a plain record (type, name, date, time), which its ReadLog shows in the grid's first columns.
 Public Class Frm_Event
     Inherits Frm_Event_More
+    Public Shadows Sub ReadLog()
+        DataGridView1.RowCount = 1
+        If EventLog IsNot Nothing AndAlso EventLog(0, 0) IsNot Nothing Then
+            DataGridView1.RowCount = EventLog.GetLength(0) + 1
+            For I As Integer = 0 To EventLog.GetLength(0) - 1
+                DataGridView1.Item(0, I).Value = I + 1
+                For F As Integer = 0 To EventLog.GetLength(1) - 1
+                    DataGridView1.Item(F + 1, I).Value = EventLog(I, F)
+                Next
+            Next
+        End If
+        DataGridView1.Refresh()
+        Button1.Enabled = True
+    End Sub
 End Class
 
 '模块监控(HGM9120): the panel page of the other models

@@ -50,6 +50,8 @@ Partial Public Class FrmMain
                 TreeViewEvents(e)
 
             Case Else
+                ' The system tools page (Define.fr) closes as the built-ins' pages do.
+                Define.fr.Close()
                 Define.CurrentContr.TreeViewEvents(e)
 
         End Select

@@ -254,12 +254,12 @@ Partial Public Class Frm_实时1
                 ' Index 125 is shifted up 16 bits and added to index 124, so 125 carries the upper
                 ' part of the total. The sentinels are compared against this combined value, not
                 ' against either register alone.
-                If ((RealTimeData(125) << 16) + RealTimeData(124)) = &H7FFFFFFF Then
+                If ((CUInt(RealTimeData(125)) << 16) + RealTimeData(124)) = &H7FFFFFFF Then
                     Label8.Text = "++++ L"
-                ElseIf ((RealTimeData(125) << 16) + RealTimeData(124)) = &H7FFFFFFE Then
+                ElseIf ((CUInt(RealTimeData(125)) << 16) + RealTimeData(124)) = &H7FFFFFFE Then
                     Label8.Text = "#### L"
                 Else
-                    Label8.Text = CStr((RealTimeData(125) << 16) + RealTimeData(124)) & " L"         '燃油累计
+                    Label8.Text = CStr((CUInt(RealTimeData(125)) << 16) + RealTimeData(124)) & " L"         '燃油累计
                 End If
 
                 GroupBox11.Enabled = True

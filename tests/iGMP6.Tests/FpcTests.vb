@@ -25,6 +25,7 @@ Public Class FpcTests
             Environment.SetEnvironmentVariable("IGMP6_USB", "127.0.0.1:" & port)
         End If
         Common.ComStyle = Common._ComStyle.Usb
+        Common.ComStyleShow = Common._ComType.USB       ' the display link reaches the same stand-in
         Common.USB_Com = True
         Common.Com_Err = False
         Common.ComData_Err = False
@@ -111,7 +112,7 @@ Public Class FpcTests
         Assert.Equal(Common._AlarmType.Stop, Common.AlarmType)
     End Sub
 
-    ''' <summary>Runs the polling loop until the request flag is cleared, answering its message boxes.</summary>
+    ''' <summary>Runs the polling loop until the request flag is cleared.</summary>
     Private Shared Sub Cycle(ByVal contr As Common, ByVal pending As Func(Of Boolean))
         WithBoxesClosed(Sub()
                             For i As Integer = 1 To 12
@@ -121,12 +122,16 @@ Public Class FpcTests
                         End Sub)
     End Sub
 
-    ''' <summary>Runs work while a timer answers (closes) the message boxes it shows.</summary>
+    ''' <summary>
+    ''' Runs work; no modal box may come up. Should one come (a fault), a timer closes it, so the test
+    ''' fails instead of hanging.
+    ''' </summary>
     Private Shared Sub WithBoxesClosed(ByVal work As Action)
+        Dim shown As New List(Of String)
         Dim closer As New Timer With {.Interval = 100}
         AddHandler closer.Tick, Sub()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                        If f.GetType.Name.Contains("MessageBox") Then f.Close()
+                                        If f.GetType.Name.Contains("MessageBox") Then shown.Add(f.Text) : f.Close()
                                     Next
                                 End Sub
         closer.Start()
@@ -135,7 +140,16 @@ Public Class FpcTests
         Finally
             closer.Stop()
         End Try
+        Assert.Empty(shown)
     End Sub
+
+    ''' <summary>
+    ''' The window as the program starts it: its default instance, which 009's Common and WorkMain
+    ''' reach as FrmMain (a second, hidden one would keep its timers polling after the test).
+    ''' </summary>
+    Private Shared Function MainWindow() As FPC2000.FrmMain
+        Return FPC2000.My.MyProject.Forms.FrmMain
+    End Function
 
     Private Shared Function FindItem(ByVal items As ToolStripItemCollection, ByVal name As String) As ToolStripMenuItem
         For Each i As ToolStripItem In items
@@ -150,8 +164,7 @@ Public Class FpcTests
 
     <Fact>
     Public Sub FpcMainWindow_Start_OpensTheFpc2000Tree()
-        Dim f As New FPC2000.FrmMain
-        ' Load opens the ports (no controller here: its message boxes are answered).
+        Dim f As FPC2000.FrmMain = MainWindow()
         WithBoxesClosed(Sub() f.Show())
         Dim tv As TreeView = CType(f.Controls.Find("TreeView1", True)(0), TreeView)
         Assert.StartsWith("FPC2000", f.Text)
@@ -163,7 +176,7 @@ Public Class FpcTests
 
     <Fact>
     Public Sub FpcMainWindow_English_ChangesMenusAndTree()
-        Dim f As New FPC2000.FrmMain
+        Dim f As FPC2000.FrmMain = MainWindow()
         WithBoxesClosed(Sub() f.Show())
         WithBoxesClosed(Sub() FindItem(f.MainMenuStrip.Items, "英文EnglishToolStripMenuItem").PerformClick())
         Dim tv As TreeView = CType(f.Controls.Find("TreeView1", True)(0), TreeView)
@@ -214,43 +227,25 @@ Public Class FpcTests
     End Sub
 
     <Fact>
-    Public Sub FpcMainWindow_WriteConfig_AsksFrmWarningAndChecksTheModel()
-        Dim f As New FPC2000.FrmMain
+    Public Sub FpcMainWindow_ReadConfig_ChecksTheModelAndAsksTheLoop()
+        Dim f As FPC2000.FrmMain = MainWindow()
         WithBoxesClosed(Sub() f.Show())
-        Dim bar As ToolStrip = f.Controls.OfType(Of ToolStrip).First(Function(t) t.Items.ContainsKey("TLSBtn_WriteConfig"))
-        Dim write As ToolStripItem = bar.Items("TLSBtn_WriteConfig")
-        Common.warnFrmShow = True                       ' holds the window's own polling (TmrMain) while the dialogs are up
+        Dim bar As ToolStrip = f.Controls.OfType(Of ToolStrip).First(Function(t) t.Items.ContainsKey("TLSBtn_ReadConfig"))
+        ' The FPC2000M on the main link: the read is queued for the polling loop (its step 5).
+        ' (Writing asks FrmWarning first, a modal dialog; the write itself is tested above.)
         FPC2000.Define.CurrentMonitorModuleName = "FPC2000M"
-        Common.ComCmd.WConfig = False
-
-        ' A controller of another model: refused with a message, nothing is queued.
-        Common.MainConnContrType = "FPC1000M"
-        Common.ShowConnContrType = ""
-        WithBoxesClosed(Sub() write.PerformClick())
-        Assert.False(Common.ComCmd.WConfig)
-
-        ' The FPC2000M: the model's FrmWarning asks first; OK queues the write.
         Common.MainConnContrType = "FPC2000M"
-        Dim confirm As New Timer With {.Interval = 100}
-        Dim asked As String = Nothing
-        AddHandler confirm.Tick, Sub()
-                                     For Each w In Application.OpenForms.OfType(Of FPC2000M_D.FrmWarning).ToArray
-                                         asked = w.Label1.Text
-                                         w.BtnOK.PerformClick()
-                                     Next
-                                 End Sub
-        confirm.Start()
-        write.PerformClick()
-        confirm.Stop()
-        Assert.False(String.IsNullOrEmpty(asked))
-        Assert.True(Common.ComCmd.WConfig)
-        Common.ComCmd.WConfig = False
-        Common.warnFrmShow = False
+        Common.ShowConnContrType = ""
+        Common.ComCmd.RConfig = False
+        bar.Items("TLSBtn_ReadConfig").PerformClick()
+        Assert.True(Common.ComCmd.RConfig)
+        Assert.IsType(Of FPC2000M_D.FPC2000M_D)(FPC2000.Define.CurrentContr)
+        Common.ComCmd.RConfig = False
         f.Dispose()
     End Sub
 
     <Fact>
-    Public Sub Fpc2000_MonitorPage_ShowsTheBatteryVoltage()
+    Public Sub Fpc2000_MonitorPage_ShowsTheBatteryVoltage_AndSendsRemoteControl()
         UseStandIn()
         Common.MainConnContrType = "FPC2000M"
         Common.ShowConnContrType = ""
@@ -273,13 +268,196 @@ Public Class FpcTests
             Application.DoEvents()
         End While
         Assert.Equal("24.5V", shown)
+        ' A remote-control button: its code (Button2: 3) goes out as coil 15000 + 3 - 1.
+        Device.Coils(15002) = False
+        Ctl(Of Button)(page, "Button2").PerformClick()
+        For i As Integer = 1 To 12
+            contr.Main_Cycle()
+            If Common.ComCmd.RemoteControl = 0 Then Exit For
+        Next
+        Assert.True(Device.Coils(15002))
         page.Close()
         Assert.False(Common.ComCmd.ReadMonitorData)
     End Sub
 
+    ' The polling loop's steps for these jobs (read and write configuration, read the event log)
+    ' end in a message box; the tests run the reads and writes those steps make, without it.
+
+    <Fact>
+    Public Sub Fpc2000_ReadAndWriteConfiguration_ThroughTheController()
+        UseStandIn()
+        Common.MainConnContrType = "FPC2000M"
+        Common.ShowConnContrType = ""
+        Common.Language = Common._Language.English
+        Dim contr As Common = New FPC2000M_D.FPC2000M_D("FPC2000M", True)
+        ' Step 5 reads block 2700 (the motor page); entry 1 is its CheckBox1.
+        Dim cfg As FPC2000M_D.BigConfig = FPC2000M_D.Define_FPC2000M_D.BigConfig_2700
+        For i As Integer = 0 To cfg.ConfigList.Count - 1
+            Device.Holding(2700 + i) = cfg.ConfigList(i).InitValue
+        Next
+        Device.Holding(2701) = If(cfg.ConfigList(1).InitValue = 1, 0US, 1US)
+        Assert.True(FPC2000M_D.Common_FPC2000M_D.ReadConfig(cfg, 20))
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Dim page As Form = OpenNode(contr, tv, "Module")
+        Dim box As CheckBox = Ctl(Of CheckBox)(page, "CheckBox1")
+        Assert.Equal(Device.Holding(2701) = 1, box.Checked)
+
+        ' The page's edit goes into the configuration; step 6 writes what differs from the device.
+        box.Checked = Not box.Checked
+        page.Close()
+        Assert.True(FPC2000M_D.Common_FPC2000M_D.ReadModConfig(cfg, 10))
+        Assert.True(FPC2000M_D.Common_FPC2000M_D.WriteConfig(cfg, 66, 2))
+        Assert.Equal(If(box.Checked, 1US, 0US), Device.Holding(2701))
+    End Sub
+
+    <Fact>
+    Public Sub Fpc2000_EventLog_ReadFromTheDisplayIntoThePage()
+        UseStandIn()
+        Common.MainConnContrType = ""
+        Common.ShowConnContrType = "FPC2000D"
+        Common.Language = Common._Language.English
+        Dim contr As Common = New FPC2000M_D.FPC2000M_D("FPC2000M", True)
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Dim page As Form = OpenNode(contr, tv, "Event")
+        ' One record: a warning (kind 3, text 1) on 2026-12-15 at 08:05:30, battery 1 at 24.5 V.
+        Device.Holding(10000) = 1 : Device.Holding(10001) = 0
+        Device.Holding(10002) = &H301
+        Device.Holding(10003) = (12 << 8) Or 26
+        Device.Holding(10004) = (8 << 8) Or 15
+        Device.Holding(10005) = (30 << 8) Or 5
+        Device.Holding(10012) = 245
+        Ctl(Of Button)(page, "Button1").PerformClick()
+        Assert.True(Common.ComCmd.ReadEventLog)         ' the page asks the loop (step 7) for the log
+        Assert.True(FPC2000M_D.Common_FPC2000M_D.ReadEventlog())
+        Dim grid As DataGridView = Ctl(Of DataGridView)(page, "DataGridView1")
+        Assert.Equal(1, grid.RowCount)
+        Assert.Equal("Over Voltage Warn", grid.Item(1, 0).Value)
+        Assert.Equal("2026-12-15", grid.Item(2, 0).Value)
+        Assert.Equal("08:05:30", grid.Item(3, 0).Value)
+        Assert.Equal("24.5", grid.Item(10, 0).Value)
+        Assert.False(Common.ComCmd.ReadEventLog)
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Fpc1000_ReadAndWriteConfiguration_ThroughTheController()
+        UseStandIn()
+        Common.MainConnContrType = "FPC1000M"
+        Common.ShowConnContrType = ""
+        Common.Language = Common._Language.English
+        Dim contr As Common = New FPC1000M_D.FPC1000M_D("FPC1000M", True)
+        ' Step 5 reads block 2700 (the motor page); entry 3 is its CheckBox1.
+        Dim cfg As FPC1000M_D.BigConfig = FPC1000M_D.Define_FPC1000M_D.BigConfig_2700
+        For i As Integer = 0 To cfg.ConfigList.Count - 1
+            Device.Holding(2700 + i) = cfg.ConfigList(i).InitValue
+        Next
+        Device.Holding(2703) = If(cfg.ConfigList(3).InitValue = 1, 0US, 1US)
+        Assert.True(FPC1000M_D.Common_FPC2000M_D.ReadConfig(cfg, 20))
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Dim page As Form = OpenNode(contr, tv, "Module")
+        Dim box As CheckBox = Ctl(Of CheckBox)(page, "CheckBox1")
+        Assert.Equal(Device.Holding(2703) = 1, box.Checked)
+
+        ' Step 6 writes the page's edit, as it differs from the device.
+        box.Checked = Not box.Checked
+        page.Close()
+        Assert.True(FPC1000M_D.Common_FPC2000M_D.ReadModConfig(cfg, 10))
+        Assert.True(FPC1000M_D.Common_FPC2000M_D.WriteConfig(cfg, 62, 2))
+        Assert.Equal(If(box.Checked, 1US, 0US), Device.Holding(2703))
+    End Sub
+
+    <Fact>
+    Public Sub Fpc1000_EventLog_ReadFromTheDisplayIntoThePage()
+        UseStandIn()
+        Common.MainConnContrType = ""
+        Common.ShowConnContrType = "FPC1000D"
+        Common.Language = Common._Language.English
+        Dim contr As Common = New FPC1000M_D.FPC1000M_D("FPC1000M", True)
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Dim page As Form = OpenNode(contr, tv, "Event")
+        ' One record: a fault (kind 2, text 3) with line voltage UAB 380 V and phase current IA 12.5 A.
+        Device.Holding(10000) = 1 : Device.Holding(10001) = 0
+        Device.Holding(10002) = &H203
+        Device.Holding(10009) = 380
+        Device.Holding(10012) = 125
+        Ctl(Of Button)(page, "Button1").PerformClick()
+        Assert.True(Common.ComCmd.ReadEventLog)
+        Assert.True(FPC1000M_D.Common_FPC2000M_D.ReadEventlog())
+        Dim grid As DataGridView = Ctl(Of DataGridView)(page, "DataGridView1")
+        Assert.Equal(1, grid.RowCount)
+        Assert.Equal("Over Freq Fault", grid.Item(1, 0).Value)
+        Assert.Equal("380", CStr(grid.Item(7, 0).Value))
+        Assert.Equal("12.5", grid.Item(10, 0).Value)
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Fpc2000_Picture_UploadReachesTheDisplay()
+        UseStandIn()
+        Common.PicDataFPC1000D = New Byte() {&H11, &H22, &H33, &H44, &H55}
+        Assert.True(FPC2000M_D.Common_FPC2000M_D.WritePicture())
+        ' From &H700000: a 44-byte header (the length at byte 4, low byte first), then the picture.
+        Assert.Equal(CByte(5), Device.Bytes(&H700004UI))
+        Assert.Equal(CByte(&H11), Device.Bytes(&H700000UI + 44))
+        Assert.Equal(CByte(&H55), Device.Bytes(&H700000UI + 48))
+    End Sub
+
+    <Fact>
+    Public Sub Fpc2000_Font_WriteReachesTheDisplay()
+        UseStandIn()
+        ' 240 hex characters: three frames of at most 52 bytes each.
+        Dim hex As String = String.Concat(Enumerable.Range(0, 120).Select(Function(i) (i + 1).ToString("X2")))
+        Assert.True(FPC2000M_D.Common_FPC2000M_D.ReadWriteZiKu(0, &HA, &H200000UL, hex.Length, hex))
+        Assert.Equal(CByte(1), Device.Bytes(&H200000UI))
+        Assert.Equal(CByte(53), Device.Bytes(&H200000UI + 52))
+        Assert.Equal(CByte(120), Device.Bytes(&H200000UI + 119))
+    End Sub
+
+    <Fact>
+    Public Sub Fpc2000_SaveFile_LoadFile_RoundTrip()
+        Common.Language = Common._Language.English
+        Dim contr As Common = New FPC2000M_D.FPC2000M_D("FPC2000M", True)
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Dim box As CheckBox = Ctl(Of CheckBox)(OpenNode(contr, tv, "Module"), "CheckBox1")
+        Dim saved As Boolean = Not box.Checked
+        box.Checked = saved
+        Dim file As String = Path.Combine(Path.GetTempPath, "fpc2000_" & Guid.NewGuid.ToString("N") & ".lgm")
+        Assert.True(contr.SaveFile(file))
+        Dim x As New XmlDocument
+        x.Load(file)
+        Assert.Equal("FPC2000M", x.SelectSingleNode("//ConName").InnerText)
+        Assert.Equal(If(saved, "1", "0"), CType(x.SelectSingleNode("//Config_2700/N0002"), XmlElement).GetAttribute("Value"))
+        ' Opening the file brings its value back into the open page.
+        box.Checked = Not saved
+        Assert.True(contr.LoadFile(file))
+        Assert.Equal(saved, box.Checked)
+        Common.fr.Close()
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub FpcMainWindow_Password_GrantsTheEngineersLevel()
+        ' 操作权限: InPW matches the typed password with the saved ones (shown here without ShowDialog).
+        FPC2000.Define.OperatePW(1, 0) = "8888"
+        FPC2000.Define.OperatePW(0, 0) = "1111"
+        FPC2000.Define.OperatePower = 0
+        Using f As New FPC2000.InPW
+            f.Show()
+            f.PasswordTextBox.Text = "8888"
+            f.OK.PerformClick()
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Assert.Equal(CByte(1), FPC2000.Define.OperatePower)
+    End Sub
+
     <Fact>
     Public Sub FpcMainWindow_BaudAndParityMenus_SetBothLinks()
-        Dim f As New FPC2000.FrmMain
+        Dim f As FPC2000.FrmMain = MainWindow()
         Dim item = Function(name As String) FindItem(f.MainMenuStrip.Items, name)
         item("BpsToolStripMenuItem3").PerformClick()
         Assert.Equal(19200, Common.COM.BaudRate)

@@ -62,6 +62,15 @@ Public Class Part7x00Tests
         End Select
     End Function
 
+    ''' <summary>My.Application as the program's start runs it, up to its main form (FrmMain).</summary>
+    Friend Class StartProbe
+        Inherits HGM9X00.My.MyApplication
+        Public Function MainWindow() As HGM9X00.FrmMain
+            OnCreateMainForm()
+            Return CType(MainForm, HGM9X00.FrmMain)
+        End Function
+    End Class
+
     Private Shared Sub OpenNode(ByVal contr As Common, ByVal tv As TreeView, ByVal key As String)
         If Common.Frm_MDI Is Nothing OrElse Common.Frm_MDI.IsDisposed Then
             Common.Frm_MDI = New Form With {.IsMdiContainer = True}
@@ -191,6 +200,175 @@ Public Class Part7x00Tests
     End Sub
 
     <Fact>
+    Public Sub HGM7110N_EveryTreeNode_OpensAPage_ShowingTheConfiguration()
+        Dim contr As Common = NewModel("HGM7110N")
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        HGM7100N.Define_7100N.BigConfig_1100.ConfigList(0).IndataValue = 12
+        ' The large pages first: under Mono each page opens more slowly the more pages came before.
+        Dim pages As New Dictionary(Of String, Type) From {{"GenStatus", GetType(HGM7100N.Frm_GenStatus)}, {"UserPage", GetType(HGM7100N.Frm_UserPage_HGM7100N)}, {"TimeAdjust", GetType(HGM7100N.Frm_TimeAdjust)}}
+        For Each key As String In pages.Keys
+            OpenNode(contr, tv, key)
+            Assert.IsType(pages(key), Common.fr)
+        Next
+        For Each node As TreeNode In tv.Nodes.Cast(Of TreeNode).SelectMany(Function(r) r.Nodes.Cast(Of TreeNode).SelectMany(Function(c) {c}.Concat(c.Nodes.Cast(Of TreeNode)))).ToArray
+            If pages.ContainsKey(node.Name) Then Continue For
+            OpenNode(contr, tv, node.Name)
+            Assert.True(Common.fr IsNot Nothing AndAlso Common.fr.Visible, node.Name)
+        Next
+        OpenNode(contr, tv, "Timer")
+        Assert.Equal(12L, DirectCast(Common.fr, HGM7100N.Frm_Timer).EditConfig_1.CValue)
+        Common.fr.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HGM7110N_InTheProgram_CtrlJCtrlZ_ShowsTheCalibrationNode_AndItsPage()
+        Dim f As HGM9X00.FrmMain = New StartProbe().MainWindow()
+        Common.Frm_MDI = f
+        ' What the HGM7110N menu item does once its question is answered.
+        HGM9X00.Define.InitValue(0) = "HGM7110N"
+        HGM9X00.Define.InitValue(1) = "0"
+        HGM9X00.Define.CurrentContr = NewModel("HGM7110N")
+        HGM9X00.Define.CurrentContr.LoadTree(f.TreeView1)
+        Dim press As Action(Of Char) = Sub(c) GetType(Form).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {New KeyPressEventArgs(c)})
+        press(Chr(10)) : press(Chr(26))
+        Assert.Equal("DataAdjust", f.TreeView1.SelectedNode.Name)
+        Assert.IsType(Of HGM7100N.Frm_Calibrate_VoltCurrent)(Common.fr)
+        Common.fr.Close()
+        Common.Frm_MDI = Nothing
+    End Sub
+
+    <Fact>
+    Public Sub HGM7110N_StatusPage_ShowsLiveValuesFromTheController()
+        UseStandIn()
+        Dim contr As Common = NewModel("HGM7110N")
+        Device.Holding(HGM7100N.Mod_Enum_7100N.Addr_Monitor + HGM7100N.Define_7100N.RTONO.SPEED) = 1500
+        ' Word 1 of the shutdown alarms, bit 0: emergency stop.
+        Device.Holding(HGM7100N.Define_7100N.AlarmStartRTB.ShutDown0_Start + 1) = 1
+        Dim page As New HGM7100N.Frm_GenStatus
+        page.Show()
+        Assert.True(Common.ComCmd.ReadMonitorData)
+        HGM7100N.Define_7100N.WorkNum = 1
+        contr.Main_Cycle()
+        Dim t As Date = Now.AddMilliseconds(1200)
+        While Now < t
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.Equal("1500 r/min", page.Label9.Text)
+        Assert.Equal(HGM7100N.ParaSet_7100N.ShutDown0_E(16), page.ListBox1.Items(0).ToString)
+        page.Close()
+        Assert.False(Common.ComCmd.ReadMonitorData)
+        Device.Holding(HGM7100N.Define_7100N.AlarmStartRTB.ShutDown0_Start + 1) = 0
+    End Sub
+
+    <Fact>
+    Public Sub HGM7110N_EventLogPage_ListsTheRecordsReadFromTheController()
+        UseStandIn()
+        NewModel("HGM7110N")
+        Device.Holding(10000) = 2
+        Device.Holding(10001) = 0
+        Device.Holding(10002) = (1 << 8) Or 1
+        Device.Holding(10002 + 4) = (1 << 8) Or 2
+        Dim page As New HGM7100N.Frm_Event1
+        page.Show()
+        Assert.True(HGM7100N.Common_7100N.ReadEventlog())
+        Assert.Equal(2, page.DataGridView1.RowCount)
+        Assert.Equal(HGM7100N.ParaSet_7100N.EventShutDown_E(2), page.DataGridView1.Item(2, 0).Value)
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HGM7110N_AlarmData_ReadsTheRecordsAndTheirDetail()
+        UseStandIn()
+        NewModel("HGM7110N")
+        Device.Holding(30000) = 1
+        Device.Holding(30001) = 0
+        Device.Holding(30002 + 2) = (1 << 8) Or 3
+        ' The detail block of that record: a count, then 25-word rows from its address + 6.
+        Device.Holding(30002) = 1
+        Device.Holding(30002 + 6 + 20) = 1480
+        Dim page As New HGM7100N.Frm_DataAnlysis
+        page.Show()
+        Assert.True(HGM7100N.Common_7100N.ReadMoreEventlog_Big())
+        Assert.Equal(1, page.DataGridView1.RowCount)
+        Assert.Equal(HGM7100N.ParaSet_7100N.EventShutDown_E(3), page.DataGridView1.Item(2, 0).Value)
+        page.Close()
+        Assert.True(HGM7100N.Common_7100N.ReadMoreEventlog_Small(HGM7100N.Define_7100N.EventRecord(0).MoreEvent_SmallAddr))
+        Assert.Equal("1480", HGM7100N.Define_7100N.MoreEventRecord(0).转速)
+    End Sub
+
+    <Fact>
+    Public Sub HGM7110N_Calibration_ResetButton_WritesTheFactorsToTheController()
+        UseStandIn()
+        Dim contr As Common = NewModel("HGM7110N")
+        Device.Holding(HGM7100N.Mod_Enum_7100N.Addr_Config_1600 + 3) = HGM7100N.Define_7100N.ContrPassword
+        Device.Holding(HGM7100N.Mod_Enum_7100N.Addr_Adjust_9000 + 1) = 0
+        Common.ComCmd.WriteJZData = 0
+        Dim page As New HGM7100N.Frm_Calibrate_VoltCurrent
+        page.Show()
+        page.Button28.PerformClick()
+        Assert.Equal(1 + HGM7100N.Mod_Enum_7100N.Addr_Adjust_9000, CInt(Common.ComCmd.WriteJZData))
+        contr.Main_Cycle()
+        page.Close()
+        Assert.Equal(0, CInt(Common.ComCmd.WriteJZData))
+        Assert.Equal(1000US, Device.Holding(HGM7100N.Mod_Enum_7100N.Addr_Adjust_9000 + 1))
+    End Sub
+
+    <Fact>
+    Public Sub HGM7110N_UserPageEditor_ItsPagesHoldTheLayoutItsFileSaves_AndTakeADroppedItem()
+        NewModel("HGM7110N")
+        ' An alarm page, a user-information page, then a page with the status row and two half-row items.
+        Dim layout(59) As UInt16
+        layout(0) = &HFF00 : layout(5) = &HFE00 : layout(10) = &H100 : layout(11) = &HC0D
+        layout.CopyTo(HGM7100N.UserPageDefine_HGM7100N.UserPageData, 0)
+        Dim page As New HGM7100N.Frm_UserPage_HGM7100N
+        page.Show()
+        ' The theme's panels are filled from the data on the page's first timer tick.
+        page.ComboBox1.SelectedIndex = 2
+        Dim t As Date = Now.AddMilliseconds(800)
+        While Now < t
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        ' Three pages, then the empty page that adds a new one.
+        Assert.Equal(4, page.FlowLayoutPanel2.Controls.Count)
+        Array.Clear(HGM7100N.UserPageDefine_HGM7100N.UserPageData, 0, 60)
+        page.DataToArray(page.FlowLayoutPanel2)
+        Assert.Equal(layout, HGM7100N.UserPageDefine_HGM7100N.UserPageData)
+        ' A page added with the empty page's button, then an item dropped on its first cell.
+        Dim raise As Action(Of Control, String, EventArgs) = Sub(c, name, ev) GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {ev})
+        raise(CType(page.FlowLayoutPanel2.Controls(3), HGM7100N.DefinePage_HGM7100N).PicNewPage, "OnClick", EventArgs.Empty)
+        Dim added As HGM7100N.DefinePage_HGM7100N = CType(page.FlowLayoutPanel2.Controls(3), HGM7100N.DefinePage_HGM7100N)
+        Dim item As New HGM7100N.DefineRow_HGM7100N(HGM7100N.Enum_NodeType.HalfRow_Str) With {.NodeIndex = 12}
+        Dim at As Point = added.TableLayoutPanel1.PointToScreen(New Point(5, 5))
+        raise(added.TableLayoutPanel1, "OnDragDrop", New DragEventArgs(New DataObject(item), 0, at.X, at.Y, DragDropEffects.Copy, DragDropEffects.Copy))
+        page.DataToArray(page.FlowLayoutPanel2)
+        Assert.Equal(&HC00US, HGM7100N.UserPageDefine_HGM7100N.UserPageData(15))
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HGM7110N_MainCycle_WritesTheConfiguration()
+        UseStandIn()
+        Dim contr As Common = NewModel("HGM7110N")
+        ' The controller already holds this configuration but for one value, so only that one is
+        ' sent (over TCP the loop waits 0.1 s before each write).
+        For Each f As Reflection.FieldInfo In GetType(HGM7100N.Define_7100N).GetFields().Where(Function(x) x.FieldType Is GetType(HGM7100N.BigConfig))
+            For Each c As HGM7100N.Config In CType(f.GetValue(Nothing), HGM7100N.BigConfig).ConfigList
+                Device.Holding(c.Address) = c.IndataValue
+            Next
+        Next
+        Device.Holding(HGM7100N.Mod_Enum_7100N.Addr_Config_1600 + 3) = HGM7100N.Define_7100N.ContrPassword
+        HGM7100N.Define_7100N.BigConfig_1600.ConfigList(3).IndataValue = HGM7100N.Define_7100N.ContrPassword
+        HGM7100N.Define_7100N.BigConfig_1100.ConfigList(5).IndataValue = 33
+        HGM7100N.Define_7100N.WorkNum = 1
+        Common.ComCmd.WConfig = True
+        Cycle(contr, Function() Common.ComCmd.WConfig)
+        Assert.Equal(33US, Device.Holding(HGM7100N.Mod_Enum_7100N.Addr_Config_1100 + 5))
+    End Sub
+
+    <Fact>
     Public Sub HGM7220N_EveryTreeNode_OpensAPage_AndSaveLoadRoundTrips()
         Dim contr As Common = NewModel("HGM7220N")
         Dim tv As New TreeView
@@ -233,7 +411,7 @@ Public Class Part7x00Tests
         End While
         page.NumericUpDown19.Value = 24
         page.Button19.PerformClick()
-        Assert.Equal(18 + HGM7200N.Mod_Enum_7200N.Addr_Adjust_9000, CInt(Common.ComCmd.WriteJZData))
+        Assert.Equal(18 + &H2328, CInt(Common.ComCmd.WriteJZData))  ' coefficient 18 at Addr_Adjust_9000 (&H2328)
         Assert.Equal(1000L, HGM7200N.Define_7200N.JZDataBuf(0))
         ' 48.0 V against the same reading is twice the factor: refused, nothing new is queued.
         Common.ComCmd.WriteJZData = 0

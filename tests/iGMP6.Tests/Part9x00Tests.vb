@@ -202,6 +202,23 @@ Public Class Part9x00Tests
         Return New HGM9400N.HGM9400N(name, True)
     End Function
 
+    ''' <summary>
+    ''' Runs the polling loop against the stand-in (the page's timer ticks between the steps)
+    ''' until the open page shows what is asked. The loop's own end-of-job messages are modal, so
+    ''' only jobs that end without one run through it here.
+    ''' </summary>
+    Private Shared Function PollUntil(ByVal contr As Common, ByVal shows As Func(Of Boolean)) As Boolean
+        For i As Integer = 1 To 12
+            contr.Main_Cycle()
+            Dim t As Date = Now.AddMilliseconds(150)
+            While Now < t
+                Application.DoEvents()
+            End While
+            If shows() Then Return True
+        Next
+        Return False
+    End Function
+
     <Fact>
     Public Sub HGM9400N_LoadTree_ShowsTheMainsPagesOnlyForHGM9420N()
         Dim tv As New TreeView
@@ -212,15 +229,128 @@ Public Class Part9x00Tests
     End Sub
 
     <Fact>
-    Public Sub HGM9400N_SaveFile_LoadFile_RoundTripsTheBinaryFile()
+    Public Sub HGM9400N_SwitchPage_ShowsAndStoresTheSwitchBlock()
         Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
-        Dim file As String = TempFile(".lgm")
-        HGM9400N.Define_9400N.BigConfig_Timer.ConfigList(2).IndataValue = 66
-        Assert.True(contr.SaveFile(file))
-        HGM9400N.Define_9400N.BigConfig_Timer.ConfigList(2).IndataValue = 0
-        Assert.True(contr.LoadFile(file))
-        Assert.Equal(66, CInt(HGM9400N.Define_9400N.BigConfig_Timer.ConfigList(2).IndataValue))
-        IO.File.Delete(file)
+        HGM9400N.Define_9400N.BigConfig_Switch.ConfigList(1).IndataValue = 50
+        Dim page As HGM9400N.Frm_Switch = CType(OpenNode(contr, "Switch"), HGM9400N.Frm_Switch)
+        Assert.Equal(50L, page.EditConfig_1.CValue)
+        page.EditConfig_1.CValue = 70
+        page.Close()
+        Assert.Equal(70, CInt(HGM9400N.Define_9400N.BigConfig_Switch.ConfigList(1).IndataValue))
+    End Sub
+
+    <Fact>
+    Public Sub HGM9400N_SaveFile_LoadFile_RoundTripsTheXmlAndTheBinaryFile()
+        Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
+        For Each ext As String In New String() {".hgm", ".lgm"}
+            Dim file As String = TempFile(ext)
+            HGM9400N.Define_9400N.BigConfig_Timer.ConfigList(2).IndataValue = 66
+            Assert.True(contr.SaveFile(file))
+            HGM9400N.Define_9400N.BigConfig_Timer.ConfigList(2).IndataValue = 0
+            Assert.True(contr.LoadFile(file))
+            Assert.Equal(66, CInt(HGM9400N.Define_9400N.BigConfig_Timer.ConfigList(2).IndataValue))
+            IO.File.Delete(file)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub HGM9400N_ReadConfig_WriteConfig_GoThroughTheController()
+        UseStandIn()
+        New9400N("HGM9420N/LT")
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Config_Switch + 1) = 42
+        Assert.True(HGM9400N.Common_9400N.ReadConfig(HGM9400N.Define_9400N.BigConfig_Switch, 10))
+        Assert.Equal(42, CInt(HGM9400N.Define_9400N.BigConfig_Switch.ConfigList(1).IndataValue))
+        ' The write reads the block back first and sends only what changed.
+        HGM9400N.Define_9400N.BigConfig_Switch.ConfigList(2).IndataValue = 33
+        Assert.True(HGM9400N.Common_9400N.ReadModConfig(HGM9400N.Define_9400N.BigConfig_Switch, 10))
+        Assert.True(HGM9400N.Common_9400N.WriteConfig(HGM9400N.Define_9400N.BigConfig_Switch, 30, 2))
+        Assert.Equal(33, CInt(Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Config_Switch + 2)))
+    End Sub
+
+    <Fact>
+    Public Sub HGM9400N_StatusPage_ListsTheAlarmTheControllerReports()
+        UseStandIn()
+        Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
+        Device.Holding(1) = 1
+        Try
+            Dim page As HGM9400N.Frm_GenStatus = CType(OpenNode(contr, "GenStatus"), HGM9400N.Frm_GenStatus)
+            Assert.True(PollUntil(contr, Function() page.ListBox1.Items.Count = 1))
+            Assert.Equal(HGM9400N.ParaSet_9400N.AlarmStr_E(0), CStr(page.ListBox1.Items(0)))
+            page.Close()
+        Finally
+            Device.Holding(1) = 0
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HGM9400N_Monitors_ShowTheControllersWordsWhileTheLoopRuns()
+        UseStandIn()
+        Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
+        ' Firmware 47 (monitor word 169) has the full monitor block. AIN8: the module is on, its
+        ' sensor 1 is a temperature sensor reading 25 degrees.
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + 169) = 47
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Config_AIN8) = 1
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Config_AIN8 + 2) = 1
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + &H1BD) = 25
+        Dim ain8 As HGM9400N.Frm_AIN8_Monitor = CType(OpenNode(contr, "AIN8_Monitor"), HGM9400N.Frm_AIN8_Monitor)
+        Assert.True(PollUntil(contr, Function() ain8.Label27.Text.StartsWith("25")))
+        ' Electricity Display2: user total A, starts (a word the point table names).
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + HGM9400N.Mod_Def_XY.Def_XY.用户累计开机次数A) = 17
+        Dim display2 As HGM9400N.Frm_Monitor2 = CType(OpenNode(contr, "Electricity Display2"), HGM9400N.Frm_Monitor2)
+        Assert.True(PollUntil(contr, Function() display2.Label61.Text = "17"))
+        display2.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HGM9400N_ElectricityDisplay_ShowsTheBlackBoxItems()
+        UseStandIn()
+        Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
+        ' The first black-box item, mains UAB.
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + HGM9400N.Mod_HXZ.IndexArrs(0)) = 400
+        Dim page As Form = OpenNode(contr, "Electricity Display")
+        Dim list As ListView = page.Controls.OfType(Of ListView).First
+        Assert.Equal(HGM9400N.Mod_HXZ.HXZ_Display_Item_E(0), list.Items(0).Text)
+        Assert.True(PollUntil(contr, Function() list.Items(0).SubItems(1).Text = "400"))
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HGM9400N_EventLog_ShowsTheRecordsReadFromTheController()
+        UseStandIn()
+        Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
+        ' One record: shutdown alarm 0 at 2024-05-06 13:45:30.
+        Dim words() As UInt16 = {1, 0, &H100, (24 << 8) Or 5, (6 << 8) Or 13, (45 << 8) Or 30}
+        For i As Integer = 0 To words.Length - 1
+            Device.Holding(10000 + i) = words(i)
+        Next
+        Dim page As HGM9400N.Frm_Event = CType(OpenNode(contr, "EventLog"), HGM9400N.Frm_Event)
+        Assert.True(HGM9400N.EventLog_9400N.ReadEventlog())
+        Assert.Equal(1, page.DataGridView1.RowCount)
+        Assert.Equal(HGM9400N.ParaSet_9400N.AlarmStr_E(0), CStr(page.DataGridView1.Item(2, 0).Value))
+        Assert.Equal("2024-05-06", CStr(page.DataGridView1.Item(3, 0).Value))
+        Assert.Equal("13:45:30", CStr(page.DataGridView1.Item(4, 0).Value))
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HGM9400N_UserPageEditor_ShowsTheDefaultLayoutAndPacksItAgain()
+        Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
+        ' Page 1: items 12 and 13 side by side, then item 2 over the whole row.
+        Dim layout() As UInt16 = {&HC0D, &H200}
+        Array.Copy(layout, HGM9400N.Initvalue_9400N.InitValue_Config_Output, layout.Length)
+        Try
+            Dim editor As HGM9400N.Frm_UserPage_HGM9400N = CType(OpenNode(contr, "UserPage"), HGM9400N.Frm_UserPage_HGM9400N)
+            editor.ComboBox1.SelectedIndex = 1
+            editor.Button1.PerformClick()
+            ' The layout's page and the empty page that ends it.
+            Assert.Equal(2, editor.FlowLayoutPanel2.Controls.Count)
+            Array.Clear(HGM9400N.UserPageDefine_HGM9400N.UserPageData, 0, 60)
+            editor.DataToArray(editor.FlowLayoutPanel2)
+            Assert.Equal(layout, HGM9400N.UserPageDefine_HGM9400N.UserPageData.Take(2).ToArray)
+            editor.Close()
+        Finally
+            Array.Clear(HGM9400N.Initvalue_9400N.InitValue_Config_Output, 0, layout.Length)
+        End Try
     End Sub
 
     <Fact>
@@ -255,12 +385,49 @@ Public Class Part9x00Tests
     End Sub
 
     <Fact>
-    Public Sub HGM9400N_ReadConfig_ReadsABlockFromTheController()
+    Public Sub HGM9400N_PLCData_WritesAndReadsTheProgramAndCommunicationVariables()
         UseStandIn()
         New9400N("HGM9420N/LT")
-        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Config_Switch + 1) = 42
-        Assert.True(HGM9400N.Common_9400N.ReadConfig(HGM9400N.Define_9400N.BigConfig_Switch, 10))
-        Assert.Equal(42, CInt(HGM9400N.Define_9400N.BigConfig_Switch.ConfigList(1).IndataValue))
+        HGM9400N.Define_9400N.RealTimeData(169) = 0
+        HGM9400N.Mod_PLCReadWrite.PLC_Count = 1
+        HGM9400N.Mod_PLCReadWrite.PLC_Logic_Data(0, 0) = 7
+        HGM9400N.Mod_PLCReadWrite.PLC_CommRT_Data(1) = &H12
+        Assert.True(HGM9400N.Mod_PLCReadWrite.WritePLCData())
+        Assert.Equal(CByte(&H12), Device.Bytes(HGM9400N.Mod_PLCReadWrite.PLC_Addr_CommRT + 1UI))
+        Assert.Equal(CByte(7), Device.Bytes(HGM9400N.Mod_PLCReadWrite.PLC_Addr_LogicV11))
+        ' The read: the count at 40000, then the sections as words, low byte first (the
+        ' communication variables from byte 760, the program rows from byte 1200).
+        Device.Holding(40000) = 1
+        Device.Holding(40001 + 380) = &H3400
+        Device.Holding(40001 + 600) = 9
+        Assert.True(HGM9400N.Mod_PLCReadWrite.ReadPLCData())
+        Assert.Equal(1, HGM9400N.Mod_PLCReadWrite.PLC_Count)
+        Assert.Equal(CByte(&H34), HGM9400N.Mod_PLCReadWrite.PLC_CommRT_Data(1))
+        Assert.Equal(CByte(9), HGM9400N.Mod_PLCReadWrite.PLC_Logic_Data(0, 0))
+    End Sub
+
+    <Fact>
+    Public Sub HGM9400N_WriteFont_SendsTheGlyphsOfNewCharactersToTheController()
+        UseStandIn()
+        New9400N("HGM9420N/LT")
+        ' A module name with a character the controller does not have yet.
+        HGM9400N.Mod_WriteFont.string2Config("发", HGM9400N.Define_9400N.BigConfig_Module, 39)
+        Assert.True(HGM9400N.Mod_WriteFont.WriteFont(False))
+        Assert.True(Device.Bytes.ContainsKey(134283264UI))
+        Assert.Equal(1, CInt(Device.Holding(20001)))
+        Assert.Equal(CByte(&H53), Device.Bytes(20004UI))
+        Device.Holding(20001) = 0
+    End Sub
+
+    <Fact>
+    Public Sub HGM9400N_DefXYPage_ChoosesEachRegistersPointFromThePointTable()
+        Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
+        HGM9400N.Define_9400N.BigConfig_DefXY.ConfigList(3).IndataValue = 41
+        Dim page As HGM9400N.Frm_DefXY = CType(OpenNode(contr, "DefXY"), HGM9400N.Frm_DefXY)
+        Assert.Equal("041 Trip  1", CStr(page.Points(3).SelectedItem))
+        page.Points(3).SelectedIndex = 247
+        page.Close()
+        Assert.Equal(247, CInt(HGM9400N.Define_9400N.BigConfig_DefXY.ConfigList(3).IndataValue))
     End Sub
 #End Region
 End Class

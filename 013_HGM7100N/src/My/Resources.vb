@@ -99,5 +99,15 @@ Namespace My.Resources
                 Return Blank()
             End Get
         End Property
+        Friend ReadOnly Property LED亮() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
+        Friend ReadOnly Property 开关_合() As System.Drawing.Bitmap
+            Get
+                Return Blank()
+            End Get
+        End Property
     End Module
 End Namespace
