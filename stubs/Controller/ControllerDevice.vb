@@ -14,7 +14,7 @@
 ' those models apart.
 ' It is reached over Modbus TCP (MBAP header, as ModbusTCP frames it), over a raw RTU byte stream
 ' with CRC (the USB-HID stand-in's TCP port, and a pseudo-terminal made by socat), all bound to
-' 127.0.0.1. Whatever address byte a request carries is echoed (on USB it is the program's
+' 127.0.0.1, and over HTTP as the cloud server's stand-in (StartCloud). Whatever address byte a request carries is echoed (on USB it is the program's
 ' sequence number, which the replies must repeat).
 Imports System.Collections.Generic
 Imports System.IO
@@ -36,6 +36,7 @@ Public Class ControllerDevice
     Private ReadOnly Listeners As New List(Of TcpListener)
     Private ReadOnly Streams As New List(Of Stream)
     Private Running As Boolean
+    Private Cloud As HttpListener
     ''' <summary>
     ''' A built-in HGM9X00 model (HGM9120 ... HGM9620, HGM9310MPU ...): it reports no module
     ''' information - function 4 gets the exception reply - and its model code sits in the live
@@ -223,8 +224,48 @@ Public Class ControllerDevice
         w.Start()
     End Sub
 
+    ''' <summary>
+    ''' Stands in for the cloud server, which passes frames on to a controller: answers the form that
+    ''' Mod_HTTP posts to http://127.0.0.1:port/ (hostid, yz, data = the RTU frame in hex) with the
+    ''' reply frame in hex, or "error:crc".
+    ''' </summary>
+    Public Sub StartCloud(ByVal port As Integer)
+        Running = True
+        Cloud = New HttpListener()
+        Cloud.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        Cloud.Start()
+        Dim t As New Thread(Sub()
+                                Try
+                                    While Running
+                                        Dim c As HttpListenerContext = Cloud.GetContext()
+                                        Dim hex As String = ""
+                                        For Each pair As String In New StreamReader(c.Request.InputStream).ReadToEnd().Split("&"c)
+                                            If pair.StartsWith("data=") Then hex = pair.Substring(5)
+                                        Next
+                                        Dim frame(hex.Length \ 2 - 1) As Byte
+                                        For i As Integer = 0 To frame.Length - 1
+                                            frame(i) = Convert.ToByte(hex.Substring(i * 2, 2), 16)
+                                        Next
+                                        Dim reply As String = "error:crc"
+                                        Dim body(Math.Max(frame.Length - 3, 0)) As Byte
+                                        Array.Copy(frame, body, body.Length)
+                                        If frame.Length > 3 AndAlso WithCrc(body)(frame.Length - 2) = frame(frame.Length - 2) AndAlso WithCrc(body)(frame.Length - 1) = frame(frame.Length - 1) Then
+                                            reply = BitConverter.ToString(WithCrc(Answer(body))).Replace("-", "")
+                                        End If
+                                        Dim out() As Byte = Text.Encoding.ASCII.GetBytes(reply)
+                                        c.Response.OutputStream.Write(out, 0, out.Length)
+                                        c.Response.Close()
+                                    End While
+                                Catch ex As Exception
+                                End Try
+                            End Sub)
+        t.IsBackground = True
+        t.Start()
+    End Sub
+
     Public Sub [Stop]()
         Running = False
+        If Cloud IsNot Nothing Then Cloud.Stop()
         For Each l As TcpListener In Listeners
             l.Stop()
         Next

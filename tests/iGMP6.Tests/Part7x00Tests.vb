@@ -421,4 +421,27 @@ Public Class Part7x00Tests
         Assert.Equal(0, CInt(Common.ComCmd.WriteJZData))
         page.Close()
     End Sub
+
+    <Fact>
+    Public Sub HGM7220N_OverTheCloud_ReadsABlockThroughTheCloudServer()
+        UseStandIn()
+        NewModel("HGM7220N")
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Device.StartCloud(port)
+        Mod_HTTP.YunMaoID = "1"
+        Mod_HTTP.CloudServer_URL = "http://127.0.0.1:" & port & "/"
+        Device.Holding(&H44C + 2) = 23
+        ' As in the program, the answer is handed to the window's thread while the link waits.
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Common.ComStyle = Common.ComType.RT_CloudServer
+        Try
+            Assert.True(HGM7200N.Define_7200N.BigConfig_1100.ReadConfig())
+        Finally
+            Common.ComStyle = 3
+        End Try
+        Assert.Equal(23US, HGM7200N.Define_7200N.BigConfig_1100.ConfigList(2).IndataValue)
+    End Sub
 End Class
