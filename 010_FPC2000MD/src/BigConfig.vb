@@ -64,7 +64,7 @@ Public Class BigConfig
         Dim Num As Integer = ConfigList.Count
         ' "And" does not short-circuit, so both sides are always evaluated. For this block on
         ' version below 12, only 93 registers are read and the rest keep their old values.
-        If Me Is BigConfig_2900 And ContrMonitorSofVersionInt < 12 Then Num = 93 '旧3.X版本5000的长度 15+72+6=93
+        If Me Is BigConfig_2900 And ContrMonitorSofVersionInt < 12 Then Num = Math.Min(93, Num) '旧3.X版本5000的长度 15+72+6=93
         Dim Result As Boolean = ReadWriteData(ModAddr, &H3, Addr, Num, Nothing, -1, -1)
         ' Both values are set equal, so nothing counts as changed until IndataValue is edited.
         If Result Then
@@ -80,7 +80,7 @@ Public Class BigConfig
     Public Function ReadConfigShow() As Boolean
         If ConfigList Is Nothing Then Return False
         Dim Num As Integer = ConfigList.Count
-        If Me Is BigConfig_2900 And ContrMonitorSofVersionIntShow < 12 Then Num = 93 '旧3.X版本5000的长度 15+72+6=93
+        If Me Is BigConfig_2900 And ContrMonitorSofVersionIntShow < 12 Then Num = Math.Min(93, Num) '旧3.X版本5000的长度 15+72+6=93
         Dim Result As Boolean = ReadWriteDataShow(ModAddrShow, 3, Addr, Num, Nothing, -1, -1)
         If Result Then
             For index As Integer = 0 To Num - 1
@@ -99,7 +99,7 @@ Public Class BigConfig
     Public Function ReadModValue() As Boolean
         If ConfigList Is Nothing Then Return False
         Dim Num As Integer = ConfigList.Count
-        If Me Is BigConfig_2900 And ContrMonitorSofVersionInt < 12 Then Num = 93 '旧3.X版本5000的长度 15+72+6=93
+        If Me Is BigConfig_2900 And ContrMonitorSofVersionInt < 12 Then Num = Math.Min(93, Num) '旧3.X版本5000的长度 15+72+6=93
         Dim Result As Boolean = ReadWriteData(ModAddr, &H3, Addr, Num, Nothing, -1, -1)
         If Result Then
             For index As Integer = 0 To Num - 1
@@ -114,7 +114,7 @@ Public Class BigConfig
     Public Function ReadModValueShow() As Boolean
         If ConfigList Is Nothing Then Return False
         Dim Num As Integer = ConfigList.Count
-        If Me Is BigConfig_2900 And ContrMonitorSofVersionIntShow < 12 Then Num = 93 '旧3.X版本5000的长度 15+72+6=93
+        If Me Is BigConfig_2900 And ContrMonitorSofVersionIntShow < 12 Then Num = Math.Min(93, Num) '旧3.X版本5000的长度 15+72+6=93
         Dim Result As Boolean = ReadWriteDataShow(ModAddrShow, &H3, Addr, Num, Nothing, -1, -1)
         If Result Then
             For index As Integer = 0 To Num - 1

@@ -963,7 +963,7 @@ err1:
             Next
         End If
         For j As Integer = 0 To (Count / 2 - 1)
-            ConfigList(StartIndex + j).IndataValue = ((ByteBuf(j * 2 + 1) << 8) + ByteBuf(j * 2))
+            ConfigList(StartIndex + j).IndataValue = ((CUShort(ByteBuf(j * 2 + 1)) << 8) + ByteBuf(j * 2))
         Next
     End Sub
 

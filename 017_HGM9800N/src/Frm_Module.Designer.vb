@@ -342,7 +342,7 @@ Partial Class Frm_Module
         Me.IpAddr3.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.IpAddr3.ForeColor = System.Drawing.SystemColors.ControlText
         Me.IpAddr3.IpAddress = "192.168.0.1"
-        Me.IpAddr3.Location = New System.Drawing.Point(128, 40)
+        Me.IpAddr3.Location = New System.Drawing.Point(493, 12)
         Me.IpAddr3.Name = "IpAddr3"
         Me.IpAddr3.Size = New System.Drawing.Size(151, 21)
         Me.IpAddr3.TabIndex = 53
@@ -357,7 +357,7 @@ Partial Class Frm_Module
         Me.IpAddr2.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.IpAddr2.ForeColor = System.Drawing.SystemColors.ControlText
         Me.IpAddr2.IpAddress = "192.168.0.1"
-        Me.IpAddr2.Location = New System.Drawing.Point(493, 12)
+        Me.IpAddr2.Location = New System.Drawing.Point(128, 40)
         Me.IpAddr2.Name = "IpAddr2"
         Me.IpAddr2.Size = New System.Drawing.Size(151, 21)
         Me.IpAddr2.TabIndex = 53

@@ -91,9 +91,9 @@ Public Class Frm_Module
             ComboBox5.SelectedIndex = BigConfig_1600.ConfigList(35).IndataValue
             ComboBox6.SelectedIndex = BigConfig_1600.ConfigList(36).IndataValue
             ComboBox9.SelectedIndex = BigConfig_1600.ConfigList(62).IndataValue
-            ' The table order is IP 17-20, gateway 21-24, subnet mask 25-28, DNS 29-32. The
-            ' control numbers do not follow this order; IpAddr3 is the gateway and IpAddr2 is the
-            ' mask.
+            ' The table order is IP 17-20, subnet mask 21-24, gateway 25-28, DNS 29-32 (Mod_Enum_9800N).
+            ' The control numbers do not follow this order; IpAddr3 is the mask and IpAddr2 is the
+            ' gateway.
             IpAddr1.Addr1 = BigConfig_1600.ConfigList(17).IndataValue
             IpAddr1.Addr2 = BigConfig_1600.ConfigList(18).IndataValue
             IpAddr1.Addr3 = BigConfig_1600.ConfigList(19).IndataValue

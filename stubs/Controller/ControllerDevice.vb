@@ -52,7 +52,7 @@ Public Class ControllerDevice
     Public Sub SetModuleInfo(ByVal modelName As String, ByVal optionNum As UInt16, ByVal version As String)
         SyncLock Gate
             Dim m As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(If(modelName, ""), "^HGM(9[1-6][0-9]0)(MPU)?")
-            BuiltIn = m.Success AndAlso m.Length = Len(modelName.Replace("CAN", ""))
+            BuiltIn = m.Success AndAlso m.Length = Len(modelName.Replace("(CAN)", ""))
             If BuiltIn Then Holding(270) = CUShort(CInt(m.Groups(1).Value) + If(m.Groups(2).Success, 1, 0))
             PutText(0, 10, modelName)
             PutText(10, 5, version)

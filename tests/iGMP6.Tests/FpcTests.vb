@@ -370,6 +370,30 @@ Public Class FpcTests
     End Sub
 
     <Fact>
+    Public Sub Fpc1000_AlarmBlock_ReadsThroughTheDisplay_BelowVersion12()
+        ' 010's BigConfig, which 005 builds too, reads block 2900 as 93 words below version 12 (the
+        ' FPC2000's block); the FPC1000's holds 30, so the read threw and the display read and write
+        ' of the FPC1000 configuration never ended.
+        UseStandIn()
+        Dim contr As Common = New FPC1000M_D.FPC1000M_D("FPC1000M", True)
+        Common.ContrMonitorSofVersionIntShow = 0
+        Assert.True(FPC1000M_D.Define_FPC1000M_D.BigConfig_2900.ReadConfigShow())
+    End Sub
+
+    <Fact>
+    Public Sub Fpc1000_VoltPage_IsLaidOut()
+        ' Its designer lacked DesignerGenerated, so no constructor ran InitializeComponent: an empty
+        ' page whose Load threw.
+        Common.Language = Common._Language.English
+        Dim contr As Common = New FPC1000M_D.FPC1000M_D("FPC1000M", True)
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Dim page As Form = OpenNode(contr, tv, "Volt")
+        Assert.Equal("Over Volt", Ctl(Of CheckBox)(page, "CheckBox1").Text)
+        page.Close()
+    End Sub
+
+    <Fact>
     Public Sub Fpc1000_EventLog_ReadFromTheDisplayIntoThePage()
         UseStandIn()
         Common.MainConnContrType = ""

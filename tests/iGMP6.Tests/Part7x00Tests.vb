@@ -109,6 +109,16 @@ Public Class Part7x00Tests
     End Sub
 
     <Fact>
+    Public Sub HES7120PV_CloudPage_KeepsTheServerUrlWords()
+        Dim contr As Common = NewModel("HES7120-PV")
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        OpenNode(contr, tv, "Cloud")
+        Common.fr.Close()
+        Assert.Equal(&H7777US, HES7120_PV.Define_HES7120_PV.BigConfig_Network.ConfigList(20).IndataValue)
+    End Sub
+
+    <Fact>
     Public Sub HES7120PV_SaveFile_ThenLoadFile_RoundTripsTheConfigurationAndStrings()
         Dim contr As Common = NewModel("HES7120-PV")
         Dim file As String = Path.Combine(Path.GetTempPath(), "p7x_" & Guid.NewGuid.ToString("N") & ".hgm")

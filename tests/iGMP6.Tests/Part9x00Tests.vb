@@ -134,6 +134,18 @@ Public Class Part9x00Tests
     End Sub
 
     <Fact>
+    Public Sub HGM9800N_ModulePage_ShowsTheMaskAndTheGatewayBesideTheirLabels()
+        Dim contr As HGM9800N.HGM9800N = New9800N()
+        Dim page As HGM9800N.Frm_Module = OpenNode(contr, "Module")
+        ' Entries 21-24 hold the subnet mask, 25-28 the gateway (Mod_Enum_9800N, default 255.255.255.0 / 192.168.0.1).
+        Assert.Equal(page.Label9.Top, page.IpAddr3.Top)
+        Assert.Equal(255L, page.IpAddr3.Addr1)
+        Assert.Equal(page.Label11.Top, page.IpAddr2.Top)
+        Assert.Equal(192L, page.IpAddr2.Addr1)
+        page.Close()
+    End Sub
+
+    <Fact>
     Public Sub HGM9800N_SaveFile_LoadFile_RoundTripsTheConfiguration()
         Dim contr As HGM9800N.HGM9800N = New9800N()
         Dim file As String = TempFile(".hgm")
