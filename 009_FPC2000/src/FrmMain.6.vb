@@ -340,7 +340,7 @@ Partial Public Class FrmMain
     Private Sub 打开dat文件ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 打开dat文件ToolStripMenuItem.Click
 
         ' The language code InitValue(1) is passed to the log reader as its argument.
-        System.Diagnostics.Process.Start(Application.StartupPath & "\ReadLog.exe", InitValue(1))
+        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "ReadLog.exe"), InitValue(1))
 
     End Sub
     'MODBUS协议的1P2Pnode的添加方式

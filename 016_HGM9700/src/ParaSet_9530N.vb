@@ -299,7 +299,7 @@ Public Module ParaSet_9530N
     End Enum '报警类型
 
     ''' <summary>
-    ''' Members number 0 to 74 with no explicit values and index info_Text_C, info_Text_TW and
+    ''' Members number 0 to 75 with no explicit values and index info_Text_C, info_Text_TW and
     ''' info_Text_E. Entries 25 (修改) and 26 (的默认配置后再重新起动) are sentence fragments, not whole
     ''' messages. Entry 17 and entry 63 (跳闸报警2) carry the same words; only 17 is spaced out.
     ''' </summary>
@@ -379,6 +379,7 @@ Public Module ParaSet_9530N
         只能放置半行
         确定这样操作
         恢复成功
+        最多选择3项
     End Enum
 
 
@@ -1000,8 +1001,8 @@ Public Module ParaSet_9530N
     Public Main_Redundant_TW() As String = {"單控制器", "主控控制器", "冗餘控制器"}
     Public Main_Redundant_E() As String = {"Sole Module", "Main Module", "Redundant Module"}
     ''' <summary>
-    ''' Entry i is the text for info_Text value i; all three language arrays have 75 entries, 0 to
-    ''' 74, in 15 rows of five. Entry 12 contains a vbCrLf, so it shows on two lines. Entries 15 to
+    ''' Entry i is the text for info_Text value i; all three language arrays have 76 entries, 0 to
+    ''' 75, in 15 rows of five and one more. Entry 12 contains a vbCrLf, so it shows on two lines. Entries 15 to
     ''' 17 keep spaces between the characters, and those spaces are part of the values. Index 10,
     ''' named 未连接, holds 通讯故障.
     ''' </summary>
@@ -1019,7 +1020,7 @@ Public Module ParaSet_9530N
         "输入显示内容,如：维护时间到", "输入输出备注,如：预热控制", "请选择正确的控制器型号", "确定传感器公共端是否已接地!", "文件错误,请与厂家联系",
         "该型号控制器的测试软件尚未上传,请通知厂商添加!", "网络连接超时!", "输入显示内容,如：母排合闸失败", "跳闸报警", "模块状态",
         "输入控制器描述", "确定删除该曲线吗?", "请输入曲线名称", "该点的X坐标值不能小于前一个坐标点", "确定删除吗?",
-        "图片只能通过USB连接后写入", "通讯已连接，是否读取配置?", "只能放置半行", "确定这样操作?", "恢复成功!"}
+        "图片只能通过USB连接后写入", "通讯已连接，是否读取配置?", "只能放置半行", "确定这样操作?", "恢复成功!", "最多选择3项"}
     Public info_Text_TW() As String = {"通訊失敗!", "讀取數據失敗!", "寫入數據失敗!", "文件類型錯誤!", "打開文件時出錯!",
         "提示", "警告", "錯誤", "讀取配置完成!", "模塊配置寫入完成!",
         "通訊故障", "已連接", "此次操作將會從模塊中徹底删除所" & vbCrLf & "有的事件日志,你確信這樣做嗎?", "字符不存在,請選用其它字符!", "誤差太大,不能寫入!",
@@ -1034,7 +1035,7 @@ Public Module ParaSet_9530N
         "輸入顯示內容,如：維護時間到", "輸入輸出備注,如：預熱控制", "請選擇正確的控制器型號", "確定傳感器公共端是否已接地!", "文件錯誤,請聯繫廠家",
         "該型號控制器的測試軟件尚未上傳,請通知廠商添加!", "網絡連接超時!", "輸入顯示內容,如：母排合閘失敗", "跳閘報警", "模塊狀態",
         "輸入控制器描述", "確定刪除該曲綫嗎?", "請輸入曲綫名稱", "該點的X座標值不能小於前一個座標點", "確定刪除嗎?",
-        "圖片只能通過USB連接後寫入", "通訊已連接，是否讀取配置?", "只能放置半行", "确定这样操作?", "恢復成功"}
+        "圖片只能通過USB連接後寫入", "通訊已連接，是否讀取配置?", "只能放置半行", "确定这样操作?", "恢復成功", "最多選擇3項"}
     ''' <summary>
     ''' Entries 12, 20, 54 and 71 contain vbCrLf breaks; entry 12 has two, so it shows on three
     ''' lines. Index 10 holds "COM Err" and index 11 "COM OK".
@@ -1053,7 +1054,7 @@ Public Module ParaSet_9530N
         "Input display string as:Maintenance Time.", "Input output remark,as:Preheat", "Please select the suitable model", "Ensure sensor COM was soundly grounded!", "File error,please contact the manufacturer",
         "The module's test software has not been upload yet.", "Network Timeout", "Enter remarks(e.g. Bus Closed Failure).", "Trip Alarm", "Module Status",
         "Input display string", "Confirmed to delete?", "Please input curve name", "X coordinate value of the point is not less than the previous", "Confirmed to delete?",
-        "Picture only can be written in via USB connection.", "Communication has been connected." & vbCrLf & "Read the configuration or not?", "Only half line text can be placed!", "Sure?", "Success!"}
+        "Picture only can be written in via USB connection.", "Communication has been connected." & vbCrLf & "Read the configuration or not?", "Only half line text can be placed!", "Sure?", "Success!", "Choose no more than 3 options"}
     ''' <summary>
     ''' 14 entries. Despite the list's name, 1 and 2 are stop events, and 11 to 13 are reserved.
     ''' </summary>

@@ -523,6 +523,6 @@ Partial Public Class FrmMain
     Private Sub 打开dat文件ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开dat文件ToolStripMenuItem.Click
         ' The language code is passed as the only command-line argument. Process.Start throws
         ' if ReadLog.exe is missing from the startup folder.
-        Process.Start(Application.StartupPath & "\ReadLog.exe", InitValue(1))
+        Process.Start(IO.Path.Combine(Application.StartupPath, "ReadLog.exe"), InitValue(1))
     End Sub
 End Class

@@ -1,0 +1,10 @@
+' ReadLog.exe: File > Open .dat (018 FrmMain.10.vb, 009 FrmMain.6.vb) starts it beside iGMP6.exe with the
+' language code InitValue(1) (0 Simplified Chinese, 1 English, 2 Traditional Chinese) as its only argument.
+' It runs 016's .dat log viewer Frm_ReadLog in that language.
+Module Program
+    Sub Main(ByVal args() As String)
+        If args.Length > 0 Then NorleNix.Common.Language = CInt(args(0))
+        Application.EnableVisualStyles()
+        Application.Run(New HGM9700.Frm_ReadLog)
+    End Sub
+End Module
