@@ -1,0 +1,47 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' ReadLog.exe, the .dat log viewer that File > Open .dat starts: 016's Frm_ReadLog in the language given.
+''' </summary>
+Public Class ReadLogTests
+
+    <Fact>
+    Public Sub OpenFile_ShowsTheRecordsOfDataCountWords_OnTheChartAndForTheRecordPicked()
+        ' Four records of 750 little-endian words: mains frequency (word 170, in 0.01 Hz), the clock (331..337),
+        ' and in record 2 alarm word 1, bit 0 (the first shutdown alarm).
+        Dim words(4 * 750 - 1) As UShort
+        For r As Integer = 0 To 3
+            words(r * 750 + 170) = CUShort(5000 + r * 10)
+            words(r * 750 + 331) = 25 : words(r * 750 + 332) = 6 : words(r * 750 + 333) = 1
+            words(r * 750 + 335) = 12 : words(r * 750 + 336) = CUShort(r)
+        Next
+        words(750 + 1) = 1
+        Dim bytes(words.Length * 2 - 1) As Byte
+        Buffer.BlockCopy(words, 0, bytes, 0, bytes.Length)
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "igmp6-" & Guid.NewGuid.ToString("N") & ".dat")
+        IO.File.WriteAllBytes(file, bytes)
+
+        NorleNix.Common.Language = NorleNix.Common._Language.English
+        Dim f As New HGM9700.Frm_ReadLog
+        f.Show()
+        Using user As New FrmMainTests.User
+            user.Files.Enqueue(file)
+            CType(f.Controls.Find("Button6", True)(0), Button).PerformClick()
+        End Using
+        Assert.Equal("1/1", f.Controls.Find("Label8", True)(0).Text)
+        ' The first curve (setting HXZSeries0: Mains Frequency) holds the four records' values, in Hz.
+        Dim chart As AxTeeChart.AxTChart = CType(f.Controls.Find("AxTChart1", True)(0), AxTeeChart.AxTChart)
+        Assert.Equal("Mains Frequency", chart.Series(0).Title)
+        Assert.Equal({50.0, 50.1, 50.2, 50.3}, Enumerable.Range(0, chart.Series(0).Count).Select(Function(i) chart.Series(0).PointValue(i)))
+
+        ' A click on the chart at record 2 shows that record's values and alarms.
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(chart,
+            {New MouseEventArgs(MouseButtons.Left, 1, chart.Axis.Bottom.CalcPosValue(2), 100, 0)})
+        Assert.Equal("2025-06-01 12:01:00", f.Controls.Find("lblTime", True)(0).Text)
+        Assert.Equal("50.1 Hz", f.Controls.Find("lbl_sd_HZ", True)(0).Text)
+        Assert.Equal({HGM9700.ParaSet_9530N.AlarmStr_E(0)}, CType(f.Controls.Find("ListBox1", True)(0), ListBox).Items.Cast(Of String))
+        f.Close()
+        IO.File.Delete(file)
+    End Sub
+End Class
