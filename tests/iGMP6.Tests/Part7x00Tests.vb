@@ -454,4 +454,30 @@ Public Class Part7x00Tests
         End Try
         Assert.Equal(23US, HGM7200N.Define_7200N.BigConfig_1100.ConfigList(2).IndataValue)
     End Sub
+
+    <Fact>
+    Public Sub HGM7220N_DigitalInputsPage_ItsBoxesStandApart()
+        Dim contr As Common = NewModel("HGM7220N")
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        OpenNode(contr, tv, "Input")
+        ' Each list box and delay bar, placed in page coordinates as its .resx puts it.
+        Dim boxes As New List(Of Rectangle)
+        Dim walk As Action(Of Control, Point) = Nothing
+        walk = Sub(c, origin)
+                   For Each k As Control In c.Controls
+                       Dim at As New Point(origin.X + k.Left, origin.Y + k.Top)
+                       If TypeOf k Is ComboBox OrElse TypeOf k Is TrackBar Then boxes.Add(New Rectangle(at, k.Size))
+                       walk(k, at)
+                   Next
+               End Sub
+        walk(Common.fr, Point.Empty)
+        Common.fr.Close()
+        Assert.Equal(42, boxes.Count)
+        For i As Integer = 0 To boxes.Count - 1
+            For j As Integer = i + 1 To boxes.Count - 1
+                Assert.False(boxes(i).IntersectsWith(boxes(j)), boxes(i).ToString & " " & boxes(j).ToString)
+            Next
+        Next
+    End Sub
 End Class
