@@ -63,11 +63,11 @@ Partial Public Class Frm_GenStatus
     ''' Clears the monitor-reading flag that Load sets, so live reading runs only while this form is
     ''' open.
     ''' </summary>
-    Private Sub Frm_GenStatus_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Frm_GenStatus_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ComCmd.ReadMonitorData = False
     End Sub
 
-    Private Sub Frm_GenStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm_GenStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Runs before any caption is copied below, so the stored strings take whatever text the
         ' labels hold after this call.
         Linguister()

@@ -399,6 +399,26 @@ Public Class Part7x00Tests
     End Sub
 
     <Fact>
+    Public Sub HGM7220N_StatusPage_ShowsLiveValuesFromTheController()
+        UseStandIn()
+        Dim contr As Common = NewModel("HGM7220N")
+        Device.Holding(HGM7200N.Mod_Enum_7100N.Addr_Monitor + 94) = 1500
+        Dim page As New HGM7200N.Frm_GenStatus
+        page.Show()
+        Assert.True(Common.ComCmd.ReadMonitorData)
+        HGM7200N.Define_7200N.WorkNum = 1
+        contr.Main_Cycle()
+        Dim t As Date = Now.AddMilliseconds(1200)
+        While Now < t
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.Equal("1500 r/min", page.Label9.Text)
+        page.Close()
+        Assert.False(Common.ComCmd.ReadMonitorData)
+    End Sub
+
+    <Fact>
     Public Sub HGM7220N_Calibration_DcVoltageButton_RefusesAFactorOutOfRange()
         NewModel("HGM7220N")
         Common.ComCmd.WriteJZData = 0
