@@ -708,15 +708,68 @@ Partial Public Class Frm_GenStatus
     End Sub
 
     ''' <summary>
-    ''' Refreshes the page from the data the loop reads: battery and charger voltage (tenths of a
-    ''' volt, RealTimeData 93 and 94, as the calibration page reads them) and the seven alarm lists.
+    ''' Refreshes the page from the data the loop reads. Monitor word n is point n + 155 of the
+    ''' point tables (HGM9400N's Mod_Def_XY, the HGM9700 log's columns), as the calibration page (93
+    ''' and 94, battery and charger in tenths of a volt) and the time page (150 on, 176 on) read
+    ''' them; the values show as on the sibling status pages. Then the seven alarm lists.
     ''' Each alarm kind is a run of 15 bit registers of RealTimeByteData after the status word 0, in
     ''' the order of the alarm headers (shutdown, warning, trip and stop, trip, safety stop, safety
     ''' trip, block).
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Label9.Text = GetMonitorValue(RealTimeData(92), -1, False) & "r/min"
+        Label36.Text = GetTempValue(RealTimeData(100), 0)
+        Label2.Text = GetPressValue(RealTimeData(102), 0, True)
+        Label1.Text = GetLevelValue(RealTimeData(104))
+        ' The flexible sensors' types are sensor entries 159 and 208 (the HGM9700 sensor pages).
+        SetSensorValue(Label47, Label44, BigConfig_Sensor.ConfigList(159).ModValue, RealTimeData(106))
+        SetSensorValue(Label45, Label40, BigConfig_Sensor.ConfigList(208).ModValue, RealTimeData(108))
         Label10.Text = Format(RealTimeData(93) / 10, "0.0") & "V"
         Label35.Text = Format(RealTimeData(94) / 10, "0.0") & "V"
+
+        ' Engine, switch and remote start states with their delays; a delay shows only in the
+        ' states that count one down.
+        Label132.Text = GetLanString(RealTimeData(140), EngState_C, EngState_TW, EngState_E)
+        Label133.Text = RealTimeData(141) & "s"
+        Label133.Visible = Not (RealTimeData(141) = 0 Or RealTimeData(140) = 0 Or RealTimeData(140) = 2 Or RealTimeData(140) = 8 Or RealTimeData(140) = 9 Or RealTimeData(140) = 15)
+        Label136.Text = GetLanString(RealTimeData(144), ATSState_C, ATSState_TW, ATSState_E)
+        Label137.Text = RealTimeData(145) & "s"
+        Label137.Visible = RealTimeData(145) <> 0 And (RealTimeData(144) = 1 Or RealTimeData(144) = 5)
+        Label134.Text = GetLanString(RealTimeData(142), RemoteState_C, RemoteState_TW, RemoteState_E)
+        Label135.Text = RealTimeData(143) & "s"
+        Label135.Visible = RealTimeData(142) <> 0
+
+        Label118.Text = "20" & Format(Val(Strings.Right(RealTimeData(176), 2)), "00") & "-" & Format(Val(Strings.Right(RealTimeData(177), 2)), "00") & "-" & Format(Val(Strings.Right(RealTimeData(178), 2)), "00") & "(" & RealTimeData(179) & ")"
+        Label120.Text = Format(RealTimeData(180), "00") & ":" & Format(RealTimeData(181), "00") & ":" & Format(RealTimeData(182), "00")
+        Label15.Text = "V " & Format(RealTimeData(169) / 10, "0.0")
+        Label20.Text = "V " & Format(RealTimeData(170) / 10, "0.0")
+        Label24.Text = "20" & Format(RealTimeData(171), "00") & "-" & Format(RealTimeData(172), "00") & "-" & Format(RealTimeData(173), "00")
+
+        Label91.Text = Format(RealTimeData(150), "######0:") & Format(RealTimeData(151), "00:") & Format(RealTimeData(152), "00")
+        Label92.Text = RealTimeData(153)
+        Label96.Text = Format(CU16toInt32(RealTimeData(155), RealTimeData(154), False) / 10, "0.0")
+        Label97.Text = Format(CU16toInt32(RealTimeData(157), RealTimeData(156), False) / 10, "0.0")
+        Label99.Text = Format(CU16toInt32(RealTimeData(159), RealTimeData(158), False) / 10, "0.0")
+        Label90.Text = Format(RealTimeData(162), "######0:") & Format(RealTimeData(163), "00:") & Format(RealTimeData(164), "00")
+
+        ' Engine type 0 (engine entry 0; no ECU) has none of the values of the second group.
+        If BigConfig_Engine.ConfigList(0).ModValue = 0 Then
+            GroupBox11.Enabled = False
+            SetInitEngineStrongInfo()
+        Else
+            GroupBox11.Enabled = True
+            Label26.Text = GetLevelValue(RealTimeData(112))
+            Label51.Text = GetLevelValue(RealTimeData(113))
+            Label50.Text = GetTempValue(RealTimeData(114), 1)
+            Label58.Text = GetPressValue(RealTimeData(115), 1, False)
+            Label57.Text = GetPressValue(RealTimeData(116), 1, False)
+            Label49.Text = GetTempValue(RealTimeData(117), 1)
+            Label48.Text = GetTempValue(RealTimeData(118), 1)
+            Label34.Text = GetTempValue(RealTimeData(119), 1)
+            Label30.Text = GetPressValue(RealTimeData(120), 1, False)
+            Label59.Text = GetMonitorValue(RealTimeData(121), 1, False) & " L/h"
+            Label52.Text = CU16toInt32(RealTimeData(123), RealTimeData(122), False) & " L"
+        End If
 
         ListShutdown.Clear()
         ListWarning.Clear()
@@ -739,6 +792,22 @@ Partial Public Class Frm_GenStatus
         DisplayAlarm(ListSafetyStop, Label28, ListBox5, Label28.Text.Split("("c)(0), Color.Purple)
         DisplayAlarm(ListSafetyTrip, Label17, ListBox6, Label17.Text.Split("("c)(0), Color.Olive)
         DisplayAlarm(ListBlock, Label18, ListBox7, Label18.Text.Split("("c)(0), Color.Gray)
+    End Sub
+
+    ''' <summary>
+    ''' A flexible sensor's value as its type (0 none, 1 temperature, 2 pressure, 3 level) shows it;
+    ''' type 0 hides the caption and the value, any other type leaves them as they are.
+    ''' </summary>
+    Private Sub SetSensorValue(ByVal lblName As Label, ByVal lblValue As Label, ByVal SensorType As UShort, ByVal Data As UShort)
+        Select Case SensorType
+            Case 0 : lblName.Visible = False : lblValue.Visible = False : Return
+            Case 1 : lblValue.Text = GetTempValue(Data, 0)
+            Case 2 : lblValue.Text = GetPressValue(Data, 0, True)
+            Case 3 : lblValue.Text = GetLevelValue(Data)
+            Case Else : Return
+        End Select
+        lblName.Visible = True
+        lblValue.Visible = True
     End Sub
 
     ''' <summary>
