@@ -219,4 +219,33 @@ Public Class Part9530Tests
         Assert.Equal("2026-12-15", HGM9530N.Define_9530N.EventRecord(0).EventDate)
         Assert.Equal("10:30:45", HGM9530N.Define_9530N.EventRecord(0).EventTime)
     End Sub
+
+    <Fact>
+    Public Sub StatusPage_ShowsTheControllersMonitorWords()
+        UseStandIn()
+        Dim contr As HGM9530N.HGM9530N = NewModel()
+        ' Monitor words 92 speed, 100 engine temperature, 140 engine state (9 normal running), 153 starts.
+        Dim words() As Integer = {92, 100, 140, 153}
+        Dim values() As UInt16 = {1500, 85, 9, 17}
+        For i As Integer = 0 To words.Length - 1
+            Device.Holding(HGM9700.Mod_Enum_9530N.Addr_Monitor + words(i)) = values(i)
+        Next
+        Try
+            Dim page As HGM9530N.Frm_GenStatus = CType(OpenNode(contr, "GenStatus"), HGM9530N.Frm_GenStatus)
+            Cycle(contr, Function()
+                             Threading.Thread.Sleep(50)
+                             Application.DoEvents()
+                             Return page.Label92.Text <> "17"
+                         End Function)
+            Assert.Equal("1500r/min", page.Label9.Text)
+            Assert.Equal("85°C", page.Label36.Text)
+            Assert.Equal("Normal Running", page.Label132.Text)
+            Assert.Equal("17", page.Label92.Text)
+            page.Close()
+        Finally
+            For Each w As Integer In words
+                Device.Holding(HGM9700.Mod_Enum_9530N.Addr_Monitor + w) = 0
+            Next
+        End Try
+    End Sub
 End Class

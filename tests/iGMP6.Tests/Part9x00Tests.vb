@@ -295,6 +295,31 @@ Public Class Part9x00Tests
     End Sub
 
     <Fact>
+    Public Sub HGM9400N_StatusPage_ShowsTheControllersMonitorWords()
+        UseStandIn()
+        Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
+        ' Monitor words 92 speed, 140 engine state (9 normal running), 146 mains state (3 abnormal
+        ' delay), 169 firmware version.
+        Dim words() As Integer = {92, 140, 146, 169}
+        Dim values() As UInt16 = {1500, 9, 3, 47}
+        For i As Integer = 0 To words.Length - 1
+            Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + words(i)) = values(i)
+        Next
+        Try
+            Dim page As HGM9400N.Frm_GenStatus = CType(OpenNode(contr, "GenStatus"), HGM9400N.Frm_GenStatus)
+            Assert.True(PollUntil(contr, Function() page.Label9.Text = "1500r/min"))
+            Assert.Equal("Normal Running", page.Label132.Text)
+            Assert.Equal("Abnormal Delay", page.Label138.Text)
+            Assert.Equal("V 4.7", page.Label15.Text)
+            page.Close()
+        Finally
+            For Each w As Integer In words
+                Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + w) = 0
+            Next
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub HGM9400N_Monitors_ShowTheControllersWordsWhileTheLoopRuns()
         UseStandIn()
         Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
