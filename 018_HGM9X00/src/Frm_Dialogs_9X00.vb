@@ -2,10 +2,11 @@
 ' 10/11, FrmMain.8, Common.SetCurrentControl) in their plainest working form.
 
 ''' <summary>
-''' 数据校准: the factory calibration data of the controller. Opening the page asks WorkMain (step 10)
-''' to read the 57 values from CompanyJZAddr into JZSJData; RadioButton1/RadioButton2 show the
-''' control type (JZSJData(0) = 1 / 0). Write queues the edited values in JZDataBuf for step 11,
-''' which asks for the password and writes them to the controller.
+''' 数据校准: the factory calibration data of the controller. Opening the page and 读取 ask WorkMain
+''' (step 10) to read the 57 values from CompanyJZAddr into JZSJData, shown once they have arrived;
+''' RadioButton1/RadioButton2 show the control type (JZSJData(0) = 1 / 0). Write queues in JZDataBuf
+''' the values changed since that read (65535 for the others) for step 11, which asks for the
+''' password and writes them to the controller.
 ''' </summary>
 Public Class Frm_Calibrate_VoltCurrent
     Inherits System.Windows.Forms.Form
@@ -15,6 +16,7 @@ Public Class Frm_Calibrate_VoltCurrent
     Friend WithEvents Button2 As New Button
     Friend WithEvents DataGridView1 As New DataGridView
     Friend WithEvents TmrDisplay As New Timer
+    Private Shown() As UInt16   'the read shown in the grid
 
     Public Sub New()
         RadioButton1.Name = "RadioButton1" : RadioButton1.Text = "1" : RadioButton1.Location = New Point(10, 8) : RadioButton1.AutoSize = True
@@ -47,8 +49,7 @@ Public Class Frm_Calibrate_VoltCurrent
         For i As Integer = 0 To 56
             DataGridView1.Rows.Add(i, "")
         Next
-        ComCmd.ReadJZData = True
-        TmrDisplay.Enabled = True
+        Button1_Click(Nothing, Nothing)
     End Sub
 
     Private Sub Frm_Calibrate_VoltCurrent_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
@@ -56,18 +57,22 @@ Public Class Frm_Calibrate_VoltCurrent
         ComCmd.ReadJZData = False
     End Sub
 
-    '显示读到的校准数据(正在编辑的单元格除外)
+    '显示读到的校准数据: once, when step 10 has put a new read in JZSJData
     Private Sub TmrDisplay_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TmrDisplay.Tick
-        If JZSJData Is Nothing Then Exit Sub
-        For i As Integer = 0 To Math.Min(56, JZSJData.Length - 1)
-            If Not (DataGridView1.IsCurrentCellInEditMode AndAlso DataGridView1.CurrentCell.RowIndex = i) Then
-                DataGridView1.Rows(i).Cells(1).Value = JZSJData(i)
-            End If
+        If JZSJData Is Nothing OrElse JZSJData Is Shown Then Exit Sub
+        TmrDisplay.Enabled = False
+        ComCmd.ReadJZData = False
+        Shown = JZSJData
+        DataGridView1.EndEdit()
+        For i As Integer = 0 To Math.Min(56, Shown.Length - 1)
+            DataGridView1.Rows(i).Cells(1).Value = Shown(i)
         Next
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+        If Shown Is Nothing Then Shown = JZSJData
         ComCmd.ReadJZData = True
+        TmrDisplay.Enabled = True
     End Sub
 
     Private Sub RadioButton1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RadioButton1.Click, RadioButton2.Click
@@ -75,20 +80,20 @@ Public Class Frm_Calibrate_VoltCurrent
         ControlTypeFlag = True
     End Sub
 
-    '写入: values left blank are not sent (65535)
+    '写入: only the values changed since the read shown are sent; blank and unchanged ones are not (65535)
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         ReDim JZDataBuf(56)
         For i As Integer = 0 To 56
             Dim v As Object = DataGridView1.Rows(i).Cells(1).Value
-            If v Is Nothing OrElse CStr(v).Trim = "" Then
+            If v Is Nothing OrElse CStr(v).Trim = "" OrElse (Shown IsNot Nothing AndAlso Val(CStr(v)) = Shown(i)) Then
                 JZDataBuf(i) = 65535
             Else
                 JZDataBuf(i) = CUInt(Val(CStr(v))) And &HFFFFUI
             End If
         Next
-        If RadioButton1.Checked Then
+        If RadioButton1.Checked AndAlso (Shown Is Nothing OrElse Shown(0) <> 1) Then
             JZDataBuf(0) = 1
-        ElseIf RadioButton2.Checked Then
+        ElseIf RadioButton2.Checked AndAlso (Shown Is Nothing OrElse Shown(0) <> 0) Then
             JZDataBuf(0) = 0
         End If
         ComCmd.WriteJZData = (CUInt(ModAddr) << 16) + CompanyJZAddr
