@@ -43,7 +43,7 @@ Public Class FrmMainTests
     ''' message box (its text is kept), and in a file dialog the next file of Files, with the file
     ''' type FilterIndex (Mono's dialogs, reached through their fields).
     ''' </summary>
-    Private Class User
+    Friend Class User
         Implements IDisposable
         Public ReadOnly Boxes As New List(Of String)
         Public ReadOnly Files As New Queue(Of String)
