@@ -143,6 +143,8 @@ Public Class FPC1000M_D
                 fr = New Frm_Event
             Case "Record", "TimerRecord"
                 fr = New Frm_Record
+            Case "DataAdjust"
+                fr = New frm_Adjust
         End Select
         If fr Is Nothing Then Exit Sub
 
