@@ -19,11 +19,17 @@ Namespace TeeChart
             Me.Owner = owner
         End Sub
 
+        ''' <summary>
+        ''' A point the series does not hold (past its count) reads as 0 and takes no write: the curve
+        ''' pages read and set all eight points of a shorter curve (OK reads a 2-point mA curve to point 7).
+        ''' </summary>
         Public Property Value(ByVal index As Integer) As Double
             Get
+                If index >= Values.Count Then Return 0
                 Return Values(index)
             End Get
             Set(ByVal v As Double)
+                If index >= Values.Count Then Return
                 Values(index) = v
                 Owner.Changed()
             End Set
