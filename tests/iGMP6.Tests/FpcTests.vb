@@ -492,4 +492,86 @@ Public Class FpcTests
         Assert.Equal(Ports.Parity.Even, Common.COMShow.Parity)
         f.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub Fpc1000_Calibration_ShowsTheReadingAndSetReachesTheDisplay()
+        UseStandIn()
+        Common.MainConnContrType = ""
+        Common.ShowConnContrType = "FPC1000D"
+        Common.ComDataShow_Err = False
+        Common.Language = Common._Language.English
+        Dim contr As Common = New FPC1000M_D.FPC1000M_D("FPC1000M", True)
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        tv.Nodes(2).Nodes.Add("DataAdjust", "Data Calibrate")
+        ' The module information page's monitor read brings extension sensor 1's reading (live word 20).
+        Device.Holding(1020) = 480
+        Device.Holding(9204) = 5                        ' its offset in the display's calibration block
+        OpenNode(contr, tv, "ModuleInfo")
+        For i As Integer = 1 To 4
+            contr.Main_Cycle()
+        Next
+        Dim page As Form = OpenNode(contr, tv, "DataAdjust")
+        Assert.IsType(Of FPC1000M_D.frm_Adjust)(page)
+        For i As Integer = 1 To 4
+            contr.Main_Cycle()                          ' the page's request: the calibration blocks
+        Next
+        Dim reading As Label = Ctl(Of Label)(page, "Label30")
+        Dim stopAt As Date = Now.AddSeconds(3)
+        While reading.Text <> "48.0" AndAlso Now < stopAt
+            Application.DoEvents()
+        End While
+        Assert.Equal("48.0", reading.Text)
+        ' Set: 50.0 typed, the offset 500 - 480 + 5 goes to register 9200 + 4 through the display.
+        Ctl(Of NumericUpDown)(page, "NumericUpDown11").Value = 50
+        Ctl(Of Button)(page, "Button15").PerformClick()
+        Cycle(contr, Function() Common.ComCmd.WriteJZData <> 0)
+        Assert.Equal(25, CInt(Device.Holding(9204)))
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Fpc2000_SensorCurve_OfThreePoints_IsSavedByOk_AndComesBack()
+        Common.Language = Common._Language.English
+        Dim contr As Common = New FPC2000M_D.FPC2000M_D("FPC2000M", True)
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Dim page As Form = OpenNode(contr, tv, "Sensor0")
+        Ctl(Of ComboBox)(page, "ComboBox4").SelectedIndex = 2     ' a pressure sensor
+        Ctl(Of ComboBox)(page, "ComboBox1").SelectedIndex = 1     ' its own curve
+        ' The curve dialog (modal, the default instance): 3 points, the last one's X and Y edited, OK.
+        Dim failure As Exception = Nothing, points As String = Nothing
+        Dim onShown = Sub(work As Action(Of Form))
+                          Dim dlg As Form = FPC2000M_D.My.MyProject.Forms.Frm_curve
+                          AddHandler dlg.Shown, Sub()
+                                                    Try
+                                                        work(dlg)
+                                                    Catch ex As Exception
+                                                        failure = ex : dlg.Close()
+                                                    End Try
+                                                End Sub
+                          WithBoxesClosed(Sub() Ctl(Of Button)(page, "Button1").PerformClick())
+                      End Sub
+        onShown(Sub(dlg)
+                    Ctl(Of ComboBox)(dlg, "ComboBox1").Text = "3"
+                    Ctl(Of NumericUpDown)(dlg, "NumericUpDown3").Value = 35
+                    Ctl(Of NumericUpDown)(dlg, "NumericUpDown11").Value = 95
+                    Ctl(Of Button)(dlg, "Button1").PerformClick()
+                End Sub)
+        Assert.Null(failure)
+        Dim file As String = Path.Combine(Path.GetTempPath, "fpc2000_" & Guid.NewGuid.ToString("N") & ".lgm")
+        Assert.True(contr.SaveFile(file))
+        Dim x As New XmlDocument
+        x.Load(file)
+        ' Block 3500: X of points 1-8 in N0005-N0012, Y in N0013-N0020; points 4-8 repeat point 3.
+        Dim value = Function(n As Integer) CType(x.SelectSingleNode("//Config_3500/N" & Format(n, "0000")), XmlElement).GetAttribute("Value")
+        Assert.Equal({"35", "35", "95", "95"}, {value(7), value(12), value(15), value(20)})
+        onShown(Sub(dlg)
+                    points = Ctl(Of ComboBox)(dlg, "ComboBox1").Text
+                    dlg.Close()
+                End Sub)
+        Assert.Equal("3", points)
+        page.Close()
+        IO.File.Delete(file)
+    End Sub
 End Class
