@@ -206,6 +206,39 @@ Public Class Part9x00Tests
             Next
         Next
     End Sub
+
+    <Fact>
+    Public Sub HGM9800N_CalibrationPage_BatVoltBoxBesideItsCaption_SetWritesRegister9017()
+        UseStandIn()
+        Dim contr As HGM9800N.HGM9800N = New9800N()
+        OpenNode(contr, "Module").Close()
+        ' FrmMain's Ctrl+J, Ctrl+Z adds the calibration node.
+        contr.TreeViewEvents(New TreeViewEventArgs(New TreeNode("Data Calibrate") With {.Name = "DataAdjust"}))
+        Dim page As HGM9800N.Frm_Calibrate_VoltCurrent = CType(Common.fr, HGM9800N.Frm_Calibrate_VoltCurrent)
+        ' The flow layout put this box beside "D+ volt"; now it stands in the "Bat volt" row.
+        Assert.Same(page.Label30.Parent, page.NumericUpDown15.Parent)
+        Assert.InRange(page.Label30.Top, page.NumericUpDown15.Top, page.NumericUpDown15.Bottom)
+        Try
+            Device.Holding(47 + 95) = 245               ' live word 95: the battery, in tenths of a volt
+            Device.Holding(9017) = 1000                 ' its factor
+            Device.Holding(1603) = HGM9800N.Define_9800N.ContrPassword
+            For i As Integer = 1 To 4
+                contr.Main_Cycle()
+            Next
+            Dim stopAt As Date = Now.AddSeconds(3)
+            While page.Label29.Text <> "24.5" AndAlso Now < stopAt
+                Application.DoEvents()
+            End While
+            Assert.Equal("24.5", page.Label29.Text)
+            ' 25.0 typed beside "Bat volt": the factor 25.0 * 10 * 1000 / 245 goes to register 9000 + 17.
+            page.NumericUpDown15.Value = 25
+            Cycle(contr, Sub() page.Button15.PerformClick(), Function() Common.ComCmd.WriteJZData <> 0)
+            Assert.Equal(1020, CInt(Device.Holding(9017)))
+            page.Close()
+        Finally
+            Device.Holding(47 + 95) = 0 : Device.Holding(1603) = 0
+        End Try
+    End Sub
 #End Region
 
 #Region "015 HGM9400N"
