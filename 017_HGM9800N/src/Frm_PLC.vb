@@ -97,7 +97,7 @@ Public Class Frm_PLC
                     Dim NewTag As Object = CType(sender, PictureBox).Tag
                     ' The Tag is the PLC_Label or PLC_Variable that owns this handle, so the drop
                     ' receives the existing control and moves it.
-                    dropEffect = PLC_FlagTest.DoDragDrop(NewTag, DragDropEffects.Move)
+                    dropEffect = ToolStrip1.DoDragDrop(NewTag, DragDropEffects.Move)
                     If dropEffect = DragDropEffects.None Then
                         PicLine.Visible = False
                     End If
@@ -154,7 +154,7 @@ Public Class Frm_PLC
                     NewNode.LblTop.Text = ""
                     ' The node control itself is the drag data. If nothing accepts it, it is
                     ' disposed and the shared drag state in PLC_Condition_Node is reset.
-                    dropEffect = PLC_FlagTest.DoDragDrop(NewNode, DragDropEffects.Copy)
+                    dropEffect = ToolStrip1.DoDragDrop(NewNode, DragDropEffects.Copy)
                     If dropEffect = DragDropEffects.None Then
                         PLC_Condition_Node.EnterOtherMove = False
                         PLC_Condition_Node.DragNode = Nothing
@@ -210,7 +210,7 @@ Public Class Frm_PLC
                         NewOut.OUTType = Enum_OutType.ResetAlarm
                     End If
 
-                    dropEffect = PLC_FlagTest.DoDragDrop(NewOut, DragDropEffects.Copy)
+                    dropEffect = ToolStrip1.DoDragDrop(NewOut, DragDropEffects.Copy)
                     If dropEffect = DragDropEffects.None Then
                         PLC_Condition_Node.EnterOtherMove = False
                         PLC_Condition_Node.DragNode = Nothing
@@ -581,7 +581,7 @@ Public Class Frm_PLC
                     Dim dropEffect As DragDropEffects
                     ' The label starts with its handle wired to the block drag handlers, so after
                     ' it is dropped it can be dragged again as a Move.
-                    dropEffect = PLC_FlagTest.DoDragDrop(PLCtmp, DragDropEffects.Copy)
+                    dropEffect = ToolStrip1.DoDragDrop(PLCtmp, DragDropEffects.Copy)
                     If dropEffect = DragDropEffects.None Then
                         If Not PLCtmp Is Nothing Then
                             PLCtmp.Dispose()
@@ -623,7 +623,7 @@ Public Class Frm_PLC
                     AddHandler PLCtmp.PicMove.MouseMove, AddressOf PLC_Block_MouseMove
                     AddHandler PLCtmp.PicMove.MouseUp, AddressOf PLC_Block_MouseUp
                     Dim dropEffect As DragDropEffects
-                    dropEffect = PLC_FlagTest.DoDragDrop(PLCtmp, DragDropEffects.Copy)
+                    dropEffect = ToolStrip1.DoDragDrop(PLCtmp, DragDropEffects.Copy)
                     If dropEffect = DragDropEffects.None Then
                         If Not PLCtmp Is Nothing Then
                             PLCtmp.Dispose()

@@ -1,9 +1,17 @@
 ' The part's images (PLC ladder icons and buttons): none of them exists anywhere, so each is a
-' blank placeholder of the usual icon size.
+' blank placeholder of the usual icon size; the ladder editor's Open tool, which is only a picture, is
+' plain grey so that it shows.
 Namespace My.Resources
     Friend Module Resources
         Private Function Blank() As System.Drawing.Bitmap
             Return New System.Drawing.Bitmap(16, 16)
+        End Function
+        Private Function Grey() As System.Drawing.Bitmap
+            Dim b As New System.Drawing.Bitmap(16, 16)
+            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
+                g.Clear(System.Drawing.Color.Gray)
+            End Using
+            Return b
         End Function
         Friend ReadOnly Property Button() As System.Drawing.Bitmap
             Get
@@ -202,7 +210,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property folder_13() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property openBlank() As System.Drawing.Bitmap
