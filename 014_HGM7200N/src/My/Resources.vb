@@ -1,12 +1,20 @@
-' The part's images: none of them exists anywhere, so each is a blank placeholder of the usual icon size.
+' The part's images: none of them exists anywhere, so each is a blank placeholder of the usual icon size;
+' the remote-control keys, which are only pictures, are plain grey so that their places show.
 Namespace My.Resources
     Friend Module Resources
         Private Function Blank() As System.Drawing.Bitmap
             Return New System.Drawing.Bitmap(16, 16)
         End Function
+        Private Function Grey() As System.Drawing.Bitmap
+            Dim b As New System.Drawing.Bitmap(16, 16)
+            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
+                g.Clear(System.Drawing.Color.Gray)
+            End Using
+            Return b
+        End Function
         Friend ReadOnly Property Close() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property Green_Ulight() As System.Drawing.Bitmap
@@ -66,7 +74,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Open() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property PrintHS() As System.Drawing.Bitmap
@@ -86,27 +94,27 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property _auto() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property _stop() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property gem_CO_gray() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property gem_CO_gray1() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property gen_CO_green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property gen_gray() As System.Drawing.Bitmap
@@ -136,7 +144,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property lock1() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property main_gray() As System.Drawing.Bitmap
@@ -146,12 +154,12 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property mains_CO_gray() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property mains_CO_green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property mains_green() As System.Drawing.Bitmap
@@ -161,7 +169,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property manual() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property move() As System.Drawing.Bitmap
@@ -186,12 +194,12 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property start() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property unlock1() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property 关闭灰() As System.Drawing.Bitmap
