@@ -265,6 +265,7 @@ Public Class HGM400N
             ReadValueFlag = True
             fr.Enabled = False
             fr.Enabled = True
+            ReadValueFlag = False
             Return True
         Catch ex As Exception
             Return False

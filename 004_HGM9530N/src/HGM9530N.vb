@@ -1165,13 +1165,14 @@ Public Class HGM9530N
 
             LoadPLCConfig(xmlDoc)
 
-            ' ReadValueFlag is True here and False in SaveFile. The Enabled toggle lets the
-            ' open form respond to the Enabled change under that flag. This step needs fr to
-            ' be set; with no open form it throws, and the Catch returns False after all data
-            ' was already loaded.
+            ' ReadValueFlag is True only across the Enabled toggle, which lets the open form
+            ' reload under that flag; a later disable (a dialog) stores its edits. This step
+            ' needs fr to be set; with no open form it throws, and the Catch returns False
+            ' after all data was already loaded.
             ReadValueFlag = True
             fr.Enabled = False
             fr.Enabled = True
+            ReadValueFlag = False
             Return True
         Catch ex As Exception
             Return False

@@ -242,6 +242,7 @@ Public Class HGM1790N
             ReadValueFlag = True
             fr.Enabled = False
             fr.Enabled = True
+            ReadValueFlag = False
             LoadFile = True
 
         Catch ex As Exception

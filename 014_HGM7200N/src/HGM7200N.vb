@@ -723,11 +723,12 @@ Public Class HGM7200N
 
             Config_string.GSM站点信息 = ReadValueDes()
 
-            ' The flag is set True before the enable toggle so that the open page sees these as
-            ' loaded values. This mirrors SaveFile.
+            ' The flag is True only across the enable toggle, so that the open page sees these as
+            ' loaded values and a later disable (a dialog) stores its edits.
             ReadValueFlag = True
             fr.Enabled = False
             fr.Enabled = True
+            ReadValueFlag = False
             Return True
         Catch ex As Exception
             Return False

@@ -1429,9 +1429,10 @@ Public Class HGM9400N
                 End While
                 ReadValueFlag = True
                 ' As in SaveFile, fr must be set. The toggle comes after ReadValueFlag = True, so
-                ' the page sees the flag already set.
+                ' the page sees the flag already set; it is False again after it.
                 fr.Enabled = False
                 fr.Enabled = True
+                ReadValueFlag = False
                 Return True
             Catch ex As Exception
                 Return False
@@ -1486,6 +1487,7 @@ Public Class HGM9400N
             ReadValueFlag = True
             fr.Enabled = False
             fr.Enabled = True
+            ReadValueFlag = False
             Return True
         Catch ex As Exception
             Return False

@@ -1044,10 +1044,11 @@ Public Class HGM9800N : Inherits NorleNix.Common
 
 
             ' This is set only after every block and the PLC data have loaded without an
-            ' exception. SaveFile clears it before writing.
+            ' exception, and only across the toggle, so a later disable (a dialog) stores edits.
             ReadValueFlag = True
             fr.Enabled = False
             fr.Enabled = True
+            ReadValueFlag = False
 
             Return True
 

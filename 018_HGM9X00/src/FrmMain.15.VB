@@ -239,6 +239,8 @@ Partial Public Class FrmMain
                 contr = New HGM9500N.HGM9500N(CurrentMonitorModuleName, ifSetContrName)
             Case "HGM9410N/LT", "HGM9420N/LT"
                 contr = New HGM9400N.HGM9400N(CurrentMonitorModuleName, ifSetContrName)
+            Case "HES7120-PV"
+                contr = New HES7120_PV.HES7120_PV(CurrentMonitorModuleName, ifSetContrName)
         End Select
     End Sub
 

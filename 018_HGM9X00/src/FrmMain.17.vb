@@ -45,7 +45,11 @@ Partial Public Class FrmMain
                 Else
                     TmrMain.Interval = 100
                 End If
-                If CurrentContr Is Nothing OrElse NorleNix.Common.ContrConfigName <> CurrentMonitorModuleName Then
+                ' As 009's TmrMain: the class is made once, and swapped (keeping the configured name) only
+                ' when the monitored model differs from the one the current class monitors.
+                If CurrentContr Is Nothing Then
+                    SetContrClass(CurrentContr, True)
+                ElseIf NorleNix.Common.ContrConfigName <> CurrentMonitorModuleName And CurrentMonitorContr.ContrMonitorName <> CurrentMonitorModuleName Then
                     '控制器型号标识号不相同，则要更换控制器
                     SetContrClass(CurrentContr, False)
                 End If
@@ -80,24 +84,32 @@ Partial Public Class FrmMain
 
     '读取配置
     Private Sub TLSBtn_ReadConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 读取配置RToolStripMenuItem.Click, TLSBtn_ReadConfig.Click
+        ' As 009's: another family's detected model is adopted when it differs from the chosen one
+        ' (its class, its tree), then read through its Main_Cycle.
+        If OtherContr And InitValue(0) <> CurrentMonitorModuleName Then                  '如果选择的控制器名不一样
+            Dim strModule As String = InitValue(0)
+            InitValue(0) = CurrentMonitorModuleName
+            SetContrClass(CurrentContr, True)
+            If NorleNix.Common.ContrConfigName <> InitValue(0) Then                      'SetContrClass has no class for it
+                InitValue(0) = strModule
+                MsgBox(Common.Info(ParaSet.info_Text.请选择正确的控制器型号), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
+                Exit Sub
+            End If
+            打印PToolStripMenuItem.Visible = False
+            打开dat文件ToolStripMenuItem.Visible = False
+            fr.Close()
+            NorleNix.Common.fr.Close()
+            CurrentContr.LoadTree(TreeView1)
+            Me.Text = "iGMP6-" & NorleNix.Common.ContrConfigName & "  V" & Application.ProductVersion
+        End If
         Select Case InitValue(0)
             Case "HGM9120", "HGM9210", "HGM9220", "HGM9310", "HGM9320", "HGM9310MPU(CAN)", "HGM9320MPU(CAN)", "HGM9410", "HGM9420", "HGM9510", "HGM9520", _
                  "HGM9560", "HGM9580", "HGM9610", "HGM9620", "HGM9530", "HGM9540"
-                ' HGM7200_Main (step 6) reads the configuration and reloads the open page. It runs
-                ' only while no other family's controller is connected (OtherContr).
+                ' HGM7200_Main (step 6) reads the configuration and reloads the open page.
                 If ComCmd.RConfig = True Then Exit Sub                   '读取配置命令发送中
-                If OtherContr Then
-                    MsgBox(Common.Info(ParaSet.info_Text.请选择正确的控制器型号), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
-                    Exit Sub
-                End If
                 ComCmd.RConfig = True
             Case Else
                 If NorleNix.Common.ComCmd.RConfig = True Then Exit Sub   '读取配置命令发送中
-                ' Other families read through their own Main_Cycle, for the detected model only.
-                If OtherContr And InitValue(0) <> CurrentMonitorModuleName Then
-                    MsgBox(Common.Info(ParaSet.info_Text.请选择正确的控制器型号), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
-                    Exit Sub
-                End If
                 NorleNix.Common.ComCmd.RConfig = True
         End Select
         Me.ToolStripLabel4.Visible = False

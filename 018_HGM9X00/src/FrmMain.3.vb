@@ -623,6 +623,7 @@ Partial Public Class FrmMain
                     ReadWriteFlag = True
                     fr.Enabled = False
                     fr.Enabled = True
+                    ReadWriteFlag = False
                 Else
                     ' Undo the path display made before the model check.
                     ToolStripTextBox4.Text = ""
