@@ -255,13 +255,14 @@ Public Class FrmMainTests
     End Sub
 
     ''' <summary>
-    ''' 读取配置 with a built-in model chosen while another family's controller is connected: the
-    ''' built-ins' loop does not run then, so the user is told to choose the right model.
+    ''' 读取配置 with a built-in model chosen while a controller of a model that no family's class
+    ''' serves is connected: nothing can read it, so the user is told to choose the right model.
     ''' </summary>
     <Fact>
     Public Sub ReadConfiguration_OfABuiltInModel_WhileAnotherFamilyIsConnected_AsksForTheRightModel()
         Dim f As HGM9X00.FrmMain = Started()
         HGM9X00.Define.OtherContr = True
+        HGM9X00.Define.CurrentMonitorModuleName = "HGM0000"
         Try
             Using user As New User
                 f.TLSBtn_ReadConfig.PerformClick()
@@ -500,6 +501,79 @@ Public Class FrmMainTests
         f.ToolStripSplitButton1.Items.Add("COM99")
         f.ToolStripButton7.PerformClick()
         Assert.Equal({"USB"}.Concat(IO.Ports.SerialPort.GetPortNames()), f.ToolStripSplitButton1.Items.Cast(Of Object).Select(Function(o) o.ToString))
+    End Sub
+
+    ''' <summary>
+    ''' Model detection, then 读取配置: with another family's controller on the USB link (HGM400N,
+    ''' which reports itself as HGM410N) TmrMain makes its class once, and Read configuration adopts
+    ''' the detected model - its class and tree - and reads its configuration through its loop.
+    ''' </summary>
+    <Fact>
+    Public Sub Detection_ThenReadConfiguration_AdoptsTheDetectedModel_AndReadsIt()
+        Dim f As HGM9X00.FrmMain = Started()
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Dim dev As New StandIn.ControllerDevice("HGM400N")
+        dev.Holding(1006) = 37                           ' 开机延时, block 1000's seventh entry
+        dev.Start(0, port)
+        Environment.SetEnvironmentVariable("IGMP6_USB", "127.0.0.1:" & port)
+        Dim tick As Action = Sub() GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.TmrMain, {EventArgs.Empty})
+        HGM9X00.Define.InitValue(2) = "USB"
+        NorleNix.Common.Com_Refresh = True : NorleNix.Common.ComData_Err = True
+        Try
+            Using New User
+                tick()
+                Assert.True(HGM9X00.Define.OtherContr)
+                Dim contr As NorleNix.Common = HGM9X00.Define.CurrentContr
+                tick()
+                Assert.Same(contr, HGM9X00.Define.CurrentContr)
+                f.TLSBtn_ReadConfig.PerformClick()
+                Assert.Equal("HGM410N", HGM9X00.Define.InitValue(0))
+                Assert.IsType(Of HGM400N.HGM400N)(HGM9X00.Define.CurrentContr)
+                Assert.True(f.TreeView1.Nodes(0).Nodes.ContainsKey("Timer"))
+                For i As Integer = 1 To 100
+                    If Not NorleNix.Common.ComCmd.RConfig Then Exit For
+                    tick()
+                Next
+                Assert.Equal(37US, HGM400N.BigConfig_1000.ConfigList(HGM400N.Config_1000.开机延时).IndataValue)
+            End Using
+        Finally
+            f.TmrMain.Stop()
+            dev.Stop()
+            HGM9X00.Define.OtherContr = False
+            f.HGM9210MenuItem.PerformClick()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' File > Open, an edit on the open page (HGM4100LT's timers), File > Save As: the new file holds
+    ''' the edit, and the page still shows it (the Save As dialog disables the page under Mono).
+    ''' </summary>
+    <Fact>
+    Public Sub OpenEditSaveAs_TheNewFileKeepsTheEdit()
+        Dim f As HGM9X00.FrmMain = Started()
+        Dim file As String = TempFile(".hgm"), saved As String = TempFile(".hgm")
+        Try
+            Using user As New User
+                f.HGM4100LTToolStripMenuItem.PerformClick()
+                user.Files.Enqueue(file)
+                f.另存为ToolStripMenuItem.PerformClick()
+                user.Files.Enqueue(file)
+                f.OpenToolStripMenuItem.PerformClick()
+                f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes("Timer")
+                Dim edit As UserControl.EditConfig_ = CType(NorleNix.Common.fr.Controls.Find("EditConfig_1", True)(0), UserControl.EditConfig_)
+                edit.CValue = 42                         ' 开机延时
+                user.Files.Enqueue(saved)
+                f.另存为ToolStripMenuItem.PerformClick()
+                Assert.Equal(42L, edit.CValue)
+            End Using
+            Dim block As System.Xml.Linq.XElement = System.Xml.Linq.XDocument.Load(saved).Root.Element("Config").Element("Config_1000")
+            Assert.Equal("42", block.Elements().ElementAt(HGM400N.Config_1000.开机延时).Attribute("Value").Value)
+        Finally
+            f.HGM9210MenuItem.PerformClick()
+        End Try
     End Sub
 
 End Class
