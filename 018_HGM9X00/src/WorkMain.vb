@@ -335,6 +335,7 @@ Module WorkMain
                             fr.Visible = True
                             fr.Enabled = True
                             ReadWriteOneOnly = False
+                            ReadWriteFlag = False
                             ' InitValue(1) = 1 selects English text, and any other value selects
                             ' Chinese.
                             FrmMain.ToolStripLabel4.Text = IIf(InitValue(1) = 1, "Current Module:", "当前模块：")
