@@ -885,6 +885,16 @@ l1:
 
 
     End Sub
+    ' The language pack's characters (Frm_Translate): each one above 255 in neither table joins
+    ' NewHZ_Str for WriteFont (as the HES7120-PV's Mod_RWZiku.WriteZiKu).
+    Public Sub WriteZiKu(ByVal NewStr As String)
+        For Each CurChar As String In Trim(NewStr)
+            If AscW(CurChar) > 255 And (InStr(ConstHZ_Str, CurChar) = 0) And (InStr(NewHZ_Str, CurChar) = 0) Then
+                Flag_WriteNewWord = True
+                NewHZ_Str = NewHZ_Str + CurChar
+            End If
+        Next
+    End Sub
     ''' <summary>
     ''' Cuts sender.Text to at most MaxByte bytes in the system default encoding without splitting a
     ''' character. sender must expose Text, which is reached late bound.

@@ -57,6 +57,6 @@ Module Mod_RWZiku_7100N
 
     Public Function WriteFlashString() As Boolean
         If MenuString Is Nothing OrElse MenuString.Length = 0 Then Return True
-        Return ReadWriteZiKu(0, 10, mainotherString_Addr, MenuString.Length \ 2, MenuString)
+        Return ReadWriteZiKu(0, 10, mainotherString_Addr, MenuString.Length, MenuString)
     End Function
 End Module

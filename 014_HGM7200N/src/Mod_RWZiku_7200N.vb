@@ -57,8 +57,18 @@ Module Mod_RWZiku_7200N
 
     Public Function WriteFlashString() As Boolean
         If MenuString Is Nothing OrElse MenuString.Length = 0 Then Return True
-        Return ReadWriteZiKu(0, 10, mainotherString_Addr, MenuString.Length \ 2, MenuString, 2, 100)
+        Return ReadWriteZiKu(0, 10, mainotherString_Addr, MenuString.Length, MenuString, 2, 100)
     End Function
+    ' The language pack's characters (Frm_Translate): each one above 255 in neither table joins
+    ' NewHZ_Str for WriteFont (as the HES7120-PV's Mod_RWZiku.WriteZiKu).
+    Public Sub WriteZiKu(ByVal NewStr As String)
+        For Each CurChar As String In Trim(NewStr)
+            If AscW(CurChar) > 255 And (InStr(ConstHZ_Str, CurChar) = 0) And (InStr(NewHZ_Str, CurChar) = 0) Then
+                Flag_WriteNewWord = True
+                NewHZ_Str = NewHZ_Str + CurChar
+            End If
+        Next
+    End Sub
     ' Font-list builder for one string (as in the HGM7100N's Common_7100N).
     Public Sub WriteZiKu(ByVal DataGridstr As String, Optional ByVal LabelStr As Boolean = False, Optional ByVal length As Integer = 22)
         Dim strtemp As String

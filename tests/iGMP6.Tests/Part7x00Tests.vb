@@ -500,4 +500,38 @@ Public Class Part7x00Tests
             Next
         Next
     End Sub
+
+    <Fact>
+    Public Sub HGM7220N_LanguagePack_WriteSendsEachLineOnce()
+        UseStandIn()
+        Dim contr As Common = NewModel("HGM7220N")
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Device.Start(0, port)                                  ' the USB link (the pack is written over USB only)
+        Environment.SetEnvironmentVariable("IGMP6_USB", "127.0.0.1:" & port)
+        Device.Holding(HGM7200N.Mod_Enum_7100N.Addr_Config_1600 + 3) = HGM7200N.Define_7200N.ContrPassword
+        Dim pack As String = Path.Combine(Path.GetTempPath(), "p7x_" & Guid.NewGuid.ToString("N") & ".lang")
+        File.WriteAllLines(pack, {"Pack 7220", "Line2"}, Text.Encoding.Unicode)
+        Dim page As New HGM7200N.Frm_Translate
+        page.Show()
+        Common.ComStyle = 2 : Common.USB_Com = True
+        Try
+            ' The pack as 语言选择 loads it (its reference file lies beside iGMP6.exe, not the test host).
+            page.GetType().GetMethod("FillDataGridView", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(page, {pack, 2})
+            page.Button4.Enabled = True
+            page.Button4.PerformClick()                        ' 写入
+            HGM7200N.Define_7200N.WorkNum = 11
+            Common.ComCmd.ReadUnicode = False
+            Cycle(contr, Function() Common.ComCmd.WriteLangString)
+        Finally
+            Common.ComStyle = 3 : Common.USB_Com = False
+            page.Close()
+            File.Delete(pack)
+        End Try
+        Dim at As UInteger = CUInt(HGM7200N.Mod_Enum_7100N.mainotherString_Addr)
+        Assert.Equal("Pack 7220".PadRight(22) & "Line2".PadRight(22), New String(Enumerable.Range(0, 44).Select(Function(i) ChrW(Device.Bytes(CUInt(at + i)))).ToArray))
+        Assert.False(Device.Bytes.ContainsKey(at + 44UI))
+    End Sub
 End Class
