@@ -329,13 +329,13 @@ Public Class Frm_Out_Relay_Com : Inherits Form
 End Class
 
 ''' <summary>
-''' The measured quantities (Electricity Display): the items of Mod_HXZ, each the monitor word its
-''' index names.
+''' The measured quantities (Electricity Display): the items of Mod_HXZ, each point n at monitor
+''' word n - 155 (as Frm_GenStatus reads them).
 ''' </summary>
 Public Class Frm_Monitor1 : Inherits Frm_MonitorPage
     Public Sub New()
         MyBase.New(If(Language = _Language.简体中文, HXZ_Display_Item_C, If(Language = _Language.繁体中文, HXZ_Display_Item_TW, HXZ_Display_Item_E)), _
-                   Function() IndexArrs.Select(Function(i) RealTimeData(i)).ToArray)
+                   Function() IndexArrs.Select(Function(i) RealTimeData(i - 155)).ToArray)
     End Sub
 End Class
 Public Class Frm_EXPMonitor : Inherits Frm_MonitorPage

@@ -331,8 +331,8 @@ Public Class Part9x00Tests
         Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + &H1BD) = 25
         Dim ain8 As HGM9400N.Frm_AIN8_Monitor = CType(OpenNode(contr, "AIN8_Monitor"), HGM9400N.Frm_AIN8_Monitor)
         Assert.True(PollUntil(contr, Function() ain8.Label27.Text.StartsWith("25")))
-        ' Electricity Display2: user total A, starts (a word the point table names).
-        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + HGM9400N.Mod_Def_XY.Def_XY.用户累计开机次数A) = 17
+        ' Electricity Display2: user total A, starts (point 379 of the point table, monitor word 224).
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + 224) = 17
         Dim display2 As HGM9400N.Frm_Monitor2 = CType(OpenNode(contr, "Electricity Display2"), HGM9400N.Frm_Monitor2)
         Assert.True(PollUntil(contr, Function() display2.Label61.Text = "17"))
         display2.Close()
@@ -342,8 +342,8 @@ Public Class Part9x00Tests
     Public Sub HGM9400N_ElectricityDisplay_ShowsTheBlackBoxItems()
         UseStandIn()
         Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
-        ' The first black-box item, mains UAB.
-        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + HGM9400N.Mod_HXZ.IndexArrs(0)) = 400
+        ' The first black-box item, mains UAB (point 155, monitor word 0).
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor) = 400
         Dim page As Form = OpenNode(contr, "Electricity Display")
         Dim list As ListView = page.Controls.OfType(Of ListView).First
         Assert.Equal(HGM9400N.Mod_HXZ.HXZ_Display_Item_E(0), list.Items(0).Text)
