@@ -145,19 +145,17 @@ Partial Module Mod_PLCReadWrite
         Return Group
     End Function
 
-    ''' <summary>The caption of a coil: its action and number.</summary>
+    ''' <summary>The caption of a coil as the output editor (Frm_PLC_OUT) gives it: its flag, counter, timer or function and number.</summary>
     Private Function OutText(ByVal Coil As PLC_OUT_Node) As String
-        Dim Names() As String = If(NorleNix.Common.Language = NorleNix.Common._Language.简体中文, PLC_Define.Str_OUTType_C, If(NorleNix.Common.Language = NorleNix.Common._Language.繁体中文, PLC_Define.Str_OUTType_TW, PLC_Define.Str_OUTType_E))
-        Dim Name As String = Names(Math.Min(CInt(Coil.OUTType), Names.Length - 1))
         Select Case Coil.OUTType
             Case Enum_OutType.SetFlag, Enum_OutType.ResetFlag, Enum_OutType.ToggleFlag, Enum_OutType.DriveFlag
-                Return Name & " " & (Coil.FlagValue + 1)
+                Return GetLanStr("标志 ", "Flag# ", "標誌 ") & (Coil.FlagValue + 1)
             Case Enum_OutType.IncrementCounter, Enum_OutType.DecrementCounter, Enum_OutType.ResetCounter
-                Return Name & " " & (Coil.CounterValue + 1)
+                Return GetLanStr("计数器 ", "Counter# ", "計數器 ") & (Coil.CounterValue + 1)
             Case Enum_OutType.TimerDelay
-                Return Name & " " & (Coil.TimerValue + 1)
+                Return GetLanStr("定时器 ", "Timer# ", "定時器 ") & (Coil.TimerValue + 1)
             Case Enum_OutType.TriggerFunction
-                Return Name & " " & (Coil.FunValue + 1)
+                Return GetLanStr("功能函数 ", "Function# ", "功能函數 ") & (Coil.FunValue + 1)
             Case Else
                 Return PLC_Define.GetAlarmValue(Coil.AlarmValue)
         End Select

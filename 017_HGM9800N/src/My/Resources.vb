@@ -1,66 +1,75 @@
 ' The part's images (PLC ladder icons and buttons): none of them exists anywhere, so each is a
-' blank placeholder of the usual icon size; the ladder editor's Open tool, which is only a picture, is
-' plain grey so that it shows.
+' blank placeholder of the usual icon size. Those that are the only sight of a tool or of a ladder
+' element still show: the Open tool, the ladder cells' type icons and their delete and move handles
+' are plain grey; a contact (55x35) and a coil (51x32) are a frame of their picture's size, in the
+' colour their name gives (black for Blank).
 Namespace My.Resources
     Friend Module Resources
         Private Function Blank() As System.Drawing.Bitmap
             Return New System.Drawing.Bitmap(16, 16)
         End Function
-        Private Function Grey() As System.Drawing.Bitmap
-            Dim b As New System.Drawing.Bitmap(16, 16)
+        Private Function Grey(Optional ByVal Width As Integer = 16, Optional ByVal Height As Integer = 16) As System.Drawing.Bitmap
+            Dim b As New System.Drawing.Bitmap(Width, Height)
             Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
                 g.Clear(System.Drawing.Color.Gray)
             End Using
             Return b
         End Function
+        Private Function Frame(ByVal Width As Integer, ByVal Height As Integer, ByVal Colour As System.Drawing.Color) As System.Drawing.Bitmap
+            Dim b As New System.Drawing.Bitmap(Width, Height)
+            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b), p As New System.Drawing.Pen(Colour)
+                g.DrawRectangle(p, 0, 0, Width - 1, Height - 1)
+            End Using
+            Return b
+        End Function
         Friend ReadOnly Property Button() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property CloseBlank() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Frame(55, 35, System.Drawing.Color.Black)
             End Get
         End Property
         Friend ReadOnly Property CloseBlue() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Frame(55, 35, System.Drawing.Color.Blue)
             End Get
         End Property
         Friend ReadOnly Property CloseRed() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Frame(55, 35, System.Drawing.Color.Red)
             End Get
         End Property
         Friend ReadOnly Property Counter() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property DayOfMonth() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property DayOfWeek() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property DecrementCounter() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property Delay() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property DriveFlag() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property Green_Ulight() As System.Drawing.Bitmap
@@ -70,12 +79,12 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property IncrementCounter() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property Instrument() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property LED() As System.Drawing.Bitmap
@@ -85,7 +94,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Month() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property NoteHS() As System.Drawing.Bitmap
@@ -95,17 +104,17 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property OUTBlank() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Frame(51, 32, System.Drawing.Color.Black)
             End Get
         End Property
         Friend ReadOnly Property OUTBlue() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Frame(51, 32, System.Drawing.Color.Blue)
             End Get
         End Property
         Friend ReadOnly Property OUTRed() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Frame(51, 32, System.Drawing.Color.Red)
             End Get
         End Property
         Friend ReadOnly Property PrintPreviewHS() As System.Drawing.Bitmap
@@ -115,17 +124,17 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property ResetAlarm() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property ResetCounter() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property ResetFlag() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property SetCounter() As System.Drawing.Bitmap
@@ -135,7 +144,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property SetFlag() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property SetTimer() As System.Drawing.Bitmap
@@ -150,37 +159,37 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Time() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property Timer() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property ToggleFlag() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property TriggerFunction() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property Updown() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey(12, 32)
             End Get
         End Property
         Friend ReadOnly Property Variable() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property WeekInMonth() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property XLK() As System.Drawing.Bitmap
@@ -195,17 +204,17 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Year() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property delete1() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property flag() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property folder_13() As System.Drawing.Bitmap
@@ -215,17 +224,17 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property openBlank() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Frame(55, 35, System.Drawing.Color.Black)
             End Get
         End Property
         Friend ReadOnly Property openBlue() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Frame(55, 35, System.Drawing.Color.Blue)
             End Get
         End Property
         Friend ReadOnly Property openRed() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Frame(55, 35, System.Drawing.Color.Red)
             End Get
         End Property
         Friend ReadOnly Property separate() As System.Drawing.Bitmap
