@@ -206,6 +206,26 @@ Public Class Part9x00Tests
             Next
         Next
     End Sub
+
+    <Fact>
+    Public Sub HGM9800N_Pages_LayTheirControlsApart()
+        Dim contr As HGM9800N.HGM9800N = New9800N()
+        For Each key As String In {"Input", "GensCurrent", "PressureSensor", "LevelSensor", "MainsOptions"}
+            Dim page As Form = OpenNode(contr, key)
+            ' Each panel and group box of the page's layout (.resx) places its controls side by side.
+            Dim boxes As New Stack(Of Control)({page})
+            While boxes.Count > 0
+                Dim kids() As Control = boxes.Pop().Controls.Cast(Of Control).ToArray
+                For i As Integer = 0 To kids.Length - 1
+                    For j As Integer = i + 1 To kids.Length - 1
+                        Assert.False(kids(i).Bounds.IntersectsWith(kids(j).Bounds), key & ": " & kids(i).Name & " on " & kids(j).Name)
+                    Next
+                    If TypeOf kids(i) Is Panel OrElse TypeOf kids(i) Is GroupBox Then boxes.Push(kids(i))
+                Next
+            End While
+            page.Close()
+        Next
+    End Sub
 #End Region
 
 #Region "015 HGM9400N"
