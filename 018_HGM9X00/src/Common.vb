@@ -1265,7 +1265,7 @@ L_RevErr:
             If NowWriteZK = True Then
                 ' With NowWriteZK set, the bar runs from 30 toward 100 and is computed before the
                 ' current chunk is counted. Example: 10 chunks show 30, 37, 44 … 93.
-                FrmMain.ToolStripProgressBar1.Value = 30 + ((DatalengTemp \ MaxLen) - (DataLeng \ MaxLen)) * 70 / (DatalengTemp \ MaxLen)
+                FrmMain.ToolStripProgressBar1.Value = 30 + ((DatalengTemp \ MaxLen) - (DataLeng \ MaxLen)) * 70 / Math.Max(1, DatalengTemp \ MaxLen)
             End If
 
             If DataLeng <= MaxLen Then Exit Do '复制图片时,只上载部分数据
