@@ -3,7 +3,7 @@
 ''' monitor words as the sibling status pages do: word n is point n + 155 of Mod_Def_XY's tables
 ''' (and of Mod_HXZ: DC voltage 91, flexible sensor 3 110), so the firmware version that the loop
 ''' tests is word 169. It lists the active alarms (status words 1 to 154, bit n of word w is alarm
-''' (w - 1) * 16 + n of AlarmStr) and shows their count with the shutdown caption. (The output
+''' (w - 1) * 16 + n of AlarmStr) and shows them and their count with the shutdown caption while there are any, as 017 does. (The output
 ''' buttons' coils are known nowhere, so they stay unjoined.)
 ''' </summary>
 Partial Public Class Frm_GenStatus
@@ -25,6 +25,8 @@ Partial Public Class Frm_GenStatus
             ListBox1.Items.AddRange(Active.ToArray)
         End If
         Label43.Text = LabelShutdown & "(" & Active.Count & ")"
+        Label43.Visible = Active.Count > 0
+        ListBox1.Visible = Label43.Visible
 
         Label9.Text = GetMonitorValue(RealTimeData(92), -1, False) & "r/min"
         Label10.Text = GetMonitorValue(RealTimeData(93), 1, False) & "V"

@@ -366,6 +366,7 @@ Public Class Part9x00Tests
             Dim page As HGM9400N.Frm_GenStatus = CType(OpenNode(contr, "GenStatus"), HGM9400N.Frm_GenStatus)
             Assert.True(PollUntil(contr, Function() page.ListBox1.Items.Count = 1))
             Assert.Equal(HGM9400N.ParaSet_9400N.AlarmStr_E(0), CStr(page.ListBox1.Items(0)))
+            Assert.True(page.ListBox1.Visible)
             page.Close()
         Finally
             Device.Holding(1) = 0
