@@ -284,6 +284,22 @@ Public Class Part9x00Tests
             page.Close()
         Next
     End Sub
+
+    <Fact>
+    Public Sub HGM9800N_PLCEditor_ShowsEveryTool()
+        Dim editor As HGM9800N.Frm_PLC = CType(OpenNode(New9800N(), "PLC"), HGM9800N.Frm_PLC)
+        ' A tool is its caption, or only its picture: then the placeholder is not transparent.
+        For Each bar As ToolStrip In {editor.ToolStrip1, editor.ToolStrip2, editor.ToolStrip3}
+            For Each tool As ToolStripButton In bar.Items.OfType(Of ToolStripButton)
+                If tool.DisplayStyle = ToolStripItemDisplayStyle.Image Then
+                    Assert.True(CType(tool.Image, Drawing.Bitmap).GetPixel(8, 8).A > 0, tool.Name)
+                Else
+                    Assert.NotEqual("", tool.Text)
+                End If
+            Next
+        Next
+        editor.Close()
+    End Sub
 #End Region
 
 #Region "015 HGM9400N"

@@ -1,6 +1,6 @@
 ' The part's images (PLC ladder icons and buttons): none of them exists anywhere, so each is a
 ' blank placeholder of the usual icon size. Those that are the only sight of a tool or of a ladder
-' element still show: the Open tool, the ladder cells' type icons and their delete and move handles
+' element still show: the Open and Search tools, the ladder cells' type icons and their delete and move handles
 ' are plain grey; a contact (55x35) and a coil (51x32) are a frame of their picture's size, in the
 ' colour their name gives (black for Blank).
 Namespace My.Resources
@@ -119,7 +119,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property PrintPreviewHS() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Grey()
             End Get
         End Property
         Friend ReadOnly Property ResetAlarm() As System.Drawing.Bitmap
