@@ -192,8 +192,10 @@ Public Class Part9x00Tests
         Next
         HGM9800N.Mod_PLCReadWrite.PLC_Count = rows.Length
         HGM9800N.Define_9800N.ReadValueFlag = True
-        Dim editor As Form = OpenNode(contr, "PLC")
+        Dim editor As HGM9800N.Frm_PLC = CType(OpenNode(contr, "PLC"), HGM9800N.Frm_PLC)
         HGM9800N.Define_9800N.ReadValueFlag = False
+        ' Frm_PLC_OUT's OK captions a set-flag coil with its flag: "Flag# 5", not the action's name.
+        Assert.Equal("Flag# 5", editor.FLPMain.Controls(0).Controls.OfType(Of HGM9800N.PLC_OUT_Node).Single.LblTop.Text)
         ' Disabling the editor encodes the drawn ladder into the program rows again.
         HGM9800N.Mod_PLCReadWrite.PLC_Logic_Data = New Byte(799, 15) {}
         editor.Enabled = False
@@ -238,31 +240,6 @@ Public Class Part9x00Tests
         Finally
             Device.Holding(47 + 95) = 0 : Device.Holding(1603) = 0
         End Try
-    End Sub
-
-    <Fact>
-    Public Sub HGM9800N_PLCEditor_CaptionsACoilReadBackAsTheOutputEditorDoes()
-        Dim contr As HGM9800N.HGM9800N = New9800N()
-        ' A rung "flag source 3 -> set flag 5", then the end of the program.
-        Dim rows()() As Byte = {
-            New Byte() {1, 0, 1, 0, 0, 3, 0, 0},
-            New Byte() {2, 0, 2, 8, 0, 4, 0, 0},
-            New Byte() {3, 0, 2, 9, 0, 0, 0, 0},
-            New Byte() {4, 0, 0, 0, 0, 0, 0, 0}}
-        HGM9800N.Mod_PLCReadWrite.PLC_Logic_Data = New Byte(799, 15) {}
-        For r As Integer = 0 To rows.Length - 1
-            For c As Integer = 0 To 7
-                HGM9800N.Mod_PLCReadWrite.PLC_Logic_Data(r, c) = rows(r)(c)
-            Next
-        Next
-        HGM9800N.Mod_PLCReadWrite.PLC_Count = rows.Length
-        HGM9800N.Define_9800N.ReadValueFlag = True
-        Dim editor As HGM9800N.Frm_PLC = CType(OpenNode(contr, "PLC"), HGM9800N.Frm_PLC)
-        HGM9800N.Define_9800N.ReadValueFlag = False
-        Dim coil As HGM9800N.PLC_OUT_Node = editor.FLPMain.Controls(0).Controls.OfType(Of HGM9800N.PLC_OUT_Node).Single
-        ' Frm_PLC_OUT's OK captions a set-flag coil with its flag: "Flag# 5", not the action's name.
-        Assert.Equal("Flag# 5", coil.LblTop.Text)
-        editor.Close()
     End Sub
 
     <Fact>
