@@ -605,7 +605,7 @@ Public Class Frm_ReadLog
             ' Trailing bytes of an incomplete record are cut off, so the parse loop never reads
             ' past the last full record.
             If Not (Buffer.Length Mod (DataCount * 2)) = 0 Then
-                ReDim Preserve Buffer(Buffer.Length \ (DataCount * 2) * (DataCount * 2) - 1)
+                ReDim Preserve Buffer((Buffer.Length \ (DataCount * 2)) * (DataCount * 2) - 1)
             End If
 
             Dim k As Integer = 0
@@ -1157,7 +1157,7 @@ Public Class Frm_ReadLog
         If Not index = -1 Then
             ' Jumps to the page holding the found row. For example, row 437 with 300 per page
             ' gives LoadFirstNum 300 and page 2.
-            LoadFirstNum = index \ PageDisplayCount * PageDisplayCount
+            LoadFirstNum = (index \ PageDisplayCount) * PageDisplayCount
             If DisplayData.GetLength(0) Mod PageDisplayCount = 0 Then
                 Label8.Text = CStr(LoadFirstNum \ PageDisplayCount + 1) & "/" & CStr(DisplayData.GetLength(0) \ PageDisplayCount)
             Else

@@ -44,4 +44,35 @@ Public Class ReadLogTests
         f.Close()
         IO.File.Delete(file)
     End Sub
+
+    <Fact>
+    Public Sub Search_ShowsThePageOfTheFoundRecord_AndAPartialLastRecordIsCutOff()
+        ' 610 whole records (page 3 of 300 holds records 600..609, a minute apart), then 700 bytes of a 611th.
+        Dim words(610 * 750 + 350 - 1) As UShort
+        For r As Integer = 0 To 609
+            words(r * 750 + 170) = CUShort(4000 + r)
+            words(r * 750 + 331) = 25 : words(r * 750 + 332) = 6 : words(r * 750 + 333) = 1
+            words(r * 750 + 335) = CUShort(r \ 60) : words(r * 750 + 336) = CUShort(r Mod 60)
+        Next
+        Dim bytes(words.Length * 2 - 1) As Byte
+        Buffer.BlockCopy(words, 0, bytes, 0, bytes.Length)
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "igmp6-" & Guid.NewGuid.ToString("N") & ".dat")
+        IO.File.WriteAllBytes(file, bytes)
+
+        NorleNix.Common.Language = NorleNix.Common._Language.English
+        Dim f As New HGM9700.Frm_ReadLog
+        f.Show()
+        Using user As New FrmMainTests.User
+            user.Files.Enqueue(file)
+            CType(f.Controls.Find("Button6", True)(0), Button).PerformClick()
+        End Using
+        CType(f.Controls.Find("DateTimePicker1", True)(0), DateTimePicker).Value = New DateTime(2025, 6, 1, 10, 5, 0)
+        CType(f.Controls.Find("Button3", True)(0), Button).PerformClick()
+        Assert.Equal("3/3", f.Controls.Find("Label8", True)(0).Text)
+        Dim chart As AxTeeChart.AxTChart = CType(f.Controls.Find("AxTChart1", True)(0), AxTeeChart.AxTChart)
+        Assert.Equal(10, chart.Series(0).Count)
+        Assert.Equal(46.0, chart.Series(0).PointValue(0))
+        f.Close()
+        IO.File.Delete(file)
+    End Sub
 End Class
