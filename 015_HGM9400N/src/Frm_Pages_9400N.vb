@@ -330,13 +330,43 @@ End Class
 
 ''' <summary>
 ''' The measured quantities (Electricity Display): the items of Mod_HXZ, each point n at monitor
-''' word n - 155 (as Frm_GenStatus reads them).
+''' word n - 155 (as Frm_GenStatus reads them), scaled and with its unit as 016's Frm_ReadLog shows
+''' the same points (SetValue, LoadValue): 32-bit pairs low word first, signed words, the engine
+''' sensors' 32766/32767 as "###"/"+++"; DC voltage (246) and flexible sensor 3 (265), which it
+''' leaves, stay words.
 ''' </summary>
 Public Class Frm_Monitor1 : Inherits Frm_MonitorPage
     Public Sub New()
         MyBase.New(If(Language = _Language.简体中文, HXZ_Display_Item_C, If(Language = _Language.繁体中文, HXZ_Display_Item_TW, HXZ_Display_Item_E)), _
-                   Function() IndexArrs.Select(Function(i) RealTimeData(i - 155)).ToArray)
+                   Function() RealTimeData)
     End Sub
+
+    Protected Overrides Function ValueText(ByVal Data() As UInt16, ByVal i As Integer) As String
+        Dim n As Integer = IndexArrs(i), W As UInt16 = Data(n - 155)
+        Select Case n
+            Case 170, 190 : Return Format(Cint16(W) / 100, "0.00") & " Hz"
+            Case 155 To 185 : Return Format(CU16toInt32(Data(n - 154), W) / 10, "0.0") & " V"
+            Case 215 : Return Format(CU16toInt32(Data(n - 154), W) / 10, "0.0") & " kW"
+            Case 223 : Return Format(CU16toInt32(Data(n - 154), W) / 10, "0.0") & " kvar"
+            Case 231 : Return Format(CU16toInt32(Data(n - 154), W) / 10, "0.0") & " kVA"
+            Case 201 To 204, 239 : Return Format(Cint16(W) / 10, "0.0") & " A"
+            Case 236 : Return Format(Cint16(W) / 1000, "0.000")
+            Case 247 : Return Cint16(W) & " r/min"
+            Case 248, 249 : Return Format(Cint16(W) / 10, "0.0") & " V"
+            Case 255, 269, 272, 273 : Return Sensor(W, 1) & " °C"
+            Case 257 : Return Sensor(W, 1) & " kPa"
+            Case 259, 268 : Return Sensor(W, 1) & " %"
+            Case 261, 263 : Return Sensor(W, 1)
+            Case 270, 271, 275 : Return Sensor(W, 10) & " kPa"
+            Case 274 : Return Sensor(W, 10) & " °C"
+            Case 276 : Return Sensor(W, 10) & " L"
+            Case Else : Return CStr(W)
+        End Select
+    End Function
+
+    Private Function Sensor(ByVal W As UInt16, ByVal BL As Integer) As String
+        Return If(W = 32766, "###", If(W = 32767, "+++", Format(W / BL, If(BL = 10, "0.0", "0"))))
+    End Function
 End Class
 Public Class Frm_EXPMonitor : Inherits Frm_MonitorPage
     Public Sub New()

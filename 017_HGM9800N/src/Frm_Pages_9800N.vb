@@ -231,9 +231,14 @@ Public Class Frm_MonitorPage_9800N : Inherits Form
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim Data() As UInt16 = Source()
         For i As Integer = 0 To Math.Min(Grid.Items.Count, Data.Length) - 1
-            Grid.Items(i).SubItems(1).Text = If(ComData_Err, "- - -", CStr(Data(i)))
+            Grid.Items(i).SubItems(1).Text = If(ComData_Err, "- - -", ValueText(Data, i))
         Next
     End Sub
+
+    ''' <summary>The text of entry i: its word (a page that scales its words overrides it).</summary>
+    Protected Overridable Function ValueText(ByVal Data() As UInt16, ByVal i As Integer) As String
+        Return CStr(Data(i))
+    End Function
 End Class
 
 Public Class Frm_Electric : Inherits Frm_MonitorPage_9800N

@@ -414,12 +414,14 @@ Public Class Part9x00Tests
     Public Sub HGM9400N_ElectricityDisplay_ShowsTheBlackBoxItems()
         UseStandIn()
         Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
-        ' The first black-box item, mains UAB (point 155, monitor word 0).
-        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor) = 400
+        ' Mains frequency (point 170, monitor word 15) and generator UAB, 32 bits low word first (point 175, words 20 and 21).
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + 15) = 5000
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + 20) = 4464
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + 21) = 1
         Dim page As Form = OpenNode(contr, "Electricity Display")
         Dim list As ListView = page.Controls.OfType(Of ListView).First
-        Assert.Equal(HGM9400N.Mod_HXZ.HXZ_Display_Item_E(0), list.Items(0).Text)
-        Assert.True(PollUntil(contr, Function() list.Items(0).SubItems(1).Text = "400"))
+        Assert.Equal(HGM9400N.Mod_HXZ.HXZ_Display_Item_E(6), list.Items(6).Text)
+        Assert.True(PollUntil(contr, Function() list.Items(6).SubItems(1).Text = "50.00 Hz" AndAlso list.Items(7).SubItems(1).Text = "7000.0 V"))
         page.Close()
     End Sub
 
