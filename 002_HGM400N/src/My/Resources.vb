@@ -1,8 +1,16 @@
 ' The part's images: none of them exists anywhere, so each is a blank placeholder of the usual icon size.
+' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources
     Friend Module Resources
         Private Function Blank() As System.Drawing.Bitmap
             Return New System.Drawing.Bitmap(16, 16)
+        End Function
+        Private Function Filled(ByVal Colour As System.Drawing.Color) As System.Drawing.Bitmap
+            Dim b As New System.Drawing.Bitmap(16, 16)
+            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
+                g.Clear(Colour)
+            End Using
+            Return b
         End Function
         Friend ReadOnly Property Close() As System.Drawing.Bitmap
             Get
@@ -16,7 +24,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property LED亮() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property Led_Q_gray() As System.Drawing.Bitmap
@@ -26,7 +34,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Led_Q_red() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Red)
             End Get
         End Property
         Friend ReadOnly Property Load_6110_Gray() As System.Drawing.Bitmap
@@ -36,7 +44,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Load_6110_Green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property Open() As System.Drawing.Bitmap
@@ -61,7 +69,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property gen_CO_green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property gen_gray() As System.Drawing.Bitmap
@@ -71,7 +79,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property gen_green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property load_gray() As System.Drawing.Bitmap
@@ -81,7 +89,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property load_green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property main_gray() As System.Drawing.Bitmap
@@ -96,12 +104,12 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property mains_CO_green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property mains_green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property manual() As System.Drawing.Bitmap
@@ -121,7 +129,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property 开关_合() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property 开关_断() As System.Drawing.Bitmap
@@ -131,7 +139,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property 急停_合() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property 急停_断() As System.Drawing.Bitmap

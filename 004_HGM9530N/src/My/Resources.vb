@@ -1,8 +1,16 @@
 ' The part's images: none of them exists anywhere, so each is a blank placeholder of the usual icon size.
+' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources
     Friend Module Resources
         Private Function Blank() As System.Drawing.Bitmap
             Return New System.Drawing.Bitmap(16, 16)
+        End Function
+        Private Function Filled(ByVal Colour As System.Drawing.Color) As System.Drawing.Bitmap
+            Dim b As New System.Drawing.Bitmap(16, 16)
+            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
+                g.Clear(Colour)
+            End Using
+            Return b
         End Function
         Friend ReadOnly Property AlarmMute() As System.Drawing.Bitmap
             Get
@@ -26,7 +34,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property LED亮() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property Led_Q_gray() As System.Drawing.Bitmap
@@ -36,7 +44,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Led_Q_red() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Red)
             End Get
         End Property
         Friend ReadOnly Property Load_6110_Gray() As System.Drawing.Bitmap
@@ -46,7 +54,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Load_6110_Green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property Logic0() As System.Drawing.Bitmap
@@ -86,7 +94,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property gen_green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property load_gray() As System.Drawing.Bitmap
@@ -116,7 +124,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property 开关_合() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property 开关_断() As System.Drawing.Bitmap

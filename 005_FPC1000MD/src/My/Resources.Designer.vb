@@ -1,4 +1,5 @@
 ' Strongly typed access to the images this part loads (blank placeholders: the images exist nowhere).
+' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
     Friend Module Resources

@@ -1,10 +1,18 @@
 ' The part's images. They exist nowhere in the tree, so each is a blank placeholder (16 x 16,
 ' transparent) under the name the pages (and 010's InPW, built here) load it by.
+' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
     Friend Module Resources
         Private Function Placeholder() As Global.System.Drawing.Bitmap
             Return New Global.System.Drawing.Bitmap(16, 16)
+        End Function
+        Private Function Filled(ByVal Colour As Global.System.Drawing.Color) As Global.System.Drawing.Bitmap
+            Dim b As New Global.System.Drawing.Bitmap(16, 16)
+            Using g As Global.System.Drawing.Graphics = Global.System.Drawing.Graphics.FromImage(b)
+                g.Clear(Colour)
+            End Using
+            Return b
         End Function
         Friend ReadOnly Property Green_Ulight() As Global.System.Drawing.Bitmap
             Get
@@ -18,7 +26,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property 开关_合() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Filled(Global.System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property Led_Q_gray() As Global.System.Drawing.Bitmap
@@ -28,7 +36,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Led_Q_red() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Filled(Global.System.Drawing.Color.Red)
             End Get
         End Property
         Friend ReadOnly Property 急停_断() As Global.System.Drawing.Bitmap
@@ -38,7 +46,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property 急停_合() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Filled(Global.System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property start() As Global.System.Drawing.Bitmap
@@ -58,7 +66,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property LED亮() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Filled(Global.System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property openfolderHS() As Global.System.Drawing.Bitmap

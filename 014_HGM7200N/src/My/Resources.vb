@@ -1,9 +1,17 @@
 ' The part's images: none of them exists anywhere, so each is a blank placeholder of the usual icon size;
 ' the remote-control keys, which are only pictures, are plain grey so that their places show.
+' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources
     Friend Module Resources
         Private Function Blank() As System.Drawing.Bitmap
             Return New System.Drawing.Bitmap(16, 16)
+        End Function
+        Private Function Filled(ByVal Colour As System.Drawing.Color) As System.Drawing.Bitmap
+            Dim b As New System.Drawing.Bitmap(16, 16)
+            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
+                g.Clear(Colour)
+            End Using
+            Return b
         End Function
         Private Function Grey() As System.Drawing.Bitmap
             Dim b As New System.Drawing.Bitmap(16, 16)
@@ -24,7 +32,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property LED亮() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property Led_Q_gray() As System.Drawing.Bitmap
@@ -34,7 +42,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Led_Q_red() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Red)
             End Get
         End Property
         Friend ReadOnly Property LeftNew() As System.Drawing.Bitmap
@@ -54,7 +62,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Load_6110_Green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property Logic0() As System.Drawing.Bitmap
@@ -114,7 +122,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property gen_CO_green() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property gen_gray() As System.Drawing.Bitmap
@@ -124,7 +132,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property gen_green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property load_gray() As System.Drawing.Bitmap
@@ -134,7 +142,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property load_green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property loading() As System.Drawing.Bitmap
@@ -159,12 +167,12 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property mains_CO_green() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property mains_green() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property manual() As System.Drawing.Bitmap
@@ -224,7 +232,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property 开关_合() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property 开关_断() As System.Drawing.Bitmap
@@ -234,7 +242,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property 急停_合() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property 急停_断() As System.Drawing.Bitmap

@@ -1,8 +1,16 @@
 ' The part's images: none of them exists anywhere, so each is a blank placeholder of the usual icon size.
+' The drop-down key's hovered picture (XLK1) is a green square, so that it differs from XLK.
 Namespace My.Resources
     Friend Module Resources
         Private Function Blank() As System.Drawing.Bitmap
             Return New System.Drawing.Bitmap(16, 16)
+        End Function
+        Private Function Filled(ByVal Colour As System.Drawing.Color) As System.Drawing.Bitmap
+            Dim b As New System.Drawing.Bitmap(16, 16)
+            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
+                g.Clear(Colour)
+            End Using
+            Return b
         End Function
         Friend ReadOnly Property DecrementCounter() As System.Drawing.Bitmap
             Get
@@ -121,7 +129,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property XLK1() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property commt() As System.Drawing.Bitmap

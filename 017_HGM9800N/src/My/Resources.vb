@@ -3,10 +3,18 @@
 ' element still show: the Open and Search tools, the ladder cells' type icons and their delete and move handles
 ' are plain grey; a contact (55x35) and a coil (51x32) are a frame of their picture's size, in the
 ' colour their name gives (black for Blank).
+' A lit lamp, a closed switch and the hovered drop-down key (XLK1) are a filled square in the colour their name gives (green where it names none).
 Namespace My.Resources
     Friend Module Resources
         Private Function Blank() As System.Drawing.Bitmap
             Return New System.Drawing.Bitmap(16, 16)
+        End Function
+        Private Function Filled(ByVal Colour As System.Drawing.Color) As System.Drawing.Bitmap
+            Dim b As New System.Drawing.Bitmap(16, 16)
+            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
+                g.Clear(Colour)
+            End Using
+            Return b
         End Function
         Private Function Grey(Optional ByVal Width As Integer = 16, Optional ByVal Height As Integer = 16) As System.Drawing.Bitmap
             Dim b As New System.Drawing.Bitmap(Width, Height)
@@ -199,7 +207,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property XLK1() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property Year() As System.Drawing.Bitmap
@@ -264,7 +272,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property 开关_合() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property 曲线() As System.Drawing.Bitmap
@@ -279,7 +287,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property 急停_合() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property 闭眼() As System.Drawing.Bitmap
@@ -294,7 +302,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property LED亮() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Green)
             End Get
         End Property
         Friend ReadOnly Property LeftNew() As System.Drawing.Bitmap
