@@ -87,33 +87,43 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.GroupBox6 = New System.Windows.Forms.GroupBox
         Me.GroupBox9 = New System.Windows.Forms.GroupBox
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.Label32 = New System.Windows.Forms.Label
         Me.Label33 = New System.Windows.Forms.Label
         Me.NumericUpDown16 = New System.Windows.Forms.NumericUpDown
         Me.Button17 = New System.Windows.Forms.Button
+        Me.Label34 = New System.Windows.Forms.Label
         Me.Label35 = New System.Windows.Forms.Label
         Me.NumericUpDown17 = New System.Windows.Forms.NumericUpDown
         Me.Button18 = New System.Windows.Forms.Button
+        Me.Label36 = New System.Windows.Forms.Label
         Me.Label39 = New System.Windows.Forms.Label
         Me.NumericUpDown18 = New System.Windows.Forms.NumericUpDown
         Me.Button25 = New System.Windows.Forms.Button
+        Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown
         Me.Button1 = New System.Windows.Forms.Button
+        Me.Label4 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
         Me.NumericUpDown2 = New System.Windows.Forms.NumericUpDown
         Me.Button2 = New System.Windows.Forms.Button
+        Me.Label6 = New System.Windows.Forms.Label
         Me.Label5 = New System.Windows.Forms.Label
         Me.NumericUpDown3 = New System.Windows.Forms.NumericUpDown
         Me.Button3 = New System.Windows.Forms.Button
+        Me.Label40 = New System.Windows.Forms.Label
         Me.Label41 = New System.Windows.Forms.Label
         Me.NumericUpDown21 = New System.Windows.Forms.NumericUpDown
         Me.Button46 = New System.Windows.Forms.Button
+        Me.Label42 = New System.Windows.Forms.Label
         Me.Label43 = New System.Windows.Forms.Label
         Me.NumericUpDown22 = New System.Windows.Forms.NumericUpDown
         Me.Button47 = New System.Windows.Forms.Button
+        Me.Label44 = New System.Windows.Forms.Label
         Me.Label50 = New System.Windows.Forms.Label
         Me.NumericUpDown23 = New System.Windows.Forms.NumericUpDown
         Me.Button48 = New System.Windows.Forms.Button
+        Me.Label12 = New System.Windows.Forms.Label
         Me.Label11 = New System.Windows.Forms.Label
         Me.NumericUpDown6 = New System.Windows.Forms.NumericUpDown
         Me.Button6 = New System.Windows.Forms.Button
@@ -213,6 +223,11 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.GroupBox1.Location = New System.Drawing.Point(382, 576)
         Me.GroupBox1.Size = New System.Drawing.Size(393, 63)
         Me.Panel1.Controls.Add(Me.GroupBox1)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Location = New System.Drawing.Point(19, 28)
+        Me.Label32.Size = New System.Drawing.Size(77, 19)
+        Me.Label32.Text = "UAB"
+        Me.GroupBox2.Controls.Add(Me.Label32)
         Me.Label33.Name = "Label33"
         Me.Label33.Location = New System.Drawing.Point(97, 28)
         Me.Label33.Size = New System.Drawing.Size(60, 19)
@@ -227,6 +242,11 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.Button17.Location = New System.Drawing.Point(271, 24)
         Me.Button17.Size = New System.Drawing.Size(84, 26)
         Me.GroupBox2.Controls.Add(Me.Button17)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Location = New System.Drawing.Point(19, 60)
+        Me.Label34.Size = New System.Drawing.Size(77, 19)
+        Me.Label34.Text = "UBC"
+        Me.GroupBox2.Controls.Add(Me.Label34)
         Me.Label35.Name = "Label35"
         Me.Label35.Location = New System.Drawing.Point(97, 60)
         Me.Label35.Size = New System.Drawing.Size(60, 19)
@@ -241,6 +261,11 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.Button18.Location = New System.Drawing.Point(271, 56)
         Me.Button18.Size = New System.Drawing.Size(84, 26)
         Me.GroupBox2.Controls.Add(Me.Button18)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Location = New System.Drawing.Point(19, 96)
+        Me.Label36.Size = New System.Drawing.Size(77, 19)
+        Me.Label36.Text = "UCA"
+        Me.GroupBox2.Controls.Add(Me.Label36)
         Me.Label39.Name = "Label39"
         Me.Label39.Location = New System.Drawing.Point(97, 96)
         Me.Label39.Size = New System.Drawing.Size(60, 19)
@@ -255,6 +280,11 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.Button25.Location = New System.Drawing.Point(271, 92)
         Me.Button25.Size = New System.Drawing.Size(84, 26)
         Me.GroupBox2.Controls.Add(Me.Button25)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Location = New System.Drawing.Point(19, 132)
+        Me.Label1.Size = New System.Drawing.Size(77, 19)
+        Me.Label1.Text = "UA"
+        Me.GroupBox2.Controls.Add(Me.Label1)
         Me.Label2.Name = "Label2"
         Me.Label2.Location = New System.Drawing.Point(97, 132)
         Me.Label2.Size = New System.Drawing.Size(60, 19)
@@ -269,6 +299,11 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.Button1.Location = New System.Drawing.Point(271, 128)
         Me.Button1.Size = New System.Drawing.Size(84, 26)
         Me.GroupBox2.Controls.Add(Me.Button1)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Location = New System.Drawing.Point(19, 166)
+        Me.Label4.Size = New System.Drawing.Size(77, 19)
+        Me.Label4.Text = "UB"
+        Me.GroupBox2.Controls.Add(Me.Label4)
         Me.Label3.Name = "Label3"
         Me.Label3.Location = New System.Drawing.Point(97, 166)
         Me.Label3.Size = New System.Drawing.Size(60, 19)
@@ -283,6 +318,11 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.Button2.Location = New System.Drawing.Point(271, 162)
         Me.Button2.Size = New System.Drawing.Size(84, 26)
         Me.GroupBox2.Controls.Add(Me.Button2)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Location = New System.Drawing.Point(19, 198)
+        Me.Label6.Size = New System.Drawing.Size(77, 19)
+        Me.Label6.Text = "UC"
+        Me.GroupBox2.Controls.Add(Me.Label6)
         Me.Label5.Name = "Label5"
         Me.Label5.Location = New System.Drawing.Point(97, 198)
         Me.Label5.Size = New System.Drawing.Size(60, 19)
@@ -297,6 +337,11 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.Button3.Location = New System.Drawing.Point(271, 194)
         Me.Button3.Size = New System.Drawing.Size(84, 26)
         Me.GroupBox2.Controls.Add(Me.Button3)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Location = New System.Drawing.Point(9, 28)
+        Me.Label40.Size = New System.Drawing.Size(78, 19)
+        Me.Label40.Text = "UAB"
+        Me.GroupBox3.Controls.Add(Me.Label40)
         Me.Label41.Name = "Label41"
         Me.Label41.Location = New System.Drawing.Point(89, 28)
         Me.Label41.Size = New System.Drawing.Size(93, 19)
@@ -311,6 +356,11 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.Button46.Location = New System.Drawing.Point(296, 24)
         Me.Button46.Size = New System.Drawing.Size(84, 26)
         Me.GroupBox3.Controls.Add(Me.Button46)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Location = New System.Drawing.Point(9, 60)
+        Me.Label42.Size = New System.Drawing.Size(78, 19)
+        Me.Label42.Text = "UBC"
+        Me.GroupBox3.Controls.Add(Me.Label42)
         Me.Label43.Name = "Label43"
         Me.Label43.Location = New System.Drawing.Point(89, 60)
         Me.Label43.Size = New System.Drawing.Size(93, 19)
@@ -325,6 +375,11 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.Button47.Location = New System.Drawing.Point(296, 56)
         Me.Button47.Size = New System.Drawing.Size(84, 26)
         Me.GroupBox3.Controls.Add(Me.Button47)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Location = New System.Drawing.Point(9, 96)
+        Me.Label44.Size = New System.Drawing.Size(78, 19)
+        Me.Label44.Text = "UCA"
+        Me.GroupBox3.Controls.Add(Me.Label44)
         Me.Label50.Name = "Label50"
         Me.Label50.Location = New System.Drawing.Point(89, 96)
         Me.Label50.Size = New System.Drawing.Size(93, 19)
@@ -339,6 +394,11 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.Button48.Location = New System.Drawing.Point(296, 92)
         Me.Button48.Size = New System.Drawing.Size(84, 26)
         Me.GroupBox3.Controls.Add(Me.Button48)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Location = New System.Drawing.Point(9, 132)
+        Me.Label12.Size = New System.Drawing.Size(78, 19)
+        Me.Label12.Text = "UA"
+        Me.GroupBox3.Controls.Add(Me.Label12)
         Me.Label11.Name = "Label11"
         Me.Label11.Location = New System.Drawing.Point(89, 132)
         Me.Label11.Size = New System.Drawing.Size(93, 19)

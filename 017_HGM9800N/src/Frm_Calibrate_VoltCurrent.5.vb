@@ -91,6 +91,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             Me.Button43.Text = "设置"
             Me.Button13.Text = "设置"
             Me.Label25.Text = "电池组"
+            Me.Label23.Text = "市电电流"
         ElseIf Common.Language = Common._Language.繁体 Then
             Me.GroupBox2.Text = "市電電壓"
             Me.GroupBox3.Text = "發電電壓"
@@ -146,6 +147,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             Me.Button43.Text = "設置"
             Me.Button13.Text = "設置"
             Me.Label25.Text = "電池組"
+            Me.Label23.Text = "市電電流"
         Else
             Me.GroupBox2.Text = "Mains volts"
             Me.GroupBox3.Text = "Gens volts"
@@ -201,6 +203,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             Me.Button43.Text = "Set"
             Me.Button13.Text = "Set"
             Me.Label25.Text = "Batteries"
+            Me.Label23.Text = "Mains current"
         End If
     End Sub
 

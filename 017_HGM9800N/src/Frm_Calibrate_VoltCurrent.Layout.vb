@@ -8,6 +8,11 @@
 Partial Public Class Frm_Calibrate_VoltCurrent
 
     Private Sub InitializeOwnControls()
+        Me.Label23 = New System.Windows.Forms.Label
+        Me.Label23.Name = "Label23"
+        Me.Label23.Location = New System.Drawing.Point(19, 166)
+        Me.Label23.Size = New System.Drawing.Size(77, 19)
+        Me.GroupBox4.Controls.Add(Me.Label23)
         Me.Label24 = New System.Windows.Forms.Label
         Me.Label24.Name = "Label24"
         Me.Label24.Location = New System.Drawing.Point(99, 166)
@@ -47,6 +52,12 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         Me.Button13.Location = New System.Drawing.Point(271, 96)
         Me.Button13.Size = New System.Drawing.Size(84, 26)
         Me.GroupBox6.Controls.Add(Me.Button13)
+        Me.Label28 = New System.Windows.Forms.Label
+        Me.Label28.Name = "Label28"
+        Me.Label28.Location = New System.Drawing.Point(9, 29)
+        Me.Label28.Size = New System.Drawing.Size(78, 19)
+        Me.Label28.Text = "UAB"
+        Me.GroupBox9.Controls.Add(Me.Label28)
         Me.Label27 = New System.Windows.Forms.Label
         Me.Label27.Name = "Label27"
         Me.Label27.Location = New System.Drawing.Point(89, 29)

@@ -243,6 +243,22 @@ Public Class Part9x00Tests
     End Sub
 
     <Fact>
+    Public Sub HGM9800N_CalibrationPage_EveryRowHasItsCaption()
+        Dim contr As HGM9800N.HGM9800N = New9800N()
+        OpenNode(contr, "Module").Close()
+        contr.TreeViewEvents(New TreeViewEventArgs(New TreeNode("Data Calibrate") With {.Name = "DataAdjust"}))
+        Dim page As Form = Common.fr
+        For Each box As GroupBox In page.Controls(0).Controls.OfType(Of GroupBox)
+            For Each value As NumericUpDown In box.Controls.OfType(Of NumericUpDown)
+                ' Left of the value box in its row: the caption, then the reading.
+                Dim row() As Label = box.Controls.OfType(Of Label).Where(Function(l) l.Right <= value.Left AndAlso l.Top < value.Bottom AndAlso l.Bottom > value.Top).OrderBy(Function(l) l.Left).ToArray
+                Assert.True(row.Length = 2 AndAlso row(0).Text <> "", box.Name & ": " & value.Name)
+            Next
+        Next
+        page.Close()
+    End Sub
+
+    <Fact>
     Public Sub HGM9800N_Pages_LayTheirControlsApart()
         Dim contr As HGM9800N.HGM9800N = New9800N()
         For Each key As String In {"Input", "GensCurrent", "PressureSensor", "LevelSensor", "MainsOptions"}
