@@ -19,8 +19,8 @@ Public Class Frm_Calibrate_VoltCurrent
     Private Shown() As UInt16   'the read shown in the grid
 
     Public Sub New()
-        RadioButton1.Name = "RadioButton1" : RadioButton1.Text = "1" : RadioButton1.Location = New Point(10, 8) : RadioButton1.AutoSize = True
-        RadioButton2.Name = "RadioButton2" : RadioButton2.Text = "0" : RadioButton2.Location = New Point(80, 8) : RadioButton2.AutoSize = True
+        RadioButton1.Name = "RadioButton1" : RadioButton1.Text = "1" : RadioButton1.Location = New Point(10, 8) : RadioButton1.Size = New Size(60, 20)
+        RadioButton2.Name = "RadioButton2" : RadioButton2.Text = "0" : RadioButton2.Location = New Point(80, 8) : RadioButton2.Size = New Size(60, 20)
         Button1.Name = "Button1" : Button1.Location = New Point(160, 4) : Button1.Size = New Size(90, 24)
         Button2.Name = "Button2" : Button2.Location = New Point(260, 4) : Button2.Size = New Size(90, 24)
         DataGridView1.Name = "DataGridView1"
