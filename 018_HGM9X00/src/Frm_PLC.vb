@@ -105,7 +105,13 @@ Public Class Frm_PLC
             If dragBoxFromMouseDown <> Rectangle.Empty Then
                 If Not dragBoxFromMouseDown.Contains(e.X, e.Y) Then
                     Try
-                        Exit Sub
+                        screenOffset = SystemInformation.WorkingArea.Location
+                        Dim dropEffect As DragDropEffects
+                        Dim NewTag As Object = CType(sender, Windows.Forms.PictureBox).Tag
+                        dropEffect = ToolStrip1.DoDragDrop(NewTag, DragDropEffects.Move)
+                        If dropEffect = DragDropEffects.None Then
+                            PicLine.Visible = False
+                        End If
                     Catch
                     End Try
                 End If
@@ -124,7 +130,46 @@ Public Class Frm_PLC
             If dragBoxFromMouseDown <> Rectangle.Empty Then
                 If Not dragBoxFromMouseDown.Contains(e.X, e.Y) Then
                     Try
-                        Exit Sub
+                        screenOffset = SystemInformation.WorkingArea.Location
+                        Dim NewNode As New PLC_Condition_Node
+                        NewNode.NodePolarity = Enum_NodePolarity.NormallyOpen
+                        Dim dropEffect As DragDropEffects
+                        Dim NewTag As Object = sender.Name
+                        If NewTag = PLC_FlagTest.Name Then
+                            NewNode.NodeConditionType = Enum_NodeConditionType.Flag
+                        ElseIf NewTag = PLC_Counter.Name Then
+                            NewNode.NodeConditionType = Enum_NodeConditionType.Counter
+                        ElseIf NewTag = PLC_Timer.Name Then
+                            NewNode.NodeConditionType = Enum_NodeConditionType.Timer
+                        ElseIf NewTag = PLC_Instrument.Name Then
+                            NewNode.NodeConditionType = Enum_NodeConditionType.Instrument
+                        ElseIf NewTag = PLC_Variable.Name Then
+                            NewNode.NodeConditionType = Enum_NodeConditionType.Variable
+                        ElseIf NewTag = PLC_Time.Name Then
+                            NewNode.NodeConditionType = Enum_NodeConditionType.Time
+                        ElseIf NewTag = PLC_DayOfWeek.Name Then
+                            NewNode.NodeConditionType = Enum_NodeConditionType.DayOfWeek
+                        ElseIf NewTag = PLC_DayOfMonth.Name Then
+                            NewNode.NodeConditionType = Enum_NodeConditionType.DayOfMonth
+                        ElseIf NewTag = PLC_Week.Name Then
+                            NewNode.NodeConditionType = Enum_NodeConditionType.WeekInMonth
+                        ElseIf NewTag = PLC_Month.Name Then
+                            NewNode.NodeConditionType = Enum_NodeConditionType.Month
+                        ElseIf NewTag = PLC_Year.Name Then
+                            NewNode.NodeConditionType = Enum_NodeConditionType.Year
+                        ElseIf NewTag = PLC_Button.Name Then
+                            NewNode.NodeConditionType = Enum_NodeConditionType.ButtonPress
+                        End If
+                        NewNode.LblTop.Text = ""
+                        dropEffect = ToolStrip1.DoDragDrop(NewNode, DragDropEffects.Copy)
+                        If dropEffect = DragDropEffects.None Then
+                            PLC_Condition_Node.EnterOtherMove = False
+                            PLC_Condition_Node.DragNode = Nothing
+                            If NewNode IsNot Nothing Then
+                                NewNode.Dispose()
+                            End If
+                            PicLine.Visible = False
+                        End If
                     Catch
                     End Try
                 End If
@@ -147,7 +192,38 @@ Public Class Frm_PLC
             If dragBoxFromMouseDown <> Rectangle.Empty Then
                 If Not dragBoxFromMouseDown.Contains(e.X, e.Y) Then
                     Try
-                        Exit Sub
+                        screenOffset = SystemInformation.WorkingArea.Location
+                        Dim NewOut As New PLC_OUT_Node
+                        Dim dropEffect As DragDropEffects
+                        Dim NewTag As Object = sender.Name
+                        If NewTag = SetFlag.Name Then
+                            NewOut.OUTType = Enum_OutType.SetFlag
+                        ElseIf NewTag = ResetFlag.Name Then
+                            NewOut.OUTType = Enum_OutType.ResetFlag
+                        ElseIf NewTag = ToggleFlag.Name Then
+                            NewOut.OUTType = Enum_OutType.ToggleFlag
+                        ElseIf NewTag = DriveFlag.Name Then
+                            NewOut.OUTType = Enum_OutType.DriveFlag
+                        ElseIf NewTag = IncrementCounter.Name Then
+                            NewOut.OUTType = Enum_OutType.IncrementCounter
+                        ElseIf NewTag = DecrementCounter.Name Then
+                            NewOut.OUTType = Enum_OutType.DecrementCounter
+                        ElseIf NewTag = ResetCounter.Name Then
+                            NewOut.OUTType = Enum_OutType.ResetCounter
+                        ElseIf NewTag = Delay.Name Then
+                            NewOut.OUTType = Enum_OutType.TimerDelay
+                        ElseIf NewTag = TriggerFunction.Name Then
+                            NewOut.OUTType = Enum_OutType.TriggerFunction
+                        ElseIf NewTag = ResetAlarm.Name Then
+                            NewOut.OUTType = Enum_OutType.ResetAlarm
+                        End If
+                        dropEffect = ToolStrip1.DoDragDrop(NewOut, DragDropEffects.Copy)
+                        If dropEffect = DragDropEffects.None Then
+                            PLC_Condition_Node.EnterOtherMove = False
+                            PLC_Condition_Node.DragNode = Nothing
+                            NewOut.Dispose()
+                            PicLine.Visible = False
+                        End If
                     Catch
                     End Try
                 End If
@@ -536,7 +612,20 @@ Public Class Frm_PLC
             If dragBoxFromMouseDown <> Rectangle.Empty Then
                 If Not dragBoxFromMouseDown.Contains(e.X, e.Y) Then
                     Try
-                        Exit Sub
+                        screenOffset = SystemInformation.WorkingArea.Location
+                        Dim PLCtmp As New PLC_Label
+                        PLCtmp.PicMove.Tag = PLCtmp
+                        AddHandler PLCtmp.PicMove.MouseDown, AddressOf PLC_Block_MouseDown
+                        AddHandler PLCtmp.PicMove.MouseMove, AddressOf PLC_Block_MouseMove
+                        AddHandler PLCtmp.PicMove.MouseUp, AddressOf PLC_Block_MouseUp
+                        Dim dropEffect As DragDropEffects
+                        dropEffect = ToolStrip1.DoDragDrop(PLCtmp, DragDropEffects.Copy)
+                        If dropEffect = DragDropEffects.None Then
+                            If Not PLCtmp Is Nothing Then
+                                PLCtmp.Dispose()
+                            End If
+                            PicLine.Visible = False
+                        End If
                     Catch
                     End Try
                 End If
@@ -566,7 +655,20 @@ Public Class Frm_PLC
             If dragBoxFromMouseDown <> Rectangle.Empty Then
                 If Not dragBoxFromMouseDown.Contains(e.X, e.Y) Then
                     Try
-                        Exit Sub
+                        screenOffset = SystemInformation.WorkingArea.Location
+                        Dim PLCtmp As New PLC_Variable
+                        PLCtmp.PicMove.Tag = PLCtmp
+                        AddHandler PLCtmp.PicMove.MouseDown, AddressOf PLC_Block_MouseDown
+                        AddHandler PLCtmp.PicMove.MouseMove, AddressOf PLC_Block_MouseMove
+                        AddHandler PLCtmp.PicMove.MouseUp, AddressOf PLC_Block_MouseUp
+                        Dim dropEffect As DragDropEffects
+                        dropEffect = ToolStrip1.DoDragDrop(PLCtmp, DragDropEffects.Copy)
+                        If dropEffect = DragDropEffects.None Then
+                            If Not PLCtmp Is Nothing Then
+                                PLCtmp.Dispose()
+                            End If
+                            PicLine.Visible = False
+                        End If
                     Catch
                     End Try
                 End If
