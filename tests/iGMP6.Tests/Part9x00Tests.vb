@@ -275,6 +275,8 @@ Public Class Part9x00Tests
                 End If
             Next
         Next
+        ' The buttons below the ladder (list, write, read the program) show captions too.
+        Assert.DoesNotContain("", {editor.Button1.Text, editor.Button2.Text, editor.Button3.Text})
         editor.Close()
     End Sub
 #End Region
