@@ -6,6 +6,8 @@
 '   16 write registers, and the program's own 9 (32-bit address + 16-bit length, answered with the
 '   echo of the request) and &HA (32-bit address, a byte count and the bytes, kept in a byte store;
 '   answered with the echo of the header, and over TCP with the whole request as ModbusTCP expects).
+'   The bytes of the area that the last function 9 named also read back as holding registers from
+'   40000, two bytes a register, first byte high (the PLC program, which the program reads there).
 '   The picture uploads' short forms of 9 and &HA (16-bit address) get the echo of the whole request.
 ' Input registers 0..15 hold the module information that model detection (ReadMoudleInfo) reads:
 ' words 0..9 the model name and 10..14 the version (two characters a word, low byte first) and
@@ -31,6 +33,8 @@ Public Class ControllerDevice
     Public ReadOnly Coils(65535) As Boolean
     ''' <summary>Bytes written with function &amp;HA, by their 32-bit address.</summary>
     Public ReadOnly Bytes As New Dictionary(Of UInt32, Byte)
+    ''' <summary>The 32-bit address of the last function 9 frame (the area being written).</summary>
+    Private Area As UInt32 = UInt32.MaxValue
 
     Private ReadOnly Gate As New Object
     Private ReadOnly Listeners As New List(Of TcpListener)
@@ -115,12 +119,18 @@ Public Class ControllerDevice
                     Next
                     r.AddRange(Sub6(req, 2, 4))
                 Case 9
+                    Area = CUInt(req(2)) << 24 Or CUInt(req(3)) << 16 Or CUInt(req(4)) << 8 Or req(5)
                     r.AddRange(Sub6(req, 2, 6))
                 Case &HA
                     Dim at As UInt32 = CUInt(req(2)) << 24 Or CUInt(req(3)) << 16 Or CUInt(req(4)) << 8 Or req(5)
                     Dim n As Integer = req(6)
                     For i As Integer = 0 To n - 1
                         If 7 + i < req.Length Then Bytes(CUInt(at + i)) = req(7 + i)
+                        ' The area that function 9 opened reads back as holding registers from 40000, two bytes a register.
+                        Dim k As Long = CLng(at) + i - Area, w As Long = 40000 + k \ 2
+                        If 7 + i < req.Length AndAlso k >= 0 AndAlso w <= 65535 Then
+                            Holding(CInt(w)) = CUShort(If(k Mod 2 = 0, Holding(CInt(w)) And &HFF Or CInt(req(7 + i)) << 8, Holding(CInt(w)) And &HFF00 Or req(7 + i)))
+                        End If
                     Next
                     r.AddRange(Sub6(req, 2, If(overTcp, req.Length - 2, 5)))
                 Case Else
