@@ -3,16 +3,9 @@
 ' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
-    Friend Module Resources
+    Partial Friend Module Resources
         Private Function Placeholder() As Global.System.Drawing.Bitmap
             Return New Global.System.Drawing.Bitmap(16, 16)
-        End Function
-        Private Function Filled(ByVal Colour As Global.System.Drawing.Color) As Global.System.Drawing.Bitmap
-            Dim b As New Global.System.Drawing.Bitmap(16, 16)
-            Using g As Global.System.Drawing.Graphics = Global.System.Drawing.Graphics.FromImage(b)
-                g.Clear(Colour)
-            End Using
-            Return b
         End Function
         Friend ReadOnly Property Green_Ulight() As Global.System.Drawing.Bitmap
             Get

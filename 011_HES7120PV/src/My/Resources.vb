@@ -1,17 +1,7 @@
 ' The part's images: none of them exists anywhere, so each is a blank placeholder of the usual icon size.
 ' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources
-    Friend Module Resources
-        Private Function Blank() As System.Drawing.Bitmap
-            Return New System.Drawing.Bitmap(16, 16)
-        End Function
-        Private Function Filled(ByVal Colour As System.Drawing.Color) As System.Drawing.Bitmap
-            Dim b As New System.Drawing.Bitmap(16, 16)
-            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
-                g.Clear(Colour)
-            End Using
-            Return b
-        End Function
+    Partial Friend Module Resources
         Friend ReadOnly Property Green_Ulight() As System.Drawing.Bitmap
             Get
                 Return Blank()

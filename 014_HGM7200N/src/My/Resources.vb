@@ -2,17 +2,7 @@
 ' the remote-control keys, which are only pictures, are plain grey so that their places show.
 ' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources
-    Friend Module Resources
-        Private Function Blank() As System.Drawing.Bitmap
-            Return New System.Drawing.Bitmap(16, 16)
-        End Function
-        Private Function Filled(ByVal Colour As System.Drawing.Color) As System.Drawing.Bitmap
-            Dim b As New System.Drawing.Bitmap(16, 16)
-            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
-                g.Clear(Colour)
-            End Using
-            Return b
-        End Function
+    Partial Friend Module Resources
         Private Function Grey() As System.Drawing.Bitmap
             Dim b As New System.Drawing.Bitmap(16, 16)
             Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)

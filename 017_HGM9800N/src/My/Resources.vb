@@ -5,17 +5,7 @@
 ' colour their name gives (black for Blank).
 ' A lit lamp, a closed switch and the hovered drop-down key (XLK1) are a filled square in the colour their name gives (green where it names none).
 Namespace My.Resources
-    Friend Module Resources
-        Private Function Blank() As System.Drawing.Bitmap
-            Return New System.Drawing.Bitmap(16, 16)
-        End Function
-        Private Function Filled(ByVal Colour As System.Drawing.Color) As System.Drawing.Bitmap
-            Dim b As New System.Drawing.Bitmap(16, 16)
-            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
-                g.Clear(Colour)
-            End Using
-            Return b
-        End Function
+    Partial Friend Module Resources
         Private Function Grey(Optional ByVal Width As Integer = 16, Optional ByVal Height As Integer = 16) As System.Drawing.Bitmap
             Dim b As New System.Drawing.Bitmap(Width, Height)
             Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
