@@ -4,17 +4,14 @@
 Namespace My.Resources
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
     Partial Friend Module Resources
-        Private Function Placeholder() As Global.System.Drawing.Bitmap
-            Return New Global.System.Drawing.Bitmap(16, 16)
-        End Function
         Friend ReadOnly Property Green_Ulight() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Blank()
             End Get
         End Property
         Friend ReadOnly Property 开关_断() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Blank()
             End Get
         End Property
         Friend ReadOnly Property 开关_合() As Global.System.Drawing.Bitmap
@@ -24,7 +21,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Led_Q_gray() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Blank()
             End Get
         End Property
         Friend ReadOnly Property Led_Q_red() As Global.System.Drawing.Bitmap
@@ -34,7 +31,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property 急停_断() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Blank()
             End Get
         End Property
         Friend ReadOnly Property 急停_合() As Global.System.Drawing.Bitmap
@@ -44,17 +41,17 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property start() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Blank()
             End Get
         End Property
         Friend ReadOnly Property _stop() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Blank()
             End Get
         End Property
         Friend ReadOnly Property _auto() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Blank()
             End Get
         End Property
         Friend ReadOnly Property LED亮() As Global.System.Drawing.Bitmap
@@ -64,22 +61,22 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property openfolderHS() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Blank()
             End Get
         End Property
         Friend ReadOnly Property 曲线() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Blank()
             End Get
         End Property
         Friend ReadOnly Property 闭眼() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Blank()
             End Get
         End Property
         Friend ReadOnly Property 睁眼() As Global.System.Drawing.Bitmap
             Get
-                Return Placeholder()
+                Return Blank()
             End Get
         End Property
     End Module
