@@ -6,7 +6,7 @@
 ''' (step 10) to read the 57 values from CompanyJZAddr into JZSJData, shown once they have arrived;
 ''' RadioButton1/RadioButton2 show the control type (JZSJData(0) = 1 / 0). Write queues in JZDataBuf
 ''' the values changed since that read (65535 for the others) for step 11, which asks for the
-''' password and writes them to the controller.
+''' password and writes them to the controller; the page then reads them back, so the next Write compares with what the controller holds.
 ''' </summary>
 Public Class Frm_Calibrate_VoltCurrent
     Inherits System.Windows.Forms.Form
@@ -97,6 +97,7 @@ Public Class Frm_Calibrate_VoltCurrent
             JZDataBuf(0) = 0
         End If
         ComCmd.WriteJZData = (CUInt(ModAddr) << 16) + CompanyJZAddr
+        Button1_Click(Nothing, Nothing)   'then read: the values the controller holds after the write (step 11 runs before step 10) are the next baseline
     End Sub
 End Class
 

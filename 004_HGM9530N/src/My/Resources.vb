@@ -1,20 +1,20 @@
 ' The part's images: none of them exists anywhere, so each is a blank placeholder of the usual icon size.
-' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
+' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none); a key of the Control page is a grey square.
 Namespace My.Resources
     Partial Friend Module Resources
         Friend ReadOnly Property AlarmMute() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property Close() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property Fn() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property Green_Ulight() As System.Drawing.Bitmap
@@ -54,7 +54,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Open() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property ULight() As System.Drawing.Bitmap
@@ -64,12 +64,12 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property _auto() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property _stop() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property gem_CO_gray() As System.Drawing.Bitmap
@@ -104,12 +104,12 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property manual() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property start() As System.Drawing.Bitmap
             Get
-                Return Blank()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property 开关_合() As System.Drawing.Bitmap
