@@ -37,6 +37,11 @@ Partial Module Mod_PLCReadWrite
     Private Sub GetHostCount(ByRef Count As Integer)
         If Frm_PLC.Host IsNot Nothing Then Count = Frm_PLC.Host.GetCount()
     End Sub
+
+    ''' <summary>A measured quantity as 017's Frm_Variable lists it: the bus list in the user's language.</summary>
+    Private Sub GetMeasureName(ByVal Index As Integer, ByRef Name As String)
+        Name = If(Language = _Language.C, PLC_Define.Str_InstrumentBus_C, If(Language = _Language.TW, PLC_Define.Str_InstrumentBus_TW, PLC_Define.Str_InstrumentBus_E))(Index)
+    End Sub
 End Module
 
 ''' <summary>The PLC program of the model the ladder editor works for (see Frm_PLC.Host).</summary>

@@ -16,6 +16,10 @@ Partial Module Mod_PLCReadWrite
     Partial Private Sub ToLineKinds(ByRef Data(,) As Byte)
     End Sub
 
+    ''' <summary>Implemented by each part: the name of measured quantity Index in the list its Frm_Variable shows.</summary>
+    Partial Private Sub GetMeasureName(ByVal Index As Integer, ByRef Name As String)
+    End Sub
+
     Public Sub DrawLadder(ByVal Data(,) As Byte, ByVal Count As Integer)
         If Count < 0 Then
             Count = PLC_Count
@@ -114,6 +118,7 @@ Partial Module Mod_PLCReadWrite
                     Var.VarYConstValue = CUInt(Data(i, 12)) + CUInt(Data(i, 13)) * 256UI + CUInt(Data(i, 14)) * 65536UI + CUInt(Data(i, 15)) * 16777216UI
                     Var.VarYMeasureIndex = CInt(Var.VarYConstValue And &H7FFFFFFFUI)
                     Var.VarName = "X" & (Var.VarIndex + 1)
+                    Var.Label2.Text = VariableText(Var)
                 Case Else
                     Exit While
             End Select
@@ -143,6 +148,35 @@ Partial Module Mod_PLCReadWrite
             B.ParentNode = Group
         End If
         Return Group
+    End Function
+
+    ''' <summary>The caption of a variable as its editor's OK (Frm_Variable) gives it, from the same names: "X3 = X1 + 250".</summary>
+    Private Function VariableText(ByVal Var As PLC_Variable) As String
+        Dim X As String = OperandText(Var.VarXType, Var.VarXVarIndex, Var.VarXConstValue, Var.VarXMeasureIndex)
+        Dim Y As String = OperandText(Var.VarYType, Var.VarYVarIndex, Var.VarYConstValue, Var.VarYMeasureIndex)
+        Dim Op As String = PLC_Define.Str_Variable_Operator_C(Var.VarOperate)
+        Select Case Var.VarOperate
+            Case Variable_Operator.最大, Variable_Operator.最小, Variable_Operator.平均值
+                Return Var.VarName & " = " & Op & "(" & X & "," & Y & ")"
+            Case Variable_Operator.绝对值
+                Return Var.VarName & " = " & Op & "(" & X & ")"
+            Case Else
+                Return Var.VarName & " = " & X & " " & Op & " " & Y
+        End Select
+    End Function
+
+    ''' <summary>An operand as the editor's list shows it: a variable "X1", a constant, or a measured quantity's name.</summary>
+    Private Function OperandText(ByVal Type As Variable_Type, ByVal VarIndex As Integer, ByVal ConstValue As UInteger, ByVal MeasureIndex As Integer) As String
+        Select Case Type
+            Case Variable_Type.变量
+                Return "X" & (VarIndex + 1)
+            Case Variable_Type.常量
+                Return CStr(ConstValue)
+            Case Else
+                Dim Name As String = ""
+                GetMeasureName(MeasureIndex, Name)
+                Return Name
+        End Select
     End Function
 
     ''' <summary>The caption of a coil as the output editor (Frm_PLC_OUT) gives it: its flag, counter, timer or function and number.</summary>

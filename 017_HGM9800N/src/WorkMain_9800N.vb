@@ -914,6 +914,22 @@ Module WorkMain_9800N
                     ' Storing 5 makes the next call run case 6.
                     WorkNum = 5
                 End If
+            Case 17
+                ' 读取程序 (Frm_PLC) stores 16, so the next call runs this case: the program is read
+                ' and the open page redrawn from it, as case 5 does after a configuration read.
+                If Not Common.ComCmd.ReadPLC Then
+                    Exit Sub
+                End If
+                Common.ComCmd.ReadPLC = False
+                If ReadPLCData() = False Then
+                    WorkNum = 0
+                    FrmMsbox.Show(Common_9800N.Info(ParaSet_9800N.info_Text.提示), Common_9800N.Info(ParaSet_9800N.info_Text.读取数据失败))
+                    Exit Sub
+                End If
+                ReadValueFlag = True
+                Common.fr.Enabled = False
+                Common.fr.Enabled = True
+                ReadValueFlag = False
             Case Else
                 WorkNum = 1
         End Select

@@ -657,6 +657,21 @@ Module WorkMain
                 End If
 
 
+            ' 读取程序 (Frm_PLC) stores 16, so the next call lands here: the program is read and the
+            ' open page redrawn from it, as step 6 redraws after a configuration read.
+            Case 17
+                If ComCmd.ReadPLC Then
+                    ComCmd.ReadPLC = False
+                    If ReadPLCData() Then
+                        ReadWriteFlag = True
+                        fr.Enabled = False
+                        fr.Enabled = True
+                        ReadWriteFlag = False
+                    Else
+                        MsgBox(Info(info_Text.读取数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
+                    End If
+                End If
+
             ' Wraps to 1 so the next call resumes at step 2. Step 1 runs only when WorkNum has
             ' been set to 0.
             Case Else

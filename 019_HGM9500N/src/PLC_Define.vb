@@ -16,7 +16,8 @@ Public Module PLC_Define
 #Region "比较/运算"
     ''' <summary>Indexed by Comparison_Operator; 大于小于 is shown between two values.</summary>
     Public Str_Operator_C() As String = {"<", "<=", "=", ">", ">=", "~"}
-    Public Str_Variable_Operator_C() As String = {"=", "+", "-", "*", "/"}
+    ''' <summary>Indexed by Variable_Operator (加号 to 平均值); the variable editor shows it in every language.</summary>
+    Public Str_Variable_Operator_C() As String = {"+", "-", "*", "/", "%", "Abs", "Max", "Min", "Avg"}
 #End Region
 
 #Region "输出动作"

@@ -196,6 +196,17 @@ Public Class Part9x00Tests
         HGM9800N.Define_9800N.ReadValueFlag = False
         ' Frm_PLC_OUT's OK captions a set-flag coil with its flag: "Flag# 5", not the action's name.
         Assert.Equal("Flag# 5", editor.FLPMain.Controls(0).Controls.OfType(Of HGM9800N.PLC_OUT_Node).Single.LblTop.Text)
+        ' 读取程序 reads the controller's program, whose coil sets flag 6, into the page (two bytes a register, first byte high).
+        rows(2)(5) = 5
+        UseStandIn()
+        Device.Holding(40000) = CUShort(rows.Length * 256)
+        For r As Integer = 0 To rows.Length - 1
+            For c As Integer = 0 To 7
+                Device.Holding(40001 + 340 + r * 8 + c) = If(c < 4, CUShort(rows(r)(2 * c) * 256 + rows(r)(2 * c + 1)), 0US)
+            Next
+        Next
+        Cycle(contr, Sub() editor.Button3.PerformClick(), Function() Common.ComCmd.ReadPLC)
+        Assert.Equal("Flag# 6", editor.FLPMain.Controls(0).Controls.OfType(Of HGM9800N.PLC_OUT_Node).Single.LblTop.Text)
         ' Disabling the editor encodes the drawn ladder into the program rows again.
         HGM9800N.Mod_PLCReadWrite.PLC_Logic_Data = New Byte(799, 15) {}
         editor.Enabled = False
