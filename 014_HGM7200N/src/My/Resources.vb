@@ -3,16 +3,9 @@
 ' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources
     Partial Friend Module Resources
-        Private Function Grey() As System.Drawing.Bitmap
-            Dim b As New System.Drawing.Bitmap(16, 16)
-            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(b)
-                g.Clear(System.Drawing.Color.Gray)
-            End Using
-            Return b
-        End Function
         Friend ReadOnly Property Close() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property Green_Ulight() As System.Drawing.Bitmap
@@ -72,7 +65,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property Open() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property PrintHS() As System.Drawing.Bitmap
@@ -92,22 +85,22 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property _auto() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property _stop() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property gem_CO_gray() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property gem_CO_gray1() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property gen_CO_green() As System.Drawing.Bitmap
@@ -142,7 +135,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property lock1() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property main_gray() As System.Drawing.Bitmap
@@ -152,7 +145,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property mains_CO_gray() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property mains_CO_green() As System.Drawing.Bitmap
@@ -167,7 +160,7 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property manual() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property move() As System.Drawing.Bitmap
@@ -192,12 +185,12 @@ Namespace My.Resources
         End Property
         Friend ReadOnly Property start() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property unlock1() As System.Drawing.Bitmap
             Get
-                Return Grey()
+                Return Filled(System.Drawing.Color.Gray)
             End Get
         End Property
         Friend ReadOnly Property 关闭灰() As System.Drawing.Bitmap
