@@ -265,6 +265,8 @@ Module WorkMain_9530N
                     WorkNum = 10
                 ElseIf ComCmd.ReadUnicode Then
                     WorkNum = 11
+                ElseIf ComCmd.ReadPLC Then
+                    WorkNum = 12
                 Else
                     WorkNum = 1
                 End If
@@ -594,8 +596,22 @@ Module WorkMain_9530N
                 End If
                 ' Cleared only after success; after a failure the reset sets it again.
                 ComCmd.ReadUnicode = False
+            Case 13
+                ' 读取程序 (017's Frm_PLC, the PLC page of this model) sets ReadPLC: the program is
+                ' read and the open page redrawn, as case 5 does after a configuration read.
+                If ComCmd.ReadPLC = False Then Exit Sub
+                ComCmd.ReadPLC = False
+                If ReadPLCData() = False Then
+                    WorkNum = 0
+                    MsgBox(Info(ParaSet_9530N.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_9530N.info_Text.提示))
+                    Exit Sub
+                End If
+                ReadValueFlag = True
+                Common.fr.Enabled = False
+                Common.fr.Enabled = True
+                ReadValueFlag = False
             Case Else
-                ' Reached after case 12 or any value past it. Returning to step 1 makes the next
+                ' Reached after case 13 or any value past it. Returning to step 1 makes the next
                 ' call poll in case 2.
                 WorkNum = 1
         End Select

@@ -385,6 +385,10 @@ Line_0:
                     GoTo Line_1
 
                 End If
+                If ComCmd.ReadPLC Then
+                    Define_9400N.WorkNum = 13
+                    GoTo Line_1
+                End If
                 ' Nothing is pending, so the next call becomes 2 again and repeats the polling
                 ' pass.
                 Define_9400N.WorkNum = 1
@@ -831,7 +835,23 @@ Line_1:
 
                 Exit Sub
 
-            ' A WorkNum past 13 lands here. Setting it to 1 makes the next call run case 2.
+                ' 读取程序 (017's Frm_PLC, the PLC page of this model) sets ReadPLC: the program is
+                ' read and the open page redrawn, as case 5 does after a configuration read.
+            Case 14
+                If Not ComCmd.ReadPLC Then Exit Sub
+                ComCmd.ReadPLC = False
+                If Not ReadPLCData() Then
+                    Define_9400N.WorkNum = 0
+                    MsgBox(Common_9400N.Info(ParaSet_9400N.info_Text.读取数据失败), MsgBoxStyle.Information, Common_9400N.Info(ParaSet_9400N.info_Text.提示))
+                    Exit Sub
+                End If
+                Define_9400N.ReadValueFlag = True
+                fr.Enabled = False
+                fr.Enabled = True
+                Define_9400N.ReadValueFlag = False
+                Exit Sub
+
+            ' A WorkNum past 14 lands here. Setting it to 1 makes the next call run case 2.
             Case Else
                 Define_9400N.WorkNum = 1
         End Select

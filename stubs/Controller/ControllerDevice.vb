@@ -7,7 +7,9 @@
 '   echo of the request) and &HA (32-bit address, a byte count and the bytes, kept in a byte store;
 '   answered with the echo of the header, and over TCP with the whole request as ModbusTCP expects).
 '   The bytes of the area that the last function 9 named also read back as holding registers from
-'   40000, two bytes a register, first byte high (the PLC program, which the program reads there).
+'   40000, two bytes a register (the PLC program, which the program reads there), packed in the order
+'   the emulated model's own code reads them: low byte first for HGM9530N and HGM9400N (parts 004 and
+'   015 unpack each word so), first byte high for the others.
 '   The picture uploads' short forms of 9 and &HA (16-bit address) get the echo of the whole request.
 ' Input registers 0..15 hold the module information that model detection (ReadMoudleInfo) reads:
 ' words 0..9 the model name and 10..14 the version (two characters a word, low byte first) and
@@ -47,6 +49,8 @@ Public Class ControllerDevice
     ''' block, holding register 270 (JianKongAddr 100 + 170).
     ''' </summary>
     Private BuiltIn As Boolean
+    ''' <summary>HGM9530N and HGM9400N: the program area's registers are packed low byte first.</summary>
+    Private LowFirst As Boolean
 
     Public Sub New(Optional ByVal modelName As String = "", Optional ByVal optionNum As UInt16 = 0, Optional ByVal version As String = "")
         SetModuleInfo(modelName, optionNum, version)
@@ -57,6 +61,7 @@ Public Class ControllerDevice
         SyncLock Gate
             Dim m As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(If(modelName, ""), "^HGM(9[1-6][0-9]0)(MPU)?")
             BuiltIn = m.Success AndAlso m.Length = Len(modelName.Replace("(CAN)", ""))
+            LowFirst = modelName = "HGM9530N" OrElse modelName = "HGM9400N"
             If BuiltIn Then Holding(270) = CUShort(CInt(m.Groups(1).Value) + If(m.Groups(2).Success, 1, 0))
             PutText(0, 10, modelName)
             PutText(10, 5, version)
@@ -126,10 +131,11 @@ Public Class ControllerDevice
                     Dim n As Integer = req(6)
                     For i As Integer = 0 To n - 1
                         If 7 + i < req.Length Then Bytes(CUInt(at + i)) = req(7 + i)
-                        ' The area that function 9 opened reads back as holding registers from 40000, two bytes a register.
+                        ' The area that function 9 opened reads back as holding registers from 40000, two bytes a register,
+                        ' in the model's byte order (LowFirst).
                         Dim k As Long = CLng(at) + i - Area, w As Long = 40000 + k \ 2
                         If 7 + i < req.Length AndAlso k >= 0 AndAlso w <= 65535 Then
-                            Holding(CInt(w)) = CUShort(If(k Mod 2 = 0, Holding(CInt(w)) And &HFF Or CInt(req(7 + i)) << 8, Holding(CInt(w)) And &HFF00 Or req(7 + i)))
+                            Holding(CInt(w)) = CUShort(If((k Mod 2 = 0) Xor LowFirst, Holding(CInt(w)) And &HFF Or CInt(req(7 + i)) << 8, Holding(CInt(w)) And &HFF00 Or req(7 + i)))
                         End If
                     Next
                     r.AddRange(Sub6(req, 2, If(overTcp, req.Length - 2, 5)))

@@ -181,14 +181,17 @@ Public Class Part9530Tests
     End Sub
 
     <Fact>
-    Public Sub ReadPLCData_ReadsTheProgramFromTheController()
+    Public Sub ReadProgram_ReadsTheProgramFromTheControllerThroughTheLoop()
         UseStandIn()
-        NewModel()
+        Dim contr As HGM9530N.HGM9530N = NewModel()
         ' One logic row; its 16 bytes follow the 680 bytes of timers, counters and functions,
         ' two bytes a register, low byte first.
         Device.Holding(40000) = 1
         Device.Holding(40001 + 340) = &H705
-        Assert.True(HGM9530N.Mod_PLCReadWrite.ReadPLCData())
+        HGM9530N.Mod_PLCReadWrite.PLC_Count = 0
+        ' As 读取程序 on the PLC page (017's Frm_PLC.Button3) asks.
+        Common.ComCmd.ReadPLC = True
+        Cycle(contr, Function() Common.ComCmd.ReadPLC)
         Assert.Equal(1, HGM9530N.Mod_PLCReadWrite.PLC_Count)
         Assert.Equal(5, CInt(HGM9530N.Mod_PLCReadWrite.PLC_Logic_Data(0, 0)))
         Assert.Equal(7, CInt(HGM9530N.Mod_PLCReadWrite.PLC_Logic_Data(0, 1)))
