@@ -20,14 +20,16 @@ Module WorkMain_9530N
         ' call run case N + 1. For example, case 2 sets 4 for RConfig and the next call runs case
         ' 5. Setting 0 leads to the reset in case 1; setting 1 leads to polling in case 2.
         WorkNum += 1
-        ' Step 1 is never redirected, so the reset always runs. From any other step these three
+        ' Step 1 is never redirected, so the reset always runs. From any other step these four
         ' requests jump straight to their case in the same call, in this priority: calibration
-        ' write, configuration read, font read.
+        ' write, configuration read, program read, font read.
         If WorkNum <> 1 Then
             If ComCmd.WriteJZData > 0 Then
                 WorkNum = 9
             ElseIf ComCmd.RConfig = True Then
                 WorkNum = 5
+            ElseIf ComCmd.ReadPLC Then
+                WorkNum = 13
             ElseIf ComCmd.ReadUnicode Then
                 WorkNum = 12
             End If
@@ -265,8 +267,6 @@ Module WorkMain_9530N
                     WorkNum = 10
                 ElseIf ComCmd.ReadUnicode Then
                     WorkNum = 11
-                ElseIf ComCmd.ReadPLC Then
-                    WorkNum = 12
                 Else
                     WorkNum = 1
                 End If

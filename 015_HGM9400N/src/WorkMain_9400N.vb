@@ -64,6 +64,7 @@ Line_0:
                 ComCmd.ReadMoreEventLog_Small = False
                 ComCmd.ClrMoreEventLog = False
                 ComCmd.WritePLC = False
+                ComCmd.ReadPLC = False
                 ComCmd.WriteMAC = False
                 ' ReadUnicode is re-armed here, so after every reset the override above sends the
                 ' next call to case 12.
