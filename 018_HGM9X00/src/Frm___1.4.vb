@@ -1,4 +1,4 @@
-' SensorName, ControlTypeVisible and the Button3/Button5 commands for Frm_实时1: its TmrDisplay_Tick (frm___1.2.vb) calls them and only
+' SensorName, ControlTypeVisible and the output keys' commands (Button1-12) for Frm_实时1: its TmrDisplay_Tick (frm___1.2.vb) calls them and only
 ' the HGM9120 page (Frm___115_9120.vb) held them; the same two routines, on this page's own labels.
 Partial Class Frm_实时1
     Inherits System.Windows.Forms.Form
@@ -131,16 +131,14 @@ Partial Class Frm_实时1
     End Sub
 
     ' The remote-control buttons of this page send the same commands as on the HGM9120 page
-    ' (Multicontrols_Click there): 3 -> &H16, 5 -> &H17.
-    Private Sub Multicontrols_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, Button5.Click
+    ' (Multicontrols_Click there): both keys of output n send &H15 + (n - 1), Button1-2 for output 1
+    ' up to Button11-12 for output 6, and the second key of each pair clears RemoteContorlFlag first.
+    Private Sub Multicontrols_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click
         Dim abt As System.Windows.Forms.Button = sender
+        Dim n As Integer = CInt(Mid(abt.Name, 7))
         abt.Cursor = Cursors.Hand
-        Select Case abt.Name
-            Case "Button3"
-                ComCmd.RemoteControl = &H16
-            Case "Button5"
-                ComCmd.RemoteControl = &H17
-        End Select
+        If n Mod 2 = 0 Then RemoteContorlFlag = 0
+        ComCmd.RemoteControl = &H15 + (n - 1) \ 2
     End Sub
 
 End Class

@@ -1,8 +1,9 @@
 ''' <summary>
 ''' The display timer of the HGM9120 generator status page, which nothing joined: like the other
 ''' status page's TmrDisplay_Tick (frm___1.2.vb, whose controls this page shares) it asks for the
-''' extended parameters and refreshes the page from the live data - alarms, inputs and outputs, the
-''' control-type indicators, the flexible sensor names, and the readings, totals, clock and states.
+''' extended parameters and refreshes the page from the live data - alarms, inputs and outputs with
+''' their lamps, the control-type indicators, the flexible sensor names, the GSM signal, and the
+''' readings, totals, clock and states.
 ''' </summary>
 Partial Class Frm_实时1_9120
     Inherits System.Windows.Forms.Form
@@ -25,6 +26,10 @@ Partial Class Frm_实时1_9120
             Label138.Text = "- - -"          '市电状态
             Label118.Text = "XX-XX-XX"      '日期
             Label120.Text = "XX:XX:XX"      '时间
+            Label12.Text = "- - -"           '信号强度
+            Label32.Text = "- - -" : Label33.Text = "- - -" : Label34.Text = "- - -" : Label35.Text = "- - -" : Label36.Text = "- - -"
+            For Each pb As PictureBox In Panel2.Controls : pb.Image = My.Resources.开关_断 : Next
+            For Each pb As PictureBox In Panel3.Controls : pb.Image = My.Resources.ULight : Next
             Exit Sub
         End If
 
@@ -49,6 +54,19 @@ Partial Class Frm_实时1_9120
         Else
             Label11.Text = Format(RealTimeData(96) / 10, "###0.0") & " V "           '充电机电压,V
         End If
+
+        ' GSM signal (register 97: 0 or 32 and above none, 24-31 strong, 9-23 medium, 1-8 weak) and
+        ' the engine readings, each shown while its configuration flag is set, as on HGM9210's page.
+        Label115.Visible = ModConfig(152) = 1 : Label12.Visible = ModConfig(152) = 1      '使用GSM信号显示
+        Dim q As Integer = IIf(RealTimeData(97) = 0 Or RealTimeData(97) >= 32, 1, IIf(RealTimeData(97) >= 24, 2, IIf(RealTimeData(97) > 8, 3, 4)))
+        If ModConfig(152) = 1 And InitValue(1) = 0 Then Label12.Text = Choose(q, "无信号", "强", "中", "弱")
+        If ModConfig(152) = 1 And InitValue(1) = 2 Then Label12.Text = Choose(q, "無信號", "强", "中", "弱")
+        If ModConfig(152) = 1 And InitValue(1) = 1 Then Label12.Text = Choose(q, "No Signal", "Strong", "Medium", "Weak")
+        ShowReading(Label27, Label32, ModConfig(278), RealTimeData(102), 1)
+        ShowReading(Label28, Label33, ModConfig(329), RealTimeData(104), 2)       '显示输入压力
+        ShowReading(Label29, Label34, ModConfig(372), RealTimeData(106), 3)       '显示输入液位
+        ShowReading(Label30, Label35, ModConfig(419), RealTimeData(108), ModConfig(418))      '显示可编程传感器1
+        ShowReading(Label31, Label36, ModConfig(462), RealTimeData(110), ModConfig(461))      '显示可编程传感器2
 
         Label90.Text = Format(RealTimeData(164), "######0:") & Format(RealTimeData(165), "00:") & Format(RealTimeData(166), "00")
         Label91.Text = Format(RealTimeData(152), "######0:") & Format(RealTimeData(153), "00:") & Format(RealTimeData(154), "00")
@@ -91,6 +109,13 @@ Partial Class Frm_实时1_9120
         LedDisplayN1(PictureBox33, 43, 3)
         LedDisplayN1(PictureBox34, 0, 0)                  '故障灯指示
         LedDisplayN1(PictureBox35, 43, 4)
+        ' Panel2's lamp m shows input m + 1 (word 35), Panel3's lamp m output m + 1 (word 37).
+        For m As Integer = 0 To Panel2.Controls.Count - 1
+            DigitalDisplayN(CType(Panel2.Controls.Item(m), PictureBox), 35, CInt(System.Enum.Parse(GetType(JianKong36), "输入口" & CStr(m + 1) & "状态")))
+        Next
+        For m As Integer = 0 To Panel3.Controls.Count - 1
+            LedDisplayN1(CType(Panel3.Controls.Item(m), PictureBox), 37, CInt(System.Enum.Parse(GetType(JianKong38), "可编程输出口" & CStr(m + 1) & "状态")))
+        Next
         LedDisplayN1(PictureBox24, 37, 0)
         LedDisplayN1(PictureBox25, 37, 1)
         If BitDataN(35, 0) Then
@@ -98,5 +123,22 @@ Partial Class Frm_实时1_9120
         Else
             PictureBox13.Image = My.Resources.急停_断
         End If
+    End Sub
+
+    ' One reading with its caption: hidden while its flag is 0; else the value as a temperature (1),
+    ' pressure (2) or percent (3), "++++" for &H7FFF and "####" for &H7FFE. Another unit leaves the text.
+    Private Sub ShowReading(ByVal caption As Label, ByVal value As Label, ByVal flag As UInt16, ByVal v As UInt16, ByVal unit As UInt16)
+        caption.Visible = flag <> 0
+        value.Visible = flag <> 0
+        If flag = 0 Then Exit Sub
+        Dim x As String = IIf(v = &H7FFF, "++++", IIf(v = &H7FFE, "####", ""))
+        Select Case unit
+            Case 1
+                value.Text = IIf(x = "", Cint16(v) & "°C," & Format(32 + Cint16(v) * 1.8, "###") & "°F", x & "°C," & x & "°F")
+            Case 2
+                value.Text = IIf(x = "", v & "kPa," & Format(v / 100, "0.00") & "bar," & Format(v * 0.145, "0.00") & "psi", x & "kPa," & x & "bar," & x & "psi")
+            Case 3
+                value.Text = IIf(x = "", v & "%", x & "%")
+        End Select
     End Sub
 End Class
