@@ -2,8 +2,8 @@
 ''' The display timer of the HGM9120 generator status page, which nothing joined: like the other
 ''' status page's TmrDisplay_Tick (frm___1.2.vb, whose controls this page shares) it asks for the
 ''' extended parameters and refreshes the page from the live data - alarms, inputs and outputs with
-''' their lamps, the control-type indicators, the flexible sensor names, the GSM signal, and the
-''' readings, totals, clock and states.
+''' their lamps, the control-type indicators, the flexible sensor names, the GSM signal, 增强信息, and
+''' the readings, totals, clock and states; with the link down it shows "- - -" and resets the lamps.
 ''' </summary>
 Partial Class Frm_实时1_9120
     Inherits System.Windows.Forms.Form
@@ -15,6 +15,25 @@ Partial Class Frm_实时1_9120
         Call ControlTypeVisible()
         SensorName("可编程传感器1")
         SensorName("可编程传感器2")
+
+        ' 增强信息 (发动机参数): enabled while an ECU engine type is set (ModConfig(39) <> 0) and filled
+        ' from registers 215-225; "- - -" while it is not or the link is down, as on HGM9210's page.
+        GroupBox11.Enabled = ModConfig(39) <> 0
+        If ModConfig(39) = 0 Or NorleNix.Common.ComData_Err = True Or NorleNix.Common.Com_Err = True Then
+            For Each lb As Label In New Label() {Label1, Label2, Label3, Label4, Label5, Label6, Label7, Label8, Label38, Label40} : lb.Text = "- - -" : Next
+        Else
+            ShowReading(Label104, Label1, 1, RealTimeData(117), 2)      '燃油压力
+            ShowReading(Label105, Label2, 1, RealTimeData(118), 2)      '润滑油压力
+            ShowReading(Label106, Label3, 1, RealTimeData(119), 1)      '冷却液温度
+            ShowReading(Label109, Label4, 1, RealTimeData(120), 1)      '进气歧管温度
+            ShowReading(Label108, Label5, 1, RealTimeData(121), 1)      '燃油温度
+            ShowReading(Label107, Label6, 1, RealTimeData(122), 2)      '增压压力
+            ShowReading(Label112, Label7, 1, RealTimeData(123), 4)      '燃油流量
+            ShowReading(Label37, Label38, 1, RealTimeData(115), 3)      '油门位置
+            ShowReading(Label39, Label40, 1, RealTimeData(116), 5)      '进气温度
+            Dim fuel As UInt32 = (CUInt(RealTimeData(125)) << 16) + RealTimeData(124)
+            Label8.Text = IIf(fuel = &H7FFFFFFF, "++++", IIf(fuel = &H7FFFFFFE, "####", CStr(fuel))) & " L"         '燃油累计
+        End If
 
         If NorleNix.Common.ComData_Err = True Or NorleNix.Common.Com_Err = True Then
             Label9.Text = "- - -"            '转速
@@ -28,6 +47,9 @@ Partial Class Frm_实时1_9120
             Label120.Text = "XX:XX:XX"      '时间
             Label12.Text = "- - -"           '信号强度
             Label32.Text = "- - -" : Label33.Text = "- - -" : Label34.Text = "- - -" : Label35.Text = "- - -" : Label36.Text = "- - -"
+            Label133.Text = "- - -" : Label135.Text = "- - -" : Label137.Text = "- - -" : Label139.Text = "- - -"
+            For Each pb As PictureBox In New PictureBox() {PictureBox24, PictureBox25, PictureBox26, PictureBox27, PictureBox29, PictureBox30, PictureBox31, PictureBox32, PictureBox33, PictureBox34, PictureBox35} : pb.Image = My.Resources.ULight : Next
+            PictureBox13.Image = My.Resources.急停_合
             For Each pb As PictureBox In Panel2.Controls : pb.Image = My.Resources.开关_断 : Next
             For Each pb As PictureBox In Panel3.Controls : pb.Image = My.Resources.ULight : Next
             Exit Sub
@@ -126,7 +148,8 @@ Partial Class Frm_实时1_9120
     End Sub
 
     ' One reading with its caption: hidden while its flag is 0; else the value as a temperature (1),
-    ' pressure (2) or percent (3), "++++" for &H7FFF and "####" for &H7FFE. Another unit leaves the text.
+    ' pressure (2), percent (3), flow in tenths of L/h (4) or °C alone (5), "++++" for &H7FFF and
+    ' "####" for &H7FFE. Another unit leaves the text.
     Private Sub ShowReading(ByVal caption As Label, ByVal value As Label, ByVal flag As UInt16, ByVal v As UInt16, ByVal unit As UInt16)
         caption.Visible = flag <> 0
         value.Visible = flag <> 0
@@ -139,6 +162,10 @@ Partial Class Frm_实时1_9120
                 value.Text = IIf(x = "", v & "kPa," & Format(v / 100, "0.00") & "bar," & Format(v * 0.145, "0.00") & "psi", x & "kPa," & x & "bar," & x & "psi")
             Case 3
                 value.Text = IIf(x = "", v & "%", x & "%")
+            Case 4
+                value.Text = IIf(x = "", Format(v / 10, "#######0.0"), x) & " L/h"
+            Case 5
+                value.Text = IIf(x = "", CStr(Cint16(v)), x) & "°C"
         End Select
     End Sub
 End Class
