@@ -32,7 +32,7 @@ Partial Class Frm_Gens
         Me.Panel5 = New System.Windows.Forms.Panel()
         Me.Panel6 = New System.Windows.Forms.Panel()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
-        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
         Me.Label39 = New System.Windows.Forms.Label()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
@@ -49,35 +49,41 @@ Partial Class Frm_Gens
         Me.TrackBar2 = New System.Windows.Forms.TrackBar()
         Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
         Me.Label21 = New System.Windows.Forms.Label()
-        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
         Me.TrackBar3 = New System.Windows.Forms.TrackBar()
         Me.NumericUpDown2 = New System.Windows.Forms.NumericUpDown()
         Me.Label22 = New System.Windows.Forms.Label()
-        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
         Me.TrackBar4 = New System.Windows.Forms.TrackBar()
         Me.NumericUpDown3 = New System.Windows.Forms.NumericUpDown()
         Me.Label23 = New System.Windows.Forms.Label()
-        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
         Me.TrackBar5 = New System.Windows.Forms.TrackBar()
         Me.NumericUpDown4 = New System.Windows.Forms.NumericUpDown()
         Me.Label24 = New System.Windows.Forms.Label()
-        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
         Me.TrackBar6 = New System.Windows.Forms.TrackBar()
         Me.NumericUpDown5 = New System.Windows.Forms.NumericUpDown()
         Me.Label25 = New System.Windows.Forms.Label()
-        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
         Me.TrackBar7 = New System.Windows.Forms.TrackBar()
         Me.NumericUpDown6 = New System.Windows.Forms.NumericUpDown()
         Me.Label26 = New System.Windows.Forms.Label()
-        Me.Label52 = New System.Windows.Forms.Label()
+        Me.Label98 = New System.Windows.Forms.Label()
         Me.TrackBar14 = New System.Windows.Forms.TrackBar()
         Me.NumericUpDown7 = New System.Windows.Forms.NumericUpDown()
         Me.Label33 = New System.Windows.Forms.Label()
-        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label99 = New System.Windows.Forms.Label()
         Me.TrackBar15 = New System.Windows.Forms.TrackBar()
         Me.NumericUpDown8 = New System.Windows.Forms.NumericUpDown()
         Me.Label34 = New System.Windows.Forms.Label()
-        Me.Label54 = New System.Windows.Forms.Label()
+        Me.Label100 = New System.Windows.Forms.Label()
         Me.TrackBar16 = New System.Windows.Forms.TrackBar()
         Me.NumericUpDown9 = New System.Windows.Forms.NumericUpDown()
         Me.Label35 = New System.Windows.Forms.Label()
@@ -135,13 +141,13 @@ Partial Class Frm_Gens
         Me.Panel1.Controls.Add(Me.GroupBox6)
         Me.GroupBox6.Text = "发电机选项"
         '
-        'Label3
+        'Label1
         '
-        Me.Label3.Location = New System.Drawing.Point(10, 24)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(160, 20)
-        Me.Label3.Text = "交流供电模式"
-        Me.GroupBox6.Controls.Add(Me.Label3)
+        Me.Label1.Location = New System.Drawing.Point(10, 24)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(160, 20)
+        Me.Label1.Text = "交流供电模式"
+        Me.GroupBox6.Controls.Add(Me.Label1)
         '
         'ComboBox1
         '
@@ -322,10 +328,10 @@ Partial Class Frm_Gens
         '
         'TrackBar3
         '
-        Me.Label4.Location = New System.Drawing.Point(10, 32)
-        Me.Label4.AutoSize = True
-        Me.Label4.Name = "Label4"
-        Me.Label4.Text = "带载电压(%)"
+        Me.Label3.Location = New System.Drawing.Point(10, 32)
+        Me.Label3.AutoSize = True
+        Me.Label3.Name = "Label3"
+        Me.Label3.Text = "带载电压(%)"
         Me.TrackBar3.AutoSize = False
         Me.TrackBar3.Location = New System.Drawing.Point(250, 28)
         Me.TrackBar3.Maximum = 65535
@@ -339,17 +345,27 @@ Partial Class Frm_Gens
         Me.Label22.Location = New System.Drawing.Point(460, 32)
         Me.Label22.AutoSize = True
         Me.Label22.Name = "Label22"
-        Me.Panel8.Controls.Add(Me.Label4)
+        Me.Panel8.Controls.Add(Me.Label3)
         Me.Panel8.Controls.Add(Me.TrackBar3)
         Me.Panel8.Controls.Add(Me.NumericUpDown2)
         Me.Panel8.Controls.Add(Me.Label22)
+        ' Each row of Panel8 ends in two blank labels (Label52/Label28, Label53/Label29, Label54/Label30):
+        ' the HGM9560 layout in Frm_Gens_Load moves and hides them with their rows.
+        Me.Label52.Location = New System.Drawing.Point(530, 32)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(10, 20)
+        Me.Panel8.Controls.Add(Me.Label52)
+        Me.Label28.Location = New System.Drawing.Point(530, 32)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(10, 20)
+        Me.Panel8.Controls.Add(Me.Label28)
         '
         'TrackBar4
         '
-        Me.Label5.Location = New System.Drawing.Point(10, 60)
-        Me.Label5.AutoSize = True
-        Me.Label5.Name = "Label5"
-        Me.Label5.Text = "发电额定频率(Hz)"
+        Me.Label4.Location = New System.Drawing.Point(10, 60)
+        Me.Label4.AutoSize = True
+        Me.Label4.Name = "Label4"
+        Me.Label4.Text = "发电额定频率(Hz)"
         Me.TrackBar4.AutoSize = False
         Me.TrackBar4.Location = New System.Drawing.Point(250, 56)
         Me.TrackBar4.Maximum = 65535
@@ -363,17 +379,25 @@ Partial Class Frm_Gens
         Me.Label23.Location = New System.Drawing.Point(460, 60)
         Me.Label23.AutoSize = True
         Me.Label23.Name = "Label23"
-        Me.Panel8.Controls.Add(Me.Label5)
+        Me.Panel8.Controls.Add(Me.Label4)
         Me.Panel8.Controls.Add(Me.TrackBar4)
         Me.Panel8.Controls.Add(Me.NumericUpDown3)
         Me.Panel8.Controls.Add(Me.Label23)
+        Me.Label53.Location = New System.Drawing.Point(530, 60)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(10, 20)
+        Me.Panel8.Controls.Add(Me.Label53)
+        Me.Label29.Location = New System.Drawing.Point(530, 60)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(10, 20)
+        Me.Panel8.Controls.Add(Me.Label29)
         '
         'TrackBar5
         '
-        Me.Label28.Location = New System.Drawing.Point(10, 88)
-        Me.Label28.AutoSize = True
-        Me.Label28.Name = "Label28"
-        Me.Label28.Text = "带载频率(%)"
+        Me.Label5.Location = New System.Drawing.Point(10, 88)
+        Me.Label5.AutoSize = True
+        Me.Label5.Name = "Label5"
+        Me.Label5.Text = "带载频率(%)"
         Me.TrackBar5.AutoSize = False
         Me.TrackBar5.Location = New System.Drawing.Point(250, 84)
         Me.TrackBar5.Maximum = 65535
@@ -387,17 +411,25 @@ Partial Class Frm_Gens
         Me.Label24.Location = New System.Drawing.Point(460, 88)
         Me.Label24.AutoSize = True
         Me.Label24.Name = "Label24"
-        Me.Panel8.Controls.Add(Me.Label28)
+        Me.Panel8.Controls.Add(Me.Label5)
         Me.Panel8.Controls.Add(Me.TrackBar5)
         Me.Panel8.Controls.Add(Me.NumericUpDown4)
         Me.Panel8.Controls.Add(Me.Label24)
+        Me.Label54.Location = New System.Drawing.Point(530, 88)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(10, 20)
+        Me.Panel8.Controls.Add(Me.Label54)
+        Me.Label30.Location = New System.Drawing.Point(530, 88)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(10, 20)
+        Me.Panel8.Controls.Add(Me.Label30)
         '
         'TrackBar6
         '
-        Me.Label29.Location = New System.Drawing.Point(10, 4)
-        Me.Label29.AutoSize = True
-        Me.Label29.Name = "Label29"
-        Me.Label29.Text = "电压互感器初级电压(V)"
+        Me.Label6.Location = New System.Drawing.Point(10, 4)
+        Me.Label6.AutoSize = True
+        Me.Label6.Name = "Label6"
+        Me.Label6.Text = "电压互感器初级电压(V)"
         Me.TrackBar6.AutoSize = False
         Me.TrackBar6.Location = New System.Drawing.Point(250, 0)
         Me.TrackBar6.Maximum = 65535
@@ -411,17 +443,17 @@ Partial Class Frm_Gens
         Me.Label25.Location = New System.Drawing.Point(460, 4)
         Me.Label25.AutoSize = True
         Me.Label25.Name = "Label25"
-        Me.Panel7.Controls.Add(Me.Label29)
+        Me.Panel7.Controls.Add(Me.Label6)
         Me.Panel7.Controls.Add(Me.TrackBar6)
         Me.Panel7.Controls.Add(Me.NumericUpDown5)
         Me.Panel7.Controls.Add(Me.Label25)
         '
         'TrackBar7
         '
-        Me.Label30.Location = New System.Drawing.Point(10, 32)
-        Me.Label30.AutoSize = True
-        Me.Label30.Name = "Label30"
-        Me.Label30.Text = "电压互感器次级电压(V)"
+        Me.Label7.Location = New System.Drawing.Point(10, 32)
+        Me.Label7.AutoSize = True
+        Me.Label7.Name = "Label7"
+        Me.Label7.Text = "电压互感器次级电压(V)"
         Me.TrackBar7.AutoSize = False
         Me.TrackBar7.Location = New System.Drawing.Point(250, 28)
         Me.TrackBar7.Maximum = 65535
@@ -435,17 +467,17 @@ Partial Class Frm_Gens
         Me.Label26.Location = New System.Drawing.Point(460, 32)
         Me.Label26.AutoSize = True
         Me.Label26.Name = "Label26"
-        Me.Panel7.Controls.Add(Me.Label30)
+        Me.Panel7.Controls.Add(Me.Label7)
         Me.Panel7.Controls.Add(Me.TrackBar7)
         Me.Panel7.Controls.Add(Me.NumericUpDown6)
         Me.Panel7.Controls.Add(Me.Label26)
         '
         'TrackBar14
         '
-        Me.Label52.Location = New System.Drawing.Point(10, 4)
-        Me.Label52.AutoSize = True
-        Me.Label52.Name = "Label52"
-        Me.Label52.Text = "发电过压警告阈值(%)"
+        Me.Label98.Location = New System.Drawing.Point(10, 4)
+        Me.Label98.AutoSize = True
+        Me.Label98.Name = "Label98"
+        Me.Label98.Text = "警告阈值(%)"
         Me.TrackBar14.AutoSize = False
         Me.TrackBar14.Location = New System.Drawing.Point(250, 0)
         Me.TrackBar14.Maximum = 65535
@@ -459,17 +491,17 @@ Partial Class Frm_Gens
         Me.Label33.Location = New System.Drawing.Point(460, 4)
         Me.Label33.AutoSize = True
         Me.Label33.Name = "Label33"
-        Me.Panel3.Controls.Add(Me.Label52)
+        Me.Panel3.Controls.Add(Me.Label98)
         Me.Panel3.Controls.Add(Me.TrackBar14)
         Me.Panel3.Controls.Add(Me.NumericUpDown7)
         Me.Panel3.Controls.Add(Me.Label33)
         '
         'TrackBar15
         '
-        Me.Label53.Location = New System.Drawing.Point(10, 32)
-        Me.Label53.AutoSize = True
-        Me.Label53.Name = "Label53"
-        Me.Label53.Text = "发电过压警告返回值(%)"
+        Me.Label99.Location = New System.Drawing.Point(10, 32)
+        Me.Label99.AutoSize = True
+        Me.Label99.Name = "Label99"
+        Me.Label99.Text = "警告返回值(%)"
         Me.TrackBar15.AutoSize = False
         Me.TrackBar15.Location = New System.Drawing.Point(250, 28)
         Me.TrackBar15.Maximum = 65535
@@ -483,17 +515,17 @@ Partial Class Frm_Gens
         Me.Label34.Location = New System.Drawing.Point(460, 32)
         Me.Label34.AutoSize = True
         Me.Label34.Name = "Label34"
-        Me.Panel3.Controls.Add(Me.Label53)
+        Me.Panel3.Controls.Add(Me.Label99)
         Me.Panel3.Controls.Add(Me.TrackBar15)
         Me.Panel3.Controls.Add(Me.NumericUpDown8)
         Me.Panel3.Controls.Add(Me.Label34)
         '
         'TrackBar16
         '
-        Me.Label54.Location = New System.Drawing.Point(10, 60)
-        Me.Label54.AutoSize = True
-        Me.Label54.Name = "Label54"
-        Me.Label54.Text = "发电过压警告延时值(s)"
+        Me.Label100.Location = New System.Drawing.Point(10, 60)
+        Me.Label100.AutoSize = True
+        Me.Label100.Name = "Label100"
+        Me.Label100.Text = "警告延时值(s)"
         Me.TrackBar16.AutoSize = False
         Me.TrackBar16.Location = New System.Drawing.Point(250, 56)
         Me.TrackBar16.Maximum = 65535
@@ -507,7 +539,7 @@ Partial Class Frm_Gens
         Me.Label35.Location = New System.Drawing.Point(460, 60)
         Me.Label35.AutoSize = True
         Me.Label35.Name = "Label35"
-        Me.Panel3.Controls.Add(Me.Label54)
+        Me.Panel3.Controls.Add(Me.Label100)
         Me.Panel3.Controls.Add(Me.TrackBar16)
         Me.Panel3.Controls.Add(Me.NumericUpDown9)
         Me.Panel3.Controls.Add(Me.Label35)
@@ -517,7 +549,7 @@ Partial Class Frm_Gens
         Me.Label101.Location = New System.Drawing.Point(10, 4)
         Me.Label101.AutoSize = True
         Me.Label101.Name = "Label101"
-        Me.Label101.Text = "发电欠压警告阈值(%)"
+        Me.Label101.Text = "警告阈值(%)"
         Me.TrackBar9.AutoSize = False
         Me.TrackBar9.Location = New System.Drawing.Point(250, 0)
         Me.TrackBar9.Maximum = 65535
@@ -541,7 +573,7 @@ Partial Class Frm_Gens
         Me.Label102.Location = New System.Drawing.Point(10, 32)
         Me.Label102.AutoSize = True
         Me.Label102.Name = "Label102"
-        Me.Label102.Text = "发电欠压警告返回值(%)"
+        Me.Label102.Text = "警告返回值(%)"
         Me.TrackBar8.AutoSize = False
         Me.TrackBar8.Location = New System.Drawing.Point(250, 28)
         Me.TrackBar8.Maximum = 65535
@@ -565,7 +597,7 @@ Partial Class Frm_Gens
         Me.Label103.Location = New System.Drawing.Point(10, 60)
         Me.Label103.AutoSize = True
         Me.Label103.Name = "Label103"
-        Me.Label103.Text = "发电欠压警告延时值(s)"
+        Me.Label103.Text = "警告延时值(s)"
         Me.TrackBar1.AutoSize = False
         Me.TrackBar1.Location = New System.Drawing.Point(250, 56)
         Me.TrackBar1.Maximum = 65535
@@ -589,7 +621,7 @@ Partial Class Frm_Gens
         Me.Label104.Location = New System.Drawing.Point(10, 4)
         Me.Label104.AutoSize = True
         Me.Label104.Name = "Label104"
-        Me.Label104.Text = "发电过压停机阈值(%)"
+        Me.Label104.Text = "停机阈值(%)"
         Me.TrackBar23.AutoSize = False
         Me.TrackBar23.Location = New System.Drawing.Point(250, 0)
         Me.TrackBar23.Maximum = 65535
@@ -613,7 +645,7 @@ Partial Class Frm_Gens
         Me.Label105.Location = New System.Drawing.Point(10, 32)
         Me.Label105.AutoSize = True
         Me.Label105.Name = "Label105"
-        Me.Label105.Text = "发电过压停机延时值(s)"
+        Me.Label105.Text = "停机延时值(s)"
         Me.TrackBar20.AutoSize = False
         Me.TrackBar20.Location = New System.Drawing.Point(250, 28)
         Me.TrackBar20.Maximum = 65535
@@ -637,7 +669,7 @@ Partial Class Frm_Gens
         Me.Label106.Location = New System.Drawing.Point(10, 4)
         Me.Label106.AutoSize = True
         Me.Label106.Name = "Label106"
-        Me.Label106.Text = "发电欠压停机阈值(%)"
+        Me.Label106.Text = "停机阈值(%)"
         Me.TrackBar10.AutoSize = False
         Me.TrackBar10.Location = New System.Drawing.Point(250, 0)
         Me.TrackBar10.Maximum = 65535
@@ -661,7 +693,7 @@ Partial Class Frm_Gens
         Me.Label107.Location = New System.Drawing.Point(10, 32)
         Me.Label107.AutoSize = True
         Me.Label107.Name = "Label107"
-        Me.Label107.Text = "发电欠压停机延时值(s)"
+        Me.Label107.Text = "停机延时值(s)"
         Me.TrackBar11.AutoSize = False
         Me.TrackBar11.Location = New System.Drawing.Point(250, 28)
         Me.TrackBar11.Maximum = 65535

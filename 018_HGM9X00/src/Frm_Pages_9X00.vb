@@ -13,7 +13,8 @@ Public Class Frm_Module
     Inherits Frm_ParamPage
     Protected Overrides Sub BuildPage()
         AddBlock(FlowPanel, 142, 10)
-        AddBlock(FlowPanel, 1173, 25)
+        ' The display settings travel only with these two models (HGM7200MainF write, Common read).
+        If InitValue(0) = "HGM9310MPU(CAN)" Or InitValue(0) = "HGM9320MPU(CAN)" Then AddBlock(FlowPanel, 1173, 25)
     End Sub
 End Class
 
