@@ -18,8 +18,9 @@ Partial Class Frm_实时1_9120
 
         ' 增强信息 (发动机参数): enabled while an ECU engine type is set (ModConfig(39) <> 0) and filled
         ' from registers 215-225; "- - -" while it is not or the link is down, as on HGM9210's page.
+        Dim linkDown As Boolean = NorleNix.Common.ComData_Err = True Or NorleNix.Common.Com_Err = True
         GroupBox11.Enabled = ModConfig(39) <> 0
-        If ModConfig(39) = 0 Or NorleNix.Common.ComData_Err = True Or NorleNix.Common.Com_Err = True Then
+        If ModConfig(39) = 0 Or linkDown Then
             For Each lb As Label In New Label() {Label1, Label2, Label3, Label4, Label5, Label6, Label7, Label8, Label38, Label40} : lb.Text = "- - -" : Next
         Else
             ShowReading(Label104, Label1, 1, RealTimeData(117), 2)      '燃油压力
@@ -35,7 +36,7 @@ Partial Class Frm_实时1_9120
             Label8.Text = IIf(fuel = &H7FFFFFFF, "++++", IIf(fuel = &H7FFFFFFE, "####", CStr(fuel))) & " L"         '燃油累计
         End If
 
-        If NorleNix.Common.ComData_Err = True Or NorleNix.Common.Com_Err = True Then
+        If linkDown Then
             Label9.Text = "- - -"            '转速
             Label10.Text = "- - -"           '电池电压
             Label11.Text = "- - -"           '充电机电压,V
