@@ -302,10 +302,16 @@ L3:
             Else
                 ' ModbusTCP.ReadData already starts at the register data, so there is no offset
                 ' and no CRC.
-                For i = 0 To InDataLeng - 1 Step 2 '一个数据2个byte,所以一次加2
-                    InDataShow(i / 2 + h) = tempreadbytedata(i)
-                    InDataShow(i / 2 + h) = (InDataShow(i / 2 + h) << 8) + tempreadbytedata(i + 1)
-                Next
+                If FunNum = &H1 Then
+                    For i = 0 To InDataLeng - 1
+                        RealTimeByteData(i) = tempreadbytedata(i)
+                    Next
+                Else
+                    For i = 0 To InDataLeng - 1 Step 2 '一个数据2个byte,所以一次加2
+                        InDataShow(i / 2 + h) = tempreadbytedata(i)
+                        InDataShow(i / 2 + h) = (InDataShow(i / 2 + h) << 8) + tempreadbytedata(i + 1)
+                    Next
+                End If
                 Result = True
 
             End If
