@@ -122,6 +122,7 @@ Module Common_400N
                 datalen = DataLeng
             End If
 
+            RightCount = 3
             Do
                 RightFlag = False
                 If Common.Com_Err Then GoTo Err
