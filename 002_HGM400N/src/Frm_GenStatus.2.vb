@@ -93,6 +93,7 @@ Partial Public Class Frm_GenStatus
             Label36.Visible = False
             Label30.Visible = False
             Label48.Visible = False
+            Label45.Visible = False
 
         Else
 
