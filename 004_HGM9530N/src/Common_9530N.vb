@@ -19,6 +19,9 @@ Module Common_9530N
     ''' </summary>
     Public WithEvents Tmr_Rxd As New System.Timers.Timer()
 
+    ' UTC time, in ticks, at which ReadWriteData last armed Tmr_Rxd.
+    Private Tmr_Rxd_ArmTicks As Long
+
     Public Enum ReadPWResult As Integer
         通讯失败 = 0
         密码正确 = 1
@@ -135,7 +138,10 @@ Module Common_9530N
                     bTmp(9) = CRCH
                 ElseIf FunNum = 10 Then
                     ' A zero-length write returns at once without sending anything.
-                    If ValidData = 0 Then Return True
+                    If ValidData = 0 Then
+                        ReadWriteData = True
+                        GoTo err1
+                    End If
                     ' Function 10 frame: 6 bytes of address and function, then a byte count, then
                     ' ValidData bytes of ByteDatas from W_Addr, then 2 CRC bytes. The count fits
                     ' in one byte because chunks are at most 120.
@@ -209,9 +215,10 @@ Module Common_9530N
                 '重新分配内存空间
                 ReDim bTmp(RevLen - 1)
 
-                ' The flag is cleared before the timer starts, so an old timeout cannot end this
-                ' wait.
+                ' The flag is cleared and the arming time recorded before the timer starts. Elapsed
+                ' ignores signals raised before that time, so an old timeout cannot end this wait.
                 Tmr_Rxd_Flag = False
+                System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
                 Tmr_Rxd.Interval = 2000
                 Tmr_Rxd.Enabled = True
                 Select Case ComStyle
@@ -500,6 +507,7 @@ err1:
     ''' Stops the timer so each arming gives at most one timeout.
     ''' </summary>
     Public Sub Tmr_Rxd_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tmr_Rxd.Elapsed
+        If CType(e, System.Timers.ElapsedEventArgs).SignalTime.ToUniversalTime.Ticks <= System.Threading.Interlocked.Read(Tmr_Rxd_ArmTicks) Then Return
         Tmr_Rxd_Flag = True
         Tmr_Rxd.Enabled = False
     End Sub
@@ -858,7 +866,7 @@ err1:
             If NowWriteZK Then
                 ' Shows 30 + k * 70 / total chunks, where k is the chunk just sent (0-based).
                 ' Example: 1040 characters make 10 chunks, and the fifth shows 58.
-                ProgressBar.Value = 30 + (DataLeng1 \ Sendlen - DataLeng \ Sendlen) * 70 / (DataLeng1 \ Sendlen)
+                ProgressBar.Value = 30 + (DataLeng1 \ Sendlen - DataLeng \ Sendlen) * 70 / IIf(DataLeng1 \ Sendlen = 0, 1, (DataLeng1 \ Sendlen))
 
             End If
             If DataLeng <= Sendlen Then Exit Do
