@@ -307,6 +307,7 @@ Public Class Frm_2SyncControl
             MyConAdjust20.CBtnText = "设置"
             MyConAdjust21.CBtnText = "设置"
             MyConAdjust22.CBtnText = "设置"
+            MyConAdjust23.CBtnText = "设置"
 
         ElseIf Global.NorleNix.Common.Language = Global.NorleNix.Common._Language.ChineseT Then
             GroupBox1.Text = "頻率同步"
@@ -365,6 +366,7 @@ Public Class Frm_2SyncControl
             MyConAdjust20.CBtnText = "設置"
             MyConAdjust21.CBtnText = "設置"
             MyConAdjust22.CBtnText = "設置"
+            MyConAdjust23.CBtnText = "設置"
         Else
             GroupBox1.Text = "Frequency Synchroniser"
             MyConAdjust1.CName = "Slip Frequency"
@@ -423,6 +425,7 @@ Public Class Frm_2SyncControl
             MyConAdjust20.CBtnText = "Set"
             MyConAdjust21.CBtnText = "Set"
             MyConAdjust22.CBtnText = "Set"
+            MyConAdjust23.CBtnText = "Set"
         End If
     End Sub
 
