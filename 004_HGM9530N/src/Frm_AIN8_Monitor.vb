@@ -137,7 +137,7 @@ Public Class Frm_AIN8_Monitor
                     '显示正常值
                 Else
                     ' The raw value is signed whole degrees. For example, 25 gives 25°C and 77°F.
-                    LblValue.Text = SharedFun.Cint16(RealTimeData(Index_MonitorValue)) & "°C," & Format(32 + SharedFun.Cint16(RealTimeData(Index_MonitorValue)) * 1.8, "###") & "°F"
+                    LblValue.Text = SharedFun.Cint16(RealTimeData(Index_MonitorValue)) & "°C," & Format(32 + SharedFun.Cint16(RealTimeData(Index_MonitorValue)) * 1.8, "0") & "°F"
                 End If
             Case 2
                 If RealTimeData(Index_MonitorValue) = &H7FFF Then
