@@ -96,6 +96,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
+        If NorleNix.Common.ComCmd.WriteJZData > 0 Then Return
 
         Define_9530N.JZDataBuf = New Long(0) {}
         Try
