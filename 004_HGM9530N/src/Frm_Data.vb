@@ -128,6 +128,7 @@ Public Class Frm_Data
             Dim iFileNum As Integer = FreeFile()
             ' Output mode replaces any existing file at this path.
             FileOpen(iFileNum, SaveFilePath, OpenMode.Output)
+            Try
             For i = 0 To DataGridView1.Columns.Count - 1
                 Dim CaptionString As String = DataGridView1.Columns(i).HeaderText
                 ' Headers carry a vbLf from Linguister; it is replaced so each grid row stays on
@@ -160,7 +161,9 @@ Public Class Frm_Data
                 Next
                 Print(iFileNum, vbCrLf)
             Next
-            FileClose(iFileNum)
+            Finally
+                FileClose(iFileNum)
+            End Try
             MsgBox(Common_9530N.Info(ParaSet_9530N.info_Text.保存历史记录成功), MsgBoxStyle.Information, Common_9530N.Info(ParaSet_9530N.info_Text.提示))
         Catch ex As Exception
             MsgBox(ex.ToString)
