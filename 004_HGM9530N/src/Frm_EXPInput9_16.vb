@@ -12,6 +12,11 @@ Friend Class Frm_EXPInput9_16
     ''' before ReadValue runs, because ReadValue loops over it.
     ''' </summary>
     Dim combs1() As ComboBox
+    ''' <summary>
+    ''' True while the controls hold only part of the config list because the last ReadValue
+    ''' stopped early. WriteValue then leaves the stored values as they are.
+    ''' </summary>
+    Dim readValueFailed As Boolean
 
 #Region "WIN FROM Control"
 
@@ -34,8 +39,8 @@ Friend Class Frm_EXPInput9_16
     End Sub
 
     Private Sub Frm_Mains_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Closing the form always saves, so edits are kept even when the form is not disabled
-        ' first.
+        ' Closing the form saves unless the last load stopped early, so edits are kept even when
+        ' the form is not disabled first.
         WriteValue()
     End Sub
 
@@ -95,6 +100,7 @@ Friend Class Frm_EXPInput9_16
     ''' then shows one message, and every later line in this method is skipped.
     ''' </summary>
     Private Sub ReadValue()
+        readValueFailed = False
         Try
             ' Delays are stored in tenths of a second, 0 to 200. Setting Value raises
             ' ValueChanged, so the seconds label is refreshed too.
@@ -169,6 +175,7 @@ Friend Class Frm_EXPInput9_16
             Next
 
         Catch ex As Exception
+            readValueFailed = True
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
 
@@ -179,6 +186,7 @@ Friend Class Frm_EXPInput9_16
     ''' both places.
     ''' </summary>
     Private Sub WriteValue()
+        If readValueFailed Then Exit Sub
         Try
             ' Stored as the raw slider position, so 35 means 3.5 s.
             BigConfig_EXPInput.ConfigList(126).IndataValue = TrackBar1.Value
