@@ -378,10 +378,10 @@ Public Class Frm_Module
     Private Sub MAC1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MAC1.KeyPress, MAC2.KeyPress, MAC5.KeyPress, MAC6.KeyPress, MAC4.KeyPress, MAC3.KeyPress
         ' Backspace is let through before the character check.
         If Asc(e.KeyChar) = 8 Then Return                '退格键    
-        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Or (Asc(e.KeyChar) >= 97 And Asc(e.KeyChar) <= 122) Or (Asc(e.KeyChar) >= 65 And Asc(e.KeyChar) <= 90) Then
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Or (Asc(e.KeyChar) >= 97 And Asc(e.KeyChar) <= 102) Or (Asc(e.KeyChar) >= 65 And Asc(e.KeyChar) <= 70) Then
 
         Else
-            ' A character outside 0-9, a-z and A-Z is replaced by "0" rather than dropped.
+            ' A character outside 0-9, a-f and A-F is replaced by "0" rather than dropped.
             ' MaxLength 2 still caps each box at two characters.
             e.KeyChar = "0"
         End If
