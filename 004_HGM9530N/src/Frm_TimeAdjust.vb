@@ -322,6 +322,7 @@ Public Class Frm_TimeAdjust
     End Sub
 
     Private Sub RunEnergySet_Command_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RunEnergySet_Command.Click
+        If WriteJZData > 0 Then Exit Sub
         JZDataBuf = New Int64((2) - 1) {}
         ' The value goes out in tenths, split into a low and a high word. For example, 123456.7
         ' gives 1234567, with low word 54919 and high word 18. The maximum of 9999999.9 gives
@@ -336,6 +337,7 @@ Public Class Frm_TimeAdjust
     ''' Reactive energy at 156..157, using the same tenths and word split as 154..155.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If WriteJZData > 0 Then Exit Sub
         JZDataBuf = New Int64((2) - 1) {}
         JZDataBuf(0) = Convert.ToInt64(NumericUpDown7.Value * 10) And &HFFFF
         JZDataBuf(1) = Convert.ToInt64(NumericUpDown7.Value * 10) >> 16
@@ -346,6 +348,7 @@ Public Class Frm_TimeAdjust
     ''' Apparent energy at 158..159, using the same tenths and word split.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If WriteJZData > 0 Then Exit Sub
         JZDataBuf = New Int64((2) - 1) {}
         JZDataBuf(0) = Convert.ToInt64(NumericUpDown4.Value * 10) And &HFFFF
         JZDataBuf(1) = Convert.ToInt64(NumericUpDown4.Value * 10) >> 16
@@ -379,6 +382,7 @@ Public Class Frm_TimeAdjust
     ''' User counter A energy at 225 (low word) and 226 (high word), as read for Label14.
     ''' </summary>
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        If WriteJZData > 0 Then Exit Sub
         JZDataBuf = New Int64((2) - 1) {}
         JZDataBuf(0) = Convert.ToInt64(NumericUpDown10.Value * 10) And &HFFFF
         JZDataBuf(1) = Convert.ToInt64(NumericUpDown10.Value * 10) >> 16
@@ -411,6 +415,7 @@ Public Class Frm_TimeAdjust
     ''' User counter B energy at 231 (low word) and 232 (high word), as read for Label13.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If WriteJZData > 0 Then Exit Sub
         JZDataBuf = New Int64((2) - 1) {}
         JZDataBuf(0) = Convert.ToInt64(NumericUpDown11.Value * 10) And &HFFFF
         JZDataBuf(1) = Convert.ToInt64(NumericUpDown11.Value * 10) >> 16
