@@ -109,6 +109,7 @@ Module HGM9530NMain_F
                         ByteNumValue1 = InStr(OtherStrWord, temp) + Len(StrWord)
                         If ByteNumValue1 = Len(StrWord) Then
                             ByteNumValue1 = InStr(LabelStrWord, temp) + Len(StrWord) + Len(OtherStrWord)
+                            If ByteNumValue1 = Len(StrWord) + Len(OtherStrWord) Then ByteNumValue1 = 0
                         End If
                     End If
                     ' A zero index is stored as two spaces.
@@ -135,7 +136,7 @@ Module HGM9530NMain_F
                 If (ByteNumValue1 <> 511) Then
                     ' A glyph lead byte cannot sit in the last word's high half, because its index
                     ' byte would be cut off. A space replaces it.
-                    If (k = (Length - 1)) AndAlso (ByteNumValue1 >= 250) Then ByteNumValue1 = 32
+                    If (k = (Length - 1)) AndAlso (ByteNumValue1 >= 250) AndAlso (ByteNumValue2 <> 511) Then ByteNumValue1 = 32
 
                     Config.ConfigList(Start + k).IndataValue = (ByteNumValue1 << 8) + ByteNumValue
                     ' Text beyond Length words is dropped, and no padding is written.
