@@ -82,6 +82,7 @@ Module Common_9530N
                 ValidData = DataLeng
             End If
 
+            RetryNum = 3
             Do
                 ReadWriteData = False
                 If Com_Err Then GoTo err1
@@ -319,8 +320,7 @@ Module Common_9530N
                 End If
 
                 If ReadWriteData Then Exit Do
-                ' RetryNum is never reset between chunks. So three failed attempts in total end
-                ' the whole transfer, not three per chunk.
+                ' Three failed attempts at one chunk end the whole transfer.
                 RetryNum -= 1
                 If RetryNum <= 0 Then GoTo err1
             Loop
