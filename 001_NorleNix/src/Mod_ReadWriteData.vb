@@ -11,6 +11,8 @@ Public Module Mod_ReadWriteData
     ''' loops poll.
     ''' </summary>
     Public WithEvents Tmr_Rxd As New System.Timers.Timer
+    ' UTC time, in ticks, at which a reply wait last armed Tmr_Rxd.
+    Public Tmr_Rxd_ArmTicks As Long
 #Region "数据读写函数相关"
     ''' <summary>
     ''' Sends one request per chunk, waits for the reply, checks it and stores the payload in
@@ -200,6 +202,7 @@ L3:
         ' Arms a 3 s reply timeout. The loops call DoEvents so the UI keeps running while they
         ' wait.
         Mod_ReadWriteData.Tmr_Rxd_Flag = False
+        System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
         Mod_ReadWriteData.Tmr_Rxd.Interval = 3000
         Mod_ReadWriteData.Tmr_Rxd.Enabled = True
         Sleep(100)
@@ -392,6 +395,7 @@ L2:
     ''' Runs on the timer's thread. Disabling the timer makes each arming fire at most once.
     ''' </summary>
     Public Sub Tmr_Rxd_Tick(sender As Object, e As EventArgs) Handles Tmr_Rxd.Elapsed
+        If CType(e, System.Timers.ElapsedEventArgs).SignalTime.ToUniversalTime.Ticks <= System.Threading.Interlocked.Read(Tmr_Rxd_ArmTicks) Then Return
         Tmr_Rxd_Flag = True
         Tmr_Rxd.Enabled = False
     End Sub
