@@ -226,6 +226,7 @@ Module Common_400N
                 ReDim writebuf(0 To ByteNum - 1)
                 '=============================2014-10-24
                 Tmr_Rxd_Flag = False
+                System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
                 ' Tmr_Rxd_Elapsed sets Tmr_Rxd_Flag after 2000 ms. The wait loops poll it with
                 ' DoEvents, so the window keeps handling messages.
                 Tmr_Rxd.Interval = 2000
@@ -480,7 +481,10 @@ Err:
     ''' so it fires once per wait.
     ''' </summary>
     Public WithEvents Tmr_Rxd As New System.Timers.Timer '定时处理
+    ' UTC time, in ticks, at which ReadWriteData last armed Tmr_Rxd.
+    Private Tmr_Rxd_ArmTicks As Long
     Public Sub Tmr_Rxd_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tmr_Rxd.Elapsed
+        If CType(e, System.Timers.ElapsedEventArgs).SignalTime.ToUniversalTime.Ticks <= System.Threading.Interlocked.Read(Tmr_Rxd_ArmTicks) Then Return
         Tmr_Rxd_Flag = True
         Tmr_Rxd.Enabled = False
     End Sub
