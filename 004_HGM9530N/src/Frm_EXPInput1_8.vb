@@ -1,6 +1,8 @@
 Partial Class Frm_EXPInput1_8
 
     Private combs1() As ComboBox
+    ' True when the last ReadValue stopped early; WriteValue then keeps the stored values.
+    Private readValueFailed As Boolean
 
     Private Sub Frm_Mains_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         ' Runs each time the form is re-enabled. ReadValueFlag picks the direction: reload the
@@ -16,7 +18,7 @@ Partial Class Frm_EXPInput1_8
     End Sub
 
     Private Sub Frm_Mains_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Closing always commits the page to the table.
+        ' Closing commits the page to the table unless the last load stopped early.
         WriteValue()
     End Sub
 
@@ -66,6 +68,7 @@ Partial Class Frm_EXPInput1_8
     End Sub
 
     Private Sub ReadValue()
+        readValueFailed = False
         Try
 
 
@@ -147,11 +150,13 @@ Partial Class Frm_EXPInput1_8
                 End If
             Next
         Catch ex As Exception
+            readValueFailed = True
             MsgBox(Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
 
     Private Sub WriteValue()
+        If readValueFailed Then Exit Sub
         Try
             ' Every field is written even when the module is unchecked or a field is hidden. A
             ' list with nothing selected writes -1.
