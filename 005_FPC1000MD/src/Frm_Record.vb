@@ -39,6 +39,11 @@ Public Class Frm_Record
         End If
     End Sub
 
+    Private Sub Frm_Record_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler Common_FPC1000M_D.ReadOverEvent, AddressOf UI_ReadLog
+        RemoveHandler Common_FPC1000M_D.Clear_Event, AddressOf UI_ClearDatagridView
+    End Sub
+
     Public Delegate Sub De_ReadLog()
     Public Sub UI_ReadLog()
         ' The log events can be raised off the UI thread, so the grid update is marshalled through
@@ -155,7 +160,10 @@ Public Class Frm_Record
                     If oCell.Visible = False Then
                         Continue For
                     End If
-                    If oCell.Value Is Nothing Then Continue For
+                    If oCell.Value Is Nothing Then
+                        Print(fFile_path, ",")
+                        Continue For
+                    End If
                     Dim typeName As String = oCell.Value.ToString()
                     l = System.Text.Encoding.Default.GetBytes(typeName).Length
                     Print(fFile_path, typeName + ",")
