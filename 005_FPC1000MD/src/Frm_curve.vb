@@ -235,7 +235,7 @@ Public Class Frm_curve
                     XNums(i).Value = DisCurve.Points(i).X
                     YNums(i).Value = DisCurve.Points(i).Y / 10
                 Next
-            ElseIf PressureUnit = Pressure_Unit.kPa And Curve_CommBox.SelectedIndex = 2 Then
+            ElseIf PressureUnit <> Pressure_Unit.MPa And Curve_CommBox.SelectedIndex = 2 Then
                 For Each ni As NumericUpDown In XNums
                     ni.DecimalPlaces = 1
                     ni.Increment = New Decimal(1, 0, 0, False, 1)
@@ -248,6 +248,15 @@ Public Class Frm_curve
                 For i As Byte = 0 To 7
                     XNums(i).Value = DisCurve.Points(i).X
                     YNums(i).Value = DisCurve.Points(i).Y
+                Next
+            End If
+            If Curve_CommBox.SelectedIndex = 3 Then
+                For Each ni As NumericUpDown In XNums
+                    ni.DecimalPlaces = 2
+                    ni.Increment = New Decimal(1, 0, 0, False, 2)
+                Next
+                For i As Byte = 0 To 7
+                    XNums(i).Value = DisCurve.Points(i).X / 100
                 Next
             End If
         ElseIf Curve_Type = CurveType.FLT Then
@@ -541,7 +550,7 @@ Public Class Frm_curve
         Edit_MPaIn_Curve(1, 14) = "    0  100  200  400  500  700 1000 1000"
         Edit_MPaIn_Curve(1, 15) = "    0  100  200  400  500  700 1000 1000"
         ' Only columns 0 and 1 exist. The FLT branch reads this table only when SelectedIndex is
-        ' not 1, so it reads a column above 1 whenever the entry is 2 or higher.
+        ' not 1, and then always reads column 0.
         ReDim Edit_FlowIn_Curve(1, 1)
         Edit_FlowIn_Curve(0, 0) = "   15   30   50   86  100  132  168  200"
         Edit_FlowIn_Curve(0, 1) = "   15   30   50   86  100  132  168  200"
@@ -828,8 +837,8 @@ Public Class Frm_curve
                 Next
             Else
                 For j As Byte = 0 To 7
-                    DisCurve.Points(j).X = Val(Mid(Edit_FlowIn_Curve(0, HaveSelect), j * 5 + 1, 5))
-                    DisCurve.Points(j).Y = Val(Mid(Edit_FlowIn_Curve(1, HaveSelect), j * 5 + 1, 5))
+                    DisCurve.Points(j).X = Val(Mid(Edit_FlowIn_Curve(0, 0), j * 5 + 1, 5))
+                    DisCurve.Points(j).Y = Val(Mid(Edit_FlowIn_Curve(1, 0), j * 5 + 1, 5))
                 Next
             End If
 
@@ -987,7 +996,12 @@ Public Class Frm_curve
                     If AxTChart1.Series(0).PointValue(i) < 0 Then
                         mBigConfig.ConfigList(Name_Y + i).IndataValue = 0
                     Else
-                        mBigConfig.ConfigList(Name_Y + i).IndataValue = YNums(i).Value
+                        If Curve_Type = CurveType.Pressure And PressureUnit = Pressure_Unit.bar Then
+                            mBigConfig.ConfigList(Name_Y + i).IndataValue = YNums(i).Value
+                        Else
+                            ' bar to kPa is × 100, e.g. 10 bar gives 1000 kPa.
+                            mBigConfig.ConfigList(Name_Y + i).IndataValue = YNums(i).Value * 100
+                        End If
                     End If
 
                 Next
@@ -1024,10 +1038,10 @@ Public Class Frm_curve
                     name1 = "传感器" & Val(frmTagStr) & "第1个点X电阻"
                     name2 = "传感器" & Val(frmTagStr) & "第1个点Y值"
                 Else
-                    ' Without a sensor number of 1 to 10, this branch falls back to sensor 2,
-                    ' while the °F branch above falls back to sensor 1.
-                    name1 = "传感器2第1个点X电阻"
-                    name2 = "传感器2第1个点Y值"
+                    ' Without a sensor number of 1 to 10, this branch falls back to sensor 1,
+                    ' as the °F branch above does.
+                    name1 = "传感器1第1个点X电阻"
+                    name2 = "传感器1第1个点Y值"
                 End If
 
                 Name_X = [Enum].Parse(GetType(Mod_Enum_FPC1000M_D.Config_sensor), name1)
@@ -1049,9 +1063,9 @@ Public Class Frm_curve
                 name1 = "传感器" & Val(frmTagStr) & "第1个点X电阻"
                 name2 = "传感器" & Val(frmTagStr) & "第1个点Y值"
             Else
-                ' Without a sensor number of 1 to 10, Fuel falls back to sensor 3.
-                name1 = "传感器3第1个点X电阻"
-                name2 = "传感器3第1个点Y值"
+                ' Without a sensor number of 1 to 10, Fuel falls back to sensor 1.
+                name1 = "传感器1第1个点X电阻"
+                name2 = "传感器1第1个点Y值"
             End If
             Name_X = [Enum].Parse(GetType(Mod_Enum_FPC1000M_D.Config_sensor), name1)
             Name_Y = [Enum].Parse(GetType(Mod_Enum_FPC1000M_D.Config_sensor), name2)
@@ -1164,10 +1178,15 @@ Public Class Frm_curve
             Next
 
         ElseIf Curve_Type = CurveType.Flow Then
-            ' Unlike the other branches, there is no range check or fallback on frmTagStr here.
-            ' The composed name has to exist in Config_sensor.
-            name1 = "传感器" & Val(frmTagStr) & "第1个点X电阻"
-            name2 = "传感器" & Val(frmTagStr) & "第1个点Y值"
+            ' As in the other branches, a sensor number outside 1 to 10 falls back to sensor 1.
+            dValue = Val(frmTagStr)
+            If dValue >= 1 AndAlso dValue <= 10 Then
+                name1 = "传感器" & Val(frmTagStr) & "第1个点X电阻"
+                name2 = "传感器" & Val(frmTagStr) & "第1个点Y值"
+            Else
+                name1 = "传感器1第1个点X电阻"
+                name2 = "传感器1第1个点Y值"
+            End If
             Name_X = [Enum].Parse(GetType(Mod_Enum_FPC1000M_D.Config_sensor), name1)
             Name_Y = [Enum].Parse(GetType(Mod_Enum_FPC1000M_D.Config_sensor), name2)
             For i = 0 To 7
@@ -1205,10 +1224,10 @@ Public Class Frm_curve
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             If Curve_Type = CurveType.MPa Or (Curve_Type = CurveType.Pressure And PressureUnit = Pressure_Unit.MPa) _
-                Or (Curve_Type = CurveType.kPa And PressureUnit = Pressure_Unit.MPa) Then
+                Or (Curve_Type = CurveType.kPa And Curve_MPa = True) Then
                 If AxTChart1.Tools(1).AsAnnotation.Text = "psi" Then
                     AxTChart1.Tools(1).AsAnnotation.Text = "MPa"
-                    For i As Integer = 0 To XYNums
+                    For i As Integer = 0 To XYNums - 1
                         AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                         ' psi to MPa: 145 psi / 14.5 × 100 / 1000 = 1.0 MPa. The value is rounded
                         ' to one decimal before converting.
@@ -1224,7 +1243,7 @@ Public Class Frm_curve
                     Next
                 ElseIf AxTChart1.Tools(1).AsAnnotation.Text = "MPa" Then
                     AxTChart1.Tools(1).AsAnnotation.Text = "bar"
-                    For i As Integer = 0 To XYNums
+                    For i As Integer = 0 To XYNums - 1
                         AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                         ' MPa to bar is × 10, e.g. 1.0 MPa gives 10 bar.
                         AxTChart1.Series(0).PointValue(i) = GetValue_Y(1000 * Val(Format(AxTChart1.Series(0).PointValue(i), "0.0")) / 100)
@@ -1237,7 +1256,7 @@ Public Class Frm_curve
                     Next
                 ElseIf AxTChart1.Tools(1).AsAnnotation.Text = "bar" Then
                     AxTChart1.Tools(1).AsAnnotation.Text = "psi"
-                    For i As Integer = 0 To XYNums
+                    For i As Integer = 0 To XYNums - 1
                         AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                         ' bar to psi is × 14.5, e.g. 10 bar gives 145 psi.
                         AxTChart1.Series(0).PointValue(i) = Val(Format(AxTChart1.Series(0).PointValue(i), "0.0")) * 14.5
@@ -1258,7 +1277,7 @@ Public Class Frm_curve
             End If
             If AxTChart1.Tools(1).AsAnnotation.Text = "psi" Then
                 AxTChart1.Tools(1).AsAnnotation.Text = "kPa"
-                For i As Integer = 0 To XYNums
+                For i As Integer = 0 To XYNums - 1
                     AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                     ' psi to kPa is × 100 / 14.5, e.g. 145 psi gives 1000 kPa.
                     AxTChart1.Series(0).PointValue(i) = GetValue_Y(AxTChart1.Series(0).PointValue(i) / 14.5 * 100)
@@ -1271,7 +1290,7 @@ Public Class Frm_curve
                 Next
             ElseIf AxTChart1.Tools(1).AsAnnotation.Text = "kPa" Then
                 AxTChart1.Tools(1).AsAnnotation.Text = "bar"
-                For i As Integer = 0 To XYNums
+                For i As Integer = 0 To XYNums - 1
                     AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                     ' kPa to bar is / 100, e.g. 1000 kPa gives 10 bar.
                     AxTChart1.Series(0).PointValue(i) = GetValue_Y(AxTChart1.Series(0).PointValue(i) / 100)
@@ -1284,7 +1303,7 @@ Public Class Frm_curve
                 Next
             ElseIf AxTChart1.Tools(1).AsAnnotation.Text = "bar" Then
                 AxTChart1.Tools(1).AsAnnotation.Text = "psi"
-                For i As Integer = 0 To XYNums
+                For i As Integer = 0 To XYNums - 1
                     AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                     AxTChart1.Series(0).PointValue(i) = GetValue_Y(AxTChart1.Series(0).PointValue(i) * 14.5)
                 Next
@@ -1298,7 +1317,7 @@ Public Class Frm_curve
             Else
                 If AxTChart1.Tools(1).AsAnnotation.Text = "°C" Then
                     AxTChart1.Tools(1).AsAnnotation.Text = "°F"
-                    For i As Integer = 0 To XYNums
+                    For i As Integer = 0 To XYNums - 1
                         AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                         ' °C to °F is × 1.8 + 32, e.g. 100 °C gives 212 °F.
                         AxTChart1.Series(0).PointValue(i) = GetValue_Y(AxTChart1.Series(0).PointValue(i) * 1.8 + 32)
@@ -1307,7 +1326,7 @@ Public Class Frm_curve
                 Else
                     If AxTChart1.Tools(1).AsAnnotation.Text = "°F" Then
                         AxTChart1.Tools(1).AsAnnotation.Text = "°C"
-                        For i As Integer = 0 To XYNums
+                        For i As Integer = 0 To XYNums - 1
                             AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                             AxTChart1.Series(0).PointValue(i) = GetValue_Y((AxTChart1.Series(0).PointValue(i) - 32) / 1.8)
                         Next
@@ -1368,7 +1387,7 @@ Public Class Frm_curve
                 DisCurve.Points(7).Y = 120
             Case CurveType.kPa
                 If Curve_MPa = True Then
-                    AxTChart1.Tools(1).AsAnnotation.Text = "Mpa"
+                    AxTChart1.Tools(1).AsAnnotation.Text = "MPa"
                 Else
                     AxTChart1.Tools(1).AsAnnotation.Text = "kPa"
                 End If
@@ -1565,7 +1584,7 @@ NumericUpDown14.ValueChanged, NumericUpDown15.ValueChanged, NumericUpDown16.Valu
         num = (Mid(newNumericUpDown.Name, 14, Len(newNumericUpDown.Name) - 13)) - 9
         Dim LastNum As Byte = num
         ' Y has no ordering rule; only X is kept sorted.
-        AxTChart1.Series(0).PointValue(num) = YNums(num).Value
+        If num < XYNums Then AxTChart1.Series(0).PointValue(num) = YNums(num).Value
         For num = 0 To XYNums - 1
             If tempMaxY < YNums(num).Value Then tempMaxY = YNums(num).Value
             If tempMinY > YNums(num).Value Then tempMinY = YNums(num).Value
