@@ -96,7 +96,7 @@ Public Module ParaSet_FPC1000M_D
 
     Public Status_C() As String = New String() {"正常鉴别", "异常鉴别", "电压正常", "电压无警告", "电压过高警告", "电压过低警告", "频率过高警告", "频率过低警告", "缺相警告", "逆相序警告", "电压不平衡警告", "电压无故障", "电压过高故障", "电压过低故障", "频率过高故障", "频率过低故障", "缺相故障", "逆相序故障", "电压不平衡故障"}
     Public Status_TW() As String = New String() {"正常鉴别", "异常鉴别", "电压正常", "电压无警告", "电压过高警告", "电压过低警告", "频率过高警告", "频率过低警告", "缺相警告", "逆相序警告", "电压不平衡警告", "电压无故障", "电压过高故障", "电压过低故障", "频率过高故障", "频率过低故障", "缺相故障", "逆相序故障", "电压不平衡故障"}
-    Public Status_E() As String = New String() {"Available Differential", "Unavailable Differential", "Available", "No Voltage Warn", "Over Voltage Warn", "Under Voltage Warn", "Over Freq Warn", "Under Freq Warn", "Loss Warn", "Reversed Warn", "Unbanlance Warn", "No Voltage Fault", "Over Voltage Fault", "Under Voltage Fault", "Over Freq Fault", "Under Freq Fault", "Loss Fault", "Loss Fault", "Loss Fault", "Reversed Fault", "Unbanlance Fault"}
+    Public Status_E() As String = New String() {"Available Differential", "Unavailable Differential", "Available", "No Voltage Warn", "Over Voltage Warn", "Under Voltage Warn", "Over Freq Warn", "Under Freq Warn", "Loss Warn", "Reversed Warn", "Unbanlance Warn", "No Voltage Fault", "Over Voltage Fault", "Under Voltage Fault", "Over Freq Fault", "Under Freq Fault", "Loss Fault", "Reversed Fault", "Unbanlance Fault"}
     ''' <summary>
     ''' Index 0 and index 6 both read standby, so either state value displays as standby.
     ''' </summary>
