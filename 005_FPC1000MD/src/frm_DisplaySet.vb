@@ -149,13 +149,12 @@ Public Class Frm_DisplaySet
             BigConfig_5000.ConfigList(14).IndataValue = Me.EditConfig_3.CValue
             BigConfig_5000.ConfigList(13).IndataValue = Me.EditConfig_4.CValue
             ' Mirror of the read: the low 16 bits go into entry 1 and the rest into entry 2, and
-            ' 999999 needs only 4 bits above that. An empty or non-numeric text throws here. The
-            ' catch then skips every later assignment in this method, including the combo indexes
-            ' and texts.
-            BigConfig_5000.ConfigList(1).IndataValue = CType(Me.TextBox1.Text, Long) And &HFFFF
-            BigConfig_5000.ConfigList(2).IndataValue = CType(Me.TextBox1.Text, Long) >> 16
-            BigConfig_5000.ConfigList(3).IndataValue = CType(Me.TextBox4.Text, Long) And &HFFFF
-            BigConfig_5000.ConfigList(4).IndataValue = CType(Me.TextBox4.Text, Long) >> 16
+            ' 999999 needs only 4 bits above that. An empty text is stored as 0, so the later
+            ' assignments in this method, including the combo indexes and texts, still run.
+            BigConfig_5000.ConfigList(1).IndataValue = CLng(Val(Me.TextBox1.Text)) And &HFFFF
+            BigConfig_5000.ConfigList(2).IndataValue = CLng(Val(Me.TextBox1.Text)) >> 16
+            BigConfig_5000.ConfigList(3).IndataValue = CLng(Val(Me.TextBox4.Text)) And &HFFFF
+            BigConfig_5000.ConfigList(4).IndataValue = CLng(Val(Me.TextBox4.Text)) >> 16
             BigConfig_5000.ConfigList(0).IndataValue = Me.ComboBox3.SelectedIndex
             BigConfig_5000.ConfigList(7).IndataValue = Me.ComboBox1.SelectedIndex
             BigConfig_5000.ConfigList(8).IndataValue = Me.ComboBox2.SelectedIndex
