@@ -164,7 +164,7 @@ Public Class Frm_Calibrate_VoltCurrent
 
         ''负载电流校准
         Label17.Text = Format((RealTimeData(Analogname_1790N.Current_Load_A) / 10), "0.0")
-        DisplayText(Label17, NumericUpDown13.Value, NumericUpDown9.Value, RealTimeData(Analogname_1790N.Current_Load_A))
+        DisplayText(Label17, NumericUpDown13.Value, NumericUpDown9.Value, Val(Label17.Text))
         RValue.Current(0) = RealTimeData(Analogname_1790N.Current_Load_A)
         RXishu.Current(0) = JZSJData(6)
 
