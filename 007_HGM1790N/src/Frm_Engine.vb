@@ -34,8 +34,8 @@ Public Class Frm_Engine
 
     Private Sub ReadValue()
         ' One Try covers every field, so a failure stops the load at that point and later fields
-        ' keep their old values. For example, NumericUpDown1 rejects an entry 8 outside 1-10,
-        ' which leaves entries 74-78 unread.
+        ' keep their old values. Entry 8 is held to the 1-10 range of NumericUpDown1, so an
+        ' out-of-range value there does not leave entries 74-78 unread.
         Try
             EditConfig_1.CValue = BigConfig_1000.ConfigList(25).IndataValue
             EditConfig_2.CValue = BigConfig_1000.ConfigList(26).IndataValue
@@ -44,7 +44,7 @@ Public Class Frm_Engine
             EditConfig_6.CValue = BigConfig_1000.ConfigList(40).IndataValue
             EditConfig_7.CValue = BigConfig_1000.ConfigList(41).IndataValue
 
-            NumericUpDown1.Value = BigConfig_1000.ConfigList(8).IndataValue
+            NumericUpDown1.Value = Math.Max(NumericUpDown1.Minimum, Math.Min(NumericUpDown1.Maximum, CDec(BigConfig_1000.ConfigList(8).IndataValue)))
 
             ' Entry 74 encodes which start-success conditions are on. CheckBox1, CheckBox2 and
             ' CheckBox3 sit beside speed, frequency and oil pressure. The codes are: 0 speed, 1
