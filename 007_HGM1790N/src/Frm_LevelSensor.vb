@@ -138,11 +138,11 @@ Public Class Frm_LevelSensor
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim i As Byte
         If FrmSelectCurve.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' A curve taken from file resets any selection above 1 back to index 1. Its eight
+            ' A curve taken from file sets the selection to the user-defined index 3. Its eight
             ' points are then stored with X in entries 32-39 and Y in entries 40-47; for example,
             ' point 0 goes to 32 and 40, and point 7 to 39 and 47.
-            If ComboBox1.SelectedIndex > 1 Then
-                ComboBox1.SelectedIndex = 1
+            If ComboBox1.SelectedIndex <> 3 Then
+                ComboBox1.SelectedIndex = 3
             End If
             For i = 0 To 7
                 BigConfig_1106.ConfigList(32 + i).IndataValue = selectCurve.PointXY(i).X
