@@ -31,11 +31,10 @@ Public Class Frm_Loads
                 .EditConfig_3.CValue = BigConfig_1000.ConfigList(46).IndataValue
                 .EditConfig_4.CValue = BigConfig_1000.ConfigList(47).IndataValue
                 .EditConfig_5.CValue = BigConfig_1000.ConfigList(48).IndataValue
-                ' The stored value is the combo index itself, so the item order added in Load must
-                ' match the controller's codes. An out-of-range value throws here, so the delay
-                ' below is not read.
-                .ComboBox1.SelectedIndex = BigConfig_1000.ConfigList(50).IndataValue
                 .EditConfig_6.CValue = BigConfig_1000.ConfigList(49).IndataValue
+                ' The stored value is the combo index itself, so the item order added in Load must
+                ' match the controller's codes. An out-of-range value throws here.
+                .ComboBox1.SelectedIndex = BigConfig_1000.ConfigList(50).IndataValue
             End With
             '------------------------------------------
         Catch ex As Exception
@@ -48,8 +47,10 @@ Public Class Frm_Loads
                 BigConfig_1000.ConfigList(46).IndataValue = .EditConfig_3.CValue
                 BigConfig_1000.ConfigList(47).IndataValue = .EditConfig_4.CValue
                 BigConfig_1000.ConfigList(48).IndataValue = .EditConfig_5.CValue
-                ' A combo with nothing selected gives -1, and that is written as is.
-                BigConfig_1000.ConfigList(50).IndataValue = .ComboBox1.SelectedIndex
+                ' A combo with nothing selected gives -1, which is not written.
+                If .ComboBox1.SelectedIndex >= 0 Then
+                    BigConfig_1000.ConfigList(50).IndataValue = .ComboBox1.SelectedIndex
+                End If
                 BigConfig_1000.ConfigList(49).IndataValue = .EditConfig_6.CValue
             End With
         Catch ex As Exception
