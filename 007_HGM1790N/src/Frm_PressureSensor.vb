@@ -96,6 +96,7 @@ Public Class Frm_PressureSensor
         ' dialog returns.
         Me.ComboBox1.SelectedIndex = CurveDefine.Curve_Index
         FrmCurve.Close()
+        FrmCurve.Dispose()
     End Sub
 
     ''' <summary>
