@@ -96,6 +96,7 @@ Public Class Frm_TemperatureSensor
         ' The curve dialog may change Curve_Index, and setting it here re-runs the enable logic.
         Me.ComboBox1.SelectedIndex = CurveDefine.Curve_Index
         frm.Close()
+        frm.Dispose()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
