@@ -29,10 +29,6 @@ Public Class Frm_LevelSensor
 
     Private Sub ReadValue()
         Try
-            ' Setting SelectedIndex raises SelectedIndexChanged, which enables or disables the
-            ' curve buttons. An index outside the list throws, and that is reported by the message
-            ' box below.
-            ComboBox1.SelectedIndex = BigConfig_1000.ConfigList(83).IndataValue
             EditConfig_1.CValue = BigConfig_1000.ConfigList(31).IndataValue
             ' The level group is usable only when entry 58 holds 8.
             If BigConfig_1000.ConfigList(58).IndataValue = 8 Then
@@ -40,6 +36,10 @@ Public Class Frm_LevelSensor
             Else
                 GroupBox1.Enabled = False
             End If
+            ' Setting SelectedIndex raises SelectedIndexChanged, which enables or disables the
+            ' curve buttons. An index outside the list throws, and that is reported by the message
+            ' box below.
+            ComboBox1.SelectedIndex = BigConfig_1000.ConfigList(83).IndataValue
          
         Catch ex As Exception
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
@@ -48,8 +48,8 @@ Public Class Frm_LevelSensor
 
     Private Sub WriteValue()
         Try
-            ' With nothing selected, -1 is stored.
-            BigConfig_1000.ConfigList(83).IndataValue = ComboBox1.SelectedIndex
+            ' With nothing selected, -1 is not written.
+            If ComboBox1.SelectedIndex >= 0 Then BigConfig_1000.ConfigList(83).IndataValue = ComboBox1.SelectedIndex
             BigConfig_1000.ConfigList(31).IndataValue = EditConfig_1.CValue
           
         Catch ex As Exception
@@ -110,6 +110,7 @@ Public Class Frm_LevelSensor
         ' The combo takes whatever index the curve dialog left in Curve_Index.
         ComboBox1.SelectedIndex = CurveDefine.Curve_Index
         f_CurveSet.Close()
+        f_CurveSet.Dispose()
       
     End Sub
 
