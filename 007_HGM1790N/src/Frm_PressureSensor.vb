@@ -38,15 +38,15 @@ Public Class Frm_PressureSensor
         ' ConfigList(82) holds the curve index and ConfigList(30) holds the shutdown value in kPa.
         ' A failure shows a message and is not rethrown.
         Try
-            ComboBox1.SelectedIndex = BigConfig_1000.ConfigList(82).IndataValue
             EditConfig_1.CValue = CInt(BigConfig_1000.ConfigList(30).IndataValue)
+            ComboBox1.SelectedIndex = BigConfig_1000.ConfigList(82).IndataValue
         Catch ex As Exception
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
     Private Sub WriteValue()
         Try
-            BigConfig_1000.ConfigList(82).IndataValue = ComboBox1.SelectedIndex
+            If ComboBox1.SelectedIndex >= 0 Then BigConfig_1000.ConfigList(82).IndataValue = ComboBox1.SelectedIndex
             BigConfig_1000.ConfigList(30).IndataValue = EditConfig_1.CValue
         Catch ex As Exception
             MsgBox(Me.Text & " - WriteValue() Error!", MsgBoxStyle.Information, "提示")
@@ -122,7 +122,7 @@ Public Class Frm_PressureSensor
    
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Common.FrmSelectCurve.ShowDialog = Windows.Forms.DialogResult.OK Then
-            If Me.ComboBox1.SelectedIndex > 1 Then Me.ComboBox1.SelectedIndex = 1  '只有两种模式可选择
+            If Me.ComboBox1.SelectedIndex <> 3 Then Me.ComboBox1.SelectedIndex = 3
             For i As Byte = 0 To 7
                 ' The eight curve points go into ConfigList 16–23 for X and 24–31 for Y, so point
                 ' i uses slots 16+i and 24+i.
