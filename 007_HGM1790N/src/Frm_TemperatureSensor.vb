@@ -25,18 +25,18 @@ Public Class Frm_TemperatureSensor
     End Sub
     Private Sub ReadValue()
         Try
-            ' Setting SelectedIndex raises SelectedIndexChanged, so the buttons and shutdown value
-            ' are enabled to match. If this throws, entry 29 is not read either.
-            Me.ComboBox1.SelectedIndex = BigConfig_1000.ConfigList(81).IndataValue
             Me.EditConfig_1.CValue = BigConfig_1000.ConfigList(29).IndataValue
+            ' Setting SelectedIndex raises SelectedIndexChanged, so the buttons and shutdown value
+            ' are enabled to match.
+            Me.ComboBox1.SelectedIndex = BigConfig_1000.ConfigList(81).IndataValue
         Catch ex As Exception
             MsgBox(Me.Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
     Private Sub WriteValue()
         Try
-            ' If nothing is selected, -1 is stored.
-            BigConfig_1000.ConfigList(81).IndataValue = Me.ComboBox1.SelectedIndex
+            ' If nothing is selected, -1 is not written.
+            If Me.ComboBox1.SelectedIndex >= 0 Then BigConfig_1000.ConfigList(81).IndataValue = Me.ComboBox1.SelectedIndex
             BigConfig_1000.ConfigList(29).IndataValue = Me.EditConfig_1.CValue
         Catch ex As Exception
             MsgBox(Me.Text + " - WriteValue() Error!", MsgBoxStyle.Information, "提示")
@@ -118,9 +118,8 @@ Public Class Frm_TemperatureSensor
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If FrmSelectCurve.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            ' Dropping to index 1 also disables Button1, Button2 and EditConfig_1 through
-            ' SelectedIndexChanged.
-            If Me.ComboBox1.SelectedIndex > 1 Then Me.ComboBox1.SelectedIndex = 1
+            ' A curve taken from file selects the user-defined index 3.
+            If Me.ComboBox1.SelectedIndex <> 3 Then Me.ComboBox1.SelectedIndex = 3
             ' Eight points are stored: X values in entries 0-7 and Y values in 8-15.
             For i As Byte = 0 To 7
                 BigConfig_1106.ConfigList(0 + i).IndataValue = selectCurve.PointXY(i).X
