@@ -105,11 +105,11 @@ Public Class Frm_Event
             For I = 0 To DataGridView1.Rows.Count - 1
                 For J = 0 To DataGridView1.Columns.Count - 1
                     Dim myCell As DataGridViewCell = DataGridView1.Item(J, I)
-                    ' Hidden and empty cells write nothing, not even a comma, so later values
-                    ' shift one column left.
+                    ' Hidden cells write nothing, as their headers are skipped; an empty cell
+                    ' writes its comma alone.
                     If myCell.Visible = False Then
                     ElseIf myCell.Value Is Nothing Then
-
+                        Print(intFile, ",")
                     Else
                         Dim strCellText As String = myCell.Value.ToString
                         nByteNums = System.Text.Encoding.Default.GetBytes(strCellText).Length
