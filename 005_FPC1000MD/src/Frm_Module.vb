@@ -20,7 +20,7 @@ Public Class Frm_Module
 
     ''' <summary>
     ''' The combo items must be added before ReadValue sets SelectedIndex. An index beyond the items
-    ''' throws, and the catch aborts the rest of the load.
+    ''' leaves its combo as it is.
     ''' </summary>
     Private Sub Frm_Module_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call AddComboItem(ComboBox2, SDModule_C, SDModule_TW, SDModule_E)
@@ -34,8 +34,8 @@ Public Class Frm_Module
             ' Each stored value is a list position, so the item order in the combo lists must
             ' match the stored codes. The ConfigList slots used here must match those in
             ' WriteValue.
-            ComboBox2.SelectedIndex = BigConfig_2700.ConfigList(0).IndataValue
-            ComboBox1.SelectedIndex = BigConfig_2700.ConfigList(8).IndataValue
+            SetComboIndex(ComboBox2, BigConfig_2700.ConfigList(0).IndataValue)
+            SetComboIndex(ComboBox1, BigConfig_2700.ConfigList(8).IndataValue)
 
             EditConfig_1.CValue = BigConfig_2700.ConfigList(1).IndataValue
             EditConfig_2.CValue = BigConfig_2700.ConfigList(2).IndataValue
@@ -49,6 +49,10 @@ Public Class Frm_Module
         Catch ex As Exception
             MsgBox(Me.Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
+    End Sub
+
+    Private Sub SetComboIndex(ByVal box As System.Windows.Forms.ComboBox, ByVal value As Integer)
+        If value < box.Items.Count Then box.SelectedIndex = value
     End Sub
 
     Private Sub WriteValue()
