@@ -88,28 +88,32 @@ Public Class Frm_Ext
     End Sub
 
     ''' <summary>
-    ''' An out-of-range stored value throws here, so every combo after it keeps its old selection.
+    ''' An out-of-range stored value leaves its combo with its old selection.
     ''' Row 4 (ComboBox17/18) is neither loaded nor saved.
     ''' </summary>
     Private Sub ReadValue()
         Try
-            Me.ComboBox1.SelectedIndex = BigConfig_3000.ConfigList(18).IndataValue
+            SetComboIndex(Me.ComboBox1, BigConfig_3000.ConfigList(18).IndataValue)
             ' ComboBox1 is set first, so if the tables hold the same non-zero function for both
             ' inputs, this line is rejected and reverted.
-            Me.ComboBox5.SelectedIndex = BigConfig_3000.ConfigList(20).IndataValue
-            Me.ComboBox2.SelectedIndex = BigConfig_3000.ConfigList(19).IndataValue
-            Me.ComboBox6.SelectedIndex = BigConfig_3000.ConfigList(21).IndataValue
+            SetComboIndex(Me.ComboBox5, BigConfig_3000.ConfigList(20).IndataValue)
+            SetComboIndex(Me.ComboBox2, BigConfig_3000.ConfigList(19).IndataValue)
+            SetComboIndex(Me.ComboBox6, BigConfig_3000.ConfigList(21).IndataValue)
 
-            Me.ComboBox11.SelectedIndex = BigConfig_3200.ConfigList(6).IndataValue
-            Me.ComboBox13.SelectedIndex = BigConfig_3200.ConfigList(8).IndataValue
-            Me.ComboBox15.SelectedIndex = BigConfig_3200.ConfigList(10).IndataValue
+            SetComboIndex(Me.ComboBox11, BigConfig_3200.ConfigList(6).IndataValue)
+            SetComboIndex(Me.ComboBox13, BigConfig_3200.ConfigList(8).IndataValue)
+            SetComboIndex(Me.ComboBox15, BigConfig_3200.ConfigList(10).IndataValue)
 
-            Me.ComboBox12.SelectedIndex = BigConfig_3200.ConfigList(7).IndataValue
-            Me.ComboBox14.SelectedIndex = BigConfig_3200.ConfigList(9).IndataValue
-            Me.ComboBox16.SelectedIndex = BigConfig_3200.ConfigList(11).IndataValue
+            SetComboIndex(Me.ComboBox12, BigConfig_3200.ConfigList(7).IndataValue)
+            SetComboIndex(Me.ComboBox14, BigConfig_3200.ConfigList(9).IndataValue)
+            SetComboIndex(Me.ComboBox16, BigConfig_3200.ConfigList(11).IndataValue)
         Catch ex As Exception
             MsgBox(Me.Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
+    End Sub
+
+    Private Sub SetComboIndex(ByVal box As System.Windows.Forms.ComboBox, ByVal value As Integer)
+        If value < box.Items.Count Then box.SelectedIndex = value
     End Sub
 
 
