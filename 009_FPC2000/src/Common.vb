@@ -168,7 +168,7 @@ Module Common
                         End If
                         TCPClientShow = Nothing
                     End If
-                    ComStyle = _ComType.Com
+                    ComStyleShow = _ComType.Com
                     If COMShow.IsOpen Then
                         If COMShow.PortName <> PortShowSelectItemStr Then
                             COMShow.Close()
@@ -621,7 +621,7 @@ Tmp1:
         ElseIf ComStyle = _ComType.Cloud Then
             ' The cloud relay uses its own code from 1 to 250. No request is made without a
             ' YunMaoID.
-            If YunMaoID = "" Then Return False
+            If YunMaoID = "" Then GoTo L1
             Hdata = 93
             If TCPYzCode = 250 Then TCPYzCode = 0
             TCPYzCode += CByte(1)
@@ -822,11 +822,11 @@ Tmp2:
         ' untouched, so callers must check the flag.
         If FunNum = 4 Then
             ErrorFunNumFlag = False
-            If Buffer(1) = 132 Then
+            If ComStyle <> _ComType.TCPIP AndAlso Buffer(1) = 132 Then
                 ErrorFunNumFlag = True
                 Com_Hold = False
                 Return True
-            ElseIf Buffer(1) = 0 Then
+            ElseIf ComStyle <> _ComType.TCPIP AndAlso Buffer(1) = 0 Then
                 If OtherContr Then
                     Cnt -= CByte(1)
                     If Cnt > 0 Then GoTo Tmp2
@@ -1937,6 +1937,8 @@ L1:
             Com.DropDownWidth = CShort(ccurrentWidth)
         Catch ex As Exception
             Com.DropDownWidth = CShort(ccurrentWidth)
+        Finally
+            g.Dispose()
         End Try
     End Sub
 
@@ -2097,27 +2099,30 @@ L1:
             ' updated to the current program path.
             RegInfo = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True)
             If RegInfo IsNot Nothing Then '如果存在read键值
+                RegInfo.Close()
                 RegInfo = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\DefaultIcon", True)
                 If RegInfo IsNot Nothing Then
                     If RegInfo.GetValue("") <> InstallPath Then RegInfo.SetValue("", InstallPath)
+                    RegInfo.Close()
                     RegInfo = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open\command", True)
                     If Not RegInfo Is Nothing Then
                         If RegInfo.GetValue("") <> """" & InstallPath & """" & " ""%1""" Then RegInfo.SetValue("", """" & InstallPath & """" & " ""%1""")
+                        RegInfo.Close()
                     End If
                 End If
             End If
             '如果没有，就创建并写入
             If RegInfo Is Nothing Then
-                Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\DefaultIcon")
-                Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\shell\open\command")
-                Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True).SetValue("", "CloudStartiGMP6 Protocol")
+                Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\DefaultIcon").Close()
+                Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\shell\open\command").Close()
+                SetClassesRootValue("CloudStartiGMP6", "", "CloudStartiGMP6 Protocol")
                 ' The empty "URL Protocol" value is what marks the key as a URL handler for
                 ' Windows.
-                Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True).SetValue("URL Protocol", "")
-                Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\DefaultIcon", True).SetValue("", InstallPath)
-                Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell", True).SetValue("", "")
-                Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open", True).SetValue("", "")
-                Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open\command", True).SetValue("", """" & InstallPath & """" & " ""%1""")
+                SetClassesRootValue("CloudStartiGMP6", "URL Protocol", "")
+                SetClassesRootValue("CloudStartiGMP6\DefaultIcon", "", InstallPath)
+                SetClassesRootValue("CloudStartiGMP6\shell", "", "")
+                SetClassesRootValue("CloudStartiGMP6\shell\open", "", "")
+                SetClassesRootValue("CloudStartiGMP6\shell\open\command", "", """" & InstallPath & """" & " ""%1""")
             End If
             My.Settings.CloudSet = True
             My.Settings.Save()
@@ -2131,5 +2136,11 @@ L1:
         Catch ex As Exception
             If TipError Then MsgBox(ex.Message)
         End Try
+    End Sub
+
+    Private Sub SetClassesRootValue(ByVal subKey As String, ByVal name As String, ByVal value As String)
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(subKey, True)
+            key.SetValue(name, value)
+        End Using
     End Sub
 End Module
