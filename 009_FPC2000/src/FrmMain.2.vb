@@ -66,13 +66,11 @@ Partial Public Class FrmMain
                 Me.ToolStripLabel4.Text = IIf(Define.InitValue(1) = 1, "Config File:", "配置文件：")
                 Me.ToolStripLabel4.Visible = True
 
-                ' This check uses the stored name. A file named "FPC1000D" or "FPC2000D" therefore
-                ' falls through to the generic title.
-                If Define.InitValue(0) = "FPC1000M" Then
+                If Define.InitValue(0) = "FPC1000M" Or Define.InitValue(0) = "FPC1000" Or Define.InitValue(0) = "FPC1000D" Or Define.InitValue(0) = "FPC1000T" Then
 
                     Me.Text = "FPC1000  V" + Application.ProductVersion
 
-                ElseIf Define.InitValue(0) = "FPC2000M" Or Define.InitValue(0) = "FPC2000" Then
+                ElseIf Define.InitValue(0) = "FPC2000M" Or Define.InitValue(0) = "FPC2000" Or Define.InitValue(0) = "FPC2000D" Then
                     Me.Text = "FPC2000  V" + Application.ProductVersion
                 Else
                     Me.Text = NorleNix.Common.ContrConfigName + "  V" + Application.ProductVersion
