@@ -109,7 +109,7 @@ Partial Public Class FrmMain
     Private Sub 端口UToolStripMenuItem_DropDownItemClicked_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 端口UToolStripMenuItem.DropDownItemClicked
 
 
-        For num As Byte = 0 To 端口UToolStripMenuItem.DropDownItems.Count
+        For num As Byte = 0 To 端口UToolStripMenuItem.DropDownItems.Count - 1
             If 端口UToolStripMenuItem.DropDownItems(num).Selected = True Then
                 PortCboMain.SelectedIndex = num
                 Exit Sub
