@@ -313,7 +313,7 @@ Partial Public Class FrmMain
                             jj = j
                             Select Case j
                                 Case 0, 77
-                                    tmmp = Define.GetName(j) & "=" & ParaSet.MainsType_E(Define.IndataConfig(j))
+                                    tmmp = Define.GetName(j) & "=" & ParaSet.MainsType_TW(Define.IndataConfig(j))
                                 Case 5, 8, 12, 16, 20, 24, 25, 45, 48, 51, 55, 60, 64, 68, 83, 86, 89, 92, 95, 98, 102, 106, 110, 114, 115, 119, 125, 130, 139, 140
                                     If Define.IndataConfig(j) = 0 Then
                                         tmmp = Define.GetName(j) & "=不使能"
@@ -755,7 +755,7 @@ Partial Public Class FrmMain
                 ReDim Preserve GetPara(507)
                 tmmp = Nothing
                 If Define.InitValue(1) = 0 Then
-                    GetPara(509 - 9) = "网络使能=" & IIf(Define.IndataConfig(j) = 0, "不使能", "使能")
+                    GetPara(509 - 9) = "网络使能=" & IIf(Define.IndataConfig(949) = 0, "不使能", "使能")
                     ' Each address is four registers joined with dots, for example 956–959 for the
                     ' IP address. Registers 954 and 955 are not printed.
                     GetPara(510 - 9) = "模块MAC地址 =" & CStr(CUInt(Define.IndataConfig(950))) & "." & CStr(CUInt(Define.IndataConfig(951))) & "." & CStr(CUInt(Define.IndataConfig(952))) & "." & CStr(CUInt(Define.IndataConfig(953)))
@@ -763,26 +763,26 @@ Partial Public Class FrmMain
                     GetPara(512 - 9) = "子网掩码 =" & CStr(CUInt(Define.IndataConfig(960))) & "." & CStr(CUInt(Define.IndataConfig(961))) & "." & CStr(CUInt(Define.IndataConfig(962))) & "." & CStr(CUInt(Define.IndataConfig(963)))
                     GetPara(513 - 9) = "网关地址 =" & CStr(CUInt(Define.IndataConfig(964))) & "." & CStr(CUInt(Define.IndataConfig(965))) & "." & CStr(CUInt(Define.IndataConfig(966))) & "." & CStr(CUInt(Define.IndataConfig(967)))
                     GetPara(514 - 9) = "DNS地址 =" & CStr(CUInt(Define.IndataConfig(968))) & "." & CStr(CUInt(Define.IndataConfig(969))) & "." & CStr(CUInt(Define.IndataConfig(970))) & "." & CStr(CUInt(Define.IndataConfig(971)))
-                    GetPara(515 - 9) = "SD卡使能=" & IIf(Define.IndataConfig(j) = 0, "不使能", "使能")
+                    GetPara(515 - 9) = "SD卡使能=" & IIf(Define.IndataConfig(972) = 0, "不使能", "使能")
 
 
                 ElseIf Define.InitValue(1) = 2 Then
-                    GetPara(509 - 9) = "網絡使能=" & IIf(Define.IndataConfig(j) = 0, "不使能", "使能")
+                    GetPara(509 - 9) = "網絡使能=" & IIf(Define.IndataConfig(949) = 0, "不使能", "使能")
                     GetPara(510 - 9) = "模塊MAC地址 =" & CStr(CUInt(Define.IndataConfig(950))) & "." & CStr(CUInt(Define.IndataConfig(951))) & "." & CStr(CUInt(Define.IndataConfig(952))) & "." & CStr(CUInt(Define.IndataConfig(953)))
                     GetPara(511 - 9) = "模塊ip地址 =" & CStr(CUInt(Define.IndataConfig(956))) & "." & CStr(CUInt(Define.IndataConfig(957))) & "." & CStr(CUInt(Define.IndataConfig(958))) & "." & CStr(CUInt(Define.IndataConfig(959)))
                     GetPara(512 - 9) = "子網掩碼 =" & CStr(CUInt(Define.IndataConfig(960))) & "." & CStr(CUInt(Define.IndataConfig(961))) & "." & CStr(CUInt(Define.IndataConfig(962))) & "." & CStr(CUInt(Define.IndataConfig(963)))
                     GetPara(513 - 9) = "網關地址 =" & CStr(CUInt(Define.IndataConfig(964))) & "." & CStr(CUInt(Define.IndataConfig(965))) & "." & CStr(CUInt(Define.IndataConfig(966))) & "." & CStr(CUInt(Define.IndataConfig(967)))
                     GetPara(514 - 9) = "DNS地址 =" & CStr(CUInt(Define.IndataConfig(968))) & "." & CStr(CUInt(Define.IndataConfig(969))) & "." & CStr(CUInt(Define.IndataConfig(970))) & "." & CStr(CUInt(Define.IndataConfig(971)))
-                    GetPara(515 - 9) = "SD卡使能=" & IIf(Define.IndataConfig(j) = 0, "不使能", "使能")
+                    GetPara(515 - 9) = "SD卡使能=" & IIf(Define.IndataConfig(972) = 0, "不使能", "使能")
 
                 Else
-                    GetPara(509 - 9) = "Network=" & IIf(Define.IndataConfig(j) = 0, "Disable", "Enable")
+                    GetPara(509 - 9) = "Network=" & IIf(Define.IndataConfig(949) = 0, "Disable", "Enable")
                     GetPara(510 - 9) = "MAC =" & CStr(CUInt(Define.IndataConfig(950))) & "." & CStr(CUInt(Define.IndataConfig(951))) & "." & CStr(CUInt(Define.IndataConfig(952))) & "." & CStr(CUInt(Define.IndataConfig(953)))
                     GetPara(511 - 9) = "IP Address =" & CStr(CUInt(Define.IndataConfig(956))) & "." & CStr(CUInt(Define.IndataConfig(957))) & "." & CStr(CUInt(Define.IndataConfig(958))) & "." & CStr(CUInt(Define.IndataConfig(959)))
                     GetPara(512 - 9) = "Subnet mask =" & CStr(CUInt(Define.IndataConfig(960))) & "." & CStr(CUInt(Define.IndataConfig(961))) & "." & CStr(CUInt(Define.IndataConfig(962))) & "." & CStr(CUInt(Define.IndataConfig(963)))
                     GetPara(513 - 9) = "Gateway =" & CStr(CUInt(Define.IndataConfig(964))) & "." & CStr(CUInt(Define.IndataConfig(965))) & "." & CStr(CUInt(Define.IndataConfig(966))) & "." & CStr(CUInt(Define.IndataConfig(967)))
                     GetPara(514 - 9) = "DNS =" & CStr(CUInt(Define.IndataConfig(968))) & "." & CStr(CUInt(Define.IndataConfig(969))) & "." & CStr(CUInt(Define.IndataConfig(970))) & "." & CStr(CUInt(Define.IndataConfig(971)))
-                    GetPara(515 - 9) = "SD card=" & IIf(Define.IndataConfig(j) = 0, "Disable", "Enable")
+                    GetPara(515 - 9) = "SD card=" & IIf(Define.IndataConfig(972) = 0, "Disable", "Enable")
                 End If
             End If
             ' Slots holding Nothing are skipped. The line at the upper bound is written without a
