@@ -34,8 +34,10 @@ Partial Public Class FrmMain
         ' InitValue(1) picks the language: 0 is Simplified Chinese, 2 is Traditional Chinese, and
         ' any other value prints in English.
         If InitValue(1) = 0 Then
-            ev.Graphics.DrawString("HGM9XXX模块配置清单", New Font("Arial", 14), Brushes.Black, leftMargin, 10, New StringFormat)
-            ev.Graphics.DrawString("第" & PageNum & "页", New Font("Arial", 10), Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat)
+            Using titleFont As New Font("Arial", 14), pageFont As New Font("Arial", 10), headFormat As New StringFormat
+                ev.Graphics.DrawString("HGM9XXX模块配置清单", titleFont, Brushes.Black, leftMargin, 10, headFormat)
+                ev.Graphics.DrawString("第" & PageNum & "页", pageFont, Brushes.Black, ev.MarginBounds.Width - 100, 30, headFormat)
+            End Using
             Do While x < halflines
 
 
@@ -68,8 +70,10 @@ Partial Public Class FrmMain
 
             Loop
         ElseIf InitValue(1) = 2 Then
-            ev.Graphics.DrawString("HGM9XXX模塊配置清單", New Font("Arial", 14), Brushes.Black, leftMargin, 10, New StringFormat)
-            ev.Graphics.DrawString("第" & PageNum & "頁", New Font("Arial", 10), Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat)
+            Using titleFont As New Font("Arial", 14), pageFont As New Font("Arial", 10), headFormat As New StringFormat
+                ev.Graphics.DrawString("HGM9XXX模塊配置清單", titleFont, Brushes.Black, leftMargin, 10, headFormat)
+                ev.Graphics.DrawString("第" & PageNum & "頁", pageFont, Brushes.Black, ev.MarginBounds.Width - 100, 30, headFormat)
+            End Using
             Do While x < halflines
 
 
@@ -99,8 +103,10 @@ Partial Public Class FrmMain
             Loop
 
         Else
-            ev.Graphics.DrawString("HGM9XXX Configuration", New Font("Arial", 14), Brushes.Black, leftMargin, 10, New StringFormat)
-            ev.Graphics.DrawString("Page " & PageNum, New Font("Arial", 10), Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat)
+            Using titleFont As New Font("Arial", 14), pageFont As New Font("Arial", 10), headFormat As New StringFormat
+                ev.Graphics.DrawString("HGM9XXX Configuration", titleFont, Brushes.Black, leftMargin, 10, headFormat)
+                ev.Graphics.DrawString("Page " & PageNum, pageFont, Brushes.Black, ev.MarginBounds.Width - 100, 30, headFormat)
+            End Using
             Do While x < halflines
 
 
@@ -235,6 +241,8 @@ Partial Public Class FrmMain
             gs.DrawString(">", MyFont, MyBrush, Splitter1.Width / 2 - 8, Splitter1.Height / 2 - 20)
         End If
         gs.Dispose()
+        MyFont.Dispose()
+        MyBrush.Dispose()
     End Sub
 
     Private Sub Splitter1_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Splitter1.MouseCaptureChanged
