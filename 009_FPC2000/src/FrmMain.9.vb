@@ -589,10 +589,9 @@ Partial Public Class FrmMain
                 With TreeView1.Nodes(0).Nodes
                     'Module
                     .Add("Module", "Module Settings")
-                    ' In English, Mains is added for every model. Its lookup below needs no model
-                    ' test, and child positions under this root do not shift by model as they do
-                    ' in the Chinese branches.
-                    .Add("Mains", "Mains")
+                    ' In English, Mains is added by the same model test as in the Chinese
+                    ' branches, so child positions under this root match those trees.
+                    If InitValue(0).EndsWith("20") Then .Add("Mains", "Mains")
                     .Add("Timer", "Timers")
                     .Add("Engine", "Engine")
                     .Add("Gen", "Generator")
@@ -607,11 +606,13 @@ Partial Public Class FrmMain
                     .Add("GSM", "GSM")
                     .Add("Alternative Config", "Alternative Config")
                 End With
-                With TreeView1.Nodes(0).Nodes("Mains").Nodes
-                    .Add("Mains Options")
-                    .Add("Mains Voltage")
-                    .Add("Mains Frequency")
-                End With
+                If InitValue(0).EndsWith("20") Then
+                    With TreeView1.Nodes(0).Nodes("Mains").Nodes
+                        .Add("Mains Options")
+                        .Add("Mains Voltage")
+                        .Add("Mains Frequency")
+                    End With
+                End If
                 With TreeView1.Nodes(0).Nodes("Engine").Nodes
                     .Add("Engine Options")
                     .Add("Engine Battery Voltage")
