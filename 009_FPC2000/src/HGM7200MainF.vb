@@ -594,7 +594,7 @@ Module HGM7200MainF
         If (NorleNix.Common.Com_Hold = True) Then
             Exit Function
         End If
-        For N As UInt16 = 0 To (IndataConfig.GetLongLength(0) - 1) Step 1
+        For N As Integer = 0 To (IndataConfig.GetLongLength(0) - 1) Step 1
             ' The first condition needs CancelFlag to be nonzero, so once cancel is set, the next
             ' index takes the Else path and the function leaves.
             If (((ModConfig(N) <> IndataConfig(N)) And (CancelFlag <> 0))) Then
@@ -1204,11 +1204,11 @@ Module HGM7200MainF
             Else
                 ' This path sends ByteNum as the caller left it; nothing here fills it.
                 If WriteOther Then
-                    If Not ReadWriteZiKu(0, 10, HGM9500_Chinese_Addr, Len(ByteNum), ByteNum) Then
+                    If Not ReadWriteZiKu(0, 10, HGM9500_Other_Addr, Len(ByteNum), ByteNum) Then
                         WorkNum = 0
                         Exit Sub
                     End If
-                    If Not ReadWriteZiKu(0, 9, HGM9500_Chinese_Addr, 2, "0") Then
+                    If Not ReadWriteZiKu(0, 9, HGM9500_Other_Addr, 2, "0") Then
                         WorkNum = 0
                         Exit Sub
                     End If
