@@ -588,7 +588,7 @@ Public Class HGM91XX
                                  "157 可編程傳感器2低停機", _
                                  "158 油溫高警告", _
                                  "159 油溫低警告", _
-                                 "160 油溫低停機", _
+                                 "160 油溫高停機", _
                                  "161 保留", _
                                  "162 箱溫高警告", _
                                  "163 箱溫低警告", _
@@ -1573,6 +1573,8 @@ Public Class HGM91XX
             iTemp += 1
             PrintC(iTemp) = GetName(90) & " = " & CType(IndataConfig(90), UInteger)
             iTemp += 1
+            PrintC(iTemp) = GetName(91) & " = " & CType(IndataConfig(91), UInteger)
+            iTemp += 1
             PrintC(iTemp) = GetName(92) & " = " & EnableLanguage(IndataConfig(92))
             iTemp += 1
             PrintC(iTemp) = GetName(93) & " = " & CType(IndataConfig(93), UInteger)
@@ -2262,7 +2264,7 @@ Public Class HGM91XX
                 ird = iStartandStop - 699
                 Select Case ird
                     Case 0, 2
-                        PrintC(iTemp) = GetName(iStartandStop) & " = " & CH_EN_TW(IndataConfig(iStartandStop), ParaSet.OutputAv_C, ParaSet.OutputAv_E, ParaSet.OutputAv_TW)
+                        ValueString = GetName(iStartandStop) & " = " & CH_EN_TW(IndataConfig(iStartandStop), ParaSet.OutputAv_C, ParaSet.OutputAv_E, ParaSet.OutputAv_TW)
                     Case 1, 3
                         If InitValue(1) = 0 Then '中国地区'20.2.8.1.COM.修改index展示重复,sjgpm强制为0,dsp保持不变。
                             ' The stored output code is used as the index into the Output list,
@@ -2404,7 +2406,9 @@ Public Class HGM91XX
             ' it, raises BeginPrint, PrintPage and EndPrint for each pass.
             PrintPreviewDialog1.ShowDialog()
         Catch ex As Exception
-            streamToPrint.Close() '关闭流
+            If streamToPrint IsNot Nothing Then
+                streamToPrint.Close() '关闭流
+            End If
             MsgBox(Common.Info(ParaSet.info_Text.打印发生错误))
             Exit Sub
         End Try
