@@ -388,7 +388,7 @@ Partial Public Module Initial_Value
             ' Every other model overwrites them with the three names below.
             If InitValue(0) = "HGM9510" Or InitValue(0) = "HGM9520" Or InitValue(0) = "HGM9530" Or InitValue(0) = "HGM9540" Then '单
             Else
-                GetActionName(i + 3) = "市电输入功率限制"
+                GetActionName(i + 3) = "市电输出功率限制"
                 GetActionName(i + 4) = "母排容量不足"
                 GetActionName(i + 5) = "最少开机数没达到"
             End If
@@ -538,8 +538,8 @@ Partial Public Module Initial_Value
             If InitValue(0) = "HGM9560" Or InitValue(0) = "HGM9580" Then
                 GetActionName(i + 3) = "母排过频警告"
                 GetActionName(i + 4) = "母排欠频警告"
-                GetActionName(i + 5) = "发母排过压警告"
-                GetActionName(i + 6) = "母排欠压警"
+                GetActionName(i + 5) = "母排过压警告"
+                GetActionName(i + 6) = "母排欠压警告"
                 GetActionName(i + 7) = "母排过流警告"
             Else
                 GetActionName(i + 3) = "发电过频警告"
@@ -1514,8 +1514,13 @@ Partial Public Module Initial_Value
             GetActionName(i + 15) = "ECU警告"
 
             i = i + 16
-            GetActionName(i + 0) = "發電缺相警告"
-            GetActionName(i + 1) = "發電逆相序警告"
+            If InitValue(0) = "HGM9560" Or InitValue(0) = "HGM9580" Then
+                GetActionName(i + 0) = "母排缺相警告"
+                GetActionName(i + 1) = "母排逆相序警告"
+            Else
+                GetActionName(i + 0) = "發電缺相警告"
+                GetActionName(i + 1) = "發電逆相序警告"
+            End If
             GetActionName(i + 2) = "同步失敗報警"
             GetActionName(i + 3) = "電流不平衡警告"
             GetActionName(i + 4) = "接地故障警告"
@@ -1908,11 +1913,11 @@ Partial Public Module Initial_Value
             GetActionName(i + 5) = "AIN8傳感器2高"
             GetActionName(i + 6) = "AIN8傳感器2低"
             GetActionName(i + 7) = "保留"
-            GetActionName(i + 8) = "AIN8傳感器32開路"
+            GetActionName(i + 8) = "AIN8傳感器3開路"
             GetActionName(i + 9) = "AIN8傳感器3高"
             GetActionName(i + 10) = "AIN8傳感器3低"
             GetActionName(i + 11) = "保留"
-            GetActionName(i + 12) = "AIN8傳感器42開路"
+            GetActionName(i + 12) = "AIN8傳感器4開路"
             GetActionName(i + 13) = "AIN8傳感器4高"
             GetActionName(i + 14) = "AIN8傳感器4低"
             GetActionName(i + 15) = "保留"
@@ -2295,7 +2300,7 @@ Partial Public Module Initial_Value
                 If RealTimeData(170) = 9311 Or RealTimeData(170) = 9321 Then
                     GetActionName(i + 1) = "Maintenance 1 Due"
                 Else
-                    GetActionName(i + 1) = "Maintenance 2 Due"
+                    GetActionName(i + 1) = "Maintenance Due"
                 End If
                 GetActionName(i + 2) = "Reverse Power"
                 GetActionName(i + 3) = "Over Power"
@@ -2306,6 +2311,8 @@ Partial Public Module Initial_Value
                         ' The key keeps the no-stop wording required by JianKong17.
                         GetActionName(i + CInt([Enum].Parse(GetType(JianKong17), str))) = "Input" & j & "Trip"
                     Next
+                    GetActionName(i + 14) = "Exp DI Com Fail"
+                    GetActionName(i + 15) = "Exp DOUT Com Fail"
                 Else
                     For j As Integer = 1 To 10
                         str = "输入口" & j & "跳闸不停机"
@@ -2387,10 +2394,10 @@ Partial Public Module Initial_Value
                 GetActionName(i + 1) = "Under Speed"
                 GetActionName(i + 2) = "Loss of Speed Signal"
                 If InitValue(0) = "HGM9560" Or InitValue(0) = "HGM9580" Then
-                    GetActionName(i + 3) = "Gen Over Frequency"
-                    GetActionName(i + 4) = "Gen Under Frequency"
-                    GetActionName(i + 5) = "Gen Over Voltage"
-                    GetActionName(i + 6) = "Gen Under Voltage"
+                    GetActionName(i + 3) = "Bus Over Frequency"
+                    GetActionName(i + 4) = "Bus Under Frequency"
+                    GetActionName(i + 5) = "Bus Over Voltage"
+                    GetActionName(i + 6) = "Bus Under Voltage"
                 Else
                     GetActionName(i + 3) = "Gen Over Frequency"
                     GetActionName(i + 4) = "Gen Under Frequency"
@@ -2477,9 +2484,9 @@ Partial Public Module Initial_Value
                     GetActionName(i + 9) = "Sensor2 High"
                     GetActionName(i + 10) = "Sensor2 Low"
                     GetActionName(i + 11) = "Reserved"
-                    GetActionName(i + 12) = "Sensor2 Open"
-                    GetActionName(i + 13) = "Sensor2 High"
-                    GetActionName(i + 14) = "Sensor2 Low"
+                    GetActionName(i + 12) = "Sensor3 Open"
+                    GetActionName(i + 13) = "Sensor3 High"
+                    GetActionName(i + 14) = "Sensor3 Low"
                     GetActionName(i + 15) = "Reserved"
                 End If
 
