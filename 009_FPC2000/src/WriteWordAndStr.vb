@@ -44,6 +44,9 @@ Public Module WriteWordAndStr
         tempLowU8 = StrUcode And &HFF
         ' Each glyph is 24 bytes and the table starts at code 12288. For example, code 12290 reads
         ' bytes 48 to 71.
+        If StrUcode < 12288 Then    ' 点阵表之前的编码，给出默认数据
+            Return "000000000000000000000000000000000000000000000000"
+        End If
         ifindex = (StrUcode - 12288) * 24
 
         strtmp = Application.StartupPath & "\hzk12f.dat"    '打开字库
