@@ -18,8 +18,8 @@ Partial Public Class FrmMain
         ' InitValue(0). Because D models are stored under their M name, FPC1000D or FPC2000D never
         ' match here and are rebuilt on every read.
         If Define.InitValue(0) <> Define.CurrentMonitorModuleName Then                  '如果选择的控制器名不一样
-            Define.InitValue(0) = Define.CurrentMonitorModuleName
             strModule = Define.InitValue(0)
+            Define.InitValue(0) = Define.CurrentMonitorModuleName
             ' D variants share the M configuration. For example, FPC2000D builds an FPC2000M
             ' controller and gets the "FPC2000" title. FPC1000T is not mapped and keeps its own
             ' name.
@@ -116,7 +116,7 @@ Partial Public Class FrmMain
                     Exit Sub
                 End If
 
-                Dim typeFrm As New FPC1000M_D.FrmWarning
+                Using typeFrm As New FPC1000M_D.FrmWarning
                 ' WConfig is set only when the operator confirms in the warning dialog. Cancel
                 ' leaves no write pending.
                 If typeFrm.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -125,6 +125,7 @@ Partial Public Class FrmMain
                     Me.ToolStripProgressBar1.Visible = False
                     Exit Sub
                 End If
+                End Using
 
             Case "FPC2000M", "FPC2000D"
                 If (NorleNix.Common.MainConnContrType <> "FPC2000M" And NorleNix.Common.ShowConnContrType <> "FPC2000D") Then
@@ -133,13 +134,14 @@ Partial Public Class FrmMain
                     Exit Sub
                 End If
 
-                Dim typeFrm As New FPC2000M_D.FrmWarning
+                Using typeFrm As New FPC2000M_D.FrmWarning
                 If typeFrm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     NorleNix.Common.ComCmd.WConfig = True
                 Else
                     Me.ToolStripProgressBar1.Visible = False
                     Exit Sub
                 End If
+                End Using
             Case Else
                 ' Other models can be written only after a read has loaded the tree for the same
                 ' model name.
