@@ -142,7 +142,7 @@ Public Class BigConfig
                             Continue For
                         End If
                     End If
-                    If ReadWriteData(ModAddrShow, &H6, ConfigList.Item(index).Address, ConfigList.Item(index).IndataValue, Nothing, -1, -1) = False Then
+                    If ReadWriteData(ModAddr, &H6, ConfigList.Item(index).Address, ConfigList.Item(index).IndataValue, Nothing, -1, -1) = False Then
                         If MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.RetryCancel + MsgBoxStyle.Exclamation) = MsgBoxResult.Retry Then
                             ' Next adds one back, so the same register is tried again.
                             index -= 1
