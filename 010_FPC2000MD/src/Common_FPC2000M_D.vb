@@ -156,7 +156,7 @@ Partial Module Common_FPC2000M_D
                     SendData(9) = NorleNix.Common.CRCH
                 ElseIf FunNum = &HA Then
                     ' An empty write sends nothing and returns True straight away.
-                    If SendLength = 0 Then Return True
+                    If SendLength = 0 Then RData = True : GoTo L1
                     ' A frame is 7 header bytes, SendLength data bytes and 2 CRC bytes, so a full
                     ' 96-byte frame is 105 bytes. Byte 6 holds the count in one byte, which
                     ' FrameLeng 96 keeps in range.
@@ -313,6 +313,12 @@ Partial Module Common_FPC2000M_D
                         RData = True
                     Else
                         RData = False
+                        Tmr_OutTimes -= 1
+                        If Tmr_OutTimes > 0 Then
+                            Continue Do
+                        Else
+                            GoTo L1
+                        End If
                     End If
                 Else
                     '将数据转化成字节
@@ -546,7 +552,8 @@ L1:
                     NorleNix.Common.Calc_CRC(SendData(NowAddr))
                     System.Windows.Forms.Application.DoEvents()
                 Next
-                RData = True
+                RData = (SendData(0) = Addr And SendData(1) = FunNum And SendData(4) = (((StartAddr + InStart) >> 8) And &HFF) And _
+                    SendData(5) = ((StartAddr + InStart) And &HFF))
 
                 If Not RData Then
                     Tmr_OutTimes -= 1
@@ -857,11 +864,12 @@ L1:
                 System.Windows.Forms.Application.DoEvents()
             End While
             Tmr_Rxd.Enabled = False
+            If Not (SendData(0) = Addr And SendData(1) = FunNum) Then GoTo L1
 
             If NowWriteZK = True Then
                 ' Progress runs from 30 to 100 and counts frames finished before this one. For
                 ' example, 1040 characters make 10 frames, shown as 30, 37 and so on up to 93.
-                NorleNix.Common.ProgressBar.Value = 30 + (DataLengCopy \ ErrNum - DataLeng \ ErrNum) * 70 / (DataLengCopy \ ErrNum)
+                NorleNix.Common.ProgressBar.Value = 30 + (DataLengCopy \ ErrNum - DataLeng \ ErrNum) * 70 / IIf(DataLengCopy \ ErrNum = 0, 1, DataLengCopy \ ErrNum)
             End If
 
 
@@ -1197,6 +1205,7 @@ L1:
                 End If
             Else
                 Pic.Visible = False
+                Pic.Tag = False
             End If
         End If
     End Sub
