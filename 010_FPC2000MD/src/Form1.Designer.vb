@@ -229,9 +229,9 @@ Partial Class Form1
         Me.Panel1.Controls.Add(Me.GroupBox8)
         Me.Panel1.Controls.Add(Me.GroupBox2)
         Me.Panel1.Controls.Add(Me.GroupBox1)
-        Me.Panel1.Location = New System.Drawing.Point(260, -300)
+        Me.Panel1.Location = New System.Drawing.Point(260, 0)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(807, 1300)
+        Me.Panel1.Size = New System.Drawing.Size(807, 882)
         Me.Panel1.TabIndex = 1
         '
         'GroupBox6
