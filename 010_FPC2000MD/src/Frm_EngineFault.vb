@@ -199,63 +199,63 @@ Public Class Frm_EngineFault
             CheckBox1.Text = "振铃使能"
 
             Me.CheckBox4.Text = "发动机温度高"
-            Label1.Text = "报警类型"
+            Label2.Text = "报警类型"
             CheckBox3.Text = "振铃使能"
 
             Me.CheckBox6.Text = "发动机温度低"
-            Label1.Text = "报警类型"
+            Label3.Text = "报警类型"
             CheckBox5.Text = "振铃使能"
 
             Me.CheckBox8.Text = "机油压力低"
-            Label1.Text = "报警类型"
+            Label4.Text = "报警类型"
             CheckBox7.Text = "振铃使能"
 
             Me.CheckBox10.Text = "起动失败"
-            Label1.Text = "报警类型"
+            Label5.Text = "报警类型"
             CheckBox9.Text = "振铃使能"
 
             Me.CheckBox12.Text = "运行时故障"
-            Label1.Text = "报警类型"
+            Label6.Text = "报警类型"
             CheckBox11.Text = "振铃使能"
 
             Me.CheckBox14.Text = ""
-            Label1.Text = "报警类型"
+            Label7.Text = "报警类型"
             CheckBox13.Text = "振铃使能"
 
             Me.CheckBox16.Text = ""
-            Label1.Text = "报警类型"
+            Label8.Text = "报警类型"
             CheckBox15.Text = "振铃使能"
 
             Me.CheckBox18.Text = "ECM备用位置"
-            Label1.Text = "报警类型"
+            Label9.Text = "报警类型"
             CheckBox17.Text = "振铃使能"
 
             Me.CheckBox20.Text = "ECM故障"
-            Label1.Text = "报警类型"
+            Label10.Text = "报警类型"
             CheckBox19.Text = "振铃使能"
 
             Me.CheckBox22.Text = "燃油喷射故障"
-            Label1.Text = "报警类型"
+            Label11.Text = "报警类型"
             CheckBox21.Text = "振铃使能"
 
             Me.CheckBox24.Text = "PLD吸入压力低"
-            Label1.Text = "报警类型"
+            Label12.Text = "报警类型"
             CheckBox23.Text = "振铃使能"
 
             Me.CheckBox26.Text = "原水温度高"
-            Label1.Text = "报警类型"
+            Label13.Text = "报警类型"
             CheckBox25.Text = "振铃使能"
 
             Me.CheckBox28.Text = "原水流量低"
-            Label1.Text = "报警类型"
+            Label14.Text = "报警类型"
             CheckBox27.Text = "振铃使能"
 
             Me.CheckBox30.Text = "电池1故障"
-            Label1.Text = "报警类型"
+            Label15.Text = "报警类型"
             CheckBox29.Text = "振铃使能"
 
             Me.CheckBox32.Text = "电池2故障"
-            Label1.Text = "报警类型"
+            Label16.Text = "报警类型"
             CheckBox31.Text = "振铃使能"
 
 
