@@ -103,7 +103,6 @@ Public Class Frm_EnvTemp
             EditConfig_5.CName = "设置值"
             EditConfig_4.CName = "返回值"
             EditConfig_3.CName = "延时值"
-        ElseIf Language = _Language.English Then
         Else
             CheckBox18.Text = "Temperature High Set"
             Label9.Text = "Action Type"
