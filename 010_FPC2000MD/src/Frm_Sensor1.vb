@@ -187,6 +187,10 @@ Public Class Frm_Sensor1
             End If
         ElseIf ComboBox4.SelectedIndex = 0 Then '温度
             EditConfig_1.CView = EditConfig_1.CValue & "°C," & Format(32 + EditConfig_1.CValue * 1.8, "###") & "°F"
+        ElseIf ComboBox4.SelectedIndex = 1 Then 'Modbus
+            EditConfig_1.CView = EditConfig_1.CValue & "℃"
+        ElseIf ComboBox4.SelectedIndex = 3 Then '液位
+            EditConfig_1.CView = EditConfig_1.CValue & "%"
         End If
     End Sub
 
@@ -205,12 +209,13 @@ Public Class Frm_Sensor1
                 EditConfig_1.CNumPoint = 1
                 EditConfig_1.CRange = "(-327.6-327.6)MPa"
                 EditConfig_1.CUnit = "MPa"
-                EditConfig_1.CView = Format(pressure / 10, "0.0") & "MPa(" & Format(pressure * 14.5, "0.0") & "psi," & Format(pressure, "0") & "bar)"
                 ' The isMPa check means choosing the same unit again does not rewrite CValue.
                 If isMPa = False Then
+                    pressure = pressure / 100
                     EditConfig_1.CValue = Format(pressure, "0.0")
                     isMPa = True
                 End If
+                EditConfig_1.CView = Format(pressure / 10, "0.0") & "MPa(" & Format(pressure * 14.5, "0.0") & "psi," & Format(pressure, "0") & "bar)"
             Else '单位kPa
                 EditConfig_1.CNTScale = 1L
                 EditConfig_1.CNumIncrement = 1
@@ -219,11 +224,12 @@ Public Class Frm_Sensor1
                 EditConfig_1.CNumPoint = 0
                 EditConfig_1.CRange = "(-3276-3276)kPa"
                 EditConfig_1.CUnit = "kPa"
-                EditConfig_1.CView = pressure & "kPa(" & Format(pressure * 0.145, "0.0") & "psi," & Format(pressure / 100, "0.0") & "bar)"
                 If isMPa = True Then
+                    pressure = pressure * 100
                     EditConfig_1.CValue = pressure
                     isMPa = False
                 End If
+                EditConfig_1.CView = pressure & "kPa(" & Format(pressure * 0.145, "0.0") & "psi," & Format(pressure / 100, "0.0") & "bar)"
             End If
         ElseIf ComboBox4.SelectedIndex = 1 Or ComboBox4.SelectedIndex = 0 Then '温度
             EditConfig_1.CNTScale = 1L
