@@ -131,7 +131,7 @@ Module WorkMain_FPC2000M_D
                         If ComCmd.ReadMonitorData Then '接收读接口参数命令
 
                             If Not ReadWriteDataShow(ModAddrShow, 3, Addr_Monitor, 58, Nothing) Then '读工况
-                                WorkNum = 0
+                                WorkNum = 0 : Exit Sub
                             Else
                                 For s As Integer = 0 To 58 - 1
                                     RealTimeData(s) = InDataShow(s)
@@ -161,7 +161,7 @@ Module WorkMain_FPC2000M_D
 
                     '菜单中断
                     If Not ReadWriteDataShow(ModAddrShow, 3, Addr_Monitor + 0, 7, Nothing) Then
-                        WorkNum = 0
+                        WorkNum = 0 : Exit Sub
                     Else
                         For s As Integer = 0 To 7 - 1
                             RealTimeData(0 + s) = InDataShow(s)
@@ -639,11 +639,11 @@ Module WorkMain_FPC2000M_D
                     For i = 0 To JZDataBuf.Length - 1
                         If ComCmd.ShowAdjustTime Then
                             If JZDataBuf(i) <> 65535L Then
-                                If Not ReadWriteDataShow(ModAddr, 6, (ComCmd.WriteJZData And UShort.MaxValue) + i, JZDataBuf(i), Nothing) Then WorkNum = 0 : ComCmd.WriteJZData = 0 : Exit Sub
+                                If Not ReadWriteDataShow(ModAddrShow, 6, (ComCmd.WriteJZData And UShort.MaxValue) + i, JZDataBuf(i), Nothing) Then WorkNum = 0 : ComCmd.WriteJZData = 0 : Exit Sub
                             End If
                         Else
                             If JZDataBuf(i) <> 65535L Then
-                                If Not ReadWriteDataShow(ModAddr, 6, (ComCmd.WriteJZData And UShort.MaxValue) + i, JZDataBuf(i), Nothing) Then WorkNum = 0 : ComCmd.WriteJZData = 0 : Exit Sub
+                                If Not ReadWriteDataShow(ModAddrShow, 6, (ComCmd.WriteJZData And UShort.MaxValue) + i, JZDataBuf(i), Nothing) Then WorkNum = 0 : ComCmd.WriteJZData = 0 : Exit Sub
                             End If
                         End If
                     Next
