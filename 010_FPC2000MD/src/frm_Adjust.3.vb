@@ -200,6 +200,7 @@ Partial Public Class frm_Adjust
     Private Sub Button15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         ' A zero reading leaves without queuing anything. This also blocks the offset branch,
         ' which does not divide.
+        If ComCmd.WriteJZData <> 0 Then Exit Sub
         If RealTimeData(20) = 0 Then Exit Sub
         ' Only one value is sent; the number added to Addr_9200 picks its target.
         ReDim JZDataBuf(0)
@@ -235,6 +236,7 @@ Partial Public Class frm_Adjust
 
     Private Sub Button14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         ' Same zero-reading rule as Button15: no division by zero, and no offset write either.
+        If ComCmd.WriteJZData <> 0 Then Exit Sub
         If RealTimeData(22) = 0 Then Exit Sub
         ReDim JZDataBuf(0)
         If ExtRSensorType2 = 1 Then
