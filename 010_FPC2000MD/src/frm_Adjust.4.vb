@@ -78,7 +78,7 @@ Partial Public Class frm_Adjust
             If RealTimeData(22) = 0 Then
                 JZDataBuf(3) = &HFFFF
             Else
-                JZDataBuf(3) = CLng((NumericUpDown10.Value * 100 * JZSJDataShow(7)) / RealTimeData(22))
+                JZDataBuf(3) = CLng((NumericUpDown10.Value * 100 * JZSJDataShow(3)) / RealTimeData(22))
                 If JZDataBuf(3) < 700 Or JZDataBuf(3) > 1300 Then
                     JZDataBuf(3) = &HFFFF
                     Err.SetIconAlignment(NumericUpDown10, ErrorIconAlignment.MiddleLeft)
