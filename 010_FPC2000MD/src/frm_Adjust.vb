@@ -209,13 +209,13 @@ Partial Public Class frm_Adjust
             '传感器1,0~5V和4~20TA
             If BigConfig_3500.ConfigList(1).ModValue = 2 Then
                 If RSensorType <> 1 Then
+                    ' For types 1 and 0, Maximum is raised before Value is assigned.
+                    ' Changing Maximum also clamps Value to the new range.
+                    NumericUpDown7.Maximum = 1000
                     NumericUpDown7.Value = 12
                     NumericUpDown7.DecimalPlaces = 2
                     NumericUpDown7.Increment = 0.01
                     RSensorType = 1
-                    ' In the timer's own steps, Value is assigned before Maximum is changed.
-                    ' Changing Maximum also clamps Value to the new range.
-                    NumericUpDown7.Maximum = 1000
                 End If
             ElseIf BigConfig_3500.ConfigList(1).ModValue = 3 Then
                 If RSensorType <> 2 Then
@@ -229,11 +229,11 @@ Partial Public Class frm_Adjust
                 End If
             Else
                 If RSensorType <> 0 Then
+                    NumericUpDown7.Maximum = 1000
                     NumericUpDown7.Value = 300
                     NumericUpDown7.DecimalPlaces = 1
                     NumericUpDown7.Increment = 0.1
                     RSensorType = 0
-                    NumericUpDown7.Maximum = 1000
                 End If
             End If
 
@@ -253,11 +253,11 @@ Partial Public Class frm_Adjust
             '传感器2,0~5V和4~20TA
             If BigConfig_3544.ConfigList(1).ModValue = 2 Then
                 If RSensorType2 <> 1 Then
+                    NumericUpDown4.Maximum = 1000
                     NumericUpDown4.Value = 12
                     NumericUpDown4.DecimalPlaces = 2
                     NumericUpDown4.Increment = 0.01
                     RSensorType2 = 1
-                    NumericUpDown4.Maximum = 1000
                 End If
             ElseIf BigConfig_3544.ConfigList(1).ModValue = 3 Then
                 If RSensorType2 <> 2 Then
@@ -269,11 +269,11 @@ Partial Public Class frm_Adjust
                 End If
             Else
                 If RSensorType2 <> 0 Then
+                    NumericUpDown4.Maximum = 1000
                     NumericUpDown4.Value = 300
                     NumericUpDown4.DecimalPlaces = 1
                     NumericUpDown4.Increment = 0.1
                     RSensorType2 = 0
-                    NumericUpDown4.Maximum = 1000
                 End If
             End If
 
@@ -291,11 +291,11 @@ Partial Public Class frm_Adjust
             '传感器3,0~5V和4~20TA
             If BigConfig_3588.ConfigList(1).ModValue = 2 Then
                 If RSensorType3 <> 1 Then
+                    NumericUpDown5.Maximum = 1000
                     NumericUpDown5.Value = 12
                     NumericUpDown5.DecimalPlaces = 2
                     NumericUpDown5.Increment = 0.01
                     RSensorType3 = 1
-                    NumericUpDown5.Maximum = 1000
                 End If
             ElseIf BigConfig_3588.ConfigList(1).ModValue = 3 Then
                 If RSensorType3 <> 2 Then
@@ -307,11 +307,11 @@ Partial Public Class frm_Adjust
                 End If
             Else
                 If RSensorType3 <> 0 Then
+                    NumericUpDown5.Maximum = 1000
                     NumericUpDown5.Value = 300
                     NumericUpDown5.DecimalPlaces = 1
                     NumericUpDown5.Increment = 0.1
                     RSensorType3 = 0
-                    NumericUpDown5.Maximum = 1000
                 End If
             End If
 
@@ -329,11 +329,11 @@ Partial Public Class frm_Adjust
             '传感器4,0~5V和4~20TA
             If BigConfig_3632.ConfigList(1).ModValue = 2 Then
                 If RSensorType4 <> 1 Then
+                    NumericUpDown6.Maximum = 1000
                     NumericUpDown6.Value = 12
                     NumericUpDown6.DecimalPlaces = 2
                     NumericUpDown6.Increment = 0.01
                     RSensorType4 = 1
-                    NumericUpDown6.Maximum = 1000
                 End If
             ElseIf BigConfig_3632.ConfigList(1).ModValue = 3 Then
                 If RSensorType4 <> 2 Then
@@ -345,11 +345,11 @@ Partial Public Class frm_Adjust
                 End If
             Else
                 If RSensorType4 <> 0 Then
+                    NumericUpDown6.Maximum = 1000
                     NumericUpDown6.Value = 300
                     NumericUpDown6.DecimalPlaces = 1
                     NumericUpDown6.Increment = 0.1
                     RSensorType4 = 0
-                    NumericUpDown6.Maximum = 1000
                 End If
             End If
 
@@ -367,11 +367,11 @@ Partial Public Class frm_Adjust
             '传感器5,0~5V和4~20TA
             If BigConfig_3676.ConfigList(1).ModValue = 2 Then
                 If RSensorType5 <> 1 Then
+                    NumericUpDown26.Maximum = 1000
                     NumericUpDown26.Value = 12
                     NumericUpDown26.DecimalPlaces = 2
                     NumericUpDown26.Increment = 0.01
                     RSensorType5 = 1
-                    NumericUpDown26.Maximum = 1000
                 End If
             ElseIf BigConfig_3676.ConfigList(1).ModValue = 3 Then
                 If RSensorType5 <> 2 Then
@@ -383,11 +383,11 @@ Partial Public Class frm_Adjust
                 End If
             Else
                 If RSensorType5 <> 0 Then
+                    NumericUpDown26.Maximum = 1000
                     NumericUpDown26.Value = 300
                     NumericUpDown26.DecimalPlaces = 1
                     NumericUpDown26.Increment = 0.1
                     RSensorType5 = 0
-                    NumericUpDown26.Maximum = 1000
                 End If
             End If
 
@@ -425,6 +425,11 @@ Partial Public Class frm_Adjust
             Button19.Enabled = False
 
             Button21.Enabled = False
+
+            Button23.Enabled = False
+            Button22.Enabled = False
+            Button25.Enabled = False
+            Button24.Enabled = False
 
             LabelUA1.Text = "---"
             LabelUB1.Text = "---"
@@ -694,9 +699,11 @@ Partial Public Class frm_Adjust
     ''' and type 0 computes a signed offset.
     ''' </summary>
     Private Sub Button11_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        If ComCmd.WriteJZData <> 0 Then Exit Sub
         ' A zero reading would divide by zero in the ratio branches, so it stops all three
         ' branches.
         If RealTimeData(10) = 0 Then Exit Sub
+        If RealTimeData(11) = 32767 Or RealTimeData(11) = 65535 Then Exit Sub
         ReDim JZDataBuf(0)
         If RSensorType = 1 Then 'NTC1,有扩展传感器(0~5V)
             ' The reference is multiplied by 100 to match the hundredths scale of word 10. For
