@@ -18,7 +18,7 @@ Partial Public Class frm_Adjust
     Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' A zero reading is ignored silently, with nothing queued. This also keeps the factor
         ' branches from dividing by zero.
-        If RealTimeData(12) = 0 OrElse WriteJZData <> 0 Then
+        If RealTimeData(12) = 0 OrElse RealTimeData(13) = 32767 OrElse RealTimeData(13) = 65535 OrElse WriteJZData <> 0 Then
 
         Else
             ' The buffer is resized before the range check, so a rejected value stays in it. The
@@ -67,7 +67,7 @@ Partial Public Class frm_Adjust
     End Sub
 
     Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        If RealTimeData(14) = 0 OrElse WriteJZData <> 0 Then
+        If RealTimeData(14) = 0 OrElse RealTimeData(15) = 32767 OrElse RealTimeData(15) = 65535 OrElse WriteJZData <> 0 Then
 
         Else
             ReDim JZDataBuf(0)
@@ -108,7 +108,7 @@ Partial Public Class frm_Adjust
     End Sub
 
     Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        If RealTimeData(16) = 0 OrElse WriteJZData <> 0 Then
+        If RealTimeData(16) = 0 OrElse RealTimeData(17) = 32767 OrElse RealTimeData(17) = 65535 OrElse WriteJZData <> 0 Then
 
         Else
             ReDim JZDataBuf(0)
@@ -146,7 +146,7 @@ Partial Public Class frm_Adjust
     End Sub
 
     Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
-        If RealTimeData(18) = 0 OrElse WriteJZData <> 0 Then
+        If RealTimeData(18) = 0 OrElse RealTimeData(19) = 32767 OrElse RealTimeData(19) = 65535 OrElse WriteJZData <> 0 Then
 
         Else
             ReDim JZDataBuf(0)
