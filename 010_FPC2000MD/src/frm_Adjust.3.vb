@@ -202,6 +202,7 @@ Partial Public Class frm_Adjust
         ' which does not divide.
         If ComCmd.WriteJZData <> 0 Then Exit Sub
         If RealTimeData(20) = 0 Then Exit Sub
+        If RealTimeData(21) = 32767 Or RealTimeData(21) = 65535 Then Exit Sub
         ' Only one value is sent; the number added to Addr_9200 picks its target.
         ReDim JZDataBuf(0)
         If ExtRSensorType = 1 Then
@@ -238,6 +239,7 @@ Partial Public Class frm_Adjust
         ' Same zero-reading rule as Button15: no division by zero, and no offset write either.
         If ComCmd.WriteJZData <> 0 Then Exit Sub
         If RealTimeData(22) = 0 Then Exit Sub
+        If RealTimeData(23) = 32767 Or RealTimeData(23) = 65535 Then Exit Sub
         ReDim JZDataBuf(0)
         If ExtRSensorType2 = 1 Then
             JZDataBuf(0) = NumericUpDown10.Value * 100 * JZSJDataShow(1) / RealTimeData(22)
