@@ -486,7 +486,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         Me.NumericUpDown15.Value = CDec(Voltage_B)
 
         ' Calling the click handler sets NumericUpDown11's precision and increment for the stored
-        ' type, and it also sets NumericUpDown11's value. A type other than 0, 1 or 2 leaves the
+        ' type; the stored value is put back after it. A type other than 0, 1 or 2 leaves the
         ' radio buttons as they are.
         If FlexSensor2Type = 0 Then
             RadioButton3.Checked = True
@@ -498,6 +498,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             RadioButton5.Checked = True
             RadioButton5_Click(Nothing, Nothing)
         End If
+        Me.NumericUpDown11.Value = Sensor_Flexible2
 
         If FlexSensor4Type = 0 Then
             RadioButton6.Checked = True
@@ -598,12 +599,15 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         ' handler reapplies that type's precision.
         If RadioButton3.Checked = True Then
             RadioButton3_Click(Nothing, Nothing)
+            Sensor_Flexible2 = Me.NumericUpDown11.Value
             FlexSensor2Type = 0
         ElseIf RadioButton4.Checked = True Then
             RadioButton4_Click(Nothing, Nothing)
+            Sensor_Flexible2 = Me.NumericUpDown11.Value
             FlexSensor2Type = 1
         ElseIf RadioButton5.Checked = True Then
             RadioButton5_Click(Nothing, Nothing)
+            Sensor_Flexible2 = Me.NumericUpDown11.Value
             FlexSensor2Type = 2
         End If
 
