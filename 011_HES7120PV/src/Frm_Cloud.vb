@@ -48,7 +48,6 @@ Public Class Frm_Cloud
             ' degree. For example, 116.397128° is stored as 116397128, so register 60 holds 1776
             ' and register 59 holds 5192.
             Dim hy As Double = CU16toInt32(BigConfig_Network.ConfigList(60).IndataValue, BigConfig_Network.ConfigList(59).IndataValue, True) / 1000000
-            TextBox5.Text = Format(hy, "0.000000") '经度
             pase = pase2(hy)
             NumericUpDown1.Value = pase(0) '度
             NumericUpDown2.Value = pase(1) '分
@@ -56,13 +55,14 @@ Public Class Frm_Cloud
             ' would then skip every field after it, so the seconds are clamped first.
             If pase(2) > 59.9999 Then pase(2) = 59.9999
             NumericUpDown3.Value = pase(2) '秒
+            TextBox5.Text = Format(hy, "0.000000") '经度
             hy = CU16toInt32(BigConfig_Network.ConfigList(62).IndataValue, BigConfig_Network.ConfigList(61).IndataValue, True) / 1000000
-            TextBox6.Text = Format(hy, "0.000000") '纬度
             pase = pase2(hy)
             NumericUpDown4.Value = pase(0) '度
             NumericUpDown5.Value = pase(1) '分
             If pase(2) > 59.9999 Then pase(2) = 59.9999
             NumericUpDown6.Value = pase(2) '秒
+            TextBox6.Text = Format(hy, "0.000000") '纬度
 
             EditConfig_3.CValue = CU16toInt32(BigConfig_Network.ConfigList(64).IndataValue, BigConfig_Network.ConfigList(63).IndataValue, True) '海拔
             EditConfig_2.CValue = BigConfig_Network.ConfigList(65).IndataValue  '历史数据间隔
@@ -183,7 +183,7 @@ Public Class Frm_Cloud
     End Sub
 
     Private Sub TextBox5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox5.KeyPress, TextBox6.KeyPress
-        If latitudeCharSet.IndexOf(e.KeyChar) = -1 Or e.KeyChar = "%" Or e.KeyChar = "'" Then
+        If latitudeCharSet.IndexOf(e.KeyChar) = -1 And e.KeyChar <> Chr(8) Or e.KeyChar = "%" Or e.KeyChar = "'" Then
             e.Handled = True
         End If
     End Sub
