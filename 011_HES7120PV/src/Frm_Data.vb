@@ -112,6 +112,7 @@ Public Class Frm_Data
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim hFile As Integer = 0
         Try
             Dim strCaption As String
             Dim i As Integer = 0
@@ -135,7 +136,7 @@ Public Class Frm_Data
             Dim Pathname As String = sdg.FileName
             ' FreeFile returns a file number not already in use. Output mode creates the file, or
             ' overwrites an existing one.
-            Dim hFile As Integer = FreeFile()
+            hFile = FreeFile()
             FileOpen(hFile, Pathname, OpenMode.Output)
             For i = 0 To DataGridView1.Columns.Count - 1
                 If DataGridView1.Columns(i).Visible Then
@@ -185,6 +186,7 @@ Public Class Frm_Data
             MsgBox(Info(info_Text.保存历史记录成功), MsgBoxStyle.Information, Info(info_Text.提示))
 
         Catch ex As Exception
+            If hFile <> 0 Then FileClose(hFile)
             MsgBox(ex.ToString)
         End Try
     End Sub
