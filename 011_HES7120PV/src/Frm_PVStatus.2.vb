@@ -16,6 +16,11 @@ Partial Public Class Frm_PVStatus
             Label74.Text = sensor(2)
             Label1.Text = sensor(3)
             Label2.Text = sensor(4)
+            Label44.Text = "- - -"
+            Label40.Text = "- - -"
+            Label75.Text = "- - -"
+            Label3.Text = "- - -"
+            Label4.Text = "- - -"
             Label90.Text = "- - -"
             Label132.Text = "- - -"
             Label133.Visible = False
@@ -326,7 +331,7 @@ Partial Public Class Frm_PVStatus
             lblStr.Enabled = False
             lblValue.Text = "- - -"
             lblValue.Enabled = False
-        ElseIf (BigConfig_Sensor.ConfigList(CureType).ModValue = 0) Then   '开关量
+        ElseIf (BigConfig_Sensor.ConfigList(SensorType).ModValue = 0) Then   '开关量
             lblStr.Enabled = True
             lblValue.Text = "- - -"
             lblValue.Enabled = False
