@@ -656,6 +656,7 @@ Partial Public Class Frm_PVStatus
 
         ' The bitmap goes into the form field because the PrintPage handler, not this method,
         ' draws it. It must be set before Print is called.
+        If image IsNot Nothing Then image.Dispose()
         image = encoder.Encode(TextBox1.Text)
 
         Me.Print_BarCode.PrinterSettings.DefaultPageSettings.PrinterSettings.PrinterName = Mod_QRcode.PrinterPara.打印机名称
