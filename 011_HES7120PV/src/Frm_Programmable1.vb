@@ -707,7 +707,7 @@ Public Class Frm_Programmable1
         ' after the dialog closes. The write to CurveDefine.Curve_Index must stay before
         ' ShowDialog.
         Me.ComboBox1.SelectedIndex = CurveDefine.Curve_Index
-        from.Close()
+        from.Dispose()
     End Sub
 #End Region
 
