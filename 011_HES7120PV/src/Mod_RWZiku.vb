@@ -66,6 +66,7 @@ Module Mod_RWZiku
         Dim WriteNum As UShort
 
         Dim Flag_End_InVal As Boolean
+        Dim RxdOk As Boolean
 
         Flag_End_InVal = True
         SendCount = 0
@@ -165,14 +166,16 @@ Module Mod_RWZiku
             End If
 
             Tmr_Rxd_Flag = False
+            RxdOk = False
             Tmr_Rxd.Interval = 300
             Tmr_Rxd.Enabled = True
 
             ' Waits up to 300 ms. DoEvents keeps the form responsive and lets the timer set
-            ' Tmr_Rxd_Flag. A timeout and the reply's contents do not change the result; only
-            ' Com_Err, a failed WriteReport or a runtime error makes the call return False.
+            ' Tmr_Rxd_Flag. The reply's contents do not change the result; a timeout, Com_Err,
+            ' a failed WriteReport or a runtime error makes the call return False.
             Do While Not Tmr_Rxd_Flag
                 If USB_HID_HES7120_PV.ReadReport(SendBuf) = True Then
+                    RxdOk = True
                     Exit Do
                 ElseIf Tmr_Rxd_Flag = True Then
                     Exit Do
@@ -180,6 +183,7 @@ Module Mod_RWZiku
                 Application.DoEvents()
             Loop
             Tmr_Rxd.Enabled = False
+            If Not RxdOk Then GoTo Err_Handle
 
 
             If (startProgressBar <> -1) Then
@@ -380,6 +384,7 @@ Err_Handle:
                 ' A byte of 250 or more starts a two-byte index into ConstHZ_Str + NewHZ_Str: FA
                 ' 05 is index 5 and FB 02 is index 258. Both strings must keep the order the
                 ' module stores.
+                If i + 1 >= ByteValue.Count Then Exit For
                 StrIndex = (ByteValue(i) - 250) * 256 + ByteValue(i + 1)
 
                 If StrIndex >= Len(HZString) Then
