@@ -471,7 +471,7 @@ Module WorkMain_HES7120_PV
                 End Select
                 If ClearMoreEvent() = False Then
                     MsgBox(Info(info_Text.清除历史记录失败), MsgBoxStyle.Information, Info(info_Text.提示))
-                    ComCmd.ClrEventLog = False
+                    ComCmd.ClrMoreEventLog = False
                 Else
                     MsgBox(Info(info_Text.清除历史记录成功), MsgBoxStyle.Information, Info(info_Text.提示))
                 End If
