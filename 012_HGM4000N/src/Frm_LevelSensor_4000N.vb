@@ -45,13 +45,11 @@ Public Class Frm_LevelSensor_4000N
     End Sub
 
     ''' <summary>
-    ''' One try block covers every field, so the first bad index stops the rest. The remaining
-    ''' controls keep their designer defaults.
+    ''' The combo lists are set last, so a stored index outside a list stops only the combo
+    ''' settings; the other fields are already loaded, and an unselected combo is not written back.
     ''' </summary>
     Private Sub ReadValue()
         Try
-            ComboBox1.SelectedIndex = BigConfig_1000.ConfigList(83).IndataValue
-            ComboBox2.SelectedIndex = BigConfig_1000.ConfigList(45).IndataValue
             ' The input type is kept in the high byte of entry 79. A zero high byte maps to index
             ' 0, and any nonzero high byte maps to index 1.
             If (BigConfig_1000.ConfigList(79).IndataValue >> 8) = 0 Then
@@ -69,6 +67,8 @@ Public Class Frm_LevelSensor_4000N
 
             CheckBox1.Checked = IIf(BigConfig_2000.ConfigList(32).IndataValue = 1, True, False)
             EditConfig_4.CValue = BigConfig_2000.ConfigList(33).IndataValue
+            ComboBox1.SelectedIndex = BigConfig_1000.ConfigList(83).IndataValue
+            ComboBox2.SelectedIndex = BigConfig_1000.ConfigList(45).IndataValue
         Catch ex As Exception
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
@@ -78,8 +78,8 @@ Public Class Frm_LevelSensor_4000N
   
     Private Sub WriteValue()
         Try
-            BigConfig_1000.ConfigList(83).IndataValue = ComboBox1.SelectedIndex
-            BigConfig_1000.ConfigList(45).IndataValue = ComboBox2.SelectedIndex
+            If ComboBox1.SelectedIndex >= 0 Then BigConfig_1000.ConfigList(83).IndataValue = ComboBox1.SelectedIndex
+            If ComboBox2.SelectedIndex >= 0 Then BigConfig_1000.ConfigList(45).IndataValue = ComboBox2.SelectedIndex
 
             ' The low byte of entry 79 is always kept. Index 0 clears the high byte, and any other
             ' index sets it to 3. For example, 0x0105 becomes 0x0005, or 773 (0x0305).
