@@ -329,7 +329,7 @@ Module ParaSet_4000N
                                                    "05 Close Gen Output", "06 Reserved", "07 Open ATS", "08 Raise Speed Control", "09 Drop Speed Control", _
                                                    "10 Run Output", "11 Fuel Pump Control", "12 High Speed Control", "13 In Auto Mode", "14 Fuel Relay Output", _
                                                    "15 Excite Generator", "16 Cooler Output", "17 Louver Control", "18 Shutdown Alarm Output", "19 Audibel Alarm", _
-                                                   "20 Heater Control", "21 Reserved", "22 Fuel Relay", "23 ECU Stop", "24 ECU Power", _
+                                                   "20 Heater Control", "21 Reserved", "22 Start Relay", "23 ECU Stop", "24 ECU Power", _
                                                    "25 ECU Warn", "26 ECU Shutdown", "27 ECU Com Fail", "28 Speed Raise Relay", "29 Speed Drop Relay", _
                                                    "30 Reserved", "31 Reserved"}
 
@@ -354,7 +354,7 @@ Module ParaSet_4000N
                                                    "05 Close Gen Output", "06 Close Mains Output", "07 Open ATS", "08 Raise Speed Control", "09 Drop Speed Control", _
                                                    "10 Run Output", "11 Fuel Pump Control", "12 High Speed Control", "13 In Auto Mode", "14 Fuel Relay Output", _
                                                    "15 Excite Generator", "16 Cooler Output", "17 Louver Control", "18 Shutdown Alarm Output", "19 Audibel Alarm", _
-                                                   "20 Heater Control", "21 Reserved", "22 Fuel Relay", "23 ECU Stop", "24 ECU Power", _
+                                                   "20 Heater Control", "21 Reserved", "22 Start Relay", "23 ECU Stop", "24 ECU Power", _
                                                    "25 ECU Warn", "26 ECU Shutdown", "27 ECU Com Fail", "28 Speed Raise Pulse", "29 Speed Drop Pulse", _
                                                    "30 Reserved", "31 Reserved"}
 
@@ -569,11 +569,11 @@ Module ParaSet_4000N
 
     Public Alarm3_C() As String = New String() {"起动继电器输出", "燃油继电器输出", "可编程输出口1", "可编程输出口2", "可编程输出口3", "可编程输出口4", "可编程输出口5", "维护时间到警告"}
     Public Alarm3_TW() As String = New String() {"起動繼電器輸出", "燃油繼電器輸出", "可編程輸出口1", "可編程輸出口2", "可編程輸出口3", "可編程輸出口4", "可編程輸出口5", "維護時間到警告"}
-    Public Alarm3_E() As String = New String() {"Start Relay", "Fuel Relay", "Flexible Sensor 1", "Flexible Sensor 2", "Flexible Sensor 3", "Flexible Sensor 4", "Flexible Sensor 5", "Maintenance Time warn"}
+    Public Alarm3_E() As String = New String() {"Start Relay", "Fuel Relay", "Flexible Output 1", "Flexible Output 2", "Flexible Output 3", "Flexible Output 4", "Flexible Output 5", "Maintenance Time warn"}
 
     Public Alarm4_C() As String = New String() {"市电故障", "市电正常", "市电过压", "市电欠压", "市电缺相", "市电丢失", "充电器充电失败警告", "过功率警告"}
     Public Alarm4_TW() As String = New String() {"市電故障", "市電正常", "市電過壓", "市電欠壓", "市電缺相", "市電丟失", "充電器充電失敗警告", "過功率警告"}
-    Public Alarm4_E() As String = New String() {"市电故障", "市电正常", "市电过压", "市电欠压", "市电缺相", "Mains Lost", "Failed to charge IN", "Over Power warn"}
+    Public Alarm4_E() As String = New String() {"Mains Failed", "Mains Normal", "Mains Over Volt", "Mains Under Volt", "Mains Loss of Phase", "Mains Lost", "Failed to charge IN", "Over Power warn"}
 
     Public Alarm5_C() As String = New String() {"发电正常", "发电过压警告", "发电欠压警告", "发电过频警告", "发电欠频警告", "发电过流警告", "定时不开机时间内", "ECU警告"}
     Public Alarm5_TW() As String = New String() {"發電正常", "發電過壓警告", "發電欠壓警告", "發電過頻警告", "發電欠頻警告", "發電過流警告", "定時不開機時間內", "ECU警告"}
