@@ -510,6 +510,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             RadioButton10.Checked = True
             RadioButton10_Click(Nothing, Nothing)
         End If
+        Me.NumericUpDown13.Value = Sensor_Flexible4
 
     End Sub
 
@@ -613,12 +614,15 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
         If RadioButton6.Checked = True Then
             RadioButton6_Click(Nothing, Nothing)
+            Sensor_Flexible4 = Me.NumericUpDown13.Value
             FlexSensor4Type = 0
         ElseIf RadioButton11.Checked = True Then
             RadioButton11_Click(Nothing, Nothing)
+            Sensor_Flexible4 = Me.NumericUpDown13.Value
             FlexSensor4Type = 1
         ElseIf RadioButton10.Checked = True Then
             RadioButton10_Click(Nothing, Nothing)
+            Sensor_Flexible4 = Me.NumericUpDown13.Value
             FlexSensor4Type = 2
         End If
 
