@@ -163,6 +163,7 @@ Public Class Frm_Event
             FileClose(file)
             MsgBox(Info(ParaSet_HES7120_PV.info_Text.保存历史记录成功), MsgBoxStyle.Information, Info(ParaSet_HES7120_PV.info_Text.提示))
         Catch ex As Exception
+            If file <> 0 Then FileClose(file)
             MsgBox(ex.ToString())
         End Try
 
