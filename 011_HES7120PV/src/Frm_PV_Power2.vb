@@ -218,7 +218,7 @@ Public Class Frm_PV_Power2
         CurveDefine.Curve_DefineName = _Curve_DefineName.功率曲线温度
         Dim frm As New Frm_curve
         frm.ShowDialog()
-        frm.Close()
+        frm.Dispose()
 
     End Sub
 
@@ -240,7 +240,7 @@ Public Class Frm_PV_Power2
         CurveDefine.Curve_DefineName = _Curve_DefineName.功率曲线温度
         Dim frm As New Frm_curve
         frm.ShowDialog()
-        frm.Close()
+        frm.Dispose()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -261,7 +261,7 @@ Public Class Frm_PV_Power2
         CurveDefine.Curve_DefineName = _Curve_DefineName.功率曲线温度
         Dim frm As New Frm_curve
         frm.ShowDialog()
-        frm.Close()
+        frm.Dispose()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
@@ -284,7 +284,7 @@ Public Class Frm_PV_Power2
         CurveDefine.Curve_DefineName = _Curve_DefineName.功率曲线光辐射照度
         Dim frm As New Frm_curve
         frm.ShowDialog()
-        frm.Close()
+        frm.Dispose()
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -305,7 +305,7 @@ Public Class Frm_PV_Power2
         CurveDefine.Curve_DefineName = _Curve_DefineName.功率曲线光辐射照度
         Dim frm As New Frm_curve
         frm.ShowDialog()
-        frm.Close()
+        frm.Dispose()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -326,6 +326,6 @@ Public Class Frm_PV_Power2
         CurveDefine.Curve_DefineName = _Curve_DefineName.功率曲线光辐射照度
         Dim frm As New Frm_curve
         frm.ShowDialog()
-        frm.Close()
+        frm.Dispose()
     End Sub
 End Class
