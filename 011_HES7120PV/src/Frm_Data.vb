@@ -206,7 +206,7 @@ Public Class Frm_Data
         ' (series, sample) layout built in Load.
         dlg.Tag = Points
         dlg.ShowDialog()
-        dlg.Close()
+        dlg.Dispose()
     End Sub
 
 
