@@ -171,7 +171,7 @@ Public Class Frm_LevelSensor_4000N
         Frm_curve_4000N.ShowDialog()
         ' The dialog may change Curve_Index, so the selection is read back after it closes.
         Me.ComboBox1.SelectedIndex = CurveDefine.Curve_Index
-        Frm_curve_4000N.Close()
+        Frm_curve_4000N.Dispose()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
