@@ -882,7 +882,7 @@ Public Module ParaSet_9530N
         "005 Custom Period 5", "006 Custom Period 6", "007 Custom Combined 1", "008 Custom Combined 2", "009 Custom Combined 3",
         "010 Custom Combined 4", "011 Custom Combined 5", "012 Custom Combined 6", "013 Reserved", "014 Reserved",
         "015 Gas Choke On", "016 Gas Ignition", "017 Air Flap Control", "018 Audible Alarm", "019 Louver Control",
-        "020 Fuel Pump Control", "021 Heater Control", "022 Cooler Control", "023 Reserved", "024 Generator Excite ",
+        "020 Fuel Pump Control", "021 Heater Control", "022 Cooler Control", "023 Pre-fuel", "024 Generator Excite ",
         "025 Pre-lubricate", "026 Remote Control ", "027 Reserved", "028 Sync Indication ", "029 Close Gen Output",
         "030 Open Gen Output", "031 Reserved", "032 Reserved", "033 Start Relay", "034 Fuel Relay",
         "035 Idle Control", "036 Speed Raise Relay", "037 Speed Drop Relay", "038 Energise to Stop", "039 Speed Drop Pulse",
