@@ -639,10 +639,11 @@ l1:
         ModPassword = InData(0)   '读取模块密码
 
         If ModPassword <> ContrPassword Then
-            Dim PwForm As New InPW
-            ' When the unit's password differs, closing InPW with OK counts as a match.
-            If PwForm.ShowDialog = DialogResult.OK Then Return ReadPWResult.密码正确
-            Return ReadPWResult.密码错误
+            Using PwForm As New InPW
+                ' When the unit's password differs, closing InPW with OK counts as a match.
+                If PwForm.ShowDialog = DialogResult.OK Then Return ReadPWResult.密码正确
+                Return ReadPWResult.密码错误
+            End Using
         End If
         Return ReadPWResult.密码正确
 
@@ -786,7 +787,7 @@ l1:
             Tmr_Rxd.Enabled = False
             ' Progress runs from 30 toward 100 by finished frames. With 1040 characters (10
             ' frames) the bar reads 30 after the first frame and 37 after the second.
-            If NowWriteZK Then ProgressBar.Value = 30 + (Dataleng_Temp \ 104 - DataLeng \ 104) * 70 / (Dataleng_Temp \ 104)
+            If NowWriteZK Then ProgressBar.Value = 30 + (Dataleng_Temp \ 104 - DataLeng \ 104) * 70 / Math.Max(1, Dataleng_Temp \ 104)
             If DataLeng <= 104 Then Exit Do
             AddrStep += 104
             DataLeng = DataLeng - 104
@@ -835,9 +836,12 @@ l1:
                 If Asc(strtemp) = 128 Or AscW(strtemp) < 247 Then
                     GoTo 100
                 End If
-                ' A wide character on position 22 is replaced by a space, as it would need
-                ' position 23.
-                If i = 22 Then strtemp = " "
+                ' A wide character on the last position is replaced by a space, as it would need
+                ' one position more.
+                If i = length Then
+                    strtemp = " "
+                    GoTo 100
+                End If
                 i += 1
                 ' Each character enters the font list only once. The Text compare ignores case.
                 If InStr(StrWord, strtemp, CompareMethod.Text) = 0 And InStr(OtherStrWord, strtemp, CompareMethod.Text) = 0 Then   ' 增加汉字
