@@ -274,6 +274,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             Button30.Enabled = True
             Button32.Enabled = True
             Button33.Enabled = True
+            Button43.Enabled = True
             Button44.Enabled = True
             Button45.Enabled = True
 
