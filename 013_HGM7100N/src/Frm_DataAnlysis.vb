@@ -101,6 +101,8 @@ Public Class Frm_DataAnlysis
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim i As Integer = 0
+        Dim myFileNo As Integer = 0
+        Dim fileOpened As Boolean = False
         Try
             ' OrElse keeps Rows(0) from being read when the grid has no rows.
             If DataGridView1.Rows.Count = 0 OrElse Trim(DataGridView1.Rows(0).Cells(0).Value) = "" Then
@@ -118,9 +120,9 @@ Public Class Frm_DataAnlysis
             If my_SaveDialog.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
             Dim my_File As String
             my_File = my_SaveDialog.FileName
-            Dim myFileNo As Integer
             myFileNo = FreeFile()
             FileOpen(myFileNo, my_File, OpenMode.Output)
+            fileOpened = True
             Dim m As Integer
             ' Count - 2 stops before the last column, which is the "Read" button, so it is not
             ' exported.
@@ -165,9 +167,14 @@ Public Class Frm_DataAnlysis
                 Print(myFileNo, vbCrLf)
             Next
             FileClose(myFileNo)
+            fileOpened = False
             MsgBox(Common_7100N.Info(ParaSet_7100N.info_Text.保存历史记录成功), MsgBoxStyle.Information, Common_7100N.Info(ParaSet_7100N.info_Text.提示))
 
         Catch ex As Exception
+            If fileOpened Then
+                fileOpened = False
+                FileClose(myFileNo)
+            End If
             MsgBox(ex.ToString)
         End Try
     End Sub
@@ -177,6 +184,7 @@ Public Class Frm_DataAnlysis
         myfrm.Tag = MoreEventRecord
         myfrm.ShowDialog()
         myfrm.Close()
+        myfrm.Dispose()
 
 
     End Sub
