@@ -51,6 +51,11 @@ Public Class Frm_Event1
 
     End Sub
 
+    Private Sub Frm_Event_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler Common_7100N.ReadOverEvent, AddressOf ReadLog
+        RemoveHandler Common_7100N.Clear_Event, AddressOf ClearDatagridView
+    End Sub
+
     Public Sub ReadLog()
         Dim i As Integer
 
@@ -163,6 +168,9 @@ Public Class Frm_Event1
             FileClose(file)
             MsgBox(Info(ParaSet_7100N.info_Text.保存历史记录成功), MsgBoxStyle.Information, Info(ParaSet_7100N.info_Text.提示))
         Catch ex As Exception
+            If file <> 0 Then
+                FileClose(file)
+            End If
             MsgBox(ex.ToString())
         End Try
 
