@@ -180,7 +180,7 @@ Partial Public Class Frm_GenStatus
 
             Label136.Text = NorleNix.SharedFun.GetLanString(Define_7100N.RealTimeData(Define_7100N.RTONO.ATSStatus), ParaSet_7100N.ATSState7100_C, ParaSet_7100N.ATSState7100_TW, ParaSet_7100N.ATSState7100_E)
 
-            If Not (Define_7100N.RealTimeData(Define_7100N.RTONO.Timer_ATS) = 0) And (Define_7100N.RealTimeData(Define_7100N.RTONO.ATSStatus) = 3 Or Define_7100N.RealTimeData(Define_7100N.RTONO.ATSStatus) = 4 Or Define_7100N.RealTimeData(Define_7100N.RTONO.Timer_ATS) = 5 Or Define_7100N.RealTimeData(Define_7100N.RTONO.Timer_ATS) = 6) Then
+            If Not (Define_7100N.RealTimeData(Define_7100N.RTONO.Timer_ATS) = 0) And (Define_7100N.RealTimeData(Define_7100N.RTONO.ATSStatus) = 3 Or Define_7100N.RealTimeData(Define_7100N.RTONO.ATSStatus) = 4 Or Define_7100N.RealTimeData(Define_7100N.RTONO.ATSStatus) = 5 Or Define_7100N.RealTimeData(Define_7100N.RTONO.ATSStatus) = 6) Then
                 Label137.Text = CStr(Define_7100N.RealTimeData(Define_7100N.RTONO.Timer_ATS)) & "s"
                 Label103.Visible = True
                 Label137.Visible = True
@@ -257,14 +257,14 @@ Partial Public Class Frm_GenStatus
             Hex56a = Hex(Define_7100N.RealTimeData(Define_7100N.RTONO.an_ChangeWarnInputHigh_a))
             Hex56b = Hex(Define_7100N.RealTimeData(Define_7100N.RTONO.an_ChangeWarnInputLow_a))
 
-            ' A single "0" is prepended when the text is shorter than four characters: 1A3 becomes
+            ' Zeros are prepended until the text is four characters long: 1A3 becomes
             ' 01A3. Pieces are then joined with no separator.
-            If Len(Hex12a) < 4 Then Hex12a = "0" & Hex12a
-            If Len(Hex12b) < 4 Then Hex12b = "0" & Hex12b
-            If Len(Hex34a) < 4 Then Hex34a = "0" & Hex34a
-            If Len(Hex34b) < 4 Then Hex34b = "0" & Hex34b
-            If Len(Hex56a) < 4 Then Hex56a = "0" & Hex56a
-            If Len(Hex56b) < 4 Then Hex56b = "0" & Hex56b
+            If Len(Hex12a) < 4 Then Hex12a = Hex12a.PadLeft(4, "0"c)
+            If Len(Hex12b) < 4 Then Hex12b = Hex12b.PadLeft(4, "0"c)
+            If Len(Hex34a) < 4 Then Hex34a = Hex34a.PadLeft(4, "0"c)
+            If Len(Hex34b) < 4 Then Hex34b = Hex34b.PadLeft(4, "0"c)
+            If Len(Hex56a) < 4 Then Hex56a = Hex56a.PadLeft(4, "0"c)
+            If Len(Hex56b) < 4 Then Hex56b = Hex56b.PadLeft(4, "0"c)
             Me.TextBox1.Text = Hex12a & Hex12b & Hex34a & Hex34b & Hex56a & Hex56b
 
             ' Both controller types read the same function settings, but HGM7110N looks the names
