@@ -117,7 +117,8 @@ Module HGM7100NMain_F
                     If Temp = 0 Then
                         Temp = InStr(OtherStrWord, str) + Len(StrWord)
                         If Temp = Len(StrWord) Then
-                            Temp = InStr(LabelStrWord, str) + Len(StrWord) + Len(OtherStrWord)
+                            Temp = InStr(LabelStrWord, str)
+                            If Temp > 0 Then Temp = Temp + Len(StrWord) + Len(OtherStrWord)
                         End If
                     End If
                     If Temp = 0 Then
@@ -185,7 +186,8 @@ Module HGM7100NMain_F
                     If Temp = 0 Then
                         Temp = InStr(OtherStrWord, str) + Len(StrWord)
                         If Temp = Len(StrWord) Then
-                            Temp = InStr(LabelStrWord, str) + Len(StrWord) + Len(OtherStrWord)
+                            Temp = InStr(LabelStrWord, str)
+                            If Temp > 0 Then Temp = Temp + Len(StrWord) + Len(OtherStrWord)
                         End If
                     End If
                     If Temp = 0 Then
@@ -301,7 +303,7 @@ Module HGM7100NMain_F
         outstr = Trim(outstr)
         ' Removes control characters, including the zero padding written by
         ' string_Conversion_A_NoSpace, which Trim leaves in place.
-        display = System.Text.RegularExpressions.Regex.Replace(outstr, "[\u0000-\u001F|\u007F|\u0081|\u008D|\u008F|\u0090|\u009D]", "")
+        display = System.Text.RegularExpressions.Regex.Replace(outstr, "[\u0000-\u001F\u007F\u0081\u008D\u008F\u0090\u009D]", "")
         Return (display)
     End Function
 
