@@ -136,6 +136,7 @@ Public Class BigConfig
                             ' Step back one so Next repeats the same entry. The user can retry any
                             ' number of times.
                             n = n - 1
+                            GoTo h
                         Else
                             rv = False
                             GoTo quit
