@@ -127,9 +127,9 @@ LOOP2:
             SendBuf(9) = CRCH
 
         ElseIf FunNum = 10 Then   '写多字
-            ' A zero-length write returns True before anything is sent and without touching
-            ' ComData_Err or Com_Hold.
-            If ByteLeng = 0 Then Return True
+            ' A zero-length write returns True before anything is sent. It releases Com_Hold and
+            ' does not touch ComData_Err.
+            If ByteLeng = 0 Then Com_Hold = False : Return True
             ' The frame is 7 header bytes, then ByteLeng data bytes, then 2 CRC bytes. For a
             ' 54-byte chunk that is 63 bytes. ByteLeng has to fit in one byte, and the chunk sizes
             ' 54 and 120 keep it there.
@@ -308,10 +308,16 @@ LOOP2:
             Else
                 ' A TCP reply holds only the data bytes, starting at index 0, with no address,
                 ' function or count header, so no ByteNum offset is applied.
-                For i = 0 To StartPos - 1 Step 2
-                    InData(i \ 2 + RXByteNum) = SendBuf(i)
-                    InData((i \ 2 + RXByteNum)) = (InData(i \ 2 + RXByteNum) << 8) + SendBuf(i + 1)
-                Next
+                If FunNum = 1 Then
+                    For i = 0 To StartPos - 1
+                        RealTimeByteData(i) = SendBuf(i)
+                    Next
+                Else
+                    For i = 0 To StartPos - 1 Step 2
+                        InData(i \ 2 + RXByteNum) = SendBuf(i)
+                        InData((i \ 2 + RXByteNum)) = (InData(i \ 2 + RXByteNum) << 8) + SendBuf(i + 1)
+                    Next
+                End If
                 ReadSuccess = True
             End If
             ' LoopNumber is set once per call and never reset between chunks, so three failed
@@ -450,6 +456,7 @@ LOOP1:
         If USB_Com Then
             If USB_HID_9700.WriteReport(SendBytes) = 0 Then GoTo PErr
         Else
+            GoTo PErr
 
         End If
 
@@ -463,9 +470,9 @@ LOOP1:
         Tmr_Rxd_Flag = False
         Tmr_Rxd.Interval = 1000
         Tmr_Rxd.Enabled = True
-        Do Until Tmr_Rxd_Flag = True
+        Do
             If USB_HID_9700.ReadReport(SendBytes) Then Exit Do
-            If Tmr_Rxd_Flag = True Then Exit Do
+            If Tmr_Rxd_Flag = True Then GoTo PErr
             Application.DoEvents()
         Loop
         Tmr_Rxd.Enabled = False
@@ -476,6 +483,7 @@ LOOP1:
             Calc_CRC(SendBytes(i))
             Application.DoEvents()
         Next
+        If SendBytes(SendBytes.Length - 2) <> CRCL Or SendBytes(SendBytes.Length - 1) <> CRCH Then GoTo PErr
         ReadSuccess = True
         If startProgressBar <> -1 Then
             ProgressBar.Value = startProgressBar + Math.Floor(((RXByteNumTmp \ start) + 1) * (endProgressBar - startProgressBar) / RXDataLeng)
@@ -981,7 +989,7 @@ LOOP2:
         If USB_Com Then
             If USB_HID_9700.WriteReport(SendBytes) = 0 Then GoTo PErr
         Else
-
+            GoTo PErr
         End If
 
         '发送完毕准备读取返回数据
@@ -1460,13 +1468,13 @@ PErr:
             If Astr < 0 Or Astr >= 128 Then
                 ' The same encoding rules apply here, but Length counts bytes. Only the first
                 ' Length bytes are copied into Pdata, so the caller's array is changed in place.
-                If istr.Count >= Length * 2 - 3 Then Exit For
+                If istr.Count >= Length - 2 Then Exit For
                 '第一个是高8位
                 istr.Add((Astr >> 8) And &HFF)
                 '第二个是低8位
                 istr.Add((Astr And &HFF))
             Else
-                If istr.Count >= Length * 2 - 2 Then Exit For
+                If istr.Count >= Length - 1 Then Exit For
                 istr.Add(Astr)
             End If
         Next
