@@ -315,12 +315,12 @@ Public Class Frm_4LoadLevels
                         Me.Label22.Text = Format$((Me.TrackBar3.Value / 1000), "###0.00") & " lag(" & Format$(WuGong, "###0.0") & " kvar:" & Format$(((WuGong / PF2) * 100.0F), "0.0") & "%)"
                         H7Value = CInt(WuGong / PF2 * 10000.0F) / 10000
                     ElseIf ((WuGong / PF2) * 100.0F) > 100.0F Then
-                        If (YouGong <> 0) And (TrackBar3.Value <> 100) Then
+                        If (YouGong <> 0) And (TrackBar3.Value <> 1000) Then
                             ' The requested PF needs more kvar than PF2 allows, so the active
                             ' setpoint is lowered until Q equals PF2: P = PF2 * pf / sqrt(1 -
                             ' pf^2). PF2 60 and pf 0.800 give P 80. Assigning TrackBar2 raises its
                             ' ValueChanged handler.
-                            Me.TrackBar2.Value = ((PF2 * TrackBar3.Value) * 1000) / (YouGong * Math.Sqrt(1000000 - (TrackBar3.Value * TrackBar3.Value)))
+                            Me.TrackBar2.Value = Math.Sign(Me.TrackBar2.Value) * CInt(((PF2 * TrackBar3.Value) * 1000) / (YouGong * Math.Sqrt(1000000 - (TrackBar3.Value * TrackBar3.Value))))
                         End If
                         If WuGong > PF2 Then
                             Label22.Text = Format$((TrackBar3.Value / 1000), "###0.00") & " lag(" & Format$(PF2, "###0.0") & " kvar: 100.0%)"
@@ -387,7 +387,7 @@ Public Class Frm_4LoadLevels
                         TrackBar3.Value = PF1 * 1000
                     End If
                     ' The root is skipped when the PF slider or the active setpoint is 0.
-                    If ((Me.TrackBar2.Value * YouGong) ^ 2 / (Me.TrackBar3.Value / 100) ^ 2 - (Me.TrackBar2.Value * YouGong) ^ 2) <> 0 And (Me.TrackBar3.Value / 100) <> 0 Then
+                    If ((Me.TrackBar2.Value * YouGong) ^ 2 / (Me.TrackBar3.Value / 1000) ^ 2 - (Me.TrackBar2.Value * YouGong) ^ 2) <> 0 And (Me.TrackBar3.Value / 100) <> 0 Then
                         WuGong = Math.Sqrt(((Me.TrackBar2.Value * YouGong / 1000) ^ 2) / ((Me.TrackBar3.Value / 1000) ^ 2) - ((Me.TrackBar2.Value * YouGong / 1000) ^ 2))
                     End If
                 End If
@@ -396,8 +396,8 @@ Public Class Frm_4LoadLevels
                         Me.Label22.Text = Format$(Me.TrackBar3.Value / 1000, "0.00") & " lag(" & Format$(WuGong, "0.0") & " kvar:" & Format$(((WuGong / PF2) * 100.0F), "0.0") & "%)"
                         H7Value = CInt(WuGong / PF2 * 10000.0F) / 10000
                     ElseIf ((WuGong / PF2) * 100.0F) > 100.0F Then
-                        If (YouGong <> 0) And (TrackBar3.Value <> 100) Then
-                            Me.TrackBar2.Value = ((PF2 * TrackBar3.Value) * 1000) / (YouGong * Math.Sqrt(1000000 - (TrackBar3.Value * TrackBar3.Value)))
+                        If (YouGong <> 0) And (TrackBar3.Value <> 1000) Then
+                            Me.TrackBar2.Value = Math.Sign(Me.TrackBar2.Value) * CInt(((PF2 * TrackBar3.Value) * 1000) / (YouGong * Math.Sqrt(1000000 - (TrackBar3.Value * TrackBar3.Value))))
                         End If
                         If WuGong > PF2 Then
                             Label22.Text = Format$((TrackBar3.Value / 1000), "0.00") & " lag(" & Format$(PF2, "0.0") & " kvar: 100.0%)"
@@ -432,7 +432,7 @@ Public Class Frm_4LoadLevels
             ElseIf Me.RadioButton4.Checked() Then
                 ' This is the same Q formula as in RadioButton3_Click, with load configuration
                 ' entry 2 as the kW base; a slider at 0 skips it.
-                If ((Me.TrackBar2.Value * BigConfig_Load.ConfigList(2).IndataValue) ^ 2 / (Me.TrackBar3.Value / 100) ^ 2 - (Me.TrackBar2.Value * BigConfig_Load.ConfigList(2).IndataValue) ^ 2) <> 0 And (Me.TrackBar3.Value / 100) <> 0 Then
+                If ((Me.TrackBar2.Value * BigConfig_Load.ConfigList(2).IndataValue) ^ 2 / (Me.TrackBar3.Value / 1000) ^ 2 - (Me.TrackBar2.Value * BigConfig_Load.ConfigList(2).IndataValue) ^ 2) <> 0 And (Me.TrackBar3.Value / 100) <> 0 Then
                     WuGong = Math.Sqrt((Me.TrackBar2.Value * BigConfig_Load.ConfigList(2).IndataValue / 1000) ^ 2 / (Me.TrackBar3.Value / 1000) ^ 2 - (Me.TrackBar2.Value * BigConfig_Load.ConfigList(2).IndataValue / 1000) ^ 2)
                 End If
                 Me.Label24.Text = Format$(Me.TrackBar2.Value / 10, "###0.0") & "%(" & Format$((BigConfig_Load.ConfigList(2).IndataValue * TrackBar2.Value) / 1000, "0.0") & "kW)"
@@ -605,9 +605,14 @@ Public Class Frm_4LoadLevels
             ' Minimum is still 0 would throw.
             ComboBox1.SelectedIndex = BigConfig_Sync.ConfigList(67).IndataValue
             TrackBar2.Value = Cint16(BigConfig_Sync.ConfigList(68).IndataValue)
+            RadioButton3.Checked = True
             TrackBar3.Value = BigConfig_Sync.ConfigList(70).IndataValue
             If BigConfig_Sync.ConfigList(69).IndataValue = 1 Then
+                ' Register 70 holds the kvar share, so it is loaded in kvar entry first and then
+                ' carried over into the PF slider.
+                TrackBar3_ValueChanged(TrackBar3, System.EventArgs.Empty)
                 RadioButton4.Checked = True
+                RadioButton3_Click(RadioButton4, System.EventArgs.Empty)
             Else
                 RadioButton3.Checked = True
             End If
