@@ -127,6 +127,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(0)
         Try
             JZDataBuf(0) = CLng(NumericUpDown12.Value * 10 * RXishu.Current(3) / (Math.Abs(RValue.Current(3) - 1) + 1))
