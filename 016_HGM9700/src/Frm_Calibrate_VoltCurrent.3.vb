@@ -204,7 +204,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         NumericUpDown15.Value = Voltage_B  '传感器系数-电压
         NumericUpDown19.Value = Voltage_D
         ' The click handler applies this type's DecimalPlaces and Increment, and also its default
-        ' reading. That replaces the value set on NumericUpDown11 above. A type outside 0..2
+        ' reading, so the stored reading is set again afterwards. A type outside 0..2
         ' changes neither.
         If PressSensorType = 0 Then
             RadioButton3.Checked = True
@@ -216,6 +216,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             RadioButton5.Checked = True
             Call RadioButton5_Click(Nothing, Nothing)
         End If
+        NumericUpDown11.Value = Sensor_Pressure
 
         ' Same as above for NumericUpDown13.
         If FlexSensorType = 0 Then
@@ -228,6 +229,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             RadioButton9.Checked = True
             Call RadioButton9_Click(Nothing, Nothing)
         End If
+        NumericUpDown13.Value = Sensor_Flexible1
     End Sub
 
     ''' <summary>
@@ -314,6 +316,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             Call RadioButton5_Click(Nothing, Nothing)
             PressSensorType = 2
         End If
+        Sensor_Pressure = Convert.ToDouble(NumericUpDown11.Value)
 
         If RadioButton7.Checked = True Then
             Call RadioButton7_Click(Nothing, Nothing)
@@ -325,6 +328,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             Call RadioButton9_Click(Nothing, Nothing)
             FlexSensorType = 2
         End If
+        Sensor_Flexible1 = Convert.ToDouble(NumericUpDown13.Value)
     End Sub
 
     ''' <summary>
