@@ -125,8 +125,8 @@ Public Class Frm_ECUPara
             Me.CB13.Text = "空氣入口溫度"
             Me.CB14.Text = "充電機D+"
         Else
-            Me.CheckBox1.Text = "ECU数据智能显示"
-            Me.GroupBox1.Text = "ECU数据显示配置1"
+            Me.CheckBox1.Text = "ECU Data Smart Display"
+            Me.GroupBox1.Text = "ECU Data Display Config 1"
             Me.CB1.Text = "Oil Temperature"
             Me.CB2.Text = "Fuel Temperature"
             Me.CB3.Text = "Fuel Pressure"
