@@ -339,6 +339,8 @@ Public Class Frm_ReadLog
         ListBox3.Items.Clear()
         ListBox4.Items.Clear()
         ListBox7.Items.Clear()
+        ListSafetyTrip.Items.Clear()
+        ListSafetyStop.Items.Clear()
     End Sub
 
     '加载数据
@@ -1144,11 +1146,16 @@ Public Class Frm_ReadLog
         End If
         ' Finds the first record, in file order, whose timestamp is at or after the picker value.
         ' If there is none, the page does not change. A record whose date fields are out of range
-        ' makes the DateTime constructor throw.
+        ' is skipped.
         Dim index As Integer = -1
         Dim tmpD As DateTime = DateTimePicker1.Value
         For i As Integer = 0 To DisplayData.GetLength(0) - 1
-            Dim tmp As DateTime = New DateTime(2000 + DisplayData(i, 331), DisplayData(i, 332), DisplayData(i, 333), DisplayData(i, 335), DisplayData(i, 336), DisplayData(i, 337))
+            Dim tmp As DateTime
+            Try
+                tmp = New DateTime(2000 + DisplayData(i, 331), DisplayData(i, 332), DisplayData(i, 333), DisplayData(i, 335), DisplayData(i, 336), DisplayData(i, 337))
+            Catch ex As ArgumentOutOfRangeException
+                Continue For
+            End Try
             If DateTime.Compare(tmpD, tmp) <= 0 Then
                 index = i
                 Exit For
