@@ -278,8 +278,8 @@ Module Mod_PLCReadWrite
                     tempNode.InstrumentOperator_ID = tempPLCData(i, 7)
                     ' Value bytes are little-endian: bytes 8..11 = 16, 39, 0, 0 give 39 * 256 + 16
                     ' = 10000.
-                    tempNode.Operator_Value1 = tempPLCData(i, 11) * &H1000000 + CInt(tempPLCData(i, 10)) * &H10000 + CInt(tempPLCData(i, 9)) * &H100 + tempPLCData(i, 8)
-                    tempNode.Operator_Value2 = tempPLCData(i, 15) * &H1000000 + CInt(tempPLCData(i, 14)) * &H10000 + CInt(tempPLCData(i, 13)) * &H100 + tempPLCData(i, 12)
+                    tempNode.Operator_Value1 = (CInt(tempPLCData(i, 11)) << 24) + CInt(tempPLCData(i, 10)) * &H10000 + CInt(tempPLCData(i, 9)) * &H100 + tempPLCData(i, 8)
+                    tempNode.Operator_Value2 = (CInt(tempPLCData(i, 15)) << 24) + CInt(tempPLCData(i, 14)) * &H10000 + CInt(tempPLCData(i, 13)) * &H100 + tempPLCData(i, 12)
 
                     If Common.Language = Common._Language.Language_Chinese Then
                         tempNode.LblTop.Text = Str_InstrumentBus_C(tempNode.Instrument)
@@ -367,8 +367,8 @@ Module Mod_PLCReadWrite
                 Case Enum_NodeConditionType.Enum_VariableCondition
                     tempNode.VariableNum = tempPLCData(i, 5)
                     tempNode.VariableOperator_ID = tempPLCData(i, 7)
-                    tempNode.VariableValue1 = tempPLCData(i, 11) * &H1000000 + CInt(tempPLCData(i, 10)) * &H10000 + CInt(tempPLCData(i, 9)) * &H100 + tempPLCData(i, 8)
-                    tempNode.VariableValue2 = tempPLCData(i, 15) * &H1000000 + CInt(tempPLCData(i, 14)) * &H10000 + CInt(tempPLCData(i, 13)) * &H100 + tempPLCData(i, 12)
+                    tempNode.VariableValue1 = (CInt(tempPLCData(i, 11)) << 24) + CInt(tempPLCData(i, 10)) * &H10000 + CInt(tempPLCData(i, 9)) * &H100 + tempPLCData(i, 8)
+                    tempNode.VariableValue2 = (CInt(tempPLCData(i, 15)) << 24) + CInt(tempPLCData(i, 14)) * &H10000 + CInt(tempPLCData(i, 13)) * &H100 + tempPLCData(i, 12)
                     tempNode.LblTop.Text = "X" & (tempNode.VariableNum + 1).ToString()
                     If tempNode.VariableOperator_ID = 5 Then
                         tempNode.LblBottom.Text = tempNode.VariableValue1 & Str_Operator_C(tempNode.VariableOperator_ID) & tempNode.VariableValue2
@@ -414,8 +414,8 @@ Module Mod_PLCReadWrite
                 Case Enum_NodeConditionType.Enum_ParameterCondition
                     tempNode.Parameter_Address = tempPLCData(i, 6) * &H100 + tempPLCData(i, 5)
                     tempNode.VariableOperator_ID = tempPLCData(i, 7)
-                    tempNode.VariableValue1 = tempPLCData(i, 11) * &H1000000 + CInt(tempPLCData(i, 10)) * &H10000 + CInt(tempPLCData(i, 9)) * &H100 + tempPLCData(i, 8)
-                    tempNode.VariableValue2 = tempPLCData(i, 15) * &H1000000 + CInt(tempPLCData(i, 14)) * &H10000 + CInt(tempPLCData(i, 13)) * &H100 + tempPLCData(i, 12)
+                    tempNode.VariableValue1 = (CInt(tempPLCData(i, 11)) << 24) + CInt(tempPLCData(i, 10)) * &H10000 + CInt(tempPLCData(i, 9)) * &H100 + tempPLCData(i, 8)
+                    tempNode.VariableValue2 = (CInt(tempPLCData(i, 15)) << 24) + CInt(tempPLCData(i, 14)) * &H10000 + CInt(tempPLCData(i, 13)) * &H100 + tempPLCData(i, 12)
                     tempNode.LblTop.Text = "P" & tempNode.Parameter_Address
                     If tempNode.VariableOperator_ID = 5 Then
                         tempNode.LblBottom.Text = tempNode.VariableValue1 & Str_Operator_C(tempNode.VariableOperator_ID) & tempNode.VariableValue2
@@ -430,8 +430,8 @@ Module Mod_PLCReadWrite
                 Case Enum_NodeConditionType.Enum_CommRTCondition
                     tempNode.VariableNum = tempPLCData(i, 5)
                     tempNode.VariableOperator_ID = tempPLCData(i, 7)
-                    tempNode.VariableValue1 = tempPLCData(i, 11) * &H1000000 + CInt(tempPLCData(i, 10)) * &H10000 + CInt(tempPLCData(i, 9)) * &H100 + tempPLCData(i, 8)
-                    tempNode.VariableValue2 = tempPLCData(i, 15) * &H1000000 + CInt(tempPLCData(i, 14)) * &H10000 + CInt(tempPLCData(i, 13)) * &H100 + tempPLCData(i, 12)
+                    tempNode.VariableValue1 = (CInt(tempPLCData(i, 11)) << 24) + CInt(tempPLCData(i, 10)) * &H10000 + CInt(tempPLCData(i, 9)) * &H100 + tempPLCData(i, 8)
+                    tempNode.VariableValue2 = (CInt(tempPLCData(i, 15)) << 24) + CInt(tempPLCData(i, 14)) * &H10000 + CInt(tempPLCData(i, 13)) * &H100 + tempPLCData(i, 12)
 
                     tempNode.LblTop.Text = Str_CommRT(tempNode.VariableNum)
 
@@ -551,12 +551,12 @@ Module Mod_PLCReadWrite
             Case Enum_Variable.V42_MainsExportkWh
 
 
-                Return "kvarh"
+                Return "kWh"
 
             Case Enum_Variable.V43_MainsExportkVARh
 
 
-                Return "kVAh"
+                Return "kvarh"
             Case Enum_Variable.V47_GensWorkTotalTime, Enum_Variable.V49_MainsWorkTime, Enum_Variable.V51_AuxWorkTime
 
 
