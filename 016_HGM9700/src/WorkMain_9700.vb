@@ -782,13 +782,12 @@ Module WorkMain_9700
                             ComCmd.WriteJZData = 0
                             Exit Sub
                         End If
-
-                        If ComCmd.WriteJZData = 9100 Or ComCmd.WriteJZData = 9101 Then
-                            MsgBox(Info(ParaSet_9700.info_Text.恢复成功), MsgBoxStyle.Information, Info(ParaSet_9700.info_Text.提示))
-
-                        End If
                     End If
                 Next
+                If ComCmd.WriteJZData = 9100 Or ComCmd.WriteJZData = 9101 Then
+                    MsgBox(Info(ParaSet_9700.info_Text.恢复成功), MsgBoxStyle.Information, Info(ParaSet_9700.info_Text.提示))
+
+                End If
                 ComCmd.WriteJZData = 0
                 ' This step goes straight back to polling on the next call instead of stepping
                 ' through the remaining cases.
@@ -853,7 +852,7 @@ Module WorkMain_9700
                 Retu = ClearMoreEvent()
                 If Retu = False Then
                     MsgBox(Info(ParaSet_9700.info_Text.清除历史记录失败), MsgBoxStyle.Information, Info(ParaSet_9700.info_Text.提示))
-                    ComCmd.ClrEventLog = 0
+                    ComCmd.ClrMoreEventLog = 0
                 Else
                     MsgBox(Info(ParaSet_9700.info_Text.清除历史记录成功), MsgBoxStyle.Information, Info(ParaSet_9700.info_Text.提示))
                 End If
