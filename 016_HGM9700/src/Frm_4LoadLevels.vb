@@ -403,7 +403,7 @@ Public Class Frm_4LoadLevels
                             Label22.Text = Format$((TrackBar3.Value / 1000), "0.00") & " lag(" & Format$(PF2, "0.0") & " kvar: 100.0%)"
                             H7Value = 1.0F
                         Else
-                            If (((Me.TrackBar2.Value * YouGong) ^ 2 / (Me.TrackBar3.Value / 100) ^ 2 - (Me.TrackBar2.Value * YouGong) ^ 2) <> 0) And ((Me.TrackBar3.Value / 100) <> 0) Then
+                            If (((Me.TrackBar2.Value * YouGong) ^ 2 / (Me.TrackBar3.Value / 1000) ^ 2 - (Me.TrackBar2.Value * YouGong) ^ 2) <> 0) And ((Me.TrackBar3.Value / 100) <> 0) Then
                                 WuGong = Math.Sqrt((Me.TrackBar2.Value * YouGong / 1000) ^ 2 / (Me.TrackBar3.Value / 1000) ^ 2 - (Me.TrackBar2.Value * YouGong / 1000) ^ 2)
                             End If
                             Me.Label22.Text = Format$((Me.TrackBar3.Value / 1000), "0.00") & " lag(" & Format$(WuGong, "0.0") & " kvar: 100.0%)"
@@ -441,14 +441,14 @@ Public Class Frm_4LoadLevels
                         Me.Label22.Text = Format$(Me.TrackBar3.Value / 1000, "0.00") & " lag(" & Format$(WuGong, "0.0") & " kvar:" & Format$(((WuGong / BigConfig_Load.ConfigList(3).IndataValue) * 100.0F), "0.0") & "%)"
                         H7Value = CInt(WuGong / BigConfig_Load.ConfigList(3).IndataValue * 1000.0F) / 1000
                     ElseIf ((WuGong / BigConfig_Load.ConfigList(3).IndataValue) * 100.0F) > 100.0F Then
-                        If BigConfig_Load.ConfigList(2).IndataValue <> 0 And TrackBar3.Value <> 100 Then
+                        If BigConfig_Load.ConfigList(2).IndataValue <> 0 And TrackBar3.Value <> 1000 Then
                             TrackBar2.Value = (BigConfig_Load.ConfigList(3).IndataValue * TrackBar3.Value * 1000) / (BigConfig_Load.ConfigList(2).IndataValue * Math.Sqrt(1000000 - (TrackBar3.Value * TrackBar3.Value)))
                         End If
                         If WuGong > BigConfig_Load.ConfigList(3).IndataValue Then
                             Label22.Text = Format$((Me.TrackBar3.Value / 1000), "0.00") & " lag(" & Format$(BigConfig_Load.ConfigList(3).IndataValue, "0.0") & " kvar: 100.0%)"
                             H7Value = 1.0F
                         Else
-                            If ((Me.TrackBar2.Value * BigConfig_Load.ConfigList(2).IndataValue) ^ 2 / (Me.TrackBar3.Value / 100) ^ 2 - (Me.TrackBar2.Value * BigConfig_Load.ConfigList(2).IndataValue) ^ 2) <> 0 And (Me.TrackBar3.Value / 100) <> 0 Then
+                            If ((Me.TrackBar2.Value * BigConfig_Load.ConfigList(2).IndataValue) ^ 2 / (Me.TrackBar3.Value / 1000) ^ 2 - (Me.TrackBar2.Value * BigConfig_Load.ConfigList(2).IndataValue) ^ 2) <> 0 And (Me.TrackBar3.Value / 100) <> 0 Then
                                 WuGong = Math.Sqrt((Me.TrackBar2.Value * BigConfig_Load.ConfigList(2).IndataValue / 1000) ^ 2 / (Me.TrackBar3.Value / 1000) ^ 2 - (Me.TrackBar2.Value * BigConfig_Load.ConfigList(2).IndataValue / 1000) ^ 2)
                             End If
                             Label22.Text = Format$(Me.TrackBar3.Value / 1000, "0.00") & " lag(" & Format$(WuGong, "0.0") & " kvar: 100.0%)"
