@@ -9,6 +9,7 @@ Module Cloud_RWData_7200N
     ''' Cleared on every exit from Cloud_ReadMonitorData.
     ''' </summary>
     Public Cloud_ReadMonitorData_Flag As Boolean  '读遥测数据标志
+    Private Cloud_ReadMonitorData_OK As Boolean
     Public Cloud_Load_Pic As PictureBox
 
   ''' <summary>
@@ -378,6 +379,7 @@ Module Cloud_RWData_7200N
     '**************************************
     Public Sub Cloud_ReadMonitorData(Optional ByVal ifMsgOK As Boolean = True)
         Dim i As Integer
+        Cloud_ReadMonitorData_OK = False
 
         Try
             ' Function code 3 reads 33 values starting at Addr_Monitor + 152; the loop below
@@ -410,6 +412,7 @@ Module Cloud_RWData_7200N
                 MsgBox(Info(info_Text.读数据成功), MsgBoxStyle.Information + MsgBoxStyle.OkOnly, Info(info_Text.提示))
             End If
             Unlock_Cloud()
+            Cloud_ReadMonitorData_OK = True
         Catch ex As Exception
             MsgBox("Error:Cloud_ReadMonitorData", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, Info(info_Text.提示))
         Finally
@@ -491,6 +494,9 @@ Module Cloud_RWData_7200N
             ' ifMsgOK is False so only the calibration success message below is shown; this call
             ' also unlocks and hides the loading picture itself.
             Cloud_ReadMonitorData(False)
+            If Not Cloud_ReadMonitorData_OK Then
+                Exit Sub
+            End If
 
             Cloud_Load_Pic.Visible = False
             MsgBox(Info(info_Text.写数据成功), MsgBoxStyle.Information + MsgBoxStyle.OkOnly, Info(info_Text.提示))
