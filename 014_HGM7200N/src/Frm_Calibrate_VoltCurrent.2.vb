@@ -100,19 +100,19 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
     Private Sub RadioButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.Click
         NumericUpDown13.Value = 300
-        NumericUpDown11.DecimalPlaces = 1
-        NumericUpDown11.Increment = 0.1D
+        NumericUpDown13.DecimalPlaces = 1
+        NumericUpDown13.Increment = 0.1D
     End Sub
 
     Private Sub RadioButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.Click
         NumericUpDown13.Value = 12
-        NumericUpDown11.DecimalPlaces = 1
-        NumericUpDown11.Increment = 0.1D
+        NumericUpDown13.DecimalPlaces = 1
+        NumericUpDown13.Increment = 0.1D
     End Sub
     Private Sub RadioButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.Click
         NumericUpDown13.Value = 5
-        NumericUpDown11.DecimalPlaces = 1
-        NumericUpDown11.Increment = 0.1D
+        NumericUpDown13.DecimalPlaces = 1
+        NumericUpDown13.Increment = 0.1D
     End Sub
     Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
 
