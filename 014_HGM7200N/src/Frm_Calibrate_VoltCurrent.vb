@@ -9,10 +9,11 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         If JZSJData(0) = 1 Then GroupBox2.Enabled = False Else If JZSJData(0) = 0 Then GroupBox2.Enabled = True
 
         ' When the mains AC system setting changes, the entered reference voltages are rescaled by
-        ' 1.732 (√3). Mode 0 divides and any other mode multiplies, so 400 becomes about 230.9 and
-        ' back. The first tick also rescales if the stored setting differs from the configured
-        ' one.
+        ' 1.732 (√3). Changing to mode 0 divides and changing from mode 0 to any other mode
+        ' multiplies, so 400 becomes about 230.9 and back. The first tick also rescales if the
+        ' stored setting differs from the configured one.
         If MainsACSystem <> BigConfig_1000.ConfigList(0).IndataValue Then
+            Dim mainsWasZero As Boolean = (MainsACSystem = 0)
             MainsACSystem = BigConfig_1000.ConfigList(0).IndataValue
             If MainsACSystem = 0 Then
                 NumericUpDown1.Value = NumericUpDown1.Value / 1.732
@@ -21,7 +22,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
                 NumericUpDown16.Value = NumericUpDown16.Value / 1.732
                 NumericUpDown17.Value = NumericUpDown17.Value / 1.732
                 NumericUpDown18.Value = NumericUpDown18.Value / 1.732
-            Else
+            ElseIf mainsWasZero Then
                 NumericUpDown1.Value = NumericUpDown1.Value * 1.732
                 NumericUpDown2.Value = NumericUpDown2.Value * 1.732
                 NumericUpDown3.Value = NumericUpDown3.Value * 1.732
@@ -272,7 +273,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             Button27.Enabled = True : Button28.Enabled = True
             Button29.Enabled = True : Button30.Enabled = True
             Button32.Enabled = True : Button33.Enabled = True
-            Button44.Enabled = True
+            Button43.Enabled = True : Button44.Enabled = True
             Button45.Enabled = True : Button17.Enabled = True
             Button18.Enabled = True : Button25.Enabled = True
             Button46.Enabled = True : Button47.Enabled = True
