@@ -163,6 +163,7 @@ Public Class Frm_DataAnalysis
             FileClose(k)
             MsgBox(Common_7200N.Info(ParaSet_7200N.info_Text.保存历史记录成功), MsgBoxStyle.Information, Common_7200N.Info(ParaSet_7200N.info_Text.提示))
         Catch ex As Exception
+            If k <> 0 Then FileClose(k)
             MsgBox(ex.ToString, vbOKOnly)
         End Try
 
