@@ -30,15 +30,10 @@ Public Class Frm_Engine
 
     Private Sub ReadValue()
         Try
-            ' The stored index must match the item order that AddComboItem builds.
-            Me.ComboBox1.SelectedIndex = BigConfig_1200.ConfigList(0).IndataValue + 0
             Me.EditConfig_3.CValue = BigConfig_1200.ConfigList(1).IndataValue  '发动机齿数
             Me.EditConfig_12.CValue = BigConfig_1200.ConfigList(2).IndataValue  '发动机额定转速
             Me.EditConfig_1.CValue = BigConfig_1200.ConfigList(3).IndataValue  '发动机带载转速
 
-            ' NumericUpDown throws ArgumentOutOfRangeException for a value outside 1-10, which
-            ' skips every read after this line.
-            Me.NumericUpDown1.Value = BigConfig_1200.ConfigList(33).IndataValue + 0
             Me.EditConfig_9.CValue = BigConfig_1200.ConfigList(35).IndataValue  '频率
             Me.EditConfig_2.CValue = BigConfig_1200.ConfigList(36).IndataValue  '转速
             Me.EditConfig_10.CValue = BigConfig_1200.ConfigList(37).IndataValue  '油压
@@ -74,6 +69,12 @@ Public Class Frm_Engine
                     CheckBox2.Checked = True
                     CheckBox3.Checked = True
             End Select
+
+            ' These two throw for a stored value outside their lists (an index past the items, a
+            ' count outside 1-10), so they are read last: every other field is loaded first.
+            ' The stored index must match the item order that AddComboItem builds.
+            Me.ComboBox1.SelectedIndex = BigConfig_1200.ConfigList(0).IndataValue + 0
+            Me.NumericUpDown1.Value = BigConfig_1200.ConfigList(33).IndataValue + 0
         Catch ex As Exception
             MsgBox(Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
