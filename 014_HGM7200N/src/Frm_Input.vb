@@ -123,6 +123,9 @@ Friend Class Frm_Input
                 iError = True : strError = ex.ToString
             End Try
             'A17开关量输入端子设置(种类)
+            ' Clear the kind boxes first, so the duplicate check only sees values loaded below.
+            Me.ComboBox2.SelectedIndex = -1 : Me.ComboBox7.SelectedIndex = -1 : Me.ComboBox12.SelectedIndex = -1 : Me.ComboBox17.SelectedIndex = -1
+            Me.ComboBox22.SelectedIndex = -1 : Me.ComboBox27.SelectedIndex = -1 : Me.ComboBox32.SelectedIndex = -1
             Try
                 ' Setting SelectedIndex raises SelectedIndexChanged, which runs JC_ITEM and the
                 ' visibility switch. These are loaded in input order 1 to 7. If two inputs hold
