@@ -44,9 +44,11 @@ Public Class Frm_Maintenance
             Dim Y As Integer = BigConfig_1900.ConfigList(94).IndataValue + 2000
             Dim M As Integer = BigConfig_1900.ConfigList(95).IndataValue
             Dim D As Integer = BigConfig_1900.ConfigList(96).IndataValue
-            ' An out-of-range stored month or day makes New Date throw, so the warning times and
-            ' text after this line are then left unread.
-            DateTimePicker1.Value = New Date(Y, M, D)
+            ' An out-of-range stored month or day leaves the picker as it is, so the warning times
+            ' and text after this line are still read.
+            If M >= 1 AndAlso M <= 12 AndAlso D >= 1 AndAlso D <= Date.DaysInMonth(Y, M) Then
+                DateTimePicker1.Value = New Date(Y, M, D)
+            End If
 
             EditConfig_2.CValue = BigConfig_1900.ConfigList(82).IndataValue '维护时间设置1
             EditConfig_3.CValue = BigConfig_1900.ConfigList(83).IndataValue '维护时间设置2
