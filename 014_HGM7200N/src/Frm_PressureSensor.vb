@@ -74,7 +74,7 @@ Public Class Frm_PressureSensor
             ' value raises no event.
             Panel_2.Enabled = CheckBox2.Checked
             Panel_1.Enabled = CheckBox1.Checked
-            If sErrInfo Is Nothing Then
+            If bShowErrInfo Then
                 Throw New Exception(sErrInfo)
             End If
         Catch ex As Exception
@@ -216,6 +216,7 @@ Public Class Frm_PressureSensor
         ' dialog returns.
         Me.ComboBox1.SelectedIndex = CType(Define_7200N.CurveDefine.Curve_Index, Integer)
         bumpcurveform.Close()
+        bumpcurveform.Dispose()
 
     End Sub
 
