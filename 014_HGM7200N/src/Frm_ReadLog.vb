@@ -72,6 +72,9 @@ Public Class Frm_ReadLog
             AxTChart1.Legend.Visible = False
         End If
 
+        ' Rescale once every saved series has been loaded.
+        If My.Settings.Series0 <> -1 Or My.Settings.Series1 <> -1 Or My.Settings.Series2 <> -1 Then SetTChart_MaxMin()
+
         ' Set last, so the checks made above do not re-enter ItemChecked and claim slots a second
         ' time.
         FrmLoad = True
@@ -169,7 +172,7 @@ Public Class Frm_ReadLog
             Data(i) = DisplayData(index, i)
         Next
         Series.AddArray(Num.Length, Data, Num)
-        Call SetTChart_MaxMin()
+        If FrmLoad Then Call SetTChart_MaxMin()
         AxTChart1.Legend.Visible = True
     End Sub
 
@@ -199,11 +202,11 @@ Public Class Frm_ReadLog
             End If
         Next
 
-        ' Example: data 50..250 gives MinY 0 → -20, MaxY 250 → 300, so the axis runs from -18 to
+        ' Example: data 50..250 gives MinY 0 → -20, MaxY 250 → 300, so the axis runs from -22 to
         ' 330.
         If MinY = 0 Then MinY = -20
         If MaxY < 300 Then MaxY = 300
-        AxTChart1.Axis.Left.SetMinMax(MinY * 0.9, MaxY * 1.1)
+        AxTChart1.Axis.Left.SetMinMax(MinY * 1.1, MaxY * 1.1)
         ' Only about the first 21 samples are in view after any rescale.
         AxTChart1.Axis.Bottom.SetMinMax(-1, 20)
     End Sub
