@@ -174,7 +174,7 @@ Public Class Frm_Switch
             EditConfig_7.CName = "Slip Freq"
             EditConfig_6.CName = "Check Phase Ang"
             EditConfig_5.CName = "Fail to Sync Delay"
-            EditConfig_9.CName = "Fail Sync Delay"
+            EditConfig_9.CName = "Sync Close/Open Check Time"
             Label1.Text = "Fail to Sync Action"
             CheckBox4.Text = "Transfer in Sync Fail"
         End If
