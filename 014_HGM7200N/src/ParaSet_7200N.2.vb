@@ -264,10 +264,10 @@ Partial Module ParaSet_7200N
         "42 保留", "43 模擬翻頁按鍵", "44 保留", "45 未使用", "46 未使用", "47 選擇性配置1有效", "48 選擇性配置2有效", "49 選擇性配置3有效", "50 保留"}
     Public ReadOnly Input_10_E() As String = _
          {"00 User Configured", "01 Reserved", "02 Alarm Mute", "03 Reset Alarm", "04 Reserved", "05 Lamp Test", "06 Panel Lock", "07 Reserved", "08 Idle Control Mode", "09 Inhibit Auto Stop", "10 Inhibit Auto Start", "11 Inhibit Scheduled", _
-        "12 Reserved", "13 Aux Gens Closed", "14 Inhibit Gens Load", "15 Not Used", "16 Not Used", "17 Auto Mode Lock", "18 Auto Mode Invalid", "19 Reserved", "20 Reserved", "21 Inhibit Alarm Stop", _
-        "22 Aux Instrument Mode", "23 Reserved", "24 Reset Maintenance", "25 Aux Low Level", "26 Aux High Temp", "27 Aux Low OP", "28 Remote Start On Load", "29 Remote Start Off Load", "30 Aux Manual Start", "31 Simulate Up Key", _
-        "32 Simulate Down Key", "33 Simulate Stop Key", "34 Simulate Manual Key", "35 Simulate Manual Test Key", "36 Simulate Auto Key", "37 Simulate Start Key", "38 Simulate Gens Load Key", "39 Not Used", "40 Rise Speed Pulse In", "41 Drop Speed Pulse In", _
-        "42 Idle Pulse Input", "43 Simulate Page Key", "44 Reserved", "45 Not Used", "46 Not Used", "47 Configuration 1", "48 Configuration 2", "49 Configuration 3", "50 Reserved"}
+        "12 Master Select", "13 Aux Gens Closed", "14 Inhibit Gens Load", "15 Not Used", "16 Not Used", "17 Auto Mode Lock", "18 Auto Mode Invalid", "19 Reserved", "20 Reserved", "21 Inhibit Alarm Stop", _
+        "22 Aux Instrument Mode", "23 Box Temp Warn", "24 Reset Maintenance", "25 Aux Low Level", "26 Aux High Temp", "27 Aux Low OP", "28 Remote Start On Load", "29 Remote Start Off Load", "30 Aux Manual Start", "31 Simulate Up Key", _
+        "32 Simulate Down Key", "33 Simulate Stop Key", "34 Simulate Manual Key", "35 Reserved", "36 Simulate Auto Key", "37 Simulate Start Key", "38 Simulate Gens Load Key", "39 Not Used", "40 Reserved", "41 Reserved", _
+        "42 Reserved", "43 Simulate Page Key", "44 Reserved", "45 Not Used", "46 Not Used", "47 Configuration 1", "48 Configuration 2", "49 Configuration 3", "50 Reserved"}
 
     Public ReadOnly Input_20_C() As String = _
          {"00 用户自定义", "01 保留", "02 报警静音", "03 报警复位", "04 60Hz选择", "05 灯测试", "06 面板按键禁止", "07 保留", "08 怠速模式", "09 自动停机禁止", "10 自动开机禁止", "11 定时开机禁止", _
@@ -1119,7 +1119,7 @@ Partial Module ParaSet_7200N
     Public ReadOnly Alarm3_TW() As String = _
       {"发电正常", "发电过压", "发电欠压", "发电过频", "发电欠频", "发电过流警告", "定时不开机时间内", "ECU警告"}
     Public ReadOnly Alarm3_E() As String = _
-      {"发电正常", "发电过压", "发电欠压", "发电过频", "发电欠频", "发电过流警告", "定时不开机时间内", "ECU Warn"}
+      {"Gens Normal", "Gens Over Voltage", "Gens Under Voltage", "Gens Over Frequency", "Gens Under Frequency", "Gens Over Current Warn", "During Inhibit Start", "ECU Warn"}
 
     ''' <summary>
     ''' Trip lines up index for index with EventTripandShutDown, 64 entries per language. The GSM
@@ -1296,7 +1296,7 @@ Partial Module ParaSet_7200N
                         {"市电UA", "市电UB", "市电UC", "市电UAB", "市电UBC", "市电UCA", "市电频率", "发电UA", "发电UB", "发电UC", "发电UAB", "发电UBC", "发电UCA", "发电频率", _
                          "A相电流", "B相电流", "C相电流", "水温", "油压", "燃油位", "转速", "电池电压", "有功功率"}
     Public ReadOnly Display_Item_TW() As String = _
-                        {"市電UA", "市發電UB", "市發電UC", "市發電UAB", "市發電UBC", "市發電UCA", "市發電頻率", "發電UA", "發電UB", "發電UC", "發電UAB", "發電UBC", "發電UCA", "發電頻率", _
+                        {"市電UA", "市電UB", "市電UC", "市電UAB", "市電UBC", "市電UCA", "市電頻率", "發電UA", "發電UB", "發電UC", "發電UAB", "發電UBC", "發電UCA", "發電頻率", _
                          "A相電流", "B相電流", "C相電流", "水溫", "油壓", "燃油位", "轉速", "電池電壓", "有功功率"}
     Public ReadOnly Display_Item_E() As String = _
         {"Mains UA", "Mains UB", "Mains UC", "Mains UAB", "Mains UBC", "Mains UCA", "Mains Frequency", "Gen UA", "Gen UB", "Gen UC", "Gen UAB", "Gen UBC", "Gen UCA", "Gen Frequency", _
