@@ -10,6 +10,7 @@ Module Cloud_RWData_6100N
  
 
     Public Cloud_ReadMonitorData_Flag As Boolean
+    Private Cloud_ReadMonitorData_OK As Boolean
     Public Cloud_Load_Pic As PictureBox
 
     ''' <summary>
@@ -155,6 +156,7 @@ Module Cloud_RWData_6100N
     End Sub
 
     Public Sub Cloud_ReadMonitorData(Optional ByVal ifMsgOK As Boolean = True)
+        Cloud_ReadMonitorData_OK = False
         Try
 
 
@@ -183,6 +185,7 @@ Module Cloud_RWData_6100N
             End If
 
             Unlock_Cloud()
+            Cloud_ReadMonitorData_OK = True
         Catch ex As Exception
             MsgBox("Error:Cloud_ReadMonitorData", MsgBoxStyle.Information, Info(ParaSet_6100N.info_Text.提示))
         Finally
@@ -252,6 +255,9 @@ Module Cloud_RWData_6100N
             ' Refreshes the monitoring values without a second success message. That routine
             ' unlocks and hides Cloud_Load_Pic on its own.
             Cloud_ReadMonitorData(False)
+            If Not Cloud_ReadMonitorData_OK Then
+                Exit Sub
+            End If
             Cloud_Load_Pic.Visible = False
             MsgBox(Info(ParaSet_6100N.info_Text.写数据成功), MsgBoxStyle.Information, Info(ParaSet_6100N.info_Text.提示))
             Unlock_Cloud()
