@@ -19,6 +19,7 @@ Module Common_6100N
     ''' </summary>
     Public SumCount As Integer
     Public WithEvents Tmr_Rxd As New System.Timers.Timer
+    Private Tmr_Rxd_Armed As Date
 
     ''' <summary>
     ''' Sends one request per chunk and waits for its reply; words land in InData, or raw bytes in
@@ -46,7 +47,7 @@ Module Common_6100N
                 ' argument.
                 YzCode = YzCode + 1 : Addr = YzCode
             ElseIf ComStyle = ComType.RT_CloudServer Then '新增cloud通讯
-                If YunMaoID = "" Then Return False
+                If YunMaoID = "" Then Com_Hold = False : Return False
                 If TCPYzCode = 250 Then TCPYzCode = 0
                 ' TCPYzCode rolls from 1 to 250 and is sent with each cloud request.
                 TCPYzCode = TCPYzCode + 1 '校验码循环1～250
@@ -150,6 +151,7 @@ Module Common_6100N
 
                 ' Each wait loop below ends when Tmr_Rxd_Tick sets Tmr_Rxd_Flag, so the flag has
                 ' to be cleared before the timer starts.
+                Tmr_Rxd_Armed = Date.Now
                 Tmr_Rxd.Enabled = True
                 Select Case ComStyle
                     Case ComType.RT_USB_Hid          'USB
@@ -221,9 +223,9 @@ Module Common_6100N
                         Cloud_RetrunData.Retrun_SuccessFlag = False
                         Do While Tmr_Rxd_Flag = False
 
-                            ' A cancel returns True at once, without filling InData or updating
+                            ' A cancel returns False at once, without filling InData or updating
                             ' ComData_Err.
-                            If CancelFlag Then Return True
+                            If CancelFlag Then Tmr_Rxd.Enabled = False : Com_Hold = False : Return False
                             If Cloud_RetrunData.Retrun_SuccessFlag Then
 
                                 If Cloud_RetrunData.ReadData_SuccessFlag = False Then
@@ -400,6 +402,7 @@ Module Common_6100N
                 '收到数据
                 Tmr_Rxd_Flag = False
                 Tmr_Rxd.Interval = 1000
+                Tmr_Rxd_Armed = Date.Now
                 Tmr_Rxd.Enabled = True
                 Do While Tmr_Rxd_Flag = False
                     If USB_HID_HPM6.ReadReport(REGBuf) Then
@@ -448,10 +451,12 @@ L1:
         Return Succeed_Flag
     End Function
     ''' <summary>
-    ''' Elapsed runs on a thread-pool thread; it only raises the flag the loops poll, and disabling
-    ''' the timer makes each wait one-shot.
+    ''' Elapsed runs on a thread-pool thread; it only raises the flag the loops poll, skipping a
+    ''' signal from before the current wait was armed, and disabling the timer makes each wait
+    ''' one-shot.
     ''' </summary>
     Public Sub Tmr_Rxd_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tmr_Rxd.Elapsed
+        If TypeOf e Is ElapsedEventArgs AndAlso DirectCast(e, ElapsedEventArgs).SignalTime <= Tmr_Rxd_Armed Then Exit Sub
         Tmr_Rxd_Flag = True : Tmr_Rxd.Enabled = 0
     End Sub
 
@@ -582,12 +587,13 @@ L1:
         ModPassword = InData(0)
 
         If ModPassword <> ContrPassword Then
-            Dim FrmInPW As New InPW
-            If FrmInPW.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Return ReadPWResult.密码正确
-            Else
-                Return ReadPWResult.密码错误
-            End If
+            Using FrmInPW As New InPW
+                If FrmInPW.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    Return ReadPWResult.密码正确
+                Else
+                    Return ReadPWResult.密码错误
+                End If
+            End Using
         Else
             Return ReadPWResult.密码正确
         End If
