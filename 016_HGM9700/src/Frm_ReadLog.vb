@@ -742,14 +742,14 @@ Public Class Frm_ReadLog
             End If
         Next
         If DisplayData.Length > 0 Then
-            ' A minimum of 0 is moved down to -20, which gives an axis minimum of -18 (-20 * 0.9).
+            ' A minimum of 0 is moved down to -20, which gives an axis minimum of -22 (-20 * 1.1).
             If MinY = 0 Then
                 MinY = -20
             End If
             If MaxY < 300 Then
                 MaxY = 300
             End If
-            AxTChart1.Axis.Left.SetMinMax(MinY * 0.9, MaxY * 1.2)
+            AxTChart1.Axis.Left.SetMinMax(MinY * 1.1, MaxY * 1.2)
             AxTChart1.Axis.Bottom.SetMinMax(0, PageDisplayCount + 1)
 
             If Not My.Settings.HXZSeries0 = -1 Then
