@@ -705,15 +705,16 @@ PErr:
         End If
         ModPassword = InData(0)
         If ModPassword <> InputPassword Then
-            Dim rPw As New InPW
-            If rPw.ShowDialog() = DialogResult.OK Then
-                ' After OK the device password is cached in InputPassword, so later calls skip the
-                ' dialog while it still matches.
-                InputPassword = ModPassword
-                Return ReadPWResult.密码正确
-            Else
-                Return ReadPWResult.密码错误
-            End If
+            Using rPw As New InPW
+                If rPw.ShowDialog() = DialogResult.OK Then
+                    ' After OK the device password is cached in InputPassword, so later calls skip
+                    ' the dialog while it still matches.
+                    InputPassword = ModPassword
+                    Return ReadPWResult.密码正确
+                Else
+                    Return ReadPWResult.密码错误
+                End If
+            End Using
         End If
         Return ReadPWResult.密码正确
     End Function
