@@ -19,8 +19,9 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             GroupBox2.Enabled = True
         End If
         ' MainsACSystem caches the last seen setting, so the references are rescaled once per
-        ' change, not on every tick.
+        ' change to or from mode 0, not on every tick.
         If (MainsACSystem <> BigConfig_1000.ConfigList(0).IndataValue) Then
+            Dim mainsWasZero As Boolean = (MainsACSystem = 0)
             MainsACSystem = BigConfig_1000.ConfigList(0).IndataValue
             If (MainsACSystem = 0) Then
                 ' 1.732 is about the square root of 3. For example, 400 becomes 230.9 on division
@@ -33,7 +34,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
                 NumericUpDown17.Value = NumericUpDown17.Value / 1.732
                 NumericUpDown18.Value = NumericUpDown18.Value / 1.732
 
-            Else
+            ElseIf mainsWasZero Then
                 NumericUpDown1.Value = NumericUpDown1.Value * 1.732
                 NumericUpDown2.Value = NumericUpDown2.Value * 1.732
                 NumericUpDown3.Value = NumericUpDown3.Value * 1.732
