@@ -24,13 +24,13 @@ Public Partial Class DefinePage_HGM7100N
                 Case Enum_PageType.NewPage
                     ' Switching to any type other than NormalPage discards the rows. Switching
                     ' back to NormalPage does not restore them.
-                    Me.TableLayoutPanel1.Controls.Clear()
+                    Me.ClearRows()
                     Me.TableLayoutPanel1.Enabled = False
                     Me.PnlAlarm.Visible = False
                     Me.PnlUserpage.Visible = False
                     Me.PicNewPage.Visible = True
                 Case Enum_PageType.FullPage_Alarm
-                    Me.TableLayoutPanel1.Controls.Clear()
+                    Me.ClearRows()
                     Me.TableLayoutPanel1.Enabled = False
                     Me.PnlAlarm.Visible = True
                     Me.PnlUserpage.Visible = False
@@ -50,7 +50,7 @@ Public Partial Class DefinePage_HGM7100N
                     End Select
 
                 Case Enum_PageType.FullPage_UserPage
-                    Me.TableLayoutPanel1.Controls.Clear()
+                    Me.ClearRows()
                     Me.TableLayoutPanel1.Enabled = False
                     Me.PnlAlarm.Visible = False
                     Me.PnlUserpage.Visible = True
@@ -58,6 +58,15 @@ Public Partial Class DefinePage_HGM7100N
             End Select
         End Set
     End Property
+
+    Private Sub ClearRows()
+        Dim rows(Me.TableLayoutPanel1.Controls.Count - 1) As Control
+        Me.TableLayoutPanel1.Controls.CopyTo(rows, 0)
+        Me.TableLayoutPanel1.Controls.Clear()
+        For Each row As Control In rows
+            row.Dispose()
+        Next
+    End Sub
 
     Public Sub New()
         ' 此调用是 Windows 窗体设计器所必需的。
@@ -326,6 +335,7 @@ Public Partial Class DefinePage_HGM7100N
         End If
 
         SetPageID(flp)
+        Me.Dispose()
     End Sub
 
     Private Sub TableLayoutPanel1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles TableLayoutPanel1.DragEnter
