@@ -109,9 +109,11 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click '无源电压
+        If (ComCmd.WriteJZData > 0) Then Exit Sub
+
         Dim d As Decimal
 
-        ' This handler does not check for a pending write. If the calculation throws, JZDataBuf(0)
+        ' This handler leaves while a write is pending. If the calculation throws, JZDataBuf(0)
         ' keeps the 0 left by ReDim, so the range check below refuses it after the exception
         ' message.
         ReDim JZDataBuf(0)
