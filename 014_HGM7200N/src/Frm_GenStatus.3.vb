@@ -574,6 +574,7 @@ Partial Public Class Frm_GenStatus
             encoder.QRCodeForegroundColor = Color.Black
             ' Stored in the form field because the PrintPage handler draws from it. It must be
             ' encoded before Print is called.
+            If image IsNot Nothing Then image.Dispose()
             image = encoder.Encode(TextBox1.Text)
             Print_BarCode.PrinterSettings.DefaultPageSettings.PrinterSettings.PrinterName = PrinterPara.打印机名称
             ' PaperSize takes hundredths of an inch, so a width of 200 and a height of 100 give a
