@@ -92,9 +92,12 @@ Module Mod_RWZiku_7200N
                 If Asc(strtemp) = 128 Or AscW(strtemp) < 247 Then
                     GoTo 100
                 End If
-                ' A wide character on position 22 is replaced by a space, as it would need
-                ' position 23.
-                If i = 22 Then strtemp = " "
+                ' A wide character on the last position is replaced by a space, as it would need
+                ' one position more.
+                If i = length Then
+                    strtemp = " "
+                    GoTo 100
+                End If
                 i += 1
                 ' Each character enters the font list only once. The Text compare ignores case.
                 If InStr(StrWord, strtemp, CompareMethod.Text) = 0 And InStr(OtherStrWord, strtemp, CompareMethod.Text) = 0 Then   ' 增加汉字
