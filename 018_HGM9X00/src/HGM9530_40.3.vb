@@ -205,7 +205,7 @@ Partial Public Class HGM9530_40
                                      "005 Custom Period 5", "006 Custom Period 6", "007 Custom Combined 1", "008 Custom Combined 2", "009 Custom Combined 3", _
                                      "010 Custom Combined 4", "011 Custom Combined 5", "012 Custom Combined 6", "013 Reserved", "014 Reserved", _
                                      "015 Gas Choke On", "016 Gas Ignition", "017 Air Flap Control", "018 Audible Alarm", "019 Louver Control", _
-                                     "020 Fuel Pump Control", "021 Heater Control", "022 Cooler Control", "023 Reserved", "024 Generator Excite", _
+                                     "020 Fuel Pump Control", "021 Heater Control", "022 Cooler Control", "023 Pre-fuel", "024 Generator Excite", _
                                      "025 Pre-lubricate", "026 Remote Control Output", "027 GSM Power Supply", "028 Reserved", "029 Close Gen Output", _
                                      "030 Open Gen Output", "031 Close Mains Output", "032 Reserved", "033 Start Relay", "034 Fuel Relay", _
                                      "035 Idle Control", "036 Speed Raise Relay", "037 Speed Drop Relay", "038 Energise to Stop", "039 Speed Drop Pulse", _
