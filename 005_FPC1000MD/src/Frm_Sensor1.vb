@@ -171,14 +171,14 @@ Public Class Frm_Sensor1
             EditConfig_1.CNumPoint = 1
             EditConfig_1.CRange = "(-327.6-327.6)MPa"
             EditConfig_1.CUnit = "MPa"
-            EditConfig_1.CView = Format(RawValue / 10, "0.0") & "MPa(" & Format(RawValue * 14.5, "0.0") & "psi," & Format(RawValue, "0") & "bar)"
-
             ' isMPa makes CValue be reassigned only on a real switch between kPa and MPa, not on
             ' every reselection.
             If isMPa = False Then
+                RawValue = RawValue / 100
                 EditConfig_1.CValue = Format(RawValue, "0.0")
                 isMPa = True
             End If
+            EditConfig_1.CView = Format(RawValue / 10, "0.0") & "MPa(" & Format(RawValue * 14.5, "0.0") & "psi," & Format(RawValue, "0") & "bar)"
         Else
             EditConfig_1.CNTScale = 1
             EditConfig_1.CNumIncrement = 1
@@ -187,12 +187,12 @@ Public Class Frm_Sensor1
             EditConfig_1.CNumPoint = 0
             EditConfig_1.CRange = "(-3276-3276)kPa"
             EditConfig_1.CUnit = "kPa"
-            EditConfig_1.CView = RawValue & "kPa(" & Format(RawValue * 0.145, "0.00") & "psi," & Format(RawValue / 100, "0.00") & "bar)"
-
             If isMPa = True Then
+                RawValue = RawValue * 100
                 EditConfig_1.CValue = RawValue
                 isMPa = False
             End If
+            EditConfig_1.CView = RawValue & "kPa(" & Format(RawValue * 0.145, "0.00") & "psi," & Format(RawValue / 100, "0.00") & "bar)"
         End If
     End Sub
 
