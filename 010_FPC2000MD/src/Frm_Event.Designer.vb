@@ -222,7 +222,7 @@ Partial Class Frm_Event
         '
         'Column5
         '
-        Me.Column5.HeaderText = "UBA(V)"
+        Me.Column5.HeaderText = "UBC(V)"
         Me.Column5.Name = "Column5"
         Me.Column5.ReadOnly = True
         '
