@@ -22,6 +22,11 @@ Partial Class Frm_Event
         End If
     End Sub
 
+    Private Sub Frm_Event_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler Common_FPC2000M_D.ReadOverEvent, AddressOf UI_ReadLog
+        RemoveHandler Common_FPC2000M_D.Clear_Event, AddressOf UI_ClearDatagridView
+    End Sub
+
     Public Sub ReadLog()
         ' Only the instance held in fr fills its grid. Any other instance that receives
         ' ReadOverEvent returns unchanged.
