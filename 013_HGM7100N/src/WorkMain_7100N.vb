@@ -679,7 +679,7 @@ Module WorkMain_7100N
                 End Select
                 If ClearMoreEvent() = False Then
                     MsgBox(Info(ParaSet_7100N.info_Text.清除历史记录失败), vbInformation + vbOKOnly, Info(ParaSet_7100N.info_Text.提示))
-                    ComCmd.ClrEventLog = False
+                    ComCmd.ClrMoreEventLog = False
                 Else
                     MsgBox(Info(ParaSet_7100N.info_Text.清除历史记录成功), vbInformation + vbOKOnly, Info(ParaSet_7100N.info_Text.提示))
                 End If
