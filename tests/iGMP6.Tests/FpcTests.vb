@@ -574,4 +574,18 @@ Public Class FpcTests
         page.Close()
         IO.File.Delete(file)
     End Sub
+
+    <Fact>
+    Public Sub Fpc1000_DisplayPage_WithAnEmptyPassword_KeepsTheOtherEdits()
+        Common.Language = Common._Language.English
+        Dim contr As Common = New FPC1000M_D.FPC1000M_D("FPC1000M", True)
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Dim page As Form = OpenNode(contr, tv, "DisplaySet")
+        Dim box As CheckBox = Ctl(Of CheckBox)(page, "CheckBox4")
+        box.Checked = Not box.Checked
+        Ctl(Of TextBox)(page, "TextBox1").Text = ""
+        WithBoxesClosed(Sub() page.Close())
+        Assert.Equal(If(box.Checked, 1US, 0US), FPC1000M_D.Define_FPC1000M_D.BigConfig_5000.ConfigList(27).IndataValue)
+    End Sub
 End Class
