@@ -588,4 +588,34 @@ Public Class FpcTests
         WithBoxesClosed(Sub() page.Close())
         Assert.Equal(If(box.Checked, 1US, 0US), FPC1000M_D.Define_FPC1000M_D.BigConfig_5000.ConfigList(27).IndataValue)
     End Sub
+
+    <Fact>
+    Public Sub Fpc1000_SensorCurve_ShownInBar_IsSavedInKPa()
+        Common.Language = Common._Language.English
+        Dim contr As Common = New FPC1000M_D.FPC1000M_D("FPC1000M", True)
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        Dim page As Form = OpenNode(contr, tv, "Sensor0")
+        Ctl(Of ComboBox)(page, "ComboBox1").SelectedIndex = 1     ' its own curve, in kPa
+        Dim cfg As FPC1000M_D.BigConfig = FPC1000M_D.Define_FPC1000M_D.BigConfig_3500
+        Dim y = Function() Enumerable.Range(12, 8).Select(Function(n) cfg.ConfigList(n).IndataValue).ToArray
+        Dim before As UShort() = y()
+        ' The curve dialog: the unit button shows Y in bar, then OK.
+        Dim failure As Exception = Nothing
+        Dim dlg As Form = FPC1000M_D.My.MyProject.Forms.Frm_curve
+        Dim work As EventHandler = Sub()
+                                       Try
+                                           Ctl(Of Button)(dlg, "Button3").PerformClick()
+                                           Ctl(Of Button)(dlg, "Button1").PerformClick()
+                                       Catch ex As Exception
+                                           failure = ex : dlg.Close()
+                                       End Try
+                                   End Sub
+        AddHandler dlg.Shown, work
+        WithBoxesClosed(Sub() Ctl(Of Button)(page, "Button1").PerformClick())
+        RemoveHandler dlg.Shown, work
+        Assert.Null(failure)
+        Assert.Equal(before, y())
+        page.Close()
+    End Sub
 End Class
