@@ -222,6 +222,21 @@ Public Class FpcTests
         Cycle(contr, Function() Common.ComCmd.WriteJZData <> 0)
         Assert.Equal(1000, CInt(Device.Holding(9001)))
         Assert.Equal(1000, CInt(Device.Holding(9010)))
+        ' Sensor 1 goes from 0-5 V (mode 3, at most 5.99) to mode 2 on the open page; extension
+        ' sensor 2 in mode 3 is set by 一键设置 (Button9) from its factor in slot 3.
+        Common.ComDataShow_Err = False
+        Dim timer As Timer = CType(GetType(FPC2000M_D.frm_Adjust).GetProperty("Timer1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(page), Timer)
+        Dim tick As Action = Sub() GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
+        FPC2000M_D.Define_FPC2000M_D.BigConfig_3500.ConfigList(1).ModValue = 3
+        FPC2000M_D.Define_FPC2000M_D.BigConfig_3764.ConfigList(1).ModValue = 3
+        tick()
+        FPC2000M_D.Define_FPC2000M_D.BigConfig_3500.ConfigList(1).ModValue = 2
+        tick()
+        FPC2000M_D.Define_FPC2000M_D.JZSJDataShow(3) = 1000
+        FPC2000M_D.Define_FPC2000M_D.RealTimeData(22) = 490        ' 5.00 × 100 × 1000 / 490 = 1020
+        Ctl(Of Button)(page, "Button9").PerformClick()
+        Cycle(contr, Function() Common.ComCmd.WriteJZData <> 0)
+        Assert.Equal(1020, CInt(Device.Holding(9203)))
         page.Close()
         Assert.False(Common.ComCmd.ReadJZData)
     End Sub
