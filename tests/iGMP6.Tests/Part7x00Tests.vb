@@ -113,9 +113,14 @@ Public Class Part7x00Tests
         Dim contr As Common = NewModel("HES7120-PV")
         Dim tv As New TreeView
         contr.LoadTree(tv)
+        ' A longitude of -0.5° (-500000 millionths) keeps its sign.
+        HES7120_PV.Define_HES7120_PV.BigConfig_Network.ConfigList(60).IndataValue = &HFFF8US
+        HES7120_PV.Define_HES7120_PV.BigConfig_Network.ConfigList(59).IndataValue = &H5EE0US
         OpenNode(contr, tv, "Cloud")
         Common.fr.Close()
         Assert.Equal(&H7777US, HES7120_PV.Define_HES7120_PV.BigConfig_Network.ConfigList(20).IndataValue)
+        Assert.Equal(&HFFF8US, HES7120_PV.Define_HES7120_PV.BigConfig_Network.ConfigList(60).IndataValue)
+        Assert.Equal(&H5EE0US, HES7120_PV.Define_HES7120_PV.BigConfig_Network.ConfigList(59).IndataValue)
     End Sub
 
     <Fact>
