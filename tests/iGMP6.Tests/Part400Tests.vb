@@ -136,6 +136,32 @@ Public Class Part400Tests
     End Sub
 
     <Fact>
+    Public Sub LevelSensorPage_ACurveTypeOutOfItsList_LeavesTheOtherFieldsShownAndEdited()
+        Dim contr As Common = NewModel("HGM420N")
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        ' A stored curve type past the list (99) gets a message; the other fields still load and save.
+        BigConfig_1000.ConfigList(83).IndataValue = 99
+        BigConfig_1000.ConfigList(31).IndataValue = 12
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                        If f.GetType.Name.Contains("MessageBox") Then f.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        OpenNode(contr, tv, "LevelSensor")
+        Dim page As Frm_LevelSensor_4000N = DirectCast(Common.fr, Frm_LevelSensor_4000N)
+        Dim shown As Long = page.EditConfig_1.CValue
+        page.EditConfig_1.CValue = 15
+        page.Close()
+        closer.Stop()
+        Assert.Equal(12L, shown)
+        Assert.Equal(15US, BigConfig_1000.ConfigList(31).IndataValue)
+        Assert.Equal(99US, BigConfig_1000.ConfigList(83).IndataValue)
+    End Sub
+
+    <Fact>
     Public Sub CurveDialog_WritesTheEditedPoints()
         NewModel("HGM410N")
         CurveDefine.Sensor_Type = _Sensor_Type.液位
