@@ -113,6 +113,16 @@ Public Class Part9530Tests
         edit.CValue = 55
         page.Close()
         Assert.Equal(55, CInt(HGM9700.Define_9700.BigConfig_Switch.ConfigList(1).IndataValue))
+
+        ' The load-levels page in PF entry (69 = 1), where register 70 holds the kvar share (600 of
+        ' a 60 kvar rating at 80 % of 100 kW): opening and closing it keeps that share.
+        Dim sync As HGM9700.BigConfig = HGM9700.Define_9700.BigConfig_Sync
+        HGM9700.Define_9700.BigConfig_Load.ConfigList(2).IndataValue = 100
+        HGM9700.Define_9700.BigConfig_Load.ConfigList(3).IndataValue = 60
+        sync.ConfigList(67).IndataValue = 0 : sync.ConfigList(68).IndataValue = 800
+        sync.ConfigList(69).IndataValue = 1 : sync.ConfigList(70).IndataValue = 600
+        OpenNode(contr, "LoadLevels").Close()
+        Assert.InRange(CInt(sync.ConfigList(70).IndataValue), 595, 605)
     End Sub
 
     <Fact>

@@ -59,6 +59,8 @@ Public Class ReadLogTests
             words(r * 750 + 331) = 25 : words(r * 750 + 332) = 6 : words(r * 750 + 333) = 1
             words(r * 750 + 335) = CUShort(r \ 60) : words(r * 750 + 336) = CUShort(r Mod 60)
         Next
+        ' Record 1 is blank (zero-filled), which the search passes over.
+        Array.Clear(words, 750, 750)
         Dim f As HGM9700.Frm_ReadLog = Opened(words)
         CType(f.Controls.Find("DateTimePicker1", True)(0), DateTimePicker).Value = New DateTime(2025, 6, 1, 10, 5, 0)
         CType(f.Controls.Find("Button3", True)(0), Button).PerformClick()
