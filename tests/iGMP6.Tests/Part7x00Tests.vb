@@ -207,11 +207,13 @@ Public Class Part7x00Tests
         UseStandIn()
         Dim contr As Common = NewModel("HGM7110N")
         Device.Holding(HGM7100N.Mod_Enum_7100N.Addr_Config_1100 + 3) = 21
+        Device.Holding(HGM7100N.Mod_Enum_7100N.Addr_Config_4700 + 50) = &H7C61   ' cloud password "a|"
         ' Past the loop's reset step (case 1 clears every request), as when a user asks later.
         HGM7100N.Define_7100N.WorkNum = 1
         Common.ComCmd.RConfig = True
         Cycle(contr, Function() Common.ComCmd.RConfig)
         Assert.Equal(21US, HGM7100N.Define_7100N.BigConfig_1100.ConfigList(3).IndataValue)
+        Assert.Equal("a|", HGM7100N.Define_7100N.Config_string.云服务密码)
     End Sub
 
     <Fact>
