@@ -487,6 +487,8 @@ Public Class Part7x00Tests
         Dim contr As Common = NewModel("HGM7220N")
         Dim tv As New TreeView
         contr.LoadTree(tv)
+        HGM7200N.Define_7200N.BigConfig_2500.ConfigList(0).IndataValue = 28
+        HGM7200N.Define_7200N.BigConfig_2500.ConfigList(15).IndataValue = 26
         OpenNode(contr, tv, "Input")
         ' Each list box and delay bar, placed in page coordinates as its .resx puts it.
         Dim boxes As New List(Of Rectangle)
@@ -499,7 +501,19 @@ Public Class Part7x00Tests
                    Next
                End Sub
         walk(Common.fr, Point.Empty)
+        ' A configuration read later has input 2's function moved to input 1: the page reloads it, and closing keeps it.
+        HGM7200N.Define_7200N.BigConfig_2500.ConfigList(0).IndataValue = 26
+        HGM7200N.Define_7200N.BigConfig_2500.ConfigList(15).IndataValue = 0
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name.Contains("MessageBox")).ToList.ForEach(Sub(f) f.Close())
+        closer.Start()
+        HGM7200N.Define_7200N.ReadValueFlag = True
+        Common.fr.Enabled = False : Common.fr.Enabled = True
+        HGM7200N.Define_7200N.ReadValueFlag = False
+        closer.Stop()
         Common.fr.Close()
+        Assert.Equal(26US, HGM7200N.Define_7200N.BigConfig_2500.ConfigList(0).IndataValue)
+        Assert.Equal(0US, HGM7200N.Define_7200N.BigConfig_2500.ConfigList(15).IndataValue)
         Assert.Equal(42, boxes.Count)
         For i As Integer = 0 To boxes.Count - 1
             For j As Integer = i + 1 To boxes.Count - 1
