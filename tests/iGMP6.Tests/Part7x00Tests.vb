@@ -523,6 +523,24 @@ Public Class Part7x00Tests
     End Sub
 
     <Fact>
+    Public Sub HGM7220N_MaintenancePage_WithNoStoredDate_KeepsTheWarningTime()
+        Dim contr As Common = NewModel("HGM7220N")
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        ' A reset configuration: month and day 0.
+        HGM7200N.Define_7200N.BigConfig_1900.ConfigList(95).IndataValue = 0
+        HGM7200N.Define_7200N.BigConfig_1900.ConfigList(96).IndataValue = 0
+        HGM7200N.Define_7200N.BigConfig_1900.ConfigList(82).IndataValue = 33
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name.Contains("MessageBox")).ToList.ForEach(Sub(f) f.Close())
+        closer.Start()
+        OpenNode(contr, tv, "Maintenance")
+        closer.Stop()
+        Common.fr.Close()
+        Assert.Equal(33US, HGM7200N.Define_7200N.BigConfig_1900.ConfigList(82).IndataValue)
+    End Sub
+
+    <Fact>
     Public Sub HGM7220N_LanguagePack_WriteSendsEachLineOnce()
         UseStandIn()
         Dim contr As Common = NewModel("HGM7220N")
