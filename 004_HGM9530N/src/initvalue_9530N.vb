@@ -482,12 +482,12 @@ Module Initvalue_9530N
         InitValue_Config_Sensor(15) = 75
         InitValue_Config_Sensor(16) = 5
         InitValue_Config_Sensor(17) = 1
-        InitValue_Config_Sensor(13) = 0
-        InitValue_Config_Sensor(14) = 70
-        InitValue_Config_Sensor(15) = 75
-        InitValue_Config_Sensor(16) = 5
-        InitValue_Config_Sensor(17) = 1
-        ' Indices 18 to 22 receive no assignment and keep the array default of 0. Indices 24 to 38
+        InitValue_Config_Sensor(18) = 0
+        InitValue_Config_Sensor(19) = 70
+        InitValue_Config_Sensor(20) = 75
+        InitValue_Config_Sensor(21) = 5
+        InitValue_Config_Sensor(22) = 1
+        ' Indices 18 to 22 hold the same five values as indices 13 to 17. Indices 24 to 38
         ' hold the same fifteen-value run found in every 49-word channel block: 21 rising to 300,
         ' then 140 falling to 20. The rest of this group, up to index 49, is zero.
         InitValue_Config_Sensor(23) = 0 'OS Lib group(218 items)
