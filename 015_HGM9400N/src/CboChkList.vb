@@ -114,6 +114,7 @@ Public Class CboChkList
     Private Sub SetCheckListBoxHeight()
         Dim g As Graphics
         g = CheckedListBox1.CreateGraphics
+        g.Dispose()
         Dim lbH As Int32
         lbH = 22
         If Me.CheckedListBox1.Items.Count < 5 Then
