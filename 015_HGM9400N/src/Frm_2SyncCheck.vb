@@ -44,10 +44,11 @@ Public Class Frm_2SyncCheck
             ' CheckBox2, 7 and 8 to these edits. WriteValue must keep the same mapping.
             Me.EditConfig_6.CValue = BigConfig_Sync.ConfigList(7).IndataValue
             Me.EditConfig_7.CValue = BigConfig_Sync.ConfigList(8).IndataValue
-            ' The stored value is used directly as the item index. An out-of-range value throws,
-            ' and CheckBox2 is then left unloaded.
-            Me.ComboBox1.SelectedIndex = BigConfig_Sync.ConfigList(5).IndataValue
             Me.CheckBox2.Checked = IIf(BigConfig_Sync.ConfigList(6).IndataValue = 1, True, False)
+            ' The stored value is used directly as the item index. An out-of-range value throws
+            ' and leaves the combo with no selection, so the stored value is kept on write.
+            Me.ComboBox1.SelectedIndex = -1
+            Me.ComboBox1.SelectedIndex = BigConfig_Sync.ConfigList(5).IndataValue
           
         Catch ex As Exception
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
@@ -65,7 +66,9 @@ Public Class Frm_2SyncCheck
 
             BigConfig_Sync.ConfigList(7).IndataValue = Me.EditConfig_6.CValue
             BigConfig_Sync.ConfigList(8).IndataValue = Me.EditConfig_7.CValue
-            BigConfig_Sync.ConfigList(5).IndataValue = Me.ComboBox1.SelectedIndex
+            If Me.ComboBox1.SelectedIndex >= 0 Then
+                BigConfig_Sync.ConfigList(5).IndataValue = Me.ComboBox1.SelectedIndex
+            End If
             BigConfig_Sync.ConfigList(6).IndataValue = IIf(Me.CheckBox2.Checked, 1, 0)
         Catch ex As Exception
             MsgBox(Me.Text & " - WriteValue() Error!", MsgBoxStyle.Information, "提示")
