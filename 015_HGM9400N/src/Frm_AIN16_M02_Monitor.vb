@@ -83,7 +83,7 @@ Public Class Frm_AIN16_M02_Monitor
                 Label2.Enabled = True
                 Label2.Text = Format((SharedFun.Cint16(RealTimeData(425)) / 100), "0.00") & "mA"
             End If
-            If BigConfig_AIN16_M02_1.ConfigList.Item(602).ModValue = 0 Then
+            If BigConfig_AIN16_M02_1.ConfigList.Item(614).ModValue = 0 Then
                 Label3.Enabled = False
                 Label4.Enabled = False
                 Label4.Text = "---"
@@ -134,7 +134,7 @@ Public Class Frm_AIN16_M02_Monitor
                 Label8.Enabled = True
                 Label8.Text = Format((SharedFun.Cint16(RealTimeData(428)) / 100), "0.00") & "mA"
             End If
-            If BigConfig_AIN16_M02_2.ConfigList.Item(602).ModValue = 0 Then
+            If BigConfig_AIN16_M02_2.ConfigList.Item(614).ModValue = 0 Then
                 Label9.Enabled = False
                 Label10.Enabled = False
                 Label10.Text = "---"
