@@ -78,6 +78,7 @@ Partial Public Class Frm_UserPage_HGM9400N
         Dim FileNum As Integer
         Dim FileTemp As UShort = 0
         Dim DataString As String = ""
+        Dim OldData As Array = Nothing
         Try
 
             dlg.Filter = "UPG(*.upg)|*.upg"
@@ -88,6 +89,7 @@ Partial Public Class Frm_UserPage_HGM9400N
                 FileOpen(FileNum, DataFileName, OpenMode.Input)
                 ' The buffer is cleared first, so a short file leaves zeros in the remaining slots
                 ' instead of values from an earlier layout.
+                OldData = CType(UserPageData.Clone(), Array)
                 Array.Clear(UserPageData, 0, UserPageData.Length)
 
                 While (EOF(FileNum) = False)
@@ -115,6 +117,9 @@ Partial Public Class Frm_UserPage_HGM9400N
             End If
 
         Catch ex As Exception
+            If OldData IsNot Nothing Then
+                Array.Copy(OldData, UserPageData, UserPageData.Length)
+            End If
             MsgBox(Info(info_Text.打开文件时出错), MsgBoxStyle.Exclamation, Info(info_Text.保存))
         Finally
             FileClose(FileNum)
