@@ -1355,9 +1355,9 @@ Public Class HGM9400N
         End Using
     End Function
     Public Overrides Function LoadFile(ByVal FileName As String) As Boolean
-        ' Only a lowercase ".lgm" suffix selects the binary reader; every other name, .LGM
-        ' included, goes to the XML reader.
-        If Microsoft.VisualBasic.Right(FileName, 4) = ".lgm" Then
+        ' A ".lgm" suffix in any letter case selects the binary reader; every other name
+        ' goes to the XML reader.
+        If LCase(Microsoft.VisualBasic.Right(FileName, 4)) = ".lgm" Then
             Try
                 ' Blocks start at offset 30 because SaveFile writes an 11-character model name
                 ' padded with 19 spaces. The header is skipped, not compared.
