@@ -868,7 +868,7 @@ Module Mod_Def_XY
                       "251 Reserved", "252 Reserved", "253 Reserved", "254 Temperature Sensor Resistance", "255 Temperature Sensor Value", _
                       "256 Oil Sensor Resistance", "257 Oil Sensor Value", "258 Fuel Level Sensor Resistance", "259 Fuel Level Sensor Value", "260 Flex. Sensor 1 Resistance", _
                       "261 Flex. Sensor 1 Value", "262 Flex. Sensor 2 Resistance", "263 Flex. Sensor 2 Value", "264 Reserved", "265 Reserved", _
-                      "266 Reserved", "267 Precent Load", "268 Coolant Level", "269 Coolant Level", "270 Coolant Pressure", _
+                      "266 Reserved", "267 Precent Load", "268 Coolant Level", "269 Oil Temperature", "270 Coolant Pressure", _
                       "271 Fuel Pressure", "272 Fuel Temperature", "273 Inlet Temperature", "274 Exhaust Temperature", "275 Turbo Pressure", _
                       "276 Fuel Consumption", "277 Total Fuel Consumption Low", "278 Total Fuel Consumption High", "279 Reserved", "280 Reserved", _
                       "281 Reserved", "282 Reserved", "283 Reserved", "284 Reserved", "285 Reserved", _
@@ -1251,7 +1251,7 @@ Module Mod_Def_XY
                       "251 Reserved", "252 Reserved", "253 Reserved", "254 Temperature Sensor Resistance", "255 Temperature Sensor Value", _
                       "256 Oil Sensor Resistance", "257 Oil Sensor Value", "258 Fuel Level Sensor Resistance", "259 Fuel Level Sensor Value", "260 Flex. Sensor 1 Resistance", _
                       "261 Flex. Sensor 1 Value", "262 Flex. Sensor 2 Resistance", "263 Flex. Sensor 2 Value", "264 Reserved", "265 Reserved", _
-                      "266 Reserved", "267 Precent Load", "268 Coolant Level", "269 Coolant Level", "270 Coolant Pressure", _
+                      "266 Reserved", "267 Precent Load", "268 Coolant Level", "269 Oil Temperature", "270 Coolant Pressure", _
                       "271 Fuel Pressure", "272 Fuel Temperature", "273 Inlet Temperature", "274 Exhaust Temperature", "275 Turbo Pressure", _
                       "276 Fuel Consumption", "277 Total Fuel Consumption Low", "278 Total Fuel Consumption High", "279 Reserved", "280 Reserved", _
                       "281 Reserved", "282 Reserved", "283 Reserved", "284 Reserved", "285 Reserved", _
