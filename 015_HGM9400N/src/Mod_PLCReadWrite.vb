@@ -426,12 +426,12 @@ Module Mod_PLCReadWrite
                 tempNode.VariableNum = tempPLCData(i, 5)
                 tempNode.VariableOperator_ID = tempPLCData(i, 7)
 
-                tempNode.VariableValue1 = CInt(tempPLCData(i, 11) * 256.0 * 256 * 256 + _
+                tempNode.VariableValue1 = Cint32(CUInt(tempPLCData(i, 11) * 256.0 * 256 * 256 + _
                                                                         tempPLCData(i, 10) * 256.0 * 256 + _
-                                                                        tempPLCData(i, 9) * 256.0 + tempPLCData(i, 8))
-                tempNode.VariableValue2 = CInt(tempPLCData(i, 15) * 256.0 * 256 * 256 + _
+                                                                        tempPLCData(i, 9) * 256.0 + tempPLCData(i, 8)))
+                tempNode.VariableValue2 = Cint32(CUInt(tempPLCData(i, 15) * 256.0 * 256 * 256 + _
                                                                         tempPLCData(i, 14) * 256.0 * 256 + _
-                                                                        tempPLCData(i, 13) * 256.0 + tempPLCData(i, 12))
+                                                                        tempPLCData(i, 13) * 256.0 + tempPLCData(i, 12)))
 
                 ' Variables are shown from 1, so VariableNum 0 is "X1".
                 tempNode.LblTop.Text = "X" & CInt(tempNode.VariableNum + 1)
@@ -487,12 +487,12 @@ Module Mod_PLCReadWrite
                 tempNode.Parameter_Address = tempPLCData(i, 6) * 256 + tempPLCData(i, 5)
 
                 tempNode.VariableOperator_ID = tempPLCData(i, 7)
-                tempNode.VariableValue1 = CInt(tempPLCData(i, 11) * 256.0 * 256 * 256 + _
+                tempNode.VariableValue1 = Cint32(CUInt(tempPLCData(i, 11) * 256.0 * 256 * 256 + _
                                                                         tempPLCData(i, 10) * 256.0 * 256 + _
-                                                                        tempPLCData(i, 9) * 256.0 + tempPLCData(i, 8))
-                tempNode.VariableValue2 = CInt(tempPLCData(i, 15) * 256.0 * 256 * 256 + _
+                                                                        tempPLCData(i, 9) * 256.0 + tempPLCData(i, 8)))
+                tempNode.VariableValue2 = Cint32(CUInt(tempPLCData(i, 15) * 256.0 * 256 * 256 + _
                                                                         tempPLCData(i, 14) * 256.0 * 256 + _
-                                                                        tempPLCData(i, 13) * 256.0 + tempPLCData(i, 12))
+                                                                        tempPLCData(i, 13) * 256.0 + tempPLCData(i, 12)))
 
                 tempNode.LblTop.Text = "P" & CInt(tempNode.Parameter_Address)
 
@@ -511,12 +511,12 @@ Module Mod_PLCReadWrite
             Case 14 '通讯实时状态
                 tempNode.VariableNum = tempPLCData(i, 5)
                 tempNode.VariableOperator_ID = tempPLCData(i, 7)
-                tempNode.VariableValue1 = CInt(tempPLCData(i, 11) * 256.0 * 256 * 256 + _
+                tempNode.VariableValue1 = Cint32(CUInt(tempPLCData(i, 11) * 256.0 * 256 * 256 + _
                                                                         tempPLCData(i, 10) * 256.0 * 256 + _
-                                                                        tempPLCData(i, 9) * 256.0 + tempPLCData(i, 8))
-                tempNode.VariableValue2 = CInt(tempPLCData(i, 15) * 256.0 * 256 * 256 + _
+                                                                        tempPLCData(i, 9) * 256.0 + tempPLCData(i, 8)))
+                tempNode.VariableValue2 = Cint32(CUInt(tempPLCData(i, 15) * 256.0 * 256 * 256 + _
                                                                         tempPLCData(i, 14) * 256.0 * 256 + _
-                                                                        tempPLCData(i, 13) * 256.0 + tempPLCData(i, 12))
+                                                                        tempPLCData(i, 13) * 256.0 + tempPLCData(i, 12)))
 
                 tempNode.LblTop.Text = Str_CommRT(tempNode.VariableNum)
                 If tempNode.VariableOperator_ID = 5 Then
