@@ -581,6 +581,8 @@ Module Mod_WriteFont
                 ' characters already in use.
                 If ReadAllUnicode() = False Then
                     WorkNum = 0
+                    NorleNix.Common.ProgressBar.Visible = False
+                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
                     Exit Sub
                 End If
 
@@ -652,6 +654,8 @@ Module Mod_WriteFont
 
                 If ReadAllUnicode() = False Then
                     WorkNum = 0
+                    NorleNix.Common.ProgressBar.Visible = False
+                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
                     Exit Sub
                 End If
 
