@@ -6,6 +6,7 @@ Public Class PLC_OUT_Node
     Public Shared CurrentOUT As PLC_OUT_Node
 
     Public Shared DragNode As PLC_OUT_Node
+    Private Shared DragNodeIsCopy As Boolean
 
     Public Sub New()
         InitializeComponent()
@@ -249,6 +250,8 @@ Public Class PLC_OUT_Node
         NewNode.AlarmValue = AlarmValue
         NewNode.FunValue = FunValue
         NewNode.TimerValue = TimerValue
+        NewNode.ParaAddress = ParaAddress
+        NewNode.ParaValue = ParaValue
     End Sub
 
     Private Sub Pic1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic1.MouseMove, pic2.MouseMove
@@ -334,17 +337,19 @@ Public Class PLC_OUT_Node
                 ' DragNode is shared, so DragLeave on whichever node the cursor leaves can remove
                 ' this previewed insert.
                 DragNode = OPNode
+                DragNodeIsCopy = False
                 DragNode.SetNodeColor(Enum_NodeColor.Blue)
             Else
-                ' The copy is built before the self-check, and it is only inserted when the
+                ' The copy is built after the self-check, so it is only made and inserted when the
                 ' dragged node is a different node.
+                If OPNode = Me Then Return
                 Dim NewNewNode As New PLC_OUT_Node
                 OPNode.CopyNodeTo(NewNewNode)
-                If OPNode = Me Then Return
                 PLC_InfoClass.InsertToOUTList(NewNewNode, CByte(PLC_InfoClass.PLC_OUT_NodeList.IndexOf(Me) + 1))
                 PLC_InfoClass.CreateOUTLadder()
 
                 DragNode = NewNewNode
+                DragNodeIsCopy = True
                 DragNode.SetNodeColor(Enum_NodeColor.Blue)
             End If
         Else
@@ -361,7 +366,10 @@ Public Class PLC_OUT_Node
         If DragNode Is Me Then Return
         If DragNode.CopyDragNodeSource Is Me Then Return
         If DragNode.CopyDragNodeSource IsNot Me Then
+            Dim OldNode As PLC_OUT_Node = DragNode
             DragNode.DeleteMyself()
+            DragNode = Nothing
+            If DragNodeIsCopy Then OldNode.Dispose()
         End If
     End Sub
 
