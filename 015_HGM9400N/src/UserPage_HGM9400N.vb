@@ -181,7 +181,7 @@ Public Class BigConfig
                 End If
             End If
 
-            ProgressBar.Value = BarValue + Int(i * BarNum)
+            ProgressBar.Value = BarValue + Int(Math.Max(i, 0) * BarNum)
         Next
         Return True
     End Function
