@@ -164,7 +164,6 @@ Line_0:
                         '===============读历史记录===============
                         If ReadHardwareFault() Then
                             ProgressBar.Visible = False
-                            ComCmd.ReadEventLog = False
                             MsgBox(Common_9400N.Info(ParaSet_9400N.info_Text.读历史记录成功), MsgBoxStyle.Information, Common_9400N.Info(ParaSet_9400N.info_Text.提示))
                         Else
                             Define_9400N.WorkNum = 0
@@ -898,7 +897,7 @@ Line_1:
                 Define_9400N.WorkNum = 0
                 Return False
             End If
-            For I As Integer = 0 To 32
+            For I As Integer = 0 To 22
                 Define_9400N.RealTimeData_1(I) = Define_9400N.InData(I)
             Next
         End If
