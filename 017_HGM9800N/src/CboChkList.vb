@@ -90,6 +90,7 @@ Public Class CboChkList
     Private Sub SetCheckListBoxHeight()
         Dim g As Graphics
         g = CheckedListBox1.CreateGraphics
+        g.Dispose()
         Dim linechar As Integer
         linechar = 22
         ' Allows 22 px per item, capped at five rows: 3 items give 66 and 8 items give 110.
