@@ -40,8 +40,9 @@ Public Class Frm_2SyncCheck
             EditConfig_8.CValue = BigConfig_4300.ConfigList(84).IndataValue
             EditConfig_9.CValue = BigConfig_4300.ConfigList(85).IndataValue
             ' The stored value becomes the list index directly, so the items added in Load must
-            ' already exist. An out-of-range value throws into the Catch; it is set last, so the
-            ' fields above are already loaded.
+            ' already exist. An out-of-range value throws into the Catch and leaves no selection,
+            ' so WriteValue keeps the stored value; it is set last, so the fields above are loaded.
+            ComboBox1.SelectedIndex = -1
             ComboBox1.SelectedIndex = BigConfig_4300.ConfigList(45).IndataValue
         Catch ex As Exception
             MsgBox(Me.Text + " - " + "ReadValue() Error!", MsgBoxStyle.Information, "提示")
@@ -62,7 +63,9 @@ Public Class Frm_2SyncCheck
             BigConfig_4300.ConfigList(82).IndataValue = EditConfig_7.CValue
             BigConfig_4300.ConfigList(84).IndataValue = EditConfig_8.CValue
             BigConfig_4300.ConfigList(85).IndataValue = EditConfig_9.CValue
-            BigConfig_4300.ConfigList(45).IndataValue = ComboBox1.SelectedIndex
+            If ComboBox1.SelectedIndex >= 0 Then
+                BigConfig_4300.ConfigList(45).IndataValue = ComboBox1.SelectedIndex
+            End If
         Catch ex As Exception
             MsgBox(Me.Text + " - " + "WriteValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
