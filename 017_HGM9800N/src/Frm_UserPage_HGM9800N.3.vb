@@ -83,6 +83,7 @@ Partial Public Class Frm_UserPage_HGM9800N
         Dim Result As UShort = 0
         Dim temp As UShort = 0
         Dim strTemp As String = ""
+        Dim OldData As Array = Nothing
 
         Try
             OpenFileDialog1.Filter = "UPG(*.upg)|*.upg"
@@ -92,13 +93,13 @@ Partial Public Class Frm_UserPage_HGM9800N
                 FileOpen(i, strPath, OpenMode.Input)
                 ' Cleared first so that a file with fewer values than the array leaves the rest at
                 ' zero instead of keeping earlier data.
+                OldData = CType(UserPageDefine_HGM9800N.UserPageData.Clone(), Array)
                 Array.Clear(UserPageDefine_HGM9800N.UserPageData, 0, UserPageDefine_HGM9800N.UserPageData.Length)
                 Do Until EOF(i)
                     Input(i, strTemp)
 
                     ' Val gives 0 for non-numeric text. A negative value or one above 65535
-                    ' overflows UShort and ends in the catch, with the values read so far already
-                    ' in the array.
+                    ' overflows UShort and ends in the catch, which puts the earlier data back.
                     UserPageDefine_HGM9800N.UserPageData(Result) = Val(strTemp)
                     Result += 1
                     ' At most UserPageData.Length values (60) are taken; further lines are
@@ -116,6 +117,9 @@ Partial Public Class Frm_UserPage_HGM9800N
             End If
 
         Catch ex As Exception
+            If OldData IsNot Nothing Then
+                Array.Copy(OldData, UserPageDefine_HGM9800N.UserPageData, UserPageDefine_HGM9800N.UserPageData.Length)
+            End If
             MsgBox(Info(ParaSet_9800N.info_Text.打开文件时出错), MsgBoxStyle.Exclamation, Info(ParaSet_9800N.info_Text.保存))
         Finally
             FileClose(i)
