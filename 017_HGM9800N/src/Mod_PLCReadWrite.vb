@@ -197,8 +197,8 @@ Module Mod_PLCReadWrite
             Case Enum_NodeConditionType.Instrument 'instrument
                 tempNode.Instrument = tempPLCData(i, 5)
                 tempNode.InstrumentOperator_ID = tempPLCData(i, 7)
-                tempNode.Operator_Value1 = tempPLCData(i, 11) * 2 ^ 24 + tempPLCData(i, 10) * 2 ^ 16 + tempPLCData(i, 9) * 2 ^ 8 + tempPLCData(i, 8)
-                tempNode.Operator_Value2 = tempPLCData(i, 15) * 2 ^ 24 + tempPLCData(i, 14) * 2 ^ 16 + tempPLCData(i, 13) * 2 ^ 8 + tempPLCData(i, 12)
+                tempNode.Operator_Value1 = Cint32(CUInt(tempPLCData(i, 11) * 2 ^ 24 + tempPLCData(i, 10) * 2 ^ 16 + tempPLCData(i, 9) * 2 ^ 8 + tempPLCData(i, 8)))
+                tempNode.Operator_Value2 = Cint32(CUInt(tempPLCData(i, 15) * 2 ^ 24 + tempPLCData(i, 14) * 2 ^ 16 + tempPLCData(i, 13) * 2 ^ 8 + tempPLCData(i, 12)))
                 If Language = _Language.L_SChinese Then
                     tempNode.LblTop.Text = Str_InstrumentBus_C(tempNode.Instrument)
                 ElseIf Language = _Language.L_TChinese Then
@@ -239,8 +239,8 @@ Module Mod_PLCReadWrite
             Case Enum_NodeConditionType.variable 'variable
                 tempNode.VariableNum = tempPLCData(i, 5)
                 tempNode.VariableOperator_ID = tempPLCData(i, 7)
-                tempNode.VariableValue1 = tempPLCData(i, 11) * 2 ^ 24 + tempPLCData(i, 10) * 2 ^ 16 + tempPLCData(i, 9) * 2 ^ 8 + tempPLCData(i, 8)
-                tempNode.VariableValue2 = tempPLCData(i, 15) * 2 ^ 24 + tempPLCData(i, 14) * 2 ^ 16 + tempPLCData(i, 13) * 2 ^ 8 + tempPLCData(i, 12)
+                tempNode.VariableValue1 = Cint32(CUInt(tempPLCData(i, 11) * 2 ^ 24 + tempPLCData(i, 10) * 2 ^ 16 + tempPLCData(i, 9) * 2 ^ 8 + tempPLCData(i, 8)))
+                tempNode.VariableValue2 = Cint32(CUInt(tempPLCData(i, 15) * 2 ^ 24 + tempPLCData(i, 14) * 2 ^ 16 + tempPLCData(i, 13) * 2 ^ 8 + tempPLCData(i, 12)))
                 tempNode.LblTop.Text = ("X" & tempNode.VariableNum + 1)
                 If tempNode.VariableOperator_ID = 5 Then
                     tempNode.LblBottom.Text = tempNode.VariableValue1 & Str_Operator_C(tempNode.VariableOperator_ID) & tempNode.VariableValue2
