@@ -596,6 +596,8 @@ Module Mod_WriteFont
                 ' A second read syncs the local lists with what the controller now holds.
                 If ReadAllUnicode() = False Then
                     WorkNum = 0
+                    NorleNix.Common.ProgressBar.Visible = False
+                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
                     Exit Sub
                 End If
 
