@@ -3,6 +3,7 @@ Public Class PLC_OUT_Node
 
     Public Shared CurrentOUT As PLC_OUT_Node
     Public Shared DragNode As PLC_OUT_Node
+    Private Shared DragNodeIsCopy As Boolean
     Public CopyDragNodeSource As PLC_OUT_Node
     Dim dragBoxFromMouseDown As Rectangle
     Private screenOffset As Point
@@ -323,19 +324,21 @@ Public Class PLC_OUT_Node
                 PLC_InfoClass.CreateOUTLadder()
 
                 DragNode = theNode
+                DragNodeIsCopy = False
                 DragNode.SetNodeColor(Enum_NodeColor.Blue)
             Else
                 Dim desNode As PLC_OUT_Node
                 theNode = e.Data.GetData(GetType(PLC_OUT_Node))
-                desNode = New PLC_OUT_Node
-                theNode.CopyNodeTo(desNode)
                 '移动节点禁止拷贝和调换顺序
                 If theNode = Me Then Return
+                desNode = New PLC_OUT_Node
+                theNode.CopyNodeTo(desNode)
 
                 PLC_InfoClass.InsertToOUTList(desNode, PLC_InfoClass.PLC_OUT_NodeList.IndexOf(Me) + 1)
                 PLC_InfoClass.CreateOUTLadder()
 
                 DragNode = desNode
+                DragNodeIsCopy = True
                 DragNode.SetNodeColor(Enum_NodeColor.Blue)
             End If
         Else
@@ -351,7 +354,12 @@ Public Class PLC_OUT_Node
         If DragNode = Nothing Then Return
         If DragNode = Me Then Return
         If DragNode.CopyDragNodeSource = Me Then Return
-        If DragNode.CopyDragNodeSource <> Me Then DragNode.DeleteMyself()
+        If DragNode.CopyDragNodeSource <> Me Then
+            Dim OldNode As PLC_OUT_Node = DragNode
+            DragNode.DeleteMyself()
+            DragNode = Nothing
+            If DragNodeIsCopy Then OldNode.Dispose()
+        End If
     End Sub
 
 
