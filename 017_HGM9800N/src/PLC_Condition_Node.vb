@@ -1697,11 +1697,11 @@ Public Class PLC_Condition_Node
                     PLC_Data(Index, 8) = RootNode.Operator_Value1 And &HFF
                     PLC_Data(Index, 9) = (RootNode.Operator_Value1 >> 8) And &HFF
                     PLC_Data(Index, 10) = (RootNode.Operator_Value1 >> 16) And &HFF
-                    PLC_Data(Index, 11) = RootNode.Operator_Value1 >> 24
+                    PLC_Data(Index, 11) = (RootNode.Operator_Value1 >> 24) And &HFF
                     PLC_Data(Index, 12) = RootNode.Operator_Value2 And &HFF
                     PLC_Data(Index, 13) = (RootNode.Operator_Value2 >> 8) And &HFF
                     PLC_Data(Index, 14) = (RootNode.Operator_Value2 >> 16) And &HFF
-                    PLC_Data(Index, 15) = RootNode.Operator_Value2 >> 24
+                    PLC_Data(Index, 15) = (RootNode.Operator_Value2 >> 24) And &HFF
 
                 Case Enum_NodeConditionType.Variable
                     PLC_Data(Index, 5) = RootNode.VariableNum
@@ -1710,11 +1710,11 @@ Public Class PLC_Condition_Node
                     PLC_Data(Index, 8) = RootNode.VariableValue1 And &HFF
                     PLC_Data(Index, 9) = (RootNode.VariableValue1 >> 8) And &HFF
                     PLC_Data(Index, 10) = (RootNode.VariableValue1 >> 16) And &HFF
-                    PLC_Data(Index, 11) = RootNode.VariableValue1 >> 24
+                    PLC_Data(Index, 11) = (RootNode.VariableValue1 >> 24) And &HFF
                     PLC_Data(Index, 12) = RootNode.VariableValue2 And &HFF
                     PLC_Data(Index, 13) = (RootNode.VariableValue2 >> 8) And &HFF
                     PLC_Data(Index, 14) = (RootNode.VariableValue2 >> 16) And &HFF
-                    PLC_Data(Index, 15) = RootNode.VariableValue2 >> 24
+                    PLC_Data(Index, 15) = (RootNode.VariableValue2 >> 24) And &HFF
                     PLC_Debug_Use_Variable(RootNode.VariableNum) = True
                 Case Enum_NodeConditionType.Time
                     PLC_Data(Index, 8) = RootNode.StartTime And &HFF
@@ -1806,11 +1806,11 @@ Public Class PLC_Condition_Node
                             PLC_Data(Index, 8) = ln.Operator_Value1 And &HFF
                             PLC_Data(Index, 9) = (ln.Operator_Value1 >> 8) And &HFF
                             PLC_Data(Index, 10) = (ln.Operator_Value1 >> 16) And &HFF
-                            PLC_Data(Index, 11) = ln.Operator_Value1 >> 24
+                            PLC_Data(Index, 11) = (ln.Operator_Value1 >> 24) And &HFF
                             PLC_Data(Index, 12) = ln.Operator_Value2 And &HFF
                             PLC_Data(Index, 13) = (ln.Operator_Value2 >> 8) And &HFF
                             PLC_Data(Index, 14) = (ln.Operator_Value2 >> 16) And &HFF
-                            PLC_Data(Index, 15) = ln.Operator_Value2 >> 24
+                            PLC_Data(Index, 15) = (ln.Operator_Value2 >> 24) And &HFF
 
                         Case Enum_NodeConditionType.Variable
                             PLC_Data(Index, 5) = ln.VariableNum
@@ -1819,11 +1819,11 @@ Public Class PLC_Condition_Node
                             PLC_Data(Index, 8) = ln.VariableValue1 And &HFF
                             PLC_Data(Index, 9) = (ln.VariableValue1 >> 8) And &HFF
                             PLC_Data(Index, 10) = (ln.VariableValue1 >> 16) And &HFF
-                            PLC_Data(Index, 11) = ln.VariableValue1 >> 24
+                            PLC_Data(Index, 11) = (ln.VariableValue1 >> 24) And &HFF
                             PLC_Data(Index, 12) = ln.VariableValue2 And &HFF
                             PLC_Data(Index, 13) = (ln.VariableValue2 >> 8) And &HFF
                             PLC_Data(Index, 14) = (ln.VariableValue2 >> 16) And &HFF
-                            PLC_Data(Index, 15) = ln.VariableValue2 >> 24
+                            PLC_Data(Index, 15) = (ln.VariableValue2 >> 24) And &HFF
                             PLC_Debug_Use_Variable(ln.VariableNum) = True
                         Case Enum_NodeConditionType.Time
                             PLC_Data(Index, 8) = ln.StartTime And &HFF
