@@ -354,7 +354,7 @@ Public Class Part9x00Tests
     <Fact>
     Public Sub HGM9400N_SaveFile_LoadFile_RoundTripsTheXmlAndTheBinaryFile()
         Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
-        For Each ext As String In New String() {".hgm", ".lgm"}
+        For Each ext As String In New String() {".hgm", ".lgm", ".LGM"}
             Dim file As String = TempFile(ext)
             HGM9400N.Define_9400N.BigConfig_Timer.ConfigList(2).IndataValue = 66
             Assert.True(contr.SaveFile(file))
@@ -496,15 +496,16 @@ Public Class Part9x00Tests
     <Fact>
     Public Sub HGM9400N_PLCEditor_DrawsAndEncodesTheModelsOwnProgram()
         Dim contr As HGM9400N.HGM9400N = New9400N("HGM9420N/LT")
-        ' "not flag source 3 OR counter 2 -> decrement counter 5" in HGM9400N's own program rows.
+        ' "not flag source 3 OR counter 2 OR variable X2 = -5 -> decrement counter 5" in HGM9400N's own program rows.
         Dim rows()() As Byte = {
             New Byte() {1, 0, 1, 1, 0, 3, 0, 0},
             New Byte() {2, 0, 1, 4, 2, 1, 0, 0},
-            New Byte() {3, 0, 2, 8, 1, 4, 0, 1},
-            New Byte() {4, 0, 2, 9, 0, 0, 0, 0},
-            New Byte() {5, 0, 0, 0, 0, 0, 0, 0}}
+            New Byte() {3, 0, 1, 4, 4, 1, 0, 2, 251, 255, 255, 255, 0, 0, 0, 0},
+            New Byte() {4, 0, 2, 8, 1, 4, 0, 1},
+            New Byte() {5, 0, 2, 9, 0, 0, 0, 0},
+            New Byte() {6, 0, 0, 0, 0, 0, 0, 0}}
         For r As Integer = 0 To rows.Length - 1
-            For c As Integer = 0 To 7
+            For c As Integer = 0 To rows(r).Length - 1
                 HGM9400N.Mod_PLCReadWrite.PLC_Logic_Data(r, c) = rows(r)(c)
             Next
         Next
@@ -518,7 +519,7 @@ Public Class Part9x00Tests
         editor.Close()
         Assert.Equal(rows.Length, HGM9400N.Mod_PLCReadWrite.PLC_Count)
         For r As Integer = 0 To rows.Length - 1
-            For c As Integer = 0 To 7
+            For c As Integer = 0 To rows(r).Length - 1
                 Assert.Equal(rows(r)(c), HGM9400N.Mod_PLCReadWrite.PLC_Logic_Data(r, c))
             Next
         Next
