@@ -432,6 +432,13 @@ Public Class Part9x00Tests
         Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + &H1BD) = 25
         Dim ain8 As HGM9400N.Frm_AIN8_Monitor = CType(OpenNode(contr, "AIN8_Monitor"), HGM9400N.Frm_AIN8_Monitor)
         Assert.True(PollUntil(contr, Function() ain8.Label27.Text.StartsWith("25")))
+        ' AIN16-M02 module 1: output 3 is on (entry 614) while output 2 is off (entry 602); it reads monitor word 426.
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Config_AIN16_M02_1) = 1
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Config_AIN16_M02_1 + 614) = 1
+        Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + 426) = 1234
+        Dim ain16 As HGM9400N.Frm_AIN16_M02_Monitor = CType(OpenNode(contr, "AIN16_M02_Monitor"), HGM9400N.Frm_AIN16_M02_Monitor)
+        Assert.True(PollUntil(contr, Function() ain16.Label4.Text = "12.34mA"))
+        ain16.Close()
         ' Electricity Display2: user total A, starts (point 379 of the point table, monitor word 224).
         Device.Holding(HGM9400N.Mod_Enum_9400N.Addr_Monitor + 224) = 17
         Dim display2 As HGM9400N.Frm_Monitor2 = CType(OpenNode(contr, "Electricity Display2"), HGM9400N.Frm_Monitor2)
