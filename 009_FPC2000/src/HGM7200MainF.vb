@@ -70,6 +70,7 @@ Module HGM7200MainF
                         byte2 = InStr(OtherStrWord, str2) + Len(StrWord)
                         If (byte2 = Len(StrWord)) Then
                             byte2 = InStr(LabelStrWord, str2) + Len(StrWord) + Len(OtherStrWord)
+                            If (byte2 = Len(StrWord) + Len(OtherStrWord)) Then byte2 = 0
                         End If
                     End If
                     ' A zero position leaves the character as two spaces.
