@@ -449,7 +449,7 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub 端口UToolStripMenuItem_DropDownItemClicked_Click(sender As Object, e As EventArgs) Handles 端口UToolStripMenuItem.DropDownItemClicked
         Dim Side As Integer = 0
-        For Side = 0 To 端口UToolStripMenuItem.DropDownItems.Count
+        For Side = 0 To 端口UToolStripMenuItem.DropDownItems.Count - 1
             If 端口UToolStripMenuItem.DropDownItems(Side).Selected Then
                 ToolStripSplitButton1.SelectedIndex = Side
                 Exit For
