@@ -316,7 +316,7 @@ labelcontinue:
                             position = k
                             Select Case k
                                 Case 0, 77                                                              '主板供电类型  起动模式
-                                    lineout = GetName(k) & "=" & MainsType_E(IndataConfig(k))
+                                    lineout = GetName(k) & "=" & MainsType_TW(IndataConfig(k))
                                 Case 5, 8, 12, 16, 20, 24, 25, 45, 48, 51, 55, 60, 64, 68, 83, 86, 89, 92, 95, 98, 102, 106, 110, 114, 115, 119, 125, 130, 139, 140
                                     ' 0 and 1 get labels. Other values keep the plain number.
                                     If IndataConfig(k) = 0 Then
@@ -778,29 +778,29 @@ labelcontinue3:
                 ReDim Preserve string2(507)
                 lineout = Nothing
                 If InitValue(1) = 0 Then
-                    string2(500) = "网络使能=" & IIf(IndataConfig(k) = 0, "不使能", "使能")
+                    string2(500) = "网络使能=" & IIf(IndataConfig(934) = 0, "不使能", "使能")
                     string2(501) = "模块MAC地址 =" & CUInt(IndataConfig(935)) & "." & CUInt(IndataConfig(936)) & "." & CUInt(IndataConfig(937)) & "." & CUInt(IndataConfig(938))
                     string2(502) = "模块ip地址 =" & CUInt(IndataConfig(941)) & "." & CUInt(IndataConfig(942)) & "." & CUInt(IndataConfig(943)) & "." & CUInt(IndataConfig(944))
                     string2(503) = "子网掩码 =" & CUInt(IndataConfig(945)) & "." & CUInt(IndataConfig(946)) & "." & CUInt(IndataConfig(947)) & "." & CUInt(IndataConfig(948))
                     string2(504) = "网关地址 =" & CUInt(IndataConfig(949)) & "." & CUInt(IndataConfig(950)) & "." & CUInt(IndataConfig(951)) & "." & CUInt(IndataConfig(952))
                     string2(505) = "DNS地址 =" & CUInt(IndataConfig(953)) & "." & CUInt(IndataConfig(954)) & "." & CUInt(IndataConfig(955)) & "." & CUInt(IndataConfig(956))
-                    string2(506) = "SD卡使能=" & IIf(IndataConfig(k) = 0, "不使能", "使能")
+                    string2(506) = "SD卡使能=" & IIf(IndataConfig(957) = 0, "不使能", "使能")
                 ElseIf InitValue(1) = 2 Then
-                    string2(500) = "網絡使能=" & IIf(IndataConfig(k) = 0, "不使能", "使能")
+                    string2(500) = "網絡使能=" & IIf(IndataConfig(934) = 0, "不使能", "使能")
                     string2(501) = "模塊MAC地址 =" & CUInt(IndataConfig(935)) & "." & CUInt(IndataConfig(936)) & "." & CUInt(IndataConfig(937)) & "." & CUInt(IndataConfig(938))
                     string2(502) = "模塊ip地址 =" & CUInt(IndataConfig(941)) & "." & CUInt(IndataConfig(942)) & "." & CUInt(IndataConfig(943)) & "." & CUInt(IndataConfig(944))
                     string2(503) = "子網掩碼 =" & CUInt(IndataConfig(945)) & "." & CUInt(IndataConfig(946)) & "." & CUInt(IndataConfig(947)) & "." & CUInt(IndataConfig(948))
                     string2(504) = "網關地址 =" & CUInt(IndataConfig(949)) & "." & CUInt(IndataConfig(950)) & "." & CUInt(IndataConfig(951)) & "." & CUInt(IndataConfig(952))
                     string2(505) = "DNS地址 =" & CUInt(IndataConfig(953)) & "." & CUInt(IndataConfig(954)) & "." & CUInt(IndataConfig(955)) & "." & CUInt(IndataConfig(956))
-                    string2(506) = "SD卡使能=" & IIf(IndataConfig(k) = 0, "不使能", "使能")
+                    string2(506) = "SD卡使能=" & IIf(IndataConfig(957) = 0, "不使能", "使能")
                 Else
-                    string2(500) = "Network=" & IIf(IndataConfig(k) = 0, "Disable", "Enable")
+                    string2(500) = "Network=" & IIf(IndataConfig(934) = 0, "Disable", "Enable")
                     string2(501) = "MAC =" & CUInt(IndataConfig(935)) & "." & CUInt(IndataConfig(936)) & "." & CUInt(IndataConfig(937)) & "." & CUInt(IndataConfig(938))
                     string2(502) = "IP Address =" & CUInt(IndataConfig(941)) & "." & CUInt(IndataConfig(942)) & "." & CUInt(IndataConfig(943)) & "." & CUInt(IndataConfig(944))
                     string2(503) = "Subnet mask =" & CUInt(IndataConfig(945)) & "." & CUInt(IndataConfig(946)) & "." & CUInt(IndataConfig(947)) & "." & CUInt(IndataConfig(948))
                     string2(504) = "Gateway =" & CUInt(IndataConfig(949)) & "." & CUInt(IndataConfig(950)) & "." & CUInt(IndataConfig(951)) & "." & CUInt(IndataConfig(952))
                     string2(505) = "DNS =" & CUInt(IndataConfig(953)) & "." & CUInt(IndataConfig(954)) & "." & CUInt(IndataConfig(955)) & "." & CUInt(IndataConfig(956))
-                    string2(506) = "SD card=" & IIf(IndataConfig(k) = 0, "Disable", "Enable")
+                    string2(506) = "SD card=" & IIf(IndataConfig(957) = 0, "Disable", "Enable")
                 End If
             End If
             Dim num As Integer
@@ -860,7 +860,7 @@ labelcontinue3:
             streamToPrint.Close()
         Catch Excepiton As Exception
             ' The message is shown and the method exits without retrying the print.
-            streamToPrint.Close()
+            If streamToPrint IsNot Nothing Then streamToPrint.Close()
             MsgBox(Info(ParaSet.info_Text.打印发生错误))
             Exit Sub
         End Try
