@@ -809,7 +809,7 @@ Module HGM7200MainF
 
         ' Only entries that differ from ModConfig are sent, one register per call. InterData is
         ' the controller address for IndataConfig(i); for example, i = 30 gives 1100 + 4 = 1104.
-        For i As UShort = 0 To (IndataConfig.GetLongLength(0) - 1)
+        For i As Integer = 0 To (IndataConfig.GetLongLength(0) - 1)
 
             ' When CancelFlag turns False, the ElseIf below ends the function at the next index.
             If (ModConfig(i) <> IndataConfig(i)) And CancelFlag Then
@@ -1436,12 +1436,12 @@ Module HGM7200MainF
             ElseIf WriteOther Then
                 ' The WriteOther branch writes ByteNum as it stands, so the caller must fill it
                 ' beforehand.
-                If Not ReadWriteZiKu(0, 10, HGM9500_Chinese_Addr, Len(ByteNum), ByteNum) Then
+                If Not ReadWriteZiKu(0, 10, HGM9500_Other_Addr, Len(ByteNum), ByteNum) Then
                     WorkNum = 0
                     Exit Sub
                 End If
 
-                If Not ReadWriteZiKu(0, 9, HGM9500_Chinese_Addr, 2, "0") Then
+                If Not ReadWriteZiKu(0, 9, HGM9500_Other_Addr, 2, "0") Then
                     WorkNum = 0
                     Exit Sub
                 End If
