@@ -1108,7 +1108,7 @@ Partial Public Class HGM93XXMPU
             ' ShowDialog blocks until the preview window is closed.
             PrintPreviewDialog1.ShowDialog()
         Catch ex As Exception
-            streamToPrint.Close()
+            If streamToPrint IsNot Nothing Then streamToPrint.Close()
             MsgBox(Info(ParaSet.info_Text.打印发生错误))
         End Try
 
