@@ -750,7 +750,7 @@ Public Class HGM9580
             streamToPrint.Close()
 
         Catch ex As Exception
-            streamToPrint.Close()
+            If streamToPrint IsNot Nothing Then streamToPrint.Close()
             MsgBox(Common.Info(ParaSet.info_Text.打印发生错误))
             Exit Sub
         End Try
