@@ -727,7 +727,7 @@ Reopen:
                 ' of the module address.
                 Addr = YzCode
             ElseIf ComStyle = 4 Then '云猫
-                If YunMaoID = "" Then Exit Function
+                If YunMaoID = "" Then GoTo L_RevErr
                 ' Cloud requests are tagged with a separate counter running from 1 to 250, and the
                 ' frame keeps the module address.
                 If TCPYzCode = 250 Then TCPYzCode = 0
@@ -933,12 +933,12 @@ TryAgainRead:
                     ErrorFunNumFlag = False
                     ' &H84 is the exception reply to function 4. The call then returns True with
                     ' ErrorFunNumFlag set, so callers must check that flag as well as the result.
-                    If RecBuf(1) = &H84 Then
+                    If ComStyle <> 3 AndAlso RecBuf(1) = &H84 Then
                         ErrorFunNumFlag = True
                         Com_Hold = False
                         Return True
 
-                    ElseIf RecBuf(1) = 0 Then '20130522
+                    ElseIf ComStyle <> 3 AndAlso RecBuf(1) = 0 Then '20130522
                         If OtherContr Then
                             TotalLoop = TotalLoop - 1
                             If TotalLoop <= 0 Then
@@ -2110,6 +2110,8 @@ AddMenu:
             Com.DropDownWidth = width
         Catch ex As Exception
             Com.DropDownWidth = width
+        Finally
+            myGraphics.Dispose()
         End Try
 
     End Sub
@@ -2296,6 +2298,7 @@ AddMenu:
             reg = Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True)
             If reg IsNot Nothing Then
                 '判断图标
+                reg.Close()
                 reg = Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\DefaultIcon", True)
                 If reg Is Nothing Then
                     '内容设置不完整，重新设置
@@ -2304,6 +2307,7 @@ AddMenu:
                     If reg.GetValue("") <> SoftPath Then
                         reg.SetValue("", SoftPath)
                     End If
+                    reg.Close()
                 End If
                 '判断打开的内容
                 reg = Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open\command", True)
@@ -2314,17 +2318,18 @@ AddMenu:
                     If reg.GetValue("") <> ("""" & SoftPath & """" & " ""%1""") Then
                         reg.SetValue("", ("""" & SoftPath & """" & " ""%1"""))
                     End If
+                    reg.Close()
                 End If
             Else
 SetValue:
-                Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\DefaultIcon")
-                Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\shell\open\command")
-                Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True).SetValue("", "CloudStartiGMP6 Protocol")
-                Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6", True).SetValue("URL Protocol", "")
-                Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\DefaultIcon", True).SetValue("", SoftPath)
-                Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell", True).SetValue("", "")
-                Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open", True).SetValue("", "")
-                Registry.ClassesRoot.OpenSubKey("CloudStartiGMP6\shell\open\command", True).SetValue("", """" & SoftPath & """" & " ""%1""")
+                Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\DefaultIcon").Close()
+                Registry.ClassesRoot.CreateSubKey("CloudStartiGMP6\shell\open\command").Close()
+                SetClassesRootValue("CloudStartiGMP6", "", "CloudStartiGMP6 Protocol")
+                SetClassesRootValue("CloudStartiGMP6", "URL Protocol", "")
+                SetClassesRootValue("CloudStartiGMP6\DefaultIcon", "", SoftPath)
+                SetClassesRootValue("CloudStartiGMP6\shell", "", "")
+                SetClassesRootValue("CloudStartiGMP6\shell\open", "", "")
+                SetClassesRootValue("CloudStartiGMP6\shell\open\command", "", """" & SoftPath & """" & " ""%1""")
             End If
             ' CloudSet is saved only after every registry write has succeeded.
             My.Settings.CloudSet = True
@@ -2339,6 +2344,12 @@ SetValue:
         Catch ex As Exception
             If TipError = True Then MsgBox(ex.Message)
         End Try
+    End Sub
+
+    Private Sub SetClassesRootValue(ByVal subKey As String, ByVal name As String, ByVal value As String)
+        Using key As RegistryKey = Registry.ClassesRoot.OpenSubKey(subKey, True)
+            key.SetValue(name, value)
+        End Using
     End Sub
 
 End Module
