@@ -295,6 +295,8 @@ Partial Public Class FrmMain
             g.DrawString(">", font, blackBrush, (Splitter1.Width / 2) - 8, Splitter1.Height / 2 - 20)
         End If
         g.Dispose()
+        font.Dispose()
+        blackBrush.Dispose()
     End Sub
 
     Private Sub Splitter1_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Splitter1.MouseCaptureChanged
