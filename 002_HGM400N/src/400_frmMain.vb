@@ -709,12 +709,13 @@ Err:
         ' If the values differ, the InPW dialog decides. Closing it with OK counts as a correct
         ' password.
         If ModPassword <> ContrPassword Then
-            Dim pwForm As New InPW
-            If pwForm.ShowDialog() = DialogResult.OK Then
-                Return ReadPWResult.密码正确
-            Else
-                Return ReadPWResult.密码错误
-            End If
+            Using pwForm As New InPW
+                If pwForm.ShowDialog() = DialogResult.OK Then
+                    Return ReadPWResult.密码正确
+                Else
+                    Return ReadPWResult.密码错误
+                End If
+            End Using
         Else '密码正确
             Return ReadPWResult.密码正确
         End If
