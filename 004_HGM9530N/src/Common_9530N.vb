@@ -713,13 +713,14 @@ err1:
         If Not ReadWriteData(ModAddr, 3, Mod_Enum_9530N.Addr_Config_Module + 3, 1) Then Return ReadPWResult.通讯失败
         ModPassword = InData(0)
         If ModPassword <> InputPassword Then
-            Dim frminpw As New InPW
-            If frminpw.ShowDialog = Windows.Forms.DialogResult.OK Then
-                InputPassword = ModPassword
-                Return ReadPWResult.密码正确
-            Else
-                Return ReadPWResult.密码错误
-            End If
+            Using frminpw As New InPW
+                If frminpw.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    InputPassword = ModPassword
+                    Return ReadPWResult.密码正确
+                Else
+                    Return ReadPWResult.密码错误
+                End If
+            End Using
 
         Else
             Return ReadPWResult.密码正确
