@@ -106,7 +106,7 @@ Public Class Frm_PressureSensor
         Dim frm As New Frm_curve
         frm.ShowDialog()
         ' The curve form may change Curve_Index, so the selection is read back.
-        ComboBox1.SelectedIndex = CurveDefine.Curve_Index : frm.Close()
+        ComboBox1.SelectedIndex = CurveDefine.Curve_Index : frm.Dispose()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
