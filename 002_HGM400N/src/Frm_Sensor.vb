@@ -155,7 +155,7 @@ Partial Public Class Frm_Sensor
         ' The curve index is read back after the dialog returns, so a curve picked inside
         ' Frm_curve becomes the selection here.
         Me.ComboBox1.SelectedIndex = CurveDefine.Curve_Index
-        FormCurve.Close()
+        FormCurve.Dispose()
     End Sub
 
     ''' <summary>
