@@ -142,7 +142,7 @@ Public Class Frm_TemperatureSensor
         ' The curve dialog may change Curve_Index, so the selection is copied back once it
         ' returns.
         Me.ComboBox1.SelectedIndex = CurveDefine.Curve_Index
-        FrmCurve.Close()
+        FrmCurve.Dispose()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
