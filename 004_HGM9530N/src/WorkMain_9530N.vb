@@ -582,7 +582,7 @@ Module WorkMain_9530N
                 '发送命令
                 If ClearMoreEvent() = False Then
                     MsgBox(Info(ParaSet_9530N.info_Text.清除历史记录失败), MsgBoxStyle.Information, Info(ParaSet_9530N.info_Text.提示))
-                    ComCmd.ClrEventLog = False
+                    ComCmd.ClrMoreEventLog = False
                 Else
                     MsgBox(Info(ParaSet_9530N.info_Text.清除历史记录成功), MsgBoxStyle.Information, Info(ParaSet_9530N.info_Text.提示))
                 End If
