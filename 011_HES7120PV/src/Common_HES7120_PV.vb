@@ -19,6 +19,9 @@ Module Common_HES7120_PV
     ''' </summary>
     Public WithEvents Tmr_Rxd As New System.Timers.Timer()
 
+    ' UTC time, in ticks, at which ReadWriteData last armed Tmr_Rxd.
+    Private Tmr_Rxd_ArmTicks As Long
+
     Public Enum ReadPWResult As Integer
         通讯失败 = 0
         密码正确 = 1
@@ -99,6 +102,7 @@ Module Common_HES7120_PV
                 ValidData = DataLeng
             End If
 
+            RetryNum = 3
             Do
                 ReadWriteData = False
                 If Com_Err Then GoTo err1
@@ -229,9 +233,10 @@ Module Common_HES7120_PV
                 '重新分配内存空间
                 ReDim bTmp(RevLen - 1)
 
-                ' The flag is cleared before the timer starts, so an old timeout cannot end this
-                ' wait.
+                ' The flag is cleared and the arming time recorded before the timer starts. Elapsed
+                ' ignores signals raised before that time, so an old timeout cannot end this wait.
                 Tmr_Rxd_Flag = False
+                System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
                 Tmr_Rxd.Interval = 2000
                 Tmr_Rxd.Enabled = True
                 Select Case ComStyle
@@ -332,8 +337,7 @@ Module Common_HES7120_PV
                 End If
 
                 If ReadWriteData Then Exit Do
-                ' RetryNum is never reset between chunks. So three failed attempts in total end
-                ' the whole transfer, not three per chunk.
+                ' Three failed attempts at one chunk end the whole transfer.
                 RetryNum -= 1
                 If RetryNum <= 0 Then GoTo err1
             Loop
@@ -516,6 +520,7 @@ err1:
     End Function
 
     Public Sub Tmr_Rxd_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tmr_Rxd.Elapsed
+        If CType(e, System.Timers.ElapsedEventArgs).SignalTime.ToUniversalTime.Ticks <= System.Threading.Interlocked.Read(Tmr_Rxd_ArmTicks) Then Return
         Tmr_Rxd_Flag = True
         Tmr_Rxd.Enabled = False
     End Sub
@@ -629,13 +634,14 @@ err1:
         If Not ReadWriteData(ModAddr, 3, Mod_Enum_HES7120_PV.Addr_Config_Module + 3, 1) Then Return ReadPWResult.通讯失败
         ModPassword = InData(0)
         If ModPassword <> InputPassword Then
-            Dim frminpw As New InPW
-            If frminpw.ShowDialog = Windows.Forms.DialogResult.OK Then
-                InputPassword = ModPassword
-                Return ReadPWResult.密码正确
-            Else
-                Return ReadPWResult.密码错误
-            End If
+            Using frminpw As New InPW
+                If frminpw.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    InputPassword = ModPassword
+                    Return ReadPWResult.密码正确
+                Else
+                    Return ReadPWResult.密码错误
+                End If
+            End Using
 
         Else
             Return ReadPWResult.密码正确
