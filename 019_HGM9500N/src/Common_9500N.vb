@@ -10,6 +10,8 @@ Imports System.Threading
 Friend Module Common_9500N
     Public WithEvents Tmr_Rxd As New System.Timers.Timer
     Public Tmr_Rxd_Flag As Boolean
+    ' UTC time, in ticks, at which ReadWriteData last armed Tmr_Rxd.
+    Private Tmr_Rxd_ArmTicks As Long
 
     ''' <summary>
     ''' Sends a request frame (address, function, start address, count, CRC) and parses the reply
@@ -181,6 +183,7 @@ Friend Module Common_9500N
                 ' Tmr_Rxd sets Tmr_Rxd_Flag from a pool thread when it elapses. The wait loops
                 ' poll that flag and call DoEvents so the window keeps painting.
                 Tmr_Rxd_Flag = False
+                System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
                 Tmr_Rxd.Interval = 2000
                 Tmr_Rxd.Enabled = True
                 Select Case ComStyle
@@ -307,6 +310,7 @@ L1:
 
 
     Public Sub Tmr_Rxd_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Tmr_Rxd.Elapsed
+        If CType(e, System.Timers.ElapsedEventArgs).SignalTime.ToUniversalTime.Ticks <= System.Threading.Interlocked.Read(Tmr_Rxd_ArmTicks) Then Return
         Tmr_Rxd_Flag = True
         Tmr_Rxd.Enabled = False
     End Sub
