@@ -26,8 +26,6 @@ Module Common_7100N
         Dim maxleng As UInt16
         Com_Hold = True
         reData = False
-        ' Retry budget for the whole call, not per chunk: five failed attempts in total end the
-        ' read.
         Dim j0 As Short = 5
 
         DataStep = 3
@@ -57,6 +55,7 @@ Module Common_7100N
                 ProgressBar.Value += 5
             End If
 
+            j0 = 5
             Do
                 reData = False
                 If Com_Err Then
@@ -161,6 +160,7 @@ Module Common_7100N
                 ReDim SendData(ByteNum - 1)
 
                 Tmr_Rxd_Flag = False
+                System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
                 Tmr_Rxd.Interval = 2000
                 Tmr_Rxd.Enabled = True
                 Select Case ComStyle
@@ -393,6 +393,7 @@ Module Common_7100N
                     ReDim SendData(8 + TxdVal)
                 End If
                 Tmr_Rxd_Flag = False
+                System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
                 Tmr_Rxd.Interval = 1000
                 Tmr_Rxd.Enabled = True
 
@@ -437,11 +438,14 @@ l1:
         Return reData
     End Function
     Public WithEvents Tmr_Rxd As New Timers.Timer        '通讯超时
+    ' UTC time, in ticks, at which a wait last armed Tmr_Rxd.
+    Private Tmr_Rxd_ArmTicks As Long
     ''' <summary>
     ''' Timers.Timer raises Elapsed on a thread pool thread. The flag it sets ends the wait loops,
     ''' and disabling the timer makes each wait time out only once.
     ''' </summary>
     Public Sub Tmr_Rxd_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tmr_Rxd.Elapsed
+        If CType(e, System.Timers.ElapsedEventArgs).SignalTime.ToUniversalTime.Ticks <= System.Threading.Interlocked.Read(Tmr_Rxd_ArmTicks) Then Return
         Tmr_Rxd_Flag = True
         Tmr_Rxd.Enabled = False
     End Sub
@@ -776,6 +780,7 @@ l1:
             Tmr_Rxd_Flag = False
             ' The reply is waited for up to 300 ms and is not checked, so a missing reply does not
             ' stop the upload.
+            System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
             Tmr_Rxd.Interval = 300
             Tmr_Rxd.Enabled = True
 
