@@ -35,8 +35,6 @@ Module Common_7200N
         Dim ByteOffSet As UInt16
         Dim i, FunRegNum, Num, MaxNum As UInt16
         Dim Succeed_Flag As Boolean
-        ' The retry budget is declared once per call, so all chunks together share these three
-        ' attempts.
         Dim SendAgain As Short = 3
         Dim ReadMod As Byte = 3 '排除功能码、地址码
         Com_Hold = True
@@ -62,6 +60,7 @@ Module Common_7200N
             If DataLeng > MaxNum And FunNum = 3 Then FunRegNum = MaxNum Else FunRegNum = DataLeng
             If BarValue <> -1 And ProgressBar.Value < 95 Then ProgressBar.Value = ProgressBar.Value + 5 '加进度条
             SumCount = SumCount + 1
+            SendAgain = 3
             Do
                 Succeed_Flag = False
                 If Com_Err Then Exit Do '串口有问题
@@ -206,7 +205,7 @@ Module Common_7200N
                             End If
                             System.Windows.Forms.Application.DoEvents()
                         Loop
-                        ' A TCP timeout sends the request again until the shared retry budget runs
+                        ' A TCP timeout sends the request again until the chunk's retry budget runs
                         ' out.
                         If Tmr_Rxd_Flag Then
                             SendAgain = SendAgain - 1
