@@ -54,6 +54,7 @@ On Error GoTo PErr
         End If
 
 LOOP1:
+        LoopNumber = 3
         '功能码3、4、10：根据服务器要求，读写总字数120个，遥信总数240个，遥控1个
         If DataLeng <= start Then
             ByteLeng = DataLeng
@@ -212,6 +213,7 @@ LOOP2:
         SendBuf_TcpMod = SendBuf
         ReDim SendBuf(ReceBuf_Count - 1)
         Tmr_Rxd_Flag = False
+        System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
         ' Tmr_Rxd's Elapsed handler sets Tmr_Rxd_Flag. The wait loops poll that flag and call
         ' DoEvents so the form stays responsive.
         Tmr_Rxd.Interval = 2000
@@ -253,7 +255,7 @@ LOOP2:
                         Application.DoEvents()
                     Loop
 
-                    ' A TCP timeout also uses the shared LoopNumber and resends from LOOP2. A CRC
+                    ' A TCP timeout also uses the chunk's LoopNumber and resends from LOOP2. A CRC
                     ' failure cannot happen on TCP because the CRC check is skipped for ComStyle
                     ' 3.
                     If Tmr_Rxd_Flag = True Then  '如果是由超时跳出循环，再执行读命令
@@ -320,8 +322,7 @@ LOOP2:
                 End If
                 ReadSuccess = True
             End If
-            ' LoopNumber is set once per call and never reset between chunks, so three failed
-            ' attempts in total, not per chunk, end the call. A retry goes back to LOOP2 and
+            ' Three failed attempts at one chunk end the call. A retry goes back to LOOP2 and
             ' rebuilds and resends the same chunk.
             If ReadSuccess = False Then
                 LoopNumber -= 1
@@ -468,6 +469,7 @@ LOOP1:
         End If
 
         Tmr_Rxd_Flag = False
+        System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
         Tmr_Rxd.Interval = 1000
         Tmr_Rxd.Enabled = True
         Do
@@ -501,11 +503,14 @@ PErr:
         Return ReadSuccess
     End Function
     Public WithEvents Tmr_Rxd As New System.Timers.Timer   '接收返回数据，超时计时器
+    ' UTC time, in ticks, at which a wait last armed Tmr_Rxd.
+    Private Tmr_Rxd_ArmTicks As Long
     ''' <summary>
     ''' System.Timers.Timer raises Elapsed on a pool thread. The handler disables the timer, so it
     ''' fires once each time it is armed.
     ''' </summary>
     Public Sub Tmr_Rxd_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tmr_Rxd.Elapsed
+        If CType(e, System.Timers.ElapsedEventArgs).SignalTime.ToUniversalTime.Ticks <= System.Threading.Interlocked.Read(Tmr_Rxd_ArmTicks) Then Return
         Tmr_Rxd_Flag = True
         Tmr_Rxd.Enabled = False
     End Sub
@@ -854,6 +859,7 @@ LOOP2:
         End If
 
         Tmr_Rxd_Flag = False
+        System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
         Tmr_Rxd.Interval = 500 '有些机型时间测得太短，读数据会失败
         Tmr_Rxd.Enabled = True
         Do Until Tmr_Rxd_Flag = True
@@ -868,7 +874,7 @@ LOOP2:
         If NowWriteZK = True Then
             ' Progress is computed before DataLeng is reduced. For 1040 characters (10 chunks),
             ' the third chunk still sees DataLeng = 832 and shows 30 + (10 - 8) * 7 = 44.
-            ProgressBar.Value = 30 + (LoopNumber \ start - DataLeng \ start) * 70 / (LoopNumber \ start)
+            ProgressBar.Value = 30 + (LoopNumber \ start - DataLeng \ start) * 70 / IIf(LoopNumber \ start = 0, 1, LoopNumber \ start)
         End If
 
         If DataLeng > start Then
@@ -1000,6 +1006,7 @@ LOOP2:
         End If
 
         Tmr_Rxd_Flag = False
+        System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
         Tmr_Rxd.Interval = 300 '设置字体测试时间最小
         Tmr_Rxd.Enabled = True
         Do Until Tmr_Rxd_Flag = True
