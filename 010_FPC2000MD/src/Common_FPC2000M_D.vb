@@ -45,9 +45,6 @@ Partial Module Common_FPC2000M_D
         InStart = 0
         ErrNum = 0
         ErrNum1 = 3
-        ' Tmr_OutTimes is set once per call and is not reset per frame. All frames of one transfer
-        ' share three attempts, and the third bad reply or timeout ends the call with failure.
-        Tmr_OutTimes = 3
 
         ' Any run-time error jumps to L1, which reports failure unless RData was already True at
         ' that moment. This includes a byte conversion that overflows or a port exception.
@@ -97,6 +94,9 @@ Partial Module Common_FPC2000M_D
                 SendLength = DataLeng
             End If
 
+            ' Each frame gets three attempts; its third bad reply or timeout ends the call with
+            ' failure.
+            Tmr_OutTimes = 3
             Do
                 RData = False
                 If NorleNix.Common.Com_Err Then GoTo L1
@@ -237,6 +237,7 @@ Partial Module Common_FPC2000M_D
 
                 '接收返回数据
                 Tmr_Rxd_Flag = False
+                System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
                 ' Tmr_Rxd is a System.Timers.Timer, so its Elapsed handler runs on a pool thread
                 ' and only sets Tmr_Rxd_Flag. The loops below poll that flag on the calling thread
                 ' and call DoEvents, which also lets other UI events run in the middle of an
@@ -290,7 +291,7 @@ Partial Module Common_FPC2000M_D
                             End If
                             System.Windows.Forms.Application.DoEvents()
                         End While
-                        ' A TCP timeout uses one of the shared attempts and resends the same
+                        ' A TCP timeout uses one of the frame's attempts and resends the same
                         ' frame. Continue Do restarts the inner loop, not the frame loop.
                         If Tmr_Rxd_Flag Then
                             Tmr_OutTimes -= 1
@@ -357,7 +358,7 @@ Partial Module Common_FPC2000M_D
                         RData = True
                     End If
 
-                    ' A reply that fails the CRC test resends the same frame from the same shared
+                    ' A reply that fails the CRC test resends the same frame from the frame's
                     ' budget.
                     If Not RData Then
                         Tmr_OutTimes -= 1
@@ -535,6 +536,7 @@ L1:
                     ReDim SendData(8 + SendLength)
                 End If
                 Tmr_Rxd_Flag = False
+                System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
                 ' Each frame waits at most 1000 ms for its reply.
                 Tmr_Rxd.Interval = 1000
                 Tmr_Rxd.Enabled = True
@@ -590,10 +592,13 @@ L1:
     End Function
 
     Public WithEvents Tmr_Rxd As New System.Timers.Timer
+    ' UTC time, in ticks, at which a wait last armed Tmr_Rxd.
+    Private Tmr_Rxd_ArmTicks As Long
     ''' <summary>
     ''' Fires once per wait: it raises the flag the loops poll and then stops itself.
     ''' </summary>
     Public Sub Tmr_Rxd_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tmr_Rxd.Elapsed    '接收超时
+        If CType(e, System.Timers.ElapsedEventArgs).SignalTime.ToUniversalTime.Ticks <= System.Threading.Interlocked.Read(Tmr_Rxd_ArmTicks) Then Return
         Tmr_Rxd_Flag = True
         Tmr_Rxd.Enabled = False
     End Sub
@@ -620,6 +625,13 @@ L1:
         Else
             Combo.Items.AddRange(Str_E)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Selects item value; a stored code past the item list leaves the combo as it is.
+    ''' </summary>
+    Public Sub SetComboIndex(ByVal box As System.Windows.Forms.ComboBox, ByVal value As Integer)
+        If value < box.Items.Count Then box.SelectedIndex = value
     End Sub
 
     ''' <summary>
@@ -855,6 +867,7 @@ L1:
                 ReDim SendData(7 + SendLength + 1)
             End If
             Tmr_Rxd_Flag = False
+            System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
             Tmr_Rxd.Interval = 500
             Tmr_Rxd.Enabled = True
 
@@ -985,6 +998,7 @@ L1:
                 ReDim SendData(7 + SendLength + 1)
             End If
             Tmr_Rxd_Flag = False
+            System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
             Tmr_Rxd.Interval = 300
             Tmr_Rxd.Enabled = True
 
