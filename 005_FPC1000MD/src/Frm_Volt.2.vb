@@ -7,7 +7,7 @@ Partial Public Class Frm_Volt
     '将数据从PLC更新到界面
     Private Sub ReadValue()
         ' One Try covers the whole copy. If a stored value is outside a combo box's item range,
-        ' that combo box is cleared and the rest of the screen still loads. A value of
+        ' that combo box keeps its selection and the rest of the screen still loads. A value of
         ' -1 only clears the selection and does not throw.
         Try
 #Region "2000"
@@ -23,7 +23,7 @@ Partial Public Class Frm_Volt
             EditConfig_13.CValue = BigConfig_2000.ConfigList(6).IndataValue
             ' The stored code is used directly as the list position. The item order in each combo
             ' box must match the device codes: the third item is code 2.
-            SetComboIndex(ComboBox1, BigConfig_2000.ConfigList(7).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox1, BigConfig_2000.ConfigList(7).IndataValue)
 
             CheckBox2.Checked = IIf(BigConfig_2000.ConfigList(8).IndataValue = &H1, True, False)
             CheckBox3.Checked = IIf(BigConfig_2000.ConfigList(9).IndataValue = &H1, True, False)
@@ -33,7 +33,7 @@ Partial Public Class Frm_Volt
             EditConfig_7.CValue = BigConfig_2000.ConfigList(10).IndataValue
             EditConfig_6.CValue = BigConfig_2000.ConfigList(11).IndataValue
             EditConfig_14.CValue = BigConfig_2000.ConfigList(12).IndataValue
-            SetComboIndex(ComboBox2, BigConfig_2000.ConfigList(13).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox2, BigConfig_2000.ConfigList(13).IndataValue)
 
             CheckBox4.Checked = IIf(BigConfig_2000.ConfigList(14).IndataValue = &H1, True, False)
             EditConfig_12.CValue = BigConfig_2000.ConfigList(15).IndataValue
@@ -41,35 +41,35 @@ Partial Public Class Frm_Volt
             EditConfig_9.CValue = BigConfig_2000.ConfigList(17).IndataValue
             EditConfig_8.CValue = BigConfig_2000.ConfigList(18).IndataValue
             EditConfig_15.CValue = BigConfig_2000.ConfigList(19).IndataValue
-            SetComboIndex(ComboBox3, BigConfig_2000.ConfigList(20).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox3, BigConfig_2000.ConfigList(20).IndataValue)
 
             CheckBox6.Checked = IIf(BigConfig_2000.ConfigList(21).IndataValue = &H1, True, False)
             CheckBox7.Checked = IIf(BigConfig_2000.ConfigList(22).IndataValue = &H1, True, False)
             EditConfig_11.CValue = BigConfig_2000.ConfigList(23).IndataValue
             EditConfig_10.CValue = BigConfig_2000.ConfigList(24).IndataValue
             EditConfig_16.CValue = BigConfig_2000.ConfigList(25).IndataValue
-            SetComboIndex(ComboBox4, BigConfig_2000.ConfigList(26).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox4, BigConfig_2000.ConfigList(26).IndataValue)
 
             CheckBox8.Checked = IIf(BigConfig_2000.ConfigList(27).IndataValue = &H1, True, False)
             CheckBox13.Checked = IIf(BigConfig_2000.ConfigList(28).IndataValue = &H1, True, False)
             EditConfig_19.CValue = BigConfig_2000.ConfigList(29).IndataValue
             EditConfig_18.CValue = BigConfig_2000.ConfigList(30).IndataValue
             EditConfig_17.CValue = BigConfig_2000.ConfigList(31).IndataValue
-            SetComboIndex(ComboBox7, BigConfig_2000.ConfigList(32).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox7, BigConfig_2000.ConfigList(32).IndataValue)
 
             CheckBox14.Checked = IIf(BigConfig_2000.ConfigList(33).IndataValue = &H1, True, False)
             CheckBox9.Checked = IIf(BigConfig_2000.ConfigList(34).IndataValue = &H1, True, False)
             ' Reverse phase sequence has only an enable flag and an action code, with no set,
             ' return or delay values.
-            SetComboIndex(ComboBox5, BigConfig_2000.ConfigList(35).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox5, BigConfig_2000.ConfigList(35).IndataValue)
 
             CheckBox10.Checked = IIf(BigConfig_2000.ConfigList(36).IndataValue = &H1, True, False)
             CheckBox11.Checked = IIf(BigConfig_2000.ConfigList(37).IndataValue = &H1, True, False)
-            SetComboIndex(ComboBox6, BigConfig_2000.ConfigList(38).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox6, BigConfig_2000.ConfigList(38).IndataValue)
 
             CheckBox12.Checked = IIf(BigConfig_2000.ConfigList(39).IndataValue = &H1, True, False)
             CheckBox15.Checked = IIf(BigConfig_2000.ConfigList(40).IndataValue = &H1, True, False)
-            SetComboIndex(ComboBox8, BigConfig_2000.ConfigList(41).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox8, BigConfig_2000.ConfigList(41).IndataValue)
 
             ' Index 42 is the last entry of the 2000 table used by this screen.
             CheckBox16.Checked = IIf(BigConfig_2000.ConfigList(42).IndataValue = &H1, True, False)
@@ -84,7 +84,7 @@ Partial Public Class Frm_Volt
             EditConfig_20.CValue = BigConfig_4000T.ConfigList(3).IndataValue
             EditConfig_22.CValue = BigConfig_4000T.ConfigList(4).IndataValue
             EditConfig_23.CValue = BigConfig_4000T.ConfigList(5).IndataValue
-            SetComboIndex(ComboBox9, BigConfig_4000T.ConfigList(6).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox9, BigConfig_4000T.ConfigList(6).IndataValue)
 
             CheckBox17.Checked = IIf(BigConfig_4000T.ConfigList(7).IndataValue = &H1, True, False)
             EditConfig_36.CValue = BigConfig_4000T.ConfigList(8).IndataValue
@@ -114,14 +114,6 @@ Partial Public Class Frm_Volt
             ' failed. The box title stays Chinese in every language.
             MsgBox(Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
-    End Sub
-
-    Private Sub SetComboIndex(ByVal box As System.Windows.Forms.ComboBox, ByVal value As Integer)
-        If value >= -1 AndAlso value < box.Items.Count Then
-            box.SelectedIndex = value
-        Else
-            box.SelectedIndex = -1
-        End If
     End Sub
 
     '将数据从界面更新到PLC
