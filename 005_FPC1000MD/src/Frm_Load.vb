@@ -54,28 +54,24 @@ Public Class Frm_Load
             EditConfig_6.CValue = BigConfig_2800.ConfigList(3).IndataValue          'Over Current Set Value
             EditConfig_3.CValue = BigConfig_2800.ConfigList(4).IndataValue          'Over Current Return
             EditConfig_11.CValue = BigConfig_2800.ConfigList(5).IndataValue         'Over Current Delay
-            SetComboIndex(ComboBox1, BigConfig_2800.ConfigList(6).IndataValue)      'Over Current Action
+            Common_FPC1000M_D.SetComboIndex(ComboBox1, BigConfig_2800.ConfigList(6).IndataValue)      'Over Current Action
             CheckBox3.Checked = IIf(BigConfig_2800.ConfigList(7).IndataValue = 1, True, False)  'Over Current Ring Enable
             CheckBox5.Checked = IIf(BigConfig_2800.ConfigList(8).IndataValue = 1, True, False)  'Under Current Enable
             EditConfig_5.CValue = BigConfig_2800.ConfigList(9).IndataValue          'Under Current Set Value
             EditConfig_4.CValue = BigConfig_2800.ConfigList(10).IndataValue         'Under Current Return
             EditConfig_10.CValue = BigConfig_2800.ConfigList(11).IndataValue        'Under Current Delay
-            SetComboIndex(ComboBox4, BigConfig_2800.ConfigList(12).IndataValue)     'Under Current Action
+            Common_FPC1000M_D.SetComboIndex(ComboBox4, BigConfig_2800.ConfigList(12).IndataValue)     'Under Current Action
             CheckBox4.Checked = IIf(BigConfig_2800.ConfigList(13).IndataValue = 1, True, False) 'Under Current Ring Enable
             CheckBox9.Checked = IIf(BigConfig_2800.ConfigList(14).IndataValue = 1, True, False) 'Earth Fault Enable
             EditConfig_8.CValue = BigConfig_2800.ConfigList(15).IndataValue         'Earth Fault Set Value
             EditConfig_7.CValue = BigConfig_2800.ConfigList(16).IndataValue         'Earth Fault Return
             EditConfig_9.CValue = BigConfig_2800.ConfigList(17).IndataValue         'Earth Fault Delay
-            SetComboIndex(ComboBox2, BigConfig_2800.ConfigList(18).IndataValue)     'Earth Fault Action
+            Common_FPC1000M_D.SetComboIndex(ComboBox2, BigConfig_2800.ConfigList(18).IndataValue)     'Earth Fault Action
             CheckBox8.Checked = IIf(BigConfig_2800.ConfigList(19).IndataValue = 1, True, False) 'Earth Fault Ring Enable
         Catch ex As Exception
             MsgBox(Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
 
-    End Sub
-
-    Private Sub SetComboIndex(ByVal box As System.Windows.Forms.ComboBox, ByVal value As Integer)
-        If value < box.Items.Count Then box.SelectedIndex = value
     End Sub
     ' '写入数值
     Private Sub WriteValue()
