@@ -34,8 +34,8 @@ Public Class Frm_Module
             ' Each stored value is a list position, so the item order in the combo lists must
             ' match the stored codes. The ConfigList slots used here must match those in
             ' WriteValue.
-            SetComboIndex(ComboBox2, BigConfig_2700.ConfigList(0).IndataValue)
-            SetComboIndex(ComboBox1, BigConfig_2700.ConfigList(8).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox2, BigConfig_2700.ConfigList(0).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox1, BigConfig_2700.ConfigList(8).IndataValue)
 
             EditConfig_1.CValue = BigConfig_2700.ConfigList(1).IndataValue
             EditConfig_2.CValue = BigConfig_2700.ConfigList(2).IndataValue
@@ -49,10 +49,6 @@ Public Class Frm_Module
         Catch ex As Exception
             MsgBox(Me.Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
-    End Sub
-
-    Private Sub SetComboIndex(ByVal box As System.Windows.Forms.ComboBox, ByVal value As Integer)
-        If value < box.Items.Count Then box.SelectedIndex = value
     End Sub
 
     Private Sub WriteValue()
