@@ -54,9 +54,9 @@ Public Class Frm_Sensor1
         Try
             ' All reads share one Try, so a failing item leaves the remaining controls unset
             ' without any message.
-            SetComboIndex(ComboBox1, mBigConfig.ConfigList.Item(1).IndataValue)
-            SetComboIndex(ComboBox2, mBigConfig.ConfigList.Item(2).IndataValue)
-            SetComboIndex(ComboBox3, mBigConfig.ConfigList.Item(20).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox1, mBigConfig.ConfigList.Item(1).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox2, mBigConfig.ConfigList.Item(2).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(ComboBox3, mBigConfig.ConfigList.Item(20).IndataValue)
 
             CheckBox1.Checked = IIf(mBigConfig.ConfigList.Item(3).IndataValue = 1, True, False)
             ' Set after ComboBox3. Selecting index 3 above runs ComboBox3_SelectedIndexChanged,
@@ -75,10 +75,6 @@ Public Class Frm_Sensor1
 
         Catch ex As System.Exception
         End Try
-    End Sub
-
-    Private Sub SetComboIndex(ByVal box As System.Windows.Forms.ComboBox, ByVal value As Integer)
-        If value < box.Items.Count Then box.SelectedIndex = value
     End Sub
 
     Private Sub WriteValue()
