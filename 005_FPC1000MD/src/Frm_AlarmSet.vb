@@ -74,15 +74,15 @@ Partial Public Class Frm_AlarmSet
             ' leaves it cleared.
             CheckBox1.Checked = IIf(BigConfig_2900.ConfigList(0).IndataValue = 1, True, False)
             ' A stored value outside 0 to 2 leaves the box as it is.
-            SetComboIndex(ComboBox1, CInt(BigConfig_2900.ConfigList(1).IndataValue))
+            Common_FPC1000M_D.SetComboIndex(ComboBox1, CInt(BigConfig_2900.ConfigList(1).IndataValue))
 
             CheckBox2.Checked = IIf(BigConfig_2900.ConfigList(2).IndataValue = 1, True, False)
             CheckBox3.Checked = IIf(BigConfig_2900.ConfigList(3).IndataValue = 1, True, False)
-            SetComboIndex(ComboBox2, CInt(BigConfig_2900.ConfigList(4).IndataValue))
+            Common_FPC1000M_D.SetComboIndex(ComboBox2, CInt(BigConfig_2900.ConfigList(4).IndataValue))
             CheckBox4.Checked = IIf(BigConfig_2900.ConfigList(5).IndataValue = 1, True, False)
 
             CheckBox6.Checked = IIf(BigConfig_2900.ConfigList(6).IndataValue = 1, True, False)
-            SetComboIndex(ComboBox3, CInt(BigConfig_2900.ConfigList(7).IndataValue))
+            Common_FPC1000M_D.SetComboIndex(ComboBox3, CInt(BigConfig_2900.ConfigList(7).IndataValue))
             CheckBox5.Checked = IIf(BigConfig_2900.ConfigList(8).IndataValue = 1, True, False)
 
             ' These two are forced rather than loaded, so the stored values have no effect on this
@@ -92,24 +92,24 @@ Partial Public Class Frm_AlarmSet
             CheckBox7.Checked = IIf(BigConfig_2900.ConfigList(11).IndataValue = 1, True, False)
 
             CheckBox10.Checked = IIf(BigConfig_2900.ConfigList(21).IndataValue = 1, True, False)
-            SetComboIndex(ComboBox5, CInt(BigConfig_2900.ConfigList(22).IndataValue))
+            Common_FPC1000M_D.SetComboIndex(ComboBox5, CInt(BigConfig_2900.ConfigList(22).IndataValue))
             CheckBox9.Checked = IIf(BigConfig_2900.ConfigList(23).IndataValue = 1, True, False)
 
             CheckBox12.Checked = IIf(BigConfig_2900.ConfigList(15).IndataValue = 1, True, False)
-            SetComboIndex(ComboBox6, CInt(BigConfig_2900.ConfigList(16).IndataValue))
+            Common_FPC1000M_D.SetComboIndex(ComboBox6, CInt(BigConfig_2900.ConfigList(16).IndataValue))
             CheckBox11.Checked = IIf(BigConfig_2900.ConfigList(17).IndataValue = 1, True, False)
             CheckBox14.Checked = IIf(BigConfig_2900.ConfigList(18).IndataValue = 1, True, False)
-            SetComboIndex(ComboBox7, CInt(BigConfig_2900.ConfigList(19).IndataValue))
+            Common_FPC1000M_D.SetComboIndex(ComboBox7, CInt(BigConfig_2900.ConfigList(19).IndataValue))
             CheckBox13.Checked = IIf(BigConfig_2900.ConfigList(20).IndataValue = 1, True, False)
 
             CheckBox22.Checked = IIf(BigConfig_2900.ConfigList(27).IndataValue = 1, True, False)
-            SetComboIndex(ComboBox11, CInt(BigConfig_2900.ConfigList(28).IndataValue))
+            Common_FPC1000M_D.SetComboIndex(ComboBox11, CInt(BigConfig_2900.ConfigList(28).IndataValue))
             CheckBox21.Checked = IIf(BigConfig_2900.ConfigList(29).IndataValue = 1, True, False)
             '----------------------------------------------------------------------------
             CheckBox18.Checked = IIf(BigConfig_3400.ConfigList(0).IndataValue = 1, True, False)
             ' BigConfig_3400 holds two alarms of six entries each: 0 enable, 1 to 3 limits, 4
             ' action, 5 flag. The second alarm starts at 6, so its action is entry 6 + 4 = 10.
-            SetComboIndex(ComboBox9, CInt(BigConfig_3400.ConfigList(4).IndataValue))
+            Common_FPC1000M_D.SetComboIndex(ComboBox9, CInt(BigConfig_3400.ConfigList(4).IndataValue))
             CheckBox17.Checked = IIf(BigConfig_3400.ConfigList(5).IndataValue = 1, True, False)
 
             EditConfig_6.CValue = Cint16(BigConfig_3400.ConfigList(1).IndataValue)
@@ -118,7 +118,7 @@ Partial Public Class Frm_AlarmSet
             EditConfig_2.CValue = CLng(BigConfig_3400.ConfigList(3).IndataValue)
 
             CheckBox36.Checked = IIf(BigConfig_3400.ConfigList(6).IndataValue = 1, True, False)
-            SetComboIndex(ComboBox18, CInt(BigConfig_3400.ConfigList(10).IndataValue))
+            Common_FPC1000M_D.SetComboIndex(ComboBox18, CInt(BigConfig_3400.ConfigList(10).IndataValue))
             CheckBox35.Checked = IIf(BigConfig_3400.ConfigList(11).IndataValue = 1, True, False)
 
             EditConfig_5.CValue = Cint16(BigConfig_3400.ConfigList(7).IndataValue)
@@ -132,10 +132,6 @@ Partial Public Class Frm_AlarmSet
             ' screen failed.
             MsgBox(Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
-    End Sub
-
-    Private Sub SetComboIndex(ByVal box As System.Windows.Forms.ComboBox, ByVal value As Integer)
-        If value < box.Items.Count Then box.SelectedIndex = value
     End Sub
 #End Region
 #Region "写入数值"
