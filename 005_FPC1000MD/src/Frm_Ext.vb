@@ -93,27 +93,23 @@ Public Class Frm_Ext
     ''' </summary>
     Private Sub ReadValue()
         Try
-            SetComboIndex(Me.ComboBox1, BigConfig_3000.ConfigList(18).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox1, BigConfig_3000.ConfigList(18).IndataValue)
             ' ComboBox1 is set first, so if the tables hold the same non-zero function for both
             ' inputs, this line is rejected and reverted.
-            SetComboIndex(Me.ComboBox5, BigConfig_3000.ConfigList(20).IndataValue)
-            SetComboIndex(Me.ComboBox2, BigConfig_3000.ConfigList(19).IndataValue)
-            SetComboIndex(Me.ComboBox6, BigConfig_3000.ConfigList(21).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox5, BigConfig_3000.ConfigList(20).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox2, BigConfig_3000.ConfigList(19).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox6, BigConfig_3000.ConfigList(21).IndataValue)
 
-            SetComboIndex(Me.ComboBox11, BigConfig_3200.ConfigList(6).IndataValue)
-            SetComboIndex(Me.ComboBox13, BigConfig_3200.ConfigList(8).IndataValue)
-            SetComboIndex(Me.ComboBox15, BigConfig_3200.ConfigList(10).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox11, BigConfig_3200.ConfigList(6).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox13, BigConfig_3200.ConfigList(8).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox15, BigConfig_3200.ConfigList(10).IndataValue)
 
-            SetComboIndex(Me.ComboBox12, BigConfig_3200.ConfigList(7).IndataValue)
-            SetComboIndex(Me.ComboBox14, BigConfig_3200.ConfigList(9).IndataValue)
-            SetComboIndex(Me.ComboBox16, BigConfig_3200.ConfigList(11).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox12, BigConfig_3200.ConfigList(7).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox14, BigConfig_3200.ConfigList(9).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox16, BigConfig_3200.ConfigList(11).IndataValue)
         Catch ex As Exception
             MsgBox(Me.Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
-    End Sub
-
-    Private Sub SetComboIndex(ByVal box As System.Windows.Forms.ComboBox, ByVal value As Integer)
-        If value < box.Items.Count Then box.SelectedIndex = value
     End Sub
 
 
