@@ -94,17 +94,17 @@ Public Class Frm_DisplaySet
             ' in 1. Example: 123456 is stored as 1 and 57920, and 1 * 65536 + 57920 gives it back.
             Me.TextBox1.Text = BigConfig_5000.ConfigList(2).IndataValue * 65536 + BigConfig_5000.ConfigList(1).IndataValue
             Me.TextBox4.Text = BigConfig_5000.ConfigList(4).IndataValue * 65536 + BigConfig_5000.ConfigList(3).IndataValue
-            SetComboIndex(Me.ComboBox3, BigConfig_5000.ConfigList(0).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox3, BigConfig_5000.ConfigList(0).IndataValue)
             ' The stored value is the list index, not the baud rate, so the Items.Add order in
             ' Load defines the encoding: index 2 means 9600. An index outside the list leaves the
             ' combo as it is.
-            SetComboIndex(Me.ComboBox1, BigConfig_5000.ConfigList(7).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox1, BigConfig_5000.ConfigList(7).IndataValue)
             ' The stop-bit lists hold 1 and 2, so 2 stop bits are stored as index 1.
-            SetComboIndex(Me.ComboBox2, BigConfig_5000.ConfigList(8).IndataValue)
-            SetComboIndex(Me.ComboBox4, BigConfig_5000.ConfigList(9).IndataValue)
-            SetComboIndex(Me.ComboBox7, BigConfig_5000.ConfigList(10).IndataValue)
-            SetComboIndex(Me.ComboBox6, BigConfig_5000.ConfigList(11).IndataValue)
-            SetComboIndex(Me.ComboBox5, BigConfig_5000.ConfigList(12).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox2, BigConfig_5000.ConfigList(8).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox4, BigConfig_5000.ConfigList(9).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox7, BigConfig_5000.ConfigList(10).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox6, BigConfig_5000.ConfigList(11).IndataValue)
+            Common_FPC1000M_D.SetComboIndex(Me.ComboBox5, BigConfig_5000.ConfigList(12).IndataValue)
             ' Only the value 1 counts as checked; WriteValue stores 1 or 0.
             Me.CheckBox4.Checked = IIf(BigConfig_5000.ConfigList(27).IndataValue = 1, True, False) '20150602 双电源切换模块
             Me.CheckBox2.Checked = IIf(BigConfig_5000.ConfigList(15).IndataValue = 1, True, False)
@@ -140,10 +140,6 @@ Public Class Frm_DisplaySet
         Catch ex As Exception
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
-    End Sub
-
-    Private Sub SetComboIndex(ByVal box As System.Windows.Forms.ComboBox, ByVal value As Integer)
-        If value < box.Items.Count Then box.SelectedIndex = value
     End Sub
 
     Private Sub WriteValue()
