@@ -63,9 +63,9 @@ Public Class Frm_AlarmSet
                     ' Setting Checked raises the header's CheckedChanged handler, so the panel's
                     ' enabled state follows the loaded value.
                     chk2(i).Checked = IIf(BigConfig_2900.ConfigList(0 + i * 3).IndataValue = 1, True, False)
-                    ' The combo must already hold its items. An index past the item count throws,
-                    ' and the catch then leaves the later rows unloaded.
-                    combs(i).SelectedIndex = BigConfig_2900.ConfigList(1 + i * 3).IndataValue
+                    ' The combo must already hold its items. An index past the item count leaves
+                    ' the combo as it is.
+                    Common_FPC2000M_D.SetComboIndex(combs(i), BigConfig_2900.ConfigList(1 + i * 3).IndataValue)
                     chk1(i).Checked = IIf(BigConfig_2900.ConfigList(2 + i * 3).IndataValue = 1, True, False)
                 Next
             Else
@@ -73,7 +73,7 @@ Public Class Frm_AlarmSet
                 ' reads entries 48 to 92, and GroupBox16 is hidden for this set.
                 For i As Integer = 0 To combs.Count - 2
                     chk2(i).Checked = IIf(BigConfig_2900.ConfigList(0 + (i + 16) * 3).IndataValue = 1, True, False)
-                    combs(i).SelectedIndex = BigConfig_2900.ConfigList(1 + (i + 16) * 3).IndataValue
+                    Common_FPC2000M_D.SetComboIndex(combs(i), BigConfig_2900.ConfigList(1 + (i + 16) * 3).IndataValue)
                     chk1(i).Checked = IIf(BigConfig_2900.ConfigList(2 + (i + 16) * 3).IndataValue = 1, True, False)
                 Next
             End If
