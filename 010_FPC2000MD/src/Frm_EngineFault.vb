@@ -30,9 +30,8 @@ Public Class Frm_EngineFault
     End Sub
 
     Private Sub Frm_AlarmSet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The combo items must be filled before ReadValue runs. Setting SelectedIndex on an empty
-        ' list throws, and the catch in ReadValue would then skip every field after the first
-        ' combo.
+        ' The combo items must be filled before ReadValue runs, as an empty list takes no stored
+        ' action.
         combs = New ComboBox() {ComboBox1, ComboBox2, ComboBox3, ComboBox4, ComboBox5, ComboBox6, ComboBox7, ComboBox8, _
                                 ComboBox9, ComboBox10, ComboBox11, ComboBox12, ComboBox13, ComboBox14, ComboBox15, ComboBox16}
 
@@ -62,56 +61,56 @@ Public Class Frm_EngineFault
             ' follows the loaded flag.
             CheckBox2.Checked = IIf(BigConfig_2900.ConfigList(45).IndataValue = 1, True, False)
             ' The stored number is used directly as the list position. A value outside the combo's
-            ' item range throws, and every assignment after it is skipped.
-            ComboBox1.SelectedIndex = BigConfig_2900.ConfigList(46).IndataValue
+            ' item range leaves the combo as it is.
+            Common_FPC2000M_D.SetComboIndex(ComboBox1, BigConfig_2900.ConfigList(46).IndataValue)
             CheckBox1.Checked = IIf(BigConfig_2900.ConfigList(47).IndataValue = 1, True, False)
 
             CheckBox4.Checked = IIf(BigConfig_2900.ConfigList(0).IndataValue = 1, True, False)
-            ComboBox2.SelectedIndex = BigConfig_2900.ConfigList(1).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox2, BigConfig_2900.ConfigList(1).IndataValue)
             CheckBox3.Checked = IIf(BigConfig_2900.ConfigList(2).IndataValue = 1, True, False)
 
             CheckBox6.Checked = IIf(BigConfig_2900.ConfigList(3).IndataValue = 1, True, False)
-            ComboBox3.SelectedIndex = BigConfig_2900.ConfigList(4).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox3, BigConfig_2900.ConfigList(4).IndataValue)
             CheckBox5.Checked = IIf(BigConfig_2900.ConfigList(5).IndataValue = 1, True, False)
 
             CheckBox8.Checked = IIf(BigConfig_2900.ConfigList(6).IndataValue = 1, True, False)
-            ComboBox4.SelectedIndex = BigConfig_2900.ConfigList(7).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox4, BigConfig_2900.ConfigList(7).IndataValue)
             CheckBox7.Checked = IIf(BigConfig_2900.ConfigList(8).IndataValue = 1, True, False)
 
             CheckBox10.Checked = IIf(BigConfig_2900.ConfigList(9).IndataValue = 1, True, False)
-            ComboBox5.SelectedIndex = BigConfig_2900.ConfigList(10).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox5, BigConfig_2900.ConfigList(10).IndataValue)
             CheckBox9.Checked = IIf(BigConfig_2900.ConfigList(11).IndataValue = 1, True, False)
 
             CheckBox12.Checked = IIf(BigConfig_2900.ConfigList(12).IndataValue = 1, True, False)
-            ComboBox6.SelectedIndex = BigConfig_2900.ConfigList(13).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox6, BigConfig_2900.ConfigList(13).IndataValue)
             CheckBox11.Checked = IIf(BigConfig_2900.ConfigList(14).IndataValue = 1, True, False)
 
             CheckBox18.Checked = IIf(BigConfig_2900.ConfigList(15).IndataValue = 1, True, False)
-            ComboBox9.SelectedIndex = BigConfig_2900.ConfigList(16).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox9, BigConfig_2900.ConfigList(16).IndataValue)
             CheckBox17.Checked = IIf(BigConfig_2900.ConfigList(17).IndataValue = 1, True, False)
 
             CheckBox22.Checked = IIf(BigConfig_2900.ConfigList(21).IndataValue = 1, True, False)
-            ComboBox11.SelectedIndex = BigConfig_2900.ConfigList(22).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox11, BigConfig_2900.ConfigList(22).IndataValue)
             CheckBox21.Checked = IIf(BigConfig_2900.ConfigList(23).IndataValue = 1, True, False)
 
             CheckBox24.Checked = IIf(BigConfig_2900.ConfigList(24).IndataValue = 1, True, False)
-            ComboBox12.SelectedIndex = BigConfig_2900.ConfigList(25).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox12, BigConfig_2900.ConfigList(25).IndataValue)
             CheckBox23.Checked = IIf(BigConfig_2900.ConfigList(26).IndataValue = 1, True, False)
 
             CheckBox26.Checked = IIf(BigConfig_2900.ConfigList(27).IndataValue = 1, True, False)
-            ComboBox13.SelectedIndex = BigConfig_2900.ConfigList(28).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox13, BigConfig_2900.ConfigList(28).IndataValue)
             CheckBox25.Checked = IIf(BigConfig_2900.ConfigList(29).IndataValue = 1, True, False)
 
             CheckBox28.Checked = IIf(BigConfig_2900.ConfigList(30).IndataValue = 1, True, False)
-            ComboBox14.SelectedIndex = BigConfig_2900.ConfigList(31).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox14, BigConfig_2900.ConfigList(31).IndataValue)
             CheckBox27.Checked = IIf(BigConfig_2900.ConfigList(32).IndataValue = 1, True, False)
 
             CheckBox30.Checked = IIf(BigConfig_2900.ConfigList(33).IndataValue = 1, True, False)
-            ComboBox15.SelectedIndex = BigConfig_2900.ConfigList(34).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox15, BigConfig_2900.ConfigList(34).IndataValue)
             CheckBox29.Checked = IIf(BigConfig_2900.ConfigList(35).IndataValue = 1, True, False)
 
             CheckBox32.Checked = IIf(BigConfig_2900.ConfigList(36).IndataValue = 1, True, False)
-            ComboBox16.SelectedIndex = BigConfig_2900.ConfigList(37).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox16, BigConfig_2900.ConfigList(37).IndataValue)
             CheckBox31.Checked = IIf(BigConfig_2900.ConfigList(38).IndataValue = 1, True, False)
 
         Catch ex As Exception
