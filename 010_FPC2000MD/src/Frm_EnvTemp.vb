@@ -38,14 +38,14 @@ Public Class Frm_EnvTemp
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub ReadValue()
-        ' One Try covers every copy, so a failure, such as a stored action index outside the combo
-        ' items, leaves all later controls unchanged.
+        ' One Try covers every copy, so a failure leaves all later controls unchanged. A stored
+        ' action index outside the combo items leaves that combo as it is.
         Try
             ' The high alarm uses ConfigList entries 0 to 5 (enable, set, return, delay, action,
             ' ring) and the low alarm uses 6 to 11 in the same order. WriteValue must keep this
             ' mapping.
             CheckBox18.Checked = IIf(BigConfig_3400.ConfigList(0).IndataValue = 1, True, False)
-            ComboBox9.SelectedIndex = BigConfig_3400.ConfigList(4).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox9, BigConfig_3400.ConfigList(4).IndataValue)
             CheckBox17.Checked = IIf(BigConfig_3400.ConfigList(5).IndataValue = 1, True, False)
             ' Set and return values range from -55 to 125 ℃, so they go through Cint16 here and
             ' Cuint16 on write. Delay (0-3600 s) is copied as is.
@@ -53,7 +53,7 @@ Public Class Frm_EnvTemp
             EditConfig_1.CValue = Cint16(BigConfig_3400.ConfigList(2).IndataValue)
             EditConfig_2.CValue = BigConfig_3400.ConfigList(3).IndataValue
             CheckBox36.Checked = IIf(BigConfig_3400.ConfigList(6).IndataValue = 1, True, False)
-            ComboBox18.SelectedIndex = BigConfig_3400.ConfigList(10).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox18, BigConfig_3400.ConfigList(10).IndataValue)
             CheckBox35.Checked = IIf(BigConfig_3400.ConfigList(11).IndataValue = 1, True, False)
             EditConfig_5.CValue = Cint16(BigConfig_3400.ConfigList(7).IndataValue)
             EditConfig_4.CValue = Cint16(BigConfig_3400.ConfigList(8).IndataValue)
