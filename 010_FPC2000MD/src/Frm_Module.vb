@@ -41,10 +41,9 @@ Public Class Frm_Module
     Private Sub ReadValue()
         Try
             ' The stored value is used directly as the list index, so the item order filled in
-            ' Load must match the stored codes. The first failing line stops all later fields from
-            ' loading.
-            ComboBox2.SelectedIndex = BigConfig_2700.ConfigList(12).IndataValue ' 星三角
-            ComboBox1.SelectedIndex = BigConfig_2700.ConfigList(6).IndataValue ' 初试引导配置
+            ' Load must match the stored codes. A code past the list leaves its combo as it is.
+            Common_FPC2000M_D.SetComboIndex(ComboBox2, BigConfig_2700.ConfigList(12).IndataValue) ' 星三角
+            Common_FPC2000M_D.SetComboIndex(ComboBox1, BigConfig_2700.ConfigList(6).IndataValue) ' 初试引导配置
             EditConfig_1.CValue = BigConfig_2700.ConfigList(0).IndataValue
             EditConfig_3.CValue = BigConfig_2700.ConfigList(4).IndataValue
             EditConfig_4.CValue = BigConfig_2700.ConfigList(3).IndataValue
@@ -55,9 +54,8 @@ Public Class Frm_Module
             EditConfig_7.CValue = BigConfig_2700.ConfigList(9).IndataValue
             EditConfig_8.CValue = BigConfig_2700.ConfigList(11).IndataValue
             ' ComboBox3 lists "1" to "10", so a stored count n selects index n - 1 (count 3
-            ' selects index 2). A count outside 1-10 throws here, and the Catch then leaves
-            ' CheckBox2 unread.
-            ComboBox3.SelectedIndex = BigConfig_2700.ConfigList(10).IndataValue - 1
+            ' selects index 2). A count above 10 leaves the combo as it is.
+            Common_FPC2000M_D.SetComboIndex(ComboBox3, BigConfig_2700.ConfigList(10).IndataValue - 1)
             CheckBox2.Checked = IIf(BigConfig_2700.ConfigList(13).IndataValue = 1, True, False)
         Catch ex As Exception
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, Title:="提示")
