@@ -40,7 +40,7 @@ Public Class Frm_Press
         Try
             ' The combo is set first so that its change handler settles the unit before the
             ' pressure values raise their own change events.
-            ComboBox1.SelectedIndex = BigConfig_3808.ConfigList(0).IndataValue
+            Common_FPC2000M_D.SetComboIndex(ComboBox1, BigConfig_3808.ConfigList(0).IndataValue)
             EditConfig_6.CValue = BigConfig_3808.ConfigList(1).IndataValue
             EditConfig_2.CValue = BigConfig_3808.ConfigList(2).IndataValue
 
