@@ -122,6 +122,7 @@ Public Class Frm_Event
 
             MsgBox(Info(ParaSet_FPC1000M_D.info_Text.保存历史记录成功), vbOKOnly + vbInformation, Info(ParaSet_FPC1000M_D.info_Text.提示))
         Catch ex As Exception
+            If intFile <> 0 Then FileClose(intFile)
             MsgBox(ex.ToString)
         End Try
     End Sub
