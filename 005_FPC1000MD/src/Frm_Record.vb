@@ -117,6 +117,7 @@ Public Class Frm_Record
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim s As String
         Dim i As Integer = 0
+        Dim fFile_path As Integer = 0
         Try
             ' A missing or blank number cell in the first row counts as nothing to export.
             If DataGridView1.Rows.Count = 0 OrElse Trim(DataGridView1.Rows(0).Cells(0).Value) = "" Then
@@ -136,7 +137,6 @@ Public Class Frm_Record
                 Exit Sub
             End If
             s = sfd.FileName
-            Dim fFile_path As Integer
             Dim l As Integer
             fFile_path = FreeFile()
             ' Output mode creates the file or overwrites an existing one.
@@ -174,6 +174,7 @@ Public Class Frm_Record
             MsgBox(Info(info_Text.保存历史记录成功), MsgBoxStyle.Information, Info(info_Text.提示))
         Catch ex As Exception
             ' Any failure while exporting shows the full exception text.
+            If fFile_path <> 0 Then FileClose(fFile_path)
             MsgBox(ex.ToString())
         End Try
     End Sub
