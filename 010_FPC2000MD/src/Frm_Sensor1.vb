@@ -186,7 +186,7 @@ Public Class Frm_Sensor1
                 EditConfig_1.CView = EditConfig_1.CValue & "kPa(" & Format(EditConfig_1.CValue * 0.145, "0.0") & "psi," & Format(EditConfig_1.CValue / 100, "0.0") & "bar)"
             End If
         ElseIf ComboBox4.SelectedIndex = 0 Then '温度
-            EditConfig_1.CView = EditConfig_1.CValue & "°C," & Format(32 + EditConfig_1.CValue * 1.8, "###") & "°F"
+            EditConfig_1.CView = EditConfig_1.CValue & "°C," & Format(32 + EditConfig_1.CValue * 1.8, "0") & "°F"
         ElseIf ComboBox4.SelectedIndex = 1 Then 'Modbus
             EditConfig_1.CView = EditConfig_1.CValue & "℃"
         ElseIf ComboBox4.SelectedIndex = 3 Then '液位
