@@ -351,6 +351,7 @@ Public Class Frm_2SyncControl
             MyConAdjust20.CBtnText = "设置"
             MyConAdjust21.CBtnText = "设置"
             MyConAdjust22.CBtnText = "设置"
+            MyConAdjust23.CBtnText = "设置"
         ElseIf Language = _Language.Tradition Then
             GroupBox1.Text = "頻率同步"
             MyConAdjust1.CName = "差頻"
@@ -406,6 +407,7 @@ Public Class Frm_2SyncControl
             MyConAdjust20.CBtnText = "設置"
             MyConAdjust21.CBtnText = "設置"
             MyConAdjust22.CBtnText = "設置"
+            MyConAdjust23.CBtnText = "設置"
         Else
             GroupBox1.Text = "Frequency Synchroniser"
             MyConAdjust1.CName = "Slip Frequency"
@@ -461,6 +463,7 @@ Public Class Frm_2SyncControl
             MyConAdjust20.CBtnText = "Set"
             MyConAdjust21.CBtnText = "Set"
             MyConAdjust22.CBtnText = "Set"
+            MyConAdjust23.CBtnText = "Set"
         End If
     End Sub
 
