@@ -151,10 +151,8 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         End Try
     End Sub
 
-    ''' <summary>
-    ''' This button and Button12 skip the pending-write check that the others make.
-    ''' </summary>
     Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(0)
         Try
             ' Current(3) is written alone at +31 and is not part of the four-value block at
@@ -171,7 +169,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
     ' 7 A  100 0000
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-
+        If ComCmd.WriteJZData > 0 Then Exit Sub
 
         ReDim JZDataBuf(0)
         Try
