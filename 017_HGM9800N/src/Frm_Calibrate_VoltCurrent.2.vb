@@ -6,8 +6,9 @@ Partial Class Frm_Calibrate_VoltCurrent
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The stored system value is updated before scaling, so the entered references are
         ' converted once per change, not on every tick. Switching to 0 divides by 1.732 (about
-        ' √3); any other value multiplies.
+        ' √3); switching from 0 to any other value multiplies.
         If MainsACSystem <> BigConfig_1000.ConfigList(0).IndataValue Then
+            Dim mainsWasZero As Boolean = (MainsACSystem = 0)
             MainsACSystem = BigConfig_1000.ConfigList(0).IndataValue
             If MainsACSystem = 0 Then
                 NumericUpDown1.Value = NumericUpDown1.Value / 1.732
@@ -16,7 +17,7 @@ Partial Class Frm_Calibrate_VoltCurrent
                 NumericUpDown16.Value = NumericUpDown16.Value / 1.732
                 NumericUpDown17.Value = NumericUpDown17.Value / 1.732
                 NumericUpDown18.Value = NumericUpDown18.Value / 1.732
-            Else
+            ElseIf mainsWasZero Then
                 NumericUpDown1.Value = NumericUpDown1.Value * 1.732
                 NumericUpDown2.Value = NumericUpDown2.Value * 1.732
                 NumericUpDown3.Value = NumericUpDown3.Value * 1.732
