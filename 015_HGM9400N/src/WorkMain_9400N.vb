@@ -790,7 +790,7 @@ Line_1:
 
                 If ClearMoreEvent() = False Then
                     MsgBox(Common_9400N.Info(ParaSet_9400N.info_Text.清除历史记录失败), MsgBoxStyle.Information, Common_9400N.Info(ParaSet_9400N.info_Text.提示))
-                    ComCmd.ClrEventLog = False
+                    ComCmd.ClrMoreEventLog = False
                 Else
                     MsgBox(Common_9400N.Info(ParaSet_9400N.info_Text.清除历史记录成功), MsgBoxStyle.Information, Common_9400N.Info(ParaSet_9400N.info_Text.提示))
 
