@@ -849,7 +849,7 @@ Module WorkMain_9800N
                     Case Else
                         If ClearMoreEvent() = False Then
                             MsgBox(Common_9800N.Info(ParaSet_9800N.info_Text.清除历史记录失败), MsgBoxStyle.Information, Common_9800N.Info(ParaSet_9800N.info_Text.提示))
-                            Common.ComCmd.ClrEventLog = False
+                            Common.ComCmd.ClrMoreEventLog = False
                         Else
                             MsgBox(Common_9800N.Info(ParaSet_9800N.info_Text.清除历史记录成功), MsgBoxStyle.Information, Common_9800N.Info(ParaSet_9800N.info_Text.提示))
                         End If
