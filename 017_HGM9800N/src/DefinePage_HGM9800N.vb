@@ -25,13 +25,13 @@ Public Class DefinePage_HGM9800N
                     PnlUserpage.Visible = False
                     PicNewPage.Visible = False
                 Case Enum_PageType.NewPage
-                    TableLayoutPanel1.Controls.Clear()
+                    ClearRows()
                     TableLayoutPanel1.Enabled = False
                     PnlAlarm.Visible = False
                     PnlUserpage.Visible = False
                     PicNewPage.Visible = True
                 Case Enum_PageType.FullPage_Alarm
-                    TableLayoutPanel1.Controls.Clear()
+                    ClearRows()
                     TableLayoutPanel1.Enabled = False
                     PnlAlarm.Visible = True
                     PnlUserpage.Visible = False
@@ -49,7 +49,7 @@ Public Class DefinePage_HGM9800N
                         Label2.Text = "No warn"
                     End If
                 Case Enum_PageType.FullPage_UserPage
-                    TableLayoutPanel1.Controls.Clear()
+                    ClearRows()
                     TableLayoutPanel1.Enabled = False
                     PnlAlarm.Visible = False
                     PnlUserpage.Visible = True
@@ -57,6 +57,15 @@ Public Class DefinePage_HGM9800N
             End Select
         End Set
     End Property
+
+    Private Sub ClearRows()
+        Dim rows(TableLayoutPanel1.Controls.Count - 1) As Control
+        TableLayoutPanel1.Controls.CopyTo(rows, 0)
+        TableLayoutPanel1.Controls.Clear()
+        For Each row As Control In rows
+            row.Dispose()
+        Next
+    End Sub
 
     ''' <summary>
     ''' The PageType setter does not run here, so the panels stay as the designer left them until
@@ -354,6 +363,7 @@ Public Class DefinePage_HGM9800N
         End If
         ' Page IDs are renumbered after every delete, add and reorder on the parent panel.
         ModSub.SetPageID(pn_parent)
+        Me.Dispose()
     End Sub
 
     Private Sub TableLayoutPanel1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles TableLayoutPanel1.DragEnter
