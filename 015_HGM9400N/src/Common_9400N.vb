@@ -428,12 +428,13 @@ L2:
         If ReadWriteData(ModAddr, 3, Addr_Config_Module + 3, 1, Nothing, -1, -1) = False Then Return ReadPWResult.通讯失败
         ModPassword = InData(0)
         If ModPassword <> ContrPassword Then
-            Dim dlg As New InPW
-            If dlg.ShowDialog() = DialogResult.OK Then
-                Return ReadPWResult.密码正确
-            Else
-                Return ReadPWResult.密码错误
-            End If
+            Using dlg As New InPW
+                If dlg.ShowDialog() = DialogResult.OK Then
+                    Return ReadPWResult.密码正确
+                Else
+                    Return ReadPWResult.密码错误
+                End If
+            End Using
         End If
         Return ReadPWResult.密码正确
     End Function
