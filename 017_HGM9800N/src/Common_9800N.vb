@@ -40,8 +40,8 @@ Module Common_9800N
         Dim QdStartAddr, WriteLength, ii As UInt16
         Dim DataNumMax As UInt16   '一个功能号的一条指令中数量（字Word）最大值(PC=100,USB=93)
         Dim ComOverRead As Boolean
-        ' These attempts cover the whole call, not each chunk. Serial and USB CRC failures and
-        ' network timeouts all count against them, and the counter is never reset.
+        ' These attempts cover each chunk. Serial and USB CRC failures and network timeouts all
+        ' count against them.
         Dim TimeOutMax As Int16 = 5
         Dim Wi As Byte = 3
         ReDim _Indata_Temp(7)
@@ -91,6 +91,7 @@ Module Common_9800N
             If BarValue <> -1 And ProgressBar.Value < 95 Then
                 ProgressBar.Value = ProgressBar.Value + 5
             End If
+            TimeOutMax = 5
             Do
                 ComOverRead = False
                 If Com_Err Then GoTo L1
@@ -196,6 +197,7 @@ Module Common_9800N
                 ' Tmr_Rxd sets Tmr_Rxd_Flag from a pool thread when it elapses. The wait loops
                 ' poll that flag and call DoEvents so the window keeps painting.
                 Tmr_Rxd_Flag = False
+                System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
                 Tmr_Rxd.Interval = 2000
                 Tmr_Rxd.Enabled = True
                 Select Case ComStyle
@@ -363,6 +365,7 @@ L1:
                 SendFlag = DataLeng
             End If
 
+            TimeOutMax = 3
             Do
                 ComOverRead = False
                 If Com_Err Then GoTo L1
@@ -428,6 +431,7 @@ L1:
                     ReDim _Indata_Temp(6 + SendFlag)
                 End If
                 Tmr_Rxd_Flag = False
+                System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
                 Tmr_Rxd.Interval = 1000
                 Tmr_Rxd.Enabled = True
                 While Tmr_Rxd_Flag = False
@@ -475,11 +479,14 @@ L1:
     End Function
 
     Public WithEvents Tmr_Rxd As New Timers.Timer()
+    ' UTC time, in ticks, at which a wait last armed Tmr_Rxd.
+    Public Tmr_Rxd_ArmTicks As Long
     ''' <summary>
-    ''' One-shot: the handler disables the timer, so each wait must set the flag to False and enable
-    ''' the timer again.
+    ''' One-shot: the handler disables the timer, so each wait must set the flag to False, stamp
+    ''' Tmr_Rxd_ArmTicks and enable the timer again. A signal from before that stamp is ignored.
     ''' </summary>
     Public Sub Tmr_Rxd_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Tmr_Rxd.Elapsed
+        If CType(e, System.Timers.ElapsedEventArgs).SignalTime.ToUniversalTime.Ticks <= System.Threading.Interlocked.Read(Tmr_Rxd_ArmTicks) Then Return
         Tmr_Rxd_Flag = True
         Tmr_Rxd.Enabled = False
     End Sub
@@ -669,18 +676,18 @@ L1:
     End Enum
 
     Public Function ReadModulePassword() As ReadPWResult
-        Dim dlg As InPW
         ' One register is compared with ContrPassword. On a mismatch the InPW dialog decides: OK
         ' counts as correct and any other result as wrong.
         If ReadWriteData(ModAddr, &H3, Mod_Enum_9800N.Addr_Config_1600 + 3, 1) = False Then Return ReadPWResult.通讯失败
         ModPassword = InData(0)
         If ModPassword <> ContrPassword Then
-            dlg = New InPW
-            If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Return ReadPWResult.密码正确
-            Else
-                Return ReadPWResult.密码错误
-            End If
+            Using dlg As New InPW
+                If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    Return ReadPWResult.密码正确
+                Else
+                    Return ReadPWResult.密码错误
+                End If
+            End Using
         Else
             Return ReadPWResult.密码正确
         End If
@@ -816,6 +823,7 @@ L1:
             End If
 
             Tmr_Rxd_Flag = False
+            System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
             Tmr_Rxd.Interval = 300
             Tmr_Rxd.Enabled = True
             While Tmr_Rxd_Flag = False
@@ -1242,6 +1250,7 @@ L1:
             End If
 
             Tmr_Rxd_Flag = False
+            System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
             Tmr_Rxd.Interval = 300
             Tmr_Rxd.Enabled = True
             While Tmr_Rxd_Flag = False
