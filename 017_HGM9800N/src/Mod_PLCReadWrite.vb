@@ -388,6 +388,7 @@ Module Mod_PLCReadWrite
             ' Only a failed WriteReport fails the call. The wait for a reply ends after 300 ms
             ' whether or not one arrives, and the reply's content is not examined.
             Tmr_Rxd_Flag = False
+            System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
             Tmr_Rxd.Interval = 300
             Tmr_Rxd.Enabled = True
 
@@ -455,6 +456,7 @@ Err1:
                 FirstReadNum = RegSum
             End If
 
+            Tmp_ModSN = 3
             While True
                 ReadPLCData = False
                 ' Progress stops at 95 here, leaving the rest for the caller.
@@ -527,6 +529,7 @@ Err1:
                 ReDim ReadData(ReadBytes - 1)
 
                 Tmr_Rxd_Flag = False
+                System.Threading.Interlocked.Exchange(Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
                 Tmr_Rxd.Interval = 1000
                 Tmr_Rxd.Enabled = True
                 Select Case ComStyle
@@ -601,8 +604,7 @@ Err1:
                         ReadPLCData = True
                     End If
                 End If
-                ' Tmp_ModSN counts attempts. It starts at 3 and is not reset between chunks, so
-                ' the three attempts are shared by the whole call.
+                ' Tmp_ModSN counts attempts. It starts at 3 for each chunk.
                 If Not ReadPLCData Then
                     Tmp_ModSN -= 1
                     If Tmp_ModSN > 0 Then
