@@ -5,6 +5,8 @@ Imports HGM9800N.Common_9800N
 Imports HGM9800N.ParaSet_9800N
 
 Public Class Frm_EXPInput9_16
+    ' True when the last ReadValue stopped early; WriteValue then keeps the stored values.
+    Private readValueFailed As Boolean
     ''' <summary>
     ''' Whenever the form becomes enabled again, ReadValueFlag decides the direction of the sync.
     ''' When it is set, the form reloads from the shared config. When it is clear, the form pushes
@@ -23,8 +25,8 @@ Public Class Frm_EXPInput9_16
     End Sub
 
     Private Sub Frm_Mains_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Closing always writes the page into the config, so edits are kept even when no
-        ' EnabledChanged occurs.
+        ' Closing writes the page into the config unless the last load stopped early, so edits
+        ' are kept even when no EnabledChanged occurs.
         WriteValue()
 
     End Sub
@@ -85,6 +87,7 @@ Public Class Frm_EXPInput9_16
     ''' 10-entry name. For example, input 10's delay is at 17 + 4 = 21.
     ''' </summary>
     Private Sub ReadValue()
+        readValueFailed = False
         Try
 
             ' A TrackBar throws if the value falls outside 0 to 200. The Catch then skips every
@@ -151,6 +154,7 @@ Public Class Frm_EXPInput9_16
         Catch ex As Exception
             ' Any failure while loading only shows this message. The form stays open with whatever
             ' was loaded before the error.
+            readValueFailed = True
             MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
     End Sub
@@ -160,6 +164,7 @@ Public Class Frm_EXPInput9_16
     ''' Keep the two methods in step.
     ''' </summary>
     Private Sub WriteValue()
+        If readValueFailed Then Exit Sub
         Try
 
             BigConfig_5000.ConfigList(6).IndataValue = TrackBar1.Value
