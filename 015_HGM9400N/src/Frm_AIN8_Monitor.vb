@@ -112,7 +112,7 @@ Public Class Frm_AIN8_Monitor
                     Else
                         ' Cint16 reads the word as signed so negative temperatures show correctly.
                         ' °F = 32 + °C × 1.8, e.g. 25 °C gives 77 °F.
-                        LblValue.Text = CInt(SharedFun.Cint16(RealTimeData(Index_MonitorValue))) & "°C" & "," & Format(32 + CInt(SharedFun.Cint16(RealTimeData(Index_MonitorValue))) * 1.8, "###") & "°F"
+                        LblValue.Text = CInt(SharedFun.Cint16(RealTimeData(Index_MonitorValue))) & "°C" & "," & Format(32 + CInt(SharedFun.Cint16(RealTimeData(Index_MonitorValue))) * 1.8, "0") & "°F"
                     End If
                 Case 2
                     If RealTimeData(Index_MonitorValue) = &H7FFF Then
