@@ -289,7 +289,7 @@ Public Class Frm_AIN16_M02_Monitor
                 LblValue.Text = LblValue.Text + "####" & "°F"
             Else
                 LblValue.Text = SharedFun.Cint16(RealTimeData(Index_MonitorValue)) / 10 & "°C" & ","
-                LblValue.Text = LblValue.Text + Format(((32 + ((SharedFun.Cint16(RealTimeData(Index_MonitorValue)) / 10) * 1.8))), "###") & "°F"
+                LblValue.Text = LblValue.Text + Format(((32 + ((SharedFun.Cint16(RealTimeData(Index_MonitorValue)) / 10) * 1.8))), "0") & "°F"
             End If
 
             LblName.Enabled = True
@@ -336,7 +336,7 @@ Public Class Frm_AIN16_M02_Monitor
                         ' The reading is in whole degrees Celsius, and Fahrenheit is 32 + C × 1.8.
                         ' For example, 25 shows as "25°C,77°F".
                         LblValue.Text = CStr(SharedFun.Cint16(RealTimeData(Index_MonitorValue))) & "°C" & ","
-                        LblValue.Text = LblValue.Text + Format(((32 + ((SharedFun.Cint16(RealTimeData(Index_MonitorValue))) * 1.8))), "###") & "°F"
+                        LblValue.Text = LblValue.Text + Format(((32 + ((SharedFun.Cint16(RealTimeData(Index_MonitorValue))) * 1.8))), "0") & "°F"
                     End If
                 Case 2
                     If RealTimeData(Index_MonitorValue) = &H7FFF Then
