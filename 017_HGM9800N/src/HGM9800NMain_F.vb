@@ -135,6 +135,7 @@ Module HGM9800NMain_F
                         CoverTmp = InStr(OtherStrWord, HZ, vbTextCompare) + Len(StrWord)
                         If CoverTmp = Len(StrWord) Then
                             CoverTmp = InStr(LabelStrWord, HZ, vbTextCompare) + Len(StrWord) + Len(OtherStrWord)
+                            If CoverTmp = Len(StrWord) + Len(OtherStrWord) Then CoverTmp = 0
                         End If
                     End If
 
