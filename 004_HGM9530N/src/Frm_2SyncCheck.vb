@@ -45,6 +45,9 @@ Public Class Frm_2SyncCheck
 
             EditConfig_7.CValue = BigConfig_Sync.ConfigList(93).IndataValue
 
+            ' An out-of-range value throws and leaves no selection, so WriteValue keeps the stored
+            ' value.
+            ComboBox1.SelectedIndex = -1
             ComboBox1.SelectedIndex = BigConfig_Sync.ConfigList(58).IndataValue
 
 
@@ -70,7 +73,9 @@ Public Class Frm_2SyncCheck
 
             BigConfig_Sync.ConfigList(93).IndataValue = EditConfig_7.CValue
 
-            BigConfig_Sync.ConfigList(58).IndataValue = ComboBox1.SelectedIndex
+            If ComboBox1.SelectedIndex >= 0 Then
+                BigConfig_Sync.ConfigList(58).IndataValue = ComboBox1.SelectedIndex
+            End If
 
         Catch ex As Exception
             MsgBox(Me.Text + " - WriteValue() Error!", MsgBoxStyle.Information, "提示")
