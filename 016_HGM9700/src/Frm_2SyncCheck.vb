@@ -35,7 +35,9 @@ Public Class Frm_2SyncCheck
             Me.EditConfig_7.CValue = BigConfig_Sync.ConfigList(93).IndataValue
             ' The stored value is used directly as the list position, so the item order from
             ' AddComboItem must match the stored codes. An out-of-range value throws into the
-            ' catch, leaving the fields above already loaded.
+            ' catch, leaving the fields above already loaded and no selection, so WriteValue keeps
+            ' the stored value.
+            Me.ComboBox1.SelectedIndex = -1
             Me.ComboBox1.SelectedIndex = BigConfig_Sync.ConfigList(58).IndataValue
 
         Catch ex As Exception
@@ -52,8 +54,10 @@ Public Class Frm_2SyncCheck
             BigConfig_Sync.ConfigList(4).IndataValue = Me.EditConfig_5.CValue
             BigConfig_Sync.ConfigList(57).IndataValue = Me.EditConfig_6.CValue
             BigConfig_Sync.ConfigList(93).IndataValue = Me.EditConfig_7.CValue
-            ' If nothing is selected, -1 is stored.
-            BigConfig_Sync.ConfigList(58).IndataValue = Me.ComboBox1.SelectedIndex
+            ' If nothing is selected, the stored value is kept.
+            If Me.ComboBox1.SelectedIndex >= 0 Then
+                BigConfig_Sync.ConfigList(58).IndataValue = Me.ComboBox1.SelectedIndex
+            End If
 
         Catch ex As Exception
 
