@@ -79,6 +79,7 @@ Partial Public Class Frm_UserPage_HGM7100N
         Dim FileHandle As Integer
         Dim i As UInt16 = 0
         Dim strtemp As String = ""
+        Dim OldData As Array = Nothing
 
         Try
             openfile.Filter = "UPG(*.upg)|*.upg"
@@ -90,6 +91,7 @@ Partial Public Class Frm_UserPage_HGM7100N
                 FileHandle = FreeFile()
                 FileOpen(FileHandle, path, OpenMode.Input)
                 ' Cleared first so a short file leaves the remaining entries at zero.
+                OldData = CType(UserPageDefine_HGM7100N.UserPageData.Clone(), Array)
                 Array.Clear(UserPageDefine_HGM7100N.UserPageData, 0, UserPageDefine_HGM7100N.UserPageData.Length)
                 While Not EOF(FileHandle)
 
@@ -100,8 +102,8 @@ Partial Public Class Frm_UserPage_HGM7100N
                     i = i + 1
                     ' Reads at most 60 values and ignores the rest of the file. Val gives 0 for
                     ' non-numeric text. A negative value or one over 65535 fails the UInt16
-                    ' conversion and ends up in the error message, with the array only partly
-                    ' filled.
+                    ' conversion and ends up in the error message, which puts the earlier data
+                    ' back.
                     If i >= UserPageDefine_HGM7100N.UserPageData.Length Then
                         Exit While
                     End If
@@ -116,6 +118,9 @@ Partial Public Class Frm_UserPage_HGM7100N
                 End If
             End If
         Catch ex As Exception
+            If OldData IsNot Nothing Then
+                Array.Copy(OldData, UserPageDefine_HGM7100N.UserPageData, UserPageDefine_HGM7100N.UserPageData.Length)
+            End If
             MsgBox(Common_7100N.Info(ParaSet_7100N.info_Text.打开文件时出错), MsgBoxStyle.Exclamation, Common_7100N.Info(ParaSet_7100N.info_Text.保存))
 
         Finally
