@@ -138,6 +138,7 @@ Module HGM7200MainF
                         ' left.
                         If iDec = Len(StrWord) Then
                             iDec = InStr(LabelStrWord, tempWord, CompareMethod.Binary) + Len(StrWord) + Len(OtherStrWord)
+                            If iDec = Len(StrWord) + Len(OtherStrWord) Then iDec = 0
                         End If
 
                     End If
