@@ -211,6 +211,7 @@ L3:
         ' Arms a 3 s reply timeout. The loops call DoEvents so the UI keeps running while they
         ' wait.
         Mod_ReadWriteData.Tmr_Rxd_Flag = False
+        System.Threading.Interlocked.Exchange(Mod_ReadWriteData.Tmr_Rxd_ArmTicks, DateTime.UtcNow.Ticks)
         Mod_ReadWriteData.Tmr_Rxd.Interval = 3000
         Mod_ReadWriteData.Tmr_Rxd.Enabled = True
         Sleep(100)
