@@ -57,6 +57,7 @@ Public Class CboChkList
     End Sub
     Private Sub SetCheckListBoxHeight()
         Dim g As Graphics = CheckedListBox1.CreateGraphics()
+        g.Dispose()
         Dim ItemHeight As Integer = 22
         ' The list shows at most 5 rows of 22 px, so 3 items give 66, 8 items give 110 and no
         ' items give 0.
