@@ -166,11 +166,10 @@ Module Mod_PLCReadWrite
             Case CByte(Enum_NodeConditionType.Time)
                 tempNode.Instrument = tempPLCData(i, 5)
                 tempNode.InstrumentOperator_ID = tempPLCData(i, 7)
-                ' Bytes 8..11 are a little-endian 32-bit value; 0x10,0x27,0,0 gives 10000. The sum
-                ' is unsigned, so a top byte of 128 or more exceeds Integer and CInt throws
-                ' OverflowException.
-                tempNode.Operator_Value1 = CInt(CDbl(CUInt(tempPLCData(i, 11))) * CDbl((&H1000000)) + CDbl(CUInt(tempPLCData(i, 10))) * CDbl(&H10000) + CDbl(CUInt(tempPLCData(i, 9))) * CDbl(&H100) + CUInt(tempPLCData(i, 8)))
-                tempNode.Operator_Value2 = CInt(CDbl(CUInt(tempPLCData(i, 15))) * CDbl((&H1000000)) + CDbl(CUInt(tempPLCData(i, 14))) * CDbl(&H10000) + CDbl(CUInt(tempPLCData(i, 13))) * CDbl(&H100) + CUInt(tempPLCData(i, 12)))
+                ' Bytes 8..11 are a little-endian 32-bit value; 0x10,0x27,0,0 gives 10000 and a top
+                ' byte of 128 or more gives a negative value.
+                tempNode.Operator_Value1 = Cint32(CUInt(CDbl(CUInt(tempPLCData(i, 11))) * CDbl((&H1000000)) + CDbl(CUInt(tempPLCData(i, 10))) * CDbl(&H10000) + CDbl(CUInt(tempPLCData(i, 9))) * CDbl(&H100) + CUInt(tempPLCData(i, 8))))
+                tempNode.Operator_Value2 = Cint32(CUInt(CDbl(CUInt(tempPLCData(i, 15))) * CDbl((&H1000000)) + CDbl(CUInt(tempPLCData(i, 14))) * CDbl(&H10000) + CDbl(CUInt(tempPLCData(i, 13))) * CDbl(&H100) + CUInt(tempPLCData(i, 12))))
 
                 If Define.InitValue(1) = 0 Then
                     Select Case Define.InitValue(0)
@@ -257,8 +256,8 @@ Module Mod_PLCReadWrite
             Case CByte(Enum_NodeConditionType.Variable)
                 tempNode.VariableNum = tempPLCData(i, 5)
                 tempNode.VariableOperator_ID = tempPLCData(i, 7)
-                tempNode.VariableValue1 = CInt(CDbl(CUInt(tempPLCData(i, 11))) * CDbl((&H1000000)) + CDbl(CUInt(tempPLCData(i, 10))) * CDbl(&H10000) + CDbl(CUInt(tempPLCData(i, 9))) * CDbl(&H100) + CUInt(tempPLCData(i, 8)))
-                tempNode.VariableValue2 = CInt(CDbl(CUInt(tempPLCData(i, 15))) * CDbl((&H1000000)) + CDbl(CUInt(tempPLCData(i, 14))) * CDbl(&H10000) + CDbl(CUInt(tempPLCData(i, 13))) * CDbl(&H100) + CUInt(tempPLCData(i, 12)))
+                tempNode.VariableValue1 = Cint32(CUInt(CDbl(CUInt(tempPLCData(i, 11))) * CDbl((&H1000000)) + CDbl(CUInt(tempPLCData(i, 10))) * CDbl(&H10000) + CDbl(CUInt(tempPLCData(i, 9))) * CDbl(&H100) + CUInt(tempPLCData(i, 8))))
+                tempNode.VariableValue2 = Cint32(CUInt(CDbl(CUInt(tempPLCData(i, 15))) * CDbl((&H1000000)) + CDbl(CUInt(tempPLCData(i, 14))) * CDbl(&H10000) + CDbl(CUInt(tempPLCData(i, 13))) * CDbl(&H100) + CUInt(tempPLCData(i, 12))))
                 tempNode.LblTop.Text = "X" & CStr(tempNode.VariableNum + 1)
                 If tempNode.VariableOperator_ID = 5 Then
                     tempNode.LblBottom.Text = CStr(tempNode.VariableValue1) & PLC_Define.Str_Operator_C(tempNode.VariableOperator_ID) & CStr(tempNode.VariableValue2)
