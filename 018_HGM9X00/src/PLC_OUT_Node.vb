@@ -8,6 +8,7 @@ Partial Public Class PLC_OUT_Node
     Public Shared CurrentOUT As PLC_OUT_Node '当前选中状态的节点
 
     Public Shared DragNode As PLC_OUT_Node '记录当前拖动的节点
+    Private Shared DragNodeIsCopy As Boolean
     Public CopyDragNodeSource As PLC_OUT_Node '记录拖动源,如果拖动目标就是拖动源,那什么也不要做.
 
     Private dragBoxFromMouseDown As Rectangle '控件拖动相关
@@ -312,21 +313,21 @@ Partial Public Class PLC_OUT_Node
                 PLC_InfoClass.InsertToOUTList(Node1, CByte(PLC_InfoClass.PLC_OUT_NodeList.IndexOf(Me) + 1))
                 PLC_InfoClass.CreateOUTLadder()
                 DragNode = Node1 '更新拖动目标,以便拖离时恢复拖动源状态
+                DragNodeIsCopy = False
                 DragNode.SetNodeColor(Enum_NodeColor.Blue)
             Else
-
-                Dim newNode As New PLC_OUT_Node
-                ' The copy is built before the self-check, so dropping a node on itself leaves
-                ' that copy unused and the list unchanged.
-                Node1.CopyNodeTo(newNode)
 
                 If Node1 = Me Then
                     Exit Sub
                 End If
 
+                Dim newNode As New PLC_OUT_Node
+                Node1.CopyNodeTo(newNode)
+
                 PLC_InfoClass.InsertToOUTList(newNode, CByte(PLC_InfoClass.PLC_OUT_NodeList.IndexOf(Me) + 1))
                 PLC_InfoClass.CreateOUTLadder()
                 DragNode = newNode
+                DragNodeIsCopy = True
                 DragNode.SetNodeColor(Enum_NodeColor.Blue)
             End If
 
@@ -353,7 +354,10 @@ Partial Public Class PLC_OUT_Node
         If DragNode.CopyDragNodeSource = Me Then Exit Sub
 
         If DragNode.CopyDragNodeSource <> Me Then
+            Dim OldNode As PLC_OUT_Node = DragNode
             DragNode.DeleteMyself()
+            DragNode = Nothing
+            If DragNodeIsCopy Then OldNode.Dispose()
         End If
 
     End Sub
