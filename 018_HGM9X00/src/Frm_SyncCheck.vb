@@ -71,7 +71,9 @@ Public Class Frm_SyncCheck
             MyControl6.CTrackValue = Define.IndataConfig(1002)
             MyControl7.CTrackValue = Define.IndataConfig(1040)
             ' This throws if the stored index is outside the list, or if the list is empty for
-            ' another language. The sliders above are already set by then.
+            ' another language, and leaves no selection, so WriteValue keeps the stored value. The
+            ' sliders above are already set by then.
+            ComboBox1.SelectedIndex = -1
             ComboBox1.SelectedIndex = Define.IndataConfig(1003)
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -86,7 +88,9 @@ Public Class Frm_SyncCheck
         Define.IndataConfig(962) = MyControl5.CTrackValue
         Define.IndataConfig(1002) = MyControl6.CTrackValue
         Define.IndataConfig(1040) = MyControl7.CTrackValue
-        Define.IndataConfig(1003) = ComboBox1.SelectedIndex
+        If ComboBox1.SelectedIndex >= 0 Then
+            Define.IndataConfig(1003) = ComboBox1.SelectedIndex
+        End If
     End Sub
 
     ''' <summary>
