@@ -198,7 +198,7 @@ Partial Public Class Frm_实时1
                 Else
                     ' Temperatures pass through Cint16 so that the register is read as a signed
                     ' value before display. Fahrenheit is 32 + °C × 1.8: 90 gives 194.
-                    Label3.Text = CStr(Cint16(RealTimeData(119))) & "°C," & Format(32 + Cint16(RealTimeData(119)) * 1.8, "###") & "°F"            '冷却液温度,°C
+                    Label3.Text = CStr(Cint16(RealTimeData(119))) & "°C," & Format(32 + Cint16(RealTimeData(119)) * 1.8, "0") & "°F"            '冷却液温度,°C
                 End If
 
 
@@ -207,7 +207,7 @@ Partial Public Class Frm_实时1
                 ElseIf RealTimeData(120) = &H7FFE Then
                     Label4.Text = "####°C,####°F"
                 Else
-                    Label4.Text = CStr(Common.Cint16(RealTimeData(120))) & "°C," & Format(32 + Cint16(RealTimeData(120)) * 1.8, "###") & "°F"          '进气歧管温度,°C
+                    Label4.Text = CStr(Common.Cint16(RealTimeData(120))) & "°C," & Format(32 + Cint16(RealTimeData(120)) * 1.8, "0") & "°F"          '进气歧管温度,°C
                 End If
 
                 If RealTimeData(121) = &H7FFF Then
@@ -215,7 +215,7 @@ Partial Public Class Frm_实时1
                 ElseIf RealTimeData(121) = &H7FFE Then
                     Label5.Text = "####°C,####°F"
                 Else
-                    Label5.Text = CStr(Cint16(RealTimeData(121))) & "°C," & Format(32 + Cint16(RealTimeData(121)) * 1.8, "###") & "°F"            '燃油温度,°C
+                    Label5.Text = CStr(Cint16(RealTimeData(121))) & "°C," & Format(32 + Cint16(RealTimeData(121)) * 1.8, "0") & "°F"            '燃油温度,°C
                 End If
 
                 If RealTimeData(122) = &H7FFF Then
@@ -419,7 +419,7 @@ Partial Public Class Frm_实时1
                 ElseIf RealTimeData(102) = &H7FFE Then
                     Label32.Text = "####°C,####°F"
                 Else
-                    Label32.Text = CStr(Cint16(RealTimeData(102))) & "°C," & Format(32 + Cint16(RealTimeData(102)) * 1.8, "###") & "°F"
+                    Label32.Text = CStr(Cint16(RealTimeData(102))) & "°C," & Format(32 + Cint16(RealTimeData(102)) * 1.8, "0") & "°F"
                 End If
 
                 Label27.Visible = True
@@ -477,7 +477,7 @@ Partial Public Class Frm_实时1
                         ElseIf RealTimeData(108) = &H7FFE Then
                             Label35.Text = "####°C,####°F"
                         Else
-                            Label35.Text = CStr(Cint16(RealTimeData(108))) & "°C," & Format(32 + Cint16(RealTimeData(108)) * 1.8, "###") & "°F"
+                            Label35.Text = CStr(Cint16(RealTimeData(108))) & "°C," & Format(32 + Cint16(RealTimeData(108)) * 1.8, "0") & "°F"
                         End If
 
                     Case 2
@@ -521,7 +521,7 @@ Partial Public Class Frm_实时1
                         ElseIf RealTimeData(110) = &H7FFE Then
                             Label36.Text = "####°C,####°F"
                         Else
-                            Label36.Text = CStr(Cint16(RealTimeData(110))) & "°C," & Format(32 + Cint16(RealTimeData(110)) * 1.8, "###") & "°F"
+                            Label36.Text = CStr(Cint16(RealTimeData(110))) & "°C," & Format(32 + Cint16(RealTimeData(110)) * 1.8, "0") & "°F"
                         End If
 
                     Case 2
