@@ -158,7 +158,7 @@ Partial Class Frm_实时1_9120
         Dim x As String = IIf(v = &H7FFF, "++++", IIf(v = &H7FFE, "####", ""))
         Select Case unit
             Case 1
-                value.Text = IIf(x = "", Cint16(v) & "°C," & Format(32 + Cint16(v) * 1.8, "###") & "°F", x & "°C," & x & "°F")
+                value.Text = IIf(x = "", Cint16(v) & "°C," & Format(32 + Cint16(v) * 1.8, "0") & "°F", x & "°C," & x & "°F")
             Case 2
                 value.Text = IIf(x = "", v & "kPa," & Format(v / 100, "0.00") & "bar," & Format(v * 0.145, "0.00") & "psi", x & "kPa," & x & "bar," & x & "psi")
             Case 3
