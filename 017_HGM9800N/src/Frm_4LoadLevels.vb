@@ -603,6 +603,9 @@ Public Class Frm_4LoadLevels
             End If
             Label22.Text = Format(TrackBar3.Value / 10, "###0.0") + "%(" + Format(ActiveP1 * TrackBar3.Value / 1000, "0.0") + "kvar " + Format(Cosphi2, "0.00") + " lag)"
             H7Value = CInt(Cosphi2 * 1000) / 1000
+            If RadioButton4.Checked = True Then
+                TrackBar2_ValueChanged(sender, e)
+            End If
             Exit Sub
         End If
         If ComboBox1.SelectedIndex = 1 Then
