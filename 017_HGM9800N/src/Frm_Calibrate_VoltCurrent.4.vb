@@ -68,7 +68,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         If ComCmd.WriteJZData > 0 Then Exit Sub
         Try
             ReDim JZDataBuf(0 To 0)
-            ' Same three modes as channel 1, selected by ConfigList(95), writing offsets 47, 43
+            ' Same three modes as channel 1, selected by ConfigList(95), writing offsets 49, 43
             ' and 37.
             If (BigConfig_2000.ConfigList(95).ModValue = 2) Then
                 JZDataBuf(0) = (NumericUpDown10.Value * 10 * RXishu.SensorC(2)) / (1 + Math.Abs(RValue.Sensor(2) - 1))
@@ -76,7 +76,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
                     MsgBox(Common_9800N.Info(info_Text.误差太大_不能写入), MsgBoxStyle.Information, Common_9800N.Info(info_Text.提示))
                     Exit Sub
                 End If
-                ComCmd.WriteJZData = 47 + Addr_Adjust_9000
+                ComCmd.WriteJZData = 49 + Addr_Adjust_9000
 
             ElseIf (BigConfig_2000.ConfigList(95).ModValue = 3) Then
                 JZDataBuf(0) = (NumericUpDown10.Value * 10 * RXishu.SensorV(2)) / (1 + Math.Abs(RValue.Sensor(2) - 1))
