@@ -536,9 +536,9 @@ Public Class Frm_EXPInput9_16
                     ' Only indexes above 0 count as a clash. Two inputs both left at index 0 never
                     ' raise the warning.
                     If ComBox1.SelectedIndex > 0 Then
-                        ' j + 1 is the position in this page's list, from 1 to 8, not the input
-                        ' number 9 to 16 shown beside the row.
-                        MsgBox(Info(info_Text.同样的设置已经存在输入口) & " " & j + 1, MsgBoxStyle.Exclamation, Info(info_Text.警告))
+                        ' j + 9 is the input number 9 to 16 shown beside the row, not the
+                        ' position 1 to 8 in this page's list.
+                        MsgBox(Info(info_Text.同样的设置已经存在输入口) & " " & j + 9, MsgBoxStyle.Exclamation, Info(info_Text.警告))
                         ' Putting back the previous index raises SelectedIndexChanged again, so
                         ' this method runs once more for the restored value. The restored value
                         ' then becomes the accepted one.
