@@ -542,6 +542,7 @@ Public Class Frm_ExpProgrammable3
         ' This also re-runs the Button1 enable check.
         Me.ComboBox1.SelectedIndex = CurveDefine.Curve_Index
         frmChild.Close()
+        frmChild.Dispose()
 
     End Sub
 End Class
