@@ -102,7 +102,7 @@ Public Class Frm_ExpProgrammable4
             Panel4.Enabled = CheckBox4.Checked
 
 
-            If (errstr Is Nothing) Then
+            If (flagerror = True) Then
                 Throw New System.Exception(errstr)
             End If
 
@@ -561,7 +561,7 @@ Public Class Frm_ExpProgrammable4
         frm.ShowDialog()
         ' The dialog can change Curve_Index, so the curve selection is read back from it.
         ComboBox1.SelectedIndex = CurveDefine.Curve_Index
-        frm.Close()
+        frm.Dispose()
 
     End Sub
 End Class
