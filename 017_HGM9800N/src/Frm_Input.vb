@@ -94,8 +94,17 @@ Friend Class Frm_Input
 
 
             ' Each assignment raises SelectedIndexChanged, which runs JC_ITEM. The new value is
-            ' compared with the other inputs' current selections, including inputs not yet
-            ' reloaded. A clash above 0 shows a warning and reverts this input.
+            ' compared with the other inputs' current selections. Inputs not yet reloaded are
+            ' cleared to −1 first, so they never clash. A clash above 0 shows a warning and
+            ' reverts this input.
+            ComboBox2.SelectedIndex = -1
+            ComboBox7.SelectedIndex = -1
+            ComboBox12.SelectedIndex = -1
+            ComboBox17.SelectedIndex = -1
+            ComboBox22.SelectedIndex = -1
+            ComboBox27.SelectedIndex = -1
+            ComboBox32.SelectedIndex = -1
+            ComboBox37.SelectedIndex = -1
             ComboBox2.SelectedIndex = BigConfig_2500.ConfigList(0).IndataValue
             ComboBox7.SelectedIndex = BigConfig_2500.ConfigList(15).IndataValue
             ComboBox12.SelectedIndex = BigConfig_2500.ConfigList(30).IndataValue
