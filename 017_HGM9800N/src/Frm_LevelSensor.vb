@@ -195,6 +195,7 @@ Public Class Frm_LevelSensor
         ' leaves there.
         Me.ComboBox1.SelectedIndex = CurveDefine.Curve_Index
         frm.Close()
+        frm.Dispose()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
