@@ -351,9 +351,9 @@ Public Class Frm_Module
         If Asc(e.KeyChar) = 8 Then '删除键
         ElseIf (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Or (Asc(e.KeyChar) >= 97 And Asc(e.KeyChar) <= 102) Or (Asc(e.KeyChar) >= 65 And Asc(e.KeyChar) <= 70) Then
         Else
-            ' A key that is not a hex digit is turned into "0" instead of being dropped. Both
+            ' A key that is not a hex digit is dropped. Both
             ' letter cases are kept, and CLng accepts either when writing.
-            e.KeyChar = Chr(48)
+            e.Handled = True
         End If
     End Sub
 
