@@ -95,6 +95,9 @@ Public Class Frm_PLC
                     screenOffset = SystemInformation.WorkingArea.Location
                     Dim dropEffect As DragDropEffects
                     Dim NewTag As Object = CType(sender, PictureBox).Tag
+                    ' Until the drag passes over another row, a drop leaves the row where it is.
+                    WillInsertOBJ = NewTag
+                    InsertLocation = 1
                     ' The Tag is the PLC_Label or PLC_Variable that owns this handle, so the drop
                     ' receives the existing control and moves it.
                     dropEffect = ToolStrip1.DoDragDrop(NewTag, DragDropEffects.Move)
@@ -308,11 +311,11 @@ Public Class Frm_PLC
         ElseIf FLPMain.Equals(sender) Then
 
         Else
-            WillInsertOBJ = sender
             ' Hovering a row over itself leaves the marker where it was.
-            If WillInsertOBJ Is GetNode Then
+            If sender Is GetNode Then
                 Exit Sub
             End If
+            WillInsertOBJ = sender
 
             Dim PointInWilloject As Point = WillInsertOBJ.PointToClient(New Point(e.X, e.Y))
             ' The upper half of the target puts the marker before it; the lower half puts it
@@ -333,7 +336,7 @@ Public Class Frm_PLC
                 End If
             ElseIf ptInPanel.Y < 30 Then
                 If FLPMain.VerticalScroll.Value > FLPMain.VerticalScroll.Minimum Then
-                    FLPMain.VerticalScroll.Value = FLPMain.VerticalScroll.Value - FLPMain.VerticalScroll.SmallChange
+                    FLPMain.VerticalScroll.Value = Math.Max(FLPMain.VerticalScroll.Minimum, FLPMain.VerticalScroll.Value - FLPMain.VerticalScroll.SmallChange)
                 End If
             End If
         End If
@@ -397,8 +400,9 @@ Public Class Frm_PLC
                     ' position. InsertLocation is 0 for before WillInsertOBJ and 1 for after it.
                     ' The info list gets the same index so it stays in the same order as
                     ' FLPMain.Controls.
-                    FLPMain.Controls.SetChildIndex(aPNL, FLPMain.Controls.IndexOf(WillInsertOBJ) + InsertLocation)
-                    PNLInf.InsertToInfoList(FLPMain.Controls.IndexOf(WillInsertOBJ) + InsertLocation)
+                    Dim NewPNLIndex As Integer = FLPMain.Controls.IndexOf(WillInsertOBJ) + InsertLocation
+                    FLPMain.Controls.SetChildIndex(aPNL, NewPNLIndex)
+                    PNLInf.InsertToInfoList(NewPNLIndex)
                 End If
                 If e.Effect = DragDropEffects.Move Then
                     If NodeData.ParentNode Is Nothing = False Then
@@ -426,6 +430,9 @@ Public Class Frm_PLC
             Dim NodeData As PLC_Label = CType(e.Data.GetData(GetType(PLC_Label)), PLC_Label)
             NodeData.Margin = New Padding(0)
             NodeData.AllowDrop = True
+            RemoveHandler NodeData.DragOver, AddressOf FLPMain_DragOver
+            RemoveHandler NodeData.DragDrop, AddressOf FLPMain_DragDrop
+            RemoveHandler NodeData.DragLeave, AddressOf FLPMain_DragLeave
             AddHandler NodeData.DragOver, AddressOf FLPMain_DragOver
             AddHandler NodeData.DragDrop, AddressOf FLPMain_DragDrop
             AddHandler NodeData.DragLeave, AddressOf FLPMain_DragLeave
@@ -476,6 +483,9 @@ Public Class Frm_PLC
             Dim NodeData As PLC_Variable = CType(e.Data.GetData(GetType(PLC_Variable)), PLC_Variable)
             NodeData.Margin = New Padding(0)
             NodeData.AllowDrop = True
+            RemoveHandler NodeData.DragOver, AddressOf FLPMain_DragOver
+            RemoveHandler NodeData.DragDrop, AddressOf FLPMain_DragDrop
+            RemoveHandler NodeData.DragLeave, AddressOf FLPMain_DragLeave
             AddHandler NodeData.DragOver, AddressOf FLPMain_DragOver
             AddHandler NodeData.DragDrop, AddressOf FLPMain_DragDrop
             AddHandler NodeData.DragLeave, AddressOf FLPMain_DragLeave
@@ -663,8 +673,9 @@ Public Class Frm_PLC
         ControlCount = 0
         tempStr = ""
         ' The buffer is replaced by a fresh zero-filled array of 800 rows of 16 bytes on every
-        ' call. Any byte not written below stays 0. An exception part way leaves only the rows
-        ' written so far.
+        ' call. Any byte not written below stays 0. An exception part way puts the previous
+        ' buffer back.
+        Dim OldLogic(,) As Byte = PLC_Logic_Data
         PLC_Logic_Data = New Byte(799, 15) {}
         Try
             Dim ctrl As Object
@@ -895,10 +906,11 @@ Public Class Frm_PLC
                 Next
             End If
             ' This is inside the Try, so when encoding throws (for example on reaching row index
-            ' 800) PLC_Count keeps its old value while PLC_Logic_Data has already been replaced.
+            ' 800) the Catch puts back the buffer that PLC_Count still describes.
             PLC_Count = LadderCount + 1
         Catch ex As Exception
-            If LadderCount > 800 Then
+            PLC_Logic_Data = OldLogic
+            If LadderCount >= 800 Then
                 MsgBox("More than 800")
             Else
                 MsgBox(ex.ToString)
