@@ -294,7 +294,7 @@ Public Class Frm_PLC_OUT
                 ' last clicked, while the text is only for display.
                 EditNode.AlarmValue = CInt(cboAlarm.Tag)
                 ' For an alarm, the node label shows the alarm text rather than a number.
-                EditNode.LblTop.Text = cboAlarm.Text
+                EditNode.LblTop.Text = PLC_Define.GetAlarmValue(EditNode.AlarmValue)
         End Select
         ' Setting DialogResult closes the modal dialog and returns OK to the caller.
         Me.DialogResult = Windows.Forms.DialogResult.OK
