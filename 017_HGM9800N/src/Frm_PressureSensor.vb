@@ -171,6 +171,7 @@ Public Class Frm_PressureSensor
         ' which refreshes Button1.
         ComboBox1.SelectedIndex = CurveDefine.Curve_Index
         sss.Close()
+        sss.Dispose()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
