@@ -574,6 +574,7 @@ Public Class Frm_Programmable2
         ComboBox1.SelectedIndex = CurveDefine.Curve_Index
 
         Frmc.Close()
+        Frmc.Dispose()
 
     End Sub
 #End Region
