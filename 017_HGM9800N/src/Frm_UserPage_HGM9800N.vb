@@ -119,7 +119,12 @@ Partial Public Class Frm_UserPage_HGM9800N
 
         ' All pages are added in one batch while layout is suspended, and page IDs are assigned
         ' before layout resumes.
+        Dim OldPages(FLP.Controls.Count - 1) As Control
+        FLP.Controls.CopyTo(OldPages, 0)
         FLP.Controls.Clear()
+        For Each OldPage As Control In OldPages
+            OldPage.Dispose()
+        Next
         FLP.SuspendLayout()
         FLP.Controls.AddRange(PageList.ToArray)
 
