@@ -842,6 +842,26 @@ Public Class HGM9800N : Inherits NorleNix.Common
             Next
             objectXmlWriter.WriteEndElement()
 
+            objectXmlWriter.WriteStartElement(BigConfig_4100.Name)
+            i = 0
+            For Each bgcfg As Config In BigConfig_4100.ConfigList
+                i += 1
+                objectXmlWriter.WriteStartElement("N" & Format(i, "0000"))
+                objectXmlWriter.WriteAttributeString("Value", bgcfg.IndataValue)
+                objectXmlWriter.WriteEndElement()
+            Next
+            objectXmlWriter.WriteEndElement()
+
+            objectXmlWriter.WriteStartElement(BigConfig_4200.Name)
+            i = 0
+            For Each bgcfg As Config In BigConfig_4200.ConfigList
+                i += 1
+                objectXmlWriter.WriteStartElement("N" & Format(i, "0000"))
+                objectXmlWriter.WriteAttributeString("Value", bgcfg.IndataValue)
+                objectXmlWriter.WriteEndElement()
+            Next
+            objectXmlWriter.WriteEndElement()
+
             objectXmlWriter.WriteStartElement(BigConfig_4300.Name)
             i = 0
             For Each bgcfg As Config In BigConfig_4300.ConfigList
@@ -1031,7 +1051,7 @@ Public Class HGM9800N : Inherits NorleNix.Common
 
             LoadBigConfig(BigConfig_3000, xmlDoc)
             LoadBigConfig(BigConfig_4000, xmlDoc)
-            ' Blocks 4100 and 4200 are read here, but SaveFile writes no such blocks. When they
+            ' Blocks 4100 and 4200 are read here, as SaveFile writes them. When they
             ' are absent, LoadBigConfig leaves their values unchanged.
             LoadBigConfig(BigConfig_4100, xmlDoc)
             LoadBigConfig(BigConfig_4200, xmlDoc)
