@@ -610,6 +610,7 @@ Err1:
                     If Tmp_ModSN > 0 Then
                         Continue While
                     End If
+                    GoTo Err1
                 End If
                 Exit While
             End While
