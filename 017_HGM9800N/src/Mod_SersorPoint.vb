@@ -135,6 +135,7 @@ Module Mod_SersorPoint
         Edit_FuelIn_Curve(1, 12) = "    0   10   20   40   50   60   80  100"
         Edit_FuelIn_Curve(1, 13) = "    0   10   20   40   50   60   80  100"
         Edit_FuelIn_Curve(1, 14) = "    0   10   20   40   50   60   80  100"
+        Edit_FuelIn_Curve(1, 15) = "    0   10   20   40   50   60   80  100"
 
     End Sub
 
