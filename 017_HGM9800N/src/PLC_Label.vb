@@ -92,6 +92,8 @@ Partial Public Class PLC_Label
         ' The row is removed only when the user answers OK.
         If MsgBox(Common_9800N.Info(ParaSet_9800N.info_Text.确定删除吗), MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, Common_9800N.Info(ParaSet_9800N.info_Text.警告)) = MsgBoxResult.Ok Then
             Me.Parent.Controls.Remove(Me)
+            If Current_Label Is Me Then Current_Label = Nothing
+            Me.Dispose()
         End If
     End Sub
 
