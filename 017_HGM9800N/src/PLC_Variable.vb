@@ -63,6 +63,7 @@ Public Class PLC_Variable
         ' After removal Parent is Nothing, so nothing below may use it.
         Parent.Controls.Remove(Me)
         SetCurrentNodeNothing()
+        Me.Dispose()
     End Sub
 
     Private Sub Pic3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
