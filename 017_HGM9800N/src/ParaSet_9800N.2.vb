@@ -195,7 +195,7 @@ Partial Module ParaSet_9800N
                                      "24 Reset Maintenance", "25 Reserved", "26 High Temp Shutdown", "27 Low OP Shutdown", "28 RemoteStart OnLoad", _
                                      "29 RemoteStart OffLoad", "30 Manual Start Aux", "31 RemoteStart Demand", "32 RemoteStart Island", "33 Simulate Stop Btn", _
                                      "34 Simulate Manual Btn", "35 Reserved", "36 Simulate Auto Btn", "37 Simulate Start Btn", "38 Simulate G-Load Btn", _
-                                     "39 Simulate M-Load Btn", "40 NEL Manual Trip", "41 NEL Manual Recon", "42 Power Manager Mode", "43 Not Used", _
+                                     "39 Not Used", "40 NEL Manual Trip", "41 NEL Manual Recon", "42 Power Manager Mode", "43 Mains Parallel Mode", _
                                      "44 First Priority", "45 Not Used", "46 Not Used", "47 Alternative Config 1", "48 Alternative Config 2", _
                                      "49 Alternative Config 3", "50 Balance Test", "51 Speed Raise", "52 Speed Drop", "53 Voltage Raise", _
                                      "54 Voltage Drop", "55 Reserved", "56 Low Coolant Level", "57 Detonation Shutdown", "58 Gas Leak Shutdown", _
@@ -499,7 +499,7 @@ Partial Module ParaSet_9800N
     ''' engine and power readings.
     ''' </summary>
     Public Display_Item_C() As String = {"市电UA", "市电UB", "市电UC", "市电UAB", "市电UBC", "市电UCA", "市电频率", "发电UA", "发电UB", "发电UC", "发电UAB", "发电UBC", "发电UCA", "发电频率", "A相电流", "B相电流", "C相电流", "水温", "油压", "燃油位", "转速", "电池电压", "有功功率"}
-    Public Display_Item_TW() As String = {"市電UA", "市發電UB", "市發電UC", "市發電UAB", "市發電UBC", "市發電UCA", "市發電頻率", "發電UA", "發電UB", "發電UC", "發電UAB", "發電UBC", "發電UCA", "發電頻率", "A相電流", "B相電流", "C相電流", "水溫", "油壓", "燃油位", "轉速", "電池電壓", "有功功率"}
+    Public Display_Item_TW() As String = {"市電UA", "市電UB", "市電UC", "市電UAB", "市電UBC", "市電UCA", "市電頻率", "發電UA", "發電UB", "發電UC", "發電UAB", "發電UBC", "發電UCA", "發電頻率", "A相電流", "B相電流", "C相電流", "水溫", "油壓", "燃油位", "轉速", "電池電壓", "有功功率"}
     Public Display_Item_E() As String = {"Mains UA", "Mains UB", "Mains UC", "Mains UAB", "Mains UBC", "Mains UCA", "Mains Frequency", "Gen UA", "Gen UB", "Gen UC", "Gen UAB", "Gen UBC", "Gen UCA", "Gen Frequency", "Current A", _
                                      "Current B", "Current C", "Temperature", "Pressure", "Fuel Level", "Engine Speed", "Battery Voltage", "Active Power"}
     Public Mute_Item_C() As String = {"不静音", "仅按键静音", "静音"}
