@@ -317,15 +317,27 @@ Public Class Frm_面板9560
             For Location = 0 To UBound(Define.MonitoringControl.ATSState_E)
                 If Location = Define.RealTimeData(146) Then
                     Label136.Text = Define.MonitoringControl.ATSState_E(Location)
-                    If Location = 0 Or Location = 1 Or Location = 2 Or Location = 7 Or Location = 8 Or Location = 9 Or Location = 10 Then
-                        Label103.Visible = False
-                        Label137.Visible = False
+                    If Define.RealTimeData(170).ToString.StartsWith("95") Then
+                        If Location = 1 Or Location = 5 Then
+                            Label137.Text = CStr(CUInt(Define.RealTimeData(147))) & "s"
+                            Label103.Visible = True
+                            Label137.Visible = True
+                        Else
+                            Label103.Visible = False
+                            Label137.Visible = False
+                        End If
+                        Exit For
                     Else
-                        Label137.Text = CStr(CUInt(Define.RealTimeData(147))) & "s"
-                        Label103.Visible = True
-                        Label137.Visible = True
+                        If Location = 0 Or Location = 1 Or Location = 2 Or Location = 7 Or Location = 8 Or Location = 9 Or Location = 10 Then
+                            Label103.Visible = False
+                            Label137.Visible = False
+                        Else
+                            Label137.Text = CStr(CUInt(Define.RealTimeData(147))) & "s"
+                            Label103.Visible = True
+                            Label137.Visible = True
+                        End If
+                        Exit For
                     End If
-                    Exit For
                 End If
             Next
 
