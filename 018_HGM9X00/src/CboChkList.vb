@@ -75,7 +75,7 @@ Public Class CboChkList
         End If
     End Sub
 
-    Private Sub CheckedListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckedListBox1.SelectedIndexChanged
+    Private Sub CheckedListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckedListBox1.SelectedIndexChanged, CheckedListBox1.KeyUp
         Dim vl As UInt32 = 0
         Dim i As Integer
         For i = 0 To CheckedListBox1.Items.Count - 1
