@@ -18,6 +18,8 @@ Partial Public Class FrmMain
         Dim lpp As Integer '一页的总行数
         Dim leftmargin As Single '左边界
         Dim topmargin As Single  '顶部边界
+        Dim titleFont As New Font("Arial", 14)
+        Dim pageFont As New Font("Arial", 10)
 
         lpp = 0
 
@@ -41,8 +43,8 @@ Partial Public Class FrmMain
 
         '中文打印
         If InitValue(1) = 0 Then
-            ev.Graphics.DrawString("HGM9XXX模块配置清单", New Font("Arial", 14), Brushes.Black, leftmargin, 10, New StringFormat)
-            ev.Graphics.DrawString("第" & PageNum & "页", New Font("Arial", 10), Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat)
+            ev.Graphics.DrawString("HGM9XXX模块配置清单", titleFont, Brushes.Black, leftmargin, 10)
+            ev.Graphics.DrawString("第" & PageNum & "页", pageFont, Brushes.Black, ev.MarginBounds.Width - 100, 30)
 
             While count < lpp
                 line = streamToPrint.ReadLine() '读取流中的一行数据
@@ -53,12 +55,12 @@ Partial Public Class FrmMain
                 '第一列打印
                 If count < (lpp / 2) Then
                     countfinsh = topmargin + (count * printFont.GetHeight(ev.Graphics))
-                    ev.Graphics.DrawString(line, printFont, Brushes.Black, leftmargin, countfinsh, New StringFormat)
+                    ev.Graphics.DrawString(line, printFont, Brushes.Black, leftmargin, countfinsh)
 
                 Else
                     '第二列打印
                     countfinsh = topmargin + ((count - (lpp / 2)) * printFont.GetHeight(ev.Graphics))
-                    ev.Graphics.DrawString(line, printFont, Brushes.Black, leftmargin + 300, countfinsh, New StringFormat)
+                    ev.Graphics.DrawString(line, printFont, Brushes.Black, leftmargin + 300, countfinsh)
                 End If
                 count = count + 1
 
@@ -66,8 +68,8 @@ Partial Public Class FrmMain
 
             '繁体中文打印
         ElseIf InitValue(1) = 2 Then
-            ev.Graphics.DrawString("HGM9XXX模塊配置清單", New Font("Arial", 14), Brushes.Black, leftmargin, 10, New StringFormat)
-            ev.Graphics.DrawString("第" & PageNum & "頁", New Font("Arial", 10), Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat)
+            ev.Graphics.DrawString("HGM9XXX模塊配置清單", titleFont, Brushes.Black, leftmargin, 10)
+            ev.Graphics.DrawString("第" & PageNum & "頁", pageFont, Brushes.Black, ev.MarginBounds.Width - 100, 30)
             While count < lpp
                 line = streamToPrint.ReadLine() '读取流中的一行数据
                 If line Is Nothing Then
@@ -77,19 +79,19 @@ Partial Public Class FrmMain
                 '第一列打印
                 If count < (lpp / 2) Then
                     countfinsh = topmargin + (count * printFont.GetHeight(ev.Graphics))
-                    ev.Graphics.DrawString(line, printFont, Brushes.Black, leftmargin, countfinsh, New StringFormat)
+                    ev.Graphics.DrawString(line, printFont, Brushes.Black, leftmargin, countfinsh)
 
                 Else
                     '第二列打印
                     countfinsh = topmargin + ((count - (lpp / 2)) * printFont.GetHeight(ev.Graphics))
-                    ev.Graphics.DrawString(line, printFont, Brushes.Black, leftmargin + 300, countfinsh, New StringFormat)
+                    ev.Graphics.DrawString(line, printFont, Brushes.Black, leftmargin + 300, countfinsh)
                 End If
                 count = count + 1
             End While
         Else
             '英文打印
-            ev.Graphics.DrawString("HGM9XXX Configuration", New Font("Arial", 14), Brushes.Black, leftmargin, 10, New StringFormat)
-            ev.Graphics.DrawString("Page " & PageNum, New Font("Arial", 10), Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat)
+            ev.Graphics.DrawString("HGM9XXX Configuration", titleFont, Brushes.Black, leftmargin, 10)
+            ev.Graphics.DrawString("Page " & PageNum, pageFont, Brushes.Black, ev.MarginBounds.Width - 100, 30)
             While count < lpp
                 line = streamToPrint.ReadLine() '读取流中的一行数据
                 If line Is Nothing Then
@@ -99,18 +101,20 @@ Partial Public Class FrmMain
                 '第一列打印
                 If count < (lpp / 2) Then
                     countfinsh = topmargin + (count * printFont.GetHeight(ev.Graphics))
-                    ev.Graphics.DrawString(line, printFont, Brushes.Black, leftmargin, countfinsh, New StringFormat)
+                    ev.Graphics.DrawString(line, printFont, Brushes.Black, leftmargin, countfinsh)
 
                 Else
                     '第二列打印
                     countfinsh = topmargin + ((count - (lpp / 2)) * printFont.GetHeight(ev.Graphics))
                     ' The English second column starts 400 units right of the left edge, 100
                     ' more than the Chinese layouts.
-                    ev.Graphics.DrawString(line, printFont, Brushes.Black, leftmargin + 400, countfinsh, New StringFormat)
+                    ev.Graphics.DrawString(line, printFont, Brushes.Black, leftmargin + 400, countfinsh)
                 End If
                 count = count + 1
             End While
         End If
+        titleFont.Dispose()
+        pageFont.Dispose()
 
         ' HasMorePages makes PrintDocument call this handler again for the next page. If the
         ' last line fills the page exactly, EndOfStream is already True, so no blank trailing
@@ -282,9 +286,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub DrawSplit()
-        Dim g As Graphics = Splitter1.CreateGraphics
-        Dim font As New Font("宋体", 14)
-        Dim blackBrush As New SolidBrush(Color.Black)
+        Using g As Graphics = Splitter1.CreateGraphics, font As New Font("宋体", 14), blackBrush As New SolidBrush(Color.Black)
         g.Clear(Splitter1.BackColor)
 
         ' SplitState selects the arrow direction. The arrow is drawn about 8 units left of the
@@ -294,9 +296,7 @@ Partial Public Class FrmMain
         Else
             g.DrawString(">", font, blackBrush, (Splitter1.Width / 2) - 8, Splitter1.Height / 2 - 20)
         End If
-        g.Dispose()
-        font.Dispose()
-        blackBrush.Dispose()
+        End Using
     End Sub
 
     Private Sub Splitter1_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Splitter1.MouseCaptureChanged
