@@ -491,11 +491,13 @@ Partial Public Class FrmMain
                 .Add("Alternative", "选择性配置")
             End With
 
-            With TreeView1.Nodes(0).Nodes("Mains").Nodes
-                .Add("市电选项")
-                .Add("市电电压")
-                .Add("市电频率")
-            End With
+            If Define.InitValue(0).EndsWith("20") Then
+                With TreeView1.Nodes(0).Nodes("Mains").Nodes
+                    .Add("市电选项")
+                    .Add("市电电压")
+                    .Add("市电频率")
+                End With
+            End If
 
 
             With TreeView1.Nodes(0).Nodes("Engine").Nodes
@@ -583,11 +585,13 @@ Partial Public Class FrmMain
                 .Add("Alternative", "選擇性配置")
             End With
 
-            With TreeView1.Nodes(0).Nodes("Mains").Nodes
-                .Add("市電選項")
-                .Add("市電電壓")
-                .Add("市電頻率")
-            End With
+            If Define.InitValue(0).EndsWith("20") Then
+                With TreeView1.Nodes(0).Nodes("Mains").Nodes
+                    .Add("市電選項")
+                    .Add("市電電壓")
+                    .Add("市電頻率")
+                End With
+            End If
 
 
             With TreeView1.Nodes(0).Nodes("Engine").Nodes
@@ -649,7 +653,9 @@ Partial Public Class FrmMain
             TreeView1.Nodes.Add("Module")
             With TreeView1.Nodes(0).Nodes
                 .Add("Module", "Module Settings")
-                .Add("Mains", "Mains")
+                If Define.InitValue(0).EndsWith("20") Then
+                    .Add("Mains", "Mains")
+                End If
                 .Add("Timer", "Timers")
                 .Add("Engine", "Engine")
                 .Add("Gen", "Generator")
@@ -665,11 +671,13 @@ Partial Public Class FrmMain
                 .Add("Alternative Config", "Alternative Config")
             End With
 
-            With TreeView1.Nodes(0).Nodes("Mains").Nodes
-                .Add("Mains Options")
-                .Add("Mains Voltage")
-                .Add("Mains Frequency")
-            End With
+            If Define.InitValue(0).EndsWith("20") Then
+                With TreeView1.Nodes(0).Nodes("Mains").Nodes
+                    .Add("Mains Options")
+                    .Add("Mains Voltage")
+                    .Add("Mains Frequency")
+                End With
+            End If
 
             With TreeView1.Nodes(0).Nodes("Engine").Nodes
                 .Add("Engine Options")
