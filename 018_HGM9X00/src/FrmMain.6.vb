@@ -149,10 +149,9 @@ Partial Public Class FrmMain
             commandLineArgs = System.Environment.GetCommandLineArgs
 
             ' Any second command-line argument switches to cloud mode. If it holds no "&", str(1)
-            ' throws, and the empty Catch skips the rest of the Try with Cloud_Flag already set.
+            ' throws, and the Catch skips the rest of the Try before Cloud_Flag is set.
             If commandLineArgs.Length >= 2 Then
 
-                Cloud_Flag = True
                 Dim g As Guid = Guid.NewGuid()
                 GuidStr = g.ToString()
 
@@ -165,6 +164,7 @@ Partial Public Class FrmMain
                 YunMaoID = Microsoft.VisualBasic.Right(str(0), str(0).Length - (str(0).IndexOf("=")) - 1)
 
                 CloudServer_URL = Microsoft.VisualBasic.Right(str(1), str(1).Length - (str(1).IndexOf("=")) - 1)
+                Cloud_Flag = True
 
                 InitValue(2) = "Cloud"
                 ' In cloud mode the newest launch wins: every same-named process whose start time
@@ -191,10 +191,10 @@ Partial Public Class FrmMain
 
             If count > 1 Then
                 MsgBox(Info(ParaSet.info_Text.是否打开此应用程序), 64, Info(ParaSet.info_Text.提示))
-                Me.Close()
+                End
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, 16, Info(ParaSet.info_Text.提示))
         End Try
         thisProcessName = Nothing
         count = 0
