@@ -38,9 +38,9 @@ Partial Public Class FrmMain
                     ' Only registers 277..683 can hold signed values. Registers 684 and up are
                     ' handled in the Else branch as unsigned.
                     If (k >= 277 And k < 684) Then
-                        ' Values above 32768 go through Cint16. 32768 itself fails the test and is
-                        ' printed through CUInt.
-                        If IndataConfig(k) > 32768 Then
+                        ' Values of 32768 and above go through Cint16. Smaller values are printed
+                        ' through CUInt.
+                        If IndataConfig(k) >= 32768 Then
                             lineout = GetName(k) & "=" & Cint16(IndataConfig(k))
                         Else
                             lineout = GetName(k) & "=" & CUInt(IndataConfig(k))
@@ -232,7 +232,7 @@ labelcontinue:
                 Print(filenum, "控制器型號=" & InitValue(0) & vbCrLf)
                 For k = 0 To 694                                        '277-694
                     If (k >= 277 And k < 684) Then
-                        If IndataConfig(k) > 32768 Then
+                        If IndataConfig(k) >= 32768 Then
                             lineout = GetName(k) & "=" & Cint16(IndataConfig(k))
                         Else
                             lineout = GetName(k) & "=" & CUInt(IndataConfig(k))
@@ -389,7 +389,7 @@ labelcontinue2:
                 Print(filenum, "Controller Type=" & InitValue(0) & vbCrLf)
                 For k = 0 To 694                                        '277-694
                     If (k >= 277 And k < 684) Then
-                        If IndataConfig(k) > 32768 Then
+                        If IndataConfig(k) >= 32768 Then
                             lineout = GetName(k) & "=" & Cint16(IndataConfig(k))
                         Else
                             lineout = GetName(k) & "=" & CUInt(IndataConfig(k))
@@ -558,9 +558,9 @@ labelcontinue3:
                     ' Registers 934..957 get no line in this block.
                     If (k >= 900 And k < 934) Or (k >= 958) Then
                         num2 = num2 + 1
-                        ' Same signed rule as the parameter block: only values above 32768 go
-                        ' through Cint16.
-                        If IndataConfig(k) > 32768 Then
+                        ' Same signed rule as the parameter block: only values of 32768 and above
+                        ' go through Cint16.
+                        If IndataConfig(k) >= 32768 Then
                             lineout = GetName(k) & "=" & Cint16(IndataConfig(k))
                         Else
                             lineout = GetName(k) & "=" & CUInt(IndataConfig(k))
