@@ -158,9 +158,9 @@ Public Class Frm_AIN8_Normal_Curve
             ' X is kept between its neighbours so the points stay in X order. A point may meet a
             ' neighbour but never pass it. This comparison uses the raw cursor X, not the clamped
             ' value.
-            If CurrentPoint > 0 And TheSeries.ValueLists(0).Value(CurrentPoint - 1) > CDbl(Format(TheSeries.XScreenToValue(e.x), "0")) Then
+            If CurrentPoint > 0 AndAlso TheSeries.ValueLists(0).Value(CurrentPoint - 1) > CDbl(Format(TheSeries.XScreenToValue(e.x), "0")) Then
                 TheSeries.ValueLists(0).Value(CurrentPoint) = TheSeries.ValueLists(0).Value(CurrentPoint - 1)
-            ElseIf CurrentPoint < 7 And TheSeries.ValueLists(0).Value(CurrentPoint + 1) < CDbl(Format(TheSeries.XScreenToValue(e.x), "0")) Then
+            ElseIf CurrentPoint < 7 AndAlso TheSeries.ValueLists(0).Value(CurrentPoint + 1) < CDbl(Format(TheSeries.XScreenToValue(e.x), "0")) Then
                 TheSeries.ValueLists(0).Value(CurrentPoint) = TheSeries.ValueLists(0).Value(CurrentPoint + 1)
             End If
             AxTChart1.Repaint()
@@ -520,6 +520,14 @@ Public Class Frm_AIN8_Normal_Curve
         ' IsLoad is cleared while the defaults are loaded, for the same reason as in Form Load.
         ' Otherwise each box assignment in Refurbish_display would fire its handler mid-rebuild.
         IsLoad = False
+        ' The defaults are in base units, so the unit label goes back to the base unit.
+        If Curve_Type = 1 Then
+            AxTChart1.Tools(1).asAnnotation.Text = "kPa"
+            AxTChart1.Series(0).ValueFormat = "0"
+        ElseIf Curve_Type = 0 Then
+            AxTChart1.Tools(1).asAnnotation.Text = "°C"
+            AxTChart1.Series(0).ValueFormat = "##0.##"
+        End If
         If Curve_CommBox.SelectedIndex = 2 Then
             DisCurve.Points(0).X = 40
             DisCurve.Points(1).X = 200
