@@ -6,6 +6,9 @@ Partial Public Class Frm_Calibrate_AIN24
     ''' accepted range and queues the write by setting ComCmd.WriteJZData.
     ''' </summary>
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
+        ' A nonzero WriteJZData means a write is still queued from the shared buffer, so the
+        ' buffer must not be replaced yet.
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ' Drop marks left by the previous run so that only entries from this run show an error
         ' icon.
         Err1.Clear()
@@ -17,30 +20,31 @@ Partial Public Class Frm_Calibrate_AIN24
             Try
                 ' Entry i pairs AIN24_15_19(i) with AIN24_15_19(i + 5) and AIN24_RXishu(14 + i);
                 ' for example 2 * 9000 / 3 gives 6000. CUShort throws when a value is negative or
-                ' above 65535, so any failing conversion leaves the entry as &HFFFF.
+                ' above 65535, so any failing conversion leaves the entry at &H8000, which the
+                ' signed check below marks and replaces with &HFFFF.
                 JZDataBuf(0) = Cuint16(-Cint16(CUShort(-Cint16(AIN24_15_19(0)) + Cint16(CUShort(AIN24_15_19(5) * 9000 / AIN24_RXishu(14))))))
             Catch ex As Exception
-                JZDataBuf(0) = &HFFFFUI
+                JZDataBuf(0) = &H8000UI
             End Try
             Try
                 JZDataBuf(1) = Cuint16(-Cint16(CUShort(-Cint16(AIN24_15_19(1)) + Cint16(CUShort(AIN24_15_19(6) * 9000 / AIN24_RXishu(15))))))
             Catch ex As Exception
-                JZDataBuf(1) = &HFFFFUI
+                JZDataBuf(1) = &H8000UI
             End Try
             Try
                 JZDataBuf(2) = Cuint16(-Cint16(CUShort(-Cint16(AIN24_15_19(2)) + Cint16(CUShort(AIN24_15_19(7) * 9000 / AIN24_RXishu(16))))))
             Catch ex As Exception
-                JZDataBuf(2) = &HFFFFUI
+                JZDataBuf(2) = &H8000UI
             End Try
             Try
                 JZDataBuf(3) = Cuint16(-Cint16(CUShort(-Cint16(AIN24_15_19(3)) + Cint16(CUShort(AIN24_15_19(8) * 9000 / AIN24_RXishu(17))))))
             Catch ex As Exception
-                JZDataBuf(3) = &HFFFFUI
+                JZDataBuf(3) = &H8000UI
             End Try
             Try
                 JZDataBuf(4) = Cuint16(-Cint16(CUShort(-Cint16(AIN24_15_19(4)) + Cint16(CUShort(AIN24_15_19(9) * 9000 / AIN24_RXishu(18))))))
             Catch ex As Exception
-                JZDataBuf(4) = &HFFFFUI
+                JZDataBuf(4) = &H8000UI
             End Try
 
 
