@@ -588,8 +588,9 @@ Public Class Frm_Calibrate_AIN24_S02
     End Sub
 
     Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(0)
-        ' A single entry queued under code 10024. This button does not check WriteJZData.
+        ' A single entry queued under code 10024, only while no other write is pending.
         JZDataBuf(0) = &HFF
         ComCmd.WriteJZData = 10024
     End Sub
@@ -683,11 +684,31 @@ Public Class Frm_Calibrate_AIN24_S02
             JZDataBuf(11) = SharedFun.Cint32(NumericUpDown8.Value) * 10 - Math.Abs(AIN24_RValue(11)) + SharedFun.Cint32(AIN24_RXishu(11))
             JZDataBuf(12) = SharedFun.Cint32(NumericUpDown7.Value) * 10 - Math.Abs(AIN24_RValue(12)) + SharedFun.Cint32(AIN24_RXishu(12))
             JZDataBuf(13) = SharedFun.Cint32(NumericUpDown15.Value) * 10 - Math.Abs(AIN24_RValue(13)) + SharedFun.Cint32(AIN24_RXishu(13))
-            JZDataBuf(14) = CType((NumericUpDown18.Value * 10) * AIN24_RXishu(14) / ((Math.Abs(AIN24_RValue(14) - 1)) + 1), UInt32)
-            JZDataBuf(15) = CType((NumericUpDown21.Value * 10) * AIN24_RXishu(15) / ((Math.Abs(AIN24_RValue(15) - 1)) + 1), UInt32)
-            JZDataBuf(16) = CType((NumericUpDown23.Value * 10) * AIN24_RXishu(16) / ((Math.Abs(AIN24_RValue(16) - 1)) + 1), UInt32)
-            JZDataBuf(17) = CType((NumericUpDown12.Value * 10) * AIN24_RXishu(17) / ((Math.Abs(AIN24_RValue(17) - 1)) + 1), UInt32)
-            JZDataBuf(18) = CType((NumericUpDown17.Value * 10) * AIN24_RXishu(18) / ((Math.Abs(AIN24_RValue(18) - 1)) + 1), UInt32)
+            Try
+                JZDataBuf(14) = CType((40950 / (33000 / (NumericUpDown18.Value * 10 - 510) + 1)) * AIN24_RXishu(14) / (40950 / (33000 / (AIN24_RValue(14) - 510) + 1)), UInt32)
+            Catch ex As Exception
+                JZDataBuf(14) = &HFFFF
+            End Try
+            Try
+                JZDataBuf(15) = CType((40950 / (33000 / (NumericUpDown21.Value * 10 - 510) + 1)) * AIN24_RXishu(15) / (40950 / (33000 / (AIN24_RValue(15) - 510) + 1)), UInt32)
+            Catch ex As Exception
+                JZDataBuf(15) = &HFFFF
+            End Try
+            Try
+                JZDataBuf(16) = CType((40950 / (33000 / (NumericUpDown23.Value * 10 - 510) + 1)) * AIN24_RXishu(16) / (40950 / (33000 / (AIN24_RValue(16) - 510) + 1)), UInt32)
+            Catch ex As Exception
+                JZDataBuf(16) = &HFFFF
+            End Try
+            Try
+                JZDataBuf(17) = CType((40950 / (33000 / (NumericUpDown12.Value * 10 - 510) + 1)) * AIN24_RXishu(17) / (40950 / (33000 / (AIN24_RValue(17) - 510) + 1)), UInt32)
+            Catch ex As Exception
+                JZDataBuf(17) = &HFFFF
+            End Try
+            Try
+                JZDataBuf(18) = CType((40950 / (33000 / (NumericUpDown17.Value * 10 - 510) + 1)) * AIN24_RXishu(18) / (40950 / (33000 / (AIN24_RValue(18) - 510) + 1)), UInt32)
+            Catch ex As Exception
+                JZDataBuf(18) = &HFFFF
+            End Try
             JZDataBuf(19) = CType((NumericUpDown19.Value * 10) * AIN24_RXishu(19) / ((Math.Abs(AIN24_RValue(19) - 1)) + 1), UInt32)
             JZDataBuf(20) = CType((NumericUpDown22.Value * 10) * AIN24_RXishu(20) / ((Math.Abs(AIN24_RValue(20) - 1)) + 1), UInt32)
             JZDataBuf(21) = CType((NumericUpDown24.Value * 10) * AIN24_RXishu(21) / ((Math.Abs(AIN24_RValue(21) - 1)) + 1), UInt32)
