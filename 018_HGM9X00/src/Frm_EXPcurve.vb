@@ -451,6 +451,7 @@ Public Class Frm_EXPcurve
             For i = 0 To 7
                 AxTChart1.Series(0).ValueLists(0).Value(i) = AxTChart1.Series(0).ValueLists(0).Value(i)
                 AxTChart1.Series(0).PointValue(i) = AxTChart1.Series(0).PointValue(i) * 1.8 + 32
+                YNums(i).Minimum = -58
             Next
             AxTChart1.Axis.Left.SetMinMax((AxTChart1.Axis.Left.Minimum + 1) * 1.8 + 32 - 5, AxTChart1.Axis.Left.Maximum * 1.8 + 32)
             AxTChart1.Series(0).ValueFormat = "##0.##"
@@ -469,6 +470,11 @@ Public Class Frm_EXPcurve
             XNums(i).Value = AxTChart1.Series(0).ValueLists(0).Value(i)
             YNums(i).Value = AxTChart1.Series(0).PointValue(i)
         Next
+        If AxTChart1.Tools.Items(1).asAnnotation.Text = "°C" Then
+            For i = 0 To 7
+                YNums(i).Minimum = -50
+            Next
+        End If
     End Sub
 
     ''' <summary>
@@ -477,6 +483,15 @@ Public Class Frm_EXPcurve
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         IsLoad = False
+        If Curve_Type = 1 Then
+            AxTChart1.Tools.Items(1).asAnnotation.Text = "kPa"
+            AxTChart1.Series(0).ValueFormat = "0"
+        ElseIf Curve_Type = 0 Then
+            AxTChart1.Tools.Items(1).asAnnotation.Text = "°C"
+            For Each n As NumericUpDown In YNums
+                n.Minimum = -50
+            Next
+        End If
         DisCurve.Points(0).X = 40
         DisCurve.Points(1).X = 200
         DisCurve.Points(2).X = 400
