@@ -67,6 +67,7 @@ Public Class Frm_Event_More
 
         ' Output mode overwrites an existing file.
         FileOpen(n, FilePath, OpenMode.Output)
+        Try
         '第一行:
         For l = 0 To DataGridView1.Columns.Count - 1
             If DataGridView1.Columns(l).Visible Then
@@ -95,7 +96,7 @@ Public Class Frm_Event_More
         For j = 0 To DataGridView1.Rows.Count - 2
             For k = 0 To DataGridView1.Columns.Count - 1
                 If DataGridView1.Columns(k).Visible Then
-                    str = DataGridView1.Item(k, j).Value.ToString
+                    str = Convert.ToString(DataGridView1.Item(k, j).Value)
                     ArrByteLen = System.Text.Encoding.Default.GetBytes(str).Length
                     If k = 0 Then
                         str = "  " & str
@@ -112,7 +113,9 @@ Public Class Frm_Event_More
             Next
             Print(n, vbCrLf)
         Next
-        FileClose(n)
+        Finally
+            FileClose(n)
+        End Try
 
         MsgBox(Info(info_Text.保存历史记录成功), MsgBoxStyle.Information, Info(info_Text.提示))
     End Sub
