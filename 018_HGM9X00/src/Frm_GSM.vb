@@ -181,7 +181,7 @@ Public Class Frm_GSM
                     code = TempHight
                     temp1(m) = code
                     m += 1
-                    code = (code << 8) + Cint16(TempLow)
+                    code = TempLow
                     temp2(n) = code
                     n += 1
                 ElseIf TempHight = 0 Then
@@ -273,7 +273,11 @@ Public Class Frm_GSM
         WriteValue(TextBox3, 31, 20)
         WriteValue(TextBox4, 41, 20)
         WriteValue(TextBox5, 51, 20)
-        Config_string.GSM站点信息 = Trim(TextBox6.Text)
+        If (TextBox6.Text <> info_Text_C(48)) And (TextBox6.Text <> info_Text_E(48)) And (TextBox6.Text <> info_Text_TW(48)) Then
+            Config_string.GSM站点信息 = Trim(TextBox6.Text)
+        Else
+            Config_string.GSM站点信息 = ""
+        End If
     End Sub
     ''' <summary>
     ''' Writes the site text from entry 208. Entry 208 gets the character count. For bitint 40 the
@@ -349,7 +353,7 @@ Public Class Frm_GSM
                             nextCode = Cuint16(Asc(Mid(text.Text, o, 1)))
                             o = o + 1
                             If (nextCode > 128) Then
-                                code = CType(nextCode << 8, UInt16) + CType(code >> 8, UInt16)
+                                code = (CType(CType(nextCode >> 8, UInt16) << 8, UInt16)) + code
                                 n = n + 1
                             Else
                                 code = code + CType(nextCode << 8, UInt16)
