@@ -3,6 +3,9 @@ Partial Public Class Frm_Gens
 
     Friend WithEvents NumericUpDown17 As System.Windows.Forms.NumericUpDown
 
+    ' True while the last ReadValue stopped partway, so the controls do not mirror the table.
+    Private readFailed As Boolean
+
 #Region "私有函数"
     ''' <summary>
     ''' Toggling Enabled is the signal to sync with the shared table: ReadWriteFlag True reloads the
@@ -139,20 +142,22 @@ Partial Public Class Frm_Gens
 #Region "私有过程"
     Private Sub ReadValue()
         Try
+            readFailed = False
             ' The caption picks what this form edits: options, voltage or frequency, for generator
             ' or bus, in any of three languages. A caption outside these lists reads nothing, but
             ' the time labels below are still refreshed.
             Select Case Text
                 Case "发电机设置", "发电机选项", "發電機設置", "發電機選項", "Generator", "Gen Options", "母排设置", "母排选项", "母排設置", "母排選項", "Bus", "Bus Options"
                     ' HGM9120 skips the reset because its extra item makes index
-                    ' MainsType_C.Length valid. An index the list lacks makes SelectedIndex throw,
-                    ' which lands in the Catch below.
+                    ' MainsType_C.Length valid. An index the list lacks leaves no selection, so the
+                    ' other fields still load and WriteValue keeps the stored value.
                     If Define.InitValue(0) = "HGM9120" Then
                     ElseIf Define.IndataConfig(77) >= ParaSet.MainsType_C.Length Then
                         Define.IndataConfig(77) = 0
                     End If
 
-                    ComboBox1.SelectedIndex = Define.IndataConfig(77)
+                    ComboBox1.SelectedIndex = -1
+                    If Define.IndataConfig(77) < ComboBox1.Items.Count Then ComboBox1.SelectedIndex = Define.IndataConfig(77)
 
                     ' TrackBar.Value throws when the table value lies outside the slider's
                     ' Minimum..Maximum. Controls set before the failing line keep their new
@@ -243,6 +248,7 @@ Partial Public Class Frm_Gens
                     Label17.Text = CStr(TrackBar10.Value) & "%" & "(" & Format(Define.IndataConfig(81) * TrackBar10.Value / 1000, "0.0") & "Hz)"
             End Select
         Catch ex As Exception
+            readFailed = True
             ' Return skips the time labels, which keep their previous text.
             MsgBox(Me.Text & "   " & Common.Info(ParaSet.info_Text.读取配置数据错误))
             Return
@@ -261,9 +267,10 @@ Partial Public Class Frm_Gens
     ''' their current values.
     ''' </summary>
     Private Sub WriteValue()
+        If readFailed Then Return
         Select Case Text
             Case "发电机设置", "发电机选项", "發電機設置", "發電機選項", "Generator", "Gen Options", "母排设置", "母排选项", "母排設置", "母排選項", "Bus", "Bus Options"
-                Define.IndataConfig(77) = ComboBox1.SelectedIndex
+                If ComboBox1.SelectedIndex >= 0 Then Define.IndataConfig(77) = ComboBox1.SelectedIndex
                 Define.IndataConfig(78) = TrackBar12.Value
                 Define.IndataConfig(79) = TrackBar2.Value
                 Define.IndataConfig(80) = TrackBar3.Value
