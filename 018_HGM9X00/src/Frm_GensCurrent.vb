@@ -1,5 +1,8 @@
 Public Class Frm_GensCurrent
 
+    ' Delay type whose value TrackBar4 currently holds, or -1 when none.
+    Private DelayTypeShown As Integer = -1
+
     ''' <summary>
     ''' The shared flag decides direction: true reloads the controls from IndataConfig, and false
     ''' stores them back.
@@ -103,9 +106,11 @@ Public Class Frm_GensCurrent
         CheckBox4.Checked = IIf(IndataConfig(119) = 1, True, False)
         TrackBar6.Value = IndataConfig(120)
         ComboBox4.SelectedIndex = IndataConfig(121)
+        DelayTypeShown = -1
         ' Setting the index fires ComboBox5_SelectedIndexChanged, which sets the TrackBar4 range
         ' before the value below is assigned.
         ComboBox5.SelectedIndex = IndataConfig(122)
+        DelayTypeShown = ComboBox5.SelectedIndex
         If IndataConfig(122) = 0 Then
             TrackBar4.Value = IndataConfig(123)
         ElseIf IndataConfig(122) = 1 Then
@@ -116,9 +121,8 @@ Public Class Frm_GensCurrent
         ElseIf IndataConfig(122) = 1 Then
             Label20.Text = TrackBar4.Value
         End If
-        ' Here the amps are rounded to a whole number by CLng, while the scroll handlers show one
-        ' decimal through "0.#".
-        Label22.Text = TrackBar6.Value & "%(" & CLng(IndataConfig(117) * TrackBar6.Value / 100) & "A)"
+        ' Here the amps are shown to one decimal through "0.#", as in the scroll handlers.
+        Label22.Text = TrackBar6.Value & "%(" & Format((IndataConfig(117) * TrackBar6.Value) / 100, "0.#") & "A)"
 
         ComboBox1.SelectedIndex = IndataConfig(923)
         ' Any nonzero stored value counts as checked, and WriteValue stores 1 or 0.
@@ -232,6 +236,12 @@ Public Class Frm_GensCurrent
     ''' hold 0-3600 and slot 124 must hold 1-36.
     ''' </summary>
     Private Sub ComboBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox5.SelectedIndexChanged
+        If DelayTypeShown = 0 Then
+            IndataConfig(123) = TrackBar4.Value
+        ElseIf DelayTypeShown = 1 Then
+            IndataConfig(124) = TrackBar4.Value
+        End If
+        DelayTypeShown = ComboBox5.SelectedIndex
         If ComboBox5.SelectedIndex = 0 Then
             Me.Label32.Text = "(0-3600)s"
             TrackBar4.Minimum = 0
