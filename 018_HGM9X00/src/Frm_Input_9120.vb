@@ -388,7 +388,7 @@ Friend Class Frm_Input_9120
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         JC_ITEM(ComboBox2)
         ' A function above 0 hides this input's range, action, delay and text controls along with
-        ' their labels. A value of 0 or -1 shows range, action and delay again.
+        ' their labels. A value of 0 or -1 shows them all again.
         If ComboBox2.SelectedIndex > 0 Then
             Label1.Visible = False
             Label19.Visible = False
@@ -400,6 +400,7 @@ Friend Class Frm_Input_9120
         Else
             Label1.Visible = True
             Label19.Visible = True
+            ComboBox1.Visible = True
             TrackBar1.Visible = True
             ComboBox4.Visible = True
             ComboBox5.Visible = True
@@ -420,6 +421,7 @@ Friend Class Frm_Input_9120
         Else
             Label2.Visible = True
             Label3.Visible = True
+            ComboBox6.Visible = True
             TrackBar2.Visible = True
             ComboBox9.Visible = True
             ComboBox10.Visible = True
@@ -439,6 +441,7 @@ Friend Class Frm_Input_9120
         Else
             Label4.Visible = True
             Label5.Visible = True
+            ComboBox11.Visible = True
             TrackBar3.Visible = True
             ComboBox14.Visible = True
             ComboBox15.Visible = True
@@ -469,11 +472,11 @@ Friend Class Frm_Input_9120
                 ' below 0 or above 127. Only such characters are considered.
                 If Asc(zfc) < 0 Or Asc(zfc) >= 128 Then
                     If Asc(zfc) = 128 Or AscW(zfc) < 247 Then GoTo 401
-                    If InStr(StrWord, zfc) = 0 Or InStr(OtherStrWord, zfc) Or InStr(LabelStrWord, zfc) Then
+                    If InStr(StrWord, zfc) = 0 And InStr(OtherStrWord, zfc) = 0 And InStr(LabelStrWord, zfc) = 0 Then
                         LabelStrWord = LabelStrWord + zfc
                         ' Adding 65536 before Hex and keeping four characters from position 2 pads
                         ' the code to four hex digits: 0x41 becomes "10041", then "0041".
-                        LabelStrWordUcode = LabelStrWordUcode + Mid(CStr(Hex(AscW(LabelStrWord) + 65536)), 2, 4) '将标签文字转化成对应的Ucode，以后用于查找
+                        LabelStrWordUcode = LabelStrWordUcode + Mid(CStr(Hex(AscW(zfc) + 65536)), 2, 4) '将标签文字转化成对应的Ucode，以后用于查找
                         ByteNum = ByteNum + WriteWordAndStr.GetZiku(CUShort(AscW(zfc)))
                         Wi = CShort(Wi + 1)
                         WriteChinese = True
