@@ -375,7 +375,7 @@ Public Class Frm_LoadLevels
                         Label22.Text = Format(TrackBar3.Value / 1000, "0.00") & " lag(" & Format(TmpGy, "0.0") & " kvar:" & Format(TmpGy / TmpWuGong * 100, "0.0") & "%)"
                         H7Value = CInt(TmpGy / TmpWuGong * 10000) / 10000
                     ElseIf TmpGy / TmpWuGong * 100 > 100 Then
-                        If TmpYouGong <> 0 And TrackBar3.Value <> 100 Then
+                        If TmpYouGong <> 0 And TrackBar3.Value <> 1000 Then
                             TrackBar2.Value = (TmpWuGong * TrackBar3.Value * 1000) / (TmpYouGong * Math.Sqrt(1000 * 1000 - TrackBar3.Value * TrackBar3.Value))
                         End If
                         If TmpGy > TmpWuGong Then
