@@ -167,14 +167,20 @@ Public Class Frm_Loads
 
         ' The earth fault slots 924-928 are read and written even when GroupBox5 is hidden, so
         ' they pass through unchanged.
-        ComboBox5.SelectedIndex = IndataConfig(928)
-        CheckBox4.Checked = IIf(IndataConfig(924) = 0, False, True)
-        MyControl4.CTrackValue = IndataConfig(925)
-        MyControl5.CTrackValue = IndataConfig(926)
-        MyControl6.CTrackValue = IndataConfig(927)
+        Try
+            CheckBox4.Checked = IIf(IndataConfig(924) = 0, False, True)
+            MyControl4.CTrackValue = IndataConfig(925)
+            MyControl5.CTrackValue = IndataConfig(926)
+            MyControl6.CTrackValue = IndataConfig(927)
+            ' An action the list lacks leaves no selection, so WriteValue keeps the stored value.
+            ComboBox5.SelectedIndex = -1
+            ComboBox5.SelectedIndex = IndataConfig(928)
+        Catch ex As Exception
+            MsgBox(Me.Text + "   " + Info(info_Text.读取配置数据错误))
+        End Try
     End Sub
     ''' <summary>
-    ''' A combo with no selection is stored as -1.
+    ''' A combo with no selection is stored as -1, except ComboBox5, which keeps the stored value.
     ''' </summary>
     Private Sub WriteValue()
         IndataConfig(116) = TrackBar1.Value
@@ -208,7 +214,7 @@ Public Class Frm_Loads
         IndataConfig(125) = IIf(CheckBox2.Checked = True, 1, 0)
         IndataConfig(130) = IIf(CheckBox3.Checked = True, 1, 0)
 
-        IndataConfig(928) = ComboBox5.SelectedIndex
+        If ComboBox5.SelectedIndex >= 0 Then IndataConfig(928) = ComboBox5.SelectedIndex
         IndataConfig(924) = IIf(CheckBox4.Checked = True, 1, 0)
         IndataConfig(925) = MyControl4.CTrackValue
         IndataConfig(926) = MyControl5.CTrackValue
