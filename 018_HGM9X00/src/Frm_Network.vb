@@ -76,12 +76,12 @@ Public Class Frm_Network
         IndataConfig(956) = IpAddr4.Addr4
         ' The leading "0" lets an empty field parse as "&H0", giving 0 instead of an error. For
         ' example, "A" becomes "&H0A", which is 10.
-        IndataConfig(935) = CLng("&H" & "0" & MAC1.Text)
-        IndataConfig(936) = CLng("&H" & "0" & MAC2.Text)
-        IndataConfig(937) = CLng("&H" & "0" & MAC3.Text)
-        IndataConfig(938) = CLng("&H" & "0" & MAC4.Text)
-        IndataConfig(939) = CLng("&H" & "0" & MAC5.Text)
-        IndataConfig(940) = CLng("&H" & "0" & MAC6.Text)
+        IndataConfig(935) = CLng(Val("&H" & "0" & MAC1.Text))
+        IndataConfig(936) = CLng(Val("&H" & "0" & MAC2.Text))
+        IndataConfig(937) = CLng(Val("&H" & "0" & MAC3.Text))
+        IndataConfig(938) = CLng(Val("&H" & "0" & MAC4.Text))
+        IndataConfig(939) = CLng(Val("&H" & "0" & MAC5.Text))
+        IndataConfig(940) = CLng(Val("&H" & "0" & MAC6.Text))
         '动态IP
         IndataConfig(957) = IIf(CheckBox2.Checked, 1, 0)
     End Sub
@@ -126,10 +126,16 @@ Public Class Frm_Network
         End Select
     End Sub
 
+    Private Function IsHexKey(ByVal k As System.Windows.Forms.Keys) As Boolean
+        Return (k >= System.Windows.Forms.Keys.D0 AndAlso k <= System.Windows.Forms.Keys.D9) _
+            OrElse (k >= System.Windows.Forms.Keys.NumPad0 AndAlso k <= System.Windows.Forms.Keys.NumPad9) _
+            OrElse (k >= System.Windows.Forms.Keys.A AndAlso k <= System.Windows.Forms.Keys.F)
+    End Function
+
     Private Sub MAC1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MAC1.KeyUp, MAC6.KeyUp, MAC5.KeyUp, MAC4.KeyUp, MAC3.KeyUp, MAC2.KeyUp
-        ' After two characters, focus moves forward, but not on Backspace (8), so deleting does
-        ' not jump ahead.
-        If Len(sender.text) >= 2 And e.KeyValue <> 8 Then
+        ' After two characters typed with a hex digit key, focus moves forward, but not on
+        ' Backspace (8), so deleting does not jump ahead.
+        If Len(sender.text) >= 2 And e.KeyValue <> 8 And IsHexKey(e.KeyCode) Then
             Select Case sender.name
                 Case MAC1.Name
                     MAC2.Focus()
