@@ -338,12 +338,12 @@ Public Class Frm_PLC
             Dim pt As Point = Me.FLPMain.PointToClient(New Point(e.X, e.Y))    '获取对应的位置
             If pt.Y > Me.FLPMain.Height - 30 Then
                 If Me.FLPMain.VerticalScroll.Value < Me.FLPMain.VerticalScroll.Maximum Then
-                    Me.FLPMain.VerticalScroll.Value += Me.FLPMain.VerticalScroll.SmallChange
+                    Me.FLPMain.VerticalScroll.Value = Math.Min(Me.FLPMain.VerticalScroll.Value + Me.FLPMain.VerticalScroll.SmallChange, Me.FLPMain.VerticalScroll.Maximum)
 
                 End If
             ElseIf pt.Y < 30 Then
                 If Me.FLPMain.VerticalScroll.Value > Me.FLPMain.VerticalScroll.Minimum Then
-                    Me.FLPMain.VerticalScroll.Value -= Me.FLPMain.VerticalScroll.SmallChange
+                    Me.FLPMain.VerticalScroll.Value = Math.Max(Me.FLPMain.VerticalScroll.Value - Me.FLPMain.VerticalScroll.SmallChange, Me.FLPMain.VerticalScroll.Minimum)
                 End If
             End If
         End If
@@ -411,7 +411,7 @@ Public Class Frm_PLC
                     Me.FLPMain.Controls.SetChildIndex(NewPnl, Me.FLPMain.Controls.IndexOf(Me.WillInsertOBJ) + PLC_Define.InsertLocation)
                     ' The info list index must match the child index just set, so the panel order
                     ' and the list order stay in step.
-                    ANewFlowInfo.InsertToInfoList(Me.FLPMain.Controls.IndexOf(Me.WillInsertOBJ) + PLC_Define.InsertLocation)
+                    ANewFlowInfo.InsertToInfoList(Me.FLPMain.Controls.IndexOf(NewPnl))
                 End If
 
                 If e.Effect = DragDropEffects.Move Then
@@ -451,6 +451,9 @@ Public Class Frm_PLC
 
             Label.AllowDrop = True  '设置间隔条可接拖入节点
 
+            RemoveHandler Label.DragOver, AddressOf FLPMain_DragOver
+            RemoveHandler Label.DragDrop, AddressOf FLPMain_DragDrop
+            RemoveHandler Label.DragLeave, AddressOf FLPMain_DragLeave
             AddHandler Label.DragOver, AddressOf FLPMain_DragOver       '容器的拖入事件
             AddHandler Label.DragDrop, AddressOf FLPMain_DragDrop
             AddHandler Label.DragLeave, AddressOf FLPMain_DragLeave
@@ -509,6 +512,9 @@ Public Class Frm_PLC
 
             Variable.AllowDrop = True  '设置间隔条可接拖入节点
 
+            RemoveHandler Variable.DragOver, AddressOf FLPMain_DragOver
+            RemoveHandler Variable.DragDrop, AddressOf FLPMain_DragDrop
+            RemoveHandler Variable.DragLeave, AddressOf FLPMain_DragLeave
             AddHandler Variable.DragOver, AddressOf FLPMain_DragOver       '容器的拖入事件
             AddHandler Variable.DragDrop, AddressOf FLPMain_DragDrop
             AddHandler Variable.DragLeave, AddressOf FLPMain_DragLeave
