@@ -301,7 +301,7 @@ Public Class Frm_PLC_OUT
     End Sub
 
     Private Sub cboAlarm_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cboAlarm.KeyPress
-        e.Handled = False
+        e.Handled = True
     End Sub
 
     ''' <summary>
