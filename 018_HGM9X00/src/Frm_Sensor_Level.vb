@@ -144,6 +144,7 @@ Public Class Frm_Sensor_Level
                 MyControl1.CName = "Run Rate"
                 MyControl2.CName = "Stop Rate"
             End If
+            ComboBox1.SelectedIndex = 0
         Else
             GroupBox2.Visible = False
         End If
