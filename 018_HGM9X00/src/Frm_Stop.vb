@@ -134,6 +134,7 @@ Public Class Frm_Stop
 
     Private Sub ReadValue()
 
+        ReadFailed = False
         Try
 
             ' Under Option Strict Off, any nonzero stored value checks the box.
@@ -141,14 +142,14 @@ Public Class Frm_Stop
             ' This must come before ComboBox8 is set. The change handler of ComboBox7 clears
             ' ComboBox8 and refills it with days or weekdays, so a day chosen earlier would be
             ' lost.
-            ComboBox7.SelectedIndex = IndataConfig(271)
+            ReadField(Sub() ComboBox7.SelectedIndex = IndataConfig(271))
             Select Case ComboBox7.SelectedIndex
                 Case 0
                     ' The day slot is stored 1-based, so "5号" sits at index 4 and is kept as 5.
-                    ComboBox8.SelectedIndex = IndataConfig(272) - 1
+                    ReadField(Sub() ComboBox8.SelectedIndex = IndataConfig(272) - 1)
                 Case 1
                     ' The weekday slot is stored as the list index itself, 0-based.
-                    ComboBox8.SelectedIndex = IndataConfig(273)
+                    ReadField(Sub() ComboBox8.SelectedIndex = IndataConfig(273))
                 Case 2
                     Me.Label12.Visible = False
                     Me.ComboBox8.Visible = False
@@ -157,15 +158,18 @@ Public Class Frm_Stop
 
             ' The hour and minute lists start at 0, so the stored number equals the index.
             ' WriteValue stores the number parsed from the text, not the index.
-            ComboBox10.SelectedIndex = IndataConfig(274)
-            ComboBox11.SelectedIndex = IndataConfig(275)
-            TrackBar2.Value = IndataConfig(276)
+            ReadField(Sub() ComboBox10.SelectedIndex = IndataConfig(274))
+            ReadField(Sub() ComboBox11.SelectedIndex = IndataConfig(275))
+            ReadField(Sub() TrackBar2.Value = IndataConfig(276))
 
             CheckBox3.Checked = IndataConfig(267)
             ' TrackBar3 takes 0 to 5000 and TrackBar2 takes 0 to 30000. A stored value outside
-            ' that range throws and is reported below.
-            TrackBar3.Value = IndataConfig(268)
-            ComboBox12.SelectedIndex = IndataConfig(269)
+            ' that range throws, and the next field is still read.
+            ReadField(Sub() TrackBar3.Value = IndataConfig(268))
+            ReadField(Sub() ComboBox12.SelectedIndex = IndataConfig(269))
+            ' Reported once all fields are read: a box shown midway lets the page store its unread
+            ' controls.
+            If ReadFailed Then MsgBox(Me.Text & "   " + Info(ParaSet.info_Text.读取配置数据错误))
         Catch ex As Exception
             MsgBox(Me.Text & "   " + Info(ParaSet.info_Text.读取配置数据错误))
 
@@ -173,9 +177,20 @@ Public Class Frm_Stop
 
     End Sub
 
+    Private ReadFailed As Boolean
+
+    Private Sub ReadField(ByVal setter As System.Action)
+        Try
+            setter()
+        Catch ex As Exception
+            ReadFailed = True
+        End Try
+    End Sub
+
     Private Sub WriteValue()
         IndataConfig(270) = IIf(CheckBox2.Checked, 1, 0)
-        IndataConfig(271) = ComboBox7.SelectedIndex
+        ' A list left without a selection by an out-of-range stored value keeps that value.
+        If ComboBox7.SelectedIndex >= 0 Then IndataConfig(271) = ComboBox7.SelectedIndex
         ' With "none" (index 2), neither day slot is written, and both keep their earlier values.
         Select Case ComboBox7.SelectedIndex
             Case 0
@@ -186,13 +201,13 @@ Public Class Frm_Stop
 
         ' Val reads the leading digits, so both "7时" and 7 give 7, which matches the index
         ' ReadValue selects.
-        IndataConfig(274) = Val(ComboBox10.Text)
-        IndataConfig(275) = Val(ComboBox11.Text)
+        If ComboBox10.SelectedIndex >= 0 Then IndataConfig(274) = Val(ComboBox10.Text)
+        If ComboBox11.SelectedIndex >= 0 Then IndataConfig(275) = Val(ComboBox11.Text)
         IndataConfig(276) = TrackBar2.Value
 
         IndataConfig(267) = IIf(CheckBox3.Checked, 1, 0)
         IndataConfig(268) = TrackBar3.Value
-        IndataConfig(269) = ComboBox12.SelectedIndex
+        If ComboBox12.SelectedIndex >= 0 Then IndataConfig(269) = ComboBox12.SelectedIndex
     End Sub
 
     ''' <summary>
