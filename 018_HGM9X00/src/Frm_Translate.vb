@@ -68,8 +68,8 @@ Public Class Frm_Translate
             Do While MyReader.Peek() >= 0
                 ReadLine = MyReader.ReadLine         '  ReadLine是指所读取文件中的一行
                 ' Rows are matched by line number, so line i of the reference file and line i of
-                ' the pack share a row. The grid only grows, so rows beyond a shorter file keep
-                ' their earlier values.
+                ' the pack share a row. The grid only grows here; Button1_Click empties it before a
+                ' pack loads, so rows beyond a shorter pack stay empty.
                 If (DataGridView1.RowCount <= i) Then
                     DataGridView1.RowCount = i + 1
                 End If
@@ -101,10 +101,10 @@ Public Class Frm_Translate
             MyWriter = My.Computer.FileSystem.OpenTextFileWriter(filename, False, New UnicodeEncoding())
 
             For i = 0 To DataGridView1.RowCount - 1
-                Dim RowLen As Integer = Len(DataGridView1.Item(2, i).Value.ToString)
+                Dim RowLen As Integer = Len(Convert.ToString(DataGridView1.Item(2, i).Value))
                 Dim CurrentLen As Integer = 0
                 For k = 0 To RowLen - 1
-                    theChar = CStr(DataGridView1.Item(2, i).Value.ToString.Substring(k, 1))
+                    theChar = CStr(Convert.ToString(DataGridView1.Item(2, i).Value).Substring(k, 1))
                     ' A character counts as two display cells only when both tests hold; every
                     ' other character counts as one.
                     If Asc(theChar) < 0 And theChar > ChrW(256) Then     '表示汉字
@@ -143,6 +143,7 @@ Public Class Frm_Translate
 
         Catch ex As Exception
             If MyWriter IsNot Nothing Then MyWriter.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
             ' The file may be partly written here, and the grid is not reloaded.
             Exit Sub
         End Try
@@ -180,7 +181,7 @@ Public Class Frm_Translate
             Wi = Len(StrWord)
 
             For icount As Integer = 0 To DataGridView1.RowCount - 1
-                WriteZiKu(DataGridView1.Item(2, icount).Value.ToString, False)
+                WriteZiKu(Convert.ToString(DataGridView1.Item(2, icount).Value), False)
                 FrmMain.ToolStripProgressBar1.Value = icount * 15 \ (DataGridView1.RowCount - 1)
             Next
 
@@ -215,6 +216,7 @@ Public Class Frm_Translate
             Try
                 Dim FilePathName As String = ff.FileName
                 LanguagePath = FilePathName
+                DataGridView1.Rows.Clear()
 
                 If CDbl(InitValue(1)) = 0 Then
                     If InitValue(0).StartsWith("HGM95") Then
