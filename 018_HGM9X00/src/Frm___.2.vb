@@ -478,12 +478,21 @@ Label3.Click
             Next
 
 
-            ' In English the "95" check on RealTimeData(170) is absent, so states 0, 1, 2 and 7 to
-            ' 10 always hide the countdown.
+            ' In English the same "95" check on RealTimeData(170) applies as in the Chinese
+            ' branches.
             For lq = 0 To UBound(MonitoringControl.ATSState_E)
                 If lq = RealTimeData(146) Then
                     Label136.Text = MonitoringControl.ATSState_E(lq)
-                    If lq = 0 Or lq = 1 Or lq = 2 Or lq = 7 Or lq = 8 Or lq = 9 Or lq = 10 Then
+                    If RealTimeData(170).ToString.StartsWith("95") Then
+                        If lq = 1 Or lq = 5 Then
+                            Label137.Text = CStr(CUInt(RealTimeData(147))) & "s"
+                            Label103.Visible = True
+                            Label137.Visible = True
+                        Else
+                            Label103.Visible = False
+                            Label137.Visible = False
+                        End If
+                    ElseIf lq = 0 Or lq = 1 Or lq = 2 Or lq = 7 Or lq = 8 Or lq = 9 Or lq = 10 Then
                         Label103.Visible = False
                         Label137.Visible = False
                     Else
