@@ -93,9 +93,9 @@ Partial Public Class Frm_实时1
             End If
         End If
 
-        ' Only the first 20 slots are compared; on any difference the whole list is reloaded with
+        ' Every slot of the row is compared; on any difference the whole list is reloaded with
         ' all number(0) names.
-        For i = 0 To 19
+        For i = 0 To UBound(Alarms, 2)
             If ActionStr(0, i) <> Alarms(0, i) Then
                 ListBox1.Items.Clear()
                 For j = 1 To number(0)
@@ -104,7 +104,7 @@ Partial Public Class Frm_实时1
                 Exit For
             End If
         Next
-        For i = 0 To 19
+        For i = 0 To UBound(Alarms, 2)
             If ActionStr(1, i) <> Alarms(1, i) Then
                 ListBox2.Items.Clear()
                 For j = 1 To number(1)
@@ -113,7 +113,7 @@ Partial Public Class Frm_实时1
                 Exit For
             End If
         Next
-        For i = 0 To 19
+        For i = 0 To UBound(Alarms, 2)
             If ActionStr(2, i) <> Alarms(2, i) Then
                 ListBox3.Items.Clear()
                 For j = 1 To number(2)
@@ -122,7 +122,7 @@ Partial Public Class Frm_实时1
                 Exit For
             End If
         Next
-        For i = 0 To 19
+        For i = 0 To UBound(Alarms, 2)
             If ActionStr(3, i) <> Alarms(3, i) Then
                 ListBox4.Items.Clear()
                 For j = 1 To number(3)
@@ -131,7 +131,7 @@ Partial Public Class Frm_实时1
                 Exit For
             End If
         Next
-        For i = 0 To 19
+        For i = 0 To UBound(Alarms, 2)
             If ActionStr(4, i) <> Alarms(4, i) Then
                 ListBox5.Items.Clear()
                 For j = 1 To number(4)
