@@ -128,9 +128,9 @@ Partial Class Frm_实时1_9120
                 End If
             Next
 
-            ' Each list is rebuilt only when one of its first 20 slots differs from the previous
+            ' Each list is rebuilt only when one of its 51 slots differs from the previous
             ' pass. An unchanged list is left untouched between refreshes.
-            For j = 0 To 19
+            For j = 0 To 50
                 If ActionStr(0, j) <> Action(0, j) Then
                     ListBox1.Items.Clear()
                     For i = 1 To ActionNo(0)
@@ -139,7 +139,7 @@ Partial Class Frm_实时1_9120
                     Exit For
                 End If
             Next
-            For j = 0 To 19
+            For j = 0 To 50
                 If ActionStr(1, j) <> Action(1, j) Then
                     ListBox2.Items.Clear()
                     For i = 1 To ActionNo(1)
@@ -148,7 +148,7 @@ Partial Class Frm_实时1_9120
                     Exit For
                 End If
             Next
-            For j = 0 To 19
+            For j = 0 To 50
                 If ActionStr(2, j) <> Action(2, j) Then
                     ListBox3.Items.Clear()
                     For i = 1 To ActionNo(2)
@@ -157,7 +157,7 @@ Partial Class Frm_实时1_9120
                     Exit For
                 End If
             Next
-            For j = 0 To 19
+            For j = 0 To 50
                 If ActionStr(3, j) <> Action(3, j) Then
                     ListBox4.Items.Clear()
                     For i = 1 To ActionNo(3)
@@ -166,7 +166,7 @@ Partial Class Frm_实时1_9120
                     Exit For
                 End If
             Next
-            For j = 0 To 19
+            For j = 0 To 50
                 If ActionStr(4, j) <> Action(4, j) Then
                     ListBox5.Items.Clear()
                     For i = 1 To ActionNo(4)
