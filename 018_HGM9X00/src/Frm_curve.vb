@@ -154,9 +154,9 @@ Public Class Frm_curve
             End If
             ' The dragged X may not pass its neighbours, which keeps the same ordering rule as the
             ' X boxes.
-            If CurrentPoint > 0 And Series.ValueLists(0).Value(CurrentPoint - 1) > Format(Series.XScreenToValue(e.x), "0") Then
+            If CurrentPoint > 0 AndAlso Series.ValueLists(0).Value(CurrentPoint - 1) > Format(Series.XScreenToValue(e.x), "0") Then
                 Series.ValueLists(0).Value(CurrentPoint) = Series.ValueLists(0).Value(CurrentPoint - 1)
-            ElseIf CurrentPoint < 7 And Series.ValueLists(0).Value(CurrentPoint + 1) < Format(Series.XScreenToValue(e.x), "0") Then
+            ElseIf CurrentPoint < 7 AndAlso Series.ValueLists(0).Value(CurrentPoint + 1) < Format(Series.XScreenToValue(e.x), "0") Then
                 Series.ValueLists(0).Value(CurrentPoint) = Series.ValueLists(0).Value(CurrentPoint + 1)
             End If
 
@@ -666,6 +666,11 @@ Public Class Frm_curve
             Next
             AxTChart1.Axis.Left.SetMinMax((AxTChart1.Axis.Left.Minimum + 1 - 32) / 1.8 - 5, (AxTChart1.Axis.Left.Maximum - 32) / 1.8)
             AxTChart1.Series(0).ValueFormat = "0"
+            ' The °C values go into the boxes before the minimum is raised to -50, so no box
+            ' still holds a °F value below the new minimum.
+            For i = 0 To 7
+                YNums(i).Value = AxTChart1.Series(0).PointValue(i)
+            Next
             For Each myNumericUpDown As NumericUpDown In YNums
                 myNumericUpDown.Minimum = -50
             Next
