@@ -324,9 +324,9 @@ Public Class Frm_curve8
 
         ' This needs a selection in 0..15. An index of -1 does not fit in a Byte.
         Dim singCurve As Byte = Define.Curve_CommBox.SelectedIndex
-        ' Temperature entry 1 and pressure entries 1 and 14 read the stored points from
-        ' IndataConfig instead of the preset tables. Fuel curves always use the tables.
-        If (Define.Curve_Type = 0 And Define.Curve_CommBox.SelectedIndex = 1) Or (Define.Curve_Type = 1 And (Define.Curve_CommBox.SelectedIndex = 1 Or Define.Curve_CommBox.SelectedIndex = 14)) Then
+        ' Temperature entry 1, fuel entry 1 and pressure entries 1 and 14 read the stored points
+        ' from IndataConfig instead of the preset tables.
+        If (Define.Curve_Type = 0 And Define.Curve_CommBox.SelectedIndex = 1) Or (Define.Curve_Type = 2 And Define.Curve_CommBox.SelectedIndex = 1) Or (Define.Curve_Type = 1 And (Define.Curve_CommBox.SelectedIndex = 1 Or Define.Curve_CommBox.SelectedIndex = 14)) Then
             bl2530 = True
         Else
             bl2530 = False
