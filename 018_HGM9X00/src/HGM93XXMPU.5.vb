@@ -881,13 +881,17 @@ Partial Public Class HGM93XXMPU
                         End If
                         c += 1
                     Case 505, 520, 535, 550, 565, 580, 595
+                        c += 1
                         Print(c) = (GetName(i) & " = " & CH_EN_TW(IndataConfig(i), ParaSet.InputAv_C, ParaSet.InputAv_E, ParaSet.InputAv_TW))
-                        c += 1
+                        Continue For
                     Case 506, 521, 536, 551, 566, 581
-                        Print(c) = (GetName(i) & " = " & CH_EN_TW(IndataConfig(i), ParaSet.InputRanage_C, ParaSet.InputRanage_E, ParaSet.InputRanage_TW))
                         c += 1
+                        Print(c) = (GetName(i) & " = " & CH_EN_TW(IndataConfig(i), ParaSet.InputRanage_C, ParaSet.InputRanage_E, ParaSet.InputRanage_TW))
+                        Continue For
                     Case 507, 522, 537, 552, 567, 582
+                        c += 1
                         Print(c) = (GetName(i) & " = " & CH_EN_TW(IndataConfig(i), ParaSet.Action_C, ParaSet.Action_E, ParaSet.Action_TW))
+                        Continue For
                     Case 508 To 518, 523 To 533, 538 To 548, 553 To 563, 568 To 578, 583 To 593
                         Continue For
                     Case Else
@@ -912,7 +916,9 @@ Partial Public Class HGM93XXMPU
             For i As Integer = 684 To 769
                 Select Case i
                     Case 684, 686, 688, 690, 692, 694
+                        c += 1
                         Print(c) = GetName(i) & " = " & CH_EN_TW(IndataConfig(i), ParaSet.OutputAv_C, ParaSet.OutputAv_E, ParaSet.OutputAv_TW)
+                        Continue For
                     Case 685, 687, 689, 691, 693, 695
 
                         If InitValue(1) = 0 Then
@@ -947,7 +953,7 @@ Partial Public Class HGM93XXMPU
             c += 1
             Print(c) = (GetName(871) & " = " & CH_EN_TW(IndataConfig(871), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW))
             c += 1
-            Print(c) = (GetName(872) & " = " & CH_EN_TW(IndataConfig(872), ParaSet.MainsType_C, ParaSet.MainState_E, ParaSet.MainsType_TW))
+            Print(c) = (GetName(872) & " = " & CH_EN_TW(IndataConfig(872), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW))
             c += 1
             Print(c) = (GetName(873) & " = " & CStr(IndataConfig(873)))
             c += 1
@@ -969,7 +975,7 @@ Partial Public Class HGM93XXMPU
             c += 1
             Print(c) = (GetName(881) & " = " & CH_EN_TW(IndataConfig(881), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW))
             c += 1
-            Print(c) = (GetName(882) & " = " & CH_EN_TW(IndataConfig(882), ParaSet.MainsType_C, ParaSet.MainState_E, ParaSet.MainsType_TW))
+            Print(c) = (GetName(882) & " = " & CH_EN_TW(IndataConfig(882), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW))
             c += 1
             Print(c) = (GetName(883) & " = " & CStr(IndataConfig(883)))
             c += 1
@@ -991,7 +997,7 @@ Partial Public Class HGM93XXMPU
             c += 1
             Print(c) = (GetName(891) & " = " & CH_EN_TW(IndataConfig(891), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW))
             c += 1
-            Print(c) = (GetName(892) & " = " & CH_EN_TW(IndataConfig(892), ParaSet.MainsType_C, ParaSet.MainState_E, ParaSet.MainsType_TW))
+            Print(c) = (GetName(892) & " = " & CH_EN_TW(IndataConfig(892), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW))
             c += 1
             Print(c) = (GetName(893) & " = " & CStr(IndataConfig(893)))
             c += 1
@@ -1034,36 +1040,36 @@ Partial Public Class HGM93XXMPU
             c += 1
             Print(c) = ("")
             c += 1
-            Print(c) = (GetName(1267) & " = " & EnableLanguage(IndataConfig(1247)))
+            Print(c) = (GetName(1267) & " = " & EnableLanguage(IndataConfig(1267)))
             c += 1
-            Print(c) = (GetName(1268) & " = " & CStr(IndataConfig(1248)))
+            Print(c) = (GetName(1268) & " = " & CStr(IndataConfig(1268)))
             c += 1
-            Print(c) = (GetName(1270) & " = " & CStr(IndataConfig(1250)))
+            Print(c) = (GetName(1270) & " = " & CStr(IndataConfig(1270)))
             c += 1
-            Print(c) = (GetName(1271) & " = " & CH_EN_TW(IndataConfig(1251), ParaSet.Action_WH_C, ParaSet.Action_WH_E, ParaSet.Action_WH_TW))
+            Print(c) = (GetName(1271) & " = " & CH_EN_TW(IndataConfig(1271), ParaSet.Action_WH_C, ParaSet.Action_WH_E, ParaSet.Action_WH_TW))
             c += 1
-            Print(c) = (GetName(1272) & " = " & CStr(IndataConfig(1252)))
+            Print(c) = (GetName(1272) & " = " & CStr(IndataConfig(1272)))
             c += 1
-            Print(c) = (GetName(1273) & " = " & CH_EN_TW(IndataConfig(1253), ParaSet.Action_WH_C, ParaSet.Action_WH_E, ParaSet.Action_WH_TW))
+            Print(c) = (GetName(1273) & " = " & CH_EN_TW(IndataConfig(1273), ParaSet.Action_WH_C, ParaSet.Action_WH_E, ParaSet.Action_WH_TW))
             c += 1
-            Print(c) = (GetName(1275) & " = " & EnableLanguage(IndataConfig(1255)))
+            Print(c) = (GetName(1275) & " = " & EnableLanguage(IndataConfig(1275)))
             c += 1
             Print(c) = ("")
 
             c += 1
-            Print(c) = (GetName(1287) & " = " & EnableLanguage(IndataConfig(1247)))
+            Print(c) = (GetName(1287) & " = " & EnableLanguage(IndataConfig(1287)))
             c += 1
-            Print(c) = (GetName(1288) & " = " & CStr(IndataConfig(1248)))
+            Print(c) = (GetName(1288) & " = " & CStr(IndataConfig(1288)))
             c += 1
-            Print(c) = (GetName(1290) & " = " & CStr(IndataConfig(1250)))
+            Print(c) = (GetName(1290) & " = " & CStr(IndataConfig(1290)))
             c += 1
-            Print(c) = (GetName(1291) & " = " & CH_EN_TW(IndataConfig(1251), ParaSet.Action_WH_C, ParaSet.Action_WH_E, ParaSet.Action_WH_TW))
+            Print(c) = (GetName(1291) & " = " & CH_EN_TW(IndataConfig(1291), ParaSet.Action_WH_C, ParaSet.Action_WH_E, ParaSet.Action_WH_TW))
             c += 1
-            Print(c) = (GetName(1292) & " = " & CStr(IndataConfig(1252)))
+            Print(c) = (GetName(1292) & " = " & CStr(IndataConfig(1292)))
             c += 1
-            Print(c) = (GetName(1293) & " = " & CH_EN_TW(IndataConfig(1253), ParaSet.Action_WH_C, ParaSet.Action_WH_E, ParaSet.Action_WH_TW))
+            Print(c) = (GetName(1293) & " = " & CH_EN_TW(IndataConfig(1293), ParaSet.Action_WH_C, ParaSet.Action_WH_E, ParaSet.Action_WH_TW))
             c += 1
-            Print(c) = (GetName(1295) & " = " & EnableLanguage(IndataConfig(1255)))
+            Print(c) = (GetName(1295) & " = " & EnableLanguage(IndataConfig(1295)))
 
 
             ' GetUpperBound(0) is 500. Slots never assigned stay Nothing and produce no
