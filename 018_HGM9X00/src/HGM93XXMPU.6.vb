@@ -54,8 +54,10 @@ Partial Public Class HGM93XXMPU
 
         If Define.InitValue(1) = 0 Then
 
-            ev.Graphics.DrawString(Define.ConfigControl.ConName & "模块配置清单", New System.Drawing.Font("Arial", 14), System.Drawing.Brushes.Black, leftMargin, 10, New StringFormat())
-            ev.Graphics.DrawString("第" & PageNum & "页", New System.Drawing.Font("Arial", 10), System.Drawing.Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+            Using titleFont As New System.Drawing.Font("Arial", 14), pageFont As New System.Drawing.Font("Arial", 10)
+                ev.Graphics.DrawString(Define.ConfigControl.ConName & "模块配置清单", titleFont, System.Drawing.Brushes.Black, leftMargin, 10, New StringFormat())
+                ev.Graphics.DrawString("第" & PageNum & "页", pageFont, System.Drawing.Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+            End Using
 
             While (count < linesPerPage)
                 line = streamToPrint.ReadLine
