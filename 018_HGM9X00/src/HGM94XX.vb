@@ -13,8 +13,8 @@ Public Class HGM94XX : Inherits Controller
 #Region "控制器常用参数"
     Private _ConName As String
     ''' <summary>
-    ''' The Input and Output getters, except Output_E, decide the variant from this name each time
-    ''' they are read. A change takes effect at the next read without rebuilding any list.
+    ''' The Input and Output getters decide the variant from this name each time they are read.
+    ''' A change takes effect at the next read without rebuilding any list.
     ''' </summary>
     Public Overrides Property ConName() As String
         Get
@@ -175,10 +175,10 @@ Public Class HGM94XX : Inherits Controller
     ''' </summary>
     Public Overrides ReadOnly Property Output_E As String()
         Get
-            ' Unlike every other getter in this class, this one takes the variant from
-            ' Define.InitValue(0), not from ConName. Setting ConName alone therefore does not
-            ' change which mains labels the English output list shows.
-            If Define.InitValue(0).EndsWith("20") Then
+            ' Like the other getters, this one takes the variant from ConName. Only while ConName
+            ' is Nothing does it use Define.InitValue(0) instead.
+            Dim strVariant As String = If(_ConName, Define.InitValue(0))
+            If strVariant.EndsWith("20") Then
                 _Output_E(31) = "031 Close Mains Output"
                 _Output_E(46) = "046 Mains Ok"
                 _Output_E(125) = "125 Mains Inactive"
@@ -189,7 +189,7 @@ Public Class HGM94XX : Inherits Controller
                 _Output_E(130) = "130 Phase Sequence Wrong"
                 _Output_E(131) = "131 Mains Loss of Phase"
                 _Output_E(235) = "235 Mains load"
-            ElseIf Define.InitValue(0).EndsWith("10") Then
+            ElseIf strVariant.EndsWith("10") Then
                 _Output_E(31) = "031 Reserved"
                 _Output_E(46) = "046 Reserved"
                 _Output_E(125) = "125 Reserved"
@@ -384,7 +384,7 @@ Public Class HGM94XX : Inherits Controller
           "235 市電帶載", "236 保留", "237 保留", "238 保留", "239 保留"}
 
         ' The English labels at 31, 46, 125 to 131 and 235 are rewritten by Output_E, which
-        ' follows Define.InitValue(0) rather than the name given to this object.
+        ' follows ConName like the other output getters.
         _Output_E = New String(239) {"000 Not Used", "001 Custom Period 1", "002 Custom Period 2", "003 Custom Period 3", "004 Custom Period 4", "005 Custom Period 5", "006 Custom Period 6", "007 Custom Combined 1", "008 Custom Combined 2", _
           "009 Custom Combined 3", "010 Custom Combined 4", "011 Custom Combined 5", "012 Custom Combined 6", "013 Reserved", "014 Reserved", "015 Reserved", "016 Reserved", _
           "017 Air Flap Control", "018 Audible Alarm", "019 Louver Control", "020 Fuel Pump Control", "021 Heater Control", "022 Cooler Control", "023 Oil Pre-supply", "024 Generator Excite", "025 Pre-lubricate", _
