@@ -199,7 +199,7 @@ Public Class HGM9560_Monitor
     Public Sub AlarmsDisplay()
 
 
-        Dim ActionStr1(5, 50) As String
+        Dim ActionStr1(5, 543) As String
         Dim j(5) As Byte
         Dim ActionInfo(543) As String
 
@@ -234,15 +234,14 @@ Public Class HGM9560_Monitor
                 If BitDataN(iData, iBit) Then
                     ' ActionType(i) picks the severity row (0 to 5), and j of that row is the next
                     ' free slot in it. Rows 0 to 4 feed ListBox1 to ListBox5. Row 5 is filled but
-                    ' never shown. A 52nd set alarm in one row goes past the second bound (50) and
-                    ' throws.
+                    ' never shown. The second bound (543) holds all 544 alarms in one row.
                     ActionStr1(ActionType(i), j(ActionType(i))) = ActionInfo(i)
                     j(ActionType(i)) = j(ActionType(i)) + 1
                 End If
             Next i
-            ' Only the first 20 slots of each row are compared. A difference in slot 20 or later
-            ' does not rebuild the list on this tick.
-            For k = 0 To 19
+            ' Every slot of the previous snapshot is compared, and a difference in any of them
+            ' rebuilds the list on this tick.
+            For k = 0 To UBound(ActionStr, 2)
 
                 If ActionStr(0, k) <> ActionStr1(0, k) Then
                     ListBox1.Items.Clear()
@@ -254,7 +253,7 @@ Public Class HGM9560_Monitor
                     Exit For
                 End If
             Next
-            For k = 0 To 19
+            For k = 0 To UBound(ActionStr, 2)
                 If ActionStr(1, k) <> ActionStr1(1, k) Then
                     ListBox2.Items.Clear()
                     For i = 1 To j(1)
@@ -265,7 +264,7 @@ Public Class HGM9560_Monitor
                     Exit For
                 End If
             Next
-            For k = 0 To 19
+            For k = 0 To UBound(ActionStr, 2)
                 If ActionStr(2, k) <> ActionStr1(2, k) Then
                     ListBox3.Items.Clear()
                     For i = 1 To j(2)
@@ -274,7 +273,7 @@ Public Class HGM9560_Monitor
                     Exit For
                 End If
             Next
-            For k = 0 To 19
+            For k = 0 To UBound(ActionStr, 2)
                 If ActionStr(3, k) <> ActionStr1(3, k) Then
                     ListBox4.Items.Clear()
                     For i = 1 To j(3)
@@ -283,7 +282,7 @@ Public Class HGM9560_Monitor
                     Exit For
                 End If
             Next
-            For k = 0 To 19
+            For k = 0 To UBound(ActionStr, 2)
                 If ActionStr(4, k) <> ActionStr1(4, k) Then
                     ListBox5.Items.Clear()
                     For i = 1 To j(4)
