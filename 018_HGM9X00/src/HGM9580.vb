@@ -726,6 +726,7 @@ Public Class HGM9580
             Next
             FileClose(fp)
         Catch ex As Exception
+            If fp > 0 Then FileClose(fp)
             MsgBox(Common.Info(ParaSet.info_Text.打印发生错误))
             Exit Sub
         End Try
