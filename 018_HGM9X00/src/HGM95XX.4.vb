@@ -48,10 +48,11 @@ Partial Public Class HGM95XX
                 _Input_C(45) = "45 " & "保留" ' Reserved
                 _Input_C(46) = "46 " & "保留"
             Else
-                ' Indices 15, 16, 31, 32 and 43 to 46 are written in both branches, so reading
+                ' Indices 15, 16, 23, 31, 32 and 43 to 46 are written in both branches, so reading
                 ' again after ConName changes relabels them.
                 _Input_C(15) = "15 " & "市电合闸状态输入" ' Mains Closed Auxiliary
                 _Input_C(16) = "16 " & "市电带载禁止" ' Mains Load Inhibit
+                _Input_C(23) = "23 " & "非并联模式" ' Non-parallel Mode
                 _Input_C(31) = "31 " & "远程开机(按需求)" ' Remote Start On Load Demand
                 _Input_C(32) = "32 " & "远程开机(孤岛)" ' Remote Start in Island Mode
                 _Input_C(43) = "43 " & "保留" ' Reserved
@@ -80,6 +81,7 @@ Partial Public Class HGM95XX
             Else
                 _Input_TW(15) = "15 " & "市電合閘狀態輸入" ' Mains Closed Auxiliary
                 _Input_TW(16) = "16 " & "市電帶載禁止" ' Mains Load Inhibit  
+                _Input_TW(23) = "23 " & "非並聯模式" ' Non-parallel Mode
                 _Input_TW(31) = "31 " & "遠程開機(按需求)" ' Remote Start On Load Demand
                 _Input_TW(32) = "32 " & "遠程開機(孤島)" ' Remote Start in Island Mode
                 _Input_TW(43) = "43 " & "保留" ' Reserved
@@ -107,6 +109,7 @@ Partial Public Class HGM95XX
             Else
                 _Input_E(15) = "15 " & "Mains Closed Auxiliary" ' Mains Closed Auxiliary
                 _Input_E(16) = "16 " & "Mains Load Inhibit" ' Mains Load Inhibit       
+                _Input_E(23) = "23 " & "Non-parallel Mode" ' Non-parallel Mode
                 _Input_E(31) = "31 " & "Remote Start On Load Demand" ' Remote Start On Load Demand
                 _Input_E(32) = "32 " & "Remote Start in Island Mode" ' Remote Start in Island Mode
                 _Input_E(43) = "43 " & "Reserved" ' Reserved
