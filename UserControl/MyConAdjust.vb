@@ -103,8 +103,12 @@ Public Class MyConAdjust
         Set(ByVal Value As String)
             _cUnit = Value
             Label2.Text = _cUnit
-            ' This uses the raw box value without _strFomat or time formatting.
-            Label3.Text = NumericUpDown1.Value & _cUnit
+            ' The text follows the display style and decimal format of the box value.
+            If _cViewStyle = CVType.正常显示 Then
+                Label3.Text = Format(NumericUpDown1.Value, _strFomat) & _cUnit
+            Else
+                Label3.Text = DisTime(NumericUpDown1.Value)
+            End If
         End Set
     End Property
 
@@ -323,11 +327,11 @@ Public Class MyConAdjust
         End Get
         Set(ByVal Value As Int64)
             _trackValue = Value
+            Dim oldNum As Decimal = NumericUpDown1.Value
 
             ' When the value changes, this fires TrackBar1_ValueChanged and then
             ' NumericUpDown1_ValueChanged, which already raise myTrackBar1_ValueChange. The call
-            ' below raises it a second time. When the value is unchanged, only the call below
-            ' raises it.
+            ' below raises it only when the box value stays the same.
             TrackBar1.Value = _trackValue
             ' Value must lie within TrackBar1's range, and the result within NumericUpDown1's
             ' range. Otherwise ArgumentOutOfRangeException reaches the caller, because this setter
@@ -339,8 +343,8 @@ Public Class MyConAdjust
             Else
                 Label3.Text = DisTime(NumericUpDown1.Value)
             End If
-            ' Handlers receive Nothing as the EventArgs here.
-            OnMyTrack_ValueChange(Nothing)
+            ' Handlers receive EventArgs.Empty here.
+            If NumericUpDown1.Value = oldNum Then OnMyTrack_ValueChange(EventArgs.Empty)
         End Set
     End Property
 #End Region
@@ -441,13 +445,13 @@ Public Class MyConAdjust
 
         TrackBar1.Maximum = _trackMax
         TrackBar1.Minimum = _trackMin
-        ' This resets the slider to its minimum. If that changes the value, the handlers also
-        ' update the box and _trackValue.
-        TrackBar1.Value = _trackMin
-        ' This captures the laid-out positions as the bases for later moves, replacing the
-        ' constant defaults.
-        panelLeft = Panel2.Left
-        cRangeLeft = Label4.Left
+        ' This applies the configured slider value, kept within the slider range, to the slider,
+        ' the box and the label.
+        CTrackValue = Math.Min(Math.Max(_trackValue, _trackMin), _trackMax)
+        ' This captures the laid-out positions, less the offsets already applied, as the bases
+        ' for later moves, replacing the constant defaults.
+        panelLeft = Panel2.Left - _cNumRightMove
+        cRangeLeft = Label4.Left - _cRangeRightMove - _cNumRightMove
     End Sub
 
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
