@@ -321,10 +321,11 @@ Public Class EditConfig_
             ' be set before this.
             _trackValue = value
             '根据TrackBar1控件的值计算NumericUpDown1的值
+            Dim oldTrack As Int64 = TrackBar1.Value
             TrackBar1.Value = _trackValue
             ' The slider holds the number times CNTScale: with a scale of 10, slider 125 puts 12.5
             ' in the number box. After load that change also runs NumericUpDown1_ValueChanged,
-            ' which raises the event on its own as well.
+            ' which raises the event, so the call below raises it only when the slider kept its value.
             NumericUpDown1.Value = TrackBar1.Value / _ntScale
 
             '根据数值的显示方式设置显示值
@@ -337,7 +338,7 @@ Public Class EditConfig_
             End If
 
             ' 触发自定义事件
-            OnMyTrack_ValueChange()
+            If Not IsLoad OrElse oldTrack = TrackBar1.Value Then OnMyTrack_ValueChange()
         End Set
     End Property
 
@@ -406,8 +407,8 @@ Public Class EditConfig_
 
         TrackBar1.Maximum = _trackMax
         TrackBar1.Minimum = _trackMin
-        ' The slider starts at its minimum, while _trackValue keeps its last set value.
-        TrackBar1.Value = _trackMin
+        ' The slider starts at the last set value, kept within its range.
+        TrackBar1.Value = Math.Min(Math.Max(_trackValue, _trackMin), _trackMax)
 
         NumericUpDown1.Left = numLeft + _cNumRightMove
         Label2.Left = cUnitLeft + _cNumRightMove
@@ -419,7 +420,7 @@ Public Class EditConfig_
         ' Set last, after all ranges and positions are applied.
         IsLoad = True
         ' A value set before Load (a page loads its values before a tab page it has not shown yet
-        ' loads) is shown again: the slider above was reset and the label set to CView.
+        ' loads) is shown again: the label above was set to CView.
         CValue = _trackValue
     End Sub
 
