@@ -94,6 +94,10 @@ Public Class PLC_Label
 
         If MsgBox(Common.Info(ParaSet.info_Text.确定删除吗), vbOKCancel + vbCritical + vbQuestion, Common.Info(ParaSet.info_Text.警告)) = vbOK Then
             Me.Parent.Controls.Remove(Me)
+            If Current_Label Is Me Then
+                Current_Label = Nothing
+            End If
+            Me.Dispose()
 
         End If
 
