@@ -184,6 +184,8 @@ Partial Public Class PLC_OUT_Node
 
     Public Sub DeleteMyself()
 
+        If Parent Is Nothing Then Exit Sub
+
         With PLC_InfoClass
             ' Acts only while the node is listed, so a second call does nothing; the ladder is
             ' rebuilt after the control leaves the panel.
