@@ -70,6 +70,7 @@ Public Class PLC_Variable
         If (MsgBox(Common.Info(ParaSet.info_Text.确定删除吗), MsgBoxStyle.Question + MsgBoxStyle.Critical + MsgBoxStyle.OkCancel, Common.Info(ParaSet.info_Text.警告)) = MsgBoxResult.Ok) Then
             Me.Parent.Controls.Remove(Me)
             SetCurrentNodeNothing()
+            Me.Dispose()
         End If
 
     End Sub
