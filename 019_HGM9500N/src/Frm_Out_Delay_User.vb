@@ -101,6 +101,8 @@ Public Class Frm_Out_Delay_User
     ''' Stores the controls into the same five entries that ReadValue uses, with the same layout.
     ''' </summary>
     Public Sub WriteValue(ByVal outputIndex As Integer)
+        ' Any number below 1 is written as output 1, matching ReadValue.
+        outputIndex = IIf(outputIndex < 1, 1, outputIndex)
         Try
 
             BigConfig_Output.ConfigList(24 + (outputIndex - 1) * 5).IndataValue = ComboBox51.SelectedIndex
