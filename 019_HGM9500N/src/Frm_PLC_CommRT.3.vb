@@ -122,26 +122,27 @@ ComboBox58.SelectedIndexChanged, ComboBox63.SelectedIndexChanged, ComboBox64.Sel
         n = Array.IndexOf(data2, t)
         Select Case type2(n).SelectedIndex
             Case 0
-                LastSelect2(n).VarXIndex = t.SelectedIndex
+                If t.SelectedIndex >= 0 Then LastSelect2(n).VarXIndex = t.SelectedIndex
             Case 1
                 If t.Text = "" Then t.Text = 0
                 If Val(t.Text) > System.UInt32.MaxValue Then t.Text = System.UInt32.MaxValue
                 LastSelect2(n).VarXConstValue = Val(t.Text)
 
             Case 2
-                LastSelect2(n).VarXMeasureIndex = t.SelectedIndex
+                If t.SelectedIndex >= 0 Then LastSelect2(n).VarXMeasureIndex = t.SelectedIndex
             Case 3
                 If t.Text = "" Then t.Text = 0
                 If Val(t.Text) > System.UInt16.MaxValue Then t.Text = System.UInt16.MaxValue
                 LastSelect2(n).VarXParameterAddress = Val(t.Text)
             Case 4
-                LastSelect2(n).VarXCommRTIndex = t.SelectedIndex
+                If t.SelectedIndex >= 0 Then LastSelect2(n).VarXCommRTIndex = t.SelectedIndex
         End Select
 
 
     End Sub
 
-    Private Sub ComboBox4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox4.KeyPress, ComboBox7.KeyPress, ComboBox11.KeyPress, ComboBox15.KeyPress, ComboBox19.KeyPress, ComboBox23.KeyPress, ComboBox27.KeyPress, ComboBox31.KeyPress, ComboBox35.KeyPress, ComboBox39.KeyPress, ComboBox47.KeyPress, ComboBox58.KeyPress, ComboBox63.KeyPress, ComboBox64.KeyPress, ComboBox66.KeyPress, ComboBox68.KeyPress, ComboBox70.KeyPress, ComboBox72.KeyPress, ComboBox74.KeyPress, ComboBox76.KeyPress
+    Private Sub ComboBox4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox4.KeyPress, ComboBox7.KeyPress, ComboBox11.KeyPress, ComboBox15.KeyPress, ComboBox19.KeyPress, ComboBox23.KeyPress, ComboBox27.KeyPress, ComboBox31.KeyPress, ComboBox35.KeyPress, ComboBox39.KeyPress, ComboBox47.KeyPress, ComboBox58.KeyPress, ComboBox63.KeyPress, ComboBox64.KeyPress, ComboBox66.KeyPress, ComboBox68.KeyPress, ComboBox70.KeyPress, ComboBox72.KeyPress, ComboBox74.KeyPress, ComboBox76.KeyPress, _
+ComboBox3.KeyPress, ComboBox5.KeyPress, ComboBox9.KeyPress, ComboBox13.KeyPress, ComboBox17.KeyPress, ComboBox21.KeyPress, ComboBox25.KeyPress, ComboBox29.KeyPress, ComboBox33.KeyPress, ComboBox37.KeyPress, ComboBox41.KeyPress, ComboBox43.KeyPress, ComboBox44.KeyPress, ComboBox46.KeyPress, ComboBox48.KeyPress, ComboBox50.KeyPress, ComboBox51.KeyPress, ComboBox53.KeyPress, ComboBox54.KeyPress, ComboBox56.KeyPress
         If charSet.IndexOf(e.KeyChar) = -1 And e.KeyChar.ToString <> ControlChars.Back Then
             e.Handled = True
         End If
