@@ -492,6 +492,7 @@ Public Class Frm_AIN8_Normal_Curve
             For i = 0 To 7
                 AxTChart1.Series(0).ValueLists(0).Value(i) = AxTChart1.Series(0).ValueLists(0).Value(i)
                 AxTChart1.Series(0).PointValue(i) = AxTChart1.Series(0).PointValue(i) * 1.8 + 32
+                YNums(i).Minimum = -58
             Next
             AxTChart1.Axis.Left.SetMinMax((AxTChart1.Axis.Left.Minimum + 1) * 1.8 + 32 - 5, AxTChart1.Axis.Left.Maximum * 1.8 + 32)
             AxTChart1.Series(0).ValueFormat = "##0.##"
@@ -514,6 +515,11 @@ Public Class Frm_AIN8_Normal_Curve
             YNums(i).Value = AxTChart1.Series(0).PointValue(i)
 
         Next
+        If AxTChart1.Tools(1).asAnnotation.Text = "°C" Then
+            For i = 0 To 7
+                YNums(i).Minimum = -50
+            Next
+        End If
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
@@ -527,6 +533,9 @@ Public Class Frm_AIN8_Normal_Curve
         ElseIf Curve_Type = 0 Then
             AxTChart1.Tools(1).asAnnotation.Text = "°C"
             AxTChart1.Series(0).ValueFormat = "##0.##"
+            For Each Nud As NumericUpDown In YNums
+                Nud.Minimum = -50
+            Next
         End If
         If Curve_CommBox.SelectedIndex = 2 Then
             DisCurve.Points(0).X = 40
