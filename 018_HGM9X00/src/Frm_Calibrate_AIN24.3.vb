@@ -49,12 +49,14 @@ Partial Public Class Frm_Calibrate_AIN24
     ' Button49 queues &HFF under code 10024, Button33 resets the corrections (the five PT100 ones in
     ' PT100 mode, otherwise all 24 channels).
     Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ReDim JZDataBuf(0)
         JZDataBuf(0) = &HFF
         ComCmd.WriteJZData = 10024
     End Sub
 
     Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         Err1.Clear()
         If CheckBox1.Checked Then
             ReDim JZDataBuf(4)
