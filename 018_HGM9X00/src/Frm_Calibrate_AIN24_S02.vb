@@ -596,7 +596,7 @@ Public Class Frm_Calibrate_AIN24_S02
     End Sub
 
     Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
-
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         ' Clears overflow icons left by a previous batch.
         Err1.Clear()
         If CheckBox1.Checked Then
@@ -622,38 +622,39 @@ Public Class Frm_Calibrate_AIN24_S02
     End Sub
 
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
-
+        If ComCmd.WriteJZData > 0 Then Exit Sub
         Err1.Clear()
         If CheckBox1.Checked Then
             ReDim JZDataBuf(4)
             Try
-                ' Each channel has its own Try, so a failure marks only that entry as 0xFFFF.
+                ' Each channel has its own Try, so a failure marks only that entry: &H8000 fails the
+                ' signed check below, which flags it and replaces it with 0xFFFF.
                 JZDataBuf(0) = Common.Cuint16(-Common.Cint16(-Common.Cint16(AIN24_15_19(0)) + Common.Cint16(CType((CUInt(AIN24_15_19(5)) * 9000) / AIN24_RXishu(14), UInt16))))
             Catch ex As Exception
-                JZDataBuf(0) = &HFFFF
+                JZDataBuf(0) = &H8000
             End Try
             Try
                 JZDataBuf(1) = Common.Cuint16(-Common.Cint16(-Common.Cint16(AIN24_15_19(1)) + Common.Cint16(CType((CUInt(AIN24_15_19(6)) * 9000) / AIN24_RXishu(15), UInt16))))
 
             Catch ex As Exception
-                JZDataBuf(1) = &HFFFF
+                JZDataBuf(1) = &H8000
             End Try
             Try
                 JZDataBuf(2) = Common.Cuint16(-Common.Cint16(-Common.Cint16(AIN24_15_19(2)) + Common.Cint16(CType((CUInt(AIN24_15_19(7)) * 9000) / AIN24_RXishu(16), UInt16))))
 
             Catch ex As Exception
-                JZDataBuf(2) = &HFFFF
+                JZDataBuf(2) = &H8000
             End Try
             Try
                 JZDataBuf(3) = Common.Cuint16(-Common.Cint16(-Common.Cint16(AIN24_15_19(3)) + Common.Cint16(CType((CUInt(AIN24_15_19(8)) * 9000) / AIN24_RXishu(17), UInt16))))
 
             Catch ex As Exception
-                JZDataBuf(3) = &HFFFF
+                JZDataBuf(3) = &H8000
             End Try
             Try
                 JZDataBuf(4) = Common.Cuint16(-Common.Cint16(-Common.Cint16(AIN24_15_19(4)) + Common.Cint16(CType((CUInt(AIN24_15_19(9)) * 9000) / AIN24_RXishu(18), UInt16))))
             Catch ex As Exception
-                JZDataBuf(4) = &HFFFF
+                JZDataBuf(4) = &H8000
             End Try
             ' Out-of-range entries become 0xFFFF and get an error icon, but the batch is still
             ' queued with them.
