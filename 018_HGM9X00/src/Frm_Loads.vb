@@ -1,5 +1,8 @@
 Imports System.Windows.Forms
 Public Class Frm_Loads
+
+    ' Delay type whose value TrackBar4 currently holds, or -1 when none.
+    Private DelayTypeShown As Integer = -1
     ''' <summary>
     ''' ReadWriteFlag decides the direction each time Enabled changes: when set, the controls are
     ''' reloaded from IndataConfig; otherwise their values are stored back into it.
@@ -122,7 +125,9 @@ Public Class Frm_Loads
             ComboBox1.SelectedIndex = IndataConfig(121)
             ' Setting this index raises SelectedIndexChanged, which sets TrackBar4's range before
             ' loading its value. The assignments below repeat that value.
+            DelayTypeShown = -1
             ComboBox2.SelectedIndex = IndataConfig(122)
+            DelayTypeShown = ComboBox2.SelectedIndex
             ' The delay time (123) and the delay multiplier (124) have separate slots, so
             ' switching type keeps the other setting.
             If IndataConfig(122) = 0 Then
@@ -300,6 +305,12 @@ Public Class Frm_Loads
     ''' throw.
     ''' </summary>
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
+        If DelayTypeShown = 0 Then
+            IndataConfig(123) = TrackBar4.Value
+        ElseIf DelayTypeShown = 1 Then
+            IndataConfig(124) = TrackBar4.Value
+        End If
+        DelayTypeShown = ComboBox2.SelectedIndex
         If ComboBox2.SelectedIndex = 0 Then
             Label32.Text = "(0-3600s)"
             TrackBar4.Minimum = 0
