@@ -131,11 +131,17 @@ Public Class Frm_GensCurrent
         MyControl2.CTrackValue = IndataConfig(921)
         MyControl3.CTrackValue = IndataConfig(922)
 
-        ComboBox2.SelectedIndex = IndataConfig(928)
-        CheckBox2.Checked = IndataConfig(924)
-        MyControl4.CTrackValue = IndataConfig(925)
-        MyControl5.CTrackValue = IndataConfig(926)
-        MyControl6.CTrackValue = IndataConfig(927)
+        Try
+            CheckBox2.Checked = IndataConfig(924)
+            MyControl4.CTrackValue = IndataConfig(925)
+            MyControl5.CTrackValue = IndataConfig(926)
+            MyControl6.CTrackValue = IndataConfig(927)
+            ' An action the list lacks leaves no selection, so WriteValue keeps the stored value.
+            ComboBox2.SelectedIndex = -1
+            ComboBox2.SelectedIndex = IndataConfig(928)
+        Catch ex As Exception
+            MsgBox(Me.Text + "   " + Info(info_Text.读取配置数据错误))
+        End Try
 
     End Sub
 
@@ -165,7 +171,7 @@ Public Class Frm_GensCurrent
         IndataConfig(920) = MyControl1.CTrackValue
         IndataConfig(921) = MyControl2.CTrackValue
         IndataConfig(922) = MyControl3.CTrackValue
-        IndataConfig(928) = ComboBox2.SelectedIndex
+        If ComboBox2.SelectedIndex >= 0 Then IndataConfig(928) = ComboBox2.SelectedIndex
         IndataConfig(924) = IIf(CheckBox2.Checked, 1, 0)
         IndataConfig(925) = MyControl4.CTrackValue
         IndataConfig(926) = MyControl5.CTrackValue
