@@ -1430,7 +1430,7 @@ Public Class HGM91XX
             j = j + 1
             ArrayDeviceText(j) = GetName(871) & " = " & CH_EN_TW(IndataConfig(871), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW)
             j = j + 1
-            ArrayDeviceText(j) = GetName(872) & " = " & CH_EN_TW(IndataConfig(872), ParaSet.MainsType_C, ParaSet.MainState_E, ParaSet.MainsType_TW)
+            ArrayDeviceText(j) = GetName(872) & " = " & CH_EN_TW(IndataConfig(872), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW)
             j = j + 1
             ArrayDeviceText(j) = GetName(873) & " = " & IndataConfig(873)
             j = j + 1
@@ -1452,7 +1452,7 @@ Public Class HGM91XX
             j = j + 1
             ArrayDeviceText(j) = GetName(881) & " = " & CH_EN_TW(IndataConfig(881), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW)
             j = j + 1
-            ArrayDeviceText(j) = GetName(882) & " = " & CH_EN_TW(IndataConfig(882), ParaSet.MainsType_C, ParaSet.MainState_E, ParaSet.MainsType_TW)
+            ArrayDeviceText(j) = GetName(882) & " = " & CH_EN_TW(IndataConfig(882), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW)
             j = j + 1
             ArrayDeviceText(j) = GetName(883) & " = " & IndataConfig(883)
             j = j + 1
@@ -1475,7 +1475,7 @@ Public Class HGM91XX
             j = j + 1
             ArrayDeviceText(j) = GetName(891) & " = " & CH_EN_TW(IndataConfig(891), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW)
             j = j + 1
-            ArrayDeviceText(j) = GetName(892) & " = " & CH_EN_TW(IndataConfig(892), ParaSet.MainsType_C, ParaSet.MainState_E, ParaSet.MainsType_TW)
+            ArrayDeviceText(j) = GetName(892) & " = " & CH_EN_TW(IndataConfig(892), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW)
             j = j + 1
             ArrayDeviceText(j) = GetName(893) & " = " & IndataConfig(893)
             j = j + 1
