@@ -167,6 +167,26 @@ Public Class FrmMainTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 维护设置 (Frm_Stop): a stored value out of its list's range is reported, and the page still
+    ''' reads the other fields and stores them back unchanged, keeping the out-of-range value too.
+    ''' </summary>
+    <Fact>
+    Public Sub MaintenancePage_AnOutOfRangeStoredValue_KeepsTheOtherFields()
+        Dim f As HGM9X00.FrmMain = Started()
+        Dim stored As UShort() = {1, 500, 1, 0, 9, 0, 0, 7, 30, 120}   ' slots 267 to 276; 271 (cycle) is out of range
+        Array.Copy(stored, 0, HGM9X00.Define.IndataConfig, 267, stored.Length)
+        Using user As New User
+            f.TreeViewEvents(New TreeViewEventArgs(f.TreeView1.Nodes(0).Nodes("Maintenance")))
+            Dim page As Form = HGM9X00.Define.fr
+            page.GetType().GetMethod("OnLoad", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(page, {EventArgs.Empty})
+            HGM9X00.Define.ReadWriteFlag = False
+            page.Enabled = False
+            Assert.Single(user.Boxes)
+        End Using
+        Assert.Equal(stored, HGM9X00.Define.IndataConfig.Skip(267).Take(stored.Length).ToArray)
+    End Sub
+
     <Fact>
     Public Sub EnglishAndTraditionalChinese_RenameTheTreeAndTheMenus_ChineseBringsThemBack()
         Dim f As HGM9X00.FrmMain = Started()
