@@ -86,8 +86,10 @@ Partial Public Class HGM93XXMPU
             End While
         ElseIf Define.InitValue(1) = 2 Then
 
-            ev.Graphics.DrawString(Define.ConfigControl.ConName & "模塊配置清單", New System.Drawing.Font("Arial", 14), System.Drawing.Brushes.Black, leftMargin, 10, New StringFormat())
-            ev.Graphics.DrawString("第" & PageNum & "頁", New System.Drawing.Font("Arial", 10), System.Drawing.Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+            Using titleFont As New System.Drawing.Font("Arial", 14), pageFont As New System.Drawing.Font("Arial", 10)
+                ev.Graphics.DrawString(Define.ConfigControl.ConName & "模塊配置清單", titleFont, System.Drawing.Brushes.Black, leftMargin, 10, New StringFormat())
+                ev.Graphics.DrawString("第" & PageNum & "頁", pageFont, System.Drawing.Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+            End Using
 
             While (count < linesPerPage)
                 line = streamToPrint.ReadLine
@@ -113,8 +115,10 @@ Partial Public Class HGM93XXMPU
 
 
         Else
-            ev.Graphics.DrawString(Define.ConfigControl.ConName & " Configuration", New System.Drawing.Font("Arial", 14), System.Drawing.Brushes.Black, leftMargin, 10, New StringFormat())
-            ev.Graphics.DrawString("Page " & PageNum, New System.Drawing.Font("Arial", 10), System.Drawing.Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+            Using titleFont As New System.Drawing.Font("Arial", 14), pageFont As New System.Drawing.Font("Arial", 10)
+                ev.Graphics.DrawString(Define.ConfigControl.ConName & " Configuration", titleFont, System.Drawing.Brushes.Black, leftMargin, 10, New StringFormat())
+                ev.Graphics.DrawString("Page " & PageNum, pageFont, System.Drawing.Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+            End Using
 
             While (count < linesPerPage)
                 line = streamToPrint.ReadLine
