@@ -811,10 +811,12 @@ Public Class HGM9580
         h_count = 2 * (CInt(ev.MarginBounds.Height / printFont.GetHeight(ev.Graphics)) + 7)
         PageNum += 1
         If InitValue(1) = 0 Then
-            ev.Graphics.DrawString("HGM9580模块配置清单", New Font("Arial", 14.0F), Brushes.Black, lpp, 10.0F, New StringFormat())
-            ' The page number's x position is the margin width minus 100, measured from the page
-            ' edge rather than from MarginBounds.Right.
-            ev.Graphics.DrawString("第" + CStr(PageNum) + "页", New Font("Arial", 10), Brushes.Black, CSng(ev.MarginBounds.Width - 100), 30.0F, New StringFormat())
+            Using titleFont As New Font("Arial", 14.0F), pageFont As New Font("Arial", 10)
+                ev.Graphics.DrawString("HGM9580模块配置清单", titleFont, Brushes.Black, lpp, 10.0F, New StringFormat())
+                ' The page number's x position is the margin width minus 100, measured from the page
+                ' edge rather than from MarginBounds.Right.
+                ev.Graphics.DrawString("第" + CStr(PageNum) + "页", pageFont, Brushes.Black, CSng(ev.MarginBounds.Width - 100), 30.0F, New StringFormat())
+            End Using
 
             While lineCount < h_count
                 lineText = streamToPrint.ReadLine()
@@ -840,8 +842,10 @@ Public Class HGM9580
             End While
 
         ElseIf InitValue(1) = 2 Then
-            ev.Graphics.DrawString("HGM9580模塊配置清單", New Font("Arial", 14.0F), Brushes.Black, lpp, 10.0F, New StringFormat())
-            ev.Graphics.DrawString("第" + CStr(PageNum) + "頁", New Font("Arial", 10), Brushes.Black, CSng(ev.MarginBounds.Width - 100), 30.0F, New StringFormat())
+            Using titleFont As New Font("Arial", 14.0F), pageFont As New Font("Arial", 10)
+                ev.Graphics.DrawString("HGM9580模塊配置清單", titleFont, Brushes.Black, lpp, 10.0F, New StringFormat())
+                ev.Graphics.DrawString("第" + CStr(PageNum) + "頁", pageFont, Brushes.Black, CSng(ev.MarginBounds.Width - 100), 30.0F, New StringFormat())
+            End Using
             While lineCount < h_count
                 lineText = streamToPrint.ReadLine()
                 If lineText Is Nothing Then
@@ -862,8 +866,10 @@ Public Class HGM9580
                 lineCount += 1
             End While
         Else
-            ev.Graphics.DrawString("HGM9580 Configuration", New Font("Arial", 14.0F), Brushes.Black, lpp, 10.0F, New StringFormat())
-            ev.Graphics.DrawString("Page " + CStr(PageNum), New Font("Arial", 10), Brushes.Black, CSng(ev.MarginBounds.Width - 100), 30.0F, New StringFormat())
+            Using titleFont As New Font("Arial", 14.0F), pageFont As New Font("Arial", 10)
+                ev.Graphics.DrawString("HGM9580 Configuration", titleFont, Brushes.Black, lpp, 10.0F, New StringFormat())
+                ev.Graphics.DrawString("Page " + CStr(PageNum), pageFont, Brushes.Black, CSng(ev.MarginBounds.Width - 100), 30.0F, New StringFormat())
+            End Using
             While lineCount < h_count
                 lineText = streamToPrint.ReadLine()
                 If lineText Is Nothing Then
