@@ -220,13 +220,13 @@ Public Class HGM96XX
         End Get
     End Property
     ''' <summary>
-    ''' This getter keys on Define.InitValue(0), not on ConName. The English output labels therefore
-    ''' follow that value, and can disagree with the C and TW tables when the two names differ. A
-    ''' suffix other than "20" or "10" again leaves the array as it was.
+    ''' Like Output_C, this getter keys on ConName; only while ConName is Nothing does it use
+    ''' Define.InitValue(0). A suffix other than "20" or "10" again leaves the array as it was.
     ''' </summary>
     Public Overrides ReadOnly Property Output_E() As String()
         Get
-            If Define.InitValue(0).EndsWith("20") Then
+            Dim strVariant As String = If(_ConName, Define.InitValue(0))
+            If strVariant.EndsWith("20") Then
                 _Output_E(31) = "031 Close Mains Output"
                 _Output_E(46) = "046 Mains Ok"
                 _Output_E(125) = "125 Mains Inactive"
@@ -237,7 +237,7 @@ Public Class HGM96XX
                 _Output_E(130) = "130 Phase Sequence Wrong"
                 _Output_E(131) = "131 Mains Loss of Phase"
                 _Output_E(235) = "235 Mains load"
-            ElseIf Define.InitValue(0).EndsWith("10") Then
+            ElseIf strVariant.EndsWith("10") Then
                 _Output_E(31) = "031 Reserved"
                 _Output_E(46) = "046 Reserved"
                 _Output_E(125) = "125 Reserved"
