@@ -131,7 +131,7 @@ Public Class CboChkList
         End If
 
     End Sub
-    Private Sub CheckedListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckedListBox1.SelectedIndexChanged
+    Private Sub CheckedListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckedListBox1.SelectedIndexChanged, CheckedListBox1.KeyUp
         Dim i As Integer
         Dim Sum As UInteger = 0
         '获得所有选中的显示数
