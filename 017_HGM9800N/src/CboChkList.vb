@@ -108,7 +108,7 @@ Public Class CboChkList
         End If
     End Sub
 
-    Private Sub CheckedListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckedListBox1.SelectedIndexChanged
+    Private Sub CheckedListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckedListBox1.SelectedIndexChanged, CheckedListBox1.KeyUp
         Dim valuetemp As UInt32
         valuetemp = 0
         For i As Integer = 0 To CheckedListBox1.Items.Count - 1 Step 1
