@@ -45,10 +45,10 @@ Partial Public Class FrmMain
                     ' 277 + 422 is 699. With the loop ending at 694, every register from 277 up
                     ' takes this branch and everything below 277 takes the Else branch.
                     If j >= 277 And j < 277 + 422 Then
-                        ' Values above 32768 are passed through Common.Cint16 instead of being
-                        ' printed unsigned. Exactly 32768 still takes the unsigned path. Registers
-                        ' below 277 never get this treatment and always print unsigned.
-                        If Define.IndataConfig(j) > 32768 Then
+                        ' Values of 32768 and above are passed through Common.Cint16 instead of
+                        ' being printed unsigned. Registers below 277 never get this treatment and
+                        ' always print unsigned.
+                        If Define.IndataConfig(j) >= 32768 Then
                             tmmp = Define.GetName(j) & "=" & CStr(Common.Cint16(Define.IndataConfig(j)))
                         Else
                             tmmp = Define.GetName(j) & "=" & CStr(CUInt(Define.IndataConfig(j)))
@@ -231,7 +231,7 @@ Partial Public Class FrmMain
                 Print(freeno, "控制器型號=" & Define.InitValue(0) & vbCrLf)
                 For j = 0 To 694
                     If j >= 277 And j < 277 + 422 Then
-                        If Define.IndataConfig(j) > 32768 Then
+                        If Define.IndataConfig(j) >= 32768 Then
                             tmmp = Define.GetName(j) & "=" & CStr(Common.Cint16(Define.IndataConfig(j)))
                         Else
                             tmmp = Define.GetName(j) & "=" & CStr(CUInt(Define.IndataConfig(j)))
@@ -382,7 +382,7 @@ Partial Public Class FrmMain
                 Print(freeno, "Controller Type=" & Define.InitValue(0) & vbCrLf)
                 For j = 0 To 694
                     If j >= 277 And j < 277 + 422 Then
-                        If Define.IndataConfig(j) > 32768 Then
+                        If Define.IndataConfig(j) >= 32768 Then
                             tmmp = Define.GetName(j) & "=" & CStr(Common.Cint16(Define.IndataConfig(j)))
                         Else
                             tmmp = Define.GetName(j) & "=" & CStr(CUInt(Define.IndataConfig(j)))
@@ -547,7 +547,7 @@ Partial Public Class FrmMain
                     ' 949–972 are skipped and use no slot.
                     If j >= 915 And j < 949 Or j >= 973 Then
                         II = II + 1
-                        If Define.IndataConfig(j) > 32768 Then
+                        If Define.IndataConfig(j) >= 32768 Then
                             tmmp = Define.GetName(j) & "=" & CStr(Common.Cint16(Define.IndataConfig(j)))
                         Else
                             tmmp = Define.GetName(j) & "=" & CStr(CUInt(Define.IndataConfig(j)))
