@@ -2301,7 +2301,7 @@ Public Class HGM91XX
             ' 895 to 904 and 905 to 914, in the same field order.
             PrintC(iTemp) = GetName(886) & " = " & CH_EN_TW(IndataConfig(886), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW)
             iTemp += 1
-            PrintC(iTemp) = GetName(887) & " = " & CH_EN_TW(IndataConfig(887), ParaSet.MainsType_C, ParaSet.MainState_E, ParaSet.MainsType_TW)
+            PrintC(iTemp) = GetName(887) & " = " & CH_EN_TW(IndataConfig(887), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW)
             iTemp += 1
             PrintC(iTemp) = GetName(888) & " = " & CType(IndataConfig(888), UInteger)
             iTemp += 1
@@ -2323,7 +2323,7 @@ Public Class HGM91XX
             iTemp += 1
             PrintC(iTemp) = GetName(896) & " = " & CH_EN_TW(IndataConfig(896), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW)
             iTemp += 1
-            PrintC(iTemp) = GetName(897) & " = " & CH_EN_TW(IndataConfig(897), ParaSet.MainsType_C, ParaSet.MainState_E, ParaSet.MainsType_TW)
+            PrintC(iTemp) = GetName(897) & " = " & CH_EN_TW(IndataConfig(897), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW)
             iTemp += 1
             PrintC(iTemp) = GetName(898) & " = " & CType(IndataConfig(898), UInteger)
             iTemp += 1
@@ -2345,7 +2345,7 @@ Public Class HGM91XX
             iTemp += 1
             PrintC(iTemp) = GetName(906) & " = " & CH_EN_TW(IndataConfig(906), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW)
             iTemp += 1
-            PrintC(iTemp) = GetName(907) & " = " & CH_EN_TW(IndataConfig(907), ParaSet.MainsType_C, ParaSet.MainState_E, ParaSet.MainsType_TW)
+            PrintC(iTemp) = GetName(907) & " = " & CH_EN_TW(IndataConfig(907), ParaSet.MainsType_C, ParaSet.MainsType_E, ParaSet.MainsType_TW)
             iTemp += 1
             PrintC(iTemp) = GetName(908) & " = " & CType(IndataConfig(908), UInteger)
             iTemp += 1
