@@ -381,9 +381,9 @@ Public Class Frm_curve
                 End If
                 ' A dragged point cannot pass its neighbours; it takes the previous or next
                 ' point's X instead. This keeps X in order, as the X ValueChanged handler does.
-                If CurrentPoint > 0 And .ValueLists.Items(0).Value(CurrentPoint - 1) > Format(.XScreenToValue(e.x), "0") Then
+                If CurrentPoint > 0 AndAlso .ValueLists.Items(0).Value(CurrentPoint - 1) > Format(.XScreenToValue(e.x), "0") Then
                     .ValueLists.Items(0).Value(CurrentPoint) = .ValueLists.Items(0).Value(CurrentPoint - 1)
-                ElseIf CurrentPoint < (XYNums - 1) And .ValueLists.Items(0).Value(CurrentPoint + 1) < Format(.XScreenToValue(e.x), "0") Then
+                ElseIf CurrentPoint < (XYNums - 1) AndAlso .ValueLists.Items(0).Value(CurrentPoint + 1) < Format(.XScreenToValue(e.x), "0") Then
                     .ValueLists.Items(0).Value(CurrentPoint) = .ValueLists.Items(0).Value(CurrentPoint + 1)
                 End If
                 AxTChart1.Repaint()
