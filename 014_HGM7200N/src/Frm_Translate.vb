@@ -52,8 +52,7 @@ Public Class Frm_Translate
         Try
             Do While sr.Peek >= 0
                 StrLine = sr.ReadLine()
-                ' Rows are only added, never removed, so rows beyond the end of a shorter file
-                ' keep the values from an earlier load.
+                ' Rows are only added here; choosing a pack clears the grid first.
                 If DataGridView1.RowCount <= i Then DataGridView1.RowCount = i + 1
                 DataGridView1(ColumnIndex, i).Value = StrLine.ToString
                 ' Row numbers are set only while filling the standard column, so it must be loaded
@@ -111,6 +110,7 @@ Public Class Frm_Translate
             Try
                 sFileName = op.FileName
                 LanguagePath = sFileName
+                DataGridView1.Rows.Clear()
                 If NorleNix.Common.Language = NorleNix.Common._Language.Chinese Then
                     FillDataGridView(Application.StartupPath + StandardDir + "\Chinese.lang", 1)
                 ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TraditionalChinese Then
