@@ -153,9 +153,9 @@ Public Class Frm_EXPcurve
             ' Keeps X non-decreasing along the curve, checked against the raw mouse X. A point
             ' cannot pass a neighbour. With neighbours at 21 and 39, dragging to 50 leaves it at
             ' 39.
-            If (CurrentPoint > 0) And MyCurrentSeries.ValueLists(0).Value(CurrentPoint - 1) > Format(MyCurrentSeries.XScreenToValue(e.x), "0") Then
+            If (CurrentPoint > 0) AndAlso MyCurrentSeries.ValueLists(0).Value(CurrentPoint - 1) > Format(MyCurrentSeries.XScreenToValue(e.x), "0") Then
                 MyCurrentSeries.ValueLists(0).Value(CurrentPoint) = MyCurrentSeries.ValueLists(0).Value(CurrentPoint - 1)
-            ElseIf (CurrentPoint < 7) And MyCurrentSeries.ValueLists(0).Value(CurrentPoint + 1) < Format(MyCurrentSeries.XScreenToValue(e.x), "0") Then
+            ElseIf (CurrentPoint < 7) AndAlso MyCurrentSeries.ValueLists(0).Value(CurrentPoint + 1) < Format(MyCurrentSeries.XScreenToValue(e.x), "0") Then
                 MyCurrentSeries.ValueLists(0).Value(CurrentPoint) = MyCurrentSeries.ValueLists(0).Value(CurrentPoint + 1)
             End If
             AxTChart1.Repaint()
