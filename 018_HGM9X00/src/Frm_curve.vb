@@ -689,6 +689,16 @@ Public Class Frm_curve
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         IsLoad = False
+        ' The defaults are in base units, so the unit label goes back to the base unit.
+        If Define.Curve_Type = 1 Then
+            AxTChart1.Tools.Item(1).asAnnotation.Text = "kPa"
+        ElseIf Define.Curve_Type <> 2 Then
+            AxTChart1.Tools.Item(1).asAnnotation.Text = "°C"
+            For Each myNumericUpDown As NumericUpDown In YNums
+                myNumericUpDown.Minimum = -50
+            Next
+        End If
+        AxTChart1.Series(0).ValueFormat = "0"
         ParaSet.DisCurve.Points(0).X = 40
         ParaSet.DisCurve.Points(1).X = 200
         ParaSet.DisCurve.Points(2).X = 400
