@@ -836,10 +836,10 @@ L1:
             If NowWriteZK Then
                 ' Progress runs from 30 to 100 in whole chunks. For example, 1040 characters make
                 ' 10 chunks, shown as 30, 37, 44 and so on.
-                ProgressBar.Value = 30 + (DataLengTemp \ MaxNumTemp - DataLeng \ MaxNumTemp) * 70 / (DataLengTemp \ MaxNumTemp)
+                ProgressBar.Value = 30 + (DataLengTemp \ MaxNumTemp - DataLeng \ MaxNumTemp) * 70 / Math.Max(1, DataLengTemp \ MaxNumTemp)
             End If
             If writeFont Then
-                ProgressBarFont.Value = startProgressBar + (DataLengTemp \ MaxNumTemp - DataLeng \ MaxNumTemp) * (endProgressBar - startProgressBar) / (DataLengTemp \ MaxNumTemp)
+                ProgressBarFont.Value = startProgressBar + (DataLengTemp \ MaxNumTemp - DataLeng \ MaxNumTemp) * (endProgressBar - startProgressBar) / Math.Max(1, DataLengTemp \ MaxNumTemp)
             End If
 
             If DataLeng > MaxNumTemp Then
@@ -1021,7 +1021,7 @@ L1:
             ReDim EventRecord(LogTotal - 1)
             For i = 0 To LogTotal - 1
                 If ReadWriteData(ModAddr, &H3, 30002 + LogstartAddr * i, &H6) = False Then Return False
-                ProgressBar.Value = 40 + 10 * (i + 1)
+                ProgressBar.Value = Math.Min(40 + 10 * (i + 1), ProgressBar.Maximum)
                 TempInt = InData(0 + 2) Mod 256
                 '多历史记录 日期 时间都起始地址 30002   
                 'InData(0) 总数，
@@ -1261,7 +1261,7 @@ L1:
             Tmr_Rxd.Enabled = False
 
             If NowWriteZK Then
-                ProgressBar.Value = 30 + (DataLengTemp \ MaxNumTemp - DataLeng \ MaxNumTemp) * 70 / (DataLengTemp \ MaxNumTemp)
+                ProgressBar.Value = 30 + (DataLengTemp \ MaxNumTemp - DataLeng \ MaxNumTemp) * 70 / Math.Max(1, DataLengTemp \ MaxNumTemp)
             End If
 
 
