@@ -104,7 +104,16 @@ Public Class Frm_EXPInput9_16
             ' Setting SelectedIndex raises SelectedIndexChanged. That runs JC_ITEM and the
             ' show/hide logic while loading, so duplicate functions already stored in the config
             ' can bring up the warning here. Each list needs its items filled first, otherwise an
-            ' index at or above the item count throws.
+            ' index at or above the item count throws. Lists not yet reloaded are cleared to −1
+            ' first, so they never clash with a reloaded one.
+            ComboBox2.SelectedIndex = -1
+            ComboBox7.SelectedIndex = -1
+            ComboBox12.SelectedIndex = -1
+            ComboBox17.SelectedIndex = -1
+            ComboBox22.SelectedIndex = -1
+            ComboBox27.SelectedIndex = -1
+            ComboBox32.SelectedIndex = -1
+            ComboBox37.SelectedIndex = -1
             ComboBox2.SelectedIndex = BigConfig_5000.ConfigList(2).IndataValue
             ComboBox7.SelectedIndex = BigConfig_5000.ConfigList(17).IndataValue
             ComboBox12.SelectedIndex = BigConfig_5000.ConfigList(32).IndataValue
