@@ -541,6 +541,7 @@ Public Class Frm_ExpProgrammable5
         ' closes. This goes through ComboBox1_SelectedIndexChanged and updates the button state.
         Me.ComboBox1.SelectedIndex = CurveDefine.Curve_Index
         frm_Curve.Close()
+        frm_Curve.Dispose()
 
     End Sub
 #End Region
