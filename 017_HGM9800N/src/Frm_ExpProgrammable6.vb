@@ -567,6 +567,7 @@ Public Class Frm_ExpProgrammable6
         ' returns. This also re-runs the Button1 enable check.
         ComboBox1.SelectedIndex = CurveDefine.Curve_Index
         f.Close()
+        f.Dispose()
 
 
     End Sub
