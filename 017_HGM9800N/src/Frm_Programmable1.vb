@@ -546,5 +546,6 @@ Public Class Frm_Programmable1
         ' SelectedIndexChanged, which updates Button1 again.
         ComboBox1.SelectedIndex = Define_9800N.CurveDefine.Curve_Index
         f.Close()
+        f.Dispose()
     End Sub
 End Class
