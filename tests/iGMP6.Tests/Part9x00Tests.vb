@@ -150,11 +150,28 @@ Public Class Part9x00Tests
         Dim contr As HGM9800N.HGM9800N = New9800N()
         Dim file As String = TempFile(".hgm")
         HGM9800N.Define_9800N.BigConfig_4300.ConfigList(5).IndataValue = 77
+        HGM9800N.Define_9800N.BigConfig_4100.ConfigList(3).IndataValue = 41
         Assert.True(contr.SaveFile(file))
         HGM9800N.Define_9800N.BigConfig_4300.ConfigList(5).IndataValue = 0
+        HGM9800N.Define_9800N.BigConfig_4100.ConfigList(3).IndataValue = 0
         Assert.True(contr.LoadFile(file))
         Assert.Equal(77, CInt(HGM9800N.Define_9800N.BigConfig_4300.ConfigList(5).IndataValue))
+        Assert.Equal(41, CInt(HGM9800N.Define_9800N.BigConfig_4100.ConfigList(3).IndataValue))
         IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub HGM9800N_LoadLevelsPage_GenModeInPfMode_StoresTheReactiveShare()
+        Dim contr As HGM9800N.HGM9800N = New9800N()
+        Dim cfg = HGM9800N.Define_9800N.BigConfig_4300.ConfigList
+        ' Ratings 100 kW / 100 kvar; Mains mode, 50 % active, pf mode at 0.80.
+        cfg(61).IndataValue = 100 : cfg(62).IndataValue = 100
+        cfg(51).IndataValue = 1 : cfg(52).IndataValue = 500 : cfg(53).IndataValue = 1 : cfg(54).IndataValue = 800
+        Dim page As HGM9800N.Frm_4LoadLevels = CType(OpenNode(contr, "LoadLevels"), HGM9800N.Frm_4LoadLevels)
+        page.ComboBox1.SelectedIndex = 0
+        page.Close()
+        ' 50 kW at pf 0.80 needs 37.5 kvar: 375 per mille of the reactive rating, not the pf 0.53.
+        Assert.Equal(375, CInt(cfg(54).IndataValue))
     End Sub
 
     <Fact>
