@@ -252,11 +252,13 @@ Public Class Part9x00Tests
             Device.Holding(47 + 95) = 245               ' live word 95: the battery, in tenths of a volt
             Device.Holding(9017) = 1000                 ' its factor
             Device.Holding(1603) = HGM9800N.Define_9800N.ContrPassword
+            Device.Holding(47 + 105) = 100              ' live word 105: sensor 2, 10.0
+            Device.Holding(9049) = 1000                 ' its current factor
             For i As Integer = 1 To 4
                 contr.Main_Cycle()
             Next
             Dim stopAt As Date = Now.AddSeconds(3)
-            While page.Label29.Text <> "24.5" AndAlso Now < stopAt
+            While (page.Label29.Text <> "24.5" OrElse page.Label19.Text <> "10.0") AndAlso Now < stopAt
                 Application.DoEvents()
             End While
             Assert.Equal("24.5", page.Label29.Text)
@@ -264,9 +266,14 @@ Public Class Part9x00Tests
             page.NumericUpDown15.Value = 25
             Cycle(contr, Sub() page.Button15.PerformClick(), Function() Common.ComCmd.WriteJZData <> 0)
             Assert.Equal(1020, CInt(Device.Holding(9017)))
+            ' Sensor 2 in current-factor mode: 11.0 typed gives 11.0 * 10 * 1000 / 100, to register 9000 + 49.
+            HGM9800N.Define_9800N.BigConfig_2000.ConfigList(95).ModValue = 2
+            page.NumericUpDown10.Value = 11
+            Cycle(contr, Sub() page.Button10.PerformClick(), Function() Common.ComCmd.WriteJZData <> 0)
+            Assert.Equal(1100, CInt(Device.Holding(9049)))
             page.Close()
         Finally
-            Device.Holding(47 + 95) = 0 : Device.Holding(1603) = 0
+            Device.Holding(47 + 95) = 0 : Device.Holding(1603) = 0 : Device.Holding(47 + 105) = 0
         End Try
     End Sub
 
