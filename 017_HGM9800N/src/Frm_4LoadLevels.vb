@@ -313,7 +313,7 @@ Public Class Frm_4LoadLevels
                     Label22.Text = Format(TrackBar3.Value / 1000, "###0.00") + " lag(" & Format(ReactP, "###0.0") + " kvar:" & Format(ReactP / ActiveP1 * 100, "0.0") + "%)"
                     H7Value = CInt(ReactP / ActiveP1 * 10000) / 10000
                 ElseIf ReactP / ActiveP1 * 100 > 100 Then
-                    If CosPhi1 <> 0 And TrackBar3.Value <> 100 Then
+                    If CosPhi1 <> 0 And TrackBar3.Value <> 1000 Then
                         ' Pulls the active setpoint back to the slider value at which reactive
                         ' power equals the full ActiveP1 rating: P = ActiveP1 × pf / sqrt(1 −
                         ' pf²), written in per mille. Example: ActiveP1 150, slider 800 and
@@ -408,7 +408,7 @@ Public Class Frm_4LoadLevels
                     Label22.Text = Format(TrackBar3.Value / 1000, "0.00") + " lag(" & Format(ReactP, "0.0") + " kvar:" & Format(ReactP / ActiveP1 * 100, "0.0") + "%)"
                     H7Value = CInt(ReactP / ActiveP1 * 10000) / 10000
                 ElseIf ReactP / ActiveP1 * 100 > 100 Then
-                    If CosPhi1 <> 0 And TrackBar3.Value <> 100 Then
+                    If CosPhi1 <> 0 And TrackBar3.Value <> 1000 Then
                         TrackBar2.Value = ActiveP1 * TrackBar3.Value * 1000 / (CosPhi1 * Math.Sqrt(1000000 - (TrackBar3.Value * TrackBar3.Value)))
                     End If
 
@@ -463,7 +463,7 @@ Public Class Frm_4LoadLevels
 
                         H7Value = CInt(ReactP / BigConfig_4300.ConfigList(62).IndataValue * 1000) / 1000
                     ElseIf ReactP / BigConfig_4300.ConfigList(62).IndataValue * 100 > 100 Then
-                        If BigConfig_4300.ConfigList(61).IndataValue <> 0 And TrackBar3.Value <> 100 Then
+                        If BigConfig_4300.ConfigList(61).IndataValue <> 0 And TrackBar3.Value <> 1000 Then
                             TrackBar2.Value = BigConfig_4300.ConfigList(62).IndataValue * TrackBar3.Value * 1000 / (BigConfig_4300.ConfigList(61).IndataValue * Math.Sqrt(1000000 - (TrackBar3.Value * TrackBar3.Value)))
                         End If
                         If ReactP > BigConfig_4300.ConfigList(62).IndataValue Then
