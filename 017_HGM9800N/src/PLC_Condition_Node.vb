@@ -511,7 +511,7 @@ Public Class PLC_Condition_Node
             Dim movenode As PLC_Condition_Node = CType(e.Data.GetData(GetType(PLC_Condition_Node)), PLC_Condition_Node)
             ' The drop landed on the pending node itself, which the relayout placed under the
             ' cursor. It is committed only when it was placed from a filler line; otherwise the
-            ' drop is refused.
+            ' drop is refused and it is taken out.
             If DragNode Is Me Then
                 If EnterOtherMove Then  '改动过的dragholding节点dragdrop
                     EnterOtherMove = False
@@ -537,6 +537,7 @@ Public Class PLC_Condition_Node
                         DragNode = Nothing
                     End If
                 Else
+                    DragNode.DeleteMyself()
                     e.Effect = DragDropEffects.None
                     DragNode = Nothing '会触发pnlmiddle D drop
                 End If
@@ -694,6 +695,7 @@ Public Class PLC_Condition_Node
                         DragNode = Nothing
                     End If
                 Else
+                    DragNode.DeleteMyself()
                     e.Effect = DragDropEffects.None
                     DragNode = Nothing '会触发pnlmiddle D drop
                 End If
