@@ -911,8 +911,8 @@ Module WorkMain_9800N
                 End If
                 Common.ComCmd.ReadUnicode = False
                 If Common.ComCmd.RConfig Then
-                    ' Storing 5 makes the next call run case 6.
-                    WorkNum = 5
+                    ' Storing 4 makes the next call run case 5.
+                    WorkNum = 4
                 End If
             Case 17
                 ' 读取程序 (Frm_PLC) stores 16, so the next call runs this case: the program is read
@@ -1157,7 +1157,11 @@ Module WorkMain_9800N
         ' 6, and StrWordUcode included in the table.
         If WStrWordUcodeFlag Then
             addr = 2
-            ReadWriteData(0, 6, ChineseUcode_Addr, Len(StrWord), 0, -1)
+            If ReadWriteData(0, 6, ChineseUcode_Addr, Len(StrWord), 0, -1) = False Then
+                MsgBox(Common_9800N.Info(ParaSet_9800N.info_Text.写入数据失败))
+                WorkNum = 0
+                Exit Sub
+            End If
         Else
             addr = 2
         End If
@@ -1168,10 +1172,10 @@ Module WorkMain_9800N
             Exit Sub
         End If
         If WStrWordUcodeFlag Then
-            ByteNum = StrWordUcode + OtherStrWordUcode + LabelStrWordUcode
+            ByteNum = StrWordUcode + OtherStrWordUcode + OtherStrAscUcode + LabelStrWordUcode
             addr = 8
         Else
-            ByteNum = OtherStrWordUcode + LabelStrWordUcode
+            ByteNum = OtherStrWordUcode + OtherStrAscUcode + LabelStrWordUcode
             ' Otherwise the existing StrWord codes are kept and the new sections go after them.
             ' For example, 300 characters in StrWord start the write at 300 * 2 + 8 = 608.
             addr = Len(StrWord) * 2 + 8
