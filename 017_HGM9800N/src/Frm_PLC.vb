@@ -351,7 +351,7 @@ Public Class Frm_PLC
                 End If
             ElseIf ptInPanel.X < 30 Then
                 If FLPMain.HorizontalScroll.Value > FLPMain.HorizontalScroll.Minimum Then
-                    FLPMain.HorizontalScroll.Value = FLPMain.HorizontalScroll.Value - FLPMain.HorizontalScroll.SmallChange
+                    FLPMain.HorizontalScroll.Value = Math.Max(FLPMain.HorizontalScroll.Minimum, FLPMain.HorizontalScroll.Value - FLPMain.HorizontalScroll.SmallChange)
                 End If
 
             End If
