@@ -238,6 +238,38 @@ Public Class Part9x00Tests
     End Sub
 
     <Fact>
+    Public Sub HGM9800N_WriteChars_WritesTheAsciiCodesBetweenTheOtherAndTheLabelCodes()
+        ' The code table goes out only over USB: a stand-in of its own behind the USB stand-in.
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Dim usb As New StandIn.ControllerDevice("HPC9800", 0, "1.0")
+        usb.Start(0, port)
+        Environment.SetEnvironmentVariable("IGMP6_USB", "127.0.0.1:" & port)
+        Dim contr As HGM9800N.HGM9800N = New9800N()
+        Try
+            Common.ComStyle = 2 : Common.USB_Com = True : Common.Com_Err = False
+            HGM9800N.Define_9800N.StrWord = "" : HGM9800N.Define_9800N.StrWordUcode = ""
+            HGM9800N.Define_9800N.OtherStrWord = "中" : HGM9800N.Define_9800N.OtherStrWordUcode = "4E2D"
+            HGM9800N.Define_9800N.OtherStrAsc = "b" : HGM9800N.Define_9800N.OtherStrAscUcode = "0062"
+            HGM9800N.Define_9800N.LabelStrWord = "标" : HGM9800N.Define_9800N.LabelStrWordUcode = "6807"
+            HGM9800N.Define_9800N.WStrWordUcodeFlag = False
+            HGM9800N.Define_9800N.WriteChinese = False : HGM9800N.Define_9800N.WriteOther = False
+            Cycle(contr, Sub() Common.ComCmd.WriteChars = True, Function() Common.ComCmd.WriteChars)
+            ' The counts 1, 1, 1 from register 20001, then the codes in the order ReadUCodeF reads them back.
+            Assert.Equal(CByte(1), usb.Bytes(&H4E20UI + 2 + 3))
+            Dim codes() As Byte = {&H4E, &H2D, 0, &H62, &H68, 7}
+            For i As Integer = 0 To codes.Length - 1
+                Assert.Equal(codes(i), usb.Bytes(CUInt(&H4E20UI + 8 + i)))
+            Next
+        Finally
+            Common.USB_Com = False
+            Common.ComStyle = 3
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub HGM9800N_CalibrationPage_BatVoltBoxBesideItsCaption_SetWritesRegister9017()
         UseStandIn()
         Dim contr As HGM9800N.HGM9800N = New9800N()
