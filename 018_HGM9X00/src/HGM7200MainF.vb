@@ -1159,7 +1159,12 @@ Module HGM7200MainF
         Dim ulenAddr As UShort
         If WStrWordUcodeFlag = True Then
             ulenAddr = 2
-            ReadWriteData(0, 6, ChineseUcode_Addr, Len(StrWord), 0)
+            If Not ReadWriteData(0, 6, ChineseUcode_Addr, Len(StrWord), 0) Then
+                MsgBox(Info(ParaSet.info_Text.写入数据失败), MsgBoxStyle.OkOnly)
+                Frm_Translate.Button2.Enabled = True
+                WorkNum = 0
+                Exit Sub
+            End If
         Else
             ulenAddr = 2
         End If
@@ -1170,10 +1175,10 @@ Module HGM7200MainF
             Exit Sub
         End If
         If WStrWordUcodeFlag = True Then
-            ByteNum = StrWordUcode + OtherStrWordUcode + LabelStrWordUcode
+            ByteNum = StrWordUcode + OtherStrWordUcode + OtherStrAscUcode + LabelStrWordUcode
             ulenAddr = 8
         Else
-            ByteNum = OtherStrWordUcode + LabelStrWordUcode
+            ByteNum = OtherStrWordUcode + OtherStrAscUcode + LabelStrWordUcode
             ' Here the StrWord codes from +8 are left in place, two bytes per character, and only
             ' the other and label codes are written after them.
             ulenAddr = Len(StrWord) * 2 + 8
