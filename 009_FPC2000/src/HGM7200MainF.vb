@@ -975,7 +975,12 @@ Module HGM7200MainF
         Dim kk As UInt16 = 0
         If (WStrWordUcodeFlag = True) Then
             kk = 2
-            ReadWriteData(0, 6, ChineseUcode_Addr, Len(StrWord), 0)
+            If Not ReadWriteData(0, 6, ChineseUcode_Addr, Len(StrWord), 0) Then
+                MsgBox(Common.Info(info_Text.写入数据失败), MsgBoxStyle.OkOnly)
+                Frm_Translate.Button2.Enabled = True
+                WorkNum = 0
+                Exit Sub
+            End If
         Else
             kk = 2
         End If
@@ -985,12 +990,12 @@ Module HGM7200MainF
             WorkNum = 0
         Else
             If (WStrWordUcodeFlag = True) Then
-                ByteNum = StrWordUcode + OtherStrWordUcode + LabelStrWordUcode
+                ByteNum = StrWordUcode + OtherStrWordUcode + OtherStrAscUcode + LabelStrWordUcode
                 kk = 8
             Else
                 ' Without the flag, StrWord's codes are not resent, so writing starts after them
                 ' at 8 + Len(StrWord) * 2.
-                ByteNum = OtherStrWordUcode + LabelStrWordUcode
+                ByteNum = OtherStrWordUcode + OtherStrAscUcode + LabelStrWordUcode
                 kk = Len(StrWord) * 2 + 8
             End If
             ' With nothing to send, the second write is skipped, but the tables still count as
