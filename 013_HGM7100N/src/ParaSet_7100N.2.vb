@@ -1129,7 +1129,7 @@ Partial Module ParaSet_7100N
 	''' speed, battery voltage and active power.
 	''' </summary>
 	Public ReadOnly Display_Item_C() As String = New String(22) {"市电UA", "市电UB", "市电UC", "市电UAB", "市电UBC", "市电UCA", "市电频率", "发电UA", "发电UB", "发电UC", "发电UAB", "发电UBC", "发电UCA", "发电频率", "A相电流", "B相电流", "C相电流", "水温", "油压", "燃油位", "转速", "电池电压", "有功功率"}
-	Public ReadOnly Display_Item_TW() As String = New String(22) {"市電UA", "市發電UB", "市發電UC", "市發電UAB", "市發電UBC", "市發電UCA", "市發電頻率", "發電UA", "發電UB", "發電UC", "發電UAB", "發電UBC", "發電UCA", "發電頻率", "A相電流", "B相電流", "C相電流", "水溫", "油壓", "燃油位", "轉速", "電池電壓", "有功功率"}
+	Public ReadOnly Display_Item_TW() As String = New String(22) {"市電UA", "市電UB", "市電UC", "市電UAB", "市電UBC", "市電UCA", "市電頻率", "發電UA", "發電UB", "發電UC", "發電UAB", "發電UBC", "發電UCA", "發電頻率", "A相電流", "B相電流", "C相電流", "水溫", "油壓", "燃油位", "轉速", "電池電壓", "有功功率"}
 	Public ReadOnly Display_Item_E() As String = New String(22) {"Mains UA", "Mains UB", "Mains UC", "Mains UAB", "Mains UBC", "Mains UCA", "Mains Frequency", "Gen UA", "Gen UB", "Gen UC", "Gen UAB", "Gen UBC", "Gen UCA", "Gen Frequency", "Current A", "Current B", "Current C", "Temperature", "Pressure", "Fuel Level", "Engine Speed", "Battery Voltage", "Active Power"}
 	''' <summary>
 	''' Index 0 selects the four-item home page and 1 the eight-item page.
