@@ -571,6 +571,9 @@ Public Class Frm_4LoadLevels
             End If
             Me.Label22.Text = Format$(Me.TrackBar3.Value / 10, "###0.0") & "%(" & Format$(WuGong * Me.TrackBar3.Value / 1000.0F, "0.0") & "kvar " & Format$(PF1, "0.00") & " lag)"
             H7Value = CInt(PF1 * 1000.0F) / 1000
+            If Me.RadioButton4.Checked() Then
+                TrackBar2_ValueChanged(sender, e)
+            End If
         ElseIf ComboBox1.SelectedIndex = 1 Then
             ' Label13 and Label14 mark the left and right ends of the -1000..1000 slider, and are
             ' visible only in mode 1.
