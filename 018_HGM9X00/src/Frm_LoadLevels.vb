@@ -286,7 +286,7 @@ Public Class Frm_LoadLevels
                         Label22.Text = Format(TrackBar3.Value / 1000, "###0.00") & " lag(" & Format(TmpGy, "###0.0") & " kvar:" & Format(TmpGy / TmpWuGong * 100, "0.0") & "%)"
                         H7Value = CInt(TmpGy / TmpWuGong * 10000) / 10000
                     ElseIf TmpGy / TmpWuGong * 100 > 100 Then
-                        If TmpYouGong <> 0 And TrackBar3.Value <> 100 Then
+                        If TmpYouGong <> 0 And TrackBar3.Value <> 1000 Then
                             ' When the requested kvar would pass rated, active power is pulled
                             ' back to where rated kvar meets this pf. Example: 75 kvar rated, 100
                             ' kW rated and slider 600 give 75 / 1.333 = 56.25 kW, so TrackBar2
@@ -421,7 +421,7 @@ Public Class Frm_LoadLevels
                         Label22.Text = Format(TrackBar3.Value / 1000, "0.00") & " lag(" & Format(TmpGy, "0.0") & " kvar:" & Format(TmpGy / IndataConfig(1020) * 100, "0.0") & "%)"
                         H7Value = CInt(TmpGy / IndataConfig(1020) * 1000) / 1000
                     ElseIf TmpGy / IndataConfig(1020) * 100 > 100 Then
-                        If IndataConfig(1019) <> 0 And TrackBar3.Value <> 100 Then
+                        If IndataConfig(1019) <> 0 And TrackBar3.Value <> 1000 Then
                             TrackBar2.Value = (IndataConfig(1020) * TrackBar3.Value * 1000) / (IndataConfig(1019) * Math.Sqrt(1000 * 1000 - TrackBar3.Value * TrackBar3.Value))
                         End If
                         If TmpGy > IndataConfig(1020) Then
@@ -546,6 +546,9 @@ Public Class Frm_LoadLevels
             End If
             Label22.Text = Format(TrackBar3.Value / 10, "###0.0") & "%(" & Format(TmpGy * TrackBar3.Value / 1000, "0.0") & "kvar " & Format(TmpWg, "0.00") & " lag)"
             H7Value = CInt(TmpWg * 1000) / 1000
+            If RadioButton4.Checked = True Then
+                TrackBar2_ValueChanged(sender, e)
+            End If
 
         ElseIf Me.ComboBox1.SelectedIndex = 1 Then   '市电
             If InitValue(1) = 0 Then
