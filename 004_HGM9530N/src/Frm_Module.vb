@@ -381,9 +381,9 @@ Public Class Frm_Module
         If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Or (Asc(e.KeyChar) >= 97 And Asc(e.KeyChar) <= 102) Or (Asc(e.KeyChar) >= 65 And Asc(e.KeyChar) <= 70) Then
 
         Else
-            ' A character outside 0-9, a-f and A-F is replaced by "0" rather than dropped.
+            ' A character outside 0-9, a-f and A-F is dropped.
             ' MaxLength 2 still caps each box at two characters.
-            e.KeyChar = "0"
+            e.Handled = True
         End If
     End Sub
 
