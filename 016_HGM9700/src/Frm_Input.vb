@@ -124,9 +124,19 @@ Partial Public Class Frm_Input
 
 
             ' Each assignment raises SelectedIndexChanged. JC_ITEM then checks the value against
-            ' the other nine boxes as they stand at that moment, where later boxes still hold
-            ' their previous selection, and against inputs 11 to 15. The handler then shows or
-            ' hides the rest of that input's controls.
+            ' the other nine boxes as they stand at that moment, and against inputs 11 to 15.
+            ' Boxes not yet reloaded are cleared to -1 first, so they never clash. The handler
+            ' then shows or hides the rest of that input's controls.
+            cboInput_1.SelectedIndex = -1
+            cboInput_2.SelectedIndex = -1
+            cboInput_3.SelectedIndex = -1
+            cboInput_4.SelectedIndex = -1
+            cboInput_5.SelectedIndex = -1
+            cboInput_6.SelectedIndex = -1
+            cboInput_7.SelectedIndex = -1
+            cboInput_8.SelectedIndex = -1
+            cboInput_9.SelectedIndex = -1
+            cboInput_10.SelectedIndex = -1
             cboInput_1.SelectedIndex = BigConfig_Input.ConfigList(0).IndataValue
             cboInput_2.SelectedIndex = BigConfig_Input.ConfigList(15).IndataValue
             cboInput_3.SelectedIndex = BigConfig_Input.ConfigList(30).IndataValue
