@@ -92,8 +92,17 @@ Partial Class Frm_EXPInput1_8
             Me.TrackBar8.Value = BigConfig_EXPInput.ConfigList(111).IndataValue
 
             ' Setting SelectedIndex raises SelectedIndexChanged, so each assignment runs the
-            ' duplicate check against the other seven lists as they stand at that moment. A clash
-            ' found here is reset, and the reset value is what WriteValue later stores.
+            ' duplicate check against the other seven lists as they stand at that moment. Lists
+            ' not yet reloaded are cleared to -1 first, so they never clash. A clash found here is
+            ' reset, and the reset value is what WriteValue later stores.
+            Me.cboInput_1.SelectedIndex = -1
+            Me.cboInput_2.SelectedIndex = -1
+            Me.cboInput_3.SelectedIndex = -1
+            Me.cboInput_4.SelectedIndex = -1
+            Me.cboInput_5.SelectedIndex = -1
+            Me.cboInput_6.SelectedIndex = -1
+            Me.cboInput_7.SelectedIndex = -1
+            Me.cboInput_8.SelectedIndex = -1
             Me.cboInput_1.SelectedIndex = BigConfig_EXPInput.ConfigList(2).IndataValue
             Me.cboInput_2.SelectedIndex = BigConfig_EXPInput.ConfigList(17).IndataValue
             Me.cboInput_3.SelectedIndex = BigConfig_EXPInput.ConfigList(32).IndataValue
