@@ -114,8 +114,16 @@ Friend Class Frm_EXPInput9_16
             TrackBar8.Value = BigConfig_EXPInput.ConfigList(231).IndataValue
 
             ' Each assignment raises SelectedIndexChanged. JC_ITEM therefore runs while loading,
-            ' against whatever the other boxes hold at that moment. It may warn and revert a
-            ' stored value.
+            ' against whatever the other boxes hold at that moment; boxes not yet reloaded are
+            ' cleared to -1 first, so they never clash. It may warn and revert a stored value.
+            cboInput_1.SelectedIndex = -1
+            cboInput_2.SelectedIndex = -1
+            cboInput_3.SelectedIndex = -1
+            cboInput_4.SelectedIndex = -1
+            cboInput_5.SelectedIndex = -1
+            cboInput_6.SelectedIndex = -1
+            cboInput_7.SelectedIndex = -1
+            cboInput_8.SelectedIndex = -1
             cboInput_1.SelectedIndex = BigConfig_EXPInput.ConfigList(122).IndataValue
             cboInput_2.SelectedIndex = BigConfig_EXPInput.ConfigList(137).IndataValue
             cboInput_3.SelectedIndex = BigConfig_EXPInput.ConfigList(152).IndataValue
