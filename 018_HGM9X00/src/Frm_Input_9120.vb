@@ -175,7 +175,11 @@ Friend Class Frm_Input_9120
         ' Setting SelectedIndex raises SelectedIndexChanged, so the duplicate check and the
         ' visibility switching also run here. If the stored data already holds a clash, the
         ' warning appears and the later box is reverted. Each list must be filled before this
-        ' runs, because an index at or beyond Items.Count throws.
+        ' runs, because an index at or beyond Items.Count throws. Boxes not yet reloaded are
+        ' cleared to -1 first, so they never clash.
+        ComboBox2.SelectedIndex = -1
+        ComboBox7.SelectedIndex = -1
+        ComboBox12.SelectedIndex = -1
         ComboBox2.SelectedIndex = CInt(IndataConfig(504))
         ComboBox7.SelectedIndex = CInt(IndataConfig(519))
         ComboBox12.SelectedIndex = CInt(IndataConfig(534))
