@@ -1001,7 +1001,7 @@ l1:
                 ' Records lie 1506 registers apart from 30002, and only the first six of each are
                 ' read. Record index 2 starts at 33014.
                 If Not ReadWriteData(ModAddr, 3, 30000 + 2 + y * i, 6) Then Return False
-                ProgressBar.Value = 40 + 10 * (i + 1)
+                ProgressBar.Value = Math.Min(40 + 10 * (i + 1), ProgressBar.Maximum)
                 ' Registers 0 and 1 of the six are not decoded. Register 2 holds type and code,
                 ' and 3 to 5 hold date and time as in ReadEventlog.
                 ValueEvent = InData(2) Mod 256
