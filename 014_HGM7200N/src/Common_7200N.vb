@@ -912,7 +912,7 @@ L1:
             For i As Short = 0 To EventCount - 1 '大地址循环
                 '循环读取，每次一个大地址共6个寄存器 30002开始每个大地址之间相差1506个寄存器
                 If ReadWriteData(ModAddr, 3, 30002 + Eventall_AddrOffset * i, 6, 0) = False Then Return False
-                ProgressBar.Value = 40 + (10 * (i + 1))
+                ProgressBar.Value = Math.Min(40 + (10 * (i + 1)), ProgressBar.Maximum)
                 Dim EventIndex As Integer = InData(2) Mod 256
                 Dim TmpByte As Byte
                 ' Registers 2 to 5 of the block use the same type, item, date and time layout as
