@@ -123,6 +123,17 @@ Public Class Part9530Tests
         sync.ConfigList(69).IndataValue = 1 : sync.ConfigList(70).IndataValue = 600
         OpenNode(contr, "LoadLevels").Close()
         Assert.InRange(CInt(sync.ConfigList(70).IndataValue), 595, 605)
+
+        ' Mains mode at 50 % of 100 kW with pf 0.80 entered (70 = 375 of 100 kvar): choosing mode 0
+        ' (ratings 100 kW / 100 kvar) stores the 37.5 kvar that pf needs, not the pf 0.53.
+        sync.ConfigList(75).IndataValue = 100 : sync.ConfigList(76).IndataValue = 100
+        HGM9700.Define_9700.BigConfig_Load.ConfigList(3).IndataValue = 100
+        sync.ConfigList(67).IndataValue = 1 : sync.ConfigList(68).IndataValue = 500
+        sync.ConfigList(69).IndataValue = 1 : sync.ConfigList(70).IndataValue = 375
+        page = OpenNode(contr, "LoadLevels")
+        CType(page.Controls.Find("ComboBox1", True)(0), ComboBox).SelectedIndex = 0
+        page.Close()
+        Assert.Equal(375, CInt(sync.ConfigList(70).IndataValue))
     End Sub
 
     <Fact>
