@@ -134,6 +134,17 @@ Public Class Part9530Tests
         CType(page.Controls.Find("ComboBox1", True)(0), ComboBox).SelectedIndex = 0
         page.Close()
         Assert.Equal(375, CInt(sync.ConfigList(70).IndataValue))
+
+        ' Module page: "1" then "g" typed in the first MAC box stores 0x01; the "g" is dropped, not
+        ' turned into a "0" (0x10).
+        page = OpenNode(contr, "Module")
+        Dim mac As Control = page.Controls.Find("MAC1", True)(0)
+        mac.Text = ""
+        For Each ch As Char In "1g"       ' the characters as the keyboard delivers them (WM_CHAR)
+            mac.GetType().GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(mac, {Message.Create(mac.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)})
+        Next
+        page.Close()
+        Assert.Equal(1, CInt(HGM9700.Define_9700.BigConfig_Module.ConfigList(11).IndataValue))
     End Sub
 
     <Fact>
