@@ -474,6 +474,7 @@ ReadError:
                 ReceiveNum = Data_Sum
             End If
 
+            RetryNum = 3
             Do
 
                 ReadPLCData = False
@@ -625,6 +626,7 @@ ReadError:
                 RetryNum = RetryNum - 1
                 If RetryNum <= 0 Then Exit Do
             Loop
+            If Not ReadPLCData Then Exit Do
             If (Data_Sum > MaxRegNum) And (FunNum <> 1) And (FunNum <> 5) And (FunNum <> 6) Then   '读取总数超过一次最大帧数，则分次读取
                 ByteStartAddr = ByteStartAddr + MaxRegNum      '每读取一次，则地址增加一帧的寄存器数
                 Data_Sum = Data_Sum - MaxRegNum
