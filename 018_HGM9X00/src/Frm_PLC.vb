@@ -353,11 +353,11 @@ Public Class Frm_PLC
             Dim pt As Point = Me.FLPMain.PointToClient(New Point(e.X, e.Y))    '获取对应的位置
             If pt.X > Me.FLPMain.Width - 30 Then
                 If Me.FLPMain.HorizontalScroll.Value < Me.FLPMain.HorizontalScroll.Maximum Then
-                    Me.FLPMain.HorizontalScroll.Value += Me.FLPMain.HorizontalScroll.SmallChange
+                    Me.FLPMain.HorizontalScroll.Value = Math.Min(Me.FLPMain.HorizontalScroll.Value + Me.FLPMain.HorizontalScroll.SmallChange, Me.FLPMain.HorizontalScroll.Maximum)
                 End If
             ElseIf pt.X < 30 Then
                 If Me.FLPMain.HorizontalScroll.Value > Me.FLPMain.HorizontalScroll.Minimum Then
-                    Me.FLPMain.HorizontalScroll.Value -= Me.FLPMain.HorizontalScroll.SmallChange
+                    Me.FLPMain.HorizontalScroll.Value = Math.Max(Me.FLPMain.HorizontalScroll.Value - Me.FLPMain.HorizontalScroll.SmallChange, Me.FLPMain.HorizontalScroll.Minimum)
                 End If
             End If
         End If
