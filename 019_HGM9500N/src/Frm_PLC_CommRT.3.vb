@@ -35,7 +35,7 @@ Partial Public Class Frm_PLC_CommRT
         n = Array.IndexOf(data1, t)
         Select Case type1(n).SelectedIndex
             Case 0
-                LastSelect1(n).VarXIndex = t.SelectedIndex
+                If t.SelectedIndex >= 0 Then LastSelect1(n).VarXIndex = t.SelectedIndex
             Case 1
                 ' An empty field is written back as 0 so the stored value and the shown text
                 ' agree. Changing Text raises this handler again, and the second pass finds a
@@ -47,14 +47,14 @@ Partial Public Class Frm_PLC_CommRT
                 LastSelect1(n).VarXConstValue = Val(t.Text)
 
             Case 2
-                LastSelect1(n).VarXMeasureIndex = t.SelectedIndex
+                If t.SelectedIndex >= 0 Then LastSelect1(n).VarXMeasureIndex = t.SelectedIndex
             Case 3
                 If t.Text = "" Then t.Text = 0
                 ' Parameter addresses are capped at 16 bits. For example, "70000" becomes 65535.
                 If Val(t.Text) > System.UInt16.MaxValue Then t.Text = System.UInt16.MaxValue
                 LastSelect1(n).VarXParameterAddress = Val(t.Text)
             Case 4
-                LastSelect1(n).VarXCommRTIndex = t.SelectedIndex
+                If t.SelectedIndex >= 0 Then LastSelect1(n).VarXCommRTIndex = t.SelectedIndex
         End Select
 
 
