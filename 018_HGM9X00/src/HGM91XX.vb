@@ -250,11 +250,11 @@ Public Class HGM91XX
                                      "237 Reserved", "238 Reserved", "239 Reserved"}
     Public Overrides ReadOnly Property Output_E() As String()
         Get
-            ' This getter keys on InitValue(0), not ConName, so it does not depend on ConName and
-            ' works while ConName is Nothing. It has the same three outcomes as the Simplified
-            ' getter: "20" restores mains text, "10" reserves it, anything else keeps the last
-            ' state.
-            If InitValue(0).EndsWith("20") Then
+            ' Like the Chinese getters, this one keys on ConName; only while ConName is Nothing does
+            ' it use InitValue(0). It has the same three outcomes as the Simplified getter: "20"
+            ' restores mains text, "10" reserves it, anything else keeps the last state.
+            Dim strVariant As String = If(_ConName, InitValue(0))
+            If strVariant.EndsWith("20") Then
                 _Output_E(31) = "031 Close Mains Output"
                 _Output_E(46) = "046 Mains Ok"
                 _Output_E(125) = "125 Mains Inactive"
@@ -265,7 +265,7 @@ Public Class HGM91XX
                 _Output_E(130) = "130 Phase Sequence Wrong"
                 _Output_E(131) = "131 Mains Loss of Phase"
                 _Output_E(235) = "235 Mains load"
-            ElseIf InitValue(0).EndsWith("10") Then
+            ElseIf strVariant.EndsWith("10") Then
                 _Output_E(31) = "031 Reserved"
                 _Output_E(46) = "046 Reserved"
                 _Output_E(125) = "125 Reserved"
@@ -1318,13 +1318,10 @@ Public Class HGM91XX
 
             End If
 
-            ' Each of the seven inputs prints four lines: type, range, action, then the function
-            ' line last. Inputs start every 15 registers (504, 519 … 594). Each case writes into
-            ' the slot where the previous pass left strInputDefine, so the function text picked at
-            ' an input's first register ends up after its action line. Each input uses seven
-            ' slots; three stay Nothing and the writer drops them. Changing the order of these
-            ' cases or their increments changes which text survives in each slot. Registers in
-            ' 504–623 not listed in a case are skipped.
+            ' Each of the seven inputs prints four lines in register order: function, type, range,
+            ' action. Inputs start every 15 registers (504, 519 … 594). The slot left before the
+            ' function line stays Nothing and the writer drops it. Registers in 504–623 not listed
+            ' in a case are skipped.
             For i = 504 To 623
                 Select Case i
                     ' Function labels come from the ConfigControl lists. Labels 15, 16, 39, 45 and
@@ -1344,18 +1341,18 @@ Public Class HGM91XX
                         j = j + 1
 
                     Case 505, 520, 535, 550, 565, 580, 595
-                        ' This overwrites the slot that held the function text from the previous
-                        ' register, as described at the loop head.
-                        ArrayDeviceText(j) = GetName(i) & " = " & CH_EN_TW(IndataConfig(i), ParaSet.InputAv_C, ParaSet.InputAv_E, ParaSet.InputAv_TW)
                         j = j + 1
+                        ArrayDeviceText(j) = GetName(i) & " = " & CH_EN_TW(IndataConfig(i), ParaSet.InputAv_C, ParaSet.InputAv_E, ParaSet.InputAv_TW)
+                        Continue For
 
                     Case 506, 521, 536, 551, 566, 581, 596
-                        ArrayDeviceText(j) = GetName(i) & " = " & CH_EN_TW(IndataConfig(i), ParaSet.InputRanage_C, ParaSet.InputRanage_E, ParaSet.InputRanage_TW)
                         j = j + 1
+                        ArrayDeviceText(j) = GetName(i) & " = " & CH_EN_TW(IndataConfig(i), ParaSet.InputRanage_C, ParaSet.InputRanage_E, ParaSet.InputRanage_TW)
+                        Continue For
                     Case 507, 522, 537, 552, 567, 582, 597
-                        ' There is no increment in this case, so the function text lands in the
-                        ' slot right after this action line.
+                        j = j + 1
                         ArrayDeviceText(j) = GetName(i) & " = " & CH_EN_TW(IndataConfig(i), ParaSet.Action_C, ParaSet.Action_E, ParaSet.Action_TW)
+                        Continue For
                     Case Else
                         Continue For
                 End Select
@@ -1623,11 +1620,13 @@ Public Class HGM91XX
             ' The title (y 10) and page number (y 30) are at fixed positions, not relative to the
             ' margins. The page number's x is MarginBounds.Width - 100. Only the body rows use the
             ' computed margins.
-            ev.Graphics.DrawString("HGM9120模块配置清单", _
-New Font("Arial", 14), Brushes.Black, leftMargin, _
+            Using titleFont As New Font("Arial", 14), pageFont As New Font("Arial", 10)
+                ev.Graphics.DrawString("HGM9120模块配置清单", _
+titleFont, Brushes.Black, leftMargin, _
 10, New StringFormat())
-            ' The page number's x position is measured from the margin width, not the page width.
-            ev.Graphics.DrawString("第" & PageNum & "页", New Font("Arial", 10), Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+                ' The page number's x position is measured from the margin width, not the page width.
+                ev.Graphics.DrawString("第" & PageNum & "页", pageFont, Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+            End Using
             ' Rows below half of linesPerPage go in the left column. The rest restart at topMargin
             ' in a right column, offset 400 on page 2 and 300 on every other page. With 126 rows,
             ' rows 0–62 are on the left and rows 63–125 on the right, at positions computed from
@@ -1659,10 +1658,12 @@ New Font("Arial", 14), Brushes.Black, leftMargin, _
             End While
         ElseIf InitValue(1) = 2 Then
 
-            ev.Graphics.DrawString("HGM9120模塊配置清單", _
-New Font("Arial", 14), Brushes.Black, leftMargin, _
+            Using titleFont As New Font("Arial", 14), pageFont As New Font("Arial", 10)
+                ev.Graphics.DrawString("HGM9120模塊配置清單", _
+titleFont, Brushes.Black, leftMargin, _
              10, New StringFormat())
-            ev.Graphics.DrawString("第" & PageNum & "頁", New Font("Arial", 10), Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+                ev.Graphics.DrawString("第" & PageNum & "頁", pageFont, Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+            End Using
             While count < linesPerPage
                 line = streamToPrint.ReadLine()
                 If line Is Nothing Then
@@ -1688,10 +1689,12 @@ New Font("Arial", 14), Brushes.Black, leftMargin, _
             End While
         Else
 
-            ev.Graphics.DrawString("HGM9120 Configuration", _
-New Font("Arial", 14), Brushes.Black, leftMargin, _
+            Using titleFont As New Font("Arial", 14), pageFont As New Font("Arial", 10)
+                ev.Graphics.DrawString("HGM9120 Configuration", _
+titleFont, Brushes.Black, leftMargin, _
 10, New StringFormat())
-            ev.Graphics.DrawString("Page " & PageNum, New Font("Arial", 10), Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+                ev.Graphics.DrawString("Page " & PageNum, pageFont, Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+            End Using
             While count < linesPerPage
                 line = streamToPrint.ReadLine()
                 If line Is Nothing Then
