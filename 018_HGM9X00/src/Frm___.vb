@@ -7,10 +7,10 @@ Partial Public Class Frm_实时1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Alarms snapshot from the previous call, same 6 x 51 shape; AlarmsDisplay compares against it
+    ''' Alarms snapshot from the previous call, same 6 x 816 shape; AlarmsDisplay compares against it
     ''' to decide which lists to rebuild.
     ''' </summary>
-    Public ActionStr(5, 50) As String '动作记录'
+    Public ActionStr(5, 815) As String '动作记录'
 
     Friend WithEvents ListBox5 As System.Windows.Forms.ListBox
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
@@ -25,9 +25,9 @@ Partial Public Class Frm_实时1
 
     Public Sub AlarmsDisplay()
 
-        ' Row is the alarm category from ActionType (0 shutdown to 4 indication); each row holds
-        ' at most 51 names, filled from slot 0 upward in action-number order.
-        Dim Alarms(5, 50) As String
+        ' Row is the alarm category from ActionType (0 shutdown to 4 indication); each row has room
+        ' for every action, filled from slot 0 upward in action-number order.
+        Dim Alarms(5, 815) As String
         ' StrData(i) is the name of action i, read with an offset of 16, so action 0 uses
         ' GetActionName(16) and action 815 uses GetActionName(831).
         Dim StrData(815) As String
