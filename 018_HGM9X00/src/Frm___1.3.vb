@@ -94,9 +94,9 @@ Partial Class Frm_实时1_9120
     End Sub
 
     Sub AlarmsDisplay()
-        ' Action holds rows 0 to 5 with 51 slots each, and ActionNo holds one counter per row.
+        ' Action holds rows 0 to 5 with 544 slots each, and ActionNo holds one counter per row.
         ' Rows 0 to 4 feed ListBox1 to ListBox5 in that order.
-        Dim Action(5, 50) As String : Dim ActionNo(5) As Byte : Dim ActionNo1(543) As String
+        Dim Action(5, 543) As String : Dim ActionNo(5) As Byte : Dim ActionNo1(543) As String
         Dim i As UShort, j As UShort
 
         ' On a communication error, all lists and headers are hidden. Their contents and ActionStr
@@ -128,9 +128,9 @@ Partial Class Frm_实时1_9120
                 End If
             Next
 
-            ' Each list is rebuilt only when one of its 51 slots differs from the previous
+            ' Each list is rebuilt only when one of its slots differs from the previous
             ' pass. An unchanged list is left untouched between refreshes.
-            For j = 0 To 50
+            For j = 0 To UBound(ActionStr, 2)
                 If ActionStr(0, j) <> Action(0, j) Then
                     ListBox1.Items.Clear()
                     For i = 1 To ActionNo(0)
@@ -139,7 +139,7 @@ Partial Class Frm_实时1_9120
                     Exit For
                 End If
             Next
-            For j = 0 To 50
+            For j = 0 To UBound(ActionStr, 2)
                 If ActionStr(1, j) <> Action(1, j) Then
                     ListBox2.Items.Clear()
                     For i = 1 To ActionNo(1)
@@ -148,7 +148,7 @@ Partial Class Frm_实时1_9120
                     Exit For
                 End If
             Next
-            For j = 0 To 50
+            For j = 0 To UBound(ActionStr, 2)
                 If ActionStr(2, j) <> Action(2, j) Then
                     ListBox3.Items.Clear()
                     For i = 1 To ActionNo(2)
@@ -157,7 +157,7 @@ Partial Class Frm_实时1_9120
                     Exit For
                 End If
             Next
-            For j = 0 To 50
+            For j = 0 To UBound(ActionStr, 2)
                 If ActionStr(3, j) <> Action(3, j) Then
                     ListBox4.Items.Clear()
                     For i = 1 To ActionNo(3)
@@ -166,7 +166,7 @@ Partial Class Frm_实时1_9120
                     Exit For
                 End If
             Next
-            For j = 0 To 50
+            For j = 0 To UBound(ActionStr, 2)
                 If ActionStr(4, j) <> Action(4, j) Then
                     ListBox5.Items.Clear()
                     For i = 1 To ActionNo(4)
