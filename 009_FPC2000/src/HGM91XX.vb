@@ -1192,12 +1192,13 @@ Public Class HGM91XX
 
 
     ''' <summary>
-    ''' This getter chooses by the trailing digits of InitValue(0), not by _ConName, so changing
-    ''' ConName alone does not change this list.
+    ''' Like the Chinese getters, this one chooses by the trailing digits of _ConName; only while
+    ''' _ConName is Nothing does it use InitValue(0).
     ''' </summary>
     Public Overrides ReadOnly Property Output_E() As String()
         Get
-            If InitValue(0).EndsWith("20") Then
+            Dim strVariant As String = If(_ConName, InitValue(0))
+            If strVariant.EndsWith("20") Then
                 _Output_E(31) = "031 Close Mains Output" '市电合闸输出
                 _Output_E(46) = "046 Mains Ok" '市电正常输出
                 _Output_E(125) = "125 Mains Inactive" '无市电
@@ -1208,7 +1209,7 @@ Public Class HGM91XX
                 _Output_E(130) = "130 Phase Sequence Wrong" '市电相序错误
                 _Output_E(131) = "131 Mains Loss of Phase" '市电缺相
                 _Output_E(235) = "235 Mains load" '市电带载
-            ElseIf InitValue(0).EndsWith("10") Then
+            ElseIf strVariant.EndsWith("10") Then
                 _Output_E(31) = "031 Reserved" '市电合闸输出
                 _Output_E(46) = "046 Reserved" '市电正常输出
                 _Output_E(125) = "125 Reserved" '无市电
@@ -2230,13 +2231,17 @@ Public Class HGM91XX
                         End If
                         iTemp += 1
                     Case 1, 16, 31, 46, 61, 76, 91
+                        iTemp += 1
                         PrintC(iTemp) = GetName(iStartandStop) & " = " & CH_EN_TW(IndataConfig(iStartandStop), ParaSet.InputAv_C, ParaSet.InputAv_E, ParaSet.InputAv_TW)
-                        iTemp += 1
+                        Continue For
                     Case 2, 17, 32, 47, 62, 77, 92
-                        PrintC(iTemp) = GetName(iStartandStop) & " = " & CH_EN_TW(IndataConfig(iStartandStop), ParaSet.InputRanage_C, ParaSet.InputRanage_E, ParaSet.InputRanage_TW)
                         iTemp += 1
+                        PrintC(iTemp) = GetName(iStartandStop) & " = " & CH_EN_TW(IndataConfig(iStartandStop), ParaSet.InputRanage_C, ParaSet.InputRanage_E, ParaSet.InputRanage_TW)
+                        Continue For
                     Case 3, 18, 33, 48, 63, 78, 93
+                        iTemp += 1
                         PrintC(iTemp) = GetName(iStartandStop) & " = " & CH_EN_TW(IndataConfig(iStartandStop), ParaSet.Action_C, ParaSet.Action_E, ParaSet.Action_TW)
+                        Continue For
                     Case 4, 6, 7, 8, 9, 10, 11, 12, 13, 14, 19, 21, 22, 23, 24, 25, 26, 27, 28, 29, 34, 36, 37, 38, 39, 40, 41, 42, 43, 44, 49, 51, 52, 53, 54, 55, 56, 57, 58, 59, 64, 66, 67, 68, 69, 70, 71, 72, 73, 74, 79, 81, 82, 83, 84, 85, 86, 87, 88, 89
                         Continue For
                     Case Else
@@ -2478,10 +2483,12 @@ Public Class HGM91XX
         If InitValue(1) = 0 Then
             ' The title is drawn at the fixed height 10 and the page number at a height of 30, 100
             ' units in from the margin width. Neither depends on the margin top.
-            ev.Graphics.DrawString("HGM9120模块配置清单", New System.Drawing.Font("Arial", 14), _
+            Using titleFont As New System.Drawing.Font("Arial", 14), pageFont As New System.Drawing.Font("Arial", 10)
+                ev.Graphics.DrawString("HGM9120模块配置清单", titleFont, _
               System.Drawing.Brushes.Black, left, 10, New StringFormat())
-            ev.Graphics.DrawString("第" & PageNum & "页", New System.Drawing.Font("Arial", 10), _
+                ev.Graphics.DrawString("第" & PageNum & "页", pageFont, _
             System.Drawing.Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+            End Using
             Do While intLine < nperpage
                 ' Lines are read one after another from the shared reader. Each page continues
                 ' where the previous page stopped, so pages must be rendered in order within one
@@ -2508,10 +2515,12 @@ Public Class HGM91XX
                 intLine += 1
             Loop
         ElseIf InitValue(1) = 2 Then
-            ev.Graphics.DrawString("HGM9120模塊配置清單", New System.Drawing.Font("Arial", 14), _
+            Using titleFont As New System.Drawing.Font("Arial", 14), pageFont As New System.Drawing.Font("Arial", 10)
+                ev.Graphics.DrawString("HGM9120模塊配置清單", titleFont, _
                         System.Drawing.Brushes.Black, left, 10, New StringFormat())
-            ev.Graphics.DrawString("第" & PageNum & "頁", New System.Drawing.Font("Arial", 10), _
+                ev.Graphics.DrawString("第" & PageNum & "頁", pageFont, _
             System.Drawing.Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+            End Using
             Do While intLine < nperpage
                 line = streamToPrint.ReadLine()
                 If line Is Nothing Then
@@ -2532,10 +2541,12 @@ Public Class HGM91XX
                 intLine += 1
             Loop
         Else
-            ev.Graphics.DrawString("HGM9120 Configuration", New System.Drawing.Font("Arial", 14), _
+            Using titleFont As New System.Drawing.Font("Arial", 14), pageFont As New System.Drawing.Font("Arial", 10)
+                ev.Graphics.DrawString("HGM9120 Configuration", titleFont, _
                                     System.Drawing.Brushes.Black, left, 10, New StringFormat())
-            ev.Graphics.DrawString("Page " & PageNum, New System.Drawing.Font("Arial", 10), _
+                ev.Graphics.DrawString("Page " & PageNum, pageFont, _
             System.Drawing.Brushes.Black, ev.MarginBounds.Width - 100, 30, New StringFormat())
+            End Using
             Do While intLine < nperpage
                 line = streamToPrint.ReadLine()
                 If line Is Nothing Then
