@@ -108,6 +108,9 @@ Public Class Frm_PLC
                         screenOffset = SystemInformation.WorkingArea.Location
                         Dim dropEffect As DragDropEffects
                         Dim NewTag As Object = CType(sender, Windows.Forms.PictureBox).Tag
+                        ' Until the drag passes over another row, a drop leaves the row where it is.
+                        WillInsertOBJ = NewTag
+                        PLC_Define.InsertLocation = 1
                         dropEffect = ToolStrip1.DoDragDrop(NewTag, DragDropEffects.Move)
                         If dropEffect = DragDropEffects.None Then
                             PicLine.Visible = False
@@ -318,12 +321,12 @@ Public Class Frm_PLC
 
             '移动到标签上，自动显示标签上的PicLine
         Else
-            ' The hovered flow, label or variable becomes the reference for the drop position.
-            WillInsertOBJ = sender
             ' Hovering over the dragged control itself leaves the marker where it was.
-            If WillInsertOBJ Is obj Then    '当插入节点的位置在拖动区域本身时，不用进行下面程序
+            If sender Is obj Then    '当插入节点的位置在拖动区域本身时，不用进行下面程序
                 Exit Sub
             End If
+            ' The hovered flow, label or variable becomes the reference for the drop position.
+            WillInsertOBJ = sender
             Dim pt As Point = Me.WillInsertOBJ.PointToClient(New Point(e.X, e.Y))    '获取对应的位置
             '节点插入在前或者在后
             If pt.Y < WillInsertOBJ.Height / 2 Then
@@ -712,6 +715,7 @@ Public Class Frm_PLC
 
         tempStr = ""
         '未写入数组的表示-梯形图图
+        Dim OldLogic(,) As Byte = PLC_Logic_Data
         PLC_Logic_Data = New Byte(799, 15) {}
 
 
@@ -1063,6 +1067,7 @@ Public Class Frm_PLC
             PLC_Count = NodeCount + 1
 
         Catch ex As Exception
+            PLC_Logic_Data = OldLogic
             ' More than 800 rows overruns the array and lands here. The row count is then past the
             ' last index, which is how an over-long program is told apart from other errors.
             If NodeCount >= 800 Then
