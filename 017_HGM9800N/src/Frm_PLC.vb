@@ -332,7 +332,7 @@ Public Class Frm_PLC
             ' giving auto-scroll while dragging.
             If ptInPanel.Y > FLPMain.Height - 30 Then
                 If FLPMain.VerticalScroll.Value < FLPMain.VerticalScroll.Maximum Then
-                    FLPMain.VerticalScroll.Value = FLPMain.VerticalScroll.Value + FLPMain.VerticalScroll.SmallChange
+                    FLPMain.VerticalScroll.Value = Math.Min(FLPMain.VerticalScroll.Maximum, FLPMain.VerticalScroll.Value + FLPMain.VerticalScroll.SmallChange)
                 End If
             ElseIf ptInPanel.Y < 30 Then
                 If FLPMain.VerticalScroll.Value > FLPMain.VerticalScroll.Minimum Then
@@ -347,7 +347,7 @@ Public Class Frm_PLC
             If ptInPanel.X > FLPMain.Width - 30 Then
 
                 If FLPMain.HorizontalScroll.Value < FLPMain.HorizontalScroll.Maximum Then
-                    FLPMain.HorizontalScroll.Value = FLPMain.HorizontalScroll.Value + FLPMain.HorizontalScroll.SmallChange
+                    FLPMain.HorizontalScroll.Value = Math.Min(FLPMain.HorizontalScroll.Maximum, FLPMain.HorizontalScroll.Value + FLPMain.HorizontalScroll.SmallChange)
                 End If
             ElseIf ptInPanel.X < 30 Then
                 If FLPMain.HorizontalScroll.Value > FLPMain.HorizontalScroll.Minimum Then
