@@ -189,6 +189,7 @@ Public Class PLC_OUT_Node
 
     Public Sub DeleteMyself()
         ' The node is removed only while it is listed. A second call does nothing.
+        If Parent Is Nothing Then Exit Sub
         With PLC_InfoClass
             If .PLC_OUT_NodeList.Contains(Me) Then
                 .PLC_OUT_NodeList.Remove(Me)
