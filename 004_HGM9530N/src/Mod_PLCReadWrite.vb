@@ -253,17 +253,17 @@ Module Mod_PLCReadWrite
 
                 tempNode.Instrument = tempPLCData(i, 5)
                 tempNode.InstrumentOperator_ID = tempPLCData(i, 7)
-                ' This is a little-endian 32-bit value. Bytes E8 03 00 00 give 1000. The bytes
-                ' are combined as a signed 32-bit value, so a top byte of 0x80 or more gives a
-                ' negative value.
-                tempNode.Operator_Value1 = (CInt(tempPLCData(i, 11)) << 24) Or _
-                                                           (CInt(tempPLCData(i, 10)) << 16) Or _
-                                                           (CInt(tempPLCData(i, 9)) << 8) Or _
-                                                           CInt(tempPLCData(i, 8))
-                tempNode.Operator_Value2 = (CInt(tempPLCData(i, 15)) << 24) Or _
-                                               (CInt(tempPLCData(i, 14)) << 16) Or _
-                                               (CInt(tempPLCData(i, 13)) << 8) Or _
-                                               CInt(tempPLCData(i, 12))
+                ' This is a little-endian 32-bit value. Bytes E8 03 00 00 give 1000. SharedFun.Cint32
+                ' reads the unsigned sum as signed, so a top byte of 0x80 or more gives a negative
+                ' value.
+                tempNode.Operator_Value1 = SharedFun.Cint32(CUInt(tempPLCData(i, 11) * 2 ^ 24 + _
+                                                           tempPLCData(i, 10) * 2 ^ 16 + _
+                                                           tempPLCData(i, 9) * 2 ^ 8 + _
+                                                           tempPLCData(i, 8)))
+                tempNode.Operator_Value2 = SharedFun.Cint32(CUInt(tempPLCData(i, 15) * 2 ^ 24 + _
+                                               tempPLCData(i, 14) * 2 ^ 16 + _
+                                               tempPLCData(i, 13) * 2 ^ 8 + _
+                                               tempPLCData(i, 12)))
 
                 If Language = _Language.C_CN Then
                     tempNode.LblTop.Text = PLC_Define.Str_InstrumentBus_C(tempNode.Instrument)
@@ -308,14 +308,14 @@ Module Mod_PLCReadWrite
                 tempNode.VariableNum = tempPLCData(i, 5)
                 tempNode.VariableOperator_ID = tempPLCData(i, 7)
 
-                tempNode.VariableValue1 = (CInt(tempPLCData(i, 11)) << 24) Or _
-                                                (CInt(tempPLCData(i, 10)) << 16) Or _
-                                                (CInt(tempPLCData(i, 9)) << 8) Or _
-                                                CInt(tempPLCData(i, 8))
-                tempNode.VariableValue2 = (CInt(tempPLCData(i, 15)) << 24) Or _
-                                               (CInt(tempPLCData(i, 14)) << 16) Or _
-                                               (CInt(tempPLCData(i, 13)) << 8) Or _
-                                               CInt(tempPLCData(i, 12))
+                tempNode.VariableValue1 = SharedFun.Cint32(CUInt(tempPLCData(i, 11) * 2 ^ 24 + _
+                                                tempPLCData(i, 10) * 2 ^ 16 + _
+                                                tempPLCData(i, 9) * 2 ^ 8 + _
+                                                tempPLCData(i, 8)))
+                tempNode.VariableValue2 = SharedFun.Cint32(CUInt(tempPLCData(i, 15) * 2 ^ 24 + _
+                                               tempPLCData(i, 14) * 2 ^ 16 + _
+                                               tempPLCData(i, 13) * 2 ^ 8 + _
+                                               tempPLCData(i, 12)))
 
                 tempNode.LblTop.Text = "X" & CStr(tempNode.VariableNum + 1)
                 If tempNode.VariableOperator_ID = 5 Then    'User variable
