@@ -32,8 +32,7 @@ Public Class Frm_Switch
         Try
             EditConfig_1.CValue = BigConfig_6000T.ConfigList(0).IndataValue        '合闸时间
             EditConfig_2.CValue = BigConfig_6000T.ConfigList(1).IndataValue      '分闸时间
-            Dim modeIndex As Integer = BigConfig_6000T.ConfigList(3).IndataValue
-            If modeIndex >= 0 AndAlso modeIndex < ComboBox3.Items.Count Then ComboBox3.SelectedIndex = modeIndex
+            Common_FPC1000M_D.SetComboIndex(ComboBox3, BigConfig_6000T.ConfigList(3).IndataValue)
             CheckBox6.Checked = IIf(BigConfig_6000T.ConfigList(5).IndataValue = 1, True, False)
         Catch ex As Exception
 
