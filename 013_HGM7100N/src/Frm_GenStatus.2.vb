@@ -259,12 +259,12 @@ Partial Public Class Frm_GenStatus
 
             ' Zeros are prepended until the text is four characters long: 1A3 becomes
             ' 01A3. Pieces are then joined with no separator.
-            If Len(Hex12a) < 4 Then Hex12a = Hex12a.PadLeft(4, "0"c)
-            If Len(Hex12b) < 4 Then Hex12b = Hex12b.PadLeft(4, "0"c)
-            If Len(Hex34a) < 4 Then Hex34a = Hex34a.PadLeft(4, "0"c)
-            If Len(Hex34b) < 4 Then Hex34b = Hex34b.PadLeft(4, "0"c)
-            If Len(Hex56a) < 4 Then Hex56a = Hex56a.PadLeft(4, "0"c)
-            If Len(Hex56b) < 4 Then Hex56b = Hex56b.PadLeft(4, "0"c)
+            Hex12a = Hex12a.PadLeft(4, "0"c)
+            Hex12b = Hex12b.PadLeft(4, "0"c)
+            Hex34a = Hex34a.PadLeft(4, "0"c)
+            Hex34b = Hex34b.PadLeft(4, "0"c)
+            Hex56a = Hex56a.PadLeft(4, "0"c)
+            Hex56b = Hex56b.PadLeft(4, "0"c)
             Me.TextBox1.Text = Hex12a & Hex12b & Hex34a & Hex34b & Hex56a & Hex56b
 
             ' Both controller types read the same function settings, but HGM7110N looks the names
