@@ -1,4 +1,4 @@
-' The rest of Frm_GenStatus (its alarm and language part), after HGM7200N's sibling page: the
+' The rest of Frm_GenStatus (its alarm and language part), as on HGM7200N's sibling page: the
 ' alarm decoding, input/output pictures, captions, output command buttons, and the fields,
 ' constructor, Dispose and close handler the page's code uses.
 Partial Public Class Frm_GenStatus
@@ -12,7 +12,7 @@ Partial Public Class Frm_GenStatus
     Private List跳闸不停机 As New List(Of String)
     Private List指示 As New List(Of String)
 
-    ' The designer has no constructor of its own: build the layout and size the caption copies
+    ' Build the layout and size the caption copies
     ' that Load fills by index (inputs 0-6, outputs 0-5).
     Public Sub New()
         InitializeComponent()
@@ -20,7 +20,7 @@ Partial Public Class Frm_GenStatus
         ReDim OutputStr(5)
     End Sub
 
-    ' The designer's usual Dispose, which its file lacks: it also stops Timer1 (in components) when
+    ' The designer's usual Dispose: it also stops Timer1 (in components) when
     ' the page closes.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
