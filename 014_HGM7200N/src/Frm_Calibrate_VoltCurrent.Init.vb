@@ -1,4 +1,4 @@
-' Layout of Frm_Calibrate_VoltCurrent: the designer file holds no InitializeComponent, so this one creates every
+' Layout of Frm_Calibrate_VoltCurrent: creates every
 ' control the form's code uses and places them in a flow panel.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_Calibrate_VoltCurrent

@@ -1,4 +1,4 @@
-' Fields of Frm_GenStatus that its code uses and no file declared.
+' Fields of Frm_GenStatus that its code uses.
 Partial Class Frm_GenStatus
     Private components As System.ComponentModel.IContainer
     ' Alarm texts of the current tick, one list per alarm kind (filled by GetAlarmStr2).
@@ -11,7 +11,7 @@ Partial Class Frm_GenStatus
     ' The QR bitmap that Btn_print makes and the PrintPage handler draws.
     Private image As System.Drawing.Image
 
-    ' The designer has no constructor of its own: build the layout and size the caption copies
+    ' Build the layout and size the caption copies
     ' that Load fills by index (inputs 0-6, outputs 0-5).
     Public Sub New()
         InitializeComponent()
