@@ -186,7 +186,7 @@ Public Class Frm_Network
     MAC3.KeyPress, MAC4.KeyPress, MAC5.KeyPress, MAC6.KeyPress
         ' Enter or "." moves to the next byte box and selects its text. In MAC6 the key is just
         ' swallowed.
-        If e.KeyChar = Chr(13) Or CStr(e.KeyChar) = "." Then
+        If e.KeyChar = ControlChars.Cr Or e.KeyChar = "." Then
             e.Handled = True
             Select Case sender.name
                 Case MAC1.Name
@@ -208,7 +208,7 @@ Public Class Frm_Network
 
         Else
             Select Case e.KeyChar
-                Case "0" To "9", Chr(8), "."
+                Case "0" To "9", ControlChars.Back, "."
                 Case "a" To "f"
                     ' Subtracting 32 maps ASCII 'a'-'f' to 'A'-'F', so typed text matches the
                     ' uppercase output of Hex.
@@ -223,9 +223,9 @@ Public Class Frm_Network
 
     Private Sub MAC1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MAC1.KeyDown, MAC2.KeyDown, MAC3.KeyDown, _
     MAC4.KeyDown, MAC5.KeyDown, MAC6.KeyDown
-        ' Backspace (8) in an empty box moves to the end of the previous box. MAC1 has no previous
+        ' Backspace in an empty box moves to the end of the previous box. MAC1 has no previous
         ' box.
-        If Len(sender.text) = 0 And e.KeyValue = 8 Then
+        If Len(sender.text) = 0 And e.KeyValue = Keys.Back Then
             Select Case sender.name
                 Case MAC6.Name
                     MAC5.Focus()

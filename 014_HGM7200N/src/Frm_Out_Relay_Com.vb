@@ -222,9 +222,9 @@ Public Class Frm_Out_Relay_Com
     Public Sub Linguister()
         ' Language 0 gives Simplified Chinese and 2 gives Traditional Chinese. Every other value
         ' falls through to English.
-        If NorleNix.Common.Language = 0 Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.Chinese Then
             Me.GroupBox3.Text = "自定义组合输出配置內容"
-        ElseIf NorleNix.Common.Language = 2 Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TraditionalChinese Then
             Me.GroupBox3.Text = "自定義組合輸出配置內容"
         Else
             Me.GroupBox3.Text = "UserDefined Combine Output Config"
