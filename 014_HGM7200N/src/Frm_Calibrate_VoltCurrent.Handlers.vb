@@ -386,7 +386,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             End If
 
 
-            ComCmd.WriteJZData = CUInt(4) + Addr_Adjust_9000
+            ComCmd.WriteJZData = 4 + Addr_Adjust_9000
 
         Catch ex As Exception
             MsgBox(Info(ParaSet_7200N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_7200N.info_Text.提示))
@@ -411,7 +411,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             End If
 
 
-            ComCmd.WriteJZData = CUInt(5) + Addr_Adjust_9000
+            ComCmd.WriteJZData = 5 + Addr_Adjust_9000
 
         Catch ex As Exception
             MsgBox(Info(ParaSet_7200N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_7200N.info_Text.提示))
@@ -436,7 +436,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             End If
 
 
-            ComCmd.WriteJZData = CUInt(6) + Addr_Adjust_9000
+            ComCmd.WriteJZData = 6 + Addr_Adjust_9000
 
         Catch ex As Exception
             MsgBox(Info(ParaSet_7200N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_7200N.info_Text.提示))

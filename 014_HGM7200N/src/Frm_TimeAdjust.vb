@@ -232,7 +232,7 @@ Public Class Frm_TimeAdjust
         ' NumericUpDown6 stops at 59, so Mod 60 only matters if that limit is raised.
         JZDataBuf(1) = NumericUpDown6.Value Mod 60
         ' The third word is always sent as 0.
-        JZDataBuf(2) = CType(0, UInt32)
+        JZDataBuf(2) = 0
 
         Common.ComCmd.WriteJZData = (CUInt(ModAddr) << 16) + 199
         If Common.ComStyle = CommForm.ucCloud Then
