@@ -3,7 +3,7 @@ Imports System.Threading.Thread
 Imports System.Math
 
 ''' <summary>
-''' Communication and page helpers of HGM9400N, written from their callers: ReadWriteData is the
+''' Communication and page helpers of HGM9400N: ReadWriteData is the
 ''' request routine of the monitor channel (NorleNix Mod_ReadWriteData) on the configuration
 ''' channel (COM, TCPClient, ModAddr, InData); the block read/write steps of the polling loop;
 ''' the password check; the string lists.

@@ -1,6 +1,5 @@
 ''' <summary>
-''' State of the HGM9400N model that its pages and its polling loop (WorkMain_9400N) share; written
-''' from its callers and from the sibling HGM9800N (Define_9800N).
+''' State of the HGM9400N model that its pages and its polling loop (WorkMain_9400N) share.
 ''' </summary>
 Module Define_9400N
     Public WorkNum As Byte = 0

@@ -2,7 +2,7 @@ Imports System.Math
 
 ''' <summary>
 ''' Event log, mains event records and hardware faults of HGM9400N, read by the polling loop
-''' (WorkMain_9400N) and shown by Frm_Event; written from their callers and the sibling HGM9800N.
+''' (WorkMain_9400N) and shown by Frm_Event.
 ''' Event log: count and newest index at 10000, then 4 words a record (type and item, year/month,
 ''' day/hour, minute/second). Hardware faults: count at 12000, then 30 words a record.
 ''' </summary>

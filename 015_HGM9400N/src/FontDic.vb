@@ -10,9 +10,9 @@ Friend Partial Module FontDic
 
 
     ''' <summary>
-    ''' Unicode code -> glyph of the font download (Mod_WriteFont, FontUtil). The controller font's
-    ''' glyph tables exist nowhere, so a glyph is drawn from the PC's font when first asked for (a
-    ''' 1-bit bitmap, rows of whole bytes, most significant bit first).
+    ''' Unicode code -> glyph of the font download (Mod_WriteFont, FontUtil). A glyph is drawn from
+    ''' the PC's font when first asked for (a 1-bit bitmap, rows of whole bytes, most significant bit
+    ''' first).
     ''' </summary>
     Public ReadOnly Property FontDic As GlyphMap
         Get

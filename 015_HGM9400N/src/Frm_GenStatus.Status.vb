@@ -1,10 +1,9 @@
 ''' <summary>
-''' The status page's refresh, captions and centring, which no file held. Timer1_Tick shows the
+''' The status page's refresh, captions and centring. Timer1_Tick shows the
 ''' monitor words as the sibling status pages do: word n is point n + 155 of Mod_Def_XY's tables
 ''' (and of Mod_HXZ: DC voltage 91, flexible sensor 3 110), so the firmware version that the loop
 ''' tests is word 169. It lists the active alarms (status words 1 to 154, bit n of word w is alarm
-''' (w - 1) * 16 + n of AlarmStr) and shows them and their count with the shutdown caption while there are any, as 017 does. (The output
-''' buttons' coils are known nowhere, so they stay unjoined.)
+''' (w - 1) * 16 + n of AlarmStr) and shows them and their count with the shutdown caption while there are any, as 017 does.
 ''' </summary>
 Partial Public Class Frm_GenStatus
 

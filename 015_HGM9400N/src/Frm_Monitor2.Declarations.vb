@@ -1,5 +1,5 @@
 ''' <summary>
-''' Declarations of the controls that InitializeComponent creates and no file of Frm_Monitor2 declared.
+''' Declarations of the controls that InitializeComponent creates.
 ''' </summary>
 Partial Class Frm_Monitor2
     ''' <summary>Only the designer part of this page exists; it has no DesignerGenerated attribute.</summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The refresh of Electricity Display2, which no file held: Load asks the polling loop for the
+''' The refresh of Electricity Display2: Load asks the polling loop for the
 ''' monitor words, as Frm_GenStatus does, and Timer1 shows the points that the part's point table
 ''' (Mod_Def_XY) names for a caption of the page, each at its monitor word (Word): Mod_HXZ's
 ''' 不平衡电流 (239) and 接地故障电流 (204) are the table's 负序电流 and N相电流, and the percentages

@@ -1,7 +1,7 @@
 Imports NorleNix.Common
 
 ''' <summary>
-''' Pages the HGM9400N tree opens that no part holds, in their plainest working form: each
+''' Pages the HGM9400N tree opens: each
 ''' parameter page is a Frm_ConfigPage (019) on its block of registers, one EditConfig_ per entry
 ''' captioned with its register address and bound both ways to IndataValue; the sensor pages of the
 ''' expansion modules take the 49 entries of their sensor (from entry 2, 49 a sensor, as the

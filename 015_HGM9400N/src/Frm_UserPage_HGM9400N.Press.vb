@@ -1,5 +1,5 @@
 ''' <summary>
-''' The press on the item tree, which no file handled: it selects the item and marks the drag box
+''' The press on the item tree: it selects the item and marks the drag box
 ''' that TreeView1_ItemDrag needs before it starts a drag (MouseUp clears it).
 ''' </summary>
 Partial Public Class Frm_UserPage_HGM9400N

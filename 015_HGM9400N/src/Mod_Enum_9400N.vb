@@ -1,6 +1,6 @@
 ''' <summary>
-''' Register map of HGM9410N/LT and HGM9420N/LT, written from its callers and the sibling
-''' HGM9x00 maps: each configuration block starts at the address its name gives (1000 mains ...
+''' Register map of HGM9410N/LT and HGM9420N/LT, as the HGM9x00 maps: each configuration
+''' block starts at the address its name gives (1000 mains ...
 ''' 4300 sync, 5000 expansion inputs); the sizes are those Initvalue_9400N gives the blocks.
 ''' </summary>
 Module Mod_Enum_9400N

@@ -1,4 +1,4 @@
-' The part's images: none of them exists anywhere, so each is a blank placeholder of the usual icon size.
+' The part's images: each is a blank placeholder of the usual icon size.
 ' The drop-down key's hovered picture (XLK1) is a green square, so that it differs from XLK.
 Namespace My.Resources
     Partial Friend Module Resources
