@@ -1,8 +1,8 @@
 ''' <summary>
 ''' Curve editor that the sensor pages open (Frm_Programmable1/2 here, 004's Frm_EXPSensor): the eight
 ''' points of the curve that CurveDefine names, X at Curve_Pro_BaseX + i and Y at Curve_Pro_BaseY + i
-''' of the sensor block that SensorType selects. Plainest working form, written for the missing
-''' original: a table of the points and their line; OK writes them back into the block.
+''' of the sensor block that SensorType selects, in a table of the points and their line; OK writes
+''' them back into the block.
 ''' </summary>
 Public Class Frm_curve
     Inherits System.Windows.Forms.Form

@@ -1,8 +1,7 @@
 ''' <summary>
 ''' Password dialog that ReadModulePassword shows (Common_9700, and 004's Common_9530N): OK only when
 ''' the typed number is the controller's password (ModPassword, just read from the module block);
-''' a wrong entry keeps the dialog open, Cancel closes it. Written for the missing original, like the
-''' sibling dialog of FPC2000M_D.
+''' a wrong entry keeps the dialog open, Cancel closes it.
 ''' </summary>
 Public Class InPW
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,5 @@
 ' The chart series Frm_ReadLog (the .dat log viewer ReadLog.exe runs) keeps between runs: the
-' list item each of its three curves shows, -1 for none; the part shipped no Settings file:
+' list item each of its three curves shows, -1 for none; the
 ' defaults as 015 (the same item tables, Mod_HXZ) has them.
 Option Strict On
 Option Explicit On
