@@ -1354,7 +1354,7 @@ PErr:
     Public Function stringFromConfig(ByRef Config As BigConfig, ByVal Start As Short, Optional ByVal Length As Short = 10, Optional ByVal fromModValue As Boolean = False) As String
         Dim 二进制 As UInt16
         Dim A() As Byte
-        Dim constraintGod As String = ""
+        Dim result As String = ""
         Dim bList As New List(Of Byte)
 
         For j = 0 To Length - 1
@@ -1381,18 +1381,18 @@ PErr:
             ' Bytes below 128 are single characters. A byte of 128 or more is joined with the next
             ' byte, high byte first, to form one double-byte character.
             If bList(k) < 128 Then
-                constraintGod = constraintGod & Chr(bList(k))
+                result = result & Chr(bList(k))
             Else
                 If k = bList.Count - 1 Then Exit For
-                constraintGod = constraintGod & Chr(bList(k) * 256 + bList(k + 1))
+                result = result & Chr(bList(k) * 256 + bList(k + 1))
 
                 k += 1
             End If
         Next
 
-        constraintGod = constraintGod.Trim
+        result = result.Trim
 
-        Return constraintGod
+        Return result
     End Function
     ''' <summary>
     ''' 把字符串转换成一段数值，字符串长度不足时以00补齐,若超出总长度就截断，小于字符的128直接+整数，否则全部加00
@@ -1440,7 +1440,7 @@ PErr:
     Public Function stringFromConfig_PLC(ByVal Start As Short, ByVal Pdata() As Byte, Optional ByVal Length As Short = 20) As String
         ' This decodes with the same rules as stringFromConfig, but from a byte array starting at
         ' Start.
-        Dim constraintGod As String = ""
+        Dim result As String = ""
         For k = 0 To Length - 1
             If Pdata(Start + k) = 0 Then
                 '第二个是字符串结尾符
@@ -1448,15 +1448,15 @@ PErr:
                 If Pdata(Start + k + 1) = 0 Then Exit For
             End If
             If Pdata(Start + k) < 128 Then
-                constraintGod = constraintGod & Chr(Pdata(Start + k))
+                result = result & Chr(Pdata(Start + k))
             Else
                 If k = Length - 1 Then Exit For
-                constraintGod = constraintGod & Chr(Pdata(Start + k) * 256 + Pdata(Start + k + 1))
+                result = result & Chr(Pdata(Start + k) * 256 + Pdata(Start + k + 1))
                 k += 1
             End If
         Next
-        constraintGod = constraintGod.Trim
-        Return constraintGod
+        result = result.Trim
+        Return result
     End Function
 
     ''' <summary>
