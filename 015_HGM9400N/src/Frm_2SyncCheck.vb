@@ -77,7 +77,7 @@ Public Class Frm_2SyncCheck
 
     Private Sub Linguister()
         ' Any language other than 0 or 2 gets the English labels.
-        If Common.Language = 0 Then
+        If Common.Language = Common._Language.简体中文 Then
             Me.CheckBox1.Text = "检测使能设置"
             Me.EditConfig_2.CName = "同步电压差"
             Me.EditConfig_3.CName = "同步正频差"
@@ -87,7 +87,7 @@ Public Class Frm_2SyncCheck
             Me.EditConfig_7.CName = "合分闸检测时间"
             Me.Label1.Text = "同步失败动作"
             Me.CheckBox2.Text = "同步失败转换"
-        ElseIf Common.Language = 2 Then
+        ElseIf Common.Language = Common._Language.繁体中文 Then
             Me.CheckBox1.Text = "檢測使能設置"
             Me.EditConfig_2.CName = "同步電壓差"
             Me.EditConfig_3.CName = "同步正頻差"

@@ -35,10 +35,10 @@ Public Class Frm_BAC150CAN
     End Sub
 
     Public Sub Linguister()
-        If NorleNix.Common.Language = 0 Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             CheckBox5.Text = "BAC150CAN使能"
             Label25.Text = "通信失败动作"
-        ElseIf NorleNix.Common.Language = 2 Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             CheckBox5.Text = "BAC150CAN使能"
             Label25.Text = "通信失敗動作"
         Else

@@ -570,7 +570,7 @@ Module Mod_WriteFont
         Select Case ReadModulePassword()
             Case ReadPWResult.通讯失败
                 ComCmd_Loc.RestoreCharacterDB = False
-                MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
+                MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
             Case ReadPWResult.密码错误
                 ComCmd_Loc.RestoreCharacterDB = False
                 Exit Sub
@@ -582,14 +582,14 @@ Module Mod_WriteFont
                 If ReadAllUnicode() = False Then
                     WorkNum = 0
                     NorleNix.Common.ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
+                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
                     Exit Sub
                 End If
 
                 If Not WriteFont(True) Then
                     WorkNum = 0
                     NorleNix.Common.ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
+                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
                     Exit Sub
                 End If
                 NorleNix.Common.ProgressBar.Value = 90
@@ -597,12 +597,12 @@ Module Mod_WriteFont
                 If ReadAllUnicode() = False Then
                     WorkNum = 0
                     NorleNix.Common.ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
+                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
                     Exit Sub
                 End If
 
                 NorleNix.Common.ProgressBar.Visible = False
-                MsgBox(Info(ParaSet_9400N.info_Text.模块配置写入完成), 64, Info(ParaSet_9400N.info_Text.提示))
+                MsgBox(Info(ParaSet_9400N.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
         End Select
     End Sub
     ''' <summary>
@@ -613,7 +613,7 @@ Module Mod_WriteFont
         Select Case ReadModulePassword()
             Case ReadPWResult.通讯失败
                 ComCmd_Loc.RestoreStandardCharDB = False
-                MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
+                MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
             Case ReadPWResult.密码错误
                 ComCmd_Loc.RestoreStandardCharDB = False
                 Exit Sub
@@ -623,47 +623,47 @@ Module Mod_WriteFont
                 If Not ReadWriteData(0, 9, 134283264, 0, Nothing, 0, 10) Then '开始写入，等待初始化flash文件系统
                     WorkNum = 0
                     NorleNix.Common.ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
+                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
                     Exit Sub
                 End If
                 Threading.Thread.Sleep(50)
                 If Not ReadWriteData(0, 9, 134283264, 1, Nothing, 10, 30) Then '等待开始写入文件，等待清理字库空间
                     WorkNum = 0
                     NorleNix.Common.ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
+                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
                     Exit Sub
                 End If
                 Threading.Thread.Sleep(50)
                 If Not ReadWriteData(0, 9, 134283264, 2, Nothing, 30, 60) Then '等待结束写入文件
                     WorkNum = 0
                     NorleNix.Common.ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
+                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
                     Exit Sub
                 End If
 
                 If Not ReadWriteData(0, 6, 20001, 0, Nothing, 60, 80) Then '写入字符数为0
                     WorkNum = 0
                     NorleNix.Common.ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
+                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
                     Exit Sub
                 End If
                 If Not ReadWriteData(0, 6, 20002, 0, Nothing, 80, 90) Then '写入字典数为0
                     WorkNum = 0
                     NorleNix.Common.ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
+                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
                     Exit Sub
                 End If
 
                 If ReadAllUnicode() = False Then
                     WorkNum = 0
                     NorleNix.Common.ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), 64, Info(ParaSet_9400N.info_Text.提示))
+                    MsgBox(Info(ParaSet_9400N.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
                     Exit Sub
                 End If
 
                 NorleNix.Common.ProgressBar.Value = 100
                 NorleNix.Common.ProgressBar.Visible = False
-                MsgBox(Info(ParaSet_9400N.info_Text.模块配置写入完成), 64, Info(ParaSet_9400N.info_Text.提示))
+                MsgBox(Info(ParaSet_9400N.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(ParaSet_9400N.info_Text.提示))
         End Select
     End Sub
 End Module
