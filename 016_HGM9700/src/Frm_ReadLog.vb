@@ -463,9 +463,9 @@ Public Class Frm_ReadLog
                 If SharedFun.BitUshortN(CUShort(DisplayData(index, k)), CUShort(j)) Then
                     ' Language 0 and 2 select the two Chinese text sets, and any other value falls
                     ' back to English. The same mapping is used throughout this form.
-                    If NorleNix.Common.Language = 0 Then
+                    If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
                         listboxAlarm.Items.Add(ParaSet_9700.AlarmStr_C((k - startID) * 16 + j))
-                    ElseIf NorleNix.Common.Language = 2 Then
+                    ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
                         listboxAlarm.Items.Add(ParaSet_9700.AlarmStr_TW((k - startID) * 16 + j))
                     Else
                         listboxAlarm.Items.Add(ParaSet_9700.AlarmStr_E((k - startID) * 16 + j))
@@ -564,9 +564,9 @@ Public Class Frm_ReadLog
         Dim ii As Integer = 0
         Dim arr() As String
 
-        If NorleNix.Common.Language = 0 Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             arr = HXZ_Display_Item_C
-        ElseIf NorleNix.Common.Language = 2 Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
             arr = HXZ_Display_Item_TW
         Else
             arr = HXZ_Display_Item_E
@@ -955,7 +955,7 @@ Public Class Frm_ReadLog
     End Sub
 
     Private Sub Linguister()
-        If NorleNix.Common.Language = 0 Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
             Button6.Text = "打开文件"
             Button3.Text = "搜索"
             Button8.Text = "导出CSV"
@@ -1014,7 +1014,7 @@ Public Class Frm_ReadLog
             Label56.Text = "涡轮压力"
             Label58.Text = "燃油消耗"
 
-        ElseIf NorleNix.Common.Language = 2 Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
 
             Button6.Text = "打開文件"
             Button3.Text = "搜索"
@@ -1208,9 +1208,9 @@ Public Class Frm_ReadLog
         Try
             Dim exefility As String
             Dim savefiledialog As SaveFileDialog = New SaveFileDialog()
-            If NorleNix.Common.Language = 0 Then
+            If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
                 savefiledialog.Filter = "CSV(.CSV)|*.CSV"
-            ElseIf NorleNix.Common.Language = 2 Then
+            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
                 savefiledialog.Filter = "CSV(.CSV)|*.CSV"
             Else
                 savefiledialog.Filter = "File(.CSV)|*.CSV"
@@ -1222,9 +1222,9 @@ Public Class Frm_ReadLog
             exefility = savefiledialog.FileName
 
             Dim LogItems() As String
-            If NorleNix.Common.Language = 0 Then
+            If NorleNix.Common.Language = NorleNix.Common._Language.简体中文 Then
                 LogItems = HXZ_Display_Item_C
-            ElseIf NorleNix.Common.Language = 2 Then
+            ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体中文 Then
                 LogItems = HXZ_Display_Item_TW
             Else
                 LogItems = HXZ_Display_Item_E

@@ -227,7 +227,7 @@ Public Class Frm_Start
             ' called directly to sync the panel either way.
             CheckBox1_CheckedChanged(New Object, New System.EventArgs)
         Catch ex As Exception
-            MsgBox(Me.Text & " - ReadValue() Error!", 64 + 0, "提示")
+            MsgBox(Me.Text & " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
             Exit Sub
         End Try
     End Sub
@@ -340,7 +340,7 @@ Public Class Frm_Start
             BigConfig_Start.ConfigList(77).IndataValue = NumericUpDown15.Value
             BigConfig_Start.ConfigList(81).IndataValue = NumericUpDown16.Value
         Catch ex As Exception
-            MsgBox(Me.Text & " - WriteValue() Error!", 64 + 0, "提示")
+            MsgBox(Me.Text & " - WriteValue() Error!", MsgBoxStyle.Information, "提示")
             Exit Sub
         End Try
     End Sub
