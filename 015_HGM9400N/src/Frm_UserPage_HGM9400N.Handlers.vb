@@ -221,7 +221,7 @@ Partial Public Class Frm_UserPage_HGM9400N
     ''' <summary>
     ''' Hides the row and page edit buttons when the pointer reaches the area around them.
     ''' </summary>
-    Private Sub Frm_UserPage_HGM7100N_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter, Panel1.MouseEnter _
+    Private Sub Frm_UserPage_HGM9400N_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter, Panel1.MouseEnter _
         , TreeView1.MouseEnter, GroupBox1.MouseEnter
         If CurrentRow IsNot Nothing Then
             CurrentRow.SetButtonVisible(False)
@@ -232,7 +232,7 @@ Partial Public Class Frm_UserPage_HGM9400N
 
     End Sub
 
-    Private Sub Frm_UserPage_HGM7100N_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub Frm_UserPage_HGM9400N_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' Keeps Panel1 centred horizontally. For example, a form width of 800 and a panel width of
         ' 600 give Left = 100.
         Me.Panel1.Left = (Me.Width - Me.Panel1.Width) / 2

@@ -222,11 +222,11 @@ Partial Public Class Frm_UserPage_HGM9400N
     Dim screenOffset As Point
     Dim dragNode As TreeNode
     Dim isLoad As Boolean = False
-    Private Sub Frm_UserPage_HGM7100N_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+    Private Sub Frm_UserPage_HGM9400N_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
 
     End Sub
 
-    Private Sub Frm_UserPage_HGM7100N_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_UserPage_HGM9400N_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         WriteValue()
     End Sub
 
