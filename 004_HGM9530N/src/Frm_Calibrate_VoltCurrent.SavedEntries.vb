@@ -302,10 +302,9 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     ''' <summary>
-    ''' The Handles clause, not the method name, picks the button. This runs on Button13.Click and
-    ''' sends address 9100.
+    ''' This runs on Button13.Click (Restore Standard) and sends address 9100.
     ''' </summary>
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         If MsgBox(Info(ParaSet_9530N.info_Text.确定这样操作), MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question, Info(ParaSet_9530N.info_Text.警告)) = MsgBoxResult.Ok Then
             ' The user is asked first. If a write is still pending, pressing OK sends nothing.
             If ComCmd.WriteJZData > 0 Then
@@ -319,9 +318,9 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     ''' <summary>
-    ''' This runs on Button14.Click and sends address 9101.
+    ''' This runs on Button14.Click (Restore Config) and sends address 9101.
     ''' </summary>
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         If MsgBox(Info(ParaSet_9530N.info_Text.确定这样操作), MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question, Info(ParaSet_9530N.info_Text.警告)) = MsgBoxResult.Ok Then
             If ComCmd.WriteJZData > 0 Then
                 Return
