@@ -282,7 +282,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             Else
                 ' This is the same offset method as Button26, on reading and stored value index 1,
                 ' with the same ±200 check.
-                Define_9530N.JZDataBuf(0) = NorleNix.SharedFun.Cuint16(CType(NorleNix.SharedFun.Cint16(Convert.ToUInt16(NumericUpDown11.Value * 10)) - CType(NorleNix.SharedFun.Cint16(RValue.Sensor(1)), Int16) + NorleNix.SharedFun.Cint16(RXishu.SensorR(1)), Int16))
+                Define_9530N.JZDataBuf(0) = NorleNix.SharedFun.Cuint16(NorleNix.SharedFun.Cint16(Convert.ToUInt16(NumericUpDown11.Value * 10)) - NorleNix.SharedFun.Cint16(RValue.Sensor(1)) + NorleNix.SharedFun.Cint16(RXishu.SensorR(1)))
                 If (Define_9530N.JZDataBuf(0) < 65336) And (Define_9530N.JZDataBuf(0) > 200) Then
                     MsgBox(Common_9530N.Info(ParaSet_9530N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Common_9530N.Info(ParaSet_9530N.info_Text.提示))
                     Exit Sub
@@ -302,7 +302,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         Try
             Define_9530N.JZDataBuf = New Long(0) {}
             ' Sensor 3 has only the 16-bit offset method, written to offset 37.
-            Define_9530N.JZDataBuf(0) = NorleNix.SharedFun.Cuint16(CType(NorleNix.SharedFun.Cint16(Convert.ToUInt16(NumericUpDown10.Value * 10)) - CType(NorleNix.SharedFun.Cint16(RValue.Sensor(2)), Int16) + NorleNix.SharedFun.Cint16(RXishu.SensorR(2)), Int16))
+            Define_9530N.JZDataBuf(0) = NorleNix.SharedFun.Cuint16(NorleNix.SharedFun.Cint16(Convert.ToUInt16(NumericUpDown10.Value * 10)) - NorleNix.SharedFun.Cint16(RValue.Sensor(2)) + NorleNix.SharedFun.Cint16(RXishu.SensorR(2)))
             If (Define_9530N.JZDataBuf(0) < 65336) And (Define_9530N.JZDataBuf(0) > 200) Then
                 MsgBox(Common_9530N.Info(ParaSet_9530N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Common_9530N.Info(ParaSet_9530N.info_Text.提示))
                 Exit Sub
@@ -336,7 +336,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
                 End If
                 NorleNix.Common.ComCmd.WriteJZData = 44 + Mod_Enum_9530N.Addr_Adjust_9000  '下发传感器4电阻标准值
             Else
-                Define_9530N.JZDataBuf(0) = NorleNix.SharedFun.Cuint16(CType(NorleNix.SharedFun.Cint16(Convert.ToUInt16(NumericUpDown13.Value * 10)) - CType(NorleNix.SharedFun.Cint16(RValue.Sensor(3)), Int16) + NorleNix.SharedFun.Cint16(RXishu.SensorR(3)), Int16))
+                Define_9530N.JZDataBuf(0) = NorleNix.SharedFun.Cuint16(NorleNix.SharedFun.Cint16(Convert.ToUInt16(NumericUpDown13.Value * 10)) - NorleNix.SharedFun.Cint16(RValue.Sensor(3)) + NorleNix.SharedFun.Cint16(RXishu.SensorR(3)))
                 If (Define_9530N.JZDataBuf(0) < 65336) And (Define_9530N.JZDataBuf(0) > 200) Then
                     MsgBox(Common_9530N.Info(ParaSet_9530N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Common_9530N.Info(ParaSet_9530N.info_Text.提示))
                     Exit Sub
@@ -356,7 +356,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         Try
             Define_9530N.JZDataBuf = New Long(0) {}
             ' Sensor 5 has only the 16-bit offset method, written to offset 39.
-            Define_9530N.JZDataBuf(0) = NorleNix.SharedFun.Cuint16(CType(NorleNix.SharedFun.Cint16(Convert.ToUInt16(NumericUpDown14.Value * 10)) - CType(NorleNix.SharedFun.Cint16(RValue.Sensor(4)), Int16) + NorleNix.SharedFun.Cint16(RXishu.SensorR(4)), Int16))
+            Define_9530N.JZDataBuf(0) = NorleNix.SharedFun.Cuint16(NorleNix.SharedFun.Cint16(Convert.ToUInt16(NumericUpDown14.Value * 10)) - NorleNix.SharedFun.Cint16(RValue.Sensor(4)) + NorleNix.SharedFun.Cint16(RXishu.SensorR(4)))
             If (Define_9530N.JZDataBuf(0) < 65336) And (Define_9530N.JZDataBuf(0) > 200) Then
                 MsgBox(Common_9530N.Info(ParaSet_9530N.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Common_9530N.Info(ParaSet_9530N.info_Text.提示))
                 Exit Sub
