@@ -29,7 +29,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
             ' WriteJZData is set only after the buffer is filled and checked, so a queued write
             ' never sees a partial buffer.
-            ComCmd.WriteJZData = CUInt(3) + Addr_Adjust_9000
+            ComCmd.WriteJZData = 3 + Addr_Adjust_9000
 
         Catch ex As Exception
             MsgBox(Info(ParaSet_HES7120_PV.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_HES7120_PV.info_Text.提示))
@@ -55,7 +55,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             End If
 
 
-            ComCmd.WriteJZData = CUInt(4) + Addr_Adjust_9000
+            ComCmd.WriteJZData = 4 + Addr_Adjust_9000
 
         Catch ex As Exception
             MsgBox(Info(ParaSet_HES7120_PV.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_HES7120_PV.info_Text.提示))
@@ -80,7 +80,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             End If
 
 
-            ComCmd.WriteJZData = CUInt(5) + Addr_Adjust_9000
+            ComCmd.WriteJZData = 5 + Addr_Adjust_9000
 
         Catch ex As Exception
             MsgBox(Info(ParaSet_HES7120_PV.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_HES7120_PV.info_Text.提示))
@@ -105,7 +105,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             End If
 
 
-            ComCmd.WriteJZData = CUInt(6) + Addr_Adjust_9000
+            ComCmd.WriteJZData = 6 + Addr_Adjust_9000
 
         Catch ex As Exception
             MsgBox(Info(ParaSet_HES7120_PV.info_Text.误差太大_不能写入), MsgBoxStyle.Information, Info(ParaSet_HES7120_PV.info_Text.提示))
@@ -324,7 +324,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         JZDataBuf(9) = 1000
 
         ' 2 * 16 + 3 = 35 words past Addr_Adjust_9000, the same place Button27 writes.
-        ComCmd.WriteJZData = CUInt(2 * 16 + 3) + Addr_Adjust_9000
+        ComCmd.WriteJZData = 2 * 16 + 3 + Addr_Adjust_9000
 
     End Sub
 
@@ -445,7 +445,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
             ' This is queued only when every computed slot passes its check. The first failure
             ' exits, and the values worked out before it are discarded.
-            ComCmd.WriteJZData = CUInt(2 * 16 + 3) + Addr_Adjust_9000
+            ComCmd.WriteJZData = 2 * 16 + 3 + Addr_Adjust_9000
 
 
         Catch ex As Exception
@@ -656,7 +656,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
 
         ' Writes one word at offset 40 from Addr_Config_Sensor, the entry that matches
         ' ConfigList(1 * 40).
-        ComCmd.WriteJZData = CUInt(1 * 40) + Addr_Config_Sensor
+        ComCmd.WriteJZData = 1 * 40 + Addr_Config_Sensor
 
     End Sub
 
@@ -728,7 +728,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             JZDataBuf(0) = BigConfig_Sensor.ConfigList(3 * 40 - 2).InitValue
         End If
 
-        ComCmd.WriteJZData = CUInt(3 * 40 - 2) + Addr_Config_Sensor
+        ComCmd.WriteJZData = 3 * 40 - 2 + Addr_Config_Sensor
 
     End Sub
 
