@@ -80,7 +80,7 @@ Public Class Frm_Bus_V
 
         Catch ex As Exception
             ' Style 64 is the information icon.
-            MsgBox(Text & " - " & "ReadValue() Error!", 64, "提示")
+            MsgBox(Text & " - " & "ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
 
     End Sub
@@ -114,7 +114,7 @@ Public Class Frm_Bus_V
             BigConfig_Bus.ConfigList(48).IndataValue = EditConfig_11.CValue
 
         Catch ex As Exception
-            MsgBox(Text & " - " & "WriteValue() Error!", 64, "提示")
+            MsgBox(Text & " - " & "WriteValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
 
     End Sub

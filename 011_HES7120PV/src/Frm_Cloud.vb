@@ -164,13 +164,13 @@ Public Class Frm_Cloud
     Private Sub TextBox0_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox0.KeyPress
         ' And binds tighter than Or. Backspace is always accepted, while '%' and the quote are
         ' rejected even if charSet held them.
-        If charSet.IndexOf(e.KeyChar) = -1 And e.KeyChar <> Chr(8) Or e.KeyChar = "%" Or e.KeyChar = "'" Then
+        If charSet.IndexOf(e.KeyChar) = -1 And e.KeyChar <> ControlChars.Back Or e.KeyChar = "%" Or e.KeyChar = "'" Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
-        If portCharSet.IndexOf(e.KeyChar) = -1 And e.KeyChar <> Chr(8) Or e.KeyChar = "%" Or e.KeyChar = "'" Then
+        If portCharSet.IndexOf(e.KeyChar) = -1 And e.KeyChar <> ControlChars.Back Or e.KeyChar = "%" Or e.KeyChar = "'" Then
             e.Handled = True
         End If
     End Sub
@@ -183,7 +183,7 @@ Public Class Frm_Cloud
     End Sub
 
     Private Sub TextBox5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox5.KeyPress, TextBox6.KeyPress
-        If latitudeCharSet.IndexOf(e.KeyChar) = -1 And e.KeyChar <> Chr(8) Or e.KeyChar = "%" Or e.KeyChar = "'" Then
+        If latitudeCharSet.IndexOf(e.KeyChar) = -1 And e.KeyChar <> ControlChars.Back Or e.KeyChar = "%" Or e.KeyChar = "'" Then
             e.Handled = True
         End If
     End Sub

@@ -252,7 +252,7 @@ Public Class Frm_Module
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         ' And binds tighter than Or, so this reads as (not a digit and not backspace) or "%" or
         ' "'". The net effect is that only digits and backspace get through.
-        If charSet.IndexOf(e.KeyChar) = -1 And e.KeyChar <> Chr(8) Or e.KeyChar = "%" Or e.KeyChar = "'" Then '只能输入指定范围内的字符（"%"，"'"除外）与退格
+        If charSet.IndexOf(e.KeyChar) = -1 And e.KeyChar <> ControlChars.Back Or e.KeyChar = "%" Or e.KeyChar = "'" Then '只能输入指定范围内的字符（"%"，"'"除外）与退格
             e.Handled = True  '何时输入的字符不符合要求，让此事件失效
         End If
     End Sub
