@@ -2,8 +2,8 @@ Imports System.Drawing.Imaging
 
 ''' <summary>
 ''' The glyph library that WriteFont takes new characters from (FontUtil.findFontChar), built by
-''' initDic on its own thread when the model is created. The library file of the original exists
-''' nowhere, so each glyph is drawn from the system's font: 12 x 12 pixels, one bit a pixel, rows
+''' initDic on its own thread when the model is created. Each glyph is drawn from the system's
+''' font: 12 x 12 pixels, one bit a pixel, rows
 ''' of two bytes with the leftmost pixel in bit 7 (as FontUtil.String2Byte reads a row).
 ''' </summary>
 Partial Module FontDic

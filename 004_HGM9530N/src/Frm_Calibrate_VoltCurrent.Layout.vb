@@ -1,6 +1,6 @@
 Partial Public Class Frm_Calibrate_VoltCurrent
 
-    ' Controls the code uses that the designer did not declare (HPC9800's Frm_Calibrate_VoltCurrent.vb declares its own).
+    ' Controls this part's code uses beyond the shared designer's (HPC9800's Frm_Calibrate_VoltCurrent.vb declares its own).
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button12 As System.Windows.Forms.Button
     Friend WithEvents Button13 As System.Windows.Forms.Button

@@ -1,4 +1,4 @@
-' Pages of the HGM9530N/HMB9700 tree that no part holds, in their plainest working form: each is the
+' Pages of the HGM9530N/HMB9700 tree, each the
 ' plain parameter page (019's Frm_ConfigPage: one EditConfig_ per entry, bound both ways) over the
 ' entries of its block that the block's other pages leave, as Initvalue_9530N lays the blocks out.
 

@@ -2695,7 +2695,7 @@ Partial Class Frm_GenStatus
 #End Region
 
 
-    ' The designer's field declarations (missing): one for each control InitializeComponent creates.
+    ' The designer's field declarations: one for each control InitializeComponent creates.
     Private components As System.ComponentModel.IContainer
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox

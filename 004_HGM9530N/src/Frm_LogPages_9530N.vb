@@ -1,4 +1,4 @@
-' Event-log pages of the HGM9530N/HMB9700 tree that no part holds, in their plainest working form
+' Event-log pages of the HGM9530N/HMB9700 tree,
 ' over the part's own reads (WorkMain_9530N steps 7, 8 and 10; Common_9530N ReadEventlog,
 ' ReadMoreEventlog_Big, ReadMoreEventlog_Small) and its record grid Frm_Data.
 

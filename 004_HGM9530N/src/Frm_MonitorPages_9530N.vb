@@ -1,4 +1,4 @@
-' Monitor pages of the HGM9530N/HMB9700 tree that no part holds, in their plainest working form:
+' Monitor pages of the HGM9530N/HMB9700 tree:
 ' the monitor words the polling loop reads into RealTimeData (WorkMain_9530N ReadMonitorData), as
 ' register and value, refreshed once a second while the page is open.
 

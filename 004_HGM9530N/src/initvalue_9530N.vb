@@ -51,10 +51,10 @@ Module Initvalue_9530N
     ''' </summary>
     Public InitValue_Config_EXPAIN24_2(517) As UShort
     ''' <summary>
-    ''' The HMB9700 pages (016) the tree opens address more entries than the 9530N tables had: Timer
+    ''' The bounds above also cover the entries the HMB9700 pages (016) the tree opens address: Timer
     ''' to 29 (Frm_Timer), Start to 81 (Frm_Start), Input to 210 (Frm_Input), Sync to 163
-    ''' (Frm_Mains_Current), and a Maintenance block of 60 (Frm_Maintenance, texts to 59). The bounds above are
-    ''' sized for them; the added words default to 0.
+    ''' (Frm_Mains_Current), and a Maintenance block of 60 (Frm_Maintenance, texts to 59); those words
+    ''' default to 0.
     ''' </summary>
     Public InitValue_Config_Maintenance(59) As UShort
 
