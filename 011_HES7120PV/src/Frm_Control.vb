@@ -1,7 +1,7 @@
 Imports NorleNix.Common
 
 ''' <summary>
-''' Remote control, in the plainest form of the sibling models' control page: each button queues
+''' Remote control, as on the sibling models' control page: each button queues
 ''' one remote command (ComCmd.RemoteControl, coil number + 1), which WorkMain_HES7120_PV sends
 ''' on its next pass. Start 1, Stop 2, Auto 4, Manual 5, Close 6, Open 7, as on the sibling page.
 ''' </summary>

@@ -1,6 +1,6 @@
 Imports NorleNix.Common
 
-' Plain page written for the HES7120-PV tree: each control is bound both ways to one parameter of
+' Plain page of the HES7120-PV tree: each control is bound both ways to one parameter of
 ' the block named in Mod_Enum_HES7120_PV (caption = parameter name there).
 Public Class Frm_Network
 

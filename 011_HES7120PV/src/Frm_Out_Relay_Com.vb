@@ -1,6 +1,6 @@
 Imports NorleNix.Common
 
-' Plain page written for the HES7120-PV tree: each control is bound both ways to one parameter of
+' Plain page of the HES7120-PV tree: each control is bound both ways to one parameter of
 ' the block named in Mod_Enum_HES7120_PV (caption = parameter name there).
 ' baseIndex (1 to 3, set by HES7120_PV.TreeViewEvents) picks the pair of custom combined outputs
 ' 2*baseIndex-1 and 2*baseIndex: six words each from entry 50 of BigConfig_Output.

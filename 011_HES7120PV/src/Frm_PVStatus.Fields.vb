@@ -1,5 +1,5 @@
-' The rest of Frm_PVStatus that its designer and code use and no file declares: the components
-' container, the constructor that builds the layout and sizes the caption arrays, and the alarm lists filled in Timer1_Tick.
+' Frm_PVStatus's components container, the constructor that builds the layout and sizes the caption
+' arrays, and the alarm lists filled in Timer1_Tick.
 Partial Class Frm_PVStatus
     Private components As System.ComponentModel.IContainer
 

@@ -1,7 +1,7 @@
 Imports NorleNix.Common
 
 ''' <summary>
-''' Date/time and accumulated data, in the plainest form of the sibling models' page: the
+''' Date/time and accumulated data, as on the sibling models' page: the
 ''' controller's clock and counters are shown from the monitor block (Mod_Enum_HES7120_PV.Monitor)
 ''' and each Set button queues a calibration write (ComCmd.WriteJZData) of JZDataBuf to the same
 ''' monitor registers, which WorkMain_HES7120_PV sends on its next pass.
