@@ -103,7 +103,7 @@ Public Module Define
         简体中文
         英文
         繁体中文
-        Sim_Chinese = 0 : Eng = 1 : Trad_Chinese = 2   ' the names FrmMain.3 and Common use
+        Sim_Chinese = 0 : Eng = 1 : Trad_Chinese = 2   ' the names FrmMain.Ports and Common use
     End Enum
     ''' <summary>
     ''' 总数 equals the count of the members before it (5); keep it last.

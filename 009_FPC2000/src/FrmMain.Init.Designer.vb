@@ -1,5 +1,5 @@
 ' FrmMain's InitializeComponent, written from the fields that FrmMain.vb, FrmMain.Designer.vb and
-' FrmMain.2.Designer.vb declare and from the way FrmMain.2-11 use them.
+' FrmMain.Fields.Designer.vb declare and from the way the other FrmMain pieces use them.
 Partial Class FrmMain
 
     <System.Diagnostics.DebuggerStepThrough()> _

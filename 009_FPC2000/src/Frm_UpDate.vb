@@ -2,7 +2,7 @@
 ''' 在线更新 (online update): the update service is an outside server that cannot be had here, so
 ''' this plain stand-in shows the program's version and says that no update server is reachable.
 ''' Click_OnLineUpdate is cleared when it closes. No file holds it; written from its callers
-''' (frmMain.4, 018 FrmMain.8).
+''' (FrmMain.Menus, 018 FrmMain.8).
 ''' </summary>
 Public Class Frm_UpDate
     Inherits System.Windows.Forms.Form
