@@ -4,7 +4,7 @@ Imports System.IO
 ''' 控制器: the base of the built-in model classes (HGM91XX, HGM93XXMPU, HGM94XX, HGM95XX, HGM96XX,
 ''' HGM9560, HGM9580, HGM9530_40). It holds the model name and the string tables (inputs, outputs,
 ''' ATS states, sensor curves, PLC alarm strings) in the three languages; SetCurrentControl and
-''' SetMonitoringControl pick the subclass for the model. Written from its callers.
+''' SetMonitoringControl pick the subclass for the model.
 ''' </summary>
 Public Class Controller
 

@@ -1,5 +1,3 @@
-' FrmMain's InitializeComponent, written from the fields that FrmMain.vb, FrmMain.Designer.vb and
-' FrmMain.Fields.Designer.vb declare and from the way the other FrmMain pieces use them.
 Partial Class FrmMain
 
     <System.Diagnostics.DebuggerStepThrough()> _

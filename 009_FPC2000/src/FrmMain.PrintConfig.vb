@@ -1,8 +1,7 @@
 Partial Public Class FrmMain
     ''' <summary>
     ''' 读取打印设置, called at Load: the print font that pd_PrintPage lays the pages out with
-    ''' (printButton_Click sets the same). No file holds it; written from its callers (FrmMain.Load,
-    ''' 018 FrmMain.6).
+    ''' (printButton_Click sets the same).
     ''' </summary>
     Private Sub ReadPrintConfig()
         printFont = New Font("Arial", 10)

@@ -1,8 +1,7 @@
 ''' <summary>
 ''' 在线更新 (online update): the update service is an outside server that cannot be had here, so
 ''' this plain stand-in shows the program's version and says that no update server is reachable.
-''' Click_OnLineUpdate is cleared when it closes. No file holds it; written from its callers
-''' (FrmMain.Menus, 018 FrmMain.8).
+''' Click_OnLineUpdate is cleared when it closes.
 ''' </summary>
 Public Class Frm_UpDate
     Inherits System.Windows.Forms.Form

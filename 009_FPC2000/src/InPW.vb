@@ -2,7 +2,7 @@
 ''' The operator password dialog of the main window (操作权限, and WorkMain before a write): the
 ''' password typed is matched with the saved ones in OperatePW and sets OperatePower, the level the
 ''' main window and WorkMain test: 1 engineer (all), 2 technician 1 (configuration), 3 technician 2
-''' (calibration). No file holds it; written from its callers (FrmMain.Menus, 018 WorkMain/FrmMain.8).
+''' (calibration).
 ''' </summary>
 Public Class InPW
     Inherits System.Windows.Forms.Form

@@ -1,7 +1,6 @@
 ''' <summary>
 ''' 通讯协议: the register addresses and the configuration block layouts (by name) of the HGM9X00 /
-''' HGM7200 protocol that Common, WorkMain and Initial_Value use. Written from its callers; the
-''' controller stand-in answers at these addresses.
+''' HGM7200 protocol that Common, WorkMain and Initial_Value use.
 ''' </summary>
 Public Module Mod_ComProtocol
     '监控数据起始地址(266 个寄存器)

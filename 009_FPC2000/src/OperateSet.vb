@@ -1,8 +1,7 @@
 ''' <summary>
 ''' Sets the operator passwords (技术员1, 技术员2, 工程师 = OperatePW(0,0), (0,1), (1,0)) after InPW
 ''' has granted a level: the engineer (OperatePower 1) sets all three, a technician only his own.
-''' Common.SaveConfig keeps them in the settings. No file holds it; written from its callers
-''' (FrmMain.Menus, 018 FrmMain.8) and the InitStr names in Define.
+''' Common.SaveConfig keeps them in the settings.
 ''' </summary>
 Public Class OperateSet
     Inherits System.Windows.Forms.Form

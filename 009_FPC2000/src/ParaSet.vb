@@ -1,5 +1,5 @@
 ''' 参数设置: HGM9X00 / FPC2000 的提示信息与参数名称表(中文 _C, 繁体 _TW, 英文 _E).
-''' Written from its callers in 009 and 018; the tables shared with the other families are the
+''' The tables shared with the other families are the
 ''' same as in their ParaSet_* modules (info_Text keeps the common order, so entries 47, 48, 50
 ''' and 55 are the prompt texts the pages test for).
 Public Module ParaSet
