@@ -1,4 +1,4 @@
-' Declarations of the controls that Frm_Power_821's InitializeComponent creates and no file declares.
+' Declarations of the controls that Frm_Power_821's InitializeComponent creates.
 Partial Class Frm_Power_821
     Private components As System.ComponentModel.IContainer
     Friend WithEvents Timer1 As System.Windows.Forms.Timer

@@ -1,4 +1,4 @@
-' Strongly typed access to the images this part loads (blank placeholders: the images exist nowhere).
+' Strongly typed access to the images this part loads (blank placeholders).
 ' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
