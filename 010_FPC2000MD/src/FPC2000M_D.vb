@@ -4,7 +4,6 @@ Imports FPC2000M_D.Define_FPC2000M_D
 ''' <summary>
 ''' The FPC2000M/FPC2000D (diesel fire-pump) controller model that 009's FrmMain creates: its
 ''' page tree, its pages, its configuration file and its polling loop (WorkMain_FPC2000M_D).
-''' Written from its callers in 009 and from its sibling models (e.g. 007's HGM1790N).
 ''' </summary>
 Public Class FPC2000M_D
     Inherits NorleNix.Common

@@ -1,4 +1,4 @@
-' Declarations of the controls that Frm_Monitor's InitializeComponent creates and no file declares.
+' Declarations of the controls that Frm_Monitor's InitializeComponent creates.
 Partial Class Frm_Monitor
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox

@@ -1,4 +1,4 @@
-' frm_Adjust's designer, which no file holds: the controls frm_Adjust.vb-.4 use, laid out by the rows their
+' frm_Adjust's designer: the controls of frm_Adjust's pieces, laid out by the rows their
 ' handlers pair (name, live reading, reference value, Set), in the groups Linguister names.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frm_Adjust

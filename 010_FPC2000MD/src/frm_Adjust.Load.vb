@@ -6,8 +6,8 @@ Partial Public Class frm_Adjust
     Private Const Default_NorV As UInt16 = 1000
 
     ''' <summary>
-    ''' The page's Load, which no file holds: the captions for the language, and the calibration
-    ''' data read that FormClosing stops (as the other parts' calibration pages start it).
+    ''' The page's Load: the captions for the language, and the calibration data read that
+    ''' FormClosing stops.
     ''' </summary>
     Private Sub frm_Adjust_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Linguister()

@@ -1,4 +1,4 @@
-' The images of FPC2000M_D (blank placeholders in Resources.resx: the images exist nowhere).
+' The images of FPC2000M_D (blank placeholders in Resources.resx).
 ' A lit lamp, a closed switch and the hovered drop-down key (XLK1) are a filled square in the colour their name gives (green where it names none).
 Option Strict On
 Option Explicit On
