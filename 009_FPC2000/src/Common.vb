@@ -1750,7 +1750,7 @@ L1:
         InitValue(3) = OperatePW(0, 0)
         InitValue(4) = OperatePW(0, 1)
         InitValue(5) = OperatePW(1, 0)
-        If InitValue(6) = "" Then InitValue(6) = CStr(0)
+        If InitValue(6) = "" Then InitValue(6) = "0"
         My.Settings.ModName = InitValue(0)
         My.Settings.Languange = InitValue(1)
         My.Settings.COM = InitValue(2)
@@ -1787,7 +1787,7 @@ L1:
                 Else
 
                     ' A wide character takes two columns, so it also uses up the next loop pass.
-                    ByteS += CInt(1)
+                    ByteS += 1
                     ' A wide character that would start in the last column becomes a space, so it
                     ' does not run past column 22.
                     If j = 42 \ 2 Then
@@ -1805,14 +1805,14 @@ L1:
                                 ' "4E2D".
                                 OtherStrWordUcode += Mid(Hex(AscW(mStr) + 65536), 2, 4)
                                 ByteNum += mStr
-                                ZK_Num_OHZ += CInt(1)
+                                ZK_Num_OHZ += 1
                                 Wi += CShort(1)
                             Else
                                 If InStr(LabelStrWord, mStr) = 0 Then
                                     LabelStrWord += mStr
                                     LabelStrWordUcode += Mid(Hex(AscW(mStr) + 65536), 2, 4)
                                     ByteNum += mStr
-                                    ZK_Num_Label += CInt(1)
+                                    ZK_Num_Label += 1
                                     Wi += CShort(1)
                                 End If
                             End If

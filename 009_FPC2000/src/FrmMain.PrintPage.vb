@@ -198,8 +198,6 @@ Partial Public Class FrmMain
             ' written back after, so the chosen addresses carry over.
             ModAddr1 = ShowModAddr.Text
             ModAddr = MainModAddr.Text
-            Dim TempStr As String
-            TempStr = InitValue(0)
             changeLanguage("zh-TW", Me)
             ' The M variants are shown in the title without their M suffix.
             If InitValue(0) = "FPC1000M" Then
@@ -303,11 +301,11 @@ Partial Public Class FrmMain
     Private Sub PictureBox1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseEnter
         ' FromArgb takes alpha first, so this hover colour has alpha 230 and is partly
         ' transparent. The leave colour has alpha 255 and is opaque.
-        Me.PictureBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(220, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.PictureBox1.BackColor = System.Drawing.Color.FromArgb(230, 220, 210, 255)
     End Sub
 
     Private Sub PictureBox1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseLeave
-        Me.PictureBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.PictureBox1.BackColor = System.Drawing.Color.FromArgb(255, 215, 228, 242)
 
     End Sub
 
@@ -319,11 +317,9 @@ Partial Public Class FrmMain
         Select Case MsgBox(Info(ParaSet.info_Text.新建), MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, Info(ParaSet.info_Text.警告))
 
             Case MsgBoxResult.Ok
-                Dim TempStr As String
-                TempStr = InitValue(0)
                 ' Only the FPC1000 variants are handled. For any other model, pressing OK changes
                 ' nothing.
-                Select Case TempStr
+                Select Case InitValue(0)
 
                     Case "FPC1000M", "FPC1000T", "FPC1000D"
                         With ToolStripTextBox4
