@@ -111,8 +111,7 @@ Partial Module Common_FPC2000M_D
     Public Sub ReadWords()
         StrWord = ""
         Try
-            Dim reader As String = System.IO.File.ReadAllText(Application.StartupPath + "\FPC2000DFont.txt")
-            StrWord = reader
+            StrWord = System.IO.File.ReadAllText(Application.StartupPath + "\FPC2000DFont.txt")
         Catch ex As Exception
             MsgBox(Info(info_Text.字库不正确_请与厂家联系), MsgBoxStyle.Critical, Info(info_Text.提示))
         End Try
