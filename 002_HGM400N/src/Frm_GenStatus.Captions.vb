@@ -2,7 +2,7 @@ Imports NorleNix.Common
 Imports NorleNix.SharedFun
 
 ''' <summary>
-''' The members of Frm_GenStatus that FRM_GenStatus.vb and Frm_GenStatus.2.vb call and no file holds:
+''' The members of Frm_GenStatus that FRM_GenStatus.vb and Frm_GenStatus.Tick.vb call:
 ''' the captions, the alarm lists, the input/output pictures and the remote-control buttons.
 ''' </summary>
 Partial Public Class Frm_GenStatus

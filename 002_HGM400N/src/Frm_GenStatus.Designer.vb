@@ -2,7 +2,7 @@
 Partial Class Frm_GenStatus
     Inherits System.Windows.Forms.Form
 
-    ' Written for the missing designer: the controls the page's code uses, laid out plainly.
+    ' The controls the page's code uses, laid out plainly.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try

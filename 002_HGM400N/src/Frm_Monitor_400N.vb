@@ -1,7 +1,7 @@
 Imports NorleNix.Common
 
 ''' <summary>
-''' The 400N monitor and calibration pages that HGM400N.TreeViewEvents opens and no file holds, in
+''' The 400N monitor and calibration pages that HGM400N.TreeViewEvents opens, in
 ''' their plainest working form. They read what WorkMain_400N polls (RealTimeData, JZSJData,
 ''' EventRecord) and queue their requests through ComCmd, as Frm_GenStatus does.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The 400N setting pages that HGM400N.TreeViewEvents opens and no file holds, in their plainest
+''' The 400N setting pages that HGM400N.TreeViewEvents opens, in their plainest
 ''' working form (Frm_ConfigPage): each binds the entries of Mod_Enum_400N's Config_1000/1101/2000
 ''' named for its node, with the ParaSet_400N lists for the choices.
 ''' </summary>

@@ -1,4 +1,4 @@
-' The part's images: none of them exists anywhere, so each is a blank placeholder of the usual icon size.
+' The part's images: each is a blank placeholder of the usual icon size.
 ' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources
     Partial Friend Module Resources
