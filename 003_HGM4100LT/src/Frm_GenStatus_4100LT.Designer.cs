@@ -1,6 +1,6 @@
 namespace HGM4100LT
 {
-	// Written for the missing designer: the controls the page's code uses, laid out plainly.
+	// The controls the page's code uses, laid out plainly.
 	public partial class Frm_GenStatus_4100LT
 	{
 		private System.ComponentModel.IContainer components = null;

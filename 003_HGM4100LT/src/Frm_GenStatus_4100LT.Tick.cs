@@ -9,7 +9,7 @@ using Microsoft.VisualBasic;
 namespace HGM4100LT
 {
 	/// <summary>
-	/// The members of the status page that its Load calls and no file holds: the cached captions,
+	/// The members of the status page that its Load calls: the cached captions,
 	/// Linguister, the refresh (Timer1_Tick, as 002's Frm_GenStatus refreshes, with the fifth input),
 	/// the alarm lists and the control-panel buttons.
 	/// </summary>

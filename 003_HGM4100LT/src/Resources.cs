@@ -2,7 +2,7 @@ using System.Drawing;
 
 namespace HGM4100LT
 {
-	/// <summary>The status page's images: none exists anywhere, so each is a blank placeholder of the usual icon size;
+	/// <summary>The status page's images: each is a blank placeholder of the usual icon size;
 	/// a lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).</summary>
 	internal static class Resources
 	{
