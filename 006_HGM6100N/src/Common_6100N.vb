@@ -5,7 +5,7 @@ Imports NorleNix.PicDefine
 Imports NorleNix.SharedFun
 
 ''' <summary>
-''' Link and helper routines of the HGM6100N family (the parts shipped none; 008 HGM6100LT and 007
+''' Link and helper routines of the HGM6100N family (008 HGM6100LT and 007
 ''' HGM1790N build this file too, against their own Define; the extended event log read is in
 ''' Common_6100N.Eventlog.vb, the 1790N's sensor formatting in 007 Common_1790N.vb). ReadWriteData and ReadWritePic
 ''' are those of the family's cloud-capable sibling (014 Common_7200N: USB, serial, Ethernet, cloud);

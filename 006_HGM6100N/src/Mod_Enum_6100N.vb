@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Register map of the HGM6100N, and of the HGM6100LT, which builds this file too (its network tables'
-''' addresses are in 008 Mod_Enum_6100LT.vb). The parts shipped none; the blocks follow the polling loop
+''' addresses are in 008 Mod_Enum_6100LT.vb). The blocks follow the polling loop
 ''' (WorkMain_6100N: 1000, calibration at 1084, 1106, 2000, 3000 on CAN) and the entry names are
 ''' those of its siblings, which use the same 84-word and 48-word layouts (71 module address, 73
 ''' password): HGM400N's and HGM1790N's for Config_1000, HGM1790N's for Config_1106.

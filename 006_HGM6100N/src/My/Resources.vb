@@ -1,5 +1,5 @@
-' The part's images: the eye of the password dialog (010's InPW, built here). They exist nowhere in
-' the tree, so each is a blank placeholder.
+' The part's images: the eye of the password dialog (010's InPW, built here), each a blank
+' placeholder.
 Namespace My.Resources
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
     Friend Module Resources
