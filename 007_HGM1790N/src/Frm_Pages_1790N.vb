@@ -1,4 +1,4 @@
-' The pages the tree opens that the part lacks: each shows its share of table 1000 by the entry names
+' The pages the tree opens: each shows its share of table 1000 by the entry names
 ' of Mod_Enum_1790N.Config_1000 (the named entries; the reserved ones are left out).
 Public Class Frm_Module : Inherits Frm_Table
     Public Sub New()

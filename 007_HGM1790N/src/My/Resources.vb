@@ -1,4 +1,4 @@
-' The part's images. They exist nowhere in the tree, so each is a blank placeholder (16 x 16,
+' The part's images. Each is a blank placeholder (16 x 16,
 ' transparent) under the name the pages (and 010's InPW, built here) load it by.
 ' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources

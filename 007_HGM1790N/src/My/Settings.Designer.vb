@@ -1,5 +1,5 @@
-' The calibration page's four tolerances (Frm_Calibrate_VoltCurrent), kept between runs; the part
-' shipped no Settings file: defaults as its sibling 017 has them.
+' The calibration page's four tolerances (Frm_Calibrate_VoltCurrent), kept between runs; defaults as
+' its sibling 017 has them.
 Option Strict On
 Option Explicit On
 
