@@ -2,7 +2,7 @@ Imports NorleNix.Common
 Imports NorleNix.SharedFun
 
 ''' <summary>
-''' Polling loop of the HGM6100LT (the part shipped none): the loop of its sibling HGM6100N
+''' Polling loop of the HGM6100LT: the loop of its sibling HGM6100N
 ''' (006 WorkMain_6100N) over this model's six tables; the LT has no separate cloud routine, so every
 ''' link goes through the same steps (ReadWriteData serves the cloud link itself).
 ''' </summary>
