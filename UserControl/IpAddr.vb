@@ -1,6 +1,6 @@
 ''' <summary>
-''' IP地址输入控件: four octet boxes separated by dots (written for the missing original from its
-''' callers: Addr1..Addr4, IpAddress and IpAddr_ValueChange).
+''' IP地址输入控件: four octet boxes separated by dots (members
+''' Addr1..Addr4, IpAddress and IpAddr_ValueChange).
 ''' </summary>
 Public Class IpAddr
     Inherits System.Windows.Forms.UserControl
