@@ -55,7 +55,7 @@ Public Class Frm_PressureSensor
     End Sub
 
     Public Sub Linguister()
-        If Language = 0 Then
+        If Language = _Language.中文 Then
             GroupBox1.Text = "压力传感器"
             Label1.Text = "曲线类型"
             Label2.Text = "开路动作"
@@ -64,7 +64,7 @@ Public Class Frm_PressureSensor
             EditConfig_1.CName = "油压过低阈值(停机)"
             EditConfig_2.CName = "油压低警告阈值"
 
-        ElseIf Language = 2 Then
+        ElseIf Language = _Language.繁體中文 Then
             GroupBox1.Text = "壓力傳感器"
             Label1.Text = "曲綫類型"
             Label2.Text = "開路動作"
@@ -119,13 +119,13 @@ Public Class Frm_PressureSensor
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        If Language = 0 Then
+        If Language = _Language.中文 Then
             If CheckBox1.Checked = True Then
                 EditConfig_1.CName = "油压过低阈值(警告)"
             Else
                 EditConfig_1.CName = "油压过低阈值(停机)"
             End If
-        ElseIf Language = 2 Then
+        ElseIf Language = _Language.繁體中文 Then
             If CheckBox1.Checked = True Then
                 EditConfig_1.CName = "油壓過低閾值(警告)"
             Else
