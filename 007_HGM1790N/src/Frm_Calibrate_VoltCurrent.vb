@@ -38,7 +38,7 @@ Public Class Frm_Calibrate_VoltCurrent
         My.Settings.BatVolts = NumericUpDown17.Value
     End Sub
     Sub Linguister()
-        If Language = 0 Then
+        If Language = _Language.中文 Then
             GroupBox3.Text = "发电电压"
             Button6.Text = "设置"
             Button29.Text = "默认值"
@@ -61,7 +61,7 @@ Public Class Frm_Calibrate_VoltCurrent
             Button15.Text = "设置"
             Button32.Text = "默认值"
             Label30.Text = "电池电压"
-        ElseIf Language = 2 Then
+        ElseIf Language = _Language.繁體中文 Then
             GroupBox3.Text = "發電電壓"
             Button6.Text = "設置"
             Button29.Text = "默認值"
