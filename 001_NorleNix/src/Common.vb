@@ -187,7 +187,7 @@ Public Class Common
         SC = 0 : Chi = 0 : Simplified_Chinese = 0 : _CH = 0 : _0_chinese = 0 : SimplifiedChinese = 0 : ChineseSimpleLanguage = 0 : Chinese_Simple = 0
         SIMPLIFIED = 0 : Sim_Chinese = 0 : Chinese_Simp = 0 : 语言_中文 = 0 : simple_Chinese = 0 : CH_s = 0 : Chinese_ = 0 : Dialect_C = 0 : Language_C = 0
         S_Chinese = 0 : Language_CHN = 0 : Simpilified = 0 : 中文简体 = 0 : SimpChin = 0 : H_Chinese = 0 : Ch_ = 0
-        English = 1 : 英文 = 1 : eEnglish = 1 : 鑻辨枃 = 1
+        English = 1 : 英文 = 1 : eEnglish = 1
         TW = 2 : 繁体中文 = 2 : TraditionalChinese = 2 : Taiwan = 2 : 繁体 = 2 : zh_TW = 2 : TradChinese = 2 : _TW = 2 : 繁體中文 = 2 : Taiwanese = 2
         Language_Taiwan = 2 : L_TChinese = 2 : T_Chinese = 2 : Traditional_Chinese = 2 : Chinese_Tr = 2 : CHT = 2 : Chinese_F = 2 : _繁體中文 = 2
         Language_TW = 2 : Str_Language_TW = 2 : TWN = 2 : T = 2 : Traditional = 2 : Tradition_Chinese = 2 : eTaiwan = 2 : TC = 2 : TraditionalC = 2
@@ -195,7 +195,7 @@ Public Class Common
         ChineseComplexLanguage = 2 : Chinese_Tradition = 2 : CHFT = 2 : Tra_Chinese = 2 : HongKong = 2 : TradChainese = 2 : TW_ = 2 : TAIYU = 2
         Chinese_Trad = 2 : 语言_繁体 = 2 : TraChinese = 2 : TChinese = 2 : TradityenChinese = 2 : Tradition = 2 : CH_T = 2 : Taiwanese_ = 2
         Dialect_T = 2 : TWChinese = 2 : Chinese_fan = 2 : ChineseT = 2 : ChineseFanTi = 2 : 中文繁体 = 2 : TradChin = 2 : TransChinese = 2
-        绻佷綋 = 2 : Spanish = 2 : TradionalChinese = 2 : TRCHINESE = 2 : Chinese_TW = 2 : F_Chinese = 2 : Chinese_Fantizi = 2
+        TradionalChinese = 2 : TRCHINESE = 2 : Chinese_TW = 2 : F_Chinese = 2 : Chinese_Fantizi = 2
     End Enum
 #End Region
 

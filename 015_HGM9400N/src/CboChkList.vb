@@ -29,7 +29,7 @@ Public Class CboChkList
             If _Value = 0 Then
                 If Language = _Language.Chinese Then
                     TextBox1.Text = "未使用"
-                ElseIf Language = _Language.Spanish Then
+                ElseIf Language = _Language.TraditionalChinese Then
                     TextBox1.Text = "未使用"
                 Else
                     TextBox1.Text = "No Used"

@@ -272,9 +272,9 @@ Public Class PLC_Variable
     End Sub
 
     Private Sub PLC_Variable_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If NorleNix.Common.Language = NorleNix.Common._Language.鑻辨枃 Then
+        If NorleNix.Common.Language = NorleNix.Common._Language.英文 Then
             Button1.Text = "编辑"
-        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.绻佷綋 Then
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.繁体 Then
             Button1.Text = "編輯"
         End If
     End Sub
