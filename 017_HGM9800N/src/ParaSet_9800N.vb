@@ -1,6 +1,6 @@
 Partial Module ParaSet_9800N
     ''' <summary>
-    ''' Positions in info_Text_C, info_Text_TW and info_Text_E (ParaSet_9800N.2), counting from 0;
+    ''' Positions in info_Text_C, info_Text_TW and info_Text_E (ParaSet_9800N.Texts), counting from 0;
     ''' the same positions as the sibling HGM9400N list, which runs on past 只能放置半行.
     ''' </summary>
     Public Enum info_Text
