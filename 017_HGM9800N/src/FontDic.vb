@@ -1,6 +1,6 @@
 ''' <summary>
-''' Glyph library of the font download (FontUtil, WorkMain_9800N). The glyph tables of the
-''' controller font exist nowhere, so each glyph is drawn from the PC's font when it is first
+''' Glyph library of the font download (FontUtil, WorkMain_9800N). Each glyph of the
+''' controller font is drawn from the PC's font when it is first
 ''' asked for: a 1-bit bitmap, rows of whole bytes, most significant bit first.
 ''' </summary>
 Friend Module FontDic

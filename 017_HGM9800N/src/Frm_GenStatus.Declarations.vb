@@ -1,5 +1,5 @@
 ''' <summary>
-''' Declarations of the controls that InitializeComponent creates and no file of Frm_GenStatus declared.
+''' Declarations of the controls that InitializeComponent creates.
 ''' </summary>
 Partial Class Frm_GenStatus
     Friend WithEvents components As System.ComponentModel.Container

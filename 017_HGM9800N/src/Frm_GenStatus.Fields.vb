@@ -1,5 +1,5 @@
 ''' <summary>
-''' The constructor, and the fields Frm_GenStatus.Tick uses and no file declared: the user-defined alarm names (16 per status
+''' The constructor, and the fields Frm_GenStatus.Tick uses: the user-defined alarm names (16 per status
 ''' word: shutdown words 1-11, trip and stop 12-15, trip 16-19, warning 20-30, indication 31-34)
 ''' and the alarm lists shown in the list boxes.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Pieces of the ladder editor no file held: the presses that mark where a drag from the tool
+''' Pieces of the ladder editor: the presses that mark where a drag from the tool
 ''' bars or a block handle starts (the moves that follow start the drag), and the controls
 ''' DrawLadder and a drop beside a rung create, built as the drop handlers build them.
 ''' </summary>

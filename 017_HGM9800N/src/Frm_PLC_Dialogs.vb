@@ -1,7 +1,7 @@
 Imports NorleNix.Common
 
 ''' <summary>
-''' The dialogs of the ladder editor that no file held, in their plainest working form. They are
+''' The dialogs of the ladder editor. They are
 ''' used as default instances (Frm_PLC_Condition.EditNode = node : ShowDialog), like Frm_PLC_OUT.
 ''' </summary>
 Public Class Frm_PLC_Condition

@@ -1,7 +1,7 @@
 Imports NorleNix.Common
 
 ''' <summary>
-''' Pages the HGM9800N tree opens that no part holds, in their plainest working form: each
+''' Pages the HGM9800N tree opens: each
 ''' parameter page is a Frm_ConfigPage (019) on its block of registers, one EditConfig_ per entry
 ''' captioned with the entry's name from Mod_Enum_9800N and bound both ways to IndataValue; the
 ''' live pages show the polled words, the control page sends the remote-control commands, the

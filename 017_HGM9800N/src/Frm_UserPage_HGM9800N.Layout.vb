@@ -1,5 +1,5 @@
 ''' <summary>
-''' The user-page editor's constructor, layout and Load, which no file held (the part marks the page
+''' The user-page editor's constructor, layout and Load (the part marks the page
 ''' "暂时无用"; the tree adds no node for it). Plain layout: the item tree in GroupBox1 on the left,
 ''' the view choice, the three page views and their buttons on the right; Load fills the tree and
 ''' shows the first view, and the timer reads the two hidden views once.

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Curve dialog of the sensor pages (no copy for HGM9800N exists): shows the 8 points of the curve
+''' Curve dialog of the sensor pages: shows the 8 points of the curve
 ''' the page put in CurveDefine. A user curve (Curve_User) is edited in place in its block: X values
 ''' from entry BaseX, Y values from entry BaseY (the programmable sensors pass their bases, the fixed
 ''' sensors use sensor 1 for temperature, 2 for pressure and 3 for level). A built-in curve shows

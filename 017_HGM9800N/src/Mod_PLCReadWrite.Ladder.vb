@@ -1,5 +1,5 @@
 ''' <summary>
-''' DrawLadder, which no file held: rebuilds the ladder of the open Frm_PLC from program rows (the
+''' DrawLadder: rebuilds the ladder of the open Frm_PLC from program rows (the
 ''' inverse of Frm_PLC.WriteValue). Logic rows (an instruction list: LD/LDNOT open a contact,
 ''' AND/ANDNOT and OR/ORNOT join one in series or parallel, ANDLD/ORLD join the two last blocks)
 ''' become a condition tree on a rung panel, the output rows its coils (a LineSize9 row ends the

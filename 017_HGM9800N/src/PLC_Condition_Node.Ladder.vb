@@ -1,5 +1,5 @@
 ''' <summary>
-''' Layout entry and press handling of a condition node, which no file held: MiddleTreeToLadder
+''' Layout entry and press handling of a condition node: MiddleTreeToLadder
 ''' lays out the whole rung that value belongs to in its panel (grid places by RecuTreeToL, filler
 ''' lines and bars of the OR groups, then the output coils); a press on a contact selects it and
 ''' marks where a drag starts.

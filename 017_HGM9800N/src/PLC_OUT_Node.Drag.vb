@@ -1,5 +1,5 @@
 ''' <summary>
-''' Press and drop handling of an output coil, which no file held: a press selects the coil and
+''' Press and drop handling of an output coil: a press selects the coil and
 ''' marks where a drag starts; a drop ends the drag the coil's DragEnter began (a moved coil leaves
 ''' its old place, the preview stays), or, for a contact, adds a rung beside this one.
 ''' </summary>

@@ -2,7 +2,7 @@
 ''' One PLC function row of Frm_PLC_Function (20 on the page): function, polarity, action and
 ''' active range lists, the display text and the delay (TrackBar1, 0-3600 s, shown in Label7).
 ''' The page fills the lists and captions and reads and writes the values; FunName is the number
-''' shown in the row's frame. No copy of it exists: written from its callers.
+''' shown in the row's frame.
 ''' </summary>
 Public Class UC_PLC_Function
     Inherits System.Windows.Forms.UserControl

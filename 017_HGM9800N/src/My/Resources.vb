@@ -1,4 +1,4 @@
-' The part's images (PLC ladder icons and buttons): none of them exists anywhere, so each is a
+' The part's images (PLC ladder icons and buttons): each is a
 ' blank placeholder of the usual icon size. Those that are the only sight of a tool or of a ladder
 ' element still show: the Open and Search tools, the ladder cells' type icons and their delete and move handles
 ' are plain grey; a contact (55x35) and a coil (51x32) are a frame of their picture's size, in the
