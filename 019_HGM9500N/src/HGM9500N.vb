@@ -2,7 +2,7 @@ Imports NorleNix
 
 ''' <summary>
 ''' Model HGM9510N/HGM9520N, created by FrmMain (model menu, OpenFile, Load, SetContrClass).
-''' Written from its callers and from the sibling models HGM9400N and HGM9800N: the tree opens the
+''' The tree opens the
 ''' switch, output and output-delay pages of this part and a plain parameter page for each other
 ''' block; SaveFile/LoadFile keep the blocks in a .hgm XML file; Main_Cycle runs WorkMain_9500N.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Register map of HGM9510N/HGM9520N, written from its callers and from the sibling HGM9530N map:
+''' Register map of HGM9510N/HGM9520N:
 ''' each configuration block starts at the address its name gives; the sizes are the counts
 ''' Initvalue_9500N.SetInitvalue gives the blocks.
 ''' </summary>

@@ -1,6 +1,6 @@
 Namespace My.Resources
     ''' <summary>
-    ''' Images of this part. logic21 (the output-delay diagram of Frm_Out_Delay_User) exists nowhere:
+    ''' Images of this part. logic21 (the output-delay diagram of Frm_Out_Delay_User) is
     ''' a blank placeholder of its size.
     ''' </summary>
     Friend Module Resources
