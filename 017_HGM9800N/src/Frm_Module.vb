@@ -348,7 +348,7 @@ Public Class Frm_Module
 
     Private Sub MAC1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MAC1.KeyPress, MAC2.KeyPress, MAC3.KeyPress, MAC4.KeyPress, MAC5.KeyPress, MAC6.KeyPress
 
-        If Asc(e.KeyChar) = 8 Then '删除键
+        If Asc(e.KeyChar) = Keys.Back Then '删除键
         ElseIf (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Or (Asc(e.KeyChar) >= 97 And Asc(e.KeyChar) <= 102) Or (Asc(e.KeyChar) >= 65 And Asc(e.KeyChar) <= 70) Then
         Else
             ' A key that is not a hex digit is dropped. Both

@@ -31,7 +31,7 @@ Public Class Frm_PLC_Function
         For Each fun As UC_PLC_Function In UC_Funs
             ' Language 0 selects Simplified Chinese and 2 selects Traditional Chinese. Every other
             ' value falls through to English.
-            If Language = 0 Then
+            If Language = _Language.SimpleChinese Then
                 ' Clearing first means any items already in the control are replaced, not appended
                 ' to, so list positions match the stored indexes.
                 fun.ComboBox1.Items.Clear()
@@ -49,7 +49,7 @@ Public Class Frm_PLC_Function
                 fun.Label5.Text = "显示内容"
                 fun.Label6.Text = "延时"
 
-            ElseIf Language = 2 Then
+            ElseIf Language = _Language.TraditionalChinese Then
                 fun.ComboBox1.Items.Clear()
                 fun.ComboBox1.Items.AddRange(ParaSet_9800N.Input_20_TW)
                 fun.ComboBox2.Items.Clear()
@@ -84,7 +84,7 @@ Public Class Frm_PLC_Function
 
         ' Uses the same language rule as the per-function labels above, so the two blocks must
         ' stay in step.
-        If Language = 0 Then
+        If Language = _Language.SimpleChinese Then
             Me.Text = "功能函数"
             Me.TabPage1.Text = "功能函数1-4"
             Me.TabPage2.Text = "功能函数5-8"
@@ -93,7 +93,7 @@ Public Class Frm_PLC_Function
             Me.TabPage5.Text = "功能函数17-20"
             Me.Button1.Text = "确定"
             Me.Button2.Text = "取消"
-        ElseIf Language = 2 Then
+        ElseIf Language = _Language.TraditionalChinese Then
             Me.Text = "功能函數"
             Me.TabPage1.Text = "功能函數1-4"
             Me.TabPage2.Text = "功能函數5-8"
