@@ -214,13 +214,13 @@ Partial Public Class Frm_UserPage_HGM9800N
     ''' Hides the edit buttons of the current row and page when the pointer moves onto the
     ''' background.
     ''' </summary>
-    Private Sub Frm_UserPage_HGM7100N_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+    Private Sub Frm_UserPage_HGM9800N_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
      MyBase.MouseEnter, Panel1.MouseEnter, TreeView1.MouseEnter, GroupBox1.MouseEnter
         If CurrentRow IsNot Nothing Then CurrentRow.SetButtonVisible(False)
         If CurrentPage IsNot Nothing Then CurrentPage.SetButtonVisible(False)
     End Sub
 
-    Private Sub Frm_UserPage_HGM7100N_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub Frm_UserPage_HGM9800N_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         ' Centres Panel1 horizontally: a 1000-wide form and a 600-wide panel give Left = 200. The
         ' division gives a Double that is rounded on assignment.
         Panel1.Left = (Me.Width - Panel1.Width) / 2
