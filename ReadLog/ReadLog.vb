@@ -1,4 +1,4 @@
-' ReadLog.exe: File > Open .dat (018 FrmMain.10.vb, 009 FrmMain.PrintPage.vb) starts it beside iGMP6.exe with the
+' ReadLog.exe: File > Open .dat (018 FrmMain.Controls.vb, 009 FrmMain.PrintPage.vb) starts it beside iGMP6.exe with the
 ' language code InitValue(1) (0 Simplified Chinese, 1 English, 2 Traditional Chinese) as its only argument.
 ' It runs 016's .dat log viewer Frm_ReadLog in that language.
 Module Program

@@ -1,5 +1,5 @@
 ' 数据校准 and the HGM9560 model: written from their callers (WorkMain steps
-' 10/11, FrmMain.8, Common.SetCurrentControl) in their plainest working form.
+' 10/11, FrmMain.Menus, Common.SetCurrentControl) in their plainest working form.
 
 ''' <summary>
 ''' 数据校准: the factory calibration data of the controller. Opening the page and 读取 ask WorkMain
@@ -108,7 +108,7 @@ End Class
 
 ''' <summary>
 ''' HGM9560: the tables of the HGM95XX family it belongs to (SetCurrentControl, SetMonitoringControl);
-''' it prints its configuration like its sibling bus controller HGM9580 (FrmMain.8 Print).
+''' it prints its configuration like its sibling bus controller HGM9580 (FrmMain.Menus Print).
 ''' </summary>
 Public Class HGM9560
     Inherits HGM95XX

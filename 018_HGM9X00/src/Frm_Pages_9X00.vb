@@ -1,4 +1,4 @@
-' 参数页: the pages of the built-in HGM9X00 models that FrmMain.5 (TreeViewEvents) opens and no file of
+' 参数页: the pages of the built-in HGM9X00 models that FrmMain.TreeViewEvents opens and no file of
 ' the part holds, in their plainest working form: each shows its block of the configuration
 ' (IndataConfig) with EditConfig_ controls bound both ways, captioned from GetName (Frm_ParamPage).
 ' The blocks are those of the name table (Initial_Value.Fun_Name_init): timers 26, engine 39,
@@ -18,7 +18,7 @@ Public Class Frm_Module
     End Sub
 End Class
 
-'市电设置: Panel1 = options; Panel2 = voltage (Panel7) or frequency (Panel8), FrmMain.5 shows one of them.
+'市电设置: Panel1 = options; Panel2 = voltage (Panel7) or frequency (Panel8), FrmMain.TreeViewEvents shows one of them.
 Public Class Frm_Mains
     Inherits Frm_ParamPage
     Friend WithEvents Panel1 As New FlowLayoutPanel
@@ -58,7 +58,7 @@ Public Class Frm_Mains
         Panel2.Controls.Add(GroupBox2)
         Panel2.Visible = False
         FlowPanel.Controls.Add(Panel1)
-        ' Panel2 lies on the form itself, over FlowPanel: FrmMain.5 places and anchors it there (in the
+        ' Panel2 lies on the form itself, over FlowPanel: FrmMain.TreeViewEvents places and anchors it there (in the
         ' flow panel, Mono's scroll bars threw on the anchored panel's resize).
         Me.Controls.Add(Panel2)
         Panel2.BringToFront()

@@ -3,7 +3,7 @@
 ''' EditConfig_ per register of the page's block(s), captioned from GetName (the part's own name
 ''' table, Initial_Value.Fun_Name_init), bound both ways to IndataConfig: an edit is stored at once,
 ''' and like the designed pages it reloads when re-enabled after a read (Define.ReadWriteFlag) and
-''' stores when disabled or closed. The pages FrmMain.5 opens and no file of the part holds are
+''' stores when disabled or closed. The pages FrmMain.TreeViewEvents opens and no file of the part holds are
 ''' small subclasses of this one (Frm_Pages_9X00.vb).
 ''' </summary>
 Public Class Frm_ParamPage

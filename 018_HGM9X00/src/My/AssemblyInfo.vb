@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ' 程序集信息 (the project's My Project/AssemblyInfo, which exists nowhere). The version is written into
-' every saved configuration ("File version=Ver..." in FrmMain.7 SaveFile) and read back by OpenFile,
+' every saved configuration ("File version=Ver..." in FrmMain.SaveFile) and read back by OpenFile,
 ' which takes files below 2.0 as the old unlabelled format: the program is at least 2.0.
 <Assembly: AssemblyTitle("iGMP6")>
 <Assembly: AssemblyProduct("iGMP6")>

@@ -157,7 +157,7 @@ Partial Public Class FrmMain
         ComCheck()
     End Sub
 
-    '简体中文: as the Traditional Chinese handler (FrmMain.10), for language 0
+    '简体中文: as the Traditional Chinese handler (FrmMain.Controls), for language 0
     Private Sub 中文ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 中文ToolStripMenuItem.Click, 简体中文ToolStripMenuItem.Click
         SetLanguageAll(0, "zh-CN")
     End Sub
