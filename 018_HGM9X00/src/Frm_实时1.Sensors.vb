@@ -1,5 +1,5 @@
-' SensorName and ControlTypeVisible, which Frm_实时1's TmrDisplay_Tick (frm___1.2.vb) calls, and the commands of its output keys: only
-' the HGM9120 page (Frm___115_9120.vb) held them; the same routines, on this page's own labels and keys.
+' SensorName and ControlTypeVisible, which Frm_实时1's TmrDisplay_Tick (Frm_实时1.Display.vb) calls, and the commands of its output keys: only
+' the HGM9120 page (Frm_实时1_9120.Sensors.vb) held them; the same routines, on this page's own labels and keys.
 Partial Class Frm_实时1
     Inherits System.Windows.Forms.Form
 
