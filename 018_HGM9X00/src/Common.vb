@@ -1037,96 +1037,96 @@ L_RevErr:
                     HGM7200_PY = 0
                 Case 1100
                     '1100到1112,13个byte
-                    HGM7200_PY = 26
+                    HGM7200_PY = HGM7200_PY1
                 Case 1200
                     '1200到1237 38 个byte
-                    HGM7200_PY = 39
+                    HGM7200_PY = HGM7200_PY2
                 Case 1300
                     '1300到1337 38 个byte
-                    HGM7200_PY = 77
+                    HGM7200_PY = HGM7200_PY3
                 Case 1400
                     '1400到1418 19 个byte
-                    HGM7200_PY = 116
+                    HGM7200_PY = HGM7200_PY4
                 Case 1500
                     '1500到1506 7 个byte
-                    HGM7200_PY = 135
+                    HGM7200_PY = HGM7200_PY5
                 Case 1600
                     '1600到1609 10个byte
-                    HGM7200_PY = 142
+                    HGM7200_PY = HGM7200_PY6
                 Case 1700
                     '1700到1806 107 个byte
-                    HGM7200_PY = 152
+                    HGM7200_PY = HGM7200_PY7
                 Case 1900
-                    HGM7200_PY = 259
+                    HGM7200_PY = HGM7200_PY8
                 Case 2000
                     '2000到2225 226 个byte
-                    HGM7200_PY = 277
+                    HGM7200_PY = HGM7200_PY9
                 Case 2500
                     ' The 2500 block has 180 words reserved, although only 120 or 105 are read
                     ' depending on the model code.
-                    HGM7200_PY = 504
+                    HGM7200_PY = HGM7200_PY10
                 Case 3000
-                    HGM7200_PY = 684
+                    HGM7200_PY = HGM7200_PY11
                 Case 4000
                     '4000到4009 10 个byte
-                    HGM7200_PY = 870
+                    HGM7200_PY = HGM7200_PY12
                 Case 4100
                     '4100到4109 10 个byte
-                    HGM7200_PY = 880
+                    HGM7200_PY = HGM7200_PY13
                 Case 4200
                     '4200到4209 10 个byte
-                    HGM7200_PY = 890
+                    HGM7200_PY = HGM7200_PY14
                 Case 1026
                     '1026到1044 19 个byte
-                    HGM7200_PY = 900
+                    HGM7200_PY = HGM7200_PY15
                 ' Start address 1419 holds 15 words for most model codes. For 9120 it holds 6
                 ' words, placed at 1062 right after the 104-word 4300 block.
                 Case 1419, 1419
                     '1418到1432 15 个byte
                     If RealTimeData(170) = 9120 Then
-                        HGM7200_PY = 1062
+                        HGM7200_PY = HGM7200_PY19
                     Else
-                        HGM7200_PY = 919
+                        HGM7200_PY = HGM7200_PY16
                     End If
 
                 Case 1610
                     '1609到1632 24 个bit
-                    HGM7200_PY = 934
+                    HGM7200_PY = HGM7200_PY17
                 Case 4300
-                    HGM7200_PY = 958
+                    HGM7200_PY = HGM7200_PY18
                 Case 2227
                     '20130511
-                    HGM7200_PY = 1068
+                    HGM7200_PY = HGM7200_PY20
                 Case 1634
-                    HGM7200_PY = 1158
+                    HGM7200_PY = HGM7200_PY21
                 Case 1918
-                    HGM7200_PY = 1183
+                    HGM7200_PY = HGM7200_PY22
                 Case 4600
                     '4600到4659  60 byte
-                    HGM7200_PY = 1247
+                    HGM7200_PY = HGM7200_PY23
                 Case 5000
                     '5000开始
-                    HGM7200_PY = 1307
+                    HGM7200_PY = HGM7200_PY24
                 Case 6000
                     '6000到6033
-                    HGM7200_PY = 1549
+                    HGM7200_PY = HGM7200_PY25
                 Case 7000
                     '7000  base address 
-                    HGM7200_PY = 1583
+                    HGM7200_PY = HGM7200_PY26
                 Case 7438
-                    HGM7200_PY = 2021
+                    HGM7200_PY = HGM7200_PY27
                 Case 1113
                     ' 2023-03-30 芯片温度
-                    HGM7200_PY = 2459
+                    HGM7200_PY = HGM7200_PY28
                 Case 6800
-                    HGM7200_PY = 2463
+                    HGM7200_PY = HGM7200_PY29
                 Case 32768
                     ' The two model families read different lengths from 32768, 346 or 360 words,
                     ' and use separate offsets. 2563 + 360 ends exactly at 2923.
                     If RealTimeData(170) = 9530 Or RealTimeData(170) = 9540 Then
-                        HGM7200_PY = 2923
+                        HGM7200_PY = HGM7200_PY31
                     Else
-                        HGM7200_PY = 2563
+                        HGM7200_PY = HGM7200_PY30
                     End If
 
             End Select

@@ -10,14 +10,13 @@ Partial Public Class FrmMain
         SaveConfig()
 
         Dim Result As Integer
-        ' Style 1+64 is OK/Cancel with the information icon; OK returns 1 and Cancel returns 2.
         ' SaveConfig has already run, so settings are saved even when Cancel keeps the form open.
-        Result = MsgBox(Info(ParaSet.info_Text.退出), 1 + 64, Info(ParaSet.info_Text.提示))
-        If Result = 1 Then
+        Result = MsgBox(Info(ParaSet.info_Text.退出), MsgBoxStyle.OkCancel Or MsgBoxStyle.Information, Info(ParaSet.info_Text.提示))
+        If Result = MsgBoxResult.Ok Then
             e.Cancel = False
             End
 
-        ElseIf Result = 2 Then
+        ElseIf Result = MsgBoxResult.Cancel Then
             e.Cancel = True
         End If
     End Sub
@@ -190,11 +189,11 @@ Partial Public Class FrmMain
             End If
 
             If count > 1 Then
-                MsgBox(Info(ParaSet.info_Text.是否打开此应用程序), 64, Info(ParaSet.info_Text.提示))
+                MsgBox(Info(ParaSet.info_Text.是否打开此应用程序), MsgBoxStyle.Information, Info(ParaSet.info_Text.提示))
                 End
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, 16, Info(ParaSet.info_Text.提示))
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Info(ParaSet.info_Text.提示))
         End Try
         thisProcessName = Nothing
         count = 0

@@ -249,7 +249,7 @@ Public Class Frm_Calibrate_E01
     End Sub
 
     Public Sub Linguister()
-        If (NorleNix.Common.Language = 0) Then  'CHN
+        If (NorleNix.Common.Language = NorleNix.Common._Language.简体中文) Then  'CHN
             GroupBox7.Text = "传感器系数"
             GroupBox1.Text = "4-20mA输出口校准"
 
@@ -273,7 +273,7 @@ Public Class Frm_Calibrate_E01
             Label1.Text = "然后点击"" 写入校准"""
             Button5.Text = "默认值"
 
-        ElseIf (NorleNix.Common.Language = 2) Then    'For TW
+        ElseIf (NorleNix.Common.Language = NorleNix.Common._Language.繁体中文) Then    'For TW
 
             GroupBox7.Text = "傳感器系數"
             GroupBox1.Text = "4-20mA輸出口校準"

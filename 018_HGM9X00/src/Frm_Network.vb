@@ -93,7 +93,7 @@ Public Class Frm_Network
     Private Sub MAC1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MAC1.KeyPress, MAC6.KeyPress, MAC5.KeyPress, MAC4.KeyPress, MAC3.KeyPress, MAC2.KeyPress
         ' Enter or "." moves to the next byte and is not typed. MAC6 has no case, so focus stays
         ' there.
-        If e.KeyChar = Chr(13) Or e.KeyChar = "." Then
+        If e.KeyChar = ControlChars.Cr Or e.KeyChar = "." Then
             e.Handled = True
             Select Case sender.name
                 Case MAC1.Name
@@ -116,7 +116,7 @@ Public Class Frm_Network
         End If
 
         Select Case e.KeyChar
-            Case "0" To "9", Chr(8), "."
+            Case "0" To "9", ControlChars.Back, "."
             Case "a" To "f"
                 ' Lowercase hex is shifted by 32 to uppercase, e.g. 'a' (97) becomes 'A' (65).
                 e.KeyChar = Chr(Asc(e.KeyChar) - 32)
@@ -134,8 +134,8 @@ Public Class Frm_Network
 
     Private Sub MAC1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MAC1.KeyUp, MAC6.KeyUp, MAC5.KeyUp, MAC4.KeyUp, MAC3.KeyUp, MAC2.KeyUp
         ' After two characters typed with a hex digit key, focus moves forward, but not on
-        ' Backspace (8), so deleting does not jump ahead.
-        If Len(sender.text) >= 2 And e.KeyValue <> 8 And IsHexKey(e.KeyCode) Then
+        ' Backspace, so deleting does not jump ahead.
+        If Len(sender.text) >= 2 And e.KeyValue <> Keys.Back And IsHexKey(e.KeyCode) Then
             Select Case sender.name
                 Case MAC1.Name
                     MAC2.Focus()
@@ -161,7 +161,7 @@ Public Class Frm_Network
     Private Sub MAC1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MAC1.KeyDown, MAC6.KeyDown, MAC5.KeyDown, MAC4.KeyDown, MAC3.KeyDown, MAC2.KeyDown
         ' Backspace in an empty field moves to the previous byte with the caret at its end. MAC1
         ' has no case.
-        If Len(sender.text) = 0 And e.KeyValue = 8 Then
+        If Len(sender.text) = 0 And e.KeyValue = Keys.Back Then
             Select Case sender.name
                 Case MAC6.Name
                     MAC5.Focus()

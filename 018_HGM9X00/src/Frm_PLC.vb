@@ -604,7 +604,7 @@ Public Class Frm_PLC
     End Sub
     Private Sub Frm_PLC_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Deletes both the current condition node and the current output node, whichever are set.
-        If e.KeyValue = 46 Or e.KeyValue = 8 Then       '46代表Delet, 8代表Backspace
+        If e.KeyValue = Keys.Delete Or e.KeyValue = Keys.Back Then
             If PLC_Condition_Node.CurrentNode <> Nothing Then       '删除当前操作节点
                 PLC_Condition_Node.CurrentNode.DeleteMyself()
                 PLC_Condition_Node.CurrentNode = Nothing

@@ -263,15 +263,15 @@ Public Class Frm_Variable
     End Sub
 
     Private Sub ComboBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox1.KeyPress
-        ' Only the digits 0-9 and backspace (Chr(8)) are accepted from the keyboard, so a typed
+        ' Only the digits 0-9 and backspace are accepted from the keyboard, so a typed
         ' constant has no sign or decimal point.
-        If charSet.IndexOf(e.KeyChar) = -1 And e.KeyChar() <> Chr(8) Then
+        If charSet.IndexOf(e.KeyChar) = -1 And e.KeyChar() <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub ComboBox5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox5.KeyPress
-        If charSet.IndexOf(e.KeyChar) = -1 And e.KeyChar() <> Chr(8) Then
+        If charSet.IndexOf(e.KeyChar) = -1 And e.KeyChar() <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
