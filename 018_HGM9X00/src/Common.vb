@@ -1846,7 +1846,7 @@ L_RevErr:
         InitValue(3) = OperatePW(0, 0)
         InitValue(4) = OperatePW(0, 1)
         InitValue(5) = OperatePW(1, 0)
-        If (InitValue(6) = "") Then InitValue(6) = CType(0, String)
+        If (InitValue(6) = "") Then InitValue(6) = "0"
         My.Settings.ModName = InitValue(0)
         My.Settings.Languange = InitValue(1)
         My.Settings.COM = InitValue(2)

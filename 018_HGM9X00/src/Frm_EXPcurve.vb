@@ -336,7 +336,7 @@ Public Class Frm_EXPcurve
             End If
             AxTChart1.Tools.Items(1).asAnnotation.Text = "％"
         End If
-        Label1.BackColor = System.Drawing.Color.FromArgb(CType(CType(129, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Label1.BackColor = System.Drawing.Color.FromArgb(129, 255, 255)
         If Curve_CommBox.SelectedIndex = 2 Then
             Label1.Text = "mA"
         Else

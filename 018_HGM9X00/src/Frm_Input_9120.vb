@@ -24,7 +24,7 @@ Friend Class Frm_Input_9120
                 ' runs.
                 If Len(Trim(temp_Combo.Text)) = 0 Then
                     temp_Combo.Text = Info(ParaSet.info_Text.输入显示内容)
-                    temp_Combo.ForeColor = Color.FromArgb(CType(124, Byte), CType(124, Byte), CType(124, Byte))
+                    temp_Combo.ForeColor = Color.FromArgb(124, 124, 124)
                 End If
             Next
         Else
@@ -165,7 +165,7 @@ Friend Class Frm_Input_9120
         For Each temp_Combo In Allcom
             If Len(Trim(temp_Combo.Text)) = 0 Then
                 temp_Combo.Text = Info(ParaSet.info_Text.输入显示内容)
-                temp_Combo.ForeColor = Color.FromArgb(CType(124, Byte), CType(124, Byte), CType(124, Byte))
+                temp_Combo.ForeColor = Color.FromArgb(124, 124, 124)
             End If
         Next
 
@@ -480,7 +480,7 @@ Friend Class Frm_Input_9120
                         LabelStrWord = LabelStrWord + zfc
                         ' Adding 65536 before Hex and keeping four characters from position 2 pads
                         ' the code to four hex digits: 0x41 becomes "10041", then "0041".
-                        LabelStrWordUcode = LabelStrWordUcode + Mid(CStr(Hex(AscW(zfc) + 65536)), 2, 4) '将标签文字转化成对应的Ucode，以后用于查找
+                        LabelStrWordUcode = LabelStrWordUcode + Mid(Hex(AscW(zfc) + 65536), 2, 4) '将标签文字转化成对应的Ucode，以后用于查找
                         ByteNum = ByteNum + WriteWordAndStr.GetZiku(CUShort(AscW(zfc)))
                         Wi = CShort(Wi + 1)
                         WriteChinese = True
@@ -521,7 +521,7 @@ Friend Class Frm_Input_9120
         Dim ComBox As ComboBox = CType(sender, ComboBox)
         If Len(Trim(ComBox.Text)) = 0 Then
             ComBox.Text = Info(ParaSet.info_Text.输入显示内容)
-            ComBox.ForeColor = Color.FromArgb(CType(124, Byte), CType(124, Byte), CType(124, Byte))
+            ComBox.ForeColor = Color.FromArgb(124, 124, 124)
         End If
     End Sub
 

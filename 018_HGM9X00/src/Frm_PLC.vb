@@ -960,8 +960,8 @@ Public Class Frm_PLC
                             For i As Integer = 0 To (LabelQty Mod 6) - 1
                                 ' Each character takes two bytes, high byte first, so one row
                                 ' holds six UTF-16 characters in bytes 4 to 15.
-                                PLC_Logic_Data(NodeCount, 4 + i * 2) = AscW(CStr(Mid(LabelStr, i + 1, 1))) >> 8
-                                PLC_Logic_Data(NodeCount, 4 + i * 2 + 1) = AscW(CStr(Mid(LabelStr, i + 1, 1))) And 255
+                                PLC_Logic_Data(NodeCount, 4 + i * 2) = AscW(Mid(LabelStr, i + 1, 1)) >> 8
+                                PLC_Logic_Data(NodeCount, 4 + i * 2 + 1) = AscW(Mid(LabelStr, i + 1, 1)) And 255
                             Next
 
                             ' Unused character slots are filled with 0 and the space code.
@@ -972,8 +972,8 @@ Public Class Frm_PLC
                             Next
                         Else
                             For i As Integer = 0 To 5
-                                PLC_Logic_Data(NodeCount, 4 + i * 2) = AscW(CStr(Mid(LabelStr, i + 1, 1))) >> 8
-                                PLC_Logic_Data(NodeCount, 4 + i * 2 + 1) = AscW(CStr(Mid(LabelStr, i + 1, 1))) And 255
+                                PLC_Logic_Data(NodeCount, 4 + i * 2) = AscW(Mid(LabelStr, i + 1, 1)) >> 8
+                                PLC_Logic_Data(NodeCount, 4 + i * 2 + 1) = AscW(Mid(LabelStr, i + 1, 1)) And 255
                             Next
                             '大于6时才要求截取后面的字符
                             If LabelQty > 6 Then

@@ -104,7 +104,7 @@ Public Class Frm_Translate
                 Dim RowLen As Integer = Len(Convert.ToString(DataGridView1.Item(2, i).Value))
                 Dim CurrentLen As Integer = 0
                 For k = 0 To RowLen - 1
-                    theChar = CStr(Convert.ToString(DataGridView1.Item(2, i).Value).Substring(k, 1))
+                    theChar = Convert.ToString(DataGridView1.Item(2, i).Value).Substring(k, 1)
                     ' A character counts as two display cells only when both tests hold; every
                     ' other character counts as one.
                     If Asc(theChar) < 0 And theChar > ChrW(256) Then     '表示汉字

@@ -275,7 +275,7 @@ Label3.Click
                         Label126.Visible = False
                         Label133.Visible = False
                     Else
-                        Label133.Text = CStr(CUInt(RealTimeData(143))) & "s"
+                        Label133.Text = CStr(RealTimeData(143)) & "s"
                         Label126.Visible = True
                         Label133.Visible = True
                     End If
@@ -314,7 +314,7 @@ Label3.Click
                     ' countdown. Otherwise states 0, 1, 2 and 7 to 10 hide it.
                     If RealTimeData(170).ToString.StartsWith("95") Then
                         If jj = 1 Or jj = 5 Then
-                            Label137.Text = CStr(CUInt(RealTimeData(147))) & "s"
+                            Label137.Text = CStr(RealTimeData(147)) & "s"
                             Label103.Visible = True
                             Label137.Visible = True
                         Else
@@ -325,7 +325,7 @@ Label3.Click
                         Label103.Visible = False
                         Label137.Visible = False
                     Else
-                        Label137.Text = CStr(CUInt(RealTimeData(147))) & "s"
+                        Label137.Text = CStr(RealTimeData(147)) & "s"
                         Label103.Visible = True
                         Label137.Visible = True
                     End If
@@ -368,7 +368,7 @@ Label3.Click
                         Label126.Visible = False
                         Label133.Visible = False
                     Else
-                        Label133.Text = CStr(CUInt(RealTimeData(143))) & "s"
+                        Label133.Text = CStr(RealTimeData(143)) & "s"
                         Label126.Visible = True
                         Label133.Visible = True
                     End If
@@ -400,7 +400,7 @@ Label3.Click
                     Label136.Text = MonitoringControl.ATSState_TW(nn)
                     If RealTimeData(170).ToString.StartsWith("95") Then
                         If nn = 1 Or nn = 5 Then
-                            Label137.Text = CStr(CUInt(RealTimeData(147))) & "s"
+                            Label137.Text = CStr(RealTimeData(147)) & "s"
                             Label103.Visible = True
                             Label137.Visible = True
                         Else
@@ -411,7 +411,7 @@ Label3.Click
                         Label103.Visible = False
                         Label137.Visible = False
                     Else
-                        Label137.Text = CStr(CUInt(RealTimeData(147))) & "s"
+                        Label137.Text = CStr(RealTimeData(147)) & "s"
                         Label103.Visible = True
                         Label137.Visible = True
                     End If
@@ -450,7 +450,7 @@ Label3.Click
                         Label126.Visible = False
                         Label133.Visible = False
                     Else
-                        Label133.Text = CStr(CUInt(RealTimeData(143))) & "s"
+                        Label133.Text = CStr(RealTimeData(143)) & "s"
                         Label126.Visible = True
                         Label133.Visible = True
                     End If
@@ -485,7 +485,7 @@ Label3.Click
                     Label136.Text = MonitoringControl.ATSState_E(lq)
                     If RealTimeData(170).ToString.StartsWith("95") Then
                         If lq = 1 Or lq = 5 Then
-                            Label137.Text = CStr(CUInt(RealTimeData(147))) & "s"
+                            Label137.Text = CStr(RealTimeData(147)) & "s"
                             Label103.Visible = True
                             Label137.Visible = True
                         Else
@@ -496,7 +496,7 @@ Label3.Click
                         Label103.Visible = False
                         Label137.Visible = False
                     Else
-                        Label137.Text = CStr(CUInt(RealTimeData(147))) & "s"
+                        Label137.Text = CStr(RealTimeData(147)) & "s"
                         Label103.Visible = True
                         Label137.Visible = True
                     End If

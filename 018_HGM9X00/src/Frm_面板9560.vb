@@ -194,7 +194,7 @@ Public Class Frm_面板9560
                         If Location = 1 Or Location = 5 Then
                             ' Unlike the other two countdowns, RealTimeData(147) is shown as it
                             ' is, without the division by 20.
-                            Label137.Text = CStr(CUInt(Define.RealTimeData(147))) & "s"
+                            Label137.Text = CStr(Define.RealTimeData(147)) & "s"
                             Label103.Visible = True
                             Label137.Visible = True
                         Else
@@ -207,7 +207,7 @@ Public Class Frm_面板9560
                             Label103.Visible = False
                             Label137.Visible = False
                         Else
-                            Label137.Text = CStr(CUInt(Define.RealTimeData(147))) & "s"
+                            Label137.Text = CStr(Define.RealTimeData(147)) & "s"
                             Label103.Visible = True
                             Label137.Visible = True
                         End If
@@ -258,7 +258,7 @@ Public Class Frm_面板9560
                     Label136.Text = Define.MonitoringControl.ATSState_TW(Location)
                     If Define.RealTimeData(170).ToString.StartsWith("95") Then
                         If Location = 1 Or Location = 5 Then
-                            Label137.Text = CStr(CUInt(Define.RealTimeData(147))) & "s"
+                            Label137.Text = CStr(Define.RealTimeData(147)) & "s"
                             Label103.Visible = True
                             Label137.Visible = True
                         Else
@@ -271,7 +271,7 @@ Public Class Frm_面板9560
                             Label103.Visible = False
                             Label137.Visible = False
                         Else
-                            Label137.Text = CStr(CUInt(Define.RealTimeData(147))) & "s"
+                            Label137.Text = CStr(Define.RealTimeData(147)) & "s"
                             Label103.Visible = True
                             Label137.Visible = True
                         End If
@@ -319,7 +319,7 @@ Public Class Frm_面板9560
                     Label136.Text = Define.MonitoringControl.ATSState_E(Location)
                     If Define.RealTimeData(170).ToString.StartsWith("95") Then
                         If Location = 1 Or Location = 5 Then
-                            Label137.Text = CStr(CUInt(Define.RealTimeData(147))) & "s"
+                            Label137.Text = CStr(Define.RealTimeData(147)) & "s"
                             Label103.Visible = True
                             Label137.Visible = True
                         Else
@@ -332,7 +332,7 @@ Public Class Frm_面板9560
                             Label103.Visible = False
                             Label137.Visible = False
                         Else
-                            Label137.Text = CStr(CUInt(Define.RealTimeData(147))) & "s"
+                            Label137.Text = CStr(Define.RealTimeData(147)) & "s"
                             Label103.Visible = True
                             Label137.Visible = True
                         End If

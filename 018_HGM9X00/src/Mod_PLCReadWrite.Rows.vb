@@ -23,7 +23,7 @@ Partial Module Mod_PLCReadWrite
 
     ''' <summary>A measured quantity as 018's Frm_Variable lists it: the bus list for HGM9510-9540, in the language InitValue(1) picks.</summary>
     Private Sub GetMeasureName(ByVal Index As Integer, ByRef Name As String)
-        Dim Bus As Boolean = {"HGM9510", "HGM9520", "HGM9530", "HGM9540"}.Contains(CStr(InitValue(0)))
+        Dim Bus As Boolean = {"HGM9510", "HGM9520", "HGM9530", "HGM9540"}.Contains(InitValue(0))
         If InitValue(1) = 0 Then
             Name = If(Bus, PLC_Define.Str_InstrumentBus_C, PLC_Define.Str_Instrument_C)(Index)
         ElseIf InitValue(1) = 2 Then

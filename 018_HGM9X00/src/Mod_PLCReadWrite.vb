@@ -286,7 +286,7 @@ Module Mod_PLCReadWrite
                 tempNode.LblTop.Text = GetDisplayStr(tempNode.Month, PLC_Define.Str_Month_C, PLC_Define.Str_Month_E, PLC_Define.Str_Month_TW)
             Case CByte(Enum_NodeConditionType.Year)
                 tempNode.Year = tempPLCData(i, 8)
-                tempNode.LblTop.Text = "20" & CStr(CUInt(tempNode.Year))
+                tempNode.LblTop.Text = "20" & CStr(tempNode.Year)
             Case CByte(Enum_NodeConditionType.Button)
                 tempNode.Buttons = CUShort(tempPLCData(i, 9) * 256 + tempPLCData(i, 8))
                 ' This one model uses the _10 button table; every other model uses _20.
