@@ -159,13 +159,13 @@ Partial Public Class Frm_Gens
     ''' the slider handlers before changing any case.
     ''' </summary>
     Private Sub MultiNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged, NumericUpDown2.ValueChanged, NumericUpDown3.ValueChanged, NumericUpDown4.ValueChanged, NumericUpDown5.ValueChanged, NumericUpDown6.ValueChanged, NumericUpDown7.ValueChanged, NumericUpDown8.ValueChanged, NumericUpDown9.ValueChanged, NumericUpDown10.ValueChanged, NumericUpDown11.ValueChanged, NumericUpDown12.ValueChanged, NumericUpDown13.ValueChanged, NumericUpDown14.ValueChanged, NumericUpDown15.ValueChanged, NumericUpDown16.ValueChanged, NumericUpDown17.ValueChanged
-        Dim asdf As NumericUpDown
+        Dim box As NumericUpDown
         ' Throws unless the sender is a NumericUpDown, which holds for every event in the Handles
         ' list.
-        asdf = DirectCast(sender, NumericUpDown)
+        box = DirectCast(sender, NumericUpDown)
         ' Matches literal control names, so renaming a box in the designer stops its slider
         ' following it with no error.
-        Select Case asdf.Name
+        Select Case box.Name
             Case "NumericUpDown1"
                 TrackBar2.Value = NumericUpDown1.Value
             Case "NumericUpDown2"
