@@ -1,9 +1,9 @@
 Imports NorleNix
 
 ''' <summary>
-''' The FrmMain handlers that exist in no file though the window calls for them (TmrMain, read and
-''' write configuration, Simplified Chinese and English, refresh ports, Contents, New). Written from
-''' 009's FrmMain (the same form for the FPC models) and 018's own Traditional Chinese handler.
+''' The FrmMain handlers of TmrMain, read and write configuration, Simplified Chinese and English,
+''' refresh ports, Contents and New, as in 009's FrmMain (the same form for the FPC models) and
+''' 018's own Traditional Chinese handler.
 ''' </summary>
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form

@@ -1,9 +1,8 @@
-' The designer header of this form exists nowhere: the attribute gives it the constructor that
-' calls InitializeComponent.
+' The attribute gives the form the constructor that calls InitializeComponent.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_Calibrate_AIN24
     Private components As System.ComponentModel.IContainer
-    'Form 重写 Dispose，以清理组件列表。 (the header's Dispose: without it a closed page's timer went on ticking)
+    'Form 重写 Dispose，以清理组件列表。
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try

@@ -18,7 +18,6 @@ Partial Class Frm_Gens
     Private components As System.ComponentModel.IContainer
 
     '注意: 以下过程是 Windows 窗体设计器所必需的
-    'The layout is written from the controls the page's code uses (the designer file exists nowhere).
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Panel1 = New System.Windows.Forms.Panel()

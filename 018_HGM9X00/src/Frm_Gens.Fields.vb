@@ -1,4 +1,4 @@
-' Declarations of the controls that Frm_Gens's InitializeComponent creates and no file of the class declared.
+' Declarations of the controls that Frm_Gens's InitializeComponent creates.
 Partial Class Frm_Gens
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel

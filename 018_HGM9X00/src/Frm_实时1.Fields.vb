@@ -1,10 +1,9 @@
-' Declarations of the controls that Frm_实时1's InitializeComponent creates and no file of the class declared.
-' The designer header of this form exists nowhere: the attribute gives it the constructor that
-' calls InitializeComponent.
+' Declarations of the controls that Frm_实时1's InitializeComponent creates.
+' The attribute gives the form the constructor that calls InitializeComponent.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_实时1
     Private components As System.ComponentModel.IContainer
-    'Form 重写 Dispose，以清理组件列表。 (the header's Dispose: without it a closed page's timer went on ticking)
+    'Form 重写 Dispose，以清理组件列表。
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try

@@ -1,3 +1,3 @@
-/* 字库: the character table of the controller fonts (placeholder: the shipped table exists nowhere) */
+/* 字库: the character table of the controller fonts (an empty placeholder) */
 /*
 */

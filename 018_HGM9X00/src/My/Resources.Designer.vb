@@ -4,7 +4,7 @@ Option Explicit On
 Namespace My.Resources
 
     '此类是由 StronglyTypedResourceBuilder 类通过类似于 ResGen 或 Visual Studio 的工具自动生成的。
-    'The pictures are blank placeholders (Resources\*.png): the originals exist nowhere.
+    'The pictures are blank placeholders (Resources\*.png).
     'A lit lamp, a closed switch, the pinned pin (fix) and the hovered drop-down key (XLK1) are a filled square in the colour their name gives (green where it names none).
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
