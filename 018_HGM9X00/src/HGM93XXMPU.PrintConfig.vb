@@ -1083,7 +1083,7 @@ Partial Public Class HGM93XXMPU
                 If i = Print.GetUpperBound(0) Then
                     FileSystem.Print(fileint, Print(i))
                 Else
-                    FileSystem.Print(fileint, Print(i) & Chr(13) & Chr(10)) '输出内容
+                    FileSystem.Print(fileint, Print(i) & vbCrLf) '输出内容
                 End If
             Next
         Catch ex As Exception
