@@ -1,7 +1,7 @@
 Imports NorleNix
 
 ''' <summary>
-''' Plainest form of the 400N setting pages (Frm_Module, Frm_Mains, Frm_Gens ...):
+''' The form of the 400N setting pages (Frm_Module, Frm_Mains, Frm_Gens ...):
 ''' one EditConfig_ per value or one ComboBox per choice (lists from ParaSet_400N), each bound to one
 ''' entry of a BigConfig table. Like Frm_Timer, values are read on load and on re-enabling after a
 ''' read (ReadValueFlag), and written back on re-enabling otherwise and on closing.

@@ -1,8 +1,8 @@
 Imports NorleNix.Common
 
 ''' <summary>
-''' The 400N monitor and calibration pages that HGM400N.TreeViewEvents opens, in
-''' their plainest working form. They read what WorkMain_400N polls (RealTimeData, JZSJData,
+''' The 400N monitor and calibration pages that HGM400N.TreeViewEvents opens.
+''' They read what WorkMain_400N polls (RealTimeData, JZSJData,
 ''' EventRecord) and queue their requests through ComCmd, as Frm_GenStatus does.
 ''' </summary>
 Public Class Frm_Electric

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The 400N setting pages that HGM400N.TreeViewEvents opens, in their plainest
-''' working form (Frm_ConfigPage): each binds the entries of Mod_Enum_400N's Config_1000/1101/2000
+''' The 400N setting pages that HGM400N.TreeViewEvents opens, as
+''' Frm_ConfigPage pages: each binds the entries of Mod_Enum_400N's Config_1000/1101/2000
 ''' named for its node, with the ParaSet_400N lists for the choices.
 ''' </summary>
 Public Class Frm_Module

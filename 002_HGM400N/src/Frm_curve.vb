@@ -1,5 +1,5 @@
 ''' <summary>
-''' The sensor curve dialog that the 400N sensor pages open (plainest working form). It
+''' The sensor curve dialog that the 400N sensor pages open. It
 ''' takes its inputs from CurveDefine and edits the eight points of that sensor's curve in
 ''' BigConfig_1101: X (stored ×10) at base+0..7 and Y at base+8..15, with base 5 temperature, 21
 ''' pressure, 37 level and 53 flexible sensor (as the pages' curve import writes them). Points are

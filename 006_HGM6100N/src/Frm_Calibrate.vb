@@ -1,5 +1,5 @@
 ''' <summary>
-''' Calibration in its plainest form: the 22 words from Addr_Adjust_1084 that the polling loop reads
+''' Calibration: the 22 words from Addr_Adjust_1084 that the polling loop reads
 ''' while ComCmd.ReadJZData is set (JZSJData); Write sends the chosen word through the loop's
 ''' calibration write (JZDataBuf, base register in ComCmd.WriteJZData; password checked there).
 ''' Over the cloud link the loop serves no calibration, so, as the sibling 014 Frm_TimeAdjust does,

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Event log in its plainest form: Read asks the polling loop for the log (ComCmd.ReadEventLog),
+''' Event log: Read asks the polling loop for the log (ComCmd.ReadEventLog),
 ''' Clear for its deletion (ComCmd.ClrEventLog, password checked there); the list shows EventRecord
 ''' once Common_6100N raises ReadOverEvent.
 ''' </summary>

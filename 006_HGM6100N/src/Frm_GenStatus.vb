@@ -1,5 +1,5 @@
 ''' <summary>
-''' Live status in its plainest form: the alarm state and the words the polling loop reads from
+''' Live status: the alarm state and the words the polling loop reads from
 ''' address 0 (RealTimeData, by the Monitor names), refreshed once a second, and the module's remote-control keys
 ''' (Mod_Enum_6100N.Fun_05: RemoteControl holds the coil number plus one).
 ''' </summary>

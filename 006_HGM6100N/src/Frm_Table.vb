@@ -1,5 +1,5 @@
 ''' <summary>
-''' The plainest working form of a configuration page: one EditConfig_ per table entry, captioned by
+''' A configuration page: one EditConfig_ per table entry, captioned by
 ''' the entry's name in the part's Mod_Enum (or its address where the enum names none), bound both
 ''' ways like the sibling pages (ReadValue on Load and when the main window reloads, WriteValue on
 ''' close and when the main window saves or writes).

@@ -2,7 +2,7 @@
 Partial Class Frm_GenStatus
     Inherits System.Windows.Forms.Form
 
-    ' The form's plainest layout: one group box per
+    ' The form's layout: one group box per
     ' group Linguister names, each caption beside the label, light or list it refreshes.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

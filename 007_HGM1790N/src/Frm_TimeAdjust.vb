@@ -1,5 +1,5 @@
 ''' <summary>
-''' Accumulation page ("TimeAdjust": run time and start count) in its plainest form: shows the live
+''' Accumulation page ("TimeAdjust": run time and start count): shows the live
 ''' words Monitor.油机运行累计小时高位 .. 累计开机次数低位 and writes new values through the polling
 ''' loop's calibration write (JZDataBuf, first register in the low word of ComCmd.WriteJZData), as
 ''' the sibling 014 Frm_TimeAdjust does.

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The write buttons of channels 6 to 23 and Button33/Button49, which nothing joined. Each does what the buttons of
+''' The write buttons of channels 6 to 23 and Button33/Button49. Each does what the buttons of
 ''' channels 0 to 5 do (Button26, Button11, Button10, Button44, Button45, Button1): the entered value
 ''' of its channel, scaled by the channel's coefficients, is queued for register &amp;H2710 + channel
 ''' when it lies within 700..1300. A button's channel is that of the box declared beside it (the

@@ -1,5 +1,5 @@
-' 数据校准 and the HGM9560 model: written from their callers (WorkMain steps
-' 10/11, FrmMain.Menus, Common.SetCurrentControl) in their plainest working form.
+' 数据校准 and the HGM9560 model, as their callers use them (WorkMain steps
+' 10/11, FrmMain.Menus, Common.SetCurrentControl).
 
 ''' <summary>
 ''' 数据校准: the factory calibration data of the controller. Opening the page and 读取 ask WorkMain

@@ -1,5 +1,5 @@
-' 参数页: the pages of the built-in HGM9X00 models that FrmMain.TreeViewEvents opens and no file of
-' the part holds, in their plainest working form: each shows its block of the configuration
+' 参数页: the pages of the built-in HGM9X00 models that FrmMain.TreeViewEvents opens as
+' plain parameter pages: each shows its block of the configuration
 ' (IndataConfig) with EditConfig_ controls bound both ways, captioned from GetName (Frm_ParamPage).
 ' The blocks are those of the name table (Initial_Value.Fun_Name_init): timers 26, engine 39,
 ' generator 77, current and power 116, switching 135, module 142, GSM 152, scheduling 259, sensors
@@ -428,7 +428,7 @@ Public Class Frm_电量显示9580
 End Class
 
 ''' <summary>
-''' 数据显示: the plainest monitoring page - a grid of live registers, refreshed while the page is
+''' 数据显示: the monitoring page - a grid of live registers, refreshed while the page is
 ''' shown (TmrMain reads them from the controller).
 ''' </summary>
 Public Class Frm_MonitorPage

@@ -1,5 +1,5 @@
 ''' <summary>
-''' 参数页: the plainest working form of a configuration page of the built-in HGM9X00 models. One
+''' 参数页: a configuration page of the built-in HGM9X00 models. One
 ''' EditConfig_ per register of the page's block(s), captioned from GetName (the part's own name
 ''' table, Initial_Value.Fun_Name_init), bound both ways to IndataConfig: an edit is stored at once,
 ''' and like the designed pages it reloads when re-enabled after a read (Define.ReadWriteFlag) and

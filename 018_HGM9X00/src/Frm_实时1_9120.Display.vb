@@ -1,5 +1,5 @@
 ''' <summary>
-''' The display timer of the HGM9120 generator status page, which nothing joined: like the other
+''' The display timer of the HGM9120 generator status page: like the other
 ''' status page's TmrDisplay_Tick (Frm_实时1.Display.vb, whose controls this page shares) it asks for the
 ''' extended parameters and refreshes the page from the live data - alarms, inputs and outputs with
 ''' their lamps, the control-type indicators, the flexible sensor names, the GSM signal, 增强信息, and

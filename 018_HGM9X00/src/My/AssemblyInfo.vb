@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' 程序集信息 (the project's My Project/AssemblyInfo, which exists nowhere). The version is written into
+' 程序集信息 (the project's My Project/AssemblyInfo). The version is written into
 ' every saved configuration ("File version=Ver..." in FrmMain.SaveFile) and read back by OpenFile,
 ' which takes files below 2.0 as the old unlabelled format: the program is at least 2.0.
 <Assembly: AssemblyTitle("iGMP6")>
