@@ -1,4 +1,4 @@
-' FPC1000M_D's own routines of Common_FPC2000M_D (010's Common_FPC2000M_D.vb, built here too; this part's files
+' FPC1000M_D's own routines of Common_FPC2000M_D (FPC2000M_D's Common_FPC2000M_D.vb, built here too; this part's files
 ' name it Common_FPC1000M_D): the link accepts an FPC1000M or FPC1000T main module, the event records hold the
 ' line voltages and phase currents, and the font list is FPC1000D's.
 Imports System.Threading

@@ -2,7 +2,7 @@ Imports System.Xml
 Imports FPC1000M_D.Define_FPC1000M_D
 
 ''' <summary>
-''' The FPC1000M/FPC1000D (electric fire-pump) controller model that 009's FrmMain creates: its
+''' The FPC1000M/FPC1000D (electric fire-pump) controller model that FPC2000's FrmMain creates: its
 ''' page tree, its pages, its configuration file and its polling loop (WorkMain_FPC1000M_D).
 ''' </summary>
 Public Class FPC1000M_D

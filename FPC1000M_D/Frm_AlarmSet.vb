@@ -183,7 +183,7 @@ Partial Public Class Frm_AlarmSet
 #End Region
 
     ''' <summary>
-    ''' The captions are the designer's; no language needs more here (as in 010's Frm_AlarmSet).
+    ''' The captions are the designer's; no language needs more here (as in FPC2000M_D's Frm_AlarmSet).
     ''' </summary>
     Private Sub Linguister()
         If NorleNix.Common.Language = NorleNix.Common._Language.Chinese Then

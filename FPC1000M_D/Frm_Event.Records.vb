@@ -1,5 +1,5 @@
 ' Frm_Event's parts that are this model's own: the display module it works with (FPC1000D), the record
-' fields the grid shows (line voltages and phase currents) and their headers. The rest (Frm_Event.vb) is built in 010 too.
+' fields the grid shows (line voltages and phase currents) and their headers. The rest (Frm_Event.vb) is built in FPC2000M_D too.
 Imports NorleNix
 Imports NorleNix.Common
 

@@ -1,6 +1,6 @@
 ' Common_FPC2000M_D's routines that are this model's own: the link accepts only an FPC2000M main module,
 ' the event records hold AC voltage, chargers and batteries, and the font list is FPC2000D's.
-' The rest of the module (Common_FPC2000M_D.vb) is built in 005 too.
+' The rest of the module (Common_FPC2000M_D.vb) is built in FPC1000M_D too.
 Imports System.Threading
 Imports System.Text
 

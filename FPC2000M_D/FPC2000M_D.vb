@@ -2,7 +2,7 @@ Imports System.Xml
 Imports FPC2000M_D.Define_FPC2000M_D
 
 ''' <summary>
-''' The FPC2000M/FPC2000D (diesel fire-pump) controller model that 009's FrmMain creates: its
+''' The FPC2000M/FPC2000D (diesel fire-pump) controller model that FPC2000's FrmMain creates: its
 ''' page tree, its pages, its configuration file and its polling loop (WorkMain_FPC2000M_D).
 ''' </summary>
 Public Class FPC2000M_D

@@ -1,4 +1,4 @@
-' The event log page's designer: 005's Frm_Event layout with one more column (engine run).
+' The event log page's designer: FPC1000M_D's Frm_Event layout with one more column (engine run).
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_Event
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-' The event log page of FPC2000M_D: 005's Frm_Event (Frm_Event.vb, built here too) with this model's own parts:
+' The event log page of FPC2000M_D: FPC1000M_D's Frm_Event (Frm_Event.vb, built here too) with this model's own parts:
 ' the display module (FPC2000D), the record fields (AC voltage, chargers and batteries in place of FPC1000's line
 ' voltages and currents) and their headers.
 Imports NorleNix

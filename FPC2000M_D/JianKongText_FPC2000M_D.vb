@@ -1,7 +1,7 @@
 ' The live alarm names of FPC2000M_D (the bits of live-data words 1-6 and 11-16) and the charger states, in
 ' Simplified Chinese (_C), Traditional Chinese (_TW) and English (_E), as Frm_Monitor's alarm lists read them.
 ' The Chinese names are the members of Mod_Enum_FPC2000M_D's JianKong1..JianKong16
-' (bit order); the other texts of ParaSet_FPC2000M_D are 005's ParaSet_FPC1000M_D (see the .vbproj).
+' (bit order); the other texts of ParaSet_FPC2000M_D are FPC1000M_D's ParaSet_FPC1000M_D (see the .vbproj).
 Module JianKongText_FPC2000M_D
     Public JianKong1_C() As String = New String() {"冷却液高温警告", "冷却液低温警告", "油压过低警告", "起动失败警告", "运行时故障警告", "发动机超速警告", "发动机欠速警告", "发动机失速警告", "ECM处于备用位置警告", "ECM故障警告", "燃油喷射故障警告", "PLD吸入压力低警告", "水温度高警告", "水温度低警告", "电池1故障警告", "电池2故障警告"}
     Public JianKong1_TW() As String = New String() {"冷卻液高溫警告", "冷卻液低溫警告", "油壓過低警告", "起動失敗警告", "運行時故障警告", "發動機超速警告", "發動機欠速警告", "發動機失速警告", "ECM處於備用位置警告", "ECM故障警告", "燃油噴射故障警告", "PLD吸入壓力低警告", "水溫度高警告", "水溫度低警告", "電池1故障警告", "電池2故障警告"}

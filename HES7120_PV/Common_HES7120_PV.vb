@@ -7,7 +7,7 @@ Imports NorleNix.Common
 ''' </summary>
 Module Common_HES7120_PV
 
-    ' The communication half below follows the sibling model modules (004's Common_9530N): one
+    ' The communication half below follows the sibling model modules (HGM9530N's Common_9530N): one
     ' exchange at a time over serial, USB-HID or Modbus TCP, sharing InData, CRCH/CRCL and YzCode.
     Public Event ReadOverEvent()
     Public Event Clear_Event()

@@ -1,6 +1,6 @@
 Imports NorleNix
 ''' <summary>
-''' Reading and writing a block (013's ConfigFile.vb) through the HES7120-PV link routines; the
+''' Reading and writing a block (HGM7100N's ConfigFile.vb) through the HES7120-PV link routines; the
 ''' controller password is the 口令设置 entry of BigConfig_Module.
 ''' </summary>
 Partial Public Class BigConfig

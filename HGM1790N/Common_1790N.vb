@@ -1,7 +1,7 @@
 Imports NorleNix
 
 ''' <summary>
-''' The HGM1790N's own link helpers: its link and helper routines are the 6100 family's (006
+''' The HGM1790N's own link helpers: its link and helper routines are the 6100 family's (HGM6100N
 ''' Common_6100N, built here; this part's files name it Common_1790N).
 ''' </summary>
 Partial Module Common_6100N

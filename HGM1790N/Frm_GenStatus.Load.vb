@@ -1,5 +1,5 @@
 Partial Public Class Frm_GenStatus
-    ' The rest of the form, as its sibling 002 (FRM_GenStatus.vb) has it: the
+    ' The rest of the form, as its sibling HGM400N (FRM_GenStatus.vb) has it: the
     ' captions the refresh falls back to on a communication error, the alarm lists, and the Load.
 
     ''' <summary>

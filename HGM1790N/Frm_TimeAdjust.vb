@@ -2,7 +2,7 @@
 ''' Accumulation page ("TimeAdjust": run time and start count): shows the live
 ''' words Monitor.油机运行累计小时高位 .. 累计开机次数低位 and writes new values through the polling
 ''' loop's calibration write (JZDataBuf, first register in the low word of ComCmd.WriteJZData), as
-''' the sibling 014 Frm_TimeAdjust does.
+''' the sibling HGM7200N Frm_TimeAdjust does.
 ''' </summary>
 Public Class Frm_TimeAdjust
     Inherits System.Windows.Forms.Form

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The sensor curve dialog that the three sensor pages open (005's
-''' and 018's are bound to their own tables and chart control): the eight
+''' The sensor curve dialog that the three sensor pages open (FPC1000M_D's
+''' and HGM9X00's are bound to their own tables and chart control): the eight
 ''' points of the curve CurveDefine names, from table 1106 (16 words per sensor, X values first),
 ''' drawn as a line; a user-defined curve can be edited and OK stores it back.
 ''' </summary>

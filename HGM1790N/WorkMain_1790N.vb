@@ -2,7 +2,7 @@ Imports NorleNix.Common
 Imports NorleNix.SharedFun
 
 ''' <summary>
-''' Polling loop of the HGM1790N: the loop of its sibling HGM6100N (006
+''' Polling loop of the HGM1790N: the loop of its sibling HGM6100N (its
 ''' WorkMain_6100N) over this model's two tables (Define_1790N: 1000 and 1106) and its 65 live words;
 ''' every link goes through the same steps.
 ''' </summary>

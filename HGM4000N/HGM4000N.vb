@@ -2,7 +2,7 @@ Imports NorleNix
 
 ''' <summary>
 ''' The HGM4010N/NC/CAN and HGM4020N/NC/CAN model. WorkMain_4000N derives from the 400N code, and
-''' the module shares its configuration tables and pages (HGM400N, part 002): this class adds the
+''' the module shares its configuration tables and pages (HGM400N): this class adds the
 ''' BigConfig_2060 block to them, the Mains node of the AMF model 4020N, and its own polling loop.
 ''' </summary>
 Public Class HGM4000N

@@ -1,4 +1,4 @@
-' 012 (HGM4000N) and 003 (HGM4100LT) run on this part's modules (Define_400N, Common_400N, the
+' HGM4000N and HGM4100LT run on this part's modules (Define_400N, Common_400N, the
 ' BigConfig tables and string tables); the tests reach them too.
 <Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("HGM4000N")>
 <Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("HGM4100LT")>

@@ -10,7 +10,7 @@ namespace HGM4100LT
 {
 	/// <summary>
 	/// The members of the status page that its Load calls: the cached captions,
-	/// Linguister, the refresh (Timer1_Tick, as 002's Frm_GenStatus refreshes, with the fifth input),
+	/// Linguister, the refresh (Timer1_Tick, as HGM400N's Frm_GenStatus refreshes, with the fifth input),
 	/// the alarm lists and the control-panel buttons.
 	/// </summary>
 	public partial class Frm_GenStatus_4100LT

@@ -5,8 +5,8 @@ namespace HGM4100LT
 {
 	/// <summary>
 	/// The HGM4100LT model that FrmMain creates. The module is of the 400N family (its status page has
-	/// the same Load as 002's): it keeps 400N's tree, pages, .hgm files and polling loop (HGM400N,
-	/// part 002) and opens its own status page, with the fifth input, for the status nodes.
+	/// the same Load as HGM400N's): it keeps 400N's tree, pages, .hgm files and polling loop (HGM400N,
+	/// HGM400N) and opens its own status page, with the fifth input, for the status nodes.
 	/// </summary>
 	public class HGM4100LT : HGM400N.HGM400N
 	{

@@ -1,7 +1,7 @@
 Imports System.Xml
 
 ''' <summary>
-''' The HGM6110LT and HGM6120LT controllers. As its sibling HGM6100N (006, itself like
+''' The HGM6110LT and HGM6120LT controllers. As its sibling HGM6100N (itself like
 ''' HGM1790N/HGM400N): same tree keys and .hgm layout, plus the Ethernet page (Frm_Network); the
 ''' configuration is the six tables of Define_6100LT that WorkMain_6100LT reads and writes.
 ''' </summary>

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Defaults of the HGM6100LT's network tables (4000, 4700), which its sibling HGM6100N has not. The
-''' other four tables are SetInitvalue's (Initvalue_6100LT.vb, which 006 builds too).
+''' other four tables are SetInitvalue's (Initvalue_6100LT.vb, which HGM6100N builds too).
 ''' </summary>
 Partial Module Initvalue_6100LT
     Public InitValue_Config_4000(25) As UShort

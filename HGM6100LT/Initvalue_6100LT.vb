@@ -1,5 +1,5 @@
 ''' <summary>
-''' Defaults of the four tables the HGM6100LT shares with the HGM6100N (006 builds this file too and
+''' Defaults of the four tables the HGM6100LT shares with the HGM6100N (which builds this file too and
 ''' names it Initvalue_6100N); the LT's network tables are in Initvalue_6100LT.Network.vb.
 ''' </summary>
 Module Initvalue_6100LT

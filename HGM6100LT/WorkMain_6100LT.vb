@@ -3,7 +3,7 @@ Imports NorleNix.SharedFun
 
 ''' <summary>
 ''' Polling loop of the HGM6100LT: the loop of its sibling HGM6100N
-''' (006 WorkMain_6100N) over this model's six tables; the LT has no separate cloud routine, so every
+''' (HGM6100N WorkMain_6100N) over this model's six tables; the LT has no separate cloud routine, so every
 ''' link goes through the same steps (ReadWriteData serves the cloud link itself).
 ''' </summary>
 Module WorkMain_6100LT

@@ -4,7 +4,7 @@ Imports NorleNix.SharedFun
 
 ''' <summary>
 ''' The extended event log read of the HGM6100N and HGM6100LT (their _EventRecord keeps the measurements);
-''' the rest of the module is Common_6100N.vb, which 007 HGM1790N builds too.
+''' the rest of the module is Common_6100N.vb, which HGM1790N builds too.
 ''' </summary>
 Partial Module Common_6100N
 

@@ -5,11 +5,11 @@ Imports NorleNix.PicDefine
 Imports NorleNix.SharedFun
 
 ''' <summary>
-''' Link and helper routines of the HGM6100N family (008 HGM6100LT and 007
+''' Link and helper routines of the HGM6100N family (HGM6100LT and HGM1790N
 ''' HGM1790N build this file too, against their own Define; the extended event log read is in
-''' Common_6100N.Eventlog.vb, the 1790N's sensor formatting in 007 Common_1790N.vb). ReadWriteData and ReadWritePic
-''' are those of the family's cloud-capable sibling (014 Common_7200N: USB, serial, Ethernet, cloud);
-''' password, picture, event log and configuration helpers follow 002 Common_400N and 014.
+''' Common_6100N.Eventlog.vb, the 1790N's sensor formatting in HGM1790N Common_1790N.vb). ReadWriteData and ReadWritePic
+''' are those of the family's cloud-capable sibling (HGM7200N Common_7200N: USB, serial, Ethernet, cloud);
+''' password, picture, event log and configuration helpers follow HGM400N Common_400N and HGM7200N.
 ''' </summary>
 Module Common_6100N
     Public Event ReadOverEvent()

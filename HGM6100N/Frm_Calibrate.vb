@@ -2,7 +2,7 @@
 ''' Calibration: the 22 words from Addr_Adjust_1084 that the polling loop reads
 ''' while ComCmd.ReadJZData is set (JZSJData); Write sends the chosen word through the loop's
 ''' calibration write (JZDataBuf, base register in ComCmd.WriteJZData; password checked there).
-''' Over the cloud link the loop serves no calibration, so, as the sibling 014 Frm_TimeAdjust does,
+''' Over the cloud link the loop serves no calibration, so, as the sibling HGM7200N Frm_TimeAdjust does,
 ''' Write goes through Cloud_RWData_6100N.Write_JZData and Read through Cloud_ReadMonitorData.
 ''' </summary>
 Public Class Frm_Calibrate

@@ -1,6 +1,6 @@
 ' The pages the tree opens: each shows its share of table 1000 (grouped by the entry names of
 ' Mod_Enum_6100N.Config_1000), the sensor curves of table 1106, and tables 2000 and 3000 whole
-' (008 HGM6100LT builds this file too).
+' (HGM6100LT builds this file too).
 Public Class Frm_Module : Inherits Frm_Table
     Public Sub New()
         AddRange(BigConfig_1000, GetType(Config_1000), 70, 73)

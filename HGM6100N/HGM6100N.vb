@@ -2,7 +2,7 @@ Imports System.Xml
 
 ''' <summary>
 ''' The HGM6110N/NC/CAN and HGM6120N/NC/CAN controllers (FrmMain's default model). As its
-''' siblings HGM1790N (007) and HGM400N (002): same tree keys, .hgm layout and conversion; the
+''' siblings HGM1790N and HGM400N: same tree keys, .hgm layout and conversion; the
 ''' configuration is the four tables WorkMain_6100N reads and writes.
 ''' </summary>
 Public Class HGM6100N

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Register map of the HGM6100N, and of the HGM6100LT, which builds this file too (its network tables'
-''' addresses are in 008 Mod_Enum_6100LT.vb). The blocks follow the polling loop
+''' addresses are in HGM6100LT Mod_Enum_6100LT.vb). The blocks follow the polling loop
 ''' (WorkMain_6100N: 1000, calibration at 1084, 1106, 2000, 3000 on CAN) and the entry names are
 ''' those of its siblings, which use the same 84-word and 48-word layouts (71 module address, 73
 ''' password): HGM400N's and HGM1790N's for Config_1000, HGM1790N's for Config_1106.
@@ -23,8 +23,8 @@ Partial Module Mod_Enum_6100N
     ''' <summary>
     ''' A member's value is its index in InitValue_Config_1000 and its distance from
     ''' Addr_Config_1000. The family shares this 84-word layout; the names are HGM400N's
-    ''' (002 Mod_Enum_400N: mains, timers, engine, sensors, inputs, module) except 50-57, where
-    ''' HGM1790N's (007) follow this model's defaults.
+    ''' (HGM400N Mod_Enum_400N: mains, timers, engine, sensors, inputs, module) except 50-57, where
+    ''' HGM1790N's follow this model's defaults.
     ''' </summary>
     Enum Config_1000
         市电正常延时
@@ -171,7 +171,7 @@ Partial Module Mod_Enum_6100N
     End Enum
     ''' <summary>
     ''' The live words from address 0 (RealTimeData, 85 words), named as HGM400N names the same
-    ''' layout (002 Mod_Enum_400N): 50 software version and 79-81 release date, as the polling loop
+    ''' layout (HGM400N Mod_Enum_400N): 50 software version and 79-81 release date, as the polling loop
     ''' reads them.
     ''' </summary>
     Enum Monitor

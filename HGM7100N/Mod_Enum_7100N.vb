@@ -1463,7 +1463,7 @@ Module Mod_Enum_7100N
         MCUID_L低位
         MCUID_L高位
         总数
-        ' the names the date/time page (011's Frm_TimeAdjust, linked) reads them by
+        ' the names the date/time page (HES7120_PV's Frm_TimeAdjust, linked) reads them by
         累计电能Kwh_L = 累计电能Kwh低
         累计电能Kwh_H = 累计电能Kwh高
 

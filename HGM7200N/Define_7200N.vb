@@ -87,7 +87,7 @@ Module Define_7200N
     Public BigConfig_1500 As BigConfig '    输出口2功能设置
     Public BigConfig_1600 As BigConfig '    定时启动停止时间设置表  (共三个)
     Public BigConfig_GSM_1700 As BigConfig '  SGE02-4G (GSM)
-    ' The 7200N's own addresses (the register map shared with the 7100N is 013's Mod_Enum_7100N).
+    ' The 7200N's own addresses (the register map shared with the 7100N is HGM7100N's Mod_Enum_7100N).
     Public Addr_Config_GSM_1700 As UInt16 = &H6A4
     Public Const StartPic_Addr As UInt32 = &H81A0000 '开机画面地址
     Public BigConfig_1900 As BigConfig '    报警定义参数设置

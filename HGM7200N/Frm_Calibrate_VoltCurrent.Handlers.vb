@@ -1,7 +1,7 @@
 Imports NorleNix
 Imports NorleNix.Common
 
-' The calibration buttons of this page. The same page of 011 (HES7120-PV) holds them for the same
+' The calibration buttons of this page. The same page of HES7120_PV (HES7120-PV) holds them for the same
 ' coefficient addresses (Addr_Adjust_9000 + n); here they use this page's names for the readings
 ' and coefficients (Timer1_Tick: SensorD(0..4) are the sensor offsets 35-39, SensorR/SensorV(0..1)
 ' the factors 41-44, SensorD(5)/(6) the DC voltages 17/18). Button19 and Button24 are this page's

@@ -518,7 +518,7 @@ Partial Class Frm_Calibrate_VoltCurrent
         Me.ResumeLayout(False)
     End Sub
 
-    ' As on the sibling page (011): while the page is open the polling loop reads the calibration
+    ' As on the sibling page (HES7120_PV): while the page is open the polling loop reads the calibration
     ' table (ComCmd.ReadJZData) and Timer1 shows the readings and coefficients.
     Private Sub Frm_Calibrate_VoltCurrent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ReadModdataCount = 5

@@ -3,7 +3,7 @@
 ''' monitor words as the sibling status pages do: word n is point n + 155 of Mod_Def_XY's tables
 ''' (and of Mod_HXZ: DC voltage 91, flexible sensor 3 110), so the firmware version that the loop
 ''' tests is word 169. It lists the active alarms (status words 1 to 154, bit n of word w is alarm
-''' (w - 1) * 16 + n of AlarmStr) and shows them and their count with the shutdown caption while there are any, as 017 does.
+''' (w - 1) * 16 + n of AlarmStr) and shows them and their count with the shutdown caption while there are any, as HGM9800N does.
 ''' </summary>
 Partial Public Class Frm_GenStatus
 

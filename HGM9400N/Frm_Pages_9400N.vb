@@ -2,7 +2,7 @@ Imports NorleNix.Common
 
 ''' <summary>
 ''' Pages the HGM9400N tree opens: each
-''' parameter page is a Frm_ConfigPage (019) on its block of registers, one EditConfig_ per entry
+''' parameter page is a Frm_ConfigPage (HGM9500N) on its block of registers, one EditConfig_ per entry
 ''' captioned with its register address and bound both ways to IndataValue; the sensor pages of the
 ''' expansion modules take the 49 entries of their sensor (from entry 2, 49 a sensor, as the
 ''' module monitors read them); the live pages show the polled words; the event pages list the
@@ -17,7 +17,7 @@ Module Pages_9400N
         Return New Frm_ConfigPage(Block, Nothing, First, Count, AddressOf ReadFlag)
     End Function
 
-    ''' <summary>The open PLC editor: the shared ladder editor of 017 (HGM9800N.Frm_PLC).</summary>
+    ''' <summary>The open PLC editor: the shared ladder editor of HGM9800N.Frm_PLC.</summary>
     Public ReadOnly Property Frm_PLC As HGM9800N.Frm_PLC
         Get
             Return HGM9800N.Frm_PLC.Editor
@@ -330,7 +330,7 @@ End Class
 
 ''' <summary>
 ''' The measured quantities (Electricity Display): the items of Mod_HXZ, each point n at monitor
-''' word n - 155 (as Frm_GenStatus reads them), scaled and with its unit as 016's Frm_ReadLog shows
+''' word n - 155 (as Frm_GenStatus reads them), scaled and with its unit as HGM9700's Frm_ReadLog shows
 ''' the same points (SetValue, LoadValue): 32-bit pairs low word first, signed words, the engine
 ''' sensors' 32766/32767 as "###"/"+++"; DC voltage (246) and flexible sensor 3 (265), which it
 ''' leaves, stay words.

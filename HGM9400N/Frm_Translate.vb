@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The language pack page of the system tools menu (HGM9410N/LT, HGM9420N/LT), as on the sibling
 ''' HGM7200N: a pack file beside the standard texts, edited, saved and written to the controller.
-''' The page is 014's Frm_Translate.vb (one copy); this part's pack folders and Write button are here.
+''' The page is HGM7200N's Frm_Translate.vb (one copy); this part's pack folders and Write button are here.
 ''' </summary>
 Partial Public Class Frm_Translate
     Private Sub SetLangDirs()

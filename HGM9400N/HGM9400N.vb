@@ -622,10 +622,10 @@ Public Class HGM9400N
     Public Overrides Sub TreeViewEvents(ByVal e As System.Windows.Forms.TreeViewEventArgs)
         ' Only one page is open at a time; the previous one is closed before the next is created.
         If fr IsNot Nothing Then fr.Close()
-        ' The shared user-time page (019) edits this model's output block.
+        ' The shared user-time page (HGM9500N) edits this model's output block.
         Frm_Out_Delay_User.OutputConfig = BigConfig_Output
         Frm_Out_Delay_User.ReadValueFlagOf = Function() ReadValueFlag
-        ' The shared ladder editor (017) shows this model's program.
+        ' The shared ladder editor (HGM9800N) shows this model's program.
         HGM9800N.Frm_PLC.Host = New HGM9800N.PLC_Host With {.GetLogic = Function() PLC_Logic_Data, .SetLogic = Sub(v) PLC_Logic_Data = v, _
             .GetCount = Function() PLC_Count, .SetCount = Sub(v) PLC_Count = v, .ReadFlag = Function() ReadValueFlag}
         Dim tempstr1 As String = ""

@@ -836,7 +836,7 @@ Line_1:
                 Exit Sub
 
             Case 14
-                ' 读取程序 (017's Frm_PLC, the PLC page of this model) sets ReadPLC: the program is
+                ' 读取程序 (HGM9800N's Frm_PLC, the PLC page of this model) sets ReadPLC: the program is
                 ' read and the open page redrawn, as case 5 does after a configuration read.
                 If Not ComCmd.ReadPLC Then Exit Sub
                 ComCmd.ReadPLC = False

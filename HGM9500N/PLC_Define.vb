@@ -1,6 +1,6 @@
 ''' <summary>
-''' Shared lists and state of the PLC ladder editors (017's Frm_PLC and its nodes, 015's, 016's,
-''' 018's and Frm_PLC_CommRT here). The option
+''' Shared lists and state of the PLC ladder editors (HGM9800N's Frm_PLC and its nodes, HGM9400N's, HGM9700's,
+''' HGM9X00's and Frm_PLC_CommRT here). The option
 ''' lists follow the enums they are indexed by (Comparison_Operator, Enum_OutType, the
 ''' instrument byte of a condition node, bit masks of weekdays, days, weeks, months and keys).
 ''' </summary>

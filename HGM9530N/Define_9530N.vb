@@ -20,7 +20,7 @@ Module Define_9530N
     Public ByteNum As String = ""
     Public JZSJData(52) As UShort
     ''' <summary>
-    ''' One buffer with 016's pages (Frm_4LoadLevels), which fill HGM9700.Define_9700's.
+    ''' One buffer with HGM9700's pages (Frm_4LoadLevels), which fill HGM9700.Define_9700's.
     ''' </summary>
     Public Property JZDataBuf() As Long()
         Get
@@ -45,7 +45,7 @@ Module Define_9530N
     Public ReturnFlag As Boolean
     Public NowWriteZK As Boolean = False
     ''' <summary>
-    ''' One flag with 016's pages, which read HGM9700.Define_9700's.
+    ''' One flag with HGM9700's pages, which read HGM9700.Define_9700's.
     ''' </summary>
     Public Property ReadValueFlag As Boolean
         Get
@@ -88,14 +88,14 @@ Module Define_9530N
     ''' </summary>
     Public InputPassword As Integer = -1
     ' CurveDefine (the curve the curve editor Frm_curve shows) is HGM9700.Define_9700's: the editor
-    ' is 016's and reads it there.
+    ' is HGM9700's and reads it there.
 
 
     Public TempContrPassword As String = ""
     Public IFWriteContrPassword As Boolean
 
     ''' <summary>
-    ''' One value with the password dialog InPW (016), which checks HGM9700.Define_9700's.
+    ''' One value with the password dialog InPW (HGM9700), which checks HGM9700.Define_9700's.
     ''' </summary>
     Public Property ModPassword As UShort
         Get

@@ -71,8 +71,8 @@ Partial Class Frm_Calibrate_VoltCurrent
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
 
     ''' <summary>
-    ''' The calibration page's layout, built by HGM9530N (004) and HPC9800 (017, linked): the rows in the
-    ''' places of the sibling page's designer (011's), each a caption, the live reading, the value and its
+    ''' The calibration page's layout, built by HGM9530N and HPC9800 (HGM9800N, linked): the rows in the
+    ''' places of the sibling page's designer (HES7120_PV's), each a caption, the live reading, the value and its
     ''' Set button, in the groups Linguister names. Each part lays out the controls it uses in its own way
     ''' (InitializeOwnControls, in its Frm_Calibrate_VoltCurrent.Layout.vb).
     ''' </summary>

@@ -1,5 +1,5 @@
 ' Pages of the HGM9530N/HMB9700 tree, each the
-' plain parameter page (019's Frm_ConfigPage: one EditConfig_ per entry, bound both ways) over the
+' plain parameter page (HGM9500N's Frm_ConfigPage: one EditConfig_ per entry, bound both ways) over the
 ' entries of its block that the block's other pages leave, as Initvalue_9530N lays the blocks out.
 
 ''' <summary>Mains frequency: Mains entries 16-25 (after the voltage limits of Frm_Mains_V).</summary>

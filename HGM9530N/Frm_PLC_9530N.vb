@@ -1,5 +1,5 @@
 ''' <summary>
-''' The PLC editor of the HGM9530N/HMB9700 tree is the shared ladder editor of 017 (HGM9800N.Frm_PLC);
+''' The PLC editor of the HGM9530N/HMB9700 tree is the shared ladder editor of HGM9800N.Frm_PLC;
 ''' its default instance, as the tree and ReadPLCData use it.
 ''' </summary>
 Module PLC_9530N

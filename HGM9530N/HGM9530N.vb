@@ -450,10 +450,10 @@ Public Class HGM9530N
         ' The previous page is closed before the next one is created, so the two never
         ' coexist.
         If Not fr Is Nothing Then fr.Close()
-        ' Frm_Out_Delay_User (019) serves several models: it works on this model's output block.
+        ' Frm_Out_Delay_User (HGM9500N) serves several models: it works on this model's output block.
         Frm_Out_Delay_User.OutputConfig = BigConfig_Output
         Frm_Out_Delay_User.ReadValueFlagOf = Function() ReadValueFlag
-        ' The shared ladder editor (017) shows this model's PLC program.
+        ' The shared ladder editor (HGM9800N) shows this model's PLC program.
         HGM9800N.Frm_PLC.Host = New HGM9800N.PLC_Host With {.GetLogic = Function() PLC_Logic_Data, .SetLogic = Sub(v) PLC_Logic_Data = v, _
             .GetCount = Function() PLC_Count, .SetCount = Sub(v) PLC_Count = v, .ReadFlag = Function() ReadValueFlag}
         Select Case e.Node.Name

@@ -597,7 +597,7 @@ Module WorkMain_9530N
                 ' Cleared only after success; after a failure the reset sets it again.
                 ComCmd.ReadUnicode = False
             Case 13
-                ' 读取程序 (017's Frm_PLC, the PLC page of this model) sets ReadPLC: the program is
+                ' 读取程序 (HGM9800N's Frm_PLC, the PLC page of this model) sets ReadPLC: the program is
                 ' read and the open page redrawn, as case 5 does after a configuration read.
                 If ComCmd.ReadPLC = False Then Exit Sub
                 ComCmd.ReadPLC = False

@@ -51,7 +51,7 @@ Module Initvalue_9530N
     ''' </summary>
     Public InitValue_Config_EXPAIN24_2(517) As UShort
     ''' <summary>
-    ''' The bounds above also cover the entries the HMB9700 pages (016) the tree opens address: Timer
+    ''' The bounds above also cover the entries the HMB9700 pages (HGM9700) the tree opens address: Timer
     ''' to 29 (Frm_Timer), Start to 81 (Frm_Start), Input to 210 (Frm_Input), Sync to 163
     ''' (Frm_Mains_Current), and a Maintenance block of 60 (Frm_Maintenance, texts to 59); those words
     ''' default to 0.
@@ -1562,7 +1562,7 @@ Module Initvalue_9530N
         Define_9530N.BigConfig_EXPAIN24_2 = New BigConfig(InitValue_Config_EXPAIN24_2, 7498UI, 518, "Config_EXPAIN24_2")
         ' 394 words starting at 8100 end at 8493.
         Define_9530N.BigConfig_EXPAIN8 = New BigConfig(InitValue_Config_EXPAIN8, 8100UI, 394, "Config_EXPAIN8")
-        ' 016's pages (HGM9700) edit the same blocks through HGM9700.Define_9700.
+        ' HGM9700's pages (HGM9700) edit the same blocks through HGM9700.Define_9700.
         HGM9700.Define_9700.BigConfig_Mains = BigConfig_Mains
         HGM9700.Define_9700.BigConfig_Timer = BigConfig_Timer
         HGM9700.Define_9700.BigConfig_Engine = BigConfig_Engine

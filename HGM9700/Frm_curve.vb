@@ -1,5 +1,5 @@
 ''' <summary>
-''' Curve editor that the sensor pages open (Frm_Programmable1/2 here, 004's Frm_EXPSensor): the eight
+''' Curve editor that the sensor pages open (Frm_Programmable1/2 here, HGM9530N's Frm_EXPSensor): the eight
 ''' points of the curve that CurveDefine names, X at Curve_Pro_BaseX + i and Y at Curve_Pro_BaseY + i
 ''' of the sensor block that SensorType selects, in a table of the points and their line; OK writes
 ''' them back into the block.

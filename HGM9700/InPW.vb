@@ -1,5 +1,5 @@
 ''' <summary>
-''' Password dialog that ReadModulePassword shows (Common_9700, and 004's Common_9530N): OK only when
+''' Password dialog that ReadModulePassword shows (Common_9700, and HGM9530N's Common_9530N): OK only when
 ''' the typed number is the controller's password (ModPassword, just read from the module block);
 ''' a wrong entry keeps the dialog open, Cancel closes it.
 ''' </summary>

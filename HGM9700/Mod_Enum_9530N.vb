@@ -1,5 +1,5 @@
 ''' <summary>
-''' Register map of HGM9530N/HMB9700 (016's pages call it Mod_Enum_9700):
+''' Register map of HGM9530N/HMB9700 (HGM9700's pages call it Mod_Enum_9700):
 ''' the configuration blocks sit at the addresses their names give, as on the sibling HGM9x00
 ''' controllers; the block sizes come from Initvalue_9530N.SetInitvalue.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' This page's own controls in the shared layout (004's Frm_Calibrate_VoltCurrent.Designer.vb): the load
+''' This page's own controls in the shared layout (HGM9530N's Frm_Calibrate_VoltCurrent.Designer.vb): the load
 ''' current's fifth row, the third battery row, the bus voltage and the module type. Linguister sets the
 ''' captions; Button14, which it leaves, has the designer's text, as the sibling page's Set buttons do.
 ''' Load and FormClosed start and stop the reading of the monitor words and calibration factors, as on

@@ -5,7 +5,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
-    ' The controls of HGM9530N's designer (004's Frm_Calibrate_VoltCurrent.Designer.vb, built here too) are declared there.
+    ' The controls of HGM9530N's designer (HGM9530N's Frm_Calibrate_VoltCurrent.Designer.vb, built here too) are declared there.
     ''' <summary>
     ''' Assigning a control to a WithEvents field attaches every method with a Handles clause for
     ''' it. Assigning another object moves those handlers to the new control. Setting the field to

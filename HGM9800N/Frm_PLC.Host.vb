@@ -1,5 +1,5 @@
 ''' <summary>
-''' The ladder editor working on another model's PLC program (017 only; 018 builds the editor files
+''' The ladder editor working on another model's PLC program (HGM9800N only; HGM9X00 builds the editor files
 ''' against its own program). Host is Nothing for HGM9800N (the program of Mod_PLCReadWrite); a model
 ''' of another part (HGM9400N, HGM9530N) sets its program rows, row count and read flag before it
 ''' opens the editor, so the editor draws and encodes its program.
@@ -38,7 +38,7 @@ Partial Module Mod_PLCReadWrite
         If Frm_PLC.Host IsNot Nothing Then Count = Frm_PLC.Host.GetCount()
     End Sub
 
-    ''' <summary>A measured quantity as 017's Frm_Variable lists it: the bus list in the user's language.</summary>
+    ''' <summary>A measured quantity as HGM9800N's Frm_Variable lists it: the bus list in the user's language.</summary>
     Private Sub GetMeasureName(ByVal Index As Integer, ByRef Name As String)
         Name = If(Language = _Language.C, PLC_Define.Str_InstrumentBus_C, If(Language = _Language.TW, PLC_Define.Str_InstrumentBus_TW, PLC_Define.Str_InstrumentBus_E))(Index)
     End Sub

@@ -2,7 +2,7 @@ Imports NorleNix.Common
 
 ''' <summary>
 ''' Pages the HGM9800N tree opens: each
-''' parameter page is a Frm_ConfigPage (019) on its block of registers, one EditConfig_ per entry
+''' parameter page is a Frm_ConfigPage (HGM9500N) on its block of registers, one EditConfig_ per entry
 ''' captioned with the entry's name from Mod_Enum_9800N and bound both ways to IndataValue; the
 ''' live pages show the polled words, the control page sends the remote-control commands, the
 ''' event page reads and clears the event log, and the time page writes the controller clock.

@@ -462,7 +462,7 @@ Public Class HGM9800N : Inherits NorleNix.Common
         If Not fr Is Nothing Then fr.Close()
 
         NorleNix.Common.TopLable.Text = e.Node.Text
-        ' The shared user-time page (019) edits this model's output block.
+        ' The shared user-time page (HGM9500N) edits this model's output block.
         Frm_Out_Delay_User.OutputConfig = BigConfig_3000
         Frm_Out_Delay_User.ReadValueFlagOf = Function() ReadValueFlag
         ' The ladder editor shows this model's own program.

@@ -8,11 +8,11 @@
 ''' </summary>
 Partial Module Mod_PLCReadWrite
 
-    ''' <summary>Implemented where the editor can work for another model's program (017).</summary>
+    ''' <summary>Implemented where the editor can work for another model's program (HGM9800N).</summary>
     Partial Private Sub GetHostCount(ByRef Count As Integer)
     End Sub
 
-    ''' <summary>Implemented where the editor's own rows mark their kinds with other codes (018): a copy in Enum_LineID's.</summary>
+    ''' <summary>Implemented where the editor's own rows mark their kinds with other codes (HGM9X00): a copy in Enum_LineID's.</summary>
     Partial Private Sub ToLineKinds(ByRef Data(,) As Byte)
     End Sub
 

@@ -134,7 +134,7 @@ Partial Public Class FrmMain
 
     ' 窗体加载事件:初始化窗体上控件的数值或状态。窗体显示在屏幕之前发生。
     Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        '读取保存的设置(型号, 语言, 端口, 密码, IP 地址), as 009's Load does first
+        '读取保存的设置(型号, 语言, 端口, 密码, IP 地址), as FPC2000's Load does first
         ReadInitValue()
 
 

@@ -2,8 +2,8 @@ Imports NorleNix
 
 ''' <summary>
 ''' The FrmMain handlers of TmrMain, read and write configuration, Simplified Chinese and English,
-''' refresh ports, Contents and New, as in 009's FrmMain (the same form for the FPC models) and
-''' 018's own Traditional Chinese handler.
+''' refresh ports, Contents and New, as in FPC2000's FrmMain (the same form for the FPC models) and
+''' HGM9X00's own Traditional Chinese handler.
 ''' </summary>
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
@@ -45,7 +45,7 @@ Partial Public Class FrmMain
                 Else
                     TmrMain.Interval = 100
                 End If
-                ' As 009's TmrMain: the class is made once, and swapped (keeping the configured name) only
+                ' As FPC2000's TmrMain: the class is made once, and swapped (keeping the configured name) only
                 ' when the monitored model differs from the one the current class monitors.
                 If CurrentContr Is Nothing Then
                     SetContrClass(CurrentContr, True)
@@ -84,7 +84,7 @@ Partial Public Class FrmMain
 
     '读取配置
     Private Sub TLSBtn_ReadConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 读取配置RToolStripMenuItem.Click, TLSBtn_ReadConfig.Click
-        ' As 009's: another family's detected model is adopted when it differs from the chosen one
+        ' As FPC2000's: another family's detected model is adopted when it differs from the chosen one
         ' (its class, its tree), then read through its Main_Cycle.
         If OtherContr And InitValue(0) <> CurrentMonitorModuleName Then                  '如果选择的控制器名不一样
             Dim strModule As String = InitValue(0)

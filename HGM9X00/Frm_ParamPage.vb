@@ -26,7 +26,7 @@ Public Class Frm_ParamPage
     End Sub
 
     ''' <summary>
-    ''' Where a register named at addr (the name table's numbering) is kept in IndataConfig: 018 reads
+    ''' Where a register named at addr (the name table's numbering) is kept in IndataConfig: HGM9X00 reads
     ''' the configuration with the register layout of its own Common.CalcPYAdr, where the blocks from the
     ''' outputs to the maintenance settings lie 15 words lower than in the name table (inputs reserve
     ''' 180 words there, 195 in the table), e.g. configuration 1 at 870 for the table's 885.

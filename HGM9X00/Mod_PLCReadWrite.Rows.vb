@@ -2,7 +2,7 @@
 ''' The built-in models' program rows (Frm_PLC.WriteValue here, and the controller's program that
 ''' ReadPLCData reads) mark their kind in byte 2 as 0 a label, 1 a logic row (byte 3 the LogicType: OUT
 ''' an output, END_ the end of a rung), 2 a variable and 3 the end of the program. DrawLadder (linked
-''' from 017) reads the kinds of Enum_LineID: it draws from a copy in those.
+''' from HGM9800N) reads the kinds of Enum_LineID: it draws from a copy in those.
 ''' </summary>
 Partial Module Mod_PLCReadWrite
     Private Sub ToLineKinds(ByRef Data(,) As Byte)
@@ -21,7 +21,7 @@ Partial Module Mod_PLCReadWrite
         Next
     End Sub
 
-    ''' <summary>A measured quantity as 018's Frm_Variable lists it: the bus list for HGM9510-9540, in the language InitValue(1) picks.</summary>
+    ''' <summary>A measured quantity as HGM9X00's Frm_Variable lists it: the bus list for HGM9510-9540, in the language InitValue(1) picks.</summary>
     Private Sub GetMeasureName(ByVal Index As Integer, ByRef Name As String)
         Dim Bus As Boolean = {"HGM9510", "HGM9520", "HGM9530", "HGM9540"}.Contains(InitValue(0))
         If InitValue(1) = 0 Then

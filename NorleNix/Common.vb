@@ -15,7 +15,7 @@ Public Class Common
     Public Shared COMShow As New SerialPort
     Public Shared TCPClient As ModbusTCP
     Public Shared TCPClientShow As ModbusTCP
-    ''' <summary>1 serial, 2 USB, 3 TCP/IP, 4 cloud (as 018's OpenCom sets it).</summary>
+    ''' <summary>1 serial, 2 USB, 3 TCP/IP, 4 cloud (as HGM9X00's OpenCom sets it).</summary>
     Public Shared ComStyle As Integer
     Public Shared ComStyleShow As Integer
     Public Shared USB_Com As Boolean

@@ -24,7 +24,7 @@ Public Class FrmWarning
         AcceptButton = BtnOK : CancelButton = BtnCancel
     End Sub
 
-    ''' <summary>Its text in the program's language (009 ParaSet's 确认将配置写入模块_非专业人员请勿操作); a model's own form sets its own after this.</summary>
+    ''' <summary>Its text in the program's language (FPC2000 ParaSet's 确认将配置写入模块_非专业人员请勿操作); a model's own form sets its own after this.</summary>
     Private Sub FrmWarning_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Label1.Text = Choose(Common.Language + 1, "确认将配置写入模块?非专业人员请勿操作!", "Are you sure to write the configuration in the module? " & vbCrLf & "Please don't operate if you are unprofessional!", "確認將配置寫入模塊?非專業人員請勿操作!")
     End Sub

@@ -1,5 +1,5 @@
 ' The part's images. Each is a blank placeholder (16 x 16,
-' transparent) under the name the pages (and 010's InPW, built here) load it by.
+' transparent) under the name the pages (and FPC2000M_D's InPW, built here) load it by.
 ' A lit lamp or a closed switch is a filled square in the colour its name gives (green where it names none).
 Namespace My.Resources
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _

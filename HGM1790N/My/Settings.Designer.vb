@@ -1,5 +1,5 @@
 ' The calibration page's four tolerances (Frm_Calibrate_VoltCurrent), kept between runs; defaults as
-' its sibling 017 has them.
+' its sibling HGM9800N has them.
 Option Strict On
 Option Explicit On
 

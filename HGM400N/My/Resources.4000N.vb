@@ -1,4 +1,4 @@
-' The images of 012's Frm_LevelSensor_4000N, which is built in this project: its designer names them
+' The images of HGM4000N's Frm_LevelSensor_4000N, which is built in this project: its designer names them
 ' under HGM4000N's My.Resources. They are this part's blank placeholders.
 Namespace Global.HGM4000N.My.Resources
     Friend Module Resources

@@ -1,4 +1,4 @@
-' The part's images: the eye of the password dialog (010's InPW, built here), each a blank
+' The part's images: the eye of the password dialog (FPC2000M_D's InPW, built here), each a blank
 ' placeholder.
 Namespace My.Resources
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _

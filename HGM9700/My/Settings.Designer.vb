@@ -1,6 +1,6 @@
 ' The chart series Frm_ReadLog (the .dat log viewer ReadLog.exe runs) keeps between runs: the
 ' list item each of its three curves shows, -1 for none; the
-' defaults as 015 (the same item tables, Mod_HXZ) has them.
+' defaults as HGM9400N (the same item tables, Mod_HXZ) has them.
 Option Strict On
 Option Explicit On
 

@@ -8,8 +8,8 @@
 '   answered with the echo of the header, and over TCP with the whole request as ModbusTCP expects).
 '   The bytes of the area that the last function 9 named also read back as holding registers from
 '   40000, two bytes a register (the PLC program, which the program reads there), packed in the order
-'   the emulated model's own code reads them: low byte first for HGM9530N and HGM9400N (parts 004 and
-'   015 unpack each word so), first byte high for the others.
+'   the emulated model's own code reads them: low byte first for HGM9530N and HGM9400N (both
+'   unpack each word so), first byte high for the others.
 '   The picture uploads' short forms of 9 and &HA (16-bit address) get the echo of the whole request.
 ' Input registers 0..15 hold the module information that model detection (ReadMoudleInfo) reads:
 ' words 0..9 the model name and 10..14 the version (two characters a word, low byte first) and

@@ -1,5 +1,5 @@
 ' STAND-IN for ThoughtWorks.QRCode's encoder, which no registry serves: the members the status pages
-' call (011 Frm_PVStatus, 014 Frm_GenStatus), handing the encoding to the QRCoder package.
+' call (HES7120_PV Frm_PVStatus, HGM7200N Frm_GenStatus), handing the encoding to the QRCoder package.
 Imports System.Drawing
 
 Namespace ThoughtWorks.QRCode.Codec

@@ -75,7 +75,7 @@ Public Class USB_HID_7200N : Inherits USB_HID_HPM6 : End Class
 Public Class USB_HID_9700 : Inherits USB_HID_HPM6 : End Class
 Public Class USB_HID_9800N : Inherits USB_HID_HPM6 : End Class
 
-' The same two calls without a wrapper name, as 009, 017 and 018 write them.
+' The same two calls without a wrapper name, as FPC2000, HGM9800N and HGM9X00 write them.
 Public Module USB_HID_Report
     Public Function WriteReport(ByVal data() As Byte) As Integer
         Return USB_HID_HPM6.WriteReport(data)

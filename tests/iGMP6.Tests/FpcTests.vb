@@ -6,8 +6,8 @@ Imports NorleNix
 Imports Xunit
 
 ''' <summary>
-''' Parts 009 (the FPC2000 main window), 005 (FPC1000M_D) and 010 (FPC2000M_D), through the model
-''' classes as 009's FrmMain creates them; the polling loop talks to the controller stand-in over the
+''' FPC2000 (the FPC2000 main window), FPC1000M_D and FPC2000M_D, through the model
+''' classes as FPC2000's FrmMain creates them; the polling loop talks to the controller stand-in over the
 ''' USB-HID stand-in.
 ''' </summary>
 Public Class FpcTests
@@ -144,7 +144,7 @@ Public Class FpcTests
     End Sub
 
     ''' <summary>
-    ''' The window as the program starts it: its default instance, which 009's Common and WorkMain
+    ''' The window as the program starts it: its default instance, which FPC2000's Common and WorkMain
     ''' reach as FrmMain (a second, hidden one would keep its timers polling after the test).
     ''' </summary>
     Private Shared Function MainWindow() As FPC2000.FrmMain
@@ -386,7 +386,7 @@ Public Class FpcTests
 
     <Fact>
     Public Sub Fpc1000_AlarmBlock_ReadsThroughTheDisplay_BelowVersion12()
-        ' 010's BigConfig, which 005 builds too, reads block 2900 as 93 words below version 12 (the
+        ' FPC2000M_D's BigConfig, which FPC1000M_D builds too, reads block 2900 as 93 words below version 12 (the
         ' FPC2000's block); the FPC1000's holds 30, so the read threw and the display read and write
         ' of the FPC1000 configuration never ended.
         UseStandIn()

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' Part 018, the program iGMP6: its start (My.Application's main form FrmMain) and the built-in
+''' HGM9X00, the program iGMP6: its start (My.Application's main form FrmMain) and the built-in
 ''' HGM9X00 models that FrmMain itself runs (tree, pages bound to the configuration), and the main
 ''' window's jobs as its menus run them. FrmMain_Load is not run here (the window is never shown): it
 ''' reads any second command-line argument as a cloud start, and the test host has several - a cloud
@@ -237,7 +237,7 @@ Public Class FrmMainTests
                End Sub
         For Each model As String In {"HGM9120", "HGM9210", "HGM9220", "HGM9310", "HGM9320", "HGM9310MPU(CAN)", "HGM9320MPU(CAN)", "HGM9410", "HGM9420",
                                      "HGM9510", "HGM9520", "HGM9530", "HGM9540", "HGM9560", "HGM9580", "HGM9610", "HGM9620"}
-            ' As File > New does: the model's default configuration in 018's register layout, then its tree.
+            ' As File > New does: the model's default configuration in HGM9X00's register layout, then its tree.
             HGM9X00.Define.InitValue(0) = model
             HGM9X00.Common.SetCurrentControl()
             HGM9X00.Initial_Value.IndataConfig_Init()

@@ -6,7 +6,7 @@ Imports HGM400N
 Imports Xunit
 
 ''' <summary>
-''' Parts 002 (HGM400N: HGM410N/HGM420N), 012 (HGM4000N) and 003 (HGM4100LT), through the model
+''' Parts HGM400N (HGM410N/HGM420N), HGM4000N and HGM4100LT, through the model
 ''' classes as FrmMain creates them. The polling loop talks to the controller stand-in over the
 ''' USB-HID stand-in (the 400N loop's links are serial and USB).
 ''' </summary>

@@ -8,7 +8,7 @@ Imports LT = HGM6100LT
 Imports R = HGM1790N
 
 ''' <summary>
-''' Parts 006 (HGM6100N: HGM6110N/6120N, FrmMain's default model), 008 (HGM6100LT) and 007
+''' Parts HGM6100N (HGM6110N/6120N, FrmMain's default model), HGM6100LT and HGM1790N
 ''' (HGM1790N), through the model classes as FrmMain creates them. The polling loops talk to the
 ''' controller stand-in over the USB-HID stand-in.
 ''' </summary>

@@ -5,7 +5,7 @@ Imports NorleNix
 Imports Xunit
 
 ''' <summary>
-''' Parts 011 (HES7120-PV), 013 (HGM7100N: HGM7110N/HGM7120N) and 014 (HGM7200N: HGM7220N), through
+''' HES7120_PV (HES7120-PV), HGM7100N (HGM7110N/HGM7120N) and HGM7200N (HGM7220N), through
 ''' the model classes as FrmMain creates them. The polling loops talk to the controller stand-in
 ''' over Modbus TCP.
 ''' </summary>

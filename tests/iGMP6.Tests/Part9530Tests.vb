@@ -5,7 +5,7 @@ Imports NorleNix
 Imports Xunit
 
 ''' <summary>
-''' Parts 004 (HGM9530N/HMB9700) and 016 (the HGM9700 pages its tree opens), through the model
+''' Parts HGM9530N (/HMB9700) and HGM9700 (the HGM9700 pages its tree opens), through the model
 ''' class as FrmMain creates it. The polling loop talks to the controller stand-in over Modbus TCP.
 ''' </summary>
 Public Class Part9530Tests
@@ -221,7 +221,7 @@ Public Class Part9530Tests
         Device.Holding(40000) = 1
         Device.Holding(40001 + 340) = &H705
         HGM9530N.Mod_PLCReadWrite.PLC_Count = 0
-        ' As 读取程序 on the PLC page (017's Frm_PLC.Button3) asks.
+        ' As 读取程序 on the PLC page (HGM9800N's Frm_PLC.Button3) asks.
         Common.ComCmd.ReadPLC = True
         Cycle(contr, Function() Common.ComCmd.ReadPLC)
         Assert.Equal(1, HGM9530N.Mod_PLCReadWrite.PLC_Count)

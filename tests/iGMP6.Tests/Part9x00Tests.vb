@@ -5,7 +5,7 @@ Imports NorleNix
 Imports Xunit
 
 ''' <summary>
-''' Parts 019 (HGM9510N/HGM9520N), 017 (HPC9800) and 015 (HGM9410N/LT, HGM9420N/LT), through the
+''' HGM9500N (HGM9510N/HGM9520N), HGM9800N (HPC9800) and HGM9400N (HGM9410N/LT, HGM9420N/LT), through the
 ''' model classes as FrmMain creates them. The polling loops talk to the controller stand-in over
 ''' Modbus TCP.
 ''' </summary>
@@ -57,7 +57,7 @@ Public Class Part9x00Tests
         Return Path.Combine(Path.GetTempPath(), "p9x00_" & Guid.NewGuid.ToString("N") & ext)
     End Function
 
-#Region "019 HGM9500N"
+#Region "HGM9500N"
     Private Shared Function New9500N() As HGM9500N.HGM9500N
         Common.Language = Common._Language.English
         Return New HGM9500N.HGM9500N("HGM9520N", True)
@@ -114,7 +114,7 @@ Public Class Part9x00Tests
     End Sub
 #End Region
 
-#Region "017 HGM9800N"
+#Region "HGM9800N"
     Private Shared Function New9800N() As HGM9800N.HGM9800N
         Common.Language = Common._Language.English
         Return New HGM9800N.HGM9800N("HPC9800", True)
@@ -364,7 +364,7 @@ Public Class Part9x00Tests
     End Sub
 #End Region
 
-#Region "015 HGM9400N"
+#Region "HGM9400N"
     Private Shared Function New9400N(ByVal name As String) As HGM9400N.HGM9400N
         Common.Language = Common._Language.English
         Return New HGM9400N.HGM9400N(name, True)

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' ReadLog.exe, the .dat log viewer that File > Open .dat starts: 016's Frm_ReadLog in the language given.
+''' ReadLog.exe, the .dat log viewer that File > Open .dat starts: HGM9700's Frm_ReadLog in the language given.
 ''' </summary>
 Public Class ReadLogTests
 
