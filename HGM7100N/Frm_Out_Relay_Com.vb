@@ -1,6 +1,6 @@
 Imports NorleNix.Common
 
-' Plain page written for the HGM7100N tree: each control is bound both ways to one parameter of
+' Plain page of the HGM7100N tree: each control is bound both ways to one parameter of
 ' the block named in Mod_Enum_7100N (caption = parameter name there).
 ' baseIndex is the combined output number (1 to 3), set by HGM7100N.TreeViewEvents before the page shows.
 Public Class Frm_Out_Relay_Com

@@ -1,6 +1,6 @@
 Imports NorleNix.Common
 
-' Plain page written for the HGM7100N tree: each control is bound both ways to one parameter of
+' Plain page of the HGM7100N tree: each control is bound both ways to one parameter of
 ' the block named in Mod_Enum_7100N (caption = parameter name there).
 Public Class Frm_PressureSensor
 

@@ -1,6 +1,6 @@
 Imports NorleNix.Common
 
-' Plain page written for the HGM7100N and HGM7200N trees (HGM7200N builds this file): each control is bound both ways to one parameter of
+' Plain page of the HGM7100N and HGM7200N trees (HGM7200N builds this file): each control is bound both ways to one parameter of
 ' the block named in Mod_Enum_7100N or Mod_Enum_7200N (caption = parameter name there).
 Public Class Frm_Stop
 

@@ -1,6 +1,6 @@
 Imports NorleNix.Common
 
-' Plain page written for the HGM7200N tree: each control is bound both ways to one parameter of
+' Plain page of the HGM7200N tree: each control is bound both ways to one parameter of
 ' the SGE02-4G block BigConfig_GSM_1700 (words 0-37; the site text is Config_string.GSM站点信息).
 ' Button1 opens the GSM detail dialog (Frm_GSMDetail1).
 Public Class Frm_GSM
