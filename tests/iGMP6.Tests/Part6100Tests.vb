@@ -161,6 +161,23 @@ Public Class Part6100Tests
         dlg.Controls.OfType(Of NumericUpDown).ElementAt(1).Value = 77
         dlg.OK.PerformClick()
         Assert.Equal(77US, R.Define_1790N.BigConfig_1106.ConfigList(R.Mod_Enum_1790N.Config_1106.油压第1个点Y).IndataValue)
+        ' A curve loaded with the second button keeps the user curve (03) selected on each sensor page.
+        Common.FrmSelectCurve = New frm_SelectCurve
+        Dim ok As New Timer With {.Interval = 100}
+        AddHandler ok.Tick, Sub() If Common.FrmSelectCurve.Visible Then Common.FrmSelectCurve.AcceptButton.PerformClick()
+        ok.Start()
+        Dim contr As Common = NewModel("HGM1790N")
+        Dim tv As New TreeView
+        contr.LoadTree(tv)
+        For Each key As String In {"TemperatureSensor", "PressureSensor", "LevelSensor"}
+            OpenNode(contr, tv, key)
+            Dim combo As ComboBox = Common.fr.Controls.Find("ComboBox1", True).OfType(Of ComboBox).First
+            combo.SelectedIndex = 3
+            Common.fr.Controls.Find("Button2", True).OfType(Of Button).First.PerformClick()
+            Assert.Equal(3, combo.SelectedIndex)
+            Common.fr.Close()
+        Next
+        ok.Stop()
     End Sub
 
     <Fact>
