@@ -247,7 +247,13 @@ Public Class ModbusTCP
         If tcpAsyCl IsNot Nothing AndAlso tcpAsyCl.Connected Then
             Try
                 ReDim tcpSyncClBuffer(0 To ReadByteLen - 1)
-                tcpAsyCl.Receive(tcpSyncClBuffer, tcpSyncClBuffer.Length, SocketFlags.None)
+                Dim got As Integer = 0
+                Do
+                    Dim n As Integer = tcpAsyCl.Receive(tcpSyncClBuffer, got, tcpSyncClBuffer.Length - got, SocketFlags.None)
+                    ' 0 bytes: the peer closed the connection.
+                    If n = 0 Then Throw New SocketException(CInt(SocketError.ConnectionReset))
+                    got += n
+                Loop While got < 6 OrElse got < Math.Min(tcpSyncClBuffer.Length, 6 + tcpSyncClBuffer(4) * 256 + tcpSyncClBuffer(5))
                 ReDim inData(0 To DataByteLen - 1)
                 Array.Copy(tcpSyncClBuffer, StartByte, inData, 0, inData.Length)
                 Return True
@@ -323,7 +329,8 @@ Public Class ModbusTCP
                     tcpSyncClBuffer(i) = 0 '防止线程冲突，全部赋值0 ，因为收到0值数据后，  EndUpdate();主程序退出，触发下次数据请求指令，此时子线程还没完全退出，引发数据错乱
                 Next
                 RecTimes = 0
-                tcpAsyCl.BeginReceive(tcpSyncClBuffer, 0, tcpSyncClBuffer.Length, SocketFlags.None, AddressOf Me.OnReceive, tcpAsyCl)
+                RecCount = 0
+                tcpAsyCl.BeginReceive(tcpSyncClBuffer, 0, tcpSyncClBuffer.Length, SocketFlags.None, AddressOf Me.OnReceive, tcpSyncClBuffer)
             Catch ex As Exception
                 ' A dropped connection triggers a reconnect. The caller's poll then times out and
                 ' retries.
@@ -341,14 +348,35 @@ Public Class ModbusTCP
         End If
     End Sub
     Public RecTimes As Byte = 0
+    Private RecCount As Integer = 0
     ''' <summary>
-    ''' Runs on an I/O thread. ReadData is assigned before ReadSuccess is raised, and ReadSuccess is
-    ''' the flag ReadWriteDataShow polls.
+    ''' Runs on an I/O thread. Each receive fills its state buffer from index 0; the bytes go on to
+    ''' tcpSyncClBuffer after the RecCount already there, until the reply is whole as its MBAP
+    ''' count tells (at most ReadByteLen bytes). ReadData is assigned before ReadSuccess is raised,
+    ''' and ReadSuccess is the flag ReadWriteDataShow polls.
     ''' </summary>
     Private Sub OnReceive(ByVal result As IAsyncResult)
-        If (Not result.IsCompleted) Then
+        Dim buf() As Byte = CType(result.AsyncState, Byte())
+        Dim n As Integer = 0
+        Try
+            n = tcpAsyCl.EndReceive(result)
+        Catch ex As Exception
+        End Try
+        ' 0 bytes: the peer closed the connection or the receive failed.
+        If n = 0 Then
             ReadSuccess = False
             CallReturnInfo(&HFF, &HFF, 5)
+            Return
+        End If
+        n = Math.Min(n, tcpSyncClBuffer.Length - RecCount)
+        Array.Copy(buf, 0, tcpSyncClBuffer, RecCount, n)
+        RecCount += n
+        If RecCount < 6 OrElse RecCount < Math.Min(tcpSyncClBuffer.Length, 6 + tcpSyncClBuffer(4) * 256 + tcpSyncClBuffer(5)) Then
+            Dim rest(0 To tcpSyncClBuffer.Length - RecCount - 1) As Byte
+            Try
+                tcpAsyCl.BeginReceive(rest, 0, rest.Length, SocketFlags.None, AddressOf Me.OnReceive, rest)
+            Catch ex As Exception
+            End Try
             Return
         End If
 
