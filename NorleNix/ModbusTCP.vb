@@ -294,8 +294,8 @@ Public Class ModbusTCP
                     tcpAsyCl.Receive(buf)
                 Loop
 
-                tcpAsyCl.BeginSend(write_data, 0, write_data.Length, SocketFlags.None, AddressOf OnSend, Nothing)
-                ' OnReceive reads these fields, so they must be set before BeginReceive below.
+                ' OnReceive reads these fields, so they must be set before BeginSend below: a receive
+                ' still pending from an earlier request takes the reply as soon as it comes.
                 Select Case write_data(7)
                     Case 3, 4
                         ReadByteLen = write_data(11) * 2 + 9
@@ -330,7 +330,13 @@ Public Class ModbusTCP
                 Next
                 RecTimes = 0
                 RecCount = 0
-                tcpAsyCl.BeginReceive(tcpSyncClBuffer, 0, tcpSyncClBuffer.Length, SocketFlags.None, AddressOf Me.OnReceive, tcpSyncClBuffer)
+                tcpAsyCl.BeginSend(write_data, 0, write_data.Length, SocketFlags.None, AddressOf OnSend, Nothing)
+                ' Only one receive is pending at a time; one left from an earlier request hands
+                ' what it gets on to this buffer.
+                If Not Receiving Then
+                    Receiving = True
+                    tcpAsyCl.BeginReceive(tcpSyncClBuffer, 0, tcpSyncClBuffer.Length, SocketFlags.None, AddressOf Me.OnReceive, tcpSyncClBuffer)
+                End If
             Catch ex As Exception
                 ' A dropped connection triggers a reconnect. The caller's poll then times out and
                 ' retries.
@@ -349,6 +355,7 @@ Public Class ModbusTCP
     End Sub
     Public RecTimes As Byte = 0
     Private RecCount As Integer = 0
+    Private Receiving As Boolean = False
     ''' <summary>
     ''' Runs on an I/O thread. Each receive fills its state buffer from index 0; the bytes go on to
     ''' tcpSyncClBuffer after the RecCount already there, until the reply is whole as its MBAP
@@ -362,6 +369,7 @@ Public Class ModbusTCP
             n = tcpAsyCl.EndReceive(result)
         Catch ex As Exception
         End Try
+        Receiving = False
         ' 0 bytes: the peer closed the connection or the receive failed.
         If n = 0 Then
             ReadSuccess = False
@@ -373,9 +381,11 @@ Public Class ModbusTCP
         RecCount += n
         If RecCount < 6 OrElse RecCount < Math.Min(tcpSyncClBuffer.Length, 6 + tcpSyncClBuffer(4) * 256 + tcpSyncClBuffer(5)) Then
             Dim rest(0 To tcpSyncClBuffer.Length - RecCount - 1) As Byte
+            Receiving = True
             Try
                 tcpAsyCl.BeginReceive(rest, 0, rest.Length, SocketFlags.None, AddressOf Me.OnReceive, rest)
             Catch ex As Exception
+                Receiving = False
             End Try
             Return
         End If
