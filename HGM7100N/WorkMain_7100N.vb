@@ -210,7 +210,7 @@ Module WorkMain_7100N
                         WorkNum = 5
                     ElseIf ComCmd.ReadEventLog Then
                         WorkNum = 6
-                    ElseIf ComCmd.RConfig Then
+                    ElseIf ComCmd.ClrEventLog Then
                         WorkNum = 7
                     ElseIf ComCmd.WriteJZData = &HFFFFFFFFFFFFFFFFUL Then
                         WorkNum = 8

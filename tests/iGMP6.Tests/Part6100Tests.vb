@@ -317,8 +317,12 @@ Public Class Part6100Tests
         Assert.Single(N.Define_6100N.EventRecord)
         Assert.Equal("Manual Stop", N.Define_6100N.EventRecord(0).EventItem)
         Assert.Equal("2024-03-07", N.Define_6100N.EventRecord(0).EventDate)
+        ' Asked while the loop is monitoring (the status page sets ReadMonitorData).
+        Common.ComCmd.ReadMonitorData = True
+        N.Define_6100N.WorkNum = 1
         Common.ComCmd.ClrEventLog = True
         Cycle(contr, Function() Common.ComCmd.ClrEventLog)
+        Common.ComCmd.ReadMonitorData = False
         Assert.Equal(0US, Device.Holding(10000))
     End Sub
 

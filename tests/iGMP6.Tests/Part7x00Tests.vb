@@ -282,7 +282,7 @@ Public Class Part7x00Tests
     <Fact>
     Public Sub HGM7110N_EventLogPage_ListsTheRecordsReadFromTheController()
         UseStandIn()
-        NewModel("HGM7110N")
+        Dim contr As Common = NewModel("HGM7110N")
         Device.Holding(10000) = 2
         Device.Holding(10001) = 0
         Device.Holding(10002) = (1 << 8) Or 1
@@ -293,6 +293,14 @@ Public Class Part7x00Tests
         Assert.Equal(2, page.DataGridView1.RowCount)
         Assert.Equal(HGM7100N.ParaSet_7100N.EventShutDown_E(2), page.DataGridView1.Item(2, 0).Value)
         page.Close()
+        ' The clear the page's button asks for runs while the loop is monitoring too.
+        Device.Holding(HGM7100N.Mod_Enum_7100N.Addr_Config_1600 + 3) = HGM7100N.Define_7100N.ContrPassword
+        Common.ComCmd.ReadMonitorData = True
+        HGM7100N.Define_7100N.WorkNum = 1
+        Common.ComCmd.ClrEventLog = True
+        Cycle(contr, Function() Common.ComCmd.ClrEventLog)
+        Common.ComCmd.ReadMonitorData = False
+        Assert.Equal(0US, Device.Holding(10000))
     End Sub
 
     <Fact>
