@@ -274,6 +274,16 @@ Public Class Part7x00Tests
         End While
         Assert.Equal("1500 r/min", page.Label9.Text)
         Assert.Equal(HGM7100N.ParaSet_7100N.ShutDown0_E(16), page.ListBox1.Items(0).ToString)
+        ' The mains-capable HGM7120N names input 1's mains function (15, mains closed status).
+        Common.ContrConfigName = "HGM7120N"
+        HGM7100N.Define_7100N.BigConfig_2500.ConfigList(HGM7100N.Define_7100N.Parade_2500.U10Function_Input1).ModValue = 15
+        t = Now.AddMilliseconds(1200)
+        While Now < t
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.Equal("15 Aux Mains Closed", page.Label56.Text)
+        Common.ContrConfigName = "HGM7110N"
         page.Close()
         Assert.False(Common.ComCmd.ReadMonitorData)
         Device.Holding(HGM7100N.Define_7100N.AlarmStartRTB.ShutDown0_Start + 1) = 0
