@@ -909,7 +909,7 @@ Partial Module ParaSet_7100N
 	''' </summary>
 	ReadOnly Alarm3_C() As String = New String(7) {"发电正常", "发电过压", "发电欠压", "发电过频", "发电欠频", "发电过流警告", "定时不开机时间内", "ECU警告"}
 	ReadOnly Alarm3_TW() As String = New String(7) {"发电正常", "发电过压", "发电欠压", "发电过频", "发电欠频", "发电过流警告", "定时不开机时间内", "ECU警告"}
-	ReadOnly Alarm3_E() As String = New String(7) {"发电正常", "发电过压", "发电欠压", "发电过频", "发电欠频", "发电过流警告", "定时不开机时间内", "ECU Warn"}
+	ReadOnly Alarm3_E() As String = New String(7) {"Gens Normal", "Gens Over Voltage", "Gens Under Voltage", "Gens Over Frequency", "Gens Under Frequency", "Gens Over Current Warn", "During Inhibit Start", "ECU Warn"}
 
 	''' <summary>
 	''' This uses the same 64-slot layout as EventTripandShutDown, so an index means the same event
