@@ -63,7 +63,8 @@ Public Class Frm_EXPSensor
     ''' change handler refills ComboBox1 and sets units, and the stored curve index must land in the
     ''' refilled list. Each alarm group is stored as enable, set, return, delay, action, although
     ''' the form shows the action first. An enable entry checks its box only when it is exactly 1;
-    ''' any other value unchecks it.
+    ''' any other value unchecks it. A stored type the list lacks leaves ComboBox0 without a
+    ''' selection, so the other fields still load and WriteValue keeps the stored type.
     ''' </summary>
     Private Sub ReadValue()
         Try
@@ -72,7 +73,7 @@ Public Class Frm_EXPSensor
             ' 107, open action 108, and the first high alarm 109..113.
             If SensorType = _SensorType.EXPAIN24_1 Then   '24
                 '等选择
-                ComboBox0.SelectedIndex = BigConfig_EXPAIN24_1.ConfigList(FlexSensor_Num * 49 + 8).IndataValue
+                If BigConfig_EXPAIN24_1.ConfigList(FlexSensor_Num * 49 + 8).IndataValue < ComboBox0.Items.Count Then ComboBox0.SelectedIndex = BigConfig_EXPAIN24_1.ConfigList(FlexSensor_Num * 49 + 8).IndataValue
                 '曲线
                 ComboBox1.SelectedIndex = BigConfig_EXPAIN24_1.ConfigList(FlexSensor_Num * 49 + 9).IndataValue
                 '动作
@@ -123,7 +124,7 @@ Public Class Frm_EXPSensor
                 TextBox1.Text = stringFromConfig(BigConfig_EXPAIN24_1, FlexSensor_Num * 49 + 47, 10, False)
             ElseIf SensorType = _SensorType.EXPAIN24_2 Then   '24
                 '等选择
-                ComboBox0.SelectedIndex = BigConfig_EXPAIN24_2.ConfigList(FlexSensor_Num * 49 + 8).IndataValue
+                If BigConfig_EXPAIN24_2.ConfigList(FlexSensor_Num * 49 + 8).IndataValue < ComboBox0.Items.Count Then ComboBox0.SelectedIndex = BigConfig_EXPAIN24_2.ConfigList(FlexSensor_Num * 49 + 8).IndataValue
                 '曲线
                 ComboBox1.SelectedIndex = BigConfig_EXPAIN24_2.ConfigList(FlexSensor_Num * 49 + 9).IndataValue
                 '动作
@@ -174,7 +175,7 @@ Public Class Frm_EXPSensor
                 TextBox1.Text = stringFromConfig(BigConfig_EXPAIN24_2, FlexSensor_Num * 49 + 47, 10, False)
             ElseIf SensorType = _SensorType.EXPAIN8 Then   'Expain8
                 '等选择
-                ComboBox0.SelectedIndex = BigConfig_EXPAIN8.ConfigList(FlexSensor8 * 49 + 2).IndataValue
+                If BigConfig_EXPAIN8.ConfigList(FlexSensor8 * 49 + 2).IndataValue < ComboBox0.Items.Count Then ComboBox0.SelectedIndex = BigConfig_EXPAIN8.ConfigList(FlexSensor8 * 49 + 2).IndataValue
                 '曲线
                 ComboBox1.SelectedIndex = BigConfig_EXPAIN8.ConfigList(FlexSensor8 * 49 + 3).IndataValue
                 '动作
@@ -241,7 +242,7 @@ Public Class Frm_EXPSensor
             ' unchecked therefore comes back as 0.
             If SensorType = _SensorType.EXPAIN24_1 Then  '24
                 '等选择
-                BigConfig_EXPAIN24_1.ConfigList(FlexSensor_Num * 49 + 8).IndataValue = ComboBox0.SelectedIndex
+                If ComboBox0.SelectedIndex >= 0 Then BigConfig_EXPAIN24_1.ConfigList(FlexSensor_Num * 49 + 8).IndataValue = ComboBox0.SelectedIndex
                 '曲线
                 BigConfig_EXPAIN24_1.ConfigList(FlexSensor_Num * 49 + 9).IndataValue = ComboBox1.SelectedIndex
                 '动作
@@ -292,7 +293,7 @@ Public Class Frm_EXPSensor
                 string2Config(TextBox1.Text, BigConfig_EXPAIN24_1, FlexSensor_Num * 49 + 47, 10)
             ElseIf SensorType = _SensorType.EXPAIN24_2 Then   '24
                 '等选择
-                BigConfig_EXPAIN24_2.ConfigList(FlexSensor_Num * 49 + 8).IndataValue = ComboBox0.SelectedIndex
+                If ComboBox0.SelectedIndex >= 0 Then BigConfig_EXPAIN24_2.ConfigList(FlexSensor_Num * 49 + 8).IndataValue = ComboBox0.SelectedIndex
                 '曲线
                 BigConfig_EXPAIN24_2.ConfigList(FlexSensor_Num * 49 + 9).IndataValue = ComboBox1.SelectedIndex
                 '动作
@@ -341,7 +342,7 @@ Public Class Frm_EXPSensor
                 string2Config(TextBox1.Text, BigConfig_EXPAIN24_2, FlexSensor_Num * 49 + 47, 10)
             ElseIf SensorType = _SensorType.EXPAIN8 Then   'Expain8
                 '等选择
-                BigConfig_EXPAIN8.ConfigList(FlexSensor8 * 49 + 2).IndataValue = ComboBox0.SelectedIndex
+                If ComboBox0.SelectedIndex >= 0 Then BigConfig_EXPAIN8.ConfigList(FlexSensor8 * 49 + 2).IndataValue = ComboBox0.SelectedIndex
                 '曲线
                 BigConfig_EXPAIN8.ConfigList(FlexSensor8 * 49 + 3).IndataValue = ComboBox1.SelectedIndex
                 '动作

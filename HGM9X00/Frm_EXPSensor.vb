@@ -229,8 +229,9 @@ Public Class Frm_EXPSensor
                     ' by now, so its change handler rebuilds both lists and resets them to index
                     ' 0, which would wipe any value set before it. Each sensor's data starts at
                     ' 1591 + FlexSensor * 43. For example, a FlexSensor of 5 puts the type word at
-                    ' 1591 + 215 = 1806.
-                    ComboBox1.SelectedIndex = CInt(Define.IndataConfig(1591 + Define.FlexSensor * 43))
+                    ' 1591 + 215 = 1806. A stored type the list lacks leaves no selection, so the
+                    ' other fields still load and WriteValue keeps the stored type.
+                    If Define.IndataConfig(1591 + Define.FlexSensor * 43) < ComboBox1.Items.Count Then ComboBox1.SelectedIndex = CInt(Define.IndataConfig(1591 + Define.FlexSensor * 43))
                     ComboBox2.SelectedIndex = CInt(Define.IndataConfig(1592 + Define.FlexSensor * 43))
                     ComboBox3.SelectedIndex = CInt(Define.IndataConfig(1593 + Define.FlexSensor * 43))
                     ' The words relative to the base are: +0 type, +1 curve, +2 action. Then come
@@ -271,7 +272,7 @@ Public Class Frm_EXPSensor
                     ' Module 2 uses the same relative layout from base 2029 and counts from
                     ' FlexSensor - 10. For example, a FlexSensor of 12 puts the type word at 2029
                     ' + 2 * 43 = 2115.
-                    ComboBox1.SelectedIndex = CInt(Define.IndataConfig(2029 + (Define.FlexSensor - 10) * 43))
+                    If Define.IndataConfig(2029 + (Define.FlexSensor - 10) * 43) < ComboBox1.Items.Count Then ComboBox1.SelectedIndex = CInt(Define.IndataConfig(2029 + (Define.FlexSensor - 10) * 43))
                     ComboBox2.SelectedIndex = CInt(Define.IndataConfig(2030 + (Define.FlexSensor - 10) * 43))
                     ComboBox3.SelectedIndex = CInt(Define.IndataConfig(2031 + (Define.FlexSensor - 10) * 43))
                     CheckBox4.Checked = (Define.IndataConfig(2032 + (Define.FlexSensor - 10) * 43) <> 0)
@@ -384,9 +385,9 @@ Public Class Frm_EXPSensor
              Define.FlexibleSensor_Num.扩展AIN24模块1可编程传感器22, _
              Define.FlexibleSensor_Num.扩展AIN24模块1可编程传感器23, _
              Define.FlexibleSensor_Num.扩展AIN24模块1可编程传感器24
-                ' CUShort throws OverflowException if a combo box has no selection (SelectedIndex
-                ' -1), for example when ReadValue failed before ComboBox1 was set.
-                Define.IndataConfig(1591 + Define.FlexSensor * 43) = CUShort(ComboBox1.SelectedIndex)
+                ' A type list left without a selection by an out-of-range stored index keeps that
+                ' index.
+                If ComboBox1.SelectedIndex >= 0 Then Define.IndataConfig(1591 + Define.FlexSensor * 43) = CUShort(ComboBox1.SelectedIndex)
                 Define.IndataConfig(1592 + Define.FlexSensor * 43) = CUShort(ComboBox2.SelectedIndex)
                 Define.IndataConfig(1593 + Define.FlexSensor * 43) = CUShort(ComboBox3.SelectedIndex)
                 Define.IndataConfig(1594 + Define.FlexSensor * 43) = IIf(CheckBox4.Checked, 1, 0)
@@ -413,7 +414,7 @@ Public Class Frm_EXPSensor
              Define.FlexibleSensor_Num.扩展AIN24模块2可编程传感器22, _
              Define.FlexibleSensor_Num.扩展AIN24模块2可编程传感器23, _
              Define.FlexibleSensor_Num.扩展AIN24模块2可编程传感器24
-                Define.IndataConfig(2029 + (Define.FlexSensor - 10) * 43) = CUShort(ComboBox1.SelectedIndex)
+                If ComboBox1.SelectedIndex >= 0 Then Define.IndataConfig(2029 + (Define.FlexSensor - 10) * 43) = CUShort(ComboBox1.SelectedIndex)
                 Define.IndataConfig(2030 + (Define.FlexSensor - 10) * 43) = CUShort(ComboBox2.SelectedIndex)
                 Define.IndataConfig(2031 + (Define.FlexSensor - 10) * 43) = CUShort(ComboBox3.SelectedIndex)
                 Define.IndataConfig(2032 + (Define.FlexSensor - 10) * 43) = IIf(CheckBox4.Checked, 1, 0)

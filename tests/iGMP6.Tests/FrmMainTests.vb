@@ -187,6 +187,36 @@ Public Class FrmMainTests
         Assert.Equal(stored, HGM9X00.Define.IndataConfig.Skip(267).Take(stored.Length).ToArray)
     End Sub
 
+    ''' <summary>
+    ''' 扩展AIN24模块1/可编程传感器15 (Frm_EXPSensor, HGM9310MPU(CAN)): a stored sensor type past the type
+    ''' list leaves the list without a selection; the page still reads the other fields, and closing it
+    ''' stores them back unchanged, keeping the stored type too.
+    ''' </summary>
+    <Fact>
+    Public Sub FlexibleSensorPage_AnOutOfRangeSensorType_KeepsTheSettings()
+        Dim f As HGM9X00.FrmMain = Started()
+        Dim stored As UShort() = {7, 1, 2, 1, 80, 5, 1, 30, 6, 1, 90, 85, 7, 1, 20, 25, 8}   ' slots 1591 to 1607; 1591 (type) is past the list
+        HGM9X00.Define.InitValue(0) = "HGM9310MPU(CAN)"
+        HGM9X00.Common.SetCurrentControl()
+        f.TreeLanguage()
+        Try
+            Array.Copy(stored, 0, HGM9X00.Define.IndataConfig, 1591, stored.Length)
+            Using New User
+                f.TreeViewEvents(New TreeViewEventArgs(f.TreeView1.Nodes(0).Nodes("AIN24_1").Nodes(1)))
+                Dim page As Form = HGM9X00.Define.fr
+                Assert.IsType(Of HGM9X00.Frm_EXPSensor)(page)
+                page.GetType().GetMethod("OnLoad", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(page, {EventArgs.Empty})
+                page.GetType().GetMethod("OnFormClosed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(page, {New FormClosedEventArgs(CloseReason.UserClosing)})
+            End Using
+            Assert.Equal(stored, HGM9X00.Define.IndataConfig.Skip(1591).Take(stored.Length).ToArray)
+        Finally
+            Array.Clear(HGM9X00.Define.IndataConfig, 1591, stored.Length)
+            HGM9X00.Define.InitValue(0) = "HGM9210"
+            HGM9X00.Common.SetCurrentControl()
+            f.TreeLanguage()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub EnglishAndTraditionalChinese_RenameTheTreeAndTheMenus_ChineseBringsThemBack()
         Dim f As HGM9X00.FrmMain = Started()

@@ -147,6 +147,41 @@ Public Class Part9530Tests
         Assert.Equal(1, CInt(HGM9700.Define_9700.BigConfig_Module.ConfigList(11).IndataValue))
     End Sub
 
+    ''' <summary>
+    ''' Flexible sensor 15 of the first AIN24 module (Frm_EXPSensor, as TreeViewEvents makes it): a
+    ''' stored sensor type past the type list leaves the list without a selection; the page still
+    ''' reads the other fields, and closing it stores them back unchanged, keeping the stored type too.
+    ''' </summary>
+    <Fact>
+    Public Sub FlexibleSensorPage_AnOutOfRangeSensorType_KeepsTheSettings()
+        NewModel()
+        Dim table As HGM9700.BigConfig = HGM9530N.Define_9530N.BigConfig_EXPAIN24_1
+        ' Entries 8 to 30 of sensor 15: type (past the list), curve, open action, then four alarms
+        ' of enable, set, return, delay and action.
+        Dim stored As UShort() = {9, 1, 2, 1, 80, 70, 5, 1, 1, 90, 85, 6, 0, 1, 20, 25, 7, 1, 1, 10, 15, 8, 2}
+        Try
+            For i As Integer = 0 To stored.Length - 1
+                table.ConfigList(8 + i).IndataValue = stored(i)
+            Next
+            HGM9700.Define_9700.SensorType = HGM9700.Define_9700._SensorType.EXPAIN24_1
+            HGM9700.Define_9700.FlexSensor_Num = HGM9700.Define_9700._FlexibleSensor_Num.扩展AIN24可编程传感器15
+            ' Disabled first (that direction runs nothing), so that Mono's message box, which disables
+            ' and again enables the open forms, cannot rerun the page's EnabledChanged under the box.
+            Dim page As New HGM9530N.Frm_EXPSensor With {.Enabled = False}
+            Using user As New FrmMainTests.User
+                ' Its Load and FormClosed, as showing and closing it would.
+                page.GetType().GetMethod("OnLoad", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(page, {EventArgs.Empty})
+                page.GetType().GetMethod("OnFormClosed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(page, {New FormClosedEventArgs(CloseReason.UserClosing)})
+                Assert.Empty(user.Boxes)
+            End Using
+            Assert.Equal(stored, Enumerable.Range(8, stored.Length).Select(Function(i) table.ConfigList(i).IndataValue).ToArray)
+        Finally
+            For i As Integer = 0 To stored.Length - 1
+                table.ConfigList(8 + i).IndataValue = 0
+            Next
+        End Try
+    End Sub
+
     <Fact>
     Public Sub MainCycle_ReadsTheAlarmStateFromTheController()
         UseStandIn()
