@@ -20,7 +20,7 @@ Public Class Frm_Mains_Current
     Private Sub Frm_Mains_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddComboItem(ComboBox1, ParaSet_9700.ActionType_C, ParaSet_9700.ActionType_TW, ParaSet_9700.ActionType_E)
         ' Items must be filled before ReadValue, which sets ComboBox2.SelectedIndex from the
-        ' stored value; on an empty list that index is out of range.
+        ' stored value; on an empty list nothing would be selected.
         AddComboItem(ComboBox2, ParaSet_9700.CT_C, ParaSet_9700.CT_TW, ParaSet_9700.CT_E)
         Linguister()
         ReadValue()
@@ -31,12 +31,14 @@ Public Class Frm_Mains_Current
     ''' </summary>
     Private Sub ReadValue()
         Try
-            ' Entries 74, 75, 76 and 163 must match those in WriteValue. A failure part-way leaves
-            ' the earlier fields already set.
+            ' Entries 74 to 78 and 163 must match those in WriteValue. An index a list lacks leaves
+            ' no selection, so the other fields still load and WriteValue keeps the stored value.
             Me.EditConfig_0.CValue = BigConfig_Sync.ConfigList(74).IndataValue
             Me.EditConfig_1.CValue = BigConfig_Sync.ConfigList(75).IndataValue
             Me.EditConfig_2.CValue = BigConfig_Sync.ConfigList(76).IndataValue
-            Me.ComboBox2.SelectedIndex = BigConfig_Sync.ConfigList(163).IndataValue
+            Me.EditConfig_3.CValue = BigConfig_Sync.ConfigList(77).IndataValue
+            Me.ComboBox1.SelectedIndex = IIf(BigConfig_Sync.ConfigList(78).IndataValue < Me.ComboBox1.Items.Count, BigConfig_Sync.ConfigList(78).IndataValue, -1)
+            Me.ComboBox2.SelectedIndex = IIf(BigConfig_Sync.ConfigList(163).IndataValue < Me.ComboBox2.Items.Count, BigConfig_Sync.ConfigList(163).IndataValue, -1)
         Catch ex As Exception
             MsgBox(Me.Text + " - ReadValue() Error!", MsgBoxStyle.Information, "提示")
         End Try
@@ -47,7 +49,9 @@ Public Class Frm_Mains_Current
             BigConfig_Sync.ConfigList(74).IndataValue = Me.EditConfig_0.CValue
             BigConfig_Sync.ConfigList(75).IndataValue = Me.EditConfig_1.CValue
             BigConfig_Sync.ConfigList(76).IndataValue = Me.EditConfig_2.CValue
-            BigConfig_Sync.ConfigList(163).IndataValue = Me.ComboBox2.SelectedIndex
+            BigConfig_Sync.ConfigList(77).IndataValue = Me.EditConfig_3.CValue
+            If Me.ComboBox1.SelectedIndex >= 0 Then BigConfig_Sync.ConfigList(78).IndataValue = Me.ComboBox1.SelectedIndex
+            If Me.ComboBox2.SelectedIndex >= 0 Then BigConfig_Sync.ConfigList(163).IndataValue = Me.ComboBox2.SelectedIndex
         Catch ex As Exception
             MsgBox(Me.Text + " - WriteValue() Error!", MsgBoxStyle.Information, "提示")
         End Try

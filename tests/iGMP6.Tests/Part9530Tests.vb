@@ -135,6 +135,19 @@ Public Class Part9530Tests
         page.Close()
         Assert.Equal(375, CInt(sync.ConfigList(70).IndataValue))
 
+        ' Mains power page: the output power limit (77, 110.0 %) and its action (78, Shutdown) load,
+        ' and edits to them are stored on close.
+        sync.ConfigList(77).IndataValue = 1100 : sync.ConfigList(78).IndataValue = 1
+        page = OpenNode(contr, "MainsCurrent")
+        edit = CType(page.Controls.Find("EditConfig_3", True)(0), UserControl.EditConfig_)
+        Dim action As ComboBox = CType(page.Controls.Find("ComboBox1", True)(0), ComboBox)
+        Assert.Equal(1100L, edit.CValue)
+        Assert.Equal(1, action.SelectedIndex)
+        edit.CValue = 900 : action.SelectedIndex = 0
+        page.Close()
+        Assert.Equal(900, CInt(sync.ConfigList(77).IndataValue))
+        Assert.Equal(0, CInt(sync.ConfigList(78).IndataValue))
+
         ' Module page: "1" then "g" typed in the first MAC box stores 0x01; the "g" is dropped, not
         ' turned into a "0" (0x10).
         page = OpenNode(contr, "Module")
