@@ -30,9 +30,9 @@ Public Class Frm_Mains_Current
 
     Private Sub ReadValue()
         Try
-            ' This assignment runs first, so if the stored action value is outside the combo list
-            ' and throws, none of the four values below are loaded.
-            Me.ComboBox1.SelectedIndex = BigConfig_4300.ConfigList(67).IndataValue '动作选择 
+            ' A stored action value outside the combo list leaves no selection, so the four values
+            ' below still load and WriteValue keeps the stored action.
+            Me.ComboBox1.SelectedIndex = IIf(BigConfig_4300.ConfigList(67).IndataValue < Me.ComboBox1.Items.Count, BigConfig_4300.ConfigList(67).IndataValue, -1) '动作选择 
             Me.EditConfig_1.CValue = BigConfig_4300.ConfigList(64).IndataValue '满载有功功率
             Me.EditConfig_2.CValue = BigConfig_4300.ConfigList(65).IndataValue '满载无功功率
             Me.EditConfig_3.CValue = BigConfig_4300.ConfigList(66).IndataValue '限制值
@@ -44,7 +44,7 @@ Public Class Frm_Mains_Current
 
     Private Sub WriteValue()
         Try
-            BigConfig_4300.ConfigList(67).IndataValue = Me.ComboBox1.SelectedIndex '动作选择
+            If Me.ComboBox1.SelectedIndex >= 0 Then BigConfig_4300.ConfigList(67).IndataValue = Me.ComboBox1.SelectedIndex '动作选择
             BigConfig_4300.ConfigList(64).IndataValue = Me.EditConfig_1.CValue '满载有功功率
             BigConfig_4300.ConfigList(65).IndataValue = Me.EditConfig_2.CValue '满载无功功率
             ' This limit is kept in tenths: its track range 0-2000 maps to 0-200.0%, so 1200 shows

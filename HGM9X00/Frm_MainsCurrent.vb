@@ -65,8 +65,9 @@ Public Class Frm_MainsCurrent
             MyControl2.CTrackValue = IndataConfig(1022)
             MyControl3.CTrackValue = IndataConfig(1023)
             MyControl5.CTrackValue = IndataConfig(1024)
-            ' ComboBox1 holds only two actions, so any stored value other than 0 or 1 throws here.
-            ComboBox1.SelectedIndex = IndataConfig(1025)
+            ' ComboBox1 holds only two actions, so any other stored value leaves no selection and
+            ' WriteValue keeps it.
+            ComboBox1.SelectedIndex = IIf(IndataConfig(1025) < ComboBox1.Items.Count, IndataConfig(1025), -1)
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -81,7 +82,7 @@ Public Class Frm_MainsCurrent
         IndataConfig(1022) = MyControl2.CTrackValue
         IndataConfig(1023) = MyControl3.CTrackValue
         IndataConfig(1024) = MyControl5.CTrackValue
-        IndataConfig(1025) = ComboBox1.SelectedIndex
+        If ComboBox1.SelectedIndex >= 0 Then IndataConfig(1025) = ComboBox1.SelectedIndex
     End Sub
     '语言
     Private Sub Linguister()

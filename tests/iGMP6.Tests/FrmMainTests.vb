@@ -183,6 +183,16 @@ Public Class FrmMainTests
             HGM9X00.Define.ReadWriteFlag = False
             page.Enabled = False
             Assert.Single(user.Boxes)
+
+            ' 电流/功率 (Frm_MainsCurrent): an action outside its two-item list (1025 = 2) is not
+            ' reported; closing keeps it and the other values.
+            Dim mains As UShort() = {500, 345, 258, 120, 2}   ' slots 1021 to 1025
+            Array.Copy(mains, 0, HGM9X00.Define.IndataConfig, 1021, mains.Length)
+            page = New HGM9X00.Frm_MainsCurrent
+            page.GetType().GetMethod("OnLoad", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(page, {EventArgs.Empty})
+            page.GetType().GetMethod("OnFormClosed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(page, {New FormClosedEventArgs(CloseReason.UserClosing)})
+            Assert.Single(user.Boxes)
+            Assert.Equal(mains, HGM9X00.Define.IndataConfig.Skip(1021).Take(mains.Length).ToArray)
         End Using
         Assert.Equal(stored, HGM9X00.Define.IndataConfig.Skip(267).Take(stored.Length).ToArray)
     End Sub

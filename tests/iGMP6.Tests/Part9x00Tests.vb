@@ -131,6 +131,26 @@ Public Class Part9x00Tests
         edits(2).CValue = 25
         page.Close()
         Assert.Equal(25, CInt(HGM9800N.Define_9800N.BigConfig_1100.ConfigList(2).IndataValue))
+
+        ' Mains current page: a stored action outside its list (67 = 5) leaves no selection, the CT
+        ' primary (63) still loads, and closing keeps both. A message box that comes up ends the
+        ' test, so it fails instead of hanging.
+        Dim cfg = HGM9800N.Define_9800N.BigConfig_4300.ConfigList
+        cfg(63).IndataValue = 600 : cfg(67).IndataValue = 5
+        Dim noBox As EventHandler = Sub()
+                                        Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(m) m.Visible AndAlso m.GetType.Name = "MessageBoxForm")
+                                        If box IsNot Nothing Then Throw New Xunit.Sdk.XunitException("message box")
+                                    End Sub
+        AddHandler Application.Idle, noBox
+        Try
+            page = OpenNode(contr, "MainsCurrent")
+            Assert.Equal(600L, CType(page.Controls.Find("EditConfig_0", True)(0), UserControl.EditConfig_).CValue)
+            page.Close()
+        Finally
+            RemoveHandler Application.Idle, noBox
+        End Try
+        Assert.Equal(600, CInt(cfg(63).IndataValue))
+        Assert.Equal(5, CInt(cfg(67).IndataValue))
     End Sub
 
     <Fact>
