@@ -79,9 +79,9 @@ Public Class Frm_Sensor1
 
     Private Sub WriteValue()
         Try
-            mBigConfig.ConfigList.Item(1).IndataValue = ComboBox1.SelectedIndex
-            mBigConfig.ConfigList.Item(2).IndataValue = ComboBox2.SelectedIndex
-            mBigConfig.ConfigList.Item(20).IndataValue = ComboBox3.SelectedIndex
+            If ComboBox1.SelectedIndex >= 0 Then mBigConfig.ConfigList.Item(1).IndataValue = ComboBox1.SelectedIndex
+            If ComboBox2.SelectedIndex >= 0 Then mBigConfig.ConfigList.Item(2).IndataValue = ComboBox2.SelectedIndex
+            If ComboBox3.SelectedIndex >= 0 Then mBigConfig.ConfigList.Item(20).IndataValue = ComboBox3.SelectedIndex
 
             mBigConfig.ConfigList.Item(3).IndataValue = IIf(CheckBox1.Checked = True, 1, 0)
             mBigConfig.ConfigList.Item(21).IndataValue = Cuint16(EditConfig_1.CValue)

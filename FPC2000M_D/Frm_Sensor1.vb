@@ -65,16 +65,16 @@ Public Class Frm_Sensor1
 
     '传感器1的值显示
     Private Sub ReadValue()
-        ' Any failure, such as a stored index outside a list, silently skips every later
-        ' assignment.
+        ' A stored index outside its list leaves no selection, so the later fields still load and
+        ' WriteValue keeps the stored index.
         Try
             '传感器类型，压力单位，动作规范，显示单位，响铃，修正值
-            ComboBox4.SelectedIndex = mBigConfig.ConfigList(0).IndataValue
-            ComboBox1.SelectedIndex = mBigConfig.ConfigList(1).IndataValue
-            ComboBox2.SelectedIndex = mBigConfig.ConfigList(2).IndataValue
+            ComboBox4.SelectedIndex = IIf(mBigConfig.ConfigList(0).IndataValue < ComboBox4.Items.Count, mBigConfig.ConfigList(0).IndataValue, -1)
+            ComboBox1.SelectedIndex = IIf(mBigConfig.ConfigList(1).IndataValue < ComboBox1.Items.Count, mBigConfig.ConfigList(1).IndataValue, -1)
+            ComboBox2.SelectedIndex = IIf(mBigConfig.ConfigList(2).IndataValue < ComboBox2.Items.Count, mBigConfig.ConfigList(2).IndataValue, -1)
             ' ComboBox3 must be set after ComboBox4. Changing ComboBox4 refills ComboBox3 and
             ' resets it to 0.
-            ComboBox3.SelectedIndex = mBigConfig.ConfigList(20).IndataValue
+            ComboBox3.SelectedIndex = IIf(mBigConfig.ConfigList(20).IndataValue < ComboBox3.Items.Count, mBigConfig.ConfigList(20).IndataValue, -1)
             CheckBox1.Checked = IIf(mBigConfig.ConfigList(3).IndataValue = 1, True, False)
             EditConfig_1.CValue = SharedFun.Cint16(mBigConfig.ConfigList(21).IndataValue)
 
@@ -96,10 +96,10 @@ Public Class Frm_Sensor1
     Private Sub WriteValue()
         Try
             '传感器类型，压力单位，动作规范，显示单位，响铃，修正值
-            mBigConfig.ConfigList(0).IndataValue = ComboBox4.SelectedIndex
-            mBigConfig.ConfigList(1).IndataValue = ComboBox1.SelectedIndex
-            mBigConfig.ConfigList(2).IndataValue = ComboBox2.SelectedIndex
-            mBigConfig.ConfigList(20).IndataValue = ComboBox3.SelectedIndex
+            If ComboBox4.SelectedIndex >= 0 Then mBigConfig.ConfigList(0).IndataValue = ComboBox4.SelectedIndex
+            If ComboBox1.SelectedIndex >= 0 Then mBigConfig.ConfigList(1).IndataValue = ComboBox1.SelectedIndex
+            If ComboBox2.SelectedIndex >= 0 Then mBigConfig.ConfigList(2).IndataValue = ComboBox2.SelectedIndex
+            If ComboBox3.SelectedIndex >= 0 Then mBigConfig.ConfigList(20).IndataValue = ComboBox3.SelectedIndex
             mBigConfig.ConfigList(3).IndataValue = IIf(CheckBox1.Checked, 1, 0)
             mBigConfig.ConfigList(21).IndataValue = SharedFun.Cuint16(CShort(EditConfig_1.CValue))
         Catch ex As Exception

@@ -77,7 +77,14 @@ Public Class FpcTests
         x.Save(file)
         Assert.True(contr.LoadFile(file))
         Assert.Equal(Not edited, Ctl(Of CheckBox)(CType(Common.fr, Form), "CheckBox1").Checked)
+
+        ' Sensor 1 with a stored curve type outside its list: its ring box edit is still stored on close.
+        Dim sensor = FPC1000M_D.Define_FPC1000M_D.BigConfig_3500.ConfigList
+        sensor(1).IndataValue = 99 : sensor(3).IndataValue = 0
+        Ctl(Of CheckBox)(OpenNode(contr, tv, "Sensor0"), "CheckBox1").Checked = True
         Common.fr.Close()
+        Assert.Equal(1, CInt(sensor(3).IndataValue))
+        Assert.Equal(99, CInt(sensor(1).IndataValue))
         IO.File.Delete(file)
     End Sub
 
@@ -88,8 +95,16 @@ Public Class FpcTests
         Dim tv As New TreeView
         contr.LoadTree(tv)
         Assert.Equal("模块配置", tv.Nodes(0).Text)
+        ' Sensor 7 (entry block 3764) with a stored type outside the type list: the ring box still
+        ' loads, and closing (opening the next page) stores its edit and keeps the stored type.
+        Dim sensor = FPC2000M_D.Define_FPC2000M_D.BigConfig_3764.ConfigList
+        sensor(0).IndataValue = 9 : sensor(3).IndataValue = 1
         Assert.Equal("Frm_Sensor1", OpenNode(contr, tv, "Sensor6").GetType.Name)
+        Assert.True(Ctl(Of CheckBox)(CType(Common.fr, Form), "CheckBox1").Checked)
+        Ctl(Of CheckBox)(CType(Common.fr, Form), "CheckBox1").Checked = False
         Assert.Equal("Frm_Monitor", OpenNode(contr, tv, "Status").GetType.Name)
+        Assert.Equal(0, CInt(sensor(3).IndataValue))
+        Assert.Equal(9, CInt(sensor(0).IndataValue))
         ' FrmMain's Ctrl+J, Ctrl+Z adds this node under Nodes(2).
         tv.Nodes(2).Nodes.Add("DataAdjust", "数据校准")
         Assert.Equal("frm_Adjust", OpenNode(contr, tv, "DataAdjust").GetType.Name)
