@@ -253,7 +253,7 @@ Public Class ModbusTCP
                     ' 0 bytes: the peer closed the connection.
                     If n = 0 Then Throw New SocketException(CInt(SocketError.ConnectionReset))
                     got += n
-                Loop While got < 6 OrElse got < Math.Min(tcpSyncClBuffer.Length, 6 + tcpSyncClBuffer(4) * 256 + tcpSyncClBuffer(5))
+                Loop Until ReplyWhole(got)
                 ReDim inData(0 To DataByteLen - 1)
                 Array.Copy(tcpSyncClBuffer, StartByte, inData, 0, inData.Length)
                 Return True
@@ -357,6 +357,13 @@ Public Class ModbusTCP
     Private RecCount As Integer = 0
     Private Receiving As Boolean = False
     ''' <summary>
+    ''' True once the first count bytes of tcpSyncClBuffer hold the whole reply, as the count in its
+    ''' 6-byte MBAP header tells, or fill the buffer.
+    ''' </summary>
+    Private Function ReplyWhole(ByVal count As Integer) As Boolean
+        Return count >= 6 AndAlso count >= Math.Min(tcpSyncClBuffer.Length, 6 + tcpSyncClBuffer(4) * 256 + tcpSyncClBuffer(5))
+    End Function
+    ''' <summary>
     ''' Runs on an I/O thread. Each receive fills its state buffer from index 0; the bytes go on to
     ''' tcpSyncClBuffer after the RecCount already there, until the reply is whole as its MBAP
     ''' count tells (at most ReadByteLen bytes). ReadData is assigned before ReadSuccess is raised,
@@ -379,7 +386,7 @@ Public Class ModbusTCP
         n = Math.Min(n, tcpSyncClBuffer.Length - RecCount)
         Array.Copy(buf, 0, tcpSyncClBuffer, RecCount, n)
         RecCount += n
-        If RecCount < 6 OrElse RecCount < Math.Min(tcpSyncClBuffer.Length, 6 + tcpSyncClBuffer(4) * 256 + tcpSyncClBuffer(5)) Then
+        If Not ReplyWhole(RecCount) Then
             Dim rest(0 To tcpSyncClBuffer.Length - RecCount - 1) As Byte
             Receiving = True
             Try
